@@ -1,0 +1,54 @@
+using System;
+using System.Windows.Forms;
+using ATS.Classes;
+using ATS.Controller;
+using ATS.UI.UserControls;
+using ATS.View;
+
+namespace ATS.UI
+{
+    /// <summary>
+    /// 1) Main form to update firmware on device
+    /// </summary>
+    public partial class UpdateFirmware : Form, IUpdateFirmwareView
+    {
+        private UpdateFirmwareController controller;
+
+        /// <summary>
+        /// 2) Updating firmware
+        /// </summary>
+        public event EventHandler<EventArgs> UpdateFirmwareToDevice;
+
+        /// <summary>
+        /// The setter throws ArgumentOutOfRangeException for values outside the bar's
+        /// Minimum..Maximum, which the designer leaves at 0..100.
+        /// </summary>
+        public int ProgressBarValue
+        {
+            get
+            {
+                return pbUpdateFirmware.Value;
+            }
+            set
+            {
+                pbUpdateFirmware.Value = value;
+            }
+        }
+
+        public UpdateFirmware()
+        {
+            InitializeComponent();
+            this.controller = new UpdateFirmwareController(this);
+        }
+
+
+        /// <summary>
+        /// Shows the message and closes the form; UpdateFirmwareToDevice is not raised from here.
+        /// </summary>
+        private void btnUpdate_Click(object sender, EventArgs e)
+        {
+            Validation.ShowSuccessMessage("You have the latest firmware on your device.");
+            this.Close();
+        }
+    }
+}

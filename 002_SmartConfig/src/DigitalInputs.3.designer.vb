@@ -1,0 +1,60 @@
+Partial Public Class DigitalInputs
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents udDIBDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbDIBActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDIBAction As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDIBPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDIBSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIBDelay As System.Windows.Forms.Label
+    Friend WithEvents lbDIBActiv As System.Windows.Forms.Label
+    Friend WithEvents lbDIBAction As System.Windows.Forms.Label
+    Friend WithEvents lbDIBpolarity As System.Windows.Forms.Label
+    Friend WithEvents lbDIBSource As System.Windows.Forms.Label
+    Friend WithEvents lbDIB As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pDIC As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents tbDICName As System.Windows.Forms.TextBox
+    Friend WithEvents lbDICName As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents udDICDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbDICActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDICAction As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDICPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDICSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDICDelay As System.Windows.Forms.Label
+    Friend WithEvents lbDICActiv As System.Windows.Forms.Label
+    Friend WithEvents lbDICAction As System.Windows.Forms.Label
+    Friend WithEvents lbDICPolarity As System.Windows.Forms.Label
+    Friend WithEvents lbDICSource As System.Windows.Forms.Label
+    Friend WithEvents lbDIC As System.Windows.Forms.Label
+    Friend WithEvents ttDigIn As System.Windows.Forms.ToolTip
+    Friend WithEvents tpDigF As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents tbDI2FName As System.Windows.Forms.TextBox
+    Friend WithEvents lbDI2FName As System.Windows.Forms.Label
+    Friend WithEvents udDI2FDelayUnit As System.Windows.Forms.Label
+    Friend WithEvents udDI2FDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbDI2FActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDI2FAction As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDI2FPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDI2FSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDI2FDelay As System.Windows.Forms.Label
+    Friend WithEvents lbDI2FActiv As System.Windows.Forms.Label
+    Friend WithEvents lbDI2FAction As System.Windows.Forms.Label
+    Friend WithEvents lbDI2FPolarity As System.Windows.Forms.Label
+    Friend WithEvents lbDI2FSource As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents tpDigG As System.Windows.Forms.TabPage
+    Friend WithEvents pDI2G As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents tbDI2GName As System.Windows.Forms.TextBox
+    Friend WithEvents lbDI2GName As System.Windows.Forms.Label
+    Friend WithEvents udDI2GDelayUnit As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents udDIHDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbAnalogFLSSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbAICSource As System.Windows.Forms.Label
+    Friend WithEvents cbDIHActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIHSource As System.Windows.Forms.Label
+    Friend WithEvents cbDIHAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIHActiv As System.Windows.Forms.Label
+    Friend WithEvents lbDIHDelay As System.Windows.Forms.Label
+    Friend WithEvents cbDIHPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIHAction As System.Windows.Forms.Label
+    Friend WithEvents lbDIHPol As System.Windows.Forms.Label
+    Friend WithEvents cbDIHSource As System.Windows.Forms.ComboBox
+    Friend WithEvents cbFSSensors As System.Windows.Forms.ComboBox
+    Friend WithEvents pLOPResistive As System.Windows.Forms.Panel
+    Friend WithEvents tbDIFName As System.Windows.Forms.TextBox
+    Friend WithEvents lbDIFName As System.Windows.Forms.Label
+    Friend WithEvents cbLOPSensors As System.Windows.Forms.ComboBox
+    Friend WithEvents udLOPResistiveDIDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbAnalogLOPResSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbAIASource As System.Windows.Forms.Label
+    Friend WithEvents cbLOPResistiveDIActivation As System.Windows.Forms.ComboBox
+    Friend WithEvents lblLOPSensorPanelHeader As System.Windows.Forms.Label
+    Friend WithEvents lbDIFSource As System.Windows.Forms.Label
+    Friend WithEvents cbLOPResistiveDIAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIFActiv As System.Windows.Forms.Label
+    Friend WithEvents lbDIFDelay As System.Windows.Forms.Label
+    Friend WithEvents cbLOPResistiveDIPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIFAction As System.Windows.Forms.Label
+    Friend WithEvents lbDIFPol As System.Windows.Forms.Label
+    Friend WithEvents cbLOPResistiveDISource As System.Windows.Forms.ComboBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents lblLopThreshUnit As System.Windows.Forms.Label
+    Friend WithEvents chOilAlarm As System.Windows.Forms.CheckBox
+    Friend WithEvents udLowThres As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbLowAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lblLOPCktFaultAlarm As System.Windows.Forms.Label
+    Friend WithEvents lbLowThres As System.Windows.Forms.Label
+    Friend WithEvents lbLowAction As System.Windows.Forms.Label
+    Friend WithEvents lbFSSensors As System.Windows.Forms.Label
+    Friend WithEvents chFlsWarningEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents lbFuelWarThreshUnit As System.Windows.Forms.Label
+    Friend WithEvents udFuelNotThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbFuelWarThresh As System.Windows.Forms.Label
+    Friend WithEvents lbFuelWarning As System.Windows.Forms.Label
+    Friend WithEvents chFlsShutdownEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents lbFuelThreshUnit As System.Windows.Forms.Label
+    Friend WithEvents udFuelShutThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbFuelThres As System.Windows.Forms.Label
+    Friend WithEvents lbFuelShutdown As System.Windows.Forms.Label
+    Friend WithEvents lbFuelAction As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pS1ShelterCktFaultAction As System.Windows.Forms.ComboBox
+    Friend WithEvents pS4DigitalInput As System.Windows.Forms.Panel
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents udS4DigitalInputDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents cbS4DigitalInputSource As System.Windows.Forms.ComboBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents cbS4DigitalInputPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents cbS4DigitalInputActivation As System.Windows.Forms.ComboBox
+    Friend WithEvents cbS4DigitalInputAction As System.Windows.Forms.ComboBox
+    Friend WithEvents tbS4DigitalInputName As System.Windows.Forms.TextBox
+    Friend WithEvents pLOPCurrAna As System.Windows.Forms.Panel
+    Friend WithEvents pS3ShtWar As System.Windows.Forms.Panel
+    Friend WithEvents udLOPCurWarnThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chLOPCurWarnEn As System.Windows.Forms.CheckBox
+    Friend WithEvents lblLOPCurWarnThreshUnit As System.Windows.Forms.Label
+    Friend WithEvents lblLOPCurShtThresh As System.Windows.Forms.Label
+    Friend WithEvents lblLOPCurWarnThresh As System.Windows.Forms.Label
+    Friend WithEvents lblLOPCurShtThreshUnit As System.Windows.Forms.Label
+    Friend WithEvents lblLOPCurWarnEn As System.Windows.Forms.Label
+    Friend WithEvents udLOPCurShtThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chLOPCurShtEn As System.Windows.Forms.CheckBox
+    Friend WithEvents lblLOPCurShtEn As System.Windows.Forms.Label
+    Friend WithEvents pS3ThresholdType As System.Windows.Forms.Panel
+    Friend WithEvents cbS3ThresholdType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents pS3AuxSensorAlarmName As System.Windows.Forms.Panel
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents tbS3AuxSensorAlarmName As System.Windows.Forms.TextBox
+    Friend WithEvents cbS3LOPAction As System.Windows.Forms.ComboBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents udS3LOPThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox17 As System.Windows.Forms.ComboBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tbLOPCurry10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry5 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbLOPCurry4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurry1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPCurrx2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents lblS3xUnits As System.Windows.Forms.Label
+    Friend WithEvents lblS3yUnits As System.Windows.Forms.Label
+    Friend WithEvents tbLOPCurrx1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents pS2AuxAdvanced As System.Windows.Forms.Panel
+    Friend WithEvents lblS2CircuitFaultAction As System.Windows.Forms.Label
+    Friend WithEvents chS2CktAlarm As System.Windows.Forms.CheckBox
+    Friend WithEvents lblS2AuxName As System.Windows.Forms.Label
+    Friend WithEvents tbS2AuxName As System.Windows.Forms.TextBox
+    Friend WithEvents cbS2ThresholdType As System.Windows.Forms.ComboBox
+    Friend WithEvents lblS2ThreshType As System.Windows.Forms.Label
+    Friend WithEvents udS2WarningThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chS2WarningEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents udS2ShutdownThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chS2ShutdownEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents cbS2CircuitFaultAction As System.Windows.Forms.ComboBox
+    Friend WithEvents pAIB As System.Windows.Forms.Panel
+    Friend WithEvents pETAna As System.Windows.Forms.Panel
+End Class

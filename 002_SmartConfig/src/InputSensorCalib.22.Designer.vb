@@ -1,0 +1,51 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cbTempAction As System.Windows.Forms.ComboBox
+    Friend WithEvents udTempThres As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gbSheltTmp As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tbShlty1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents tbShltx2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty10 As System.Windows.Forms.TextBox
+    Friend WithEvents btnShltSave As System.Windows.Forms.Button
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents cbShltSensors As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents cbAnalogHwtSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbAIBSource As System.Windows.Forms.Label
+    Friend WithEvents lblHWTSensorPanelHeader As System.Windows.Forms.Label
+    Friend WithEvents pETDigIn As System.Windows.Forms.Panel
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents lbDIGSource As System.Windows.Forms.Label
+    Friend WithEvents cbEngineTempDISource As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbDIGName As System.Windows.Forms.Label
+    Friend WithEvents cbEngineTempDIPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents udEngineTempDIDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tbEngTempDIName As System.Windows.Forms.TextBox
+    Friend WithEvents lbDIGAction As System.Windows.Forms.Label
+    Friend WithEvents lbDIGDelay As System.Windows.Forms.Label
+    Friend WithEvents cbEngineTempDIActivation As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIGActiv As System.Windows.Forms.Label
+    Friend WithEvents cbEngineTempDIAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIGPol As System.Windows.Forms.Label
+    Friend WithEvents subpFuelTankCap As System.Windows.Forms.Panel
+    Friend WithEvents udFuelCap As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbFuelCap As System.Windows.Forms.Label
+    Friend WithEvents lbFuelCapUnit As System.Windows.Forms.Label
+    Friend WithEvents pFuelSenRef As System.Windows.Forms.Panel
+    Friend WithEvents cbFlsReference As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFuelSenRef As System.Windows.Forms.Label
+    Friend WithEvents subpFuelConsumption As System.Windows.Forms.Panel
+    Friend WithEvents lbFuelConsumptn As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents udFuelConsumptn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pHwtShtWar As System.Windows.Forms.Panel
+    Friend WithEvents udEngineTempWarningThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chEngineTempWarningEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents udEngineTempShutdownThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chEngineTempShutdownEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents pS3CktFaultPanel As System.Windows.Forms.Panel
+    Friend WithEvents lblLOPCurCktAlarm As System.Windows.Forms.Label
+    Friend WithEvents chLOPCurCktAlarm As System.Windows.Forms.CheckBox
+    Friend WithEvents cbS3CircuitFaultAction As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents lblS4FuelVoltInLiter As System.Windows.Forms.Label
+    Friend WithEvents chS4FuelVoltInLiter As System.Windows.Forms.CheckBox
+    Friend WithEvents lblS4FuelVoltConsum As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents udS4FuelVoltConsum As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblS4FuelVoltShut As System.Windows.Forms.Label
+    Friend WithEvents lblS4FuelVoltShutThre As System.Windows.Forms.Label
+    Friend WithEvents udS4FuelVoltShutThre As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents chS4FuelVoltShut As System.Windows.Forms.CheckBox
+    Friend WithEvents lblS4FuelVoltNoti As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents lblS4FuelVoltNotiThre As System.Windows.Forms.Label
+    Friend WithEvents udS4FuelVoltCap As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents udS4FuelVoltNotiThre As System.Windows.Forms.NumericUpDown
+End Class

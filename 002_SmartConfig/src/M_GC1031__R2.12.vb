@@ -1,0 +1,457 @@
+Partial Module M_GC1031__R2
+#Region "Enum "
+    ''' <summary>
+    ''' Members have no explicit values, so each one is its position counted from zero, and that
+    ''' number identifies the setting in the configuration file. Inserting, removing or reordering a
+    ''' member shifts the value of every member after it. A new member added after
+    ''' ID_EGOV_RUNNING_STEPS leaves all existing values unchanged.
+    ''' </summary>
+    Enum ID_CONFIG_FILE_DATA_GC1031_R2
+
+        'PAGE 1 : BASIC SETTINGS 
+
+        ID_PROFILE_NAME
+        ''' <summary>
+        ''' ID_PROFILE_NAME is 0 and this member is 1. Blank lines and comments take no value, so
+        ''' grouping the list does not change the numbering.
+        ''' </summary>
+        ID_POWER_ON_MODE
+        ID_POWER_ON_LAMP_TEST
+        ID_DEEP_SLEEP_ENABLE
+        ID_LOAD_HISTOGRAM_ENABLE
+        ID_WARNING_AUTOCLEAR_LATCH
+        ID_LANGUAGE
+
+        ID_DAYLIGHT_SAVING
+
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+        ID_COMM_MODE
+        ID_MODBUS_SLAVE_ID
+        ID_MODBUS_BAUDRATE
+        ID_MODBUS_PARITYBIT
+
+        ID_EXERCISE_OPTION
+        ID_STD_CYCLE
+        ID_EVENT_OCCR
+        ID_EVENT_DAY
+        ID_START_TIME
+        ID_ECO_CISE
+        ID_45MIN_BURN_OFF
+        ID_45MIN_EVENT1_MONTH
+        ID_45MIN_EVENT1_DAY
+        ID_45MIN_EVENT1_START_TIME
+        ID_45MIN_EVENT2_MONTH
+        ID_45MIN_EVENT2_DAY
+        ID_45MIN_EVENT2_START_TIME
+
+        'DIGITAL INPUT A
+        ID_DIG_IN_A_SOURCE
+        ''' <summary>
+        ''' ID_DIG_IN_A_SOURCE above is 27. Inputs A to E have six members each, so input B starts
+        ''' at 33 and input E at 51.
+        ''' </summary>
+        ID_DIG_IN_A_NAME
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+
+        'DIGITAL INPUT B
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_NAME
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+
+        'DIGITAL INPUT C
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_NAME
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+
+        'DIGITAL INPUT D
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_NAME
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+
+        'DIGITAL INPUT E
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_NAME
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+
+        'DIGITAL INPUT G
+
+        ID_AN_IN_G_SENSOR
+
+        ''' <summary>
+        ''' From input G on, each input block starts with its ID_AN_IN_x_SENSOR member, which makes
+        ''' the block seven members long instead of six.
+        ''' </summary>
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_NAME
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+
+        ' Analog Input G
+
+        ID_HWT_OC_EN
+
+        ' Table 1 Pack 2
+
+        ID_CUST_SENS_2_R1
+        ''' <summary>
+        ''' Each table holds ten R and V pairs, interleaved, for twenty members in all. In this
+        ''' table R1 is 65 and V10 is 84, so pair n starts at 65 plus 2 times (n minus 1).
+        ''' </summary>
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+
+        'DIGITAL INPUT H
+        ID_AN_IN_H_SENSOR
+
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_NAME
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+
+        ' Analog Input H
+
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+
+        ID_LFL_NOTIFICATION_EN
+        ID_LFL_NOTIFICATION_THRESHOLD
+        ID_LFL_FUEL_TANK_CAPACITY
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+        ID_LFL_OC_EN
+        ID_FUEL_SENS_REFERENCE
+
+        ' Table 1 Pack 3
+
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+
+        'DIGITAL INPUT F
+
+        ID_AN_IN_F_SENSOR
+
+        ''' <summary>
+        ''' The inputs are listed in the order G, H, F, I, not alphabetically. Their positions, not
+        ''' their letters, give their values, so the blocks must stay in this order.
+        ''' </summary>
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_NAME
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+
+        ' Analog Input F
+
+        ID_LOP_SHUTDOWN_EN
+        ID_LOP_SHUTDOWN_THRESHOLD
+        ID_LOP_WARNING_EN
+        ID_LOP_WARNING_THRESHOLD
+        ID_LOP_OC_EN
+
+
+        ' Table 1 Pack 4
+
+        ID_CUST_SENS_4_R1
+        ID_CUST_SENS_4_V1
+        ID_CUST_SENS_4_R2
+        ID_CUST_SENS_4_V2
+        ID_CUST_SENS_4_R3
+        ID_CUST_SENS_4_V3
+        ID_CUST_SENS_4_R4
+        ID_CUST_SENS_4_V4
+        ID_CUST_SENS_4_R5
+        ID_CUST_SENS_4_V5
+        ID_CUST_SENS_4_R6
+        ID_CUST_SENS_4_V6
+        ID_CUST_SENS_4_R7
+        ID_CUST_SENS_4_V7
+        ID_CUST_SENS_4_R8
+        ID_CUST_SENS_4_V8
+        ID_CUST_SENS_4_R9
+        ID_CUST_SENS_4_V9
+        ID_CUST_SENS_4_R10
+        ID_CUST_SENS_4_V10
+
+        'DIGITAL INPUT I
+
+        ID_AN_IN_I_SENSOR
+
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_NAME
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+
+
+        ' Analog Input I
+        ID_LOP_I_SHUTDOWN_EN
+        ID_LOP_I_SHUTDOWN_THRESHOLD
+        ID_LOP_I_WARNING_EN
+        ID_LOP_I_WARNING_THRESHOLD
+        ID_LOP_I_OC_EN
+
+        ' Table 1 Pack 1
+
+        ID_CUST_SENS_1_I1
+        ID_CUST_SENS_1_O1
+        ID_CUST_SENS_1_I2
+        ID_CUST_SENS_1_O2
+        ID_CUST_SENS_1_I3
+        ID_CUST_SENS_1_O3
+        ID_CUST_SENS_1_I4
+        ID_CUST_SENS_1_O4
+        ID_CUST_SENS_1_I5
+        ID_CUST_SENS_1_O5
+        ID_CUST_SENS_1_I6
+        ID_CUST_SENS_1_O6
+        ID_CUST_SENS_1_I7
+        ID_CUST_SENS_1_O7
+        ID_CUST_SENS_1_I8
+        ID_CUST_SENS_1_O8
+        ID_CUST_SENS_1_I9
+        ID_CUST_SENS_1_O9
+        ID_CUST_SENS_1_I10
+        ID_CUST_SENS_1_O10
+
+        'DIGITAL OUTPUT A
+        ID_DIG_OUT_A_SOURCE
+        ''' <summary>
+        ''' Each digital output has only a source member and a polarity member, so outputs A to F
+        ''' take two values each.
+        ''' </summary>
+        ID_DIG_OUT_A_POLARITY
+
+        'DIGITAL OUTPUT B
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+
+        'DIGITAL OUTPUT C
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+
+        'DIGITAL OUTPUT D
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+
+        'DIGITAL OUTPUT E
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+
+        'DIGITAL OUTPUT F(Fuel Relay Output)
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+
+        ''' <summary>
+        ''' The timer, alternator and count members that follow have no page heading of their own.
+        ''' They continue the same unbroken numbering.
+        ''' </summary>
+        ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_MANUAL_MODE_START
+        ID_TMR_AUTO_MODE_START
+        ID_TMR_OF_MON_ON
+
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+
+        ID_TMR_OF_WARMUP
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_OF_DEEP_SLEEP
+
+        ID_TMR_OF_AUDIBLE_ALARM
+        ID_TMR_OF_AUTO_EXIT
+        ID_ALT_TYPE
+        ID_ALT_POLES
+        ID_ALT_SYS
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+
+        'PAGE 2 : GENSET GENERAL
+        ID_PHASE_REVERSE_ENABLE
+        ID_DG_PHASE_ROT_ACTION
+        ID_AUTO_LOAD_TRANSFER
+        ID_GENSET_NOMINAL_VOLTAGE
+        ID_GENSET_NOMINAL_FREQUENCY
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+        ID_CM_CR_PRIM
+        ID_CM_OC_ACTION
+        ID_CM_OC_THRESHOLD
+        ID_CM_OC_DELAY
+        ID_CT_LOCATION
+
+        ID_LM_RATING
+        ID_LM_ACTION
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+        ID_LM_UNBALANCE_ACTION
+        ID_LM_UNBALANCE_TH
+        ID_LM_UNBALANCE_DELAY
+        ID_LM_EXT_OVLD_TRIP_EN
+        ID_LM_EXT_OVLD_TRIP_THRESH
+
+        'PAGE 2 : MAINS FAILURE 
+        ID_MAINS_MON_ON
+        ID_MAINS_SYSTEM
+        ID_MAINS_PHASE_REVERSE_ENABLE
+        ID_MAINS_PHASE_ROT_ACTION
+        ID_MAINS_UV_EN
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+
+        ' PAGE 2 : SMS
+        ID_START_ATTEMPTS
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_MON_LLOP_BEFORE_CRANK
+        ID_MON_LOP_BEFORE_CRANK
+        ID_START_USE_LLOP
+
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_USE_MPU
+        ID_MPU_TEETH
+
+        ' PAGE 2 : SPEED CONTROL
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_L1_THRESHOLD
+        ID_OS_L1_DELAY
+        ID_OS_L2_THRESHOLD
+
+        ' PAGE 2 : BATTERY
+        ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+
+        ' PAGE 2 : PREHEAT CONTROL
+        ID_PH_TIMER
+        ID_PH_TEMP_EN
+        ID_PH_TEMP_VALUE
+
+        ' PAGE 2 : FILTER RESTRICTION
+        ID_FILT_MAINT_ACTION
+        ID_FILT_MAINT_THRESHOLD
+        ID_FILT_MAINT_THRESHOLD_DAY
+        ID_FILT_MAINT_THRESHOLD_MONTH
+        ID_FILT_MAINT_THRESHOLD_YEAR
+
+        'page E-Governer
+        ID_EGOV_ACT_APPLICATION
+        ID_EGOV_ACT_SPEED
+        ID_EGOV_DIR
+
+        ID_EGOV_CRANK_BOOST
+        ID_EGOV_INIT_LOW_SPEED_DELAY
+        ID_EGOV_INIT_LOW_SPEED
+        ID_EGOV_RPM_PID_ON
+        ID_EGOV_RAMP_UP_TIME
+        ID_EGOV_PID_ON_TIME
+        ID_EGOV_SET_POINT_SELECTION
+        ID_EGOV_PERCENT_DROOP
+        ID_EGOV_GEN_SET_SPEED
+        ID_EGOV_GEN_KP
+
+        ID_EGOV_GEN_KI
+        ID_EGOV_GEN_KD
+        ID_EGOV_GEN_DITHER
+        ID_EGOV_GEN_GAIN_SCHEDULE
+        ID_EGOV_GEN_LOADING_FAC
+        ID_EGOV_GEN_UNLOADING_FAC
+        ID_EGOV_RUNNING_STEPS
+    End Enum
+
+#End Region
+
+End Module

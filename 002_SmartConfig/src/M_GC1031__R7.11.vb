@@ -1,0 +1,412 @@
+Imports System.Management
+Imports System.Threading
+
+Partial Module M_GC1031__R7
+#Region "Enum"
+    Public Enum ID_CALIB_DATA_GC1031_R7
+        ''' <summary>
+        ''' Members carry no explicit values, so each gets the next Integer after the one before it,
+        ''' starting at 0. ID_POWER_ON_MODE is 0, and ID_EXER_SKIP_ENABLE, the eighteenth member, is
+        ''' 17. Inserting, removing or reordering a member shifts the value of every member after
+        ''' it. Blank lines and comment lines take no value.
+        ''' </summary>
+        ID_POWER_ON_MODE
+        ID_POWER_ON_LAMP_TEST
+        ID_DEEP_SLEEP_ENABLE
+        ID_LOAD_HISTOGRAM_ENABLE
+        ID_WARNING_AUTOCLEAR_LATCH
+        ID_LANGUAGE
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+        ID_COMM_MODE
+        ID_MODBUS_SLAVE_ID
+        ID_MODBUS_BAUDRATE
+        ID_MODBUS_PARITYBIT
+        ID_EXERCISE_OPTION
+        ID_STD_CYCLE
+        ID_EVENT_OCCR
+        ID_EVENT_DAY
+        ID_START_TIME
+        ID_EXER_SKIP_ENABLE
+
+        ''' <summary>
+        ''' Numbering carries on across the blank line, so this member is 18 and the event group
+        ''' runs through 24.
+        ''' </summary>
+        ID_45MIN_BURN_OFF
+        ID_45MIN_EVENT1_MONTH
+        ID_45MIN_EVENT1_DAY
+        ID_45MIN_EVENT1_START_TIME
+        ID_45MIN_EVENT2_MONTH
+        ID_45MIN_EVENT2_DAY
+        ID_45MIN_EVENT2_START_TIME
+
+
+        '//Digital Input
+        ID_DIG_IN_A_SOURCE
+        ''' <summary>
+        ''' Each digital input takes five positions in a row: source, polarity, action, activation,
+        ''' delay. That puts input A at 25 to 29 and starts B at 30.
+        ''' </summary>
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+
+        ''' <summary>
+        ''' The sensor member sits just before the five input positions of the same letter. Input E
+        ''' ends at 49, so this one is 50.
+        ''' </summary>
+        ID_AN_IN_G_SENSOR
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+        ID_HWT_OC_EN
+
+        '// Custom Sensors 2 (AI.H)
+        ID_CUST_SENS_2_R1
+        ''' <summary>
+        ''' Each custom sensor table is twenty positions holding ten interleaved pairs, starting one
+        ''' line up with the first R entry. Pair n's first member sits at table start plus 2*(n-1),
+        ''' and its second member is one position later.
+        ''' </summary>
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+
+        ''' <summary>
+        ''' This sensor member follows straight after the last table entry, so changing the table
+        ''' length moves it and everything below.
+        ''' </summary>
+        ID_AN_IN_H_SENSOR
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_NOTIFICATION_EN
+        ID_LFL_NOTIFICATION_THRESHOLD
+        ID_LFL_FUEL_TANK_CAPACITY
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+        ID_LFL_OC_EN
+        '// Custom Sensors 3 (AI.F)
+        ID_FUEL_SENS_REFERENCE
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+
+
+        ''' <summary>
+        ''' Input blocks are numbered in declaration order, not letter order, so F's positions come
+        ''' after H's and before I's.
+        ''' </summary>
+        ID_AN_IN_F_SENSOR
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+        ID_LOP_SHUTDOWN_EN
+        ID_LOP_SHUTDOWN_THRESHOLD
+        ID_LOP_WARNING_EN
+        ID_LOP_WARNING_THRESHOLD
+        ID_LOP_OC_EN
+
+        '// Custom Sensors 4 (AI.I)
+        ID_CUST_SENS_4_R1
+        ID_CUST_SENS_4_V1
+        ID_CUST_SENS_4_R2
+        ID_CUST_SENS_4_V2
+        ID_CUST_SENS_4_R3
+        ID_CUST_SENS_4_V3
+        ID_CUST_SENS_4_R4
+        ID_CUST_SENS_4_V4
+        ID_CUST_SENS_4_R5
+        ID_CUST_SENS_4_V5
+        ID_CUST_SENS_4_R6
+        ID_CUST_SENS_4_V6
+        ID_CUST_SENS_4_R7
+        ID_CUST_SENS_4_V7
+        ID_CUST_SENS_4_R8
+        ID_CUST_SENS_4_V8
+        ID_CUST_SENS_4_R9
+        ID_CUST_SENS_4_V9
+        ID_CUST_SENS_4_R10
+        ID_CUST_SENS_4_V10
+
+        ID_AN_IN_I_SENSOR
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+        ID_LOP_I_SHUTDOWN_EN
+        ID_LOP_I_SHUTDOWN_THRESHOLD
+        ID_LOP_I_WARNING_EN
+        ID_LOP_I_WARNING_THRESHOLD
+        ID_LOP_I_OC_EN
+
+        '// Custom Sensors 1(AI.A)
+        ID_CUST_SENS_1_I1
+        ID_CUST_SENS_1_O1
+        ID_CUST_SENS_1_I2
+        ID_CUST_SENS_1_O2
+        ID_CUST_SENS_1_I3
+        ID_CUST_SENS_1_O3
+        ID_CUST_SENS_1_I4
+        ID_CUST_SENS_1_O4
+        ID_CUST_SENS_1_I5
+        ID_CUST_SENS_1_O5
+        ID_CUST_SENS_1_I6
+        ID_CUST_SENS_1_O6
+        ID_CUST_SENS_1_I7
+        ID_CUST_SENS_1_O7
+        ID_CUST_SENS_1_I8
+        ID_CUST_SENS_1_O8
+        ID_CUST_SENS_1_I9
+        ID_CUST_SENS_1_O9
+        ID_CUST_SENS_1_I10
+        ID_CUST_SENS_1_O10
+
+        '//Digital Output
+        ID_DIG_OUT_A_SOURCE
+        ''' <summary>
+        ''' Digital outputs take two positions each, source then polarity, so A to F fill twelve
+        ''' positions in a row.
+        ''' </summary>
+        ID_DIG_OUT_A_POLARITY
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+
+        '//Generator Setup
+        ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_MANUAL_MODE_START
+        ID_TMR_AUTO_MODE_START
+        ID_TMR_OF_MON_ON
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+        ID_TMR_OF_WARMUP
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_LIM_RAMP_TIME
+        ID_TMR_OF_AUDIBLE_ALARM
+        ID_TMR_OF_AUTO_EXIT
+        ID_ALT_TYPE
+        ID_ALT_POLES
+        ID_ALT_SYS
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+        ID_PHASE_REVERSE_ENABLE
+        ID_DG_PHASE_ROT_ACTION
+        ID_AUTO_LOAD_TRANSFER
+        ID_GENSET_NOMINAL_VOLTAGE
+        ID_GENSET_NOMINAL_FREQUENCY
+
+        '//AC Undervoltage, Overvoltage, underfrequency, overfrequency.
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+        '*Begin_OC
+        ID_CM_CR_PRIM
+        ID_CM_OC_ACTION
+        ID_CM_OC_THRESHOLD
+        ID_CM_OC_DELAY
+        '// CT Location
+        ID_CT_LOCATION
+        '// Load Management
+        ID_LM_RATING
+        ID_LM_ACTION
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+        ID_LM_UNBALANCE_ACTION
+        ID_LM_UNBALANCE_TH
+        ID_LM_UNBALANCE_DELAY
+        '// External Overload
+        ID_LM_EXT_OVLD_TRIP_EN
+        ID_LM_EXT_OVLD_TRIP_THRESH
+        '*End_OC
+
+        'mains parameters
+        ID_MAINS_MON_ON
+        ID_MAINS_SYSTEM
+        ID_MAINS_PHASE_REVERSE_ENABLE
+        ID_MAINS_PHASE_ROT_ACTION
+        '//AC Undervoltage, Overvoltage, underfrequency, overfrequency.
+        ID_MAINS_UV_EN
+        ''' <summary>
+        ''' Mains voltage and frequency checks each take three positions in a row: enable, trip
+        ''' threshold, then return threshold.
+        ''' </summary>
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+
+        '//Start Attempt Counters.
+        ID_START_ATTEMPTS
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_MON_LLOP_BEFORE_CRANK
+        ID_MON_LOP_BEFORE_CRANK
+        ID_START_USE_LLOP
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_MIN_ALTER_VOLT
+
+        '//RPM Sensor Input.
+        ID_USE_MPU
+        ID_MPU_TEETH
+
+        '//Over Speed Parameter
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_L1_THRESHOLD
+        ID_OS_L1_DELAY
+        ID_OS_L2_THRESHOLD
+
+        '//Battery Voltage
+        ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+        '//Filter maintenance timer
+        ID_FILT_MAINT_ACTION
+        ID_FILT_MAINT_THRESHOLD
+        ID_FILT_MAINT_THRESHOLD_DAY
+        ID_FILT_MAINT_THRESHOLD_MONTH
+        ID_FILT_MAINT_THRESHOLD_YEAR
+        '//eGov Actuator
+        ID_EGOV_ACT_APPLICATION
+        ID_EGOV_ACT_SPEED
+        ID_EGOV_DIR
+        ID_EGOV_CRANK_BOOST
+        ID_EGOV_INIT_LOW_SPEED_DELAY
+        ID_EGOV_INIT_LOW_SPEED
+        ID_EGOV_RPM_PID_ON
+        ID_EGOV_RAMP_UP_TIME
+        ID_EGOV_PID_ON_TIME
+
+        '// Idle mode PID Gain
+        ID_IDLE_MODE_P_GAIN
+        ID_IDLE_MODE_I_GAIN
+        ID_IDLE_MODE_D_GAIN
+        '// Dithering and Gain Schudel
+        ID_COLD_SWEEP_EN
+        ID_COLD_SWEEP_ANGLE
+        '// eGov Gen setpoint
+        ID_EGOV_SET_POINT_SELECTION
+        ID_EGOV_PERCENT_DROOP
+        ID_EGOV_GEN_SET_SPEED
+        ID_EGOV_GEN_KP
+        ID_EGOV_GEN_KI
+        ID_EGOV_GEN_KD
+        ID_EGOV_GEN_DITHER
+        ID_EGOV_GEN_GAIN_SCHEDULE
+        ID_EGOV_GEN_LOADING_FAC
+        ''' <summary>
+        ''' Only ID_EGOV_RUNNING_STEPS follows this member, so it holds the highest value in the
+        ''' enum.
+        ''' </summary>
+        ID_EGOV_GEN_UNLOADING_FAC
+
+        '//EGOV RUNNING STEPS
+        ID_EGOV_RUNNING_STEPS
+    End Enum
+#End Region
+End Module

@@ -1,0 +1,673 @@
+Partial Module M_GC1111_R1
+
+    ''' <summary>
+    ''' Members carry no explicit values, so each one's number is its position counting from 0.
+    ''' ID_PROFILE_ID is 0, ID_LANGUAGE is 1 and ID_ENG_CH11 is 295, giving 296 positions.
+    ''' Inserting, deleting or reordering a member shifts every later position by one. Only
+    ''' appending after ID_ENG_CH11 leaves existing positions unchanged.
+    ''' </summary>
+    Public Enum ConfigFileDataGC1111R1
+        ''' <summary>
+        ''' This member has no counterpart in CalibDataGC1111R1, so every later shared member sits
+        ''' at least one place higher here.
+        ''' </summary>
+        ID_PROFILE_ID
+        ID_LANGUAGE
+        ID_POWER_ON_MODE
+        ID_POWER_ON_LAMP_TEST
+        ID_EXT_EVENT_LOG
+        ID_DEEP_SLEEP_ENABLE
+        ''' <summary>
+        ''' ID_ENGINE_ID also exists only in this enum.
+        ''' </summary>
+        ID_ENGINE_ID
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+        ID_COMM_MODE
+        ID_MODBUS_SLAVE_ID
+        ID_MODBUS_BAUDRATE
+        ID_DIG_IN_A_SOURCE
+        ID_DIG_IN_A_NAME
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_NAME
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_NAME
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_NAME
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_NAME
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+        ''' <summary>
+        ''' Each analog sensor selector comes directly before the digital input block that follows
+        ''' it: A before F, B before G, C before H, D before I. The calibration enum keeps the same
+        ''' order.
+        ''' </summary>
+        ID_AN_IN_A_SENSOR
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_NAME
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+        ID_LOP_ACTION
+        ID_LOP_THRESHOLD
+        ID_LOP_OC_EN
+        ''' <summary>
+        ''' Each curve is ten R/V pairs stored interleaved, R1 then V1 and so on, so one curve spans
+        ''' 20 positions. ID_CUST_SENS_1_R1 is 52 here and 75 in the calibration enum.
+        ''' </summary>
+        ID_CUST_SENS_1_R1
+        ID_CUST_SENS_1_V1
+        ID_CUST_SENS_1_R2
+        ID_CUST_SENS_1_V2
+        ID_CUST_SENS_1_R3
+        ID_CUST_SENS_1_V3
+        ID_CUST_SENS_1_R4
+        ID_CUST_SENS_1_V4
+        ID_CUST_SENS_1_R5
+        ID_CUST_SENS_1_V5
+        ID_CUST_SENS_1_R6
+        ID_CUST_SENS_1_V6
+        ID_CUST_SENS_1_R7
+        ID_CUST_SENS_1_V7
+        ID_CUST_SENS_1_R8
+        ID_CUST_SENS_1_V8
+        ID_CUST_SENS_1_R9
+        ID_CUST_SENS_1_V9
+        ID_CUST_SENS_1_R10
+        ID_CUST_SENS_1_V10
+        ID_AN_IN_B_SENSOR
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_NAME
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+        ID_HWT_ACTION
+        ID_HWT_THRESHOLD
+        ID_HWT_OC_EN
+        ID_CUST_SENS_2_R1
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+        ID_AN_IN_C_SENSOR
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_NAME
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_WARNING_EN
+        ID_LFL_WARNING_THRESHOLD
+        ID_GEN_TANK_SIZE
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+        ID_AN_IN_D_SENSOR
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_NAME
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+        ID_LOP_4_20_ACTION
+        ID_LOP_4_20_THRESHOLD
+        ID_LOP_4_20_OC_EN
+        ''' <summary>
+        ''' Sensor 4 uses I/P pairs instead of R/V, with the same ten-pair interleaved layout.
+        ''' </summary>
+        ID_CUST_SENS_4_I1
+        ID_CUST_SENS_4_P1
+        ID_CUST_SENS_4_I2
+        ID_CUST_SENS_4_P2
+        ID_CUST_SENS_4_I3
+        ID_CUST_SENS_4_P3
+        ID_CUST_SENS_4_I4
+        ID_CUST_SENS_4_P4
+        ID_CUST_SENS_4_I5
+        ID_CUST_SENS_4_P5
+        ID_CUST_SENS_4_I6
+        ID_CUST_SENS_4_P6
+        ID_CUST_SENS_4_I7
+        ID_CUST_SENS_4_P7
+        ID_CUST_SENS_4_I8
+        ID_CUST_SENS_4_P8
+        ID_CUST_SENS_4_I9
+        ID_CUST_SENS_4_P9
+        ID_CUST_SENS_4_I10
+        ID_CUST_SENS_4_P10
+        ID_AUX_AN_INP_SOURCE
+        ID_AUX_AN_INP_POLARITY
+        ID_AUX_AN_INP_ACTION
+        ID_AUX_AN_INP_DELAY
+        ID_AUX_AN_INP_THRESHOLD
+        ''' <summary>
+        ''' This name field is the last member missing from CalibDataGC1111R1. Its word order,
+        ''' AN_AUX_INP, differs from the other AUX_AN_INP members, so use it as spelled.
+        ''' </summary>
+        ID_AN_AUX_INP_NAME
+        ''' <summary>
+        ''' From here to the end, every file position is the calibration position plus 12. Example:
+        ''' ID_DIG_OUT_A_SOURCE is 172 here and 160 there. The 12 is the two IDs, the nine input
+        ''' names and the auxiliary input name. This holds only while those members stay where they
+        ''' are.
+        ''' </summary>
+        ID_DIG_OUT_A_SOURCE
+        ID_DIG_OUT_A_POLARITY
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+        ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_OF_MON_ON
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+        ID_TMR_OF_WARMUP
+        ID_TMR_OF_START
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_OF_DEEP_SLEEP
+        ID_ALT_TYPE
+        ID_ALT_POLES
+        ''' <summary>
+        ''' Its counterpart in the calibration enum is ID_ALT_SYS_1, at 189 against 201 here.
+        ''' </summary>
+        ID_ALT_SYSTEM
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+        ''' <summary>
+        ''' Its counterpart at the same offset in the calibration enum is ID_DG_PHASE_SEQUENCE, not
+        ''' a member of the same name.
+        ''' </summary>
+        ID_DG_PHASE_ROT_EN
+        ID_DG_PHASE_ROT_ACTION
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+        ''' <summary>
+        ''' Its counterpart in the calibration enum is ID_CM_CR_PRIM_1.
+        ''' </summary>
+        ID_CM_CR_PRIM
+        ID_CM_OC_RATING
+        ID_CM_OC_THRESHOLD
+        ID_CM_OC_DELAY
+        ID_CM_OC_ACTION
+        ID_CM_UNBALANCE_ACTION
+        ID_CM_UNBALANCE_TH
+        ID_CM_UNBALANCE_DELAY
+        ID_LM_RATING
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+        ID_LM_ACTION
+        ID_MAINS_SYSTEM
+        ''' <summary>
+        ''' Its counterpart in the calibration enum is ID_MAINS_MON_ON_1.
+        ''' </summary>
+        ID_MAINS_MON_ON
+        ID_MAINS_PHASE_SEQUENCE
+        ID_MAINS_PHASE_ROT_ACTION
+        ID_MAINS_UV_EN
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+        ID_START_ATTEMPTS
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_START_LOP_AT_CRANK
+        ID_START_USE_LLOP
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_USE_MPU
+        ID_MPU_TEETH
+        ID_WPOINT_FACTOR
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_THRESHOLD
+        ID_OS_DELAY
+        ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+        ID_CA_ACTION
+        ID_CA_THRESHOLD
+        ID_CA_DELAY
+        ID_PH_TIMER
+        ID_PH_TEMP_EN
+        ID_PH_TEMP_VALUE
+        ID_MAINT_OIL_ACTION
+        ID_MAINT_OIL_THRESHOLD
+        ID_MAINT_AIR_ACTION
+        ID_MAINT_AIR_THRESHOLD
+        ID_MAINT_FUEL_ACTION
+        ID_MAINT_FUEL_THRESHOLD
+        ID_ENG_CH0
+        ID_ENG_CH1
+        ID_ENG_CH2
+        ID_ENG_CH3
+        ID_ENG_CH4
+        ID_ENG_CH5
+        ID_ENG_CH6
+        ID_ENG_CH7
+        ID_ENG_CH8
+        ID_ENG_CH9
+        ID_ENG_CH10
+        ID_ENG_CH11
+    End Enum
+
+    ''' <summary>
+    ''' Same numbering rule, but a different order and fewer members. ID_LANGUAGE is 0 here and 1 in
+    ''' ConfigFileDataGC1111R1, and ID_ENG_CH11 is 283, giving 284 positions. A value of one enum is
+    ''' never a position in the other, so map by member, not by number.
+    ''' </summary>
+    Public Enum CalibDataGC1111R1
+        ID_LANGUAGE
+        ID_POWER_ON_MODE
+        ID_POWER_ON_LAMP_TEST
+        ID_EXT_EVENT_LOG
+        ID_DEEP_SLEEP_ENABLE
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+        ID_COMM_MODE
+        ID_MODBUS_SLAVE_ID
+        ID_MODBUS_BAUDRATE
+        ''' <summary>
+        ''' Here the LOP, HWT, LFL, fuel and LOP_4_20 settings come before the digital inputs. In
+        ''' the file enum they sit inside the input blocks, so the two orders must be maintained
+        ''' separately.
+        ''' </summary>
+        ID_LOP_ACTION
+        ID_LOP_THRESHOLD
+        ID_LOP_OC_EN
+        ID_HWT_ACTION
+        ID_HWT_THRESHOLD
+        ID_HWT_OC_EN
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_WARNING_EN
+        ID_LFL_WARNING_THRESHOLD
+        ID_GEN_TANK_SIZE
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+        ID_LOP_4_20_ACTION
+        ID_LOP_4_20_THRESHOLD
+        ID_LOP_4_20_OC_EN
+        ''' <summary>
+        ''' Input blocks here have five members, because there is no *_NAME. ID_DIG_IN_A_SOURCE is
+        ''' 26 here and 12 in the file enum.
+        ''' </summary>
+        ID_DIG_IN_A_SOURCE
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+        ID_AN_IN_A_SENSOR
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+        ID_AN_IN_B_SENSOR
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+        ID_AN_IN_C_SENSOR
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+        ID_AN_IN_D_SENSOR
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+        ''' <summary>
+        ''' All four curves are grouped after the inputs here, 80 positions from 75 to 154. In the
+        ''' file enum each curve follows its own input block instead.
+        ''' </summary>
+        ID_CUST_SENS_1_R1
+        ID_CUST_SENS_1_V1
+        ID_CUST_SENS_1_R2
+        ID_CUST_SENS_1_V2
+        ID_CUST_SENS_1_R3
+        ID_CUST_SENS_1_V3
+        ID_CUST_SENS_1_R4
+        ID_CUST_SENS_1_V4
+        ID_CUST_SENS_1_R5
+        ID_CUST_SENS_1_V5
+        ID_CUST_SENS_1_R6
+        ID_CUST_SENS_1_V6
+        ID_CUST_SENS_1_R7
+        ID_CUST_SENS_1_V7
+        ID_CUST_SENS_1_R8
+        ID_CUST_SENS_1_V8
+        ID_CUST_SENS_1_R9
+        ID_CUST_SENS_1_V9
+        ID_CUST_SENS_1_R10
+        ID_CUST_SENS_1_V10
+        ID_CUST_SENS_2_R1
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+        ID_CUST_SENS_4_I1
+        ID_CUST_SENS_4_P1
+        ID_CUST_SENS_4_I2
+        ID_CUST_SENS_4_P2
+        ID_CUST_SENS_4_I3
+        ID_CUST_SENS_4_P3
+        ID_CUST_SENS_4_I4
+        ID_CUST_SENS_4_P4
+        ID_CUST_SENS_4_I5
+        ID_CUST_SENS_4_P5
+        ID_CUST_SENS_4_I6
+        ID_CUST_SENS_4_P6
+        ID_CUST_SENS_4_I7
+        ID_CUST_SENS_4_P7
+        ID_CUST_SENS_4_I8
+        ID_CUST_SENS_4_P8
+        ID_CUST_SENS_4_I9
+        ID_CUST_SENS_4_P9
+        ID_CUST_SENS_4_I10
+        ID_CUST_SENS_4_P10
+        ID_AUX_AN_INP_SOURCE
+        ID_AUX_AN_INP_POLARITY
+        ID_AUX_AN_INP_ACTION
+        ID_AUX_AN_INP_DELAY
+        ID_AUX_AN_INP_THRESHOLD
+        ID_DIG_OUT_A_SOURCE
+        ID_DIG_OUT_A_POLARITY
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+        ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_OF_MON_ON
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+        ID_TMR_OF_WARMUP
+        ID_TMR_OF_START
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_OF_DEEP_SLEEP
+        ID_ALT_TYPE
+        ID_ALT_POLES
+        ''' <summary>
+        ''' Same setting position as ID_ALT_SYSTEM in the file enum, under a different name.
+        ''' </summary>
+        ID_ALT_SYS_1
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+        ''' <summary>
+        ''' Sits at the position of ID_DG_PHASE_ROT_EN in the file enum.
+        ''' </summary>
+        ID_DG_PHASE_SEQUENCE
+        ID_DG_PHASE_ROT_ACTION
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+        ''' <summary>
+        ''' Counterpart of ID_CM_CR_PRIM in the file enum.
+        ''' </summary>
+        ID_CM_CR_PRIM_1
+        ID_CM_OC_RATING
+        ID_CM_OC_THRESHOLD
+        ID_CM_OC_DELAY
+        ID_CM_OC_ACTION
+        ID_CM_UNBALANCE_ACTION
+        ID_CM_UNBALANCE_TH
+        ID_CM_UNBALANCE_DELAY
+        ID_LM_RATING
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+        ID_LM_ACTION
+        ID_MAINS_SYSTEM
+        ''' <summary>
+        ''' Counterpart of ID_MAINS_MON_ON in the file enum.
+        ''' </summary>
+        ID_MAINS_MON_ON_1
+        ID_MAINS_PHASE_SEQUENCE
+        ID_MAINS_PHASE_ROT_ACTION
+        ID_MAINS_UV_EN
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+        ID_START_ATTEMPTS
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_START_LOP_AT_CRANK
+        ID_START_USE_LLOP
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_USE_MPU
+        ID_MPU_TEETH
+        ID_WPOINT_FACTOR
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_THRESHOLD
+        ID_OS_DELAY
+        ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+        ID_CA_ACTION
+        ID_CA_THRESHOLD
+        ID_CA_DELAY
+        ID_PH_TIMER
+        ID_PH_TEMP_EN
+        ID_PH_TEMP_VALUE
+        ID_MAINT_OIL_ACTION
+        ID_MAINT_OIL_THRESHOLD
+        ID_MAINT_AIR_ACTION
+        ID_MAINT_AIR_THRESHOLD
+        ID_MAINT_FUEL_ACTION
+        ID_MAINT_FUEL_THRESHOLD
+        ''' <summary>
+        ''' ID_ENG_CH0 to ID_ENG_CH11 end both enums in the same order, at 272 to 283 here and 284
+        ''' to 295 in the file enum.
+        ''' </summary>
+        ID_ENG_CH0
+        ID_ENG_CH1
+        ID_ENG_CH2
+        ID_ENG_CH3
+        ID_ENG_CH4
+        ID_ENG_CH5
+        ID_ENG_CH6
+        ID_ENG_CH7
+        ID_ENG_CH8
+        ID_ENG_CH9
+        ID_ENG_CH10
+        ID_ENG_CH11
+    End Enum
+
+
+
+End Module

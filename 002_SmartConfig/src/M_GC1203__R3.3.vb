@@ -1,0 +1,333 @@
+Partial Module M_GC1203__R3
+    ''' <summary>
+    ''' Appends the factory default rows for this controller to the first table of
+    ''' frmMain.DataSet_string and names that table after the product file. Each row holds section,
+    ''' group, parameter name and value, all as text. Only the first row of a section or group
+    ''' carries that name; later rows leave the column empty. The table must already exist with at
+    ''' least four columns, or Rows.Add throws. Rows are only appended, so a second call without
+    ''' clearing the table first doubles every entry.
+    ''' </summary>
+    Public Function InitialiseDataTable_GC1203_R3()
+        ' Table names must be unique within a DataSet, so this assignment throws if another table
+        ' in the set already has this file name.
+        frmMain.DataSet_string.Tables(0).TableName = frmMain.ProductProperties.FileName
+
+        ' Each row's position is fixed by the rows added before it. Inserting, removing or
+        ' reordering any line shifts every row after it.
+        frmMain.DataSet_string.Tables(0).Rows.Add("Module", "General", "PowerOn Mode", "Stop")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "PowerOn Lamp Test", "Enable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Communication Mode", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Deep Sleep Enable", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Display", "Display Contrast (%)", "50")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Power Save enable", "Enable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine ID", "ABXPW3505CD")
+        ' Phone numbers are kept as text so the leading zeros survive; a numeric column would
+        ' reduce them to 0.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Phone Numbers", "Server Number", "0000000000")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Dealer Number", "0000000000")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Owner Number", "0000000000")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Communication", "MODBUS Slave ID", "2")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "MODBUS Baudrate", "9600")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "MODBUS Parity", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Pressure Monitoring", "Low Oil Pressure Action", "Shutdown")
+        ' The value uses a point as decimal separator. A parse under a culture that expects a
+        ' comma would not read it as two.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Threshold (bar)", "2.0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Open Circuit Alarm", "")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Temperature Monitoring", "High Engine Temp Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "High Engine Temperature Threshold (deg C)", "110")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine Temperature Circuit Open Alarm", "Enable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Fuel Level Monitoring", "Low Fuel Level Action", "None")
+        ' 10 % of the 100 litre tank below is 10 litres.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Fuel Level Action Threshold (%)", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Fuel Tank Capacity(Litre)", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Fuel Theft Alarm", "Enable")
+        ' Every digital input repeats the same five parameter names. A row here is identified by
+        ' its group as well as its name, never by name alone.
+        frmMain.DataSet_string.Tables(0).Rows.Add("Inputs", "Digital Input A", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input B", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input C", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input D", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input E", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        ' The sensor selection rows sit between digital inputs E and F, F and G, and G and H. They
+        ' keep their place only as long as this interleaved order is kept.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Lube Oil Pressure Sensor", "Sensor Selection", "Lube Oil Pressure Sensor")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input F", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Engine Temperature Sensor", "Sensor selection", "Engine temperature Sensor")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input G", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Fuel Level Sensor", "Sensor selection", "Fuel Level sensor")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input H", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay (Sec)", "1")
+        ' The curve is ten pairs, and each R row is followed by its P row. Both rise together from
+        ' 10/0 to 96/5. Points 6 to 10 all repeat 96/5, so the table holds nothing beyond that
+        ' point.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "LOP Sensor", "R1", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P1", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R2", "30")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P2", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R3", "48")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P3", "2")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R4", "64")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P4", "3")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R5", "80")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P5", "4")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R6", "96")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P6", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R7", "96")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P7", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R8", "96")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P8", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R9", "96")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P9", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R10", "96")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "P10", "5")
+        ' Here R rises as T falls, from 35 at T 125 to 1000 at T 25. Between R4 93 and R5 120, T
+        ' drops only from 90 to 85.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Engine Temp Sensor", "R1", "35")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T1", "125")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R2", "50")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T2", "110")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R3", "70")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T3", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R4", "93")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T4", "90")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R5", "120")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T5", "85")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R6", "220")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T6", "65")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R7", "458")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T7", "45")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R8", "700")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T8", "35")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R9", "850")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T9", "30")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R10", "1000")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "T10", "25")
+        ' R rises with L, from 14 at L 0 to 184 at L 100. The L steps are 10 apart except the
+        ' last, which spans 20 (80 to 100) over only 10 of R (174 to 184).
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Fuel Level Sensor", "R1", "14")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L1", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R2", "22")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L2", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R3", "37")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L3", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R4", "74")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L4", "30")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R5", "110")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L5", "40")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R6", "139")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L6", "50")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R7", "159")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L7", "60")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R8", "171")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L8", "70")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R9", "174")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L9", "80")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R10", "184")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L10", "100")
+        ' Each output has only Source and Polarity, and all six start disabled.
+        frmMain.DataSet_string.Tables(0).Rows.Add("Outputs", "Digital Output A", "Source", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output B", "Source", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output C", "Source", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output D", "Source", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output E", "Source", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output F", "Source", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        ' All timer values in this section are in seconds, as their names state.
+        frmMain.DataSet_string.Tables(0).Rows.Add("Timers", "Cranking", "Crank time(sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Rest Time (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "General", "Safety Monitoring Delay (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains Detect Delay (sec)", "2")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Generator Transient Delay (sec)", "3")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Warm-Up Delay (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Crank start delay (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Return To Mains Delay (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine Cooling Time (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Stop solenoid hold delay (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Failed to Stop Delay (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Load Transfer Delay (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Power Save Mode Delay (sec)", "30")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Screen Changeover Time (sec)", "5")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Deep Sleep Mode Delay (sec)", "60")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Engine Start", "Idle Runtime(sec)", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Speed below idle delay(sec)", "2")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Alt excitation pulse(sec)", "3")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Alt excitation act delay(sec)", "5")
+
+        frmMain.DataSet_string.Tables(0).Rows.Add("Generator", "Alternator Configuration", "Alternator Fitted", "Yes")
+        ' With 4 poles, 50 Hz corresponds to 120 × 50 / 4 = 1500 rpm. That is the same figure used
+        ' as Target Speed in both governor PID groups. Changing pole count or frequency alone
+        ' breaks that match.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Number of Poles", "4")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "AC System", "1ph 2wire")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading Voltage (volt)", "200")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading Frequency (Hz)", "50")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Voltage Monitoring", "UV Shutdown Enable", "Yes")
+        ' The shutdown and warning thresholds start equal (180 V under, 260 V over), with only the
+        ' shutdown enabled.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "UV Shutdown Threshold(volt)", "180")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "UV Warning Enable", "No")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "UV Warning Threshold(volt)", "180")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OV Shutdown Enable", "Yes")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OV Shutdown Threshold(volt)", "260")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OV Warning Enable", "No")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OV Warning Threshold(volt)", "260")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Frequency Monitoring", "UF Shutdown Enable", "Yes")
+        ' At 4 poles, 45 Hz and 55 Hz correspond to 1350 rpm and 1650 rpm.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "UF Shutdown Threshold(Hz)", "45")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "UF Warning Enable", "No")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "UF Warning Threshold (Hz)", "45")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OF Shutdown Enable", "Yes")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OF Shutdown Threshold(Hz)", "55")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OF Warning Enable", "No")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "OF Warning Threshold(Hz)", "55")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Current monitoring", "CT Primary", "200")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Full Load Rating (Amp per phase)", "66")
+        ' 120 % of the 66 A full load rating gives 79.2 A per phase.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Current Threshold (%)", "120")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over current Delay Time (sec)", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Current Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "CT Location", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Load Monitoring", "Generator Rating (KW)", "40")
+        ' 110 % of the 40 kW rating gives 44 kW.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Load Monitoring Threshold (%)", "110")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Overload Delay Time (sec)", "30")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Overload Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Unbalanced Load Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Unbalanced Load Threshold (%)", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Unbalanced Load Delay (sec)", "10")
+
+        ' The mains values below are still written while mains monitoring is disabled.
+        frmMain.DataSet_string.Tables(0).Rows.Add("Mains", "", "Mains Monitoring", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3ph 4 wire")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains Phase Reversal", "Enable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains Phase Reversal Action ", "None")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Under Voltage Monitoring", "Under Voltage Trip (Volt)", "150")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Over voltage Monitoring", "Over Voltage Trip (Volt)", "250")
+
+        frmMain.DataSet_string.Tables(0).Rows.Add("Engine", "Crank Disconnect", "Start Attempts", "3")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect On Oil Pressure", "Enable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect Oil Pressure Threshold (bar)", "4")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure Monitoring Before Start", "Enable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect On Oil Pressure Switch", "Enable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure Switch Time (sec)", "4")
+        ' With 4 poles, 20 Hz equals 120 × 20 / 4 = 600 rpm, which matches the crank disconnect
+        ' engine speed on the next row. Changing one without the other makes the two disconnect
+        ' conditions trip at different speeds.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Crank Disconnect Frequency (Hz)", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Crank Disconnect Engine Speed (Speed)", "600")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Speed Monitoring", "Engine Speed Sense Source", "Alternator frequency")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Flywheel Teeth", "110")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "W-Point Frequency (Hz @1500 rpm)", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Speed Shutdown Enable", "Enable")
+        ' At 4 poles, 700 rpm corresponds to 700 × 4 / 120 ≈ 23.3 Hz and the 1600 rpm over speed
+        ' limit to about 53.3 Hz. Both sit inside the 45 Hz and 55 Hz frequency limits set above.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Speed Threshold (RPM)", "700")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Speed Delay (sec)", "3")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Speed Threshold (RPM)", "1600")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Speed Delay (sec)", "3")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Idle Speed", "3")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Battery Monitoring", "Low Battery Voltage Action", "Warning")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Battery Voltage Threshold (volt)", "9")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Battery Voltage Delay (sec)", "30")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "High Battery Voltage Action", "Warning")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "High Battery Voltage Threshold (volt)", "18")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "High Battery Voltage Delay (sec)", "30")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Charging Alternator Monitoring", "Charging Alternator Fail Action", "Shutdown")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Charging Alternator Fail Threshold (volt)", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Charging Alternator Fail Delay (sec)", "30")
+        ' All ten rows share the name "Reserved Parameter" and the value 20, so only their
+        ' position tells them apart. Dropping or adding one moves every later row.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved Parameter", "20")
+
+        ' The preheat rows leave the section column blank, so they fall under the Engine section,
+        ' not Maintenance.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Preheat", "Preheat Timer (sec)", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Enable", "Disable")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Value (deg C)", "60")
+        ' Each filter alarm only raises a notification, and its interval is counted in engine
+        ' hours.
+        frmMain.DataSet_string.Tables(0).Rows.Add("Maintenance", "Oil Filter", "Alarm Action", "Notification")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine Hours", "10")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Air Filter", "Alarm Action", "Notification")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine Hours", "101")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Fuel Filter", "Alarm Action", "Notification")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine Hours", "101")
+
+        ' The governor rows come last, so any row added above shifts all of them.
+        frmMain.DataSet_string.Tables(0).Rows.Add("Electronic Governor", "General", "Actuator Speed", "4")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Actuator Direction (towards stop)", "Clockwise")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Governing Mode", "PID isochronous")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Cranking Steps", "50")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Load Droop", "0")
+        ' The generator and engine PID groups start with identical names and values; only the
+        ' group name tells them apart. A lookup keyed on parameter name alone returns the first
+        ' match, which is the generator group.
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Generator PID Parameters", "Target Speed", "1500")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Proportional Gain", "25")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Integral Gain", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Derivative Gain", "50")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Friction Setoff", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Gain Schedule Trigger (%)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading Factor", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Unloading Factor", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Engine PID Parameters", "Target Speed", "1500")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Proportional Gain", "25")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Integral Gain", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Derivative Gain", "50")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Friction Setoff", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Gain Schedule Trigger (%)", "1")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading Factor", "100")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Unloading Factor", "100")
+
+        ' The function always reports True. A failing Rows.Add throws an exception rather than
+        ' returning False.
+        Return True
+    End Function
+
+End Module

@@ -1,0 +1,430 @@
+Partial Module M_GC1211_R6
+#Region "Enums"
+    ''' <summary>
+    ''' Returns the position of the calibration data on the HMI array
+    ''' </summary>
+    Public Enum CalibDataGC1211R6
+        'Hmi Settings all on
+        ID_LANGUAGE = 0
+        ''' <summary>
+        ''' Every member after ID_LANGUAGE takes the previous value plus one, so each position
+        ''' depends on everything above it. Inserting, removing or reordering a member shifts every
+        ''' later position and misaligns the settings with the controller's array.
+        ''' </summary>
+        ID_POWER_ON_MODE
+        ID_POWER_ON_LAMP_TEST
+        ID_EXT_EVENT_LOG
+        ID_DEEP_SLEEP_ENABLE
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+        ID_COMM_MODE
+        ID_MODBUS_SLAVE_ID
+        ''' <summary>
+        ''' ID_MODBUS_BAUDRATE is 9, so the ten HMI settings fill positions 0 to 9 and ID_LOP_ACTION
+        ''' is 10.
+        ''' </summary>
+        ID_MODBUS_BAUDRATE
+        'Protections
+        ID_LOP_ACTION
+        ''' <summary>
+        ''' 11
+        ''' </summary>
+        ID_LOP_THRESHOLD
+        ID_LOP_OC_EN
+        ID_HWT_ACTION
+        ID_HWT_THRESHOLD
+        ID_HWT_OC_EN
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_WARNING_EN
+        ID_LFL_WARNING_THRESHOLD
+        ID_GEN_TANK_SIZE
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+        ID_LOP_4_20_ACTION
+        ID_LOP_4_20_THRESHOLD
+        ID_LOP_4_20_OC_EN
+        'Inputs
+        ID_DIG_IN_A_SOURCE
+        ''' <summary>
+        ''' ID_DIG_IN_A_SOURCE is 26. Inputs A to E take five contiguous slots each (A=26, B=31 ...
+        ''' E=46).
+        ''' </summary>
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+        ''' <summary>
+        ''' From here an analog sensor slot follows inputs E to H, so the stride between inputs
+        ''' becomes six (F=52, G=58, H=64, I=70). A fixed base plus five times the index is wrong
+        ''' from F on.
+        ''' </summary>
+        ID_AN_IN_A_SENSOR
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+        ID_AN_IN_B_SENSOR
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+        ID_AN_IN_C_SENSOR
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+        ID_AN_IN_D_SENSOR
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+        ''' <summary>
+        ''' Custom sensors 1 to 3 each hold ten interleaved R/V pairs, 20 slots per sensor: sensor 1
+        ''' at 75..94, sensor 2 at 95..114, sensor 3 at 115..134.
+        ''' </summary>
+        ID_CUST_SENS_1_R1
+        ID_CUST_SENS_1_V1
+        ID_CUST_SENS_1_R2
+        ID_CUST_SENS_1_V2
+        ID_CUST_SENS_1_R3
+        ID_CUST_SENS_1_V3
+        ID_CUST_SENS_1_R4
+        ID_CUST_SENS_1_V4
+        ID_CUST_SENS_1_R5
+        ID_CUST_SENS_1_V5
+        ID_CUST_SENS_1_R6
+        ID_CUST_SENS_1_V6
+        ID_CUST_SENS_1_R7
+        ID_CUST_SENS_1_V7
+        ID_CUST_SENS_1_R8
+        ID_CUST_SENS_1_V8
+        ID_CUST_SENS_1_R9
+        ID_CUST_SENS_1_V9
+        ID_CUST_SENS_1_R10
+        ID_CUST_SENS_1_V10
+        ID_CUST_SENS_2_R1
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+        ''' <summary>
+        ''' Sensor 4 uses I/P pairs instead of R/V but keeps the 20-slot layout, 135..154.
+        ''' </summary>
+        ID_CUST_SENS_4_I1
+        ID_CUST_SENS_4_P1
+        ID_CUST_SENS_4_I2
+        ID_CUST_SENS_4_P2
+        ID_CUST_SENS_4_I3
+        ID_CUST_SENS_4_P3
+        ID_CUST_SENS_4_I4
+        ID_CUST_SENS_4_P4
+        ID_CUST_SENS_4_I5
+        ID_CUST_SENS_4_P5
+        ID_CUST_SENS_4_I6
+        ID_CUST_SENS_4_P6
+        ID_CUST_SENS_4_I7
+        ID_CUST_SENS_4_P7
+        ID_CUST_SENS_4_I8
+        ID_CUST_SENS_4_P8
+        ID_CUST_SENS_4_I9
+        ID_CUST_SENS_4_P9
+        ID_CUST_SENS_4_I10
+        ID_CUST_SENS_4_P10
+        ''' <summary>
+        ''' 155
+        ''' </summary>
+        ID_AUX_AN_INP_SOURCE
+        ID_AUX_AN_INP_POLARITY
+        ID_AUX_AN_INP_ACTION
+        ID_AUX_AN_INP_DELAY
+        ID_AUX_AN_INP_THRESHOLD
+        'Outputs
+        ID_DIG_OUT_A_SOURCE
+        ''' <summary>
+        ''' ID_DIG_OUT_A_SOURCE is 160. Each output is a SOURCE/POLARITY pair, so output F's SOURCE
+        ''' is 170.
+        ''' </summary>
+        ID_DIG_OUT_A_POLARITY
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+        'Timers
+        ID_TMR_OF_CRANKING
+        ''' <summary>
+        ''' ID_TMR_OF_CRANKING is 172. The timer block ends at ID_TMR_OF_DEEP_SLEEP = 186.
+        ''' </summary>
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_OF_MON_ON
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+        ID_TMR_OF_WARMUP
+        ID_TMR_OF_START
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_OF_DEEP_SLEEP
+        'System
+        ID_ALT_TYPE
+        ''' <summary>
+        ''' ID_ALT_TYPE is 187. The system block runs to ID_MAINS_OF_RETURN_THRESH = 237.
+        ''' </summary>
+        ID_ALT_POLES
+        ID_ALT_SYS_1
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+        ID_DG_PHASE_SEQUENCE
+        ID_DG_PHASE_ROT_ACTION
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+        ID_CM_CR_PRIM_1
+        ID_CM_OC_RATING
+        ID_CM_OC_THRESHOLD
+        ID_CM_OC_DELAY
+        ID_CM_OC_ACTION
+        ID_CM_UNBALANCE_ACTION
+        ID_CM_UNBALANCE_TH
+        ID_CM_UNBALANCE_DELAY
+        ID_LM_RATING
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+        ID_LM_ACTION
+        ID_MAINS_SYSTEM
+        ID_MAINS_MON_ON_1
+        ID_MAINS_PHASE_SEQUENCE
+        ID_MAINS_PHASE_ROT_ACTION
+        ID_MAINS_UV_EN
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+        'Genset
+        ID_START_ATTEMPTS
+        ''' <summary>
+        ''' ID_START_ATTEMPTS is 238.
+        ''' </summary>
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_START_LOP_AT_CRANK
+        ID_START_USE_LLOP
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_USE_MPU
+        ID_MPU_TEETH
+        ID_WPOINT_FACTOR
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_THRESHOLD
+        ID_OS_DELAY
+        'Power Management
+        'Battery
+        ID_LOW_VBAT_ACTION
+        ''' <summary>
+        ''' ID_LOW_VBAT_ACTION is 254, so ID_LOW_VBAT_THRESHOLD is 255 and every later position
+        ''' exceeds 255.
+        ''' </summary>
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+        'Coolant
+        ID_CA_ACTION
+        ID_CA_THRESHOLD
+        ID_CA_DELAY
+        'Post Heat
+        ID_PH_TIMER
+        ID_PH_TEMP_EN
+        ID_PH_TEMP_VALUE
+        'Maintance and Failure
+        ID_MAINT_OIL_ACTION
+        ID_MAINT_OIL_THRESHOLD
+        ID_MAINT_AIR_ACTION
+        ID_MAINT_AIR_THRESHOLD
+        ID_MAINT_FUEL_ACTION
+        ID_MAINT_FUEL_THRESHOLD
+        'Electronic Governer (EGOV)
+        ID_EGOV_ACT_SPEED
+        ''' <summary>
+        ''' ID_EGOV_ACT_SPEED is 272.
+        ''' </summary>
+        ID_EGOV_DIR
+        ID_EGOV_GOV_MODE
+        ID_EGOV_GOV_LIMIT_LOW
+        ID_EGOV_GOV_LIMIT_HIGH
+        ID_EGOV_CRANK_BOOST
+        ID_EGOV_PERCENT_DROOP
+        ID_EGOV_GEN_SET_SPEED
+        ID_EGOV_GEN_KP
+        ID_EGOV_GEN_KI
+        ID_EGOV_GEN_KD
+        ID_EGOV_GEN_DITHER
+        ID_EGOV_GEN_GAIN_SCHEDULE
+        ID_EGOV_GEN_LOADING_FAC
+        ID_EGOV_GEN_UNLOADING_FAC
+        ID_EGOV_ENG_SET_SPEED
+        ID_EGOV_ENG_KP
+        ID_EGOV_ENG_KI
+        ID_EGOV_ENG_KD
+        ID_EGOV_ENG_DITHER
+        ID_EGOV_ENG_GAIN_SCHEDULE
+        ID_EGOV_ENG_LOADING_FAC
+        ID_EGOV_ENG_UNLOADING_FAC
+        ID_EGR_INIT_OFF_TIME
+        ID_EGR_TRANSIENT_RATE
+        ID_EGR_TRANSIENT_OFF_TIME
+        ID_EGR_LOAD_CUTOFF_LOW
+        ID_EGR_LOAD_CUTOFF_HIGH
+        ID_EGR_TEMP_CUTOFF
+        ''' <summary>
+        ''' ID_ENG_CH0 is 301. The engine has twelve channels (301..312), while each phase below has
+        ''' ten.
+        ''' </summary>
+        ID_ENG_CH0
+        ID_ENG_CH1
+        ID_ENG_CH2
+        ID_ENG_CH3
+        ID_ENG_CH4
+        ID_ENG_CH5
+        ID_ENG_CH6
+        ID_ENG_CH7
+        ID_ENG_CH8
+        ID_ENG_CH9
+        ID_ENG_CH10
+        ID_ENG_CH11
+        ''' <summary>
+        ''' 313..322
+        ''' </summary>
+        ID_PH_1_CH0
+        ID_PH_1_CH1
+        ID_PH_1_CH2
+        ID_PH_1_CH3
+        ID_PH_1_CH4
+        ID_PH_1_CH5
+        ID_PH_1_CH6
+        ID_PH_1_CH7
+        ID_PH_1_CH8
+        ID_PH_1_CH9
+        ''' <summary>
+        ''' 323..332
+        ''' </summary>
+        ID_PH_2_CH0
+        ID_PH_2_CH1
+        ID_PH_2_CH2
+        ID_PH_2_CH3
+        ID_PH_2_CH4
+        ID_PH_2_CH5
+        ID_PH_2_CH6
+        ID_PH_2_CH7
+        ID_PH_2_CH8
+        ID_PH_2_CH9
+        ''' <summary>
+        ''' ID_PH_3_CH0 is 333, so the last member ID_PH_3_CH9 is 342 and the enum has 343
+        ''' positions.
+        ''' </summary>
+        ID_PH_3_CH0
+        ID_PH_3_CH1
+        ID_PH_3_CH2
+        ID_PH_3_CH3
+        ID_PH_3_CH4
+        ID_PH_3_CH5
+        ID_PH_3_CH6
+        ID_PH_3_CH7
+        ID_PH_3_CH8
+        ID_PH_3_CH9
+    End Enum
+#End Region
+End Module

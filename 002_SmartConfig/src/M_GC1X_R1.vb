@@ -1,0 +1,16 @@
+Partial Module M_GC1X_R1
+
+#Region "Constants"
+
+    ''' <summary>
+    ''' Auxiliary text entry count for this controller model, visible assembly-wide.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings1X As Integer = 10
+
+#End Region 'Constants
+
+#Region "Declarations"
+
+
+#End Region 'Declarations
+End Module

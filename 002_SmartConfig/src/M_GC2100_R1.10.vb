@@ -1,0 +1,483 @@
+Partial Module M_GC2100_R1
+    ''' <summary>
+    ''' Each member's value is its position in this list, counting from ID_POWER_ON_MODE = 0, so the
+    ''' order itself is the layout. Inserting, removing or reordering a member shifts the index of
+    ''' every member after it. The list holds 432 members, so ID_FILT_MAINT_THRESHOLD_YEAR is 431.
+    ''' </summary>
+    Public Enum ID_CALIB_DATA_2_0
+        ID_POWER_ON_MODE = 0
+        ID_POWER_ON_LAMP_TEST
+        ID_DEEP_SLEEP_ENABLE
+        ID_LOAD_HISTOGRAM_ENABLE
+        ID_AUTO_CLEAR_WARNINGS
+        ID_LANGUAGE_SUPPORT
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+        ID_COMM_MODE
+        ID_MODBUS_SLAVE_ID
+        ID_MODBUS_BAUDRATE
+        ID_MODBUS_PARITYBIT
+        ID_BTS_FUEL_SAVER_EN
+        ID_BTS_VOLT_THRESH
+        ID_TMR_BTS_MON_ON
+        ID_TMR_BTS_BATT_CHARG
+        ID_CYCLIC_TIMER_EN
+        ID_CYCLIC_DG_OFF_TIME
+        ID_CYCLIC_DG_ON_TIME
+        ''' <summary>
+        ''' Each scheduler has six consecutive fields, so scheduler 2's fields sit 6 above scheduler
+        ''' 1's. For example, ID_SCHEDULER_EN_1 = 19 and ID_SCHEDULER_EN_2 = 25.
+        ''' </summary>
+        ID_SCHEDULER_EN_1
+        ID_SCHEDULER_OCCR_1
+        ID_SCHEDULER_START_DAY_1
+        ID_SCHEDULER_START_TIME_1
+        ID_SCHEDULER_DG_ON_TIME_1
+        ID_SCHEDULER_LOAD_EN_1
+        ID_SCHEDULER_EN_2
+        ID_SCHEDULER_OCCR_2
+        ID_SCHEDULER_START_DAY_2
+        ID_SCHEDULER_START_TIME_2
+        ID_SCHEDULER_DG_ON_TIME_2
+        ID_SCHEDULER_LOAD_EN_2
+        ID_DIG_IN_A_SOURCE
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+        ''' <summary>
+        ''' From here on, each digital input block from J onward follows an analog sensor setting
+        ''' and is followed by that sensor's limits and curve. Adding 5 per letter from input A
+        ''' stops working at this point: ID_DIG_IN_J_SOURCE is 77, not 76.
+        ''' </summary>
+        ID_AN_LOP_RES_SENS
+        ID_DIG_IN_J_SOURCE
+        ID_DIG_IN_J_POLARITY
+        ID_DIG_IN_J_ACTION
+        ID_DIG_IN_J_ACTIVATION
+        ID_DIG_IN_J_DELAY
+        ID_LOP_RES_SHUTDOWN_EN
+        ID_LOP_RES_SHUTDOWN_THRESHOLD
+        ID_LOP_RES_WARNING_EN
+        ID_LOP_RES_WARNING_THRESHOLD
+        ID_LOP_RES_OC_EN
+        ''' <summary>
+        ''' A curve is ten points stored as alternating pairs, so Rk = R1 + 2*(k - 1) and Vk = Rk +
+        ''' 1. Here R1 = 87, R10 = 105 and V10 = 106.
+        ''' </summary>
+        ID_CUST_SENS_4_R1
+        ID_CUST_SENS_4_V1
+        ID_CUST_SENS_4_R2
+        ID_CUST_SENS_4_V2
+        ID_CUST_SENS_4_R3
+        ID_CUST_SENS_4_V3
+        ID_CUST_SENS_4_R4
+        ID_CUST_SENS_4_V4
+        ID_CUST_SENS_4_R5
+        ID_CUST_SENS_4_V5
+        ID_CUST_SENS_4_R6
+        ID_CUST_SENS_4_V6
+        ID_CUST_SENS_4_R7
+        ID_CUST_SENS_4_V7
+        ID_CUST_SENS_4_R8
+        ID_CUST_SENS_4_V8
+        ID_CUST_SENS_4_R9
+        ID_CUST_SENS_4_V9
+        ID_CUST_SENS_4_R10
+        ID_CUST_SENS_4_V10
+        ID_AN_FUEL_LVL_SENS
+        ID_DIG_IN_K_SOURCE
+        ID_DIG_IN_K_POLARITY
+        ID_DIG_IN_K_ACTION
+        ID_DIG_IN_K_ACTIVATION
+        ID_DIG_IN_K_DELAY
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_WARNING_EN
+        ID_LFL_WARNING_THRESHOLD
+        ID_GEN_TANK_SIZE
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+        ID_LFL_OC_ACTION
+        ID_FUEL_LEVEL_REFERENCE
+        ''' <summary>
+        ''' Curves 4, 3 and 2 appear in that order, so each curve's index comes from its position in
+        ''' the list and not from its number.
+        ''' </summary>
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+        ID_AN_ENG_TEMP_SENS
+        ID_DIG_IN_L_SOURCE
+        ID_DIG_IN_L_POLARITY
+        ID_DIG_IN_L_ACTION
+        ID_DIG_IN_L_ACTIVATION
+        ID_DIG_IN_L_DELAY
+        ID_ENG_TEMP_SHUTDOWN_EN
+        ID_ENG_TEMP_SHUTDOWN_THRESHOLD
+        ID_ENG_TEMP_WARNING_EN
+        ID_ENG_TEMP_WARNING_THRESHOLD
+        ID_ENG_TEMP_OC_EN
+        ID_CUST_SENS_2_R1
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+        ''' <summary>
+        ''' The S1 group runs 36 entries up to ID_ANLG_S2_SELECTION, while S2 and S3 run 32 each.
+        ''' The four shelter-temperature members appear only in the S1 group, so the analog groups
+        ''' cannot be reached with one fixed stride.
+        ''' </summary>
+        ID_ANLG_S1_SELECTION
+        ID_DIG_IN_M_SOURCE
+        ID_DIG_IN_M_POLARITY
+        ID_DIG_IN_M_ACTION
+        ID_DIG_IN_M_ACTIVATION
+        ID_DIG_IN_M_DELAY
+        ID_ANLG_S1_THRESHOLD_TYPE
+        ID_ANLG_S1_SHUTDOWN_EN
+        ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        ID_ANLG_S1_WARNING_EN
+        ID_ANLG_S1_WARNING_THRESHOLD
+        ID_ANLG_S1_OC_EN
+        ''' <summary>
+        ''' These four members exist only for S1, and they sit between its limits and its curve.
+        ''' </summary>
+        ID_ANLG_SHELT_TEMP_THRESHOLD
+        ID_ANLG_SHELT_TEMP_HYSTERESIS
+        ID_ANLG_SHELT_TEMP_DELAY
+        ID_ANLG_SHELT_TEMP_RUN_DURATION
+        ID_SENS_S1_R1
+        ID_SENS_S1_V1
+        ID_SENS_S1_R2
+        ID_SENS_S1_V2
+        ID_SENS_S1_R3
+        ID_SENS_S1_V3
+        ID_SENS_S1_R4
+        ID_SENS_S1_V4
+        ID_SENS_S1_R5
+        ID_SENS_S1_V5
+        ID_SENS_S1_R6
+        ID_SENS_S1_V6
+        ID_SENS_S1_R7
+        ID_SENS_S1_V7
+        ID_SENS_S1_R8
+        ID_SENS_S1_V8
+        ID_SENS_S1_R9
+        ID_SENS_S1_V9
+        ID_SENS_S1_R10
+        ID_SENS_S1_V10
+        ID_ANLG_S2_SELECTION
+        ID_DIG_IN_N_SOURCE
+        ID_DIG_IN_N_POLARITY
+        ID_DIG_IN_N_ACTION
+        ID_DIG_IN_N_ACTIVATION
+        ID_DIG_IN_N_DELAY
+        ID_ANLG_S2_THRESHOLD_TYPE
+        ID_ANLG_S2_SHUTDOWN_EN
+        ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        ID_ANLG_S2_WARNING_EN
+        ID_ANLG_S2_WARNING_THRESHOLD
+        ID_ANLG_S2_OC_EN
+        ID_SENS_S2_R1
+        ID_SENS_S2_V1
+        ID_SENS_S2_R2
+        ID_SENS_S2_V2
+        ID_SENS_S2_R3
+        ID_SENS_S2_V3
+        ID_SENS_S2_R4
+        ID_SENS_S2_V4
+        ID_SENS_S2_R5
+        ID_SENS_S2_V5
+        ID_SENS_S2_R6
+        ID_SENS_S2_V6
+        ID_SENS_S2_R7
+        ID_SENS_S2_V7
+        ID_SENS_S2_R8
+        ID_SENS_S2_V8
+        ID_SENS_S2_R9
+        ID_SENS_S2_V9
+        ID_SENS_S2_R10
+        ID_SENS_S2_V10
+        ID_ANLG_S3_CURR_SELECTION
+        ID_DIG_IN_O_SOURCE
+        ID_DIG_IN_O_POLARITY
+        ID_DIG_IN_O_ACTION
+        ID_DIG_IN_O_ACTIVATION
+        ID_DIG_IN_O_DELAY
+        ID_ANLG_S3_THRESHOLD_TYPE
+        ID_ANLG_S3_CURR_SHUTDOWN_EN
+        ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S3_CURR_WARNING_EN
+        ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        ID_ANLG_S3_CURR_OC_EN
+        ID_SENS_S3_I1
+        ID_SENS_S3_V1
+        ID_SENS_S3_I2
+        ID_SENS_S3_V2
+        ID_SENS_S3_I3
+        ID_SENS_S3_V3
+        ID_SENS_S3_I4
+        ID_SENS_S3_V4
+        ID_SENS_S3_I5
+        ID_SENS_S3_V5
+        ID_SENS_S3_I6
+        ID_SENS_S3_V6
+        ID_SENS_S3_I7
+        ID_SENS_S3_V7
+        ID_SENS_S3_I8
+        ID_SENS_S3_V8
+        ID_SENS_S3_I9
+        ID_SENS_S3_V9
+        ID_SENS_S3_I10
+        ID_SENS_S3_V10
+        ID_ANLG_S4_CURR_SELECTION
+        ID_DIG_IN_P_SOURCE
+        ID_DIG_IN_P_POLARITY
+        ID_DIG_IN_P_ACTION
+        ID_DIG_IN_P_ACTIVATION
+        ID_DIG_IN_P_DELAY
+        ID_ANLG_S4_THRESHOLD_TYPE
+        ID_ANLG_S4_CURR_SHUTDOWN_EN
+        ID_ANLG_S4_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S4_CURR_WARNING_EN
+        ID_ANLG_S4_CURR_WARNING_THRESHOLD
+        ID_ANLG_S4_CURR_OC_EN
+        ID_SENS_S4_I1
+        ID_SENS_S4_V1
+        ID_SENS_S4_I2
+        ID_SENS_S4_V2
+        ID_SENS_S4_I3
+        ID_SENS_S4_V3
+        ID_SENS_S4_I4
+        ID_SENS_S4_V4
+        ID_SENS_S4_I5
+        ID_SENS_S4_V5
+        ID_SENS_S4_I6
+        ID_SENS_S4_V6
+        ID_SENS_S4_I7
+        ID_SENS_S4_V7
+        ID_SENS_S4_I8
+        ID_SENS_S4_V8
+        ID_SENS_S4_I9
+        ID_SENS_S4_V9
+        ID_SENS_S4_I10
+        ID_SENS_S4_V10
+        ''' <summary>
+        ''' Each output has two fields, so output B's fields are output A's plus 2. For example,
+        ''' ID_DIG_OUT_A_SOURCE = 305 and ID_DIG_OUT_B_SOURCE = 307.
+        ''' </summary>
+        ID_DIG_OUT_A_SOURCE
+        ID_DIG_OUT_A_POLARITY
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+        ID_DIG_OUT_G_SOURCE
+        ID_DIG_OUT_G_POLARITY
+        ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_MANUAL_MODE_START
+        ID_TMR_AUTO_MODE_START
+        ID_TMR_OF_MON_ON
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+        ID_TMR_OF_WARM_UP
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_OF_DEEP_SLEEP
+        ID_TMR_OF_AUDIBLE_ALARM
+        ID_TMR_OF_TEST_MODE
+        ID_TMR_OF_AUTO_CNFG_EXIT
+        ID_ALT_TYPE
+        ID_ALT_POLES
+        ID_ALT_SYS
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+        ID_DG_PHASE_ROT_EN
+        ID_DG_PHASE_ROT_ACTION
+        ID_AUTO_LOAD_TRANSFER
+        ''' <summary>
+        ''' Each protection limit is an enable member followed directly by its threshold, with
+        ''' shutdown before warning. The four limit kinds follow in the order UV, OV, UF, OF.
+        ''' </summary>
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+        ID_LOAD_CT_RATIO
+        ID_CM_OC_ACTION
+        ID_CM_OC_THRESHOLD
+        ID_CM_OC_DELAY
+        ID_CT_LOCATION
+        ID_EARTH_CT_RATIO
+        ID_EARTH_LEAK_CURR_ACTION
+        ID_EARTH_LEAK_CURR_THRESHOLD
+        ID_EARTH_LEAK_CURR_DELAY
+        ID_LM_RATING
+        ID_LM_ACTION
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+        ID_LM_UNBALANCE_ACTION
+        ID_LM_UNBALANCE_TH
+        ID_LM_UNBALANCE_DELAY
+        ID_LM_EXT_OVLD_TRIP_EN
+        ID_LM_EXT_OVLD_TRIP_THRESH
+        ID_MAINS_MON_ON
+        ID_MAINS_SYSTEM
+        ID_MAINS_PHASE_ROT_EN
+        ID_MAINS_PHASE_ROT_ACTION
+        ID_MAINS_UV_EN
+        ''' <summary>
+        ''' Each mains limit stores a trip threshold and then a return threshold, directly after its
+        ''' enable member.
+        ''' </summary>
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+        ID_START_ATTEMPTS
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_MON_LLOP_BEFORE_CRANK
+        ID_MON_LOP_BEFORE_CRANK
+        ID_START_USE_LLOP
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_START_USE_CA_VOLT
+        ID_START_CA_THRESHOLD
+        ID_USE_MPU
+        ID_MPU_TEETH
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_L1_THRESHOLD
+        ID_OS_L1_DELAY
+        ID_OS_L2_THRESHOLD
+        ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+        ID_CA_ACTION
+        ID_CA_THRESHOLD
+        ID_CA_DELAY
+        ID_PH_TIMER
+        ID_PH_TEMP_EN
+        ID_PH_TEMP_VALUE
+        ID_FILT_MAINT_ACTION
+        ID_FILT_MAINT_THRESHOLD
+        ''' <summary>
+        ''' The day, month and year thresholds are three separate consecutive indices that follow
+        ''' ID_FILT_MAINT_THRESHOLD.
+        ''' </summary>
+        ID_FILT_MAINT_THRESHOLD_DAY
+        ID_FILT_MAINT_THRESHOLD_MONTH
+        ID_FILT_MAINT_THRESHOLD_YEAR
+    End Enum
+
+End Module

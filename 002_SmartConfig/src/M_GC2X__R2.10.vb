@@ -1,0 +1,686 @@
+Imports SmartConnect
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
+
+Partial Module M_GC2X__R2
+
+#Region "Calibration Data IDs Definition"
+
+    ''' <summary>
+    ''' Calibration Data ID
+    ''' </summary>
+    Public Enum ID_CALIB_DATA_GC2X_R2
+
+        '' General
+
+        ID_POWER_ON_MODE
+        ''' <summary>
+        ''' Members have no explicit values, so each one takes its position counting from zero:
+        ''' ID_POWER_ON_MODE is 0, this member is 1 and ID_CONTRAST is 6. Inserting, removing or
+        ''' reordering any member renumbers every member after it.
+        ''' </summary>
+        ID_POWER_ON_LAMP_TEST
+        ID_DEEP_SLEEP_ENABLE
+        ID_LOAD_HISTOGRAM_ENABLE
+        ID_AUTO_CLEAR_WARNINGS
+        ID_LANGUAGE_SUPPORT
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+
+        '' Comm
+
+        ID_COMM_MODE
+        ''' <summary>
+        ''' ID_COMM_MODE is 8 and the Modbus settings follow it as 9 to 11.
+        ''' </summary>
+        ID_MODBUS_SLAVE_ID
+        ID_MODBUS_BAUDRATE
+        ID_MODBUS_PARITYBIT
+
+        '' Fuel Saver
+
+        ID_BTS_FUEL_SAVER_EN
+        ID_BTS_VOLT_THRESH
+        ID_TMR_BTS_MON_ON
+        ID_TMR_BTS_BATT_CHARG
+
+        ID_CYCLIC_TIMER_EN
+        ID_CYCLIC_DG_OFF_TIME
+        ID_CYCLIC_DG_ON_TIME
+
+        ID_SCHEDULER_EN_1
+        ID_SCHEDULER_OCCR_1
+        ID_SCHEDULER_START_DAY_1
+        ID_SCHEDULER_START_TIME_1
+        ID_SCHEDULER_DG_ON_TIME_1
+        ID_SCHEDULER_LOAD_EN_1
+
+        ''' <summary>
+        ''' Scheduler 2 repeats the six-member layout of scheduler 1, so each of its members is the
+        ''' matching scheduler 1 member plus 6.
+        ''' </summary>
+        ID_SCHEDULER_EN_2
+        ID_SCHEDULER_OCCR_2
+        ID_SCHEDULER_START_DAY_2
+        ID_SCHEDULER_START_TIME_2
+        ID_SCHEDULER_DG_ON_TIME_2
+        ID_SCHEDULER_LOAD_EN_2
+
+        ID_NIGHT_MODE
+        ID_NIGHT_MODE_START_TIME
+        ID_NIGHT_MODE_OFF_DURATION
+
+        '' Digital Input
+
+        ID_DIG_IN_A_SOURCE
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+
+        '' Lop Resistive Sensor 1  - Analog Input
+
+        ID_AN_LOP_RES_SENS
+
+        ''' <summary>
+        ''' Inputs J to P do not follow input I. Each one sits inside its analog input block,
+        ''' between the sensor selection and the thresholds, so stepping on from ID_DIG_IN_I_DELAY
+        ''' lands on ID_AN_LOP_RES_SENS, not on input J.
+        ''' </summary>
+        ID_DIG_IN_J_SOURCE
+        ID_DIG_IN_J_POLARITY
+        ID_DIG_IN_J_ACTION
+        ID_DIG_IN_J_ACTIVATION
+        ID_DIG_IN_J_DELAY
+
+        ID_LOP_RES_SHUTDOWN_EN
+        ID_LOP_RES_SHUTDOWN_THRESHOLD
+        ID_LOP_RES_WARNING_EN
+        ID_LOP_RES_WARNING_THRESHOLD
+        ID_LOP_RES_OC_EN
+
+        ''' <summary>
+        ''' The sensor curve has ten points stored as interleaved pairs, each R followed by its V.
+        ''' If ID_CUST_SENS_4_R1 has value x, point n's R is x + 2(n - 1) and ID_CUST_SENS_4_V10 is
+        ''' x + 19.
+        ''' </summary>
+        ID_CUST_SENS_4_R1
+        ID_CUST_SENS_4_V1
+        ID_CUST_SENS_4_R2
+        ID_CUST_SENS_4_V2
+        ID_CUST_SENS_4_R3
+        ID_CUST_SENS_4_V3
+        ID_CUST_SENS_4_R4
+        ID_CUST_SENS_4_V4
+        ID_CUST_SENS_4_R5
+        ID_CUST_SENS_4_V5
+        ID_CUST_SENS_4_R6
+        ID_CUST_SENS_4_V6
+        ID_CUST_SENS_4_R7
+        ID_CUST_SENS_4_V7
+        ID_CUST_SENS_4_R8
+        ID_CUST_SENS_4_V8
+        ID_CUST_SENS_4_R9
+        ID_CUST_SENS_4_V9
+        ID_CUST_SENS_4_R10
+        ID_CUST_SENS_4_V10
+
+        '' Lop Resistive Sensor 2  - Analog Input
+
+        ID_AN_FUEL_LVL_SENS
+
+        ID_DIG_IN_K_SOURCE
+        ID_DIG_IN_K_POLARITY
+        ID_DIG_IN_K_ACTION
+        ID_DIG_IN_K_ACTIVATION
+        ID_DIG_IN_K_DELAY
+
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_WARNING_EN
+        ID_LFL_WARNING_THRESHOLD
+
+        ''' <summary>
+        ''' The fuel level block has thirteen members between the digital input and the curve, while
+        ''' the resistive LOP and engine temperature blocks have five. Offsets inside one analog
+        ''' block do not carry over to the others.
+        ''' </summary>
+        ID_GEN_TANK_SIZE
+
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+
+        ID_LFL_OC_ACTION
+
+        ID_FUEL_LEVEL_REFERENCE
+
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+
+        '' Eng Temp Sensor 2 - Analog Input
+
+        ID_AN_ENG_TEMP_SENS
+
+        ID_DIG_IN_L_SOURCE
+        ID_DIG_IN_L_POLARITY
+        ID_DIG_IN_L_ACTION
+        ID_DIG_IN_L_ACTIVATION
+        ID_DIG_IN_L_DELAY
+
+        ID_ENG_TEMP_SHUTDOWN_EN
+        ID_ENG_TEMP_SHUTDOWN_THRESHOLD
+        ID_ENG_TEMP_WARNING_EN
+        ID_ENG_TEMP_WARNING_THRESHOLD
+        ID_ENG_TEMP_OC_EN
+
+        ID_CUST_SENS_2_R1
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+
+        '' Analog Sensor 1 - Analog Input
+
+        ID_ANLG_S1_SELECTION
+
+        ID_DIG_IN_M_SOURCE
+        ID_DIG_IN_M_POLARITY
+        ID_DIG_IN_M_ACTION
+        ID_DIG_IN_M_ACTIVATION
+        ID_DIG_IN_M_DELAY
+
+        ID_ANLG_S1_THRESHOLD_TYPE
+
+        ID_ANLG_S1_SHUTDOWN_EN
+        ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        ID_ANLG_S1_WARNING_EN
+        ID_ANLG_S1_WARNING_THRESHOLD
+        ID_ANLG_S1_OC_EN
+        ID_ANLG_SHELT_TEMP_THRESHOLD
+        ID_ANLG_SHELT_TEMP_HYSTERESIS
+        ID_ANLG_SHELT_TEMP_DELAY
+        ID_ANLG_SHELT_TEMP_RUN_DURATION
+
+        ''' <summary>
+        ''' This block is four members longer than the Analog Sensor 2 block because of the shelter
+        ''' temperature settings. Members of sensor 2 therefore cannot be found from sensor 1 with
+        ''' the same stride used by the lettered inputs.
+        ''' </summary>
+        ID_SENS_S1_R1
+        ID_SENS_S1_V1
+        ID_SENS_S1_R2
+        ID_SENS_S1_V2
+        ID_SENS_S1_R3
+        ID_SENS_S1_V3
+        ID_SENS_S1_R4
+        ID_SENS_S1_V4
+        ID_SENS_S1_R5
+        ID_SENS_S1_V5
+        ID_SENS_S1_R6
+        ID_SENS_S1_V6
+        ID_SENS_S1_R7
+        ID_SENS_S1_V7
+        ID_SENS_S1_R8
+        ID_SENS_S1_V8
+        ID_SENS_S1_R9
+        ID_SENS_S1_V9
+        ID_SENS_S1_R10
+        ID_SENS_S1_V10
+
+        '' Analog Sensor 2 - Analog Input
+
+        ID_ANLG_S2_SELECTION
+
+        ID_DIG_IN_N_SOURCE
+        ID_DIG_IN_N_POLARITY
+        ID_DIG_IN_N_ACTION
+        ID_DIG_IN_N_ACTIVATION
+        ID_DIG_IN_N_DELAY
+
+        ID_ANLG_S2_THRESHOLD_TYPE
+
+        ID_ANLG_S2_SHUTDOWN_EN
+        ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        ID_ANLG_S2_WARNING_EN
+        ID_ANLG_S2_WARNING_THRESHOLD
+        ID_ANLG_S2_OC_EN
+
+        ID_SENS_S2_R1
+        ID_SENS_S2_V1
+        ID_SENS_S2_R2
+        ID_SENS_S2_V2
+        ID_SENS_S2_R3
+        ID_SENS_S2_V3
+        ID_SENS_S2_R4
+        ID_SENS_S2_V4
+        ID_SENS_S2_R5
+        ID_SENS_S2_V5
+        ID_SENS_S2_R6
+        ID_SENS_S2_V6
+        ID_SENS_S2_R7
+        ID_SENS_S2_V7
+        ID_SENS_S2_R8
+        ID_SENS_S2_V8
+        ID_SENS_S2_R9
+        ID_SENS_S2_V9
+        ID_SENS_S2_R10
+        ID_SENS_S2_V10
+
+        '' Analog Sensor 3 - Current Input
+
+        ID_ANLG_S3_CURR_SELECTION
+
+        ID_DIG_IN_O_SOURCE
+        ID_DIG_IN_O_POLARITY
+        ID_DIG_IN_O_ACTION
+        ID_DIG_IN_O_ACTIVATION
+        ID_DIG_IN_O_DELAY
+
+        ID_ANLG_S3_THRESHOLD_TYPE
+
+        ID_ANLG_S3_CURR_SHUTDOWN_EN
+        ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S3_CURR_WARNING_EN
+        ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        ID_ANLG_S3_CURR_OC_EN
+        
+        ID_SENS_S3_I1
+        ID_SENS_S3_V1
+        ID_SENS_S3_I2
+        ID_SENS_S3_V2
+        ID_SENS_S3_I3
+        ID_SENS_S3_V3
+        ID_SENS_S3_I4
+        ID_SENS_S3_V4
+        ID_SENS_S3_I5
+        ID_SENS_S3_V5
+        ID_SENS_S3_I6
+        ID_SENS_S3_V6
+        ID_SENS_S3_I7
+        ID_SENS_S3_V7
+        ID_SENS_S3_I8
+        ID_SENS_S3_V8
+        ID_SENS_S3_I9
+        ID_SENS_S3_V9
+        ID_SENS_S3_I10
+        ID_SENS_S3_V10
+
+        '' Analog Sensor 4 - Current Input
+
+        ID_ANLG_S4_CURR_SELECTION
+
+        ID_DIG_IN_P_SOURCE
+        ID_DIG_IN_P_POLARITY
+        ID_DIG_IN_P_ACTION
+        ID_DIG_IN_P_ACTIVATION
+        ID_DIG_IN_P_DELAY
+
+        ID_ANLG_S4_THRESHOLD_TYPE
+
+        ID_ANLG_S4_CURR_SHUTDOWN_EN
+        ID_ANLG_S4_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S4_CURR_WARNING_EN
+        ID_ANLG_S4_CURR_WARNING_THRESHOLD
+        ID_ANLG_S4_CURR_OC_EN
+
+        ID_SENS_S4_I1
+        ID_SENS_S4_V1
+        ID_SENS_S4_I2
+        ID_SENS_S4_V2
+        ID_SENS_S4_I3
+        ID_SENS_S4_V3
+        ID_SENS_S4_I4
+        ID_SENS_S4_V4
+        ID_SENS_S4_I5
+        ID_SENS_S4_V5
+        ID_SENS_S4_I6
+        ID_SENS_S4_V6
+        ID_SENS_S4_I7
+        ID_SENS_S4_V7
+        ID_SENS_S4_I8
+        ID_SENS_S4_V8
+        ID_SENS_S4_I9
+        ID_SENS_S4_V9
+        ID_SENS_S4_I10
+        ID_SENS_S4_V10
+
+        '' Digital Output
+
+        ID_DIG_OUT_A_SOURCE
+        ID_DIG_OUT_A_POLARITY
+
+        ''' <summary>
+        ''' Each output block has a source and a polarity, so each output is the previous one plus
+        ''' 2. This holds through the PFC outputs.
+        ''' </summary>
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+
+        ID_DIG_OUT_G_SOURCE
+        ID_DIG_OUT_G_POLARITY
+
+        ID_DIG_OUT_PFC_A_SOURCE
+        ID_DIG_OUT_PFC_A_POLARITY
+
+        ID_DIG_OUT_PFC_B_SOURCE
+        ID_DIG_OUT_PFC_B_POLARITY
+
+        '' Timer
+
+        ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_MANUAL_MODE_START
+        ID_TMR_AUTO_MODE_START
+        ID_TMR_OF_MON_ON
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+        ID_TMR_OF_WARM_UP
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_OF_DEEP_SLEEP
+        ID_TMR_OF_AUDIBLE_ALARM
+        ID_TMR_OF_TEST_MODE
+        ID_TMR_OF_AUTO_CNFG_EXIT
+
+        '' Alternate
+
+        ID_ALT_TYPE
+        ID_ALT_POLES
+        ID_ALT_SYS
+
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+        ID_DG_PHASE_ROT_EN
+        ID_DG_PHASE_ROT_ACTION
+        ID_AUTO_LOAD_TRANSFER
+        ID_ALT_WAVE_DETECTION_EN
+
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+
+        '' CT/PT Related
+
+        ID_LOAD_CT_RATIO
+        ID_CM_OC_ACTION
+        ID_CM_OC_THRESHOLD
+        ID_CM_OC_DELAY
+        ID_CT_LOCATION
+        ID_CURR_MONITOR
+        ID_EARTH_CT_RATIO
+        ID_HIGH_CURR_ACTION
+        ID_HIGH_CURR_THRESHOLD
+        ID_CURR_DELAY
+        ID_LOW_CURR_ACTION
+        ID_LOW_CURR_THRESHOLD
+
+        ID_LM_RATING
+        ID_LM_ACTION
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+        ID_LM_UNBALANCE_ACTION
+        ID_LM_UNBALANCE_TH
+        ID_LM_UNBALANCE_DELAY
+        ID_LM_EXT_OVLD_TRIP_EN
+        ID_LM_EXT_OVLD_TRIP_THRESH
+
+        '' Mains (Utility) Monitor 
+
+        ID_MAINS_MON_ON
+        ID_MAINS_SYSTEM
+        ID_MAINS_PHASE_ROT_EN
+        ID_MAINS_PHASE_ROT_ACTION
+
+        ID_MAINS_PARTIAL_HEALTHY
+
+        ID_MAINS_UV_EN
+        ''' <summary>
+        ''' Each mains check has separate trip and return thresholds, placed straight after its
+        ''' enable member.
+        ''' </summary>
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+
+        '' Engine 
+
+        ID_START_ATTEMPTS
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_MON_LLOP_BEFORE_CRANK
+        ID_MON_LOP_BEFORE_CRANK
+        ID_START_USE_LLOP
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_START_USE_CA_VOLT
+        ID_START_CA_THRESHOLD
+        ID_USE_MPU
+        ID_MPU_TEETH
+
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_L1_THRESHOLD
+        ID_OS_L1_DELAY
+        ID_OS_L2_THRESHOLD
+
+        ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+        ID_CA_ACTION
+        ID_CA_THRESHOLD
+        ID_CA_DELAY
+        ID_PH_TIMER
+
+        ID_PH_TEMP_EN
+        ID_PH_TEMP_VALUE
+
+        ID_FILT_MAINT_ACTION
+        ID_FILT_MAINT_THRESHOLD
+        ''' <summary>
+        ''' The filter maintenance date is split into day, month and year members that are kept
+        ''' adjacent in that order.
+        ''' </summary>
+        ID_FILT_MAINT_THRESHOLD_DAY
+        ID_FILT_MAINT_THRESHOLD_MONTH
+        ID_FILT_MAINT_THRESHOLD_YEAR
+
+        '' EGOV
+
+        ID_EGOV_ACT_APPLICATION
+        ID_EGOV_ACT_SPEED
+        ID_EGOV_DIR
+        ID_EGOV_GOV_MODE
+        ID_EGOV_RPM_RECOVERY
+        ID_EGOV_VLT_LOW_RECOVERY
+        ID_EGOV_LOW_LOAD_LIMIT_ENTRY
+        ID_EGOV_LOW_LOAD_LIMIT_EXIT
+        ID_EGOV_RECOVERY_TIME
+        ID_EGOV_VLT_LOW_SATURATION
+        ID_EGOV_RPM_LIMIT_UP
+        ID_EGOV_RPM_LIMIT_DOWN
+
+        ''' <summary>
+        ''' The governor table has eleven RPM and load pairs, one more than the sensor curves, so
+        ''' code written for the ten-point curves does not cover R11 and L11.
+        ''' </summary>
+        ID_EGOV_RPM_R1
+        ID_EGOV_LOAD_L1
+        ID_EGOV_RPM_R2
+        ID_EGOV_LOAD_L2
+        ID_EGOV_RPM_R3
+        ID_EGOV_LOAD_L3
+        ID_EGOV_RPM_R4
+        ID_EGOV_LOAD_L4
+        ID_EGOV_RPM_R5
+        ID_EGOV_LOAD_L5
+        ID_EGOV_RPM_R6
+        ID_EGOV_LOAD_L6
+        ID_EGOV_RPM_R7
+        ID_EGOV_LOAD_L7
+        ID_EGOV_RPM_R8
+        ID_EGOV_LOAD_L8
+        ID_EGOV_RPM_R9
+        ID_EGOV_LOAD_L9
+        ID_EGOV_RPM_R10
+        ID_EGOV_LOAD_L10
+        ID_EGOV_RPM_R11
+        ID_EGOV_LOAD_L11
+
+        ID_EGOV_SET_POINT_SELECTION
+        ID_EGOV_PERCENT_DROOP
+        ID_EGOV_SET_SPEED
+
+        ID_EGOV_GEN_KP
+        ID_EGOV_GEN_KI
+        ID_EGOV_GEN_KD
+        ID_EGOV_GEN_DITHER
+        ID_EGOV_GEN_GAIN_SCHEDULE
+        ID_EGOV_GEN_LOADING_FAC
+        ID_EGOV_GEN_UNLOADING_FAC
+        ID_EGOV_ENG_SET_SPEED
+
+        ID_EGOV_ENG_KP
+        ID_EGOV_ENG_KI
+        ID_EGOV_ENG_KD
+        ID_EGOV_ENG_DITHER
+        ID_EGOV_ENG_GAIN_SCHEDULE
+        ID_EGOV_ENG_LOADING_FAC
+        ID_EGOV_ENG_UNLOADING_FAC
+        ID_EGOV_CRANK_BOOST
+        ID_EGOV_INIT_LOW_SPEED_DELAY
+        ID_EGOV_INIT_LOW_SPEED
+
+        ID_EGOV_RPM_PID_ON
+        ID_EGOV_RAMP_UP_TIME
+        ID_EGOV_PID_ON_TIME
+        ID_EGOV_RUNNING_STEPS
+
+    End Enum
+
+#End Region
+
+End Module

@@ -1,0 +1,1586 @@
+Partial Module M_GC2X__R2
+
+#Region "ENUM: ID_CONFIG_FILE_DATA_GC2X_R2"
+    Enum ID_CONFIG_FILE_DATA_GC2X_R2
+
+        '0    ID_PROFILE_NAME
+        ID_PROFILE_NAME
+
+        '1    ID_POWER_ON_MODE
+        ID_POWER_ON_MODE
+
+        '2    ID_POWER_ON_LAMP_TEST
+        ID_POWER_ON_LAMP_TEST
+
+        '3    ID_DEEP_SLEEP_ENABLE
+        ID_DEEP_SLEEP_ENABLE
+
+        '4    ID_LOAD_HISTOGRAM_ENABLE
+        ID_LOAD_HISTOGRAM_ENABLE
+
+        '5    ID_AUTO_CLEAR_WARNINGS
+        ID_AUTO_CLEAR_WARNINGS
+
+        '6    ID_LANGUAGE_SUPPORT
+        ID_LANGUAGE_SUPPORT
+
+        '7    ID_CONTRAST
+        ID_CONTRAST
+
+        '8    ID_POWER_SAVE_MODE
+        ID_POWER_SAVE_MODE
+
+        '9    ID_COMM_MODE
+        ID_COMM_MODE
+
+        '10    ID_MODBUS_SLAVE_ID
+        ID_MODBUS_SLAVE_ID
+
+        '11    ID_MODBUS_BAUDRATE
+        ID_MODBUS_BAUDRATE
+
+        '12    ID_MODBUS_PARITYBIT
+        ID_MODBUS_PARITYBIT
+
+        '13    ID_BTS_FUEL_SAVER_EN
+        ID_BTS_FUEL_SAVER_EN
+
+        '14    ID_BTS_VOLT_THRESH
+        ID_BTS_VOLT_THRESH
+
+        '15    ID_TMR_BTS_MON_ON
+        ID_TMR_BTS_MON_ON
+
+        '16    ID_TMR_BTS_BATT_CHARG
+        ID_TMR_BTS_BATT_CHARG
+
+        '17    ID_CYCLIC_TIMER_EN
+        ID_CYCLIC_TIMER_EN
+
+        '18    ID_CYCLIC_DG_OFF_TIME
+        ID_CYCLIC_DG_OFF_TIME
+
+        '19    ID_CYCLIC_DG_ON_TIME
+        ID_CYCLIC_DG_ON_TIME
+
+        '20    ID_SCHEDULER_EN_1
+        ID_SCHEDULER_EN_1
+
+        '21    ID_SCHEDULER_OCCR_1
+        ID_SCHEDULER_OCCR_1
+
+        '22    ID_SCHEDULER_START_DAY_1
+        ID_SCHEDULER_START_DAY_1
+
+        '23    ID_SCHEDULER_START_TIME_1
+        ID_SCHEDULER_START_TIME_1
+
+        '24    ID_SCHEDULER_DG_ON_TIME_1
+        ID_SCHEDULER_DG_ON_TIME_1
+
+        '25    ID_SCHEDULER_LOAD_EN_1
+        ID_SCHEDULER_LOAD_EN_1
+
+        '26    ID_SCHEDULER_EN_2
+        ID_SCHEDULER_EN_2
+
+        '27    ID_SCHEDULER_OCCR_2
+        ID_SCHEDULER_OCCR_2
+
+        '28    ID_SCHEDULER_START_DAY_2
+        ID_SCHEDULER_START_DAY_2
+
+        '29    ID_SCHEDULER_START_TIME_2
+        ID_SCHEDULER_START_TIME_2
+
+        '30    ID_SCHEDULER_DG_ON_TIME_2
+        ID_SCHEDULER_DG_ON_TIME_2
+
+        '31    ID_SCHEDULER_LOAD_EN_2
+        ID_SCHEDULER_LOAD_EN_2
+
+        '32    ID_NIGHT_MODE
+        ID_NIGHT_MODE
+
+        '33    ID_NIGHT_MODE_START_TIME
+        ID_NIGHT_MODE_START_TIME
+
+        '34    ID_NIGHT_MODE_OFF_DURATION
+
+        ID_NIGHT_MODE_OFF_DURATION
+
+        '35    ID_DIG_IN_A_SOURCE
+        ID_DIG_IN_A_SOURCE
+
+        '36    ID_DIG_IN_A_NAME
+        ID_DIG_IN_A_NAME
+
+        '37    ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_POLARITY
+
+        '38    ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTION
+
+        '39    ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_ACTIVATION
+
+        '40    ID_DIG_IN_A_DELAY
+        ID_DIG_IN_A_DELAY
+
+        '41    ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_SOURCE
+
+        '42    ID_DIG_IN_B_NAME
+        ID_DIG_IN_B_NAME
+
+        '43    ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_POLARITY
+
+        '44    ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTION
+
+        '45    ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_ACTIVATION
+
+        '46    ID_DIG_IN_B_DELAY
+        ID_DIG_IN_B_DELAY
+
+        '47    ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_SOURCE
+
+        '48    ID_DIG_IN_C_NAME
+        ID_DIG_IN_C_NAME
+
+        '49    ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_POLARITY
+
+        '50    ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTION
+
+        '51    ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_ACTIVATION
+
+        '52    ID_DIG_IN_C_DELAY
+        ID_DIG_IN_C_DELAY
+
+        '53    ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_SOURCE
+
+        '54    ID_DIG_IN_D_NAME
+        ID_DIG_IN_D_NAME
+
+        '55    ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_POLARITY
+
+        '56    ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTION
+
+        '57    ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_ACTIVATION
+
+        '58    ID_DIG_IN_D_DELAY
+        ID_DIG_IN_D_DELAY
+
+        '59    ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_SOURCE
+
+        '60    ID_DIG_IN_E_NAME
+        ID_DIG_IN_E_NAME
+
+        '61    ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_POLARITY
+
+        '62    ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTION
+
+        '63    ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_ACTIVATION
+
+        '64    ID_DIG_IN_E_DELAY
+        ID_DIG_IN_E_DELAY
+
+        '65    ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_SOURCE
+
+        '66    ID_DIG_IN_F_NAME
+        ID_DIG_IN_F_NAME
+
+        '67    ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_POLARITY
+
+        '68    ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTION
+
+        '69    ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_ACTIVATION
+
+        '70    ID_DIG_IN_F_DELAY
+        ID_DIG_IN_F_DELAY
+
+        '71    ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_SOURCE
+
+        '72    ID_DIG_IN_G_NAME
+        ID_DIG_IN_G_NAME
+
+        '73    ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_POLARITY
+
+        '74    ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTION
+
+        '75    ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_ACTIVATION
+
+        '76    ID_DIG_IN_G_DELAY
+        ID_DIG_IN_G_DELAY
+
+        '77    ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_SOURCE
+
+        '78    ID_DIG_IN_H_NAME
+        ID_DIG_IN_H_NAME
+
+        '79    ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_POLARITY
+
+        '80    ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTION
+
+        '81    ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_ACTIVATION
+
+        '82    ID_DIG_IN_H_DELAY
+        ID_DIG_IN_H_DELAY
+
+        '83    ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_SOURCE
+
+        '84    ID_DIG_IN_I_NAME
+        ID_DIG_IN_I_NAME
+
+        '85    ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_POLARITY
+
+        '86    ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTION
+
+        '87    ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_ACTIVATION
+
+        '88    ID_DIG_IN_I_DELAY
+        ID_DIG_IN_I_DELAY
+
+        '89    ID_AN_LOP_RES_SENS
+        ID_AN_LOP_RES_SENS
+
+        '90    ID_DIG_IN_J_SOURCE
+        ID_DIG_IN_J_SOURCE
+
+        '91    ID_DIG_IN_J_NAME
+        ID_DIG_IN_J_NAME
+
+        '92    ID_DIG_IN_J_POLARITY
+        ID_DIG_IN_J_POLARITY
+
+        '93    ID_DIG_IN_J_ACTION
+        ID_DIG_IN_J_ACTION
+
+        '94    ID_DIG_IN_J_ACTIVATION
+        ID_DIG_IN_J_ACTIVATION
+
+        '95    ID_DIG_IN_J_DELAY
+        ID_DIG_IN_J_DELAY
+
+        '96    ID_LOP_RES_SHUTDOWN_EN
+        ID_LOP_RES_SHUTDOWN_EN
+
+        '97    ID_LOP_RES_SHUTDOWN_THRESHOLD
+        ID_LOP_RES_SHUTDOWN_THRESHOLD
+
+        '98    ID_LOP_RES_WARNING_EN
+        ID_LOP_RES_WARNING_EN
+
+        '99    ID_LOP_RES_WARNING_THRESHOLD
+        ID_LOP_RES_WARNING_THRESHOLD
+
+        '100    ID_LOP_RES_OC_EN
+        ID_LOP_RES_OC_EN
+
+        '101    ID_CUST_SENS_4_R1
+        ID_CUST_SENS_4_R1
+
+        '102    ID_CUST_SENS_4_V1
+        ID_CUST_SENS_4_V1
+
+        '103    ID_CUST_SENS_4_R2
+        ID_CUST_SENS_4_R2
+
+        '104    ID_CUST_SENS_4_V2
+        ID_CUST_SENS_4_V2
+
+        '105    ID_CUST_SENS_4_R3
+        ID_CUST_SENS_4_R3
+
+        '106    ID_CUST_SENS_4_V3
+        ID_CUST_SENS_4_V3
+
+        '107    ID_CUST_SENS_4_R4
+        ID_CUST_SENS_4_R4
+
+        '108    ID_CUST_SENS_4_V4
+        ID_CUST_SENS_4_V4
+
+        '109    ID_CUST_SENS_4_R5
+        ID_CUST_SENS_4_R5
+
+        '110    ID_CUST_SENS_4_V5
+        ID_CUST_SENS_4_V5
+
+        '111    ID_CUST_SENS_4_R6
+        ID_CUST_SENS_4_R6
+
+        '112    ID_CUST_SENS_4_V6
+        ID_CUST_SENS_4_V6
+
+        '113    ID_CUST_SENS_4_R7
+        ID_CUST_SENS_4_R7
+
+        '114    ID_CUST_SENS_4_V7
+        ID_CUST_SENS_4_V7
+
+        '115    ID_CUST_SENS_4_R8
+        ID_CUST_SENS_4_R8
+
+        '116    ID_CUST_SENS_4_V8
+        ID_CUST_SENS_4_V8
+
+        '117    ID_CUST_SENS_4_R9
+        ID_CUST_SENS_4_R9
+
+        '118    ID_CUST_SENS_4_V9
+        ID_CUST_SENS_4_V9
+
+        '119    ID_CUST_SENS_4_R10
+        ID_CUST_SENS_4_R10
+
+        '120    ID_CUST_SENS_4_V10
+        ID_CUST_SENS_4_V10
+
+        '121    ID_AN_FUEL_LVL_SENS
+        ID_AN_FUEL_LVL_SENS
+
+        '122    ID_DIG_IN_K_SOURCE
+        ID_DIG_IN_K_SOURCE
+
+        '123    ID_DIG_IN_K_NAME
+        ID_DIG_IN_K_NAME
+
+        '124    ID_DIG_IN_K_POLARITY
+        ID_DIG_IN_K_POLARITY
+
+        '125    ID_DIG_IN_K_ACTION
+        ID_DIG_IN_K_ACTION
+
+        '126    ID_DIG_IN_K_ACTIVATION
+        ID_DIG_IN_K_ACTIVATION
+
+        '127    ID_DIG_IN_K_DELAY
+        ID_DIG_IN_K_DELAY
+
+        '128    ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_EN
+
+        '129    ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_SHUTDOWN_THRESHOLD
+
+        '130    ID_LFL_WARNING_EN
+        ID_LFL_WARNING_EN
+
+        '131    ID_LFL_WARNING_THRESHOLD
+        ID_LFL_WARNING_THRESHOLD
+
+        '132    ID_GEN_TANK_SIZE
+        ID_GEN_TANK_SIZE
+
+        '133    ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_ALARM_EN
+
+        '134    ID_FUEL_THEFT_THRESHOLD
+        ID_FUEL_THEFT_THRESHOLD
+
+        '135    ID_LFL_OC_ACTION
+        ID_LFL_OC_ACTION
+
+        '136    ID_FUEL_LEVEL_REFERENCE
+        ID_FUEL_LEVEL_REFERENCE
+
+        '137    ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_R1
+
+        '138    ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_V1
+
+        '139    ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_R2
+
+        '140    ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_V2
+
+        '141    ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_R3
+
+        '142    ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_V3
+
+        '143    ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_R4
+
+        '144    ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_V4
+
+        '145    ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_R5
+
+        '146    ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_V5
+
+        '147    ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_R6
+
+        '148    ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_V6
+
+        '149    ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_R7
+
+        '150    ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_V7
+
+        '151    ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_R8
+
+        '152    ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_V8
+
+        '153    ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_R9
+
+        '154    ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_V9
+
+        '155    ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_R10
+
+        '156    ID_CUST_SENS_3_V10
+        ID_CUST_SENS_3_V10
+
+        '157    ID_AN_ENG_TEMP_SENS
+        ID_AN_ENG_TEMP_SENS
+
+        '158    ID_DIG_IN_L_SOURCE
+        ID_DIG_IN_L_SOURCE
+
+        '159    ID_DIG_IN_L_NAME
+        ID_DIG_IN_L_NAME
+
+        '160    ID_DIG_IN_L_POLARITY
+        ID_DIG_IN_L_POLARITY
+
+        '161    ID_DIG_IN_L_ACTION
+        ID_DIG_IN_L_ACTION
+
+        '162    ID_DIG_IN_L_ACTIVATION
+        ID_DIG_IN_L_ACTIVATION
+
+        '163    ID_DIG_IN_L_DELAY
+        ID_DIG_IN_L_DELAY
+
+        '164    ID_ENG_TEMP_SHUTDOWN_EN
+        ID_ENG_TEMP_SHUTDOWN_EN
+
+        '165    ID_ENG_TEMP_SHUTDOWN_THRESHOLD
+        ID_ENG_TEMP_SHUTDOWN_THRESHOLD
+
+        '166    ID_ENG_TEMP_WARNING_EN
+        ID_ENG_TEMP_WARNING_EN
+
+        '167    ID_ENG_TEMP_WARNING_THRESHOLD
+        ID_ENG_TEMP_WARNING_THRESHOLD
+
+        '168    ID_ENG_TEMP_OC_EN
+        ID_ENG_TEMP_OC_EN
+
+        '169    ID_CUST_SENS_2_R1
+        ID_CUST_SENS_2_R1
+
+        '170    ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_V1
+
+        '171    ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_R2
+
+        '172    ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_V2
+
+        '173    ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_R3
+
+        '174    ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_V3
+
+        '175    ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_R4
+
+        '176    ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_V4
+
+        '177    ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_R5
+
+        '178    ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_V5
+
+        '179    ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_R6
+
+        '180    ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_V6
+
+        '181    ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_R7
+
+        '182    ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_V7
+
+        '183    ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_R8
+
+        '184    ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_V8
+
+        '185    ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_R9
+
+        '186    ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_V9
+
+        '187    ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_R10
+
+        '188    ID_CUST_SENS_2_V10
+        ID_CUST_SENS_2_V10
+
+        '189    ID_ANLG_S1_SELECTION
+        ID_ANLG_S1_SELECTION
+
+        '190    ID_DIG_IN_M_SOURCE
+        ID_DIG_IN_M_SOURCE
+
+        '191    ID_DIG_IN_M_NAME
+        ID_DIG_IN_M_NAME
+
+        '192    ID_DIG_IN_M_POLARITY
+        ID_DIG_IN_M_POLARITY
+
+        '193    ID_DIG_IN_M_ACTION
+        ID_DIG_IN_M_ACTION
+
+        '194    ID_DIG_IN_M_ACTIVATION
+        ID_DIG_IN_M_ACTIVATION
+
+        '195    ID_DIG_IN_M_DELAY
+        ID_DIG_IN_M_DELAY
+
+        '196    ID_ANLG_S1_THRESHOLD_TYPE
+        ID_ANLG_S1_THRESHOLD_TYPE
+
+        '197    ID_ANLG_S1_SHUTDOWN_EN
+        ID_ANLG_S1_SHUTDOWN_EN
+
+        '198    ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        ID_ANLG_S1_SHUTDOWN_THRESHOLD
+
+        '199    ID_ANLG_S1_WARNING_EN
+        ID_ANLG_S1_WARNING_EN
+
+        '200    ID_ANLG_S1_WARNING_THRESHOLD
+        ID_ANLG_S1_WARNING_THRESHOLD
+
+        '201    ID_ANLG_S1_OC_EN
+        ID_ANLG_S1_OC_EN
+
+        '202    ID_ANLG_SHELT_TEMP_THRESHOLD
+        ID_ANLG_SHELT_TEMP_THRESHOLD
+
+        '203    ID_ANLG_SHELT_TEMP_HYSTERESIS
+        ID_ANLG_SHELT_TEMP_HYSTERESIS
+
+        '204    ID_ANLG_SHELT_TEMP_DELAY
+        ID_ANLG_SHELT_TEMP_DELAY
+
+        '205    ID_ANLG_SHELT_TEMP_RUN_DURATION
+        ID_ANLG_SHELT_TEMP_RUN_DURATION
+
+        '206    ID_ANA_S1_NAME
+        ID_ANA_S1_NAME
+
+        '207    ID_SENS_S1_R1
+        ID_SENS_S1_R1
+
+        '208    ID_SENS_S1_V1
+        ID_SENS_S1_V1
+
+        '209    ID_SENS_S1_R2
+        ID_SENS_S1_R2
+
+        '210    ID_SENS_S1_V2
+        ID_SENS_S1_V2
+
+        '211    ID_SENS_S1_R3
+        ID_SENS_S1_R3
+
+        '212    ID_SENS_S1_V3
+        ID_SENS_S1_V3
+
+        '213    ID_SENS_S1_R4
+        ID_SENS_S1_R4
+
+        '214    ID_SENS_S1_V4
+        ID_SENS_S1_V4
+
+        '215    ID_SENS_S1_R5
+        ID_SENS_S1_R5
+
+        '216    ID_SENS_S1_V5
+        ID_SENS_S1_V5
+
+        '217    ID_SENS_S1_R6
+        ID_SENS_S1_R6
+
+        '218    ID_SENS_S1_V6
+        ID_SENS_S1_V6
+
+        '219    ID_SENS_S1_R7
+        ID_SENS_S1_R7
+
+        '220    ID_SENS_S1_V7
+        ID_SENS_S1_V7
+
+        '221    ID_SENS_S1_R8
+        ID_SENS_S1_R8
+
+        '222    ID_SENS_S1_V8
+        ID_SENS_S1_V8
+
+        '223    ID_SENS_S1_R9
+        ID_SENS_S1_R9
+
+        '224    ID_SENS_S1_V9
+        ID_SENS_S1_V9
+
+        '225    ID_SENS_S1_R10
+        ID_SENS_S1_R10
+
+        '226    ID_SENS_S1_V10
+        ID_SENS_S1_V10
+
+        '227    ID_ANLG_S2_SELECTION
+        ID_ANLG_S2_SELECTION
+
+        '228    ID_DIG_IN_N_SOURCE
+        ID_DIG_IN_N_SOURCE
+
+        '229    ID_DIG_IN_N_NAME
+        ID_DIG_IN_N_NAME
+
+        '230    ID_DIG_IN_N_POLARITY
+        ID_DIG_IN_N_POLARITY
+
+        '231    ID_DIG_IN_N_ACTION
+        ID_DIG_IN_N_ACTION
+
+        '232    ID_DIG_IN_N_ACTIVATION
+        ID_DIG_IN_N_ACTIVATION
+
+        '233    ID_DIG_IN_N_DELAY
+        ID_DIG_IN_N_DELAY
+
+        '234    ID_ANLG_S2_THRESHOLD_TYPE
+        ID_ANLG_S2_THRESHOLD_TYPE
+
+        '235    ID_ANLG_S2_SHUTDOWN_EN
+        ID_ANLG_S2_SHUTDOWN_EN
+
+        '236    ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        ID_ANLG_S2_SHUTDOWN_THRESHOLD
+
+        '237    ID_ANLG_S2_WARNING_EN
+        ID_ANLG_S2_WARNING_EN
+
+        '238    ID_ANLG_S2_WARNING_THRESHOLD
+        ID_ANLG_S2_WARNING_THRESHOLD
+
+        '239    ID_ANLG_S2_OC_EN
+        ID_ANLG_S2_OC_EN
+
+        '240    ID_ANA_S2_NAME
+        ID_ANA_S2_NAME
+
+        '241    ID_SENS_S2_R1
+        ID_SENS_S2_R1
+
+        '242    ID_SENS_S2_V1
+        ID_SENS_S2_V1
+
+        '243    ID_SENS_S2_R2
+        ID_SENS_S2_R2
+
+        '244    ID_SENS_S2_V2
+        ID_SENS_S2_V2
+
+        '245    ID_SENS_S2_R3
+        ID_SENS_S2_R3
+
+        '246    ID_SENS_S2_V3
+        ID_SENS_S2_V3
+
+        '247    ID_SENS_S2_R4
+        ID_SENS_S2_R4
+
+        '248    ID_SENS_S2_V4
+        ID_SENS_S2_V4
+
+        '249    ID_SENS_S2_R5
+        ID_SENS_S2_R5
+
+        '250    ID_SENS_S2_V5
+        ID_SENS_S2_V5
+
+        '251    ID_SENS_S2_R6
+        ID_SENS_S2_R6
+
+        '252    ID_SENS_S2_V6
+        ID_SENS_S2_V6
+
+        '253    ID_SENS_S2_R7
+        ID_SENS_S2_R7
+
+        '254    ID_SENS_S2_V7
+        ID_SENS_S2_V7
+
+        '255    ID_SENS_S2_R8
+        ID_SENS_S2_R8
+
+        '256    ID_SENS_S2_V8
+        ID_SENS_S2_V8
+
+        '257    ID_SENS_S2_R9
+        ID_SENS_S2_R9
+
+        '258    ID_SENS_S2_V9
+        ID_SENS_S2_V9
+
+        '259    ID_SENS_S2_R10
+        ID_SENS_S2_R10
+
+        '260    ID_SENS_S2_V10
+        ID_SENS_S2_V10
+
+        '261    ID_ANLG_S3_CURR_SELECTION
+        ID_ANLG_S3_CURR_SELECTION
+
+        '262    ID_DIG_IN_O_SOURCE
+        ID_DIG_IN_O_SOURCE
+
+        '263    ID_DIG_IN_O_NAME
+        ID_DIG_IN_O_NAME
+
+        '264    ID_DIG_IN_O_POLARITY
+        ID_DIG_IN_O_POLARITY
+
+        '265    ID_DIG_IN_O_ACTION
+        ID_DIG_IN_O_ACTION
+
+        '266    ID_DIG_IN_O_ACTIVATION
+        ID_DIG_IN_O_ACTIVATION
+
+        '267    ID_DIG_IN_O_DELAY
+        ID_DIG_IN_O_DELAY
+
+        '268    ID_ANLG_S3_THRESHOLD_TYPE
+        ID_ANLG_S3_THRESHOLD_TYPE
+
+        '269    ID_ANLG_S3_CURR_SHUTDOWN_EN
+        ID_ANLG_S3_CURR_SHUTDOWN_EN
+
+        '270    ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+
+        '271    ID_ANLG_S3_CURR_WARNING_EN
+        ID_ANLG_S3_CURR_WARNING_EN
+
+        '272    ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        ID_ANLG_S3_CURR_WARNING_THRESHOLD
+
+        '273    ID_ANLG_S3_CURR_OC_EN
+        ID_ANLG_S3_CURR_OC_EN
+
+        '274    ID_ANA_S3_NAME
+        ID_ANA_S3_NAME
+
+        '275    ID_SENS_S3_I1
+        ID_SENS_S3_I1
+
+        '276    ID_SENS_S3_V1
+        ID_SENS_S3_V1
+
+        '277    ID_SENS_S3_I2
+        ID_SENS_S3_I2
+
+        '278    ID_SENS_S3_V2
+        ID_SENS_S3_V2
+
+        '279    ID_SENS_S3_I3
+        ID_SENS_S3_I3
+
+        '280    ID_SENS_S3_V3
+        ID_SENS_S3_V3
+
+        '281    ID_SENS_S3_I4
+        ID_SENS_S3_I4
+
+        '282    ID_SENS_S3_V4
+        ID_SENS_S3_V4
+
+        '283    ID_SENS_S3_I5
+        ID_SENS_S3_I5
+
+        '284    ID_SENS_S3_V5
+        ID_SENS_S3_V5
+
+        '285    ID_SENS_S3_I6
+        ID_SENS_S3_I6
+
+        '286    ID_SENS_S3_V6
+        ID_SENS_S3_V6
+
+        '287    ID_SENS_S3_I7
+        ID_SENS_S3_I7
+
+        '288    ID_SENS_S3_V7
+        ID_SENS_S3_V7
+
+        '289    ID_SENS_S3_I8
+        ID_SENS_S3_I8
+
+        '290    ID_SENS_S3_V8
+        ID_SENS_S3_V8
+
+        '291    ID_SENS_S3_I9
+        ID_SENS_S3_I9
+
+        '292    ID_SENS_S3_V9
+        ID_SENS_S3_V9
+
+        '293    ID_SENS_S3_I10
+        ID_SENS_S3_I10
+
+        '294    ID_SENS_S3_V10
+        ID_SENS_S3_V10
+
+        '295    ID_ANLG_S4_CURR_SELECTION
+        ID_ANLG_S4_CURR_SELECTION
+
+        '296    ID_DIG_IN_P_SOURCE
+        ID_DIG_IN_P_SOURCE
+
+        '297    ID_DIG_IN_P_NAME
+        ID_DIG_IN_P_NAME
+
+        '298    ID_DIG_IN_P_POLARITY
+        ID_DIG_IN_P_POLARITY
+
+        '299    ID_DIG_IN_P_ACTION
+        ID_DIG_IN_P_ACTION
+
+        '300    ID_DIG_IN_P_ACTIVATION
+        ID_DIG_IN_P_ACTIVATION
+
+        '301    ID_DIG_IN_P_DELAY
+        ID_DIG_IN_P_DELAY
+
+        '302    ID_ANLG_S4_THRESHOLD_TYPE
+        ID_ANLG_S4_THRESHOLD_TYPE
+
+        '303    ID_ANLG_S4_CURR_SHUTDOWN_EN
+        ID_ANLG_S4_CURR_SHUTDOWN_EN
+
+        '304    ID_ANLG_S4_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S4_CURR_SHUTDOWN_THRESHOLD
+
+        '305    ID_ANLG_S4_CURR_WARNING_EN
+        ID_ANLG_S4_CURR_WARNING_EN
+
+        '306    ID_ANLG_S4_CURR_WARNING_THRESHOLD
+        ID_ANLG_S4_CURR_WARNING_THRESHOLD
+
+        '307    ID_ANLG_S4_CURR_OC_EN
+        ID_ANLG_S4_CURR_OC_EN
+
+        '308    ID_ANA_S4_NAME
+        ID_ANA_S4_NAME
+
+        '309    ID_SENS_S4_I1
+        ID_SENS_S4_I1
+
+        '310    ID_SENS_S4_V1
+        ID_SENS_S4_V1
+
+        '311    ID_SENS_S4_I2
+        ID_SENS_S4_I2
+
+        '312    ID_SENS_S4_V2
+        ID_SENS_S4_V2
+
+        '313    ID_SENS_S4_I3
+        ID_SENS_S4_I3
+
+        '314    ID_SENS_S4_V3
+        ID_SENS_S4_V3
+
+        '315    ID_SENS_S4_I4
+        ID_SENS_S4_I4
+
+        '316    ID_SENS_S4_V4
+        ID_SENS_S4_V4
+
+        '317    ID_SENS_S4_I5
+        ID_SENS_S4_I5
+
+        '318    ID_SENS_S4_V5
+        ID_SENS_S4_V5
+
+        '319    ID_SENS_S4_I6
+        ID_SENS_S4_I6
+
+        '320    ID_SENS_S4_V6
+        ID_SENS_S4_V6
+
+        '321    ID_SENS_S4_I7
+        ID_SENS_S4_I7
+
+        '322    ID_SENS_S4_V7
+        ID_SENS_S4_V7
+
+        '323    ID_SENS_S4_I8
+        ID_SENS_S4_I8
+
+        '324    ID_SENS_S4_V8
+        ID_SENS_S4_V8
+
+        '325    ID_SENS_S4_I9
+        ID_SENS_S4_I9
+
+        '326    ID_SENS_S4_V9
+        ID_SENS_S4_V9
+
+        '327    ID_SENS_S4_I10
+        ID_SENS_S4_I10
+
+        '328    ID_SENS_S4_V10
+        ID_SENS_S4_V10
+
+        '329    ID_DIG_OUT_A_SOURCE
+        ID_DIG_OUT_A_SOURCE
+
+        '330    ID_DIG_OUT_A_POLARITY
+        ID_DIG_OUT_A_POLARITY
+
+        '331    ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_SOURCE
+
+        '332    ID_DIG_OUT_B_POLARITY
+        ID_DIG_OUT_B_POLARITY
+
+        '333    ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_SOURCE
+
+        '334    ID_DIG_OUT_C_POLARITY
+        ID_DIG_OUT_C_POLARITY
+
+        '335    ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_SOURCE
+
+        '336    ID_DIG_OUT_D_POLARITY
+        ID_DIG_OUT_D_POLARITY
+
+        '337    ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_SOURCE
+
+        '338    ID_DIG_OUT_E_POLARITY
+        ID_DIG_OUT_E_POLARITY
+
+        '339    ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_SOURCE
+
+        '340    ID_DIG_OUT_F_POLARITY
+        ID_DIG_OUT_F_POLARITY
+
+        '341    ID_DIG_OUT_G_SOURCE
+        ID_DIG_OUT_G_SOURCE
+
+        '342    ID_DIG_OUT_G_POLARITY
+
+        ID_DIG_OUT_G_POLARITY
+
+        '343    ID_DIG_OUT_PFC_A_SOURCE
+        ID_DIG_OUT_PFC_A_SOURCE
+
+        '344    ID_DIG_OUT_PFC_A_POLARITY
+        ID_DIG_OUT_PFC_A_POLARITY
+
+        '345    ID_DIG_OUT_PFC_B_SOURCE
+        ID_DIG_OUT_PFC_B_SOURCE
+
+        '346    ID_DIG_OUT_PFC_B_POLARITY
+        ID_DIG_OUT_PFC_B_POLARITY
+
+        '347    ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANKING
+
+        '348    ID_TMR_OF_CRANK_REST
+        ID_TMR_OF_CRANK_REST
+
+        '349    ID_TMR_MANUAL_MODE_START
+        ID_TMR_MANUAL_MODE_START
+
+        '350    ID_TMR_AUTO_MODE_START
+        ID_TMR_AUTO_MODE_START
+
+        '351    ID_TMR_OF_MON_ON
+        ID_TMR_OF_MON_ON
+
+        '352    ID_MON_COUNT_MAINS
+        ID_MON_COUNT_MAINS
+
+        '353    ID_MON_COUNT_DG
+        ID_MON_COUNT_DG
+
+        '354    ID_TMR_OF_WARM_UP
+        ID_TMR_OF_WARM_UP
+
+        '355    ID_TMR_OF_RETURN
+        ID_TMR_OF_RETURN
+
+        '356    ID_TMR_OF_COOLING
+        ID_TMR_OF_COOLING
+
+        '357    ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_FAIL_TO_STOP
+
+        '358    ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_STOP_HOLD
+
+        '359    ID_TMR_OF_TRANSFER
+        ID_TMR_OF_TRANSFER
+
+        '360    ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_POWER_SAVE
+
+        '361    ID_TMR_OF_PAGE
+        ID_TMR_OF_PAGE
+
+        '362    ID_TMR_OF_DEEP_SLEEP
+        ID_TMR_OF_DEEP_SLEEP
+
+        '363    ID_TMR_OF_AUDIBLE_ALARM
+        ID_TMR_OF_AUDIBLE_ALARM
+
+        '364    ID_TMR_OF_TEST_MODE
+        ID_TMR_OF_TEST_MODE
+
+        '365    ID_TMR_OF_AUTO_CNFG_EXIT
+        ID_TMR_OF_AUTO_CNFG_EXIT
+
+        '366    ID_ALT_TYPE
+        ID_ALT_TYPE
+
+        '367    ID_ALT_POLES
+        ID_ALT_POLES
+
+        '368    ID_ALT_SYS
+        ID_ALT_SYS
+
+        '369    ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_VOLT
+
+        '370    ID_ALT_LOADING_FREQ
+        ID_ALT_LOADING_FREQ
+
+        '371    ID_DG_PHASE_ROT_EN
+        ID_DG_PHASE_ROT_EN
+
+        '372    ID_DG_PHASE_ROT_ACTION
+        ID_DG_PHASE_ROT_ACTION
+
+        '373    ID_AUTO_LOAD_TRANSFER
+        ID_AUTO_LOAD_TRANSFER
+
+        '374    ID_ALT_WAVE_DETECTION_EN
+        ID_ALT_WAVE_DETECTION_EN
+
+        '375    ID_UV_SHUT_EN
+        ID_UV_SHUT_EN
+
+        '376    ID_UV_SHUT_THRESHOLD
+        ID_UV_SHUT_THRESHOLD
+
+        '377    ID_UV_WARN_EN
+        ID_UV_WARN_EN
+
+        '378    ID_UV_WARN_THRESHOLD
+        ID_UV_WARN_THRESHOLD
+
+        '379    ID_OV_SHUT_EN
+        ID_OV_SHUT_EN
+
+        '380    ID_OV_SHUT_THRESHOLD
+        ID_OV_SHUT_THRESHOLD
+
+        '381    ID_OV_WARN_EN
+        ID_OV_WARN_EN
+
+        '382    ID_OV_WARN_THRESHOLD
+        ID_OV_WARN_THRESHOLD
+
+        '383    ID_UF_SHUT_EN
+        ID_UF_SHUT_EN
+
+        '384    ID_UF_SHUT_THRESHOLD
+        ID_UF_SHUT_THRESHOLD
+
+        '385    ID_UF_WARN_EN
+        ID_UF_WARN_EN
+
+        '386    ID_UF_WARN_THRESHOLD
+        ID_UF_WARN_THRESHOLD
+
+        '387    ID_OF_SHUT_EN
+        ID_OF_SHUT_EN
+
+        '388    ID_OF_SHUT_THRESHOLD
+        ID_OF_SHUT_THRESHOLD
+
+        '389    ID_OF_WARN_EN
+        ID_OF_WARN_EN
+
+        '390    ID_OF_WARN_THRESHOLD
+        ID_OF_WARN_THRESHOLD
+
+        '391    ID_LOAD_CT_RATIO
+        ID_LOAD_CT_RATIO
+
+        '392    ID_CM_OC_ACTION
+        ID_CM_OC_ACTION
+
+        '393    ID_CM_OC_THRESHOLD
+        ID_CM_OC_THRESHOLD
+
+        '394    ID_CM_OC_DELAY
+        ID_CM_OC_DELAY
+
+        '395    ID_CT_LOCATION
+        ID_CT_LOCATION
+
+        '396    ID_CURR_MONITOR
+        ID_CURR_MONITOR
+
+        '397    ID_EARTH_CT_RATIO
+        ID_EARTH_CT_RATIO
+
+        '398    ID_HIGH_CURR_ACTION
+        ID_HIGH_CURR_ACTION
+
+        '399    ID_HIGH_CURR_THRESHOLD
+        ID_HIGH_CURR_THRESHOLD
+
+        '400    ID_CURR_DELAY
+        ID_CURR_DELAY
+
+        '401    ID_LOW_CURR_ACTION
+        ID_LOW_CURR_ACTION
+
+        '402    ID_LOW_CURR_THRESHOLD
+        ID_LOW_CURR_THRESHOLD
+
+        '403    ID_LM_RATING
+        ID_LM_RATING
+
+        '404    ID_LM_ACTION
+        ID_LM_ACTION
+
+        '405    ID_LM_THRESHOLD
+        ID_LM_THRESHOLD
+
+        '406    ID_LM_DELAY
+        ID_LM_DELAY
+
+        '407    ID_LM_UNBALANCE_ACTION
+        ID_LM_UNBALANCE_ACTION
+
+        '408    ID_LM_UNBALANCE_TH
+        ID_LM_UNBALANCE_TH
+
+        '409    ID_LM_UNBALANCE_DELAY
+        ID_LM_UNBALANCE_DELAY
+
+        '410    ID_LM_EXT_OVLD_TRIP_EN
+        ID_LM_EXT_OVLD_TRIP_EN
+
+        '411    ID_LM_EXT_OVLD_TRIP_THRESH
+        ID_LM_EXT_OVLD_TRIP_THRESH
+
+        '412    ID_MAINS_MON_ON
+        ID_MAINS_MON_ON
+
+        '413    ID_MAINS_SYSTEM
+        ID_MAINS_SYSTEM
+
+        '414    ID_MAINS_PHASE_ROT_EN
+        ID_MAINS_PHASE_ROT_EN
+
+        '415    ID_MAINS_PHASE_ROT_ACTION
+        ID_MAINS_PHASE_ROT_ACTION
+
+        '416    ID_MAINS_PARTIAL_HEALTHY
+        ID_MAINS_PARTIAL_HEALTHY
+
+        '417    ID_MAINS_UV_EN
+        ID_MAINS_UV_EN
+
+        '418    ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_TRIP_THRESH
+
+        '419    ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+
+        '420    ID_MAINS_OV_EN
+        ID_MAINS_OV_EN
+
+        '421    ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_TRIP_THRESH
+
+        '422    ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+
+        '423    ID_MAINS_UF_EN
+        ID_MAINS_UF_EN
+
+        '424    ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_TRIP_THRESH
+
+        '425    ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+
+        '426    ID_MAINS_OF_EN
+        ID_MAINS_OF_EN
+
+        '427    ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_TRIP_THRESH
+
+        '428    ID_MAINS_OF_RETURN_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+
+        '429    ID_START_ATTEMPTS
+        ID_START_ATTEMPTS
+
+        '430    ID_START_USE_LOP
+        ID_START_USE_LOP
+
+        '431    ID_START_LOP_THRESHOLD
+        ID_START_LOP_THRESHOLD
+
+        '432    ID_MON_LLOP_BEFORE_CRANK
+        ID_MON_LLOP_BEFORE_CRANK
+
+        '433    ID_MON_LOP_BEFORE_CRANK
+        ID_MON_LOP_BEFORE_CRANK
+
+        '434    ID_START_USE_LLOP
+        ID_START_USE_LLOP
+
+        '435    ID_START_LLOP_DELAY
+
+        ID_START_LLOP_DELAY
+
+        '436    ID_START_DISCONN_FREQ
+        ID_START_DISCONN_FREQ
+
+        '437    ID_START_DISCONN_RPM
+        ID_START_DISCONN_RPM
+
+        '438    ID_START_USE_CA_VOLT
+        ID_START_USE_CA_VOLT
+
+        '439    ID_START_CA_THRESHOLD
+        ID_START_CA_THRESHOLD
+
+        '440    ID_USE_MPU
+        ID_USE_MPU
+
+        '441    ID_MPU_TEETH
+        ID_MPU_TEETH
+
+        '442    ID_US_EN
+        ID_US_EN
+
+        '443    ID_US_THRESHOLD
+        ID_US_THRESHOLD
+
+        '444    ID_US_DELAY
+        ID_US_DELAY
+
+        '445    ID_OS_L1_THRESHOLD
+        ID_OS_L1_THRESHOLD
+
+        '446    ID_OS_L1_DELAY
+        ID_OS_L1_DELAY
+
+        '447    ID_OS_L2_THRESHOLD
+        ID_OS_L2_THRESHOLD
+
+        '448    ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_ACTION
+
+        '449    ID_LOW_VBAT_THRESHOLD
+
+        ID_LOW_VBAT_THRESHOLD
+
+        '450    ID_LOW_VBAT_DELAY
+        ID_LOW_VBAT_DELAY
+
+        '451    ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_ACTION
+
+        '452    ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_THRESHOLD
+
+        '453    ID_HIGH_VBAT_DELAY
+        ID_HIGH_VBAT_DELAY
+
+        '454    ID_CA_ACTION
+        ID_CA_ACTION
+
+        '455    ID_CA_THRESHOLD
+        ID_CA_THRESHOLD
+
+        '456    ID_CA_DELAY
+        ID_CA_DELAY
+
+        '457    ID_PH_TIMER
+        ID_PH_TIMER
+
+        '458    ID_PH_TEMP_EN
+        ID_PH_TEMP_EN
+
+        '459    ID_PH_TEMP_VALUE
+        ID_PH_TEMP_VALUE
+
+        '460    ID_FILT_MAINT_ACTION
+        ID_FILT_MAINT_ACTION
+
+        '461    ID_FILT_MAINT_THRESHOLD
+        ID_FILT_MAINT_THRESHOLD
+
+        '462    ID_FILT_MAINT_THRESHOLD_DAY
+        ID_FILT_MAINT_THRESHOLD_DAY
+
+        '463    ID_FILT_MAINT_THRESHOLD_MONTH
+        ID_FILT_MAINT_THRESHOLD_MONTH
+
+        '464    ID_FILT_MAINT_THRESHOLD_YEAR
+        ID_FILT_MAINT_THRESHOLD_YEAR
+
+        '465    ID_EGOV_ACT_APPLICATION
+        ID_EGOV_ACT_APPLICATION
+
+        '466    ID_EGOV_ACT_SPEED
+        ID_EGOV_ACT_SPEED
+
+        '467    ID_EGOV_DIR
+        ID_EGOV_DIR
+
+        '468    ID_EGOV_GOV_MODE
+        ID_EGOV_GOV_MODE
+
+        '469    ID_EGOV_RPM_RECOVERY
+        ID_EGOV_RPM_RECOVERY
+
+        '470    ID_EGOV_VLT_LOW_RECOVERY
+        ID_EGOV_VLT_LOW_RECOVERY
+
+        '471    ID_EGOV_LOW_LOAD_LIMIT_ENTRY
+        ID_EGOV_LOW_LOAD_LIMIT_ENTRY
+
+        '472    ID_EGOV_LOW_LOAD_LIMIT_EXIT
+        ID_EGOV_LOW_LOAD_LIMIT_EXIT
+
+        '473    ID_EGOV_RECOVERY_TIME
+        ID_EGOV_RECOVERY_TIME
+
+        '474    ID_EGOV_VLT_LOW_SATURATION
+        ID_EGOV_VLT_LOW_SATURATION
+
+        '475    ID_EGOV_RPM_LIMIT_UP
+        ID_EGOV_RPM_LIMIT_UP
+
+        '476    ID_EGOV_RPM_LIMIT_DOWN
+        ID_EGOV_RPM_LIMIT_DOWN
+
+        '477    ID_EGOV_RPM_R1
+        ID_EGOV_RPM_R1
+
+        '478    ID_EGOV_LOAD_L1
+        ID_EGOV_LOAD_L1
+
+        '479    ID_EGOV_RPM_R2
+        ID_EGOV_RPM_R2
+
+        '480    ID_EGOV_LOAD_L2
+        ID_EGOV_LOAD_L2
+
+        '481    ID_EGOV_RPM_R3
+        ID_EGOV_RPM_R3
+
+        '482    ID_EGOV_LOAD_L3
+        ID_EGOV_LOAD_L3
+
+        '483    ID_EGOV_RPM_R4
+        ID_EGOV_RPM_R4
+
+        '484    ID_EGOV_LOAD_L4
+        ID_EGOV_LOAD_L4
+
+        '485    ID_EGOV_RPM_R5
+        ID_EGOV_RPM_R5
+
+        '486    ID_EGOV_LOAD_L5
+        ID_EGOV_LOAD_L5
+
+        '487    ID_EGOV_RPM_R6
+        ID_EGOV_RPM_R6
+
+        '488    ID_EGOV_LOAD_L6
+        ID_EGOV_LOAD_L6
+
+        '489    ID_EGOV_RPM_R7
+        ID_EGOV_RPM_R7
+
+        '490    ID_EGOV_LOAD_L7
+        ID_EGOV_LOAD_L7
+
+        '491    ID_EGOV_RPM_R8
+        ID_EGOV_RPM_R8
+
+        '492    ID_EGOV_LOAD_L8
+        ID_EGOV_LOAD_L8
+
+        '493    ID_EGOV_RPM_R9
+        ID_EGOV_RPM_R9
+
+        '494    ID_EGOV_LOAD_L9
+        ID_EGOV_LOAD_L9
+
+        '495    ID_EGOV_RPM_R10
+        ID_EGOV_RPM_R10
+
+        '496    ID_EGOV_LOAD_L10
+        ID_EGOV_LOAD_L10
+
+        '497    ID_EGOV_RPM_R11
+        ID_EGOV_RPM_R11
+
+        '498    ID_EGOV_LOAD_L11
+        ID_EGOV_LOAD_L11
+
+        '499    ID_EGOV_SET_POINT_SELECTION
+        ID_EGOV_SET_POINT_SELECTION
+
+        '500    ID_EGOV_PERCENT_DROOP
+        ID_EGOV_PERCENT_DROOP
+
+        '501    ID_EGOV_SET_SPEED
+        ID_EGOV_SET_SPEED
+
+        '502    ID_EGOV_GEN_KP
+        ID_EGOV_GEN_KP
+
+        '503    ID_EGOV_GEN_KI
+        ID_EGOV_GEN_KI
+
+        '504    ID_EGOV_GEN_KD
+        ID_EGOV_GEN_KD
+
+        '505    ID_EGOV_GEN_DITHER
+        ID_EGOV_GEN_DITHER
+
+        '506    ID_EGOV_GEN_GAIN_SCHEDULE
+        ID_EGOV_GEN_GAIN_SCHEDULE
+
+        '507    ID_EGOV_GEN_LOADING_FAC
+        ID_EGOV_GEN_LOADING_FAC
+
+        '508    ID_EGOV_GEN_UNLOADING_FAC
+        ID_EGOV_GEN_UNLOADING_FAC
+
+        '509    ID_EGOV_ENG_SET_SPEED
+        ID_EGOV_ENG_SET_SPEED
+
+        '510    ID_EGOV_ENG_KP
+        ID_EGOV_ENG_KP
+
+        '511    ID_EGOV_ENG_KI
+        ID_EGOV_ENG_KI
+
+        '512    ID_EGOV_ENG_KD
+        ID_EGOV_ENG_KD
+
+        '513    ID_EGOV_ENG_DITHER
+        ID_EGOV_ENG_DITHER
+
+        '514    ID_EGOV_ENG_GAIN_SCHEDULE
+        ID_EGOV_ENG_GAIN_SCHEDULE
+
+        '515    ID_EGOV_ENG_LOADING_FAC
+        ID_EGOV_ENG_LOADING_FAC
+
+        '516    ID_EGOV_ENG_UNLOADING_FAC
+        ID_EGOV_ENG_UNLOADING_FAC
+
+        '517    ID_EGOV_CRANK_BOOST
+        ID_EGOV_CRANK_BOOST
+
+        '518    ID_EGOV_INIT_LOW_SPEED_DELAY
+        ID_EGOV_INIT_LOW_SPEED_DELAY
+
+        '519    ID_EGOV_INIT_LOW_SPEED
+        ID_EGOV_INIT_LOW_SPEED
+
+        '520    ID_EGOV_RPM_PID_ON
+        ID_EGOV_RPM_PID_ON
+
+        '521    ID_EGOV_RAMP_UP_TIME
+        ID_EGOV_RAMP_UP_TIME
+
+        '522    ID_EGOV_PID_ON_TIME
+        ID_EGOV_PID_ON_TIME
+
+        '523    ID_EGOV_RUNNING_STEPS
+        ID_EGOV_RUNNING_STEPS
+
+
+    End Enum
+#End Region
+
+End Module

@@ -1,0 +1,20 @@
+Imports ATS
+Imports ATS.CommInput
+Imports ATS.CommOutput
+Imports ATS.ConversionFunctions
+Imports ATS_S
+
+
+Partial Module M_GC500__R2
+
+
+
+#Region "Generic Constants"
+
+    ''' <summary>
+    ''' Fixed count of auxiliary text entries this device model supports.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 9
+#End Region
+
+End Module

@@ -1,0 +1,511 @@
+Imports SmartConfig.frmMain
+Imports SmartConfig.OBROVAN_Utils
+Imports SEDEMAC.Serial
+
+Partial Module M_GC701__R1
+
+    ''' <summary>
+    ''' Fills column 3 of the first table of DataSet_string from Parameter_array_GC701_R1, where
+    ''' column 0 holds a raw value and column 5 the factor it is divided by. Coded values go through
+    ''' a numbered text list, scaled values are divided by their factor, and a few are copied as
+    ''' plain numbers. The table needs at least 341 rows and the array at least 331 rows with six
+    ''' columns; anything shorter throws, which is caught and ends as False. Returns True only when
+    ''' every row is written and the grid is bound.
+    ''' </summary>
+    Public Function PrepareDatatable_GC701_R1() As Boolean
+        ' Any exception, such as a bad index or a failed lookup, ends here as False and its
+        ' message is dropped. Rows written before the failing statement keep their new values and
+        ' later rows keep whatever they held before, so the table can be left half updated.
+        Try
+            'instance name
+            DataSet_string.Tables(0).TableName = ProductProperties.FileName
+            'product name
+            DataSet_string.Tables(0).Rows(1).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(0, 0), 193)
+
+            'general settings
+            DataSet_string.Tables(0).Rows(2).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(1, 0), 151)
+            ' Rows 2 to 13 follow parameters 1 to 12 with a row offset of one, because row 0 holds
+            ' auxiliary text and row 1 the product name.
+            DataSet_string.Tables(0).Rows(3).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(2, 0), 151)
+            DataSet_string.Tables(0).Rows(4).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(3, 0), 151)
+            DataSet_string.Tables(0).Rows(5).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(4, 0), 151)
+            DataSet_string.Tables(0).Rows(6).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(5, 0), 149)
+            ' Scaled rows divide the raw value by the factor in column 5 of the same array row.
+            ' For example, a raw 2305 with factor 10 shows as 230.5. Every row read this way needs
+            ' a nonzero factor in column 5.
+            DataSet_string.Tables(0).Rows(7).Item(3) = Parameter_array_GC701_R1(6, 0) / Parameter_array_GC701_R1(6, 5)
+            DataSet_string.Tables(0).Rows(8).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(7, 0), 151)
+            DataSet_string.Tables(0).Rows(9).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(8, 0), 182)
+            DataSet_string.Tables(0).Rows(10).Item(3) = Parameter_array_GC701_R1(9, 0) / Parameter_array_GC701_R1(9, 5)
+            DataSet_string.Tables(0).Rows(11).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(10, 0), 184)
+            DataSet_string.Tables(0).Rows(12).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(11, 0), 198)
+            DataSet_string.Tables(0).Rows(13).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(12, 0), 151)
+
+            'GEN ON set
+            DataSet_string.Tables(0).Rows(14).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(13, 0), 200)
+            ' Reads back the text just written to row 14, so this test must stay after the row 14
+            ' assignment. The match is against the exact text list 200 gives for the weekly mode.
+            ' If that text changes, row 15 falls through to the raw number below and no error is
+            ' raised.
+            If DataSet_string.Tables(0).Rows(14).Item(3) = "Weekly" Then
+                DataSet_string.Tables(0).Rows(15).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(14, 0), 199)
+            Else
+                ' Non-weekly modes show the raw parameter with no divisor, so a raw 12 shows as
+                ' 12.
+                DataSet_string.Tables(0).Rows(15).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(14, 0))
+            End If
+            ' Unlike the scaled rows, this uses a fixed divisor of 100 and ignores column 5, so a
+            ' raw 1530 shows as 15.3. Changing the stored factor for this parameter has no effect
+            ' on what is shown.
+            DataSet_string.Tables(0).Rows(16).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(15, 0)) / 100
+            DataSet_string.Tables(0).Rows(17).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(16, 0)) / 100
+
+            'GEN OFF set
+            DataSet_string.Tables(0).Rows(18).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(17, 0), 151)
+            DataSet_string.Tables(0).Rows(19).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(18, 0), 151)
+            DataSet_string.Tables(0).Rows(20).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(19, 0), 200)
+            ' Same rule as the GEN ON block. Row 20 is written on the line above and read back
+            ' here, so these two statements cannot be swapped, and the text must match what list
+            ' 200 gives exactly.
+            If DataSet_string.Tables(0).Rows(20).Item(3) = "Weekly" Then
+                DataSet_string.Tables(0).Rows(21).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(20, 0), 199)
+            Else
+                DataSet_string.Tables(0).Rows(21).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(20, 0))
+            End If
+            ' Fixed divisor of 100 as in the GEN ON block, so a raw 45 shows as 0.45.
+            DataSet_string.Tables(0).Rows(22).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(21, 0)) / 100
+            DataSet_string.Tables(0).Rows(23).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(22, 0)) / 100
+
+            DataSet_string.Tables(0).Rows(24).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(23, 0), 151)
+            DataSet_string.Tables(0).Rows(25).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(24, 0), 151)
+            DataSet_string.Tables(0).Rows(26).Item(3) = Parameter_array_GC701_R1(25, 0) / Parameter_array_GC701_R1(25, 5)
+            DataSet_string.Tables(0).Rows(27).Item(3) = Parameter_array_GC701_R1(26, 0) / Parameter_array_GC701_R1(26, 5)
+
+            ''TEST 1 SETTINGS
+            DataSet_string.Tables(0).Rows(65).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(58, 0), 151)
+            ' Tests 1, 3 and 4 share one shape: list 151, a scaled value, list 151, a scaled
+            ' value, then list 157. Test 2 has two extra scaled rows and an extra coded row in the
+            ' middle, so its rows do not line up with the others.
+            DataSet_string.Tables(0).Rows(66).Item(3) = Parameter_array_GC701_R1(59, 0) / Parameter_array_GC701_R1(59, 5)
+            DataSet_string.Tables(0).Rows(67).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(60, 0), 151)
+            DataSet_string.Tables(0).Rows(68).Item(3) = Parameter_array_GC701_R1(61, 0) / Parameter_array_GC701_R1(61, 5)
+            DataSet_string.Tables(0).Rows(69).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(62, 0), 157)
+
+            ''TEST 2 SETTINGS
+            DataSet_string.Tables(0).Rows(97).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(89, 0), 151)
+            DataSet_string.Tables(0).Rows(98).Item(3) = Parameter_array_GC701_R1(90, 0) / Parameter_array_GC701_R1(90, 5)
+            DataSet_string.Tables(0).Rows(99).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(91, 0), 151)
+            DataSet_string.Tables(0).Rows(100).Item(3) = Parameter_array_GC701_R1(92, 0) / Parameter_array_GC701_R1(92, 5)
+            DataSet_string.Tables(0).Rows(101).Item(3) = Parameter_array_GC701_R1(93, 0) / Parameter_array_GC701_R1(93, 5)
+            DataSet_string.Tables(0).Rows(102).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(94, 0), 151)
+            DataSet_string.Tables(0).Rows(103).Item(3) = Parameter_array_GC701_R1(95, 0) / Parameter_array_GC701_R1(95, 5)
+            DataSet_string.Tables(0).Rows(104).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(96, 0), 157)
+
+            ' Row 105 follows the test 2 block and is the only entry decoded with list 204.
+            DataSet_string.Tables(0).Rows(105).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(97, 0), 204)
+
+            ''TEST 3 SETTINGS
+
+            DataSet_string.Tables(0).Rows(133).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(124, 0), 151)
+            DataSet_string.Tables(0).Rows(134).Item(3) = Parameter_array_GC701_R1(125, 0) / Parameter_array_GC701_R1(125, 5)
+            DataSet_string.Tables(0).Rows(135).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(126, 0), 151)
+            DataSet_string.Tables(0).Rows(136).Item(3) = Parameter_array_GC701_R1(127, 0) / Parameter_array_GC701_R1(127, 5)
+            DataSet_string.Tables(0).Rows(137).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(128, 0), 157)
+
+
+            ''TEST 4 SETTINGS
+            DataSet_string.Tables(0).Rows(165).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(155, 0), 151)
+            DataSet_string.Tables(0).Rows(166).Item(3) = Parameter_array_GC701_R1(156, 0) / Parameter_array_GC701_R1(156, 5)
+            DataSet_string.Tables(0).Rows(167).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(157, 0), 151)
+            DataSet_string.Tables(0).Rows(168).Item(3) = Parameter_array_GC701_R1(158, 0) / Parameter_array_GC701_R1(158, 5)
+            DataSet_string.Tables(0).Rows(169).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(159, 0), 157)
+
+            ''Generator Unload protection
+            ''STEP 1 SETTINGS
+            DataSet_string.Tables(0).Rows(28).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(27, 0), 34)
+            ' Row 29 gets no parameter; it is filled with auxiliary input text near the end. From
+            ' here the row index runs one further ahead of the parameter index, so parameter 28
+            ' lands on row 30. Each later text-only row (35, 41, 47, 53, 60, 92, 128, 160) adds
+            ' one more, and counting rows 0 and 29 the gap reaches ten, so parameter 330 lands on
+            ' row 340. When inserting a parameter, recount the offset from these gaps rather than
+            ' copying a neighbouring line.
+            DataSet_string.Tables(0).Rows(30).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(28, 0), 166)
+            DataSet_string.Tables(0).Rows(31).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(29, 0), 157)
+            DataSet_string.Tables(0).Rows(32).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(30, 0), 55)
+            DataSet_string.Tables(0).Rows(33).Item(3) = Parameter_array_GC701_R1(31, 0) / Parameter_array_GC701_R1(31, 5)
+            ''STEP 2 SETTINGS
+            DataSet_string.Tables(0).Rows(34).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(32, 0), 34)
+            DataSet_string.Tables(0).Rows(36).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(33, 0), 166)
+            DataSet_string.Tables(0).Rows(37).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(34, 0), 157)
+            DataSet_string.Tables(0).Rows(38).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(35, 0), 55)
+            DataSet_string.Tables(0).Rows(39).Item(3) = Parameter_array_GC701_R1(36, 0) / Parameter_array_GC701_R1(36, 5)
+            ''STEP 3 SETTINGS
+            DataSet_string.Tables(0).Rows(40).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(37, 0), 34)
+            DataSet_string.Tables(0).Rows(42).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(38, 0), 166)
+            DataSet_string.Tables(0).Rows(43).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(39, 0), 157)
+            DataSet_string.Tables(0).Rows(44).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(40, 0), 55)
+            DataSet_string.Tables(0).Rows(45).Item(3) = Parameter_array_GC701_R1(41, 0) / Parameter_array_GC701_R1(41, 5)
+            ''STEP 4 SETTINGS
+            DataSet_string.Tables(0).Rows(46).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(42, 0), 34)
+            DataSet_string.Tables(0).Rows(48).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(43, 0), 166)
+            DataSet_string.Tables(0).Rows(49).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(44, 0), 157)
+            DataSet_string.Tables(0).Rows(50).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(45, 0), 55)
+            DataSet_string.Tables(0).Rows(51).Item(3) = Parameter_array_GC701_R1(46, 0) / Parameter_array_GC701_R1(46, 5)
+            ''STEP 5 SETTINGS
+            DataSet_string.Tables(0).Rows(52).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(47, 0), 34)
+            DataSet_string.Tables(0).Rows(54).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(48, 0), 166)
+            DataSet_string.Tables(0).Rows(55).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(49, 0), 157)
+            DataSet_string.Tables(0).Rows(56).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(50, 0), 55)
+            DataSet_string.Tables(0).Rows(57).Item(3) = Parameter_array_GC701_R1(51, 0) / Parameter_array_GC701_R1(51, 5)
+            ''STEP 6 SETTINGS
+            DataSet_string.Tables(0).Rows(58).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(52, 0), 57)
+            ' Row 60 is left for auxiliary input text. This step has one more coded entry than
+            ' steps 1 to 5, so its rows are 58, 59 and then 61 onward.
+            DataSet_string.Tables(0).Rows(59).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(53, 0), 34)
+            DataSet_string.Tables(0).Rows(61).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(54, 0), 166)
+            DataSet_string.Tables(0).Rows(62).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(55, 0), 157)
+            DataSet_string.Tables(0).Rows(63).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(56, 0), 55)
+            DataSet_string.Tables(0).Rows(64).Item(3) = Parameter_array_GC701_R1(57, 0) / Parameter_array_GC701_R1(57, 5)
+
+            ''LOAD UNBALANCE
+            ''STEP 1 SETTINGS
+            DataSet_string.Tables(0).Rows(90).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(83, 0), 58)
+            ' Row 92 is left for auxiliary input text, so parameter 85 lands on row 93.
+            DataSet_string.Tables(0).Rows(91).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(84, 0), 34)
+            DataSet_string.Tables(0).Rows(93).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(85, 0), 166)
+            DataSet_string.Tables(0).Rows(94).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(86, 0), 157)
+            DataSet_string.Tables(0).Rows(95).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(87, 0), 55)
+            DataSet_string.Tables(0).Rows(96).Item(3) = Parameter_array_GC701_R1(88, 0) / Parameter_array_GC701_R1(88, 5)
+
+            ''LOAD UNBALANCE
+            ''STEP 2 SETTINGS
+            DataSet_string.Tables(0).Rows(158).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(149, 0), 78)
+            ' Row 160 is left for auxiliary input text, so parameter 151 lands on row 161.
+            DataSet_string.Tables(0).Rows(159).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(150, 0), 34)
+            DataSet_string.Tables(0).Rows(161).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(151, 0), 166)
+            DataSet_string.Tables(0).Rows(162).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(152, 0), 157)
+            DataSet_string.Tables(0).Rows(163).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(153, 0), 55)
+            DataSet_string.Tables(0).Rows(164).Item(3) = Parameter_array_GC701_R1(154, 0) / Parameter_array_GC701_R1(154, 5)
+
+            ''LOAD UNBALANCE LAST NODE
+
+            DataSet_string.Tables(0).Rows(126).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(118, 0), 56)
+            ' Row 128 is left for auxiliary input text; it is the row the 'NC time' entry fills
+            ' near the end.
+            DataSet_string.Tables(0).Rows(127).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(119, 0), 34)
+            DataSet_string.Tables(0).Rows(129).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(120, 0), 166)
+            DataSet_string.Tables(0).Rows(130).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(121, 0), 157)
+            DataSet_string.Tables(0).Rows(131).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(122, 0), 55)
+            DataSet_string.Tables(0).Rows(132).Item(3) = Parameter_array_GC701_R1(123, 0) / Parameter_array_GC701_R1(123, 5)
+
+            '        ''generator protections
+            DataSet_string.Tables(0).Rows(170).Item(3) = Parameter_array_GC701_R1(160, 0) / Parameter_array_GC701_R1(160, 5)
+            DataSet_string.Tables(0).Rows(171).Item(3) = Parameter_array_GC701_R1(161, 0) / Parameter_array_GC701_R1(161, 5)
+            DataSet_string.Tables(0).Rows(172).Item(3) = Parameter_array_GC701_R1(162, 0) / Parameter_array_GC701_R1(162, 5)
+            DataSet_string.Tables(0).Rows(173).Item(3) = Parameter_array_GC701_R1(163, 0) / Parameter_array_GC701_R1(163, 5)
+            DataSet_string.Tables(0).Rows(174).Item(3) = Parameter_array_GC701_R1(164, 0) / Parameter_array_GC701_R1(164, 5)
+            DataSet_string.Tables(0).Rows(175).Item(3) = Parameter_array_GC701_R1(165, 0) / Parameter_array_GC701_R1(165, 5)
+            DataSet_string.Tables(0).Rows(176).Item(3) = Parameter_array_GC701_R1(166, 0) / Parameter_array_GC701_R1(166, 5)
+            DataSet_string.Tables(0).Rows(177).Item(3) = Parameter_array_GC701_R1(167, 0) / Parameter_array_GC701_R1(167, 5)
+            DataSet_string.Tables(0).Rows(178).Item(3) = Parameter_array_GC701_R1(168, 0) / Parameter_array_GC701_R1(168, 5)
+            DataSet_string.Tables(0).Rows(179).Item(3) = Parameter_array_GC701_R1(169, 0) / Parameter_array_GC701_R1(169, 5)
+            DataSet_string.Tables(0).Rows(180).Item(3) = Parameter_array_GC701_R1(170, 0) / Parameter_array_GC701_R1(170, 5)
+            DataSet_string.Tables(0).Rows(181).Item(3) = Parameter_array_GC701_R1(171, 0) / Parameter_array_GC701_R1(171, 5)
+            DataSet_string.Tables(0).Rows(182).Item(3) = Parameter_array_GC701_R1(172, 0) / Parameter_array_GC701_R1(172, 5)
+            DataSet_string.Tables(0).Rows(183).Item(3) = Parameter_array_GC701_R1(173, 0) / Parameter_array_GC701_R1(173, 5)
+            DataSet_string.Tables(0).Rows(184).Item(3) = Parameter_array_GC701_R1(174, 0) / Parameter_array_GC701_R1(174, 5)
+            DataSet_string.Tables(0).Rows(185).Item(3) = Parameter_array_GC701_R1(175, 0) / Parameter_array_GC701_R1(175, 5)
+            DataSet_string.Tables(0).Rows(186).Item(3) = Parameter_array_GC701_R1(176, 0) / Parameter_array_GC701_R1(176, 5)
+            DataSet_string.Tables(0).Rows(187).Item(3) = Parameter_array_GC701_R1(177, 0) / Parameter_array_GC701_R1(177, 5)
+            DataSet_string.Tables(0).Rows(188).Item(3) = Parameter_array_GC701_R1(178, 0) / Parameter_array_GC701_R1(178, 5)
+            DataSet_string.Tables(0).Rows(189).Item(3) = Parameter_array_GC701_R1(179, 0) / Parameter_array_GC701_R1(179, 5)
+
+            ' Rows 70 to 89 sit between the test 1 rows and the first load unbalance rows, but
+            ' they are written here, out of row order. Each statement writes only its own row, so
+            ' statement order only matters for rows 15 and 21, which read rows 14 and 20.
+            DataSet_string.Tables(0).Rows(70).Item(3) = Parameter_array_GC701_R1(63, 0) / Parameter_array_GC701_R1(63, 5)
+            DataSet_string.Tables(0).Rows(71).Item(3) = Parameter_array_GC701_R1(64, 0) / Parameter_array_GC701_R1(64, 5)
+            DataSet_string.Tables(0).Rows(72).Item(3) = Parameter_array_GC701_R1(65, 0) / Parameter_array_GC701_R1(65, 5)
+            DataSet_string.Tables(0).Rows(73).Item(3) = Parameter_array_GC701_R1(66, 0) / Parameter_array_GC701_R1(66, 5)
+            DataSet_string.Tables(0).Rows(74).Item(3) = Parameter_array_GC701_R1(67, 0) / Parameter_array_GC701_R1(67, 5)
+            DataSet_string.Tables(0).Rows(75).Item(3) = Parameter_array_GC701_R1(68, 0) / Parameter_array_GC701_R1(68, 5)
+            DataSet_string.Tables(0).Rows(76).Item(3) = Parameter_array_GC701_R1(69, 0) / Parameter_array_GC701_R1(69, 5)
+            DataSet_string.Tables(0).Rows(77).Item(3) = Parameter_array_GC701_R1(70, 0) / Parameter_array_GC701_R1(70, 5)
+            DataSet_string.Tables(0).Rows(78).Item(3) = Parameter_array_GC701_R1(71, 0) / Parameter_array_GC701_R1(71, 5)
+            DataSet_string.Tables(0).Rows(79).Item(3) = Parameter_array_GC701_R1(72, 0) / Parameter_array_GC701_R1(72, 5)
+            DataSet_string.Tables(0).Rows(80).Item(3) = Parameter_array_GC701_R1(73, 0) / Parameter_array_GC701_R1(73, 5)
+            DataSet_string.Tables(0).Rows(81).Item(3) = Parameter_array_GC701_R1(74, 0) / Parameter_array_GC701_R1(74, 5)
+            DataSet_string.Tables(0).Rows(82).Item(3) = Parameter_array_GC701_R1(75, 0) / Parameter_array_GC701_R1(75, 5)
+            DataSet_string.Tables(0).Rows(83).Item(3) = Parameter_array_GC701_R1(76, 0) / Parameter_array_GC701_R1(76, 5)
+            DataSet_string.Tables(0).Rows(84).Item(3) = Parameter_array_GC701_R1(77, 0) / Parameter_array_GC701_R1(77, 5)
+            DataSet_string.Tables(0).Rows(85).Item(3) = Parameter_array_GC701_R1(78, 0) / Parameter_array_GC701_R1(78, 5)
+            DataSet_string.Tables(0).Rows(86).Item(3) = Parameter_array_GC701_R1(79, 0) / Parameter_array_GC701_R1(79, 5)
+            DataSet_string.Tables(0).Rows(87).Item(3) = Parameter_array_GC701_R1(80, 0) / Parameter_array_GC701_R1(80, 5)
+            DataSet_string.Tables(0).Rows(88).Item(3) = Parameter_array_GC701_R1(81, 0) / Parameter_array_GC701_R1(81, 5)
+            DataSet_string.Tables(0).Rows(89).Item(3) = Parameter_array_GC701_R1(82, 0) / Parameter_array_GC701_R1(82, 5)
+
+            DataSet_string.Tables(0).Rows(106).Item(3) = Parameter_array_GC701_R1(98, 0) / Parameter_array_GC701_R1(98, 5)
+            DataSet_string.Tables(0).Rows(107).Item(3) = Parameter_array_GC701_R1(99, 0) / Parameter_array_GC701_R1(99, 5)
+            DataSet_string.Tables(0).Rows(108).Item(3) = Parameter_array_GC701_R1(100, 0) / Parameter_array_GC701_R1(100, 5)
+            DataSet_string.Tables(0).Rows(109).Item(3) = Parameter_array_GC701_R1(101, 0) / Parameter_array_GC701_R1(101, 5)
+            DataSet_string.Tables(0).Rows(110).Item(3) = Parameter_array_GC701_R1(102, 0) / Parameter_array_GC701_R1(102, 5)
+            DataSet_string.Tables(0).Rows(111).Item(3) = Parameter_array_GC701_R1(103, 0) / Parameter_array_GC701_R1(103, 5)
+            DataSet_string.Tables(0).Rows(112).Item(3) = Parameter_array_GC701_R1(104, 0) / Parameter_array_GC701_R1(104, 5)
+            DataSet_string.Tables(0).Rows(113).Item(3) = Parameter_array_GC701_R1(105, 0) / Parameter_array_GC701_R1(105, 5)
+            DataSet_string.Tables(0).Rows(114).Item(3) = Parameter_array_GC701_R1(106, 0) / Parameter_array_GC701_R1(106, 5)
+            DataSet_string.Tables(0).Rows(115).Item(3) = Parameter_array_GC701_R1(107, 0) / Parameter_array_GC701_R1(107, 5)
+            DataSet_string.Tables(0).Rows(116).Item(3) = Parameter_array_GC701_R1(108, 0) / Parameter_array_GC701_R1(108, 5)
+            DataSet_string.Tables(0).Rows(117).Item(3) = Parameter_array_GC701_R1(109, 0) / Parameter_array_GC701_R1(109, 5)
+            DataSet_string.Tables(0).Rows(118).Item(3) = Parameter_array_GC701_R1(110, 0) / Parameter_array_GC701_R1(110, 5)
+            DataSet_string.Tables(0).Rows(119).Item(3) = Parameter_array_GC701_R1(111, 0) / Parameter_array_GC701_R1(111, 5)
+            DataSet_string.Tables(0).Rows(120).Item(3) = Parameter_array_GC701_R1(112, 0) / Parameter_array_GC701_R1(112, 5)
+            DataSet_string.Tables(0).Rows(121).Item(3) = Parameter_array_GC701_R1(113, 0) / Parameter_array_GC701_R1(113, 5)
+            DataSet_string.Tables(0).Rows(122).Item(3) = Parameter_array_GC701_R1(114, 0) / Parameter_array_GC701_R1(114, 5)
+            DataSet_string.Tables(0).Rows(123).Item(3) = Parameter_array_GC701_R1(115, 0) / Parameter_array_GC701_R1(115, 5)
+            DataSet_string.Tables(0).Rows(124).Item(3) = Parameter_array_GC701_R1(116, 0) / Parameter_array_GC701_R1(116, 5)
+            DataSet_string.Tables(0).Rows(125).Item(3) = Parameter_array_GC701_R1(117, 0) / Parameter_array_GC701_R1(117, 5)
+
+            DataSet_string.Tables(0).Rows(138).Item(3) = Parameter_array_GC701_R1(129, 0) / Parameter_array_GC701_R1(129, 5)
+            DataSet_string.Tables(0).Rows(139).Item(3) = Parameter_array_GC701_R1(130, 0) / Parameter_array_GC701_R1(130, 5)
+            DataSet_string.Tables(0).Rows(140).Item(3) = Parameter_array_GC701_R1(131, 0) / Parameter_array_GC701_R1(131, 5)
+            DataSet_string.Tables(0).Rows(141).Item(3) = Parameter_array_GC701_R1(132, 0) / Parameter_array_GC701_R1(132, 5)
+            DataSet_string.Tables(0).Rows(142).Item(3) = Parameter_array_GC701_R1(133, 0) / Parameter_array_GC701_R1(133, 5)
+            DataSet_string.Tables(0).Rows(143).Item(3) = Parameter_array_GC701_R1(134, 0) / Parameter_array_GC701_R1(134, 5)
+            DataSet_string.Tables(0).Rows(144).Item(3) = Parameter_array_GC701_R1(135, 0) / Parameter_array_GC701_R1(135, 5)
+            DataSet_string.Tables(0).Rows(145).Item(3) = Parameter_array_GC701_R1(136, 0) / Parameter_array_GC701_R1(136, 5)
+            DataSet_string.Tables(0).Rows(146).Item(3) = Parameter_array_GC701_R1(137, 0) / Parameter_array_GC701_R1(137, 5)
+            DataSet_string.Tables(0).Rows(147).Item(3) = Parameter_array_GC701_R1(138, 0) / Parameter_array_GC701_R1(138, 5)
+            DataSet_string.Tables(0).Rows(148).Item(3) = Parameter_array_GC701_R1(139, 0) / Parameter_array_GC701_R1(139, 5)
+            DataSet_string.Tables(0).Rows(149).Item(3) = Parameter_array_GC701_R1(140, 0) / Parameter_array_GC701_R1(140, 5)
+            DataSet_string.Tables(0).Rows(150).Item(3) = Parameter_array_GC701_R1(141, 0) / Parameter_array_GC701_R1(141, 5)
+            DataSet_string.Tables(0).Rows(151).Item(3) = Parameter_array_GC701_R1(142, 0) / Parameter_array_GC701_R1(142, 5)
+            DataSet_string.Tables(0).Rows(152).Item(3) = Parameter_array_GC701_R1(143, 0) / Parameter_array_GC701_R1(143, 5)
+            DataSet_string.Tables(0).Rows(153).Item(3) = Parameter_array_GC701_R1(144, 0) / Parameter_array_GC701_R1(144, 5)
+            DataSet_string.Tables(0).Rows(154).Item(3) = Parameter_array_GC701_R1(145, 0) / Parameter_array_GC701_R1(145, 5)
+            DataSet_string.Tables(0).Rows(155).Item(3) = Parameter_array_GC701_R1(146, 0) / Parameter_array_GC701_R1(146, 5)
+            DataSet_string.Tables(0).Rows(156).Item(3) = Parameter_array_GC701_R1(147, 0) / Parameter_array_GC701_R1(147, 5)
+            DataSet_string.Tables(0).Rows(157).Item(3) = Parameter_array_GC701_R1(148, 0) / Parameter_array_GC701_R1(148, 5)
+
+            '        ''DIGITAL INPUTS
+            DataSet_string.Tables(0).Rows(190).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(180, 0), 114)
+            DataSet_string.Tables(0).Rows(191).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(181, 0), 167)
+            DataSet_string.Tables(0).Rows(192).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(182, 0), 114)
+            DataSet_string.Tables(0).Rows(193).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(183, 0), 167)
+            DataSet_string.Tables(0).Rows(194).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(184, 0), 114)
+            DataSet_string.Tables(0).Rows(195).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(185, 0), 167)
+            DataSet_string.Tables(0).Rows(196).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(186, 0), 114)
+            DataSet_string.Tables(0).Rows(197).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(187, 0), 167)
+            DataSet_string.Tables(0).Rows(198).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(188, 0), 114)
+            DataSet_string.Tables(0).Rows(199).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(189, 0), 167)
+            DataSet_string.Tables(0).Rows(200).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(190, 0), 114)
+            DataSet_string.Tables(0).Rows(201).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(191, 0), 167)
+
+            '                ''DIGITAL INPUTS
+            DataSet_string.Tables(0).Rows(202).Item(3) = Parameter_array_GC701_R1(192, 0) / Parameter_array_GC701_R1(192, 5)
+            DataSet_string.Tables(0).Rows(203).Item(3) = Parameter_array_GC701_R1(193, 0) / Parameter_array_GC701_R1(193, 5)
+            DataSet_string.Tables(0).Rows(204).Item(3) = Parameter_array_GC701_R1(194, 0) / Parameter_array_GC701_R1(194, 5)
+            DataSet_string.Tables(0).Rows(205).Item(3) = Parameter_array_GC701_R1(195, 0) / Parameter_array_GC701_R1(195, 5)
+            DataSet_string.Tables(0).Rows(206).Item(3) = Parameter_array_GC701_R1(196, 0) / Parameter_array_GC701_R1(196, 5)
+            DataSet_string.Tables(0).Rows(207).Item(3) = Parameter_array_GC701_R1(197, 0) / Parameter_array_GC701_R1(197, 5)
+            DataSet_string.Tables(0).Rows(208).Item(3) = Parameter_array_GC701_R1(198, 0) / Parameter_array_GC701_R1(198, 5)
+            DataSet_string.Tables(0).Rows(209).Item(3) = Parameter_array_GC701_R1(199, 0) / Parameter_array_GC701_R1(199, 5)
+            DataSet_string.Tables(0).Rows(210).Item(3) = Parameter_array_GC701_R1(200, 0) / Parameter_array_GC701_R1(200, 5)
+            DataSet_string.Tables(0).Rows(211).Item(3) = Parameter_array_GC701_R1(201, 0) / Parameter_array_GC701_R1(201, 5)
+            DataSet_string.Tables(0).Rows(212).Item(3) = Parameter_array_GC701_R1(202, 0) / Parameter_array_GC701_R1(202, 5)
+            DataSet_string.Tables(0).Rows(213).Item(3) = Parameter_array_GC701_R1(203, 0) / Parameter_array_GC701_R1(203, 5)
+            DataSet_string.Tables(0).Rows(214).Item(3) = Parameter_array_GC701_R1(204, 0) / Parameter_array_GC701_R1(204, 5)
+            DataSet_string.Tables(0).Rows(215).Item(3) = Parameter_array_GC701_R1(205, 0) / Parameter_array_GC701_R1(205, 5)
+            DataSet_string.Tables(0).Rows(216).Item(3) = Parameter_array_GC701_R1(206, 0) / Parameter_array_GC701_R1(206, 5)
+            DataSet_string.Tables(0).Rows(217).Item(3) = Parameter_array_GC701_R1(207, 0) / Parameter_array_GC701_R1(207, 5)
+            DataSet_string.Tables(0).Rows(218).Item(3) = Parameter_array_GC701_R1(208, 0) / Parameter_array_GC701_R1(208, 5)
+            DataSet_string.Tables(0).Rows(219).Item(3) = Parameter_array_GC701_R1(209, 0) / Parameter_array_GC701_R1(209, 5)
+
+
+
+            '        ''Differential protection
+
+            DataSet_string.Tables(0).Rows(220).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(210, 0), 168)
+            DataSet_string.Tables(0).Rows(221).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(211, 0), 172)
+            DataSet_string.Tables(0).Rows(222).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(212, 0), 194)
+            DataSet_string.Tables(0).Rows(223).Item(3) = Parameter_array_GC701_R1(213, 0) / Parameter_array_GC701_R1(213, 5)
+            ' This quotient is converted to text before it is stored, while the neighbouring
+            ' scaled rows store the number itself.
+            DataSet_string.Tables(0).Rows(224).Item(3) = Convert.ToString(Parameter_array_GC701_R1(214, 0) / Parameter_array_GC701_R1(214, 5))
+
+            DataSet_string.Tables(0).Rows(225).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(215, 0), 151)
+            DataSet_string.Tables(0).Rows(226).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(216, 0), 157)
+            DataSet_string.Tables(0).Rows(227).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(217, 0), 151)
+            DataSet_string.Tables(0).Rows(228).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(218, 0), 168)
+            DataSet_string.Tables(0).Rows(229).Item(3) = Parameter_array_GC701_R1(219, 0) / Parameter_array_GC701_R1(219, 5)
+
+            DataSet_string.Tables(0).Rows(230).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(220, 0), 168)
+            DataSet_string.Tables(0).Rows(231).Item(3) = Parameter_array_GC701_R1(221, 0) / Parameter_array_GC701_R1(221, 5)
+
+            DataSet_string.Tables(0).Rows(232).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(222, 0), 168)
+            DataSet_string.Tables(0).Rows(233).Item(3) = Parameter_array_GC701_R1(223, 0) / Parameter_array_GC701_R1(223, 5)
+
+
+            DataSet_string.Tables(0).Rows(234).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(224, 0), 168)
+            DataSet_string.Tables(0).Rows(235).Item(3) = Parameter_array_GC701_R1(225, 0) / Parameter_array_GC701_R1(225, 5)
+
+            DataSet_string.Tables(0).Rows(236).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(226, 0), 168)
+            DataSet_string.Tables(0).Rows(237).Item(3) = Parameter_array_GC701_R1(227, 0) / Parameter_array_GC701_R1(227, 5)
+
+            DataSet_string.Tables(0).Rows(238).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(228, 0), 168)
+            DataSet_string.Tables(0).Rows(239).Item(3) = Parameter_array_GC701_R1(229, 0) / Parameter_array_GC701_R1(229, 5)
+
+
+            DataSet_string.Tables(0).Rows(240).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(230, 0), 168)
+            DataSet_string.Tables(0).Rows(241).Item(3) = Parameter_array_GC701_R1(231, 0) / Parameter_array_GC701_R1(231, 5)
+
+            DataSet_string.Tables(0).Rows(242).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(232, 0), 168)
+            DataSet_string.Tables(0).Rows(243).Item(3) = Parameter_array_GC701_R1(233, 0) / Parameter_array_GC701_R1(233, 5)
+
+            DataSet_string.Tables(0).Rows(244).Item(3) = Parameter_array_GC701_R1(234, 0) / Parameter_array_GC701_R1(234, 5)
+            ' Row 245 is skipped here and written two lines down from parameter 235. The order is
+            ' free because no row in this part reads another.
+            DataSet_string.Tables(0).Rows(246).Item(3) = Parameter_array_GC701_R1(236, 0) / Parameter_array_GC701_R1(236, 5)
+            DataSet_string.Tables(0).Rows(247).Item(3) = Parameter_array_GC701_R1(237, 0) / Parameter_array_GC701_R1(237, 5)
+
+            DataSet_string.Tables(0).Rows(245).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(235, 0), 157)
+
+            DataSet_string.Tables(0).Rows(248).Item(3) = Parameter_array_GC701_R1(238, 0) / Parameter_array_GC701_R1(238, 5)
+            DataSet_string.Tables(0).Rows(249).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(239, 0), 169)
+            DataSet_string.Tables(0).Rows(250).Item(3) = Parameter_array_GC701_R1(240, 0) / Parameter_array_GC701_R1(240, 5)
+
+            ' Row 251 is filled below, after rows 252 and 253, together with row 254; both come
+            ' from list 157.
+            DataSet_string.Tables(0).Rows(252).Item(3) = Parameter_array_GC701_R1(242, 0) / Parameter_array_GC701_R1(242, 5)
+            DataSet_string.Tables(0).Rows(253).Item(3) = Parameter_array_GC701_R1(243, 0) / Parameter_array_GC701_R1(243, 5)
+
+            DataSet_string.Tables(0).Rows(251).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(241, 0), 157)
+            DataSet_string.Tables(0).Rows(254).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(244, 0), 157)
+
+            DataSet_string.Tables(0).Rows(255).Item(3) = Parameter_array_GC701_R1(245, 0) / Parameter_array_GC701_R1(245, 5)
+            DataSet_string.Tables(0).Rows(256).Item(3) = Parameter_array_GC701_R1(246, 0) / Parameter_array_GC701_R1(246, 5)
+            DataSet_string.Tables(0).Rows(257).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(247, 0), 151)
+            DataSet_string.Tables(0).Rows(258).Item(3) = Parameter_array_GC701_R1(248, 0) / Parameter_array_GC701_R1(248, 5)
+            DataSet_string.Tables(0).Rows(259).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(249, 0), 151)
+
+            DataSet_string.Tables(0).Rows(260).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(250, 0), 194)
+            DataSet_string.Tables(0).Rows(261).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(251, 0), 151)
+            DataSet_string.Tables(0).Rows(262).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(252, 0), 156)
+            DataSet_string.Tables(0).Rows(263).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(253, 0), 151)
+            DataSet_string.Tables(0).Rows(264).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(254, 0), 151)
+
+            DataSet_string.Tables(0).Rows(265).Item(3) = Parameter_array_GC701_R1(255, 0) / Parameter_array_GC701_R1(255, 5)
+            DataSet_string.Tables(0).Rows(266).Item(3) = Parameter_array_GC701_R1(256, 0) / Parameter_array_GC701_R1(256, 5)
+            DataSet_string.Tables(0).Rows(267).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(257, 0), 151)
+            DataSet_string.Tables(0).Rows(268).Item(3) = Parameter_array_GC701_R1(258, 0) / Parameter_array_GC701_R1(258, 5)
+            DataSet_string.Tables(0).Rows(269).Item(3) = Parameter_array_GC701_R1(259, 0) / Parameter_array_GC701_R1(259, 5)
+            DataSet_string.Tables(0).Rows(270).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(260, 0), 151)
+            DataSet_string.Tables(0).Rows(271).Item(3) = Parameter_array_GC701_R1(261, 0) / Parameter_array_GC701_R1(261, 5)
+            DataSet_string.Tables(0).Rows(272).Item(3) = Parameter_array_GC701_R1(262, 0) / Parameter_array_GC701_R1(262, 5)
+            DataSet_string.Tables(0).Rows(273).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(263, 0), 151)
+            DataSet_string.Tables(0).Rows(274).Item(3) = Parameter_array_GC701_R1(264, 0) / Parameter_array_GC701_R1(264, 5)
+            DataSet_string.Tables(0).Rows(275).Item(3) = Parameter_array_GC701_R1(265, 0) / Parameter_array_GC701_R1(265, 5)
+
+            '                ''Phase rotation protection
+            DataSet_string.Tables(0).Rows(276).Item(3) = Convert.ToString(Parameter_array_GC701_R1(266, 0))
+            '                ''Vector shift protection
+            DataSet_string.Tables(0).Rows(277).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(267, 0), 151)
+            ' One scaled value sits between two entries from list 151; the same ten-row offset
+            ' applies, so parameter 268 is on row 278.
+            DataSet_string.Tables(0).Rows(278).Item(3) = Parameter_array_GC701_R1(268, 0) / Parameter_array_GC701_R1(268, 5)
+            DataSet_string.Tables(0).Rows(279).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(269, 0), 151)
+
+
+            'bb protections
+            DataSet_string.Tables(0).Rows(280).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(270, 0), 151)
+            DataSet_string.Tables(0).Rows(281).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(271, 0), 151)
+            DataSet_string.Tables(0).Rows(282).Item(3) = Parameter_array_GC701_R1(272, 0) / Parameter_array_GC701_R1(272, 5)
+            DataSet_string.Tables(0).Rows(283).Item(3) = Parameter_array_GC701_R1(273, 0) / Parameter_array_GC701_R1(273, 5)
+            DataSet_string.Tables(0).Rows(284).Item(3) = Parameter_array_GC701_R1(274, 0) / Parameter_array_GC701_R1(274, 5)
+            DataSet_string.Tables(0).Rows(285).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(275, 0), 151)
+            DataSet_string.Tables(0).Rows(286).Item(3) = Parameter_array_GC701_R1(276, 0) / Parameter_array_GC701_R1(276, 5)
+            DataSet_string.Tables(0).Rows(287).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(277, 0), 180)
+            DataSet_string.Tables(0).Rows(288).Item(3) = Parameter_array_GC701_R1(278, 0) / Parameter_array_GC701_R1(278, 5)
+            DataSet_string.Tables(0).Rows(289).Item(3) = Parameter_array_GC701_R1(279, 0) / Parameter_array_GC701_R1(279, 5)
+            DataSet_string.Tables(0).Rows(290).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(280, 0), 151)
+            DataSet_string.Tables(0).Rows(291).Item(3) = Parameter_array_GC701_R1(281, 0) / Parameter_array_GC701_R1(281, 5)
+            DataSet_string.Tables(0).Rows(292).Item(3) = Parameter_array_GC701_R1(282, 0) / Parameter_array_GC701_R1(282, 5)
+            DataSet_string.Tables(0).Rows(293).Item(3) = Parameter_array_GC701_R1(283, 0) / Parameter_array_GC701_R1(283, 5)
+            DataSet_string.Tables(0).Rows(294).Item(3) = Parameter_array_GC701_R1(284, 0) / Parameter_array_GC701_R1(284, 5)
+            DataSet_string.Tables(0).Rows(295).Item(3) = Parameter_array_GC701_R1(285, 0) / Parameter_array_GC701_R1(285, 5)
+            DataSet_string.Tables(0).Rows(296).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(286, 0), 157)
+            DataSet_string.Tables(0).Rows(297).Item(3) = Parameter_array_GC701_R1(287, 0) / Parameter_array_GC701_R1(287, 5)
+            DataSet_string.Tables(0).Rows(298).Item(3) = Parameter_array_GC701_R1(288, 0) / Parameter_array_GC701_R1(288, 5)
+            DataSet_string.Tables(0).Rows(299).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(289, 0), 157)
+            DataSet_string.Tables(0).Rows(300).Item(3) = Parameter_array_GC701_R1(290, 0) / Parameter_array_GC701_R1(290, 5)
+            DataSet_string.Tables(0).Rows(301).Item(3) = Parameter_array_GC701_R1(291, 0) / Parameter_array_GC701_R1(291, 5)
+            DataSet_string.Tables(0).Rows(302).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(292, 0), 157)
+            DataSet_string.Tables(0).Rows(303).Item(3) = Parameter_array_GC701_R1(293, 0) / Parameter_array_GC701_R1(293, 5)
+            DataSet_string.Tables(0).Rows(304).Item(3) = Parameter_array_GC701_R1(294, 0) / Parameter_array_GC701_R1(294, 5)
+            DataSet_string.Tables(0).Rows(305).Item(3) = Parameter_array_GC701_R1(295, 0) / Parameter_array_GC701_R1(295, 5)
+            DataSet_string.Tables(0).Rows(306).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(296, 0), 151)
+            DataSet_string.Tables(0).Rows(307).Item(3) = Parameter_array_GC701_R1(297, 0) / Parameter_array_GC701_R1(297, 5)
+            DataSet_string.Tables(0).Rows(308).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(298, 0), 165)
+            DataSet_string.Tables(0).Rows(309).Item(3) = Parameter_array_GC701_R1(299, 0) / Parameter_array_GC701_R1(299, 5)
+            DataSet_string.Tables(0).Rows(310).Item(3) = Parameter_array_GC701_R1(300, 0) / Parameter_array_GC701_R1(300, 5)
+            DataSet_string.Tables(0).Rows(311).Item(3) = Parameter_array_GC701_R1(301, 0) / Parameter_array_GC701_R1(301, 5)
+            DataSet_string.Tables(0).Rows(312).Item(3) = Parameter_array_GC701_R1(302, 0) / Parameter_array_GC701_R1(302, 5)
+            ' From row 313 on, decoded, scaled and plain values are mixed, and lists 201 and 202
+            ' appear only here. Check each parameter's kind before editing a line.
+            DataSet_string.Tables(0).Rows(313).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(303, 0), 201)
+            DataSet_string.Tables(0).Rows(314).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(304, 0))
+            DataSet_string.Tables(0).Rows(315).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(305, 0), 171)
+            DataSet_string.Tables(0).Rows(316).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(306, 0))
+            DataSet_string.Tables(0).Rows(317).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(307, 0))
+            DataSet_string.Tables(0).Rows(318).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(308, 0))
+            DataSet_string.Tables(0).Rows(319).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(309, 0))
+            DataSet_string.Tables(0).Rows(320).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(310, 0))
+            DataSet_string.Tables(0).Rows(321).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(311, 0))
+            DataSet_string.Tables(0).Rows(322).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC701_R1(312, 0), 202)
+            DataSet_string.Tables(0).Rows(323).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(313, 0))
+            DataSet_string.Tables(0).Rows(324).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(314, 0))
+            DataSet_string.Tables(0).Rows(325).Item(3) = Parameter_array_GC701_R1(315, 0) / Parameter_array_GC701_R1(315, 5)
+            DataSet_string.Tables(0).Rows(326).Item(3) = Parameter_array_GC701_R1(316, 0) / Parameter_array_GC701_R1(316, 5)
+            DataSet_string.Tables(0).Rows(327).Item(3) = Parameter_array_GC701_R1(317, 0) / Parameter_array_GC701_R1(317, 5)
+            DataSet_string.Tables(0).Rows(328).Item(3) = Parameter_array_GC701_R1(318, 0) / Parameter_array_GC701_R1(318, 5)
+            DataSet_string.Tables(0).Rows(329).Item(3) = Parameter_array_GC701_R1(319, 0) / Parameter_array_GC701_R1(319, 5)
+            DataSet_string.Tables(0).Rows(330).Item(3) = Parameter_array_GC701_R1(320, 0) / Parameter_array_GC701_R1(320, 5)
+            DataSet_string.Tables(0).Rows(331).Item(3) = Parameter_array_GC701_R1(321, 0) / Parameter_array_GC701_R1(321, 5)
+            DataSet_string.Tables(0).Rows(332).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(322, 0))
+            DataSet_string.Tables(0).Rows(333).Item(3) = Parameter_array_GC701_R1(323, 0) / Parameter_array_GC701_R1(323, 5)
+            DataSet_string.Tables(0).Rows(334).Item(3) = Parameter_array_GC701_R1(324, 0) / Parameter_array_GC701_R1(324, 5)
+            DataSet_string.Tables(0).Rows(335).Item(3) = Parameter_array_GC701_R1(325, 0) / Parameter_array_GC701_R1(325, 5)
+            DataSet_string.Tables(0).Rows(336).Item(3) = Parameter_array_GC701_R1(326, 0) / Parameter_array_GC701_R1(326, 5)
+            DataSet_string.Tables(0).Rows(337).Item(3) = Parameter_array_GC701_R1(327, 0) / Parameter_array_GC701_R1(327, 5)
+            DataSet_string.Tables(0).Rows(338).Item(3) = Parameter_array_GC701_R1(328, 0) / Parameter_array_GC701_R1(328, 5)
+            DataSet_string.Tables(0).Rows(339).Item(3) = Parameter_array_GC701_R1(329, 0) / Parameter_array_GC701_R1(329, 5)
+            DataSet_string.Tables(0).Rows(340).Item(3) = Convert.ToDouble(Parameter_array_GC701_R1(330, 0))
+
+            ''Auxiliary inputs default text
+            DataSet_string.Tables(0).Rows(29).Item(3) = Aux_Inputs_Strings(0)
+            DataSet_string.Tables(0).Rows(35).Item(3) = Aux_Inputs_Strings(1)
+            DataSet_string.Tables(0).Rows(41).Item(3) = Aux_Inputs_Strings(2)
+            DataSet_string.Tables(0).Rows(47).Item(3) = Aux_Inputs_Strings(3)
+            DataSet_string.Tables(0).Rows(53).Item(3) = Aux_Inputs_Strings(4)
+            ' Row 128 belongs to the last node block even though its text index, 5, comes before
+            ' the index used for row 60.
+            DataSet_string.Tables(0).Rows(128).Item(3) = Aux_Inputs_Strings(5) 'NC time
+            DataSet_string.Tables(0).Rows(60).Item(3) = Aux_Inputs_Strings(6)
+            DataSet_string.Tables(0).Rows(92).Item(3) = Aux_Inputs_Strings(7)
+            DataSet_string.Tables(0).Rows(160).Item(3) = Aux_Inputs_Strings(8)
+            ' Row 0 is written nowhere else in this method.
+            DataSet_string.Tables(0).Rows(0).Item(3) = Aux_Inputs_Strings(9)
+
+            ' Binding is the last step, so the grid only receives the table after every row above
+            ' is written; an exception anywhere earlier skips it. The grid is given this DataTable
+            ' itself, so later changes to DataSet_string.Tables(0) show in the grid.
+            frmFinalise.DataGridView1.DataSource = DataSet_string.Tables(0)
+        Catch ex As Exception
+            ' The caller learns only that the fill failed, not which row failed or why.
+            Return False
+        End Try
+        ' Reached only when every statement in the Try block has finished, including the grid
+        ' binding.
+        Return True
+    End Function
+
+End Module

@@ -1,0 +1,544 @@
+Option Explicit On
+Option Strict On
+Imports System
+Imports Microsoft.VisualBasic
+Imports SmartConfig.frmMain
+Partial Module M_SGC110__R2
+    'INSERT SGC110 (R2) AS DEFAULT PARAMETER IN XML DATA TABLE
+    Public Function InitXmlDataTable_SGC110_R2() As Boolean
+        ' Appends this model's default rows to the first table of FileSavingDataSet and returns
+        ' True once every row is in place. Nothing here clears the table first, so calling this
+        ' twice on the same table appends a second full set after the first. Rows.Add takes the
+        ' four values by position, so the table needs at least four columns, and passing more
+        ' values than there are columns throws. Any exception, including a missing Tables(0), is
+        ' caught below and turned into False.
+        Try
+            ' This single-line If guards only the rename. When DeviceName is anything other than
+            ' exactly "SGC110 (R2.0)", the table keeps whatever name it already had, and all rows
+            ' below are still added.
+            If ProductProperties.DeviceName = "SGC110 (R2.0)" Then FileSavingDataSet.Tables(0).TableName = "ParameterSet_SGC110_R2"
+            ' The first two values are filled only where a new section or group begins. They are
+            ' left empty on the rows that follow, which belong to the last section and group named
+            ' above them. Every value is a string, whatever the unit of the parameter.
+            FileSavingDataSet.Tables(0).Rows.Add("Module", "General", "Power On Mode", "Stop")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Power On Lamp Test", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Deep Sleep Mode", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Auto-clear Warning Alarm", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Language", "English")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Display", "Display Contrast (%)", "50")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Power Save Mode", "Enable")
+            ' Each hardware flag picks one of two branches. Both branches add the same number of
+            ' rows, with the same values, in the same order. Only the parameter name differs:
+            ' "Reserved" is used when the flag is 0, and any other value selects the named rows.
+            ' As a result, the row count and the position of every later row do not depend on the
+            ' flags. Adding, removing or reordering a row in one branch but not the other shifts
+            ' every following row for one set of models.
+            If ProductProperties.RS485Support.Equals(0) Then
+                FileSavingDataSet.Tables(0).Rows.Add("", "Communication", "Reserved", "None")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "2")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "9600")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "None")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("", "Communication", "Communication Mode", "None")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "MODBUS Slave ID", "2")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "MODBUS Baudrate", "9600")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Parity Bit", "None")
+            End If
+            If ProductProperties.RTC.Equals(0) Then
+                ' Two schedules of six rows each. The group name is repeated on the first row of
+                ' the second schedule, so both blocks begin with "Auto Exercise" in the group
+                ' column.
+                FileSavingDataSet.Tables(0).Rows.Add("", "Auto Exercise", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Monthly")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Monday")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1200")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "5")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Auto Exercise", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Monthly")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Monday")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1200")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "5")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Enable")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("", "Auto Exercise", "Exercise 1 Enable", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 1 Occurrence", "Monthly")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 1 Start Day", "Monday")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 1 Start Time", "1200")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 1 On Duration", "5")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 1 Load Transfer Enable", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Auto Exercise", "Exercise 2 Enable", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 2 Occurrence", "Monthly")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 2 Start Day", "Monday")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 2 Start Time", "1200")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 2 On Duration", "5")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Exercise 2 Load Transfer Enable", "Enable")
+            End If
+            FileSavingDataSet.Tables(0).Rows.Add("Inputs", "Digital Input A", "Digital Input A Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input A Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input A Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input A Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input A Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Input B", "Digital Input B Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input B Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input B Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input B Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input B Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Input C", "Digital Input C Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input C Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input C Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input C Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input C Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Input D", "Digital Input D Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input D Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input D Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input D Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input D Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Input E", "Digital Input E Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input E Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input E Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input E Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input E Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Analog Input 1", "Engine Temp Sensor Selection", "Engine temperature Sensor")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input G Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input G Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input G Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input G Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input G Activation Delay (Sec)", "1")
+            ' This "Engine Coolant Temperature" group appears again under Engine, and "Lube Oil
+            ' Pressure" also appears in both sections. "Reserved" is used as the name of many
+            ' rows. A parameter name alone therefore does not identify a row.
+            FileSavingDataSet.Tables(0).Rows.Add("", "Engine Coolant Temperature", "Engine Coolant Temp Circuit Open Alarm", "Enable")
+            ' Ten R/T pairs are stored interleaved, R before T, and the point number is carried in
+            ' the name. R rises from 35 to 1000 while T falls from 125 to 25. Keep each pair
+            ' together and keep the points in order when editing.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R1", "35")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T1", "125")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R2", "50")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T2", "110")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R3", "70")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T3", "100")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R4", "93")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T4", "90")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R5", "120")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T5", "85")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R6", "220")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T6", "65")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R7", "458")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T7", "45")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R8", "700")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T8", "35")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R9", "850")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T9", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp R10", "1000")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Temp T10", "25")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Analog Input 2 ", "Fuel Sensor Selection", "Fuel Level sensor")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input H Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input H Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input H Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input H Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input H Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Fuel Level Monitoring", "Low Fuel Level Shutdown", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LFL Shutdown threshold (%)", "10")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LFL Notification", "Enable")
+            ' The notification threshold default (15%) sits 5 points above the shutdown threshold
+            ' (10%).
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LFL Notification threshold (%)", "15")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Tank Capacity(Ltr)", "50")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Theft Alarm", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Theft Threshold (%/Hr)", "50")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Lvl Open Circuit Alarm", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor Reference", "Engine Body")
+            ' Ten R/L pairs, stored R before L. Both rise together: R goes from 14 to 184, and L
+            ' goes from 0 at point 1 to 100 at point 10.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R1", "14")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L1", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R2", "22")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L2", "10")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R3", "37")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L3", "20")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R4", "74")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L4", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R5", "110")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L5", "40")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R6", "139")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L6", "50")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R7", "159")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L7", "60")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R8", "171")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L8", "70")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R9", "174")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L9", "80")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor R10", "184")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Fuel Sensor L10", "100")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Analog Input 3", "LOP Resistive Sensor Selection", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input F Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input F Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input F Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input F Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input F Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Lube Oil Pressure", "LOP Open circuit alarm", "")
+            ' Points 7 to 10 repeat the pair from point 6 (96, 5), so only six distinct points are
+            ' defined. From 48 onward, R rises by 16 per point: 48, 64, 80, 96.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R1", "10")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V1", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R2", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V2", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R3", "48")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V3", "2")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R4", "64")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V4", "3")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R5", "80")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V5", "4")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R6", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V6", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R7", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V7", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R8", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V8", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R9", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V9", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive R10", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Resistive V10", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Analog Input 4", "LOP Current Sensor Selection", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input I Source", "Not Used")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input I Polarity", "Close To Activate")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input I Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input I Activation", "From Monitoring On")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Digital Input I Activation Delay (Sec)", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Shutdown", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Shutdown Threshold", "10")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Warning", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Warning Threshold", "20")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Open Ckt Alarm Action", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I1", "10")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O1", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I2", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O2", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I3", "48")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O3", "2")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I4", "64")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O4", "3")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I5", "80")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O5", "4")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I6", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O6", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I7", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O7", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I8", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O8", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I9", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O9", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor I10", "96")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Curr Sensor O10", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("Outputs", "Digital Output A", "Output A Source", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Output A Polarity", "Active High")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Output B", "Output B Source", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Output B Polarity", "Active High")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Output C", "Output C Source", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Output C Polarity", "Active High")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Output D", "Output D Source", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Output D Polarity", "Active High")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Output E", "Output E Source", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Output E Polarity", "Active High")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Digital Output F", "Output F Source", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Output F Polarity", "Active High")
+            FileSavingDataSet.Tables(0).Rows.Add("Timers", "Cranking", "Crank Hold Time (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Crank Rest Time (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Manual Start Delay (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Auto Start Delay (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "General", "Safety Monitoring Delay (sec)", "10")
+            ' MainsSensing is tested three times: for this row, for Return To Mains Delay two rows
+            ' later, and for the whole Mains section. Testing it per row keeps these timers at
+            ' their listed positions among the unconditional timer rows.
+            If ProductProperties.MainsSensing.Equals(0) Then
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "2")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Mains Detect Delay (sec)", "2")
+            End If
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Alternator Detect Delay (sec)", "3")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Warm-Up Delay (sec)", "5")
+            If ProductProperties.MainsSensing.Equals(0) Then
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "5")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Return To Mains Delay (sec)", "5")
+            End If
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Cooling Time (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Stop Action Time (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Additional Stopping Time(sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Load Transfer Delay (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Power Save Mode Delay (sec)", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Screen Changeover Time (sec)", "5")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Deep Sleep Mode Delay (sec)", "60")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Sounder Alarm Time (sec)", "60")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Auto Exit Time (sec)", "60")
+            FileSavingDataSet.Tables(0).Rows.Add("Generator", "Alternator Config", "Alternator Present", "Yes")
+            ' With these defaults, 4 poles at 50 Hz give 120 × 50 / 4 = 1500 RPM, which is the Gen
+            ' Target Speed value under Rotary Actuator.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Number of Poles", "4")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset AC System", "1 Phase")
+            ' The voltage and frequency defaults nest: 180 V < 200 V < 260 V and 45 Hz < 50 Hz <
+            ' 55 Hz. The shutdown limits sit on both sides of the minimum healthy value.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Min Healthy Voltage (volt)", "200")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Min Healthy Frequency (Hz)", "50")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Phase Reversal Detection", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Phase Reversal Action", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Auto Load Transfer", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Voltage Monitoring", "Under Voltage Shutdown Enable", "Yes")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Voltage Shutdown Threshold (volt)", "180")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Voltage Warning Enable", "No")
+            ' Each warning threshold equals its shutdown threshold, and every warning is disabled
+            ' by default.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Voltage Warning Threshold (volt)", "180")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Voltage Shutdown Enable", "Yes")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Voltage Shutdown Threshold (volt)", "260")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Voltage Warning Enable", "No")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Voltage Warning Threshold (volt)", "260")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Frequency Monitoring", "Under Frequency Shutdown Enable", "Yes")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Frequency Shutdown Threshold (Hz)", "45")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Frequency Warning Enable", "No")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Frequency Warning Threshold (Hz)", "45")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Frequency Shutdown Enable", "Yes")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Frequency Shutdown Threshold(Hz)", "55")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Frequency Warning Enable", "No")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Frequency Warning Threshold (Hz)", "55")
+            ' Each branch adds thirteen rows: six Current monitoring rows, then seven Load
+            ' Monitoring rows. The same CTLoad flag is read again for the droop row inside the
+            ' governing section.
+            If ProductProperties.CTLoad.Equals(0) Then
+                FileSavingDataSet.Tables(0).Rows.Add("", "Current monitoring", "Reserved", "200")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Shutdown")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "120")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "10")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "0.1")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "On Alt Output Cable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Load Monitoring", "Reserved", "40")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Shutdown")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "110")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "30")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Shutdown")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "10")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "10")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("", "Current monitoring", "CT Ratio", "200")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-current Action", "Shutdown")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-current Threshold (Amp)", "120")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-current Delay (sec)", "10")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "CT Correction Factor", "0.1")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "CT Location", "On Alt Output Cable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Load Monitoring", "Generator Rating (kW)", "40")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-load Action", "Shutdown")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-load Threshold (%)", "110")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-load Delay time (sec)", "30")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Unbalanced Load Action", "Shutdown")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Unbalanced Load Threshold (%)", "10")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Unbalanced Load Delay (sec)", "10")
+            End If
+            ' Each branch adds seventeen rows: five config rows, then enable, trip and return for
+            ' each of the four monitors, in that order.
+            If ProductProperties.MainsSensing.Equals(0) Then
+                FileSavingDataSet.Tables(0).Rows.Add("Mains", "Mains Config", "Reserved", "Disable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "3 Phase")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Disable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "None")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Disable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Under Voltage Monitoring", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "150")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "180")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Over voltage Monitoring", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "250")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "280")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Under Frequency Monitoring", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "20")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "30")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Over Frequency Monitoring", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "60")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "65")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("Mains", "Mains Config", "Mains Monitoring", "Disable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Mains AC system", "3 Phase")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Mains Phase Reversal Detection", "Disable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Mains Phase Reversal Action", "None")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Partial Healthy Phase", "Disable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Under Voltage Monitoring", "Under Voltage Monitoring Enable", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Voltage Trip (Volt)", "150")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Voltage Return (Volt)", "180")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Over voltage Monitoring", "Over Voltage Monitoring Enable", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Voltage Trip (Volt)", "250")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Voltage Return (Volt)", "280")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Under Frequency Monitoring", "Under Frequency Monitoring Enable", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Frequency Trip (Hz)", "20")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Under Frequency Return (Hz)", "30")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Over Frequency Monitoring", "Over Frequency Monitoring Enable", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Frequency Trip (Hz)", "60")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Over Frequency Return (Hz)", "65")
+            End If
+            FileSavingDataSet.Tables(0).Rows.Add("Engine", "Crank Disconnect", "Start Attempts", "3")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Disconnect On LOP Sensor", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Disconnect Pressure Threshold (bar)", "4")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Mon Pres Switch Before Start", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Mon Pres Sensor Before Start", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Disconnect On LLOP Switch", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LLOP Switch Transient Time (sec)", "4")
+            ' With Number of Poles at 4, 20 Hz corresponds to 120 × 20 / 4 = 600 RPM, the Engine
+            ' Speed default on the next line.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Alternator Frequency (Hz)", "20")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Speed (RPM)", "600")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Disconnect On Charging Alt Voltage", "Enable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Charging Alt Voltage Threshold", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Speed Monitoring", "Engine Speed Sense Source", "Alternator frequency")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Flywheel Teeth", "110")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "W-point Frequency", "110")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under-speed Shutdown", "Enable")
+            ' The under-speed (700 RPM) and over-speed (1600 RPM) defaults bracket the 1500 RPM
+            ' Gen Target Speed.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under-speed Threshold (RPM)", "700")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Under-speed Delay (sec)", "3")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-speed Threshold (RPM)", "1600")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-speed Delay (sec)", "3")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Gross Over-speed Threshold (%)", "100")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Battery Monitoring", "Low Battery voltage action", "Warning")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Low Battery Voltage Threshold (volt)", "9")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Low Battery Voltage Delay (sec)", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "High Battery Voltage Action", "Warning")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "High Battery Voltage Threshold (volt)", "18")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "High Battery Voltage Delay (sec)", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Charging Alt Monitoring", "Charging Alt Fail Action", "Shutdown")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Chrg Alt Fail Threshold (volt)", "10")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Chrg Alt Fail Delay (sec)", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Preheat", "Preheat Timer (sec)", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Coolant Temperature Limit", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Coolant Temperature Limit (degC)", "60")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Engine Control Unit", "Engine Type", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Source Address", "1")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Target Speed", "500")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Lube Oil Pressure From ECU", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Coolant Temperature From ECU", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Speed From ECU", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Run Hours From ECU", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Battery Voltage From ECU", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Preheat Command To ECU", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Start Command To ECU", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Stop Command To ECU", "Disable")
+            ' Each of the five ECU alarm types has three rows in the order Action, Activation,
+            ' Activation Delay. All default to None, Never and 0.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Communication Failure Action", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Communication Failure Activation", "Never")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Communication Failure Activation Delay", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Amber Action", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Amber Activation", "Never")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Amber Activation Delay", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Red Action", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Red Activation", "Never")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Red Activation Delay", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Malfunction Action", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Malfunction Activation", "Never")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Malfunction Activation Delay", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Protect Action", "None")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Protect Activation", "Never")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "ECU Protect Activation Delay", "0")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Lube Oil Pressure", "LOP Shutdown", "Disable")
+            ' The warning threshold default (30) is above the shutdown threshold (20), and both
+            ' alarms start disabled.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Shutdown Threshold (bar)", "20")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Warning", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "LOP Warning Threshold (bar)", "30")
+            FileSavingDataSet.Tables(0).Rows.Add("", "Engine Coolant Temperature", "Engine Coolant Temp Shutdown", "Disable")
+            ' Here the warning threshold default (25) is below the shutdown threshold (27), and
+            ' both alarms start disabled.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Coolant Temp Shutdown Threshold", "27")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Coolant Temp Warning", "Disable")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Engine Coolant Temp Warning Threshold", "25")
+            FileSavingDataSet.Tables(0).Rows.Add("Maintenance", "Filter", "Alarm Action", "Notification")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Due At Engine Hours", "100")
+            ' This is the same RTC flag as for Auto Exercise, so a model without RTC gets Reserved
+            ' here as well. Three rows are added either way, each with an empty value.
+            If ProductProperties.RTC.Equals(0) Then
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Alarm Due Day", "")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Alarm Due Month", "")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Alarm Due Year", "")
+            End If
+            ' Both branches add twenty rows. The Reserved branch lists them one after another. The
+            ' named branch reaches twenty as ten rows, one row from the nested CTLoad check and
+            ' nine more. A change to either side has to keep that total and that order.
+            If ProductProperties.GoverningMode.Equals(0) Then
+                FileSavingDataSet.Tables(0).Rows.Add("Rotary Actuator", "General", "Reserved", "PID")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "4")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Clockwise")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Engine Start Strategy", "Reserved", "50")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Isochronous")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1600")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1600")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "60")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Gen EGov Config", "Reserved", "Isochronous")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "0")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1500")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "25")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "50")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Start / Stop Device Config", "Reserved", "100")
+            Else
+                FileSavingDataSet.Tables(0).Rows.Add("Rotary Actuator", "General", "Actuator Application", "PID")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Actuator Speed", "4")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Actuator Direction (towards stop)", "Clockwise")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Engine Start Strategy", "Cranking Steps", "50")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Initial Low-speed Delay", "Isochronous")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Initial Low-speed", "Enable")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Crank Sense Speed", "1600")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Ramp Up Time", "1600")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "PID On Time", "60")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Gen EGov Config", "Gen Set Speed Selection", "Isochronous")
+                ' This check is nested inside the GoverningMode branch, so CTLoad only affects
+                ' this row when GoverningMode is non-zero. The value written is "0" either way.
+                If ProductProperties.CTLoad.Equals(0) Then
+                    FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "0")
+                Else
+                    FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Droop %", "0")
+                End If
+
+
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Target Speed", "1500")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Proportional Gain", "25")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Integral Gain", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Derivative Gain", "50")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Friction Setoff", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Gain schedule trigger (%)", "1")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Loading Factor", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "", "Gen Unloading Factor", "100")
+                FileSavingDataSet.Tables(0).Rows.Add("", "Start / Stop Device Config", "Running Steps", "100")
+            End If
+            ' This row comes after both governing branches, so it is added for every combination
+            ' of flags. It separates the parameter rows from the Strings section, which holds only
+            ' label text. Since every branch above has a fixed length, this row always lands at
+            ' the same position.
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Delimiter", "|END|")
+            FileSavingDataSet.Tables(0).Rows.Add("Strings", "General", "Aux Input A", "Auxiliary Input A")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input B", "Auxiliary Input B")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input C", "Auxiliary Input C")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input D", "Auxiliary Input D")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input E", "Auxiliary Input E")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input G", "Auxiliary Input G")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input H", "Auxiliary Input H")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input F", "Auxiliary Input F")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input I", "Auxiliary Input I")
+            FileSavingDataSet.Tables(0).Rows.Add("", "", "Profile Name", "Profile 1")
+            ' Reached only when every Rows.Add above has succeeded.
+            Return True
+        Catch ex As Exception
+            ' The exception is discarded, so the caller sees only False. Rows added before the
+            ' failing call stay in the table, and the rename may already have happened. A False
+            ' result can therefore leave a partly filled table behind.
+            Return False
+        End Try
+    End Function
+
+End Module

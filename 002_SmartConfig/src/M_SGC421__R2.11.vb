@@ -1,0 +1,709 @@
+Imports System.Management
+
+Partial Module M_SGC421__R2
+
+#Region "ENUMS"
+    ''' <summary>
+    ''' No member has an explicit value, so each one takes its position from zero in declaration
+    ''' order: ID_POWER_ON_MODE is 0 and ID_EGOV_RUNNING_STEPS is 528, for 529 members in all.
+    ''' Inserting, removing or moving any member renumbers every member after it, so new members
+    ''' belong only at the end.
+    ''' </summary>
+    Public Enum ID_CALIB_DATA_SGC421_R2
+
+        'configuration of device
+        ID_POWER_ON_MODE
+        ID_POWER_ON_LAMP_TEST
+        ID_DEEP_SLEEP_ENABLE
+        ID_LOAD_HISTOGRAM_ENABLE
+        ID_AUTO_CLEAR_WARNINGS
+        ID_LANGUAGE_SUPPORT
+        ID_CONTRAST
+        ID_POWER_SAVE_MODE
+        ID_COMM_MODE
+        ID_MODBUS_SLAVE_ID
+        ID_MODBUS_BAUDRATE
+        ID_MODBUS_PARITYBIT
+
+        'control
+        ID_BTS_FUEL_SAVER_EN
+        ID_BTS_VOLT_THRESH
+        ID_TMR_BTS_MON_ON
+        ID_TMR_BTS_BATT_CHARG
+        ID_CYCLIC_TIMER_EN
+        ID_CYCLIC_DG_OFF_TIME
+        ID_CYCLIC_DG_ON_TIME
+        ''' <summary>
+        ''' Scheduler slots 1 and 2 have the same six members in the same order, so each slot 2
+        ''' member is 6 above the matching slot 1 member. ID_SCHEDULER_EN_1 is 19 and
+        ''' ID_SCHEDULER_EN_2 is 25.
+        ''' </summary>
+        ID_SCHEDULER_EN_1
+        ID_SCHEDULER_OCCR_1
+        ID_SCHEDULER_START_DAY_1
+        ID_SCHEDULER_START_TIME_1
+        ID_SCHEDULER_DG_ON_TIME_1
+        ID_SCHEDULER_LOAD_EN_1
+        ID_SCHEDULER_EN_2
+        ID_SCHEDULER_OCCR_2
+        ID_SCHEDULER_START_DAY_2
+        ID_SCHEDULER_START_TIME_2
+        ID_SCHEDULER_DG_ON_TIME_2
+        ID_SCHEDULER_LOAD_EN_2
+        ID_NIGHT_MODE
+        ID_NIGHT_MODE_START_TIME
+        ID_NIGHT_MODE_OFF_DURATION
+
+        'Engine ----> Start the structure from 'eng_1_digital_inputs_l' -----> In that digital input 'A' will starts
+
+        ' DIGITAL INPUT AND DIGITAL OUTPUT SECTION
+
+        ID_DIG_IN_A_SOURCE
+        ID_DIG_IN_A_POLARITY
+        ID_DIG_IN_A_ACTION
+        ID_DIG_IN_A_ACTIVATION
+        ID_DIG_IN_A_DELAY
+        ID_DIG_IN_B_SOURCE
+        ID_DIG_IN_B_POLARITY
+        ID_DIG_IN_B_ACTION
+        ID_DIG_IN_B_ACTIVATION
+        ID_DIG_IN_B_DELAY
+        ID_DIG_IN_C_SOURCE
+        ID_DIG_IN_C_POLARITY
+        ID_DIG_IN_C_ACTION
+        ID_DIG_IN_C_ACTIVATION
+        ID_DIG_IN_C_DELAY
+        ID_DIG_IN_D_SOURCE
+        ID_DIG_IN_D_POLARITY
+        ID_DIG_IN_D_ACTION
+        ID_DIG_IN_D_ACTIVATION
+        ID_DIG_IN_D_DELAY
+        ID_DIG_IN_E_SOURCE
+        ID_DIG_IN_E_POLARITY
+        ID_DIG_IN_E_ACTION
+        ID_DIG_IN_E_ACTIVATION
+        ID_DIG_IN_E_DELAY
+        ID_DIG_IN_F_SOURCE
+        ID_DIG_IN_F_POLARITY
+        ID_DIG_IN_F_ACTION
+        ID_DIG_IN_F_ACTIVATION
+        ID_DIG_IN_F_DELAY
+
+        ' RESERVOIR SETTINGS
+        'RESERVOIR SENSOR SECTION
+
+        ID_DIG_IN_G_SOURCE
+        ID_DIG_IN_G_POLARITY
+        ID_DIG_IN_G_ACTION
+        ID_DIG_IN_G_ACTIVATION
+        ID_DIG_IN_G_DELAY
+        ID_DIG_IN_H_SOURCE
+        ID_DIG_IN_H_POLARITY
+        ID_DIG_IN_H_ACTION
+        ID_DIG_IN_H_ACTIVATION
+        ID_DIG_IN_H_DELAY
+        ID_DIG_IN_I_SOURCE
+        ID_DIG_IN_I_POLARITY
+        ID_DIG_IN_I_ACTION
+        ID_DIG_IN_I_ACTIVATION
+        ID_DIG_IN_I_DELAY
+        ID_AN_LOP_RES_SENS
+        ID_DIG_IN_J_SOURCE
+        ID_DIG_IN_J_POLARITY
+        ID_DIG_IN_J_ACTION
+        ID_DIG_IN_J_ACTIVATION
+        ID_DIG_IN_J_DELAY
+        ID_LOP_RES_OC_EN
+        ''' <summary>
+        ''' The curve points alternate as one resistance and then one value, ten pairs in all, so
+        ''' point n's resistance is at 86 + 2 * (n - 1) and its value at the next number. The curves
+        ''' for sensors 3 and 2, and for S1 to S4, use the same 20-member layout.
+        ''' </summary>
+        ID_CUST_SENS_4_R1
+        ID_CUST_SENS_4_V1
+        ID_CUST_SENS_4_R2
+        ID_CUST_SENS_4_V2
+        ID_CUST_SENS_4_R3
+        ID_CUST_SENS_4_V3
+        ID_CUST_SENS_4_R4
+        ID_CUST_SENS_4_V4
+        ID_CUST_SENS_4_R5
+        ID_CUST_SENS_4_V5
+        ID_CUST_SENS_4_R6
+        ID_CUST_SENS_4_V6
+        ID_CUST_SENS_4_R7
+        ID_CUST_SENS_4_V7
+        ID_CUST_SENS_4_R8
+        ID_CUST_SENS_4_V8
+        ID_CUST_SENS_4_R9
+        ID_CUST_SENS_4_V9
+        ID_CUST_SENS_4_R10
+        ID_CUST_SENS_4_V10
+
+        'FUEL ALARM
+
+        ID_AN_FUEL_LVL_SENS
+
+        ''' <summary>
+        ''' Input K comes after the fuel level sensor selection (106), so ID_DIG_IN_K_SOURCE is 107.
+        ''' </summary>
+        ID_DIG_IN_K_SOURCE
+        ID_DIG_IN_K_POLARITY
+        ID_DIG_IN_K_ACTION
+        ID_DIG_IN_K_ACTIVATION
+        ID_DIG_IN_K_DELAY
+        ID_LFL_SHUTDOWN_EN
+        ID_LFL_SHUTDOWN_THRESHOLD
+        ID_LFL_WARNING_EN
+        ID_LFL_WARNING_THRESHOLD
+        ID_GEN_TANK_SIZE
+        ID_FUEL_THEFT_ALARM_EN
+        ID_FUEL_THEFT_THRESHOLD
+        ID_LFL_OC_ACTION
+        ID_FUEL_LEVEL_REFERENCE
+        ID_CUST_SENS_3_R1
+        ID_CUST_SENS_3_V1
+        ID_CUST_SENS_3_R2
+        ID_CUST_SENS_3_V2
+        ID_CUST_SENS_3_R3
+        ID_CUST_SENS_3_V3
+        ID_CUST_SENS_3_R4
+        ID_CUST_SENS_3_V4
+        ID_CUST_SENS_3_R5
+        ID_CUST_SENS_3_V5
+        ID_CUST_SENS_3_R6
+        ID_CUST_SENS_3_V6
+        ID_CUST_SENS_3_R7
+        ID_CUST_SENS_3_V7
+        ID_CUST_SENS_3_R8
+        ID_CUST_SENS_3_V8
+        ID_CUST_SENS_3_R9
+        ID_CUST_SENS_3_V9
+        ID_CUST_SENS_3_R10
+        ID_CUST_SENS_3_V10
+
+        ' TEMPERATURE SETTINGS 
+        'TEMPERATURE SENSOR SECTION
+
+        ID_AN_ENG_TEMP_SENS
+        ID_DIG_IN_L_SOURCE
+        ID_DIG_IN_L_POLARITY
+        ID_DIG_IN_L_ACTION
+        ID_DIG_IN_L_ACTIVATION
+        ID_DIG_IN_L_DELAY
+        ID_ENG_TEMP_OC_EN
+        ID_CUST_SENS_2_R1
+        ID_CUST_SENS_2_V1
+        ID_CUST_SENS_2_R2
+        ID_CUST_SENS_2_V2
+        ID_CUST_SENS_2_R3
+        ID_CUST_SENS_2_V3
+        ID_CUST_SENS_2_R4
+        ID_CUST_SENS_2_V4
+        ID_CUST_SENS_2_R5
+        ID_CUST_SENS_2_V5
+        ID_CUST_SENS_2_R6
+        ID_CUST_SENS_2_V6
+        ID_CUST_SENS_2_R7
+        ID_CUST_SENS_2_V7
+        ID_CUST_SENS_2_R8
+        ID_CUST_SENS_2_V8
+        ID_CUST_SENS_2_R9
+        ID_CUST_SENS_2_V9
+        ID_CUST_SENS_2_R10
+        ID_CUST_SENS_2_V10
+
+        'Analog Sensor 1
+
+        ID_ANLG_S1_SELECTION
+
+        ID_DIG_IN_M_SOURCE
+        ID_DIG_IN_M_POLARITY
+        ID_DIG_IN_M_ACTION
+        ID_DIG_IN_M_ACTIVATION
+        ID_DIG_IN_M_DELAY
+        ID_ANLG_S1_THRESHOLD_TYPE
+        ID_ANLG_S1_SHUTDOWN_EN
+        ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        ID_ANLG_S1_WARNING_EN
+        ID_ANLG_S1_WARNING_THRESHOLD
+        ID_ANLG_S1_OC_EN
+        ''' <summary>
+        ''' Only analog sensor 1 has these four shelter temperature members. Its block, from
+        ''' ID_ANLG_S1_SELECTION (168) to ID_SENS_S1_V10 (203), is 36 members long. The blocks for
+        ''' sensors 2, 3 and 4 are 32 long, starting at 204, 236 and 268.
+        ''' </summary>
+        ID_ANLG_SHELT_TEMP_THRESHOLD
+        ID_ANLG_SHELT_TEMP_HYSTERESIS
+        ID_ANLG_SHELT_TEMP_DELAY
+        ID_ANLG_SHELT_TEMP_RUN_DURATION
+
+        ID_SENS_S1_R1
+        ID_SENS_S1_V1
+        ID_SENS_S1_R2
+        ID_SENS_S1_V2
+        ID_SENS_S1_R3
+        ID_SENS_S1_V3
+        ID_SENS_S1_R4
+        ID_SENS_S1_V4
+        ID_SENS_S1_R5
+        ID_SENS_S1_V5
+        ID_SENS_S1_R6
+        ID_SENS_S1_V6
+        ID_SENS_S1_R7
+        ID_SENS_S1_V7
+        ID_SENS_S1_R8
+        ID_SENS_S1_V8
+        ID_SENS_S1_R9
+        ID_SENS_S1_V9
+        ID_SENS_S1_R10
+        ID_SENS_S1_V10
+
+        'Analog Sensor 2
+
+        ID_ANLG_S2_SELECTION
+
+        ID_DIG_IN_N_SOURCE
+        ID_DIG_IN_N_POLARITY
+        ID_DIG_IN_N_ACTION
+        ID_DIG_IN_N_ACTIVATION
+        ID_DIG_IN_N_DELAY
+        ID_ANLG_S2_THRESHOLD_TYPE
+        ID_ANLG_S2_SHUTDOWN_EN
+        ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        ID_ANLG_S2_WARNING_EN
+        ID_ANLG_S2_WARNING_THRESHOLD
+        ID_ANLG_S2_OC_EN
+
+        ID_SENS_S2_R1
+        ID_SENS_S2_V1
+        ID_SENS_S2_R2
+        ID_SENS_S2_V2
+        ID_SENS_S2_R3
+        ID_SENS_S2_V3
+        ID_SENS_S2_R4
+        ID_SENS_S2_V4
+        ID_SENS_S2_R5
+        ID_SENS_S2_V5
+        ID_SENS_S2_R6
+        ID_SENS_S2_V6
+        ID_SENS_S2_R7
+        ID_SENS_S2_V7
+        ID_SENS_S2_R8
+        ID_SENS_S2_V8
+        ID_SENS_S2_R9
+        ID_SENS_S2_V9
+        ID_SENS_S2_R10
+        ID_SENS_S2_V10
+
+        'Analog Current Sensor 1
+
+        ID_ANLG_S3_CURR_SELECTION
+
+        ID_DIG_IN_O_SOURCE
+        ID_DIG_IN_O_POLARITY
+        ID_DIG_IN_O_ACTION
+        ID_DIG_IN_O_ACTIVATION
+        ID_DIG_IN_O_DELAY
+        ID_ANLG_S3_THRESHOLD_TYPE
+        ID_ANLG_S3_CURR_SHUTDOWN_EN
+        ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S3_CURR_WARNING_EN
+        ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        ID_ANLG_S3_CURR_OC_EN
+
+        ID_SENS_S3_I1
+        ID_SENS_S3_V1
+        ID_SENS_S3_I2
+        ID_SENS_S3_V2
+        ID_SENS_S3_I3
+        ID_SENS_S3_V3
+        ID_SENS_S3_I4
+        ID_SENS_S3_V4
+        ID_SENS_S3_I5
+        ID_SENS_S3_V5
+        ID_SENS_S3_I6
+        ID_SENS_S3_V6
+        ID_SENS_S3_I7
+        ID_SENS_S3_V7
+        ID_SENS_S3_I8
+        ID_SENS_S3_V8
+        ID_SENS_S3_I9
+        ID_SENS_S3_V9
+        ID_SENS_S3_I10
+        ID_SENS_S3_V10
+
+
+        'Analog Current Sensor 2
+
+        ID_ANLG_S4_CURR_SELECTION
+
+        ID_DIG_IN_P_SOURCE
+        ID_DIG_IN_P_POLARITY
+        ID_DIG_IN_P_ACTION
+        ID_DIG_IN_P_ACTIVATION
+        ID_DIG_IN_P_DELAY
+        ID_ANLG_S4_THRESHOLD_TYPE
+        ID_ANLG_S4_CURR_SHUTDOWN_EN
+        ID_ANLG_S4_CURR_SHUTDOWN_THRESHOLD
+        ID_ANLG_S4_CURR_WARNING_EN
+        ID_ANLG_S4_CURR_WARNING_THRESHOLD
+        ID_ANLG_S4_CURR_OC_EN
+
+        ID_SENS_S4_I1
+        ID_SENS_S4_V1
+        ID_SENS_S4_I2
+        ID_SENS_S4_V2
+        ID_SENS_S4_I3
+        ID_SENS_S4_V3
+        ID_SENS_S4_I4
+        ID_SENS_S4_V4
+        ID_SENS_S4_I5
+        ID_SENS_S4_V5
+        ID_SENS_S4_I6
+        ID_SENS_S4_V6
+        ID_SENS_S4_I7
+        ID_SENS_S4_V7
+        ID_SENS_S4_I8
+        ID_SENS_S4_V8
+        ID_SENS_S4_I9
+        ID_SENS_S4_V9
+        ID_SENS_S4_I10
+        ID_SENS_S4_V10
+
+
+        ' digital_output
+        ID_DIG_OUT_A_SOURCE
+        ''' <summary>
+        ''' Each output has a source and then a polarity, for outputs A to G followed by PFC_A and
+        ''' PFC_B. These run from 300 (ID_DIG_OUT_A_SOURCE) to 317 (ID_DIG_OUT_PFC_B_POLARITY).
+        ''' </summary>
+        ID_DIG_OUT_A_POLARITY
+        ID_DIG_OUT_B_SOURCE
+        ID_DIG_OUT_B_POLARITY
+        ID_DIG_OUT_C_SOURCE
+        ID_DIG_OUT_C_POLARITY
+        ID_DIG_OUT_D_SOURCE
+        ID_DIG_OUT_D_POLARITY
+        ID_DIG_OUT_E_SOURCE
+        ID_DIG_OUT_E_POLARITY
+        ID_DIG_OUT_F_SOURCE
+        ID_DIG_OUT_F_POLARITY
+        ID_DIG_OUT_G_SOURCE
+        ID_DIG_OUT_G_POLARITY
+        ID_DIG_OUT_PFC_A_SOURCE
+        ID_DIG_OUT_PFC_A_POLARITY
+        ID_DIG_OUT_PFC_B_SOURCE
+        ID_DIG_OUT_PFC_B_POLARITY
+
+
+        'timer_engine
+        ID_TMR_OF_CRANKING
+        ID_TMR_OF_CRANK_REST
+        ID_TMR_MANUAL_MODE_START
+        ID_TMR_AUTO_MODE_START
+        ID_TMR_OF_MON_ON
+
+        ID_MON_COUNT_MAINS
+        ID_MON_COUNT_DG
+        ID_TMR_OF_WARM_UP
+        ID_TMR_OF_RETURN
+        ID_TMR_OF_COOLING
+        ID_TMR_OF_FAIL_TO_STOP
+        ID_TMR_OF_STOP_HOLD
+        ID_TMR_OF_TRANSFER
+        ID_TMR_OF_POWER_SAVE
+        ID_TMR_OF_PAGE
+        ID_TMR_OF_DEEP_SLEEP
+        ID_TMR_OF_AUDIBLE_ALARM
+        ID_TMR_OF_TEST_MODE
+        ID_TMR_OF_AUTO_CNFG_EXIT
+
+
+        'alternator
+        ID_ALT_TYPE
+        ID_ALT_POLES
+        ID_ALT_SYS
+        ID_ALT_LOADING_VOLT
+        ID_ALT_LOADING_FREQ
+        ID_DG_PHASE_ROT_EN
+        ID_DG_PHASE_ROT_ACTION
+        ID_AUTO_LOAD_TRANSFER
+
+        ID_ALT_WAVE_DETECTION_EN
+
+        'under_voltage
+        ID_UV_SHUT_EN
+        ID_UV_SHUT_THRESHOLD
+        ID_UV_WARN_EN
+        ID_UV_WARN_THRESHOLD
+        'over_voltage
+        ID_OV_SHUT_EN
+        ID_OV_SHUT_THRESHOLD
+        ID_OV_WARN_EN
+        ID_OV_WARN_THRESHOLD
+        'under_frequency
+        ID_UF_SHUT_EN
+        ID_UF_SHUT_THRESHOLD
+        ID_UF_WARN_EN
+        ID_UF_WARN_THRESHOLD
+        'over_frequency
+        ID_OF_SHUT_EN
+        ID_OF_SHUT_THRESHOLD
+        ID_OF_WARN_EN
+        ID_OF_WARN_THRESHOLD
+
+        'CT
+        ID_LOAD_CT_RATIO
+        ID_CM_OC_ACTION
+        ID_CM_OC_THRESHOLD
+
+        ID_CM_OC_DELAY
+
+        ID_CT_LOCATION
+
+        ID_CURR_MONITOR
+
+        ID_EARTH_CT_RATIO
+
+        'high_current
+        ID_HIGH_CURR_ACTION
+        ID_HIGH_CURR_THRESHOLD
+        ID_CURR_DELAY
+        ID_LOW_CURR_ACTION
+        ID_LOW_CURR_THRESHOLD
+
+        'load_mon
+        ID_LM_RATING
+        ID_LM_ACTION
+        ID_LM_THRESHOLD
+        ID_LM_DELAY
+
+        ID_LM_UNBALANCE_ACTION
+        ID_LM_UNBALANCE_TH
+        ID_LM_UNBALANCE_DELAY
+
+        ID_LM_EXT_OVLD_TRIP_EN
+        ID_LM_EXT_OVLD_TRIP_THRESH
+
+        ' Mains 
+        ID_MAINS_MON_ON
+        ID_MAINS_SYSTEM
+        ID_MAINS_PHASE_ROT_EN
+        ID_MAINS_PHASE_ROT_ACTION
+
+        ID_MAINS_PARTIAL_HEALTHY
+
+        ID_MAINS_UV_EN
+        ID_MAINS_UV_TRIP_THRESH
+        ID_MAINS_UV_RETURN_THRESH
+        ID_MAINS_OV_EN
+        ID_MAINS_OV_TRIP_THRESH
+        ID_MAINS_OV_RETURN_THRESH
+        ID_MAINS_UF_EN
+        ID_MAINS_UF_TRIP_THRESH
+        ID_MAINS_UF_RETURN_THRESH
+        ID_MAINS_OF_EN
+        ID_MAINS_OF_TRIP_THRESH
+        ID_MAINS_OF_RETURN_THRESH
+
+        'start_up
+        ID_START_ATTEMPTS
+        ID_START_USE_LOP
+        ID_START_LOP_THRESHOLD
+        ID_MON_LLOP_BEFORE_CRANK
+        ID_MON_LOP_BEFORE_CRANK
+
+        ID_START_USE_LLOP
+        ID_START_LLOP_DELAY
+        ID_START_DISCONN_FREQ
+        ID_START_DISCONN_RPM
+        ID_START_USE_CA_VOLT
+        ID_START_CA_THRESHOLD
+
+        ID_USE_MPU
+        ID_MPU_TEETH
+
+        'over_speed
+        ID_US_EN
+        ID_US_THRESHOLD
+        ID_US_DELAY
+        ID_OS_L1_THRESHOLD
+        ID_OS_L1_DELAY
+        ID_OS_L2_THRESHOLD
+
+        'low_VBAT 
+        ID_LOW_VBAT_ACTION
+        ID_LOW_VBAT_THRESHOLD
+        ID_LOW_VBAT_DELAY
+
+        'high_vbat
+        ID_HIGH_VBAT_ACTION
+        ID_HIGH_VBAT_THRESHOLD
+        ID_HIGH_VBAT_DELAY
+
+        ID_CA_ACTION
+        ID_CA_THRESHOLD
+        ID_CA_DELAY
+
+        'Heater
+
+        ID_PH_TIMER
+        ID_PH_TEMP_EN
+        ID_PH_TEMP_VALUE
+
+        'E-ECU
+        ID_ENGINE_TYPE
+        ID_SOURCE_ADDRESS
+        ID_TARGET_SPEED
+
+        'JTEKT ECU
+        ID_OIL_PRESS_ECU_EN
+        ''' <summary>
+        ''' These seven members choose item by item what the engine control unit supplies or
+        ''' commands. They sit at 435 to 441, after ID_OIL_PRESS_ECU_EN at 434.
+        ''' </summary>
+        ID_COOLENT_TEMP_ECU_EN
+        ID_ENGINE_SPEED_ECU_EN
+        ID_ENGINE_RUN_HOURS_FROM_ECU
+        ID_BATT_VTG_FROM_ECU
+        ID_PREHEAT_CMD_ECU
+        ID_START_ENG_CMD_ECU
+        ID_STOP_ENG_CMD_ECU
+
+        ''' <summary>
+        ''' This block and each lamp block below it have three members in the same order: action,
+        ''' activation and delay. They start at 442, 445, 448, 451 and 454.
+        ''' </summary>
+        ID_COMM_FAILURE_ALARM_ACTION
+        ID_COMM_FAILURE_ACTIVATION
+        ID_COMM_FAILURE_ACTIVATION_DELAY
+
+        ID_CAN_AMBER_LAMP_ACTION
+        ID_CAN_AMBER_LAMP_ACTIVATION
+        ID_CAN_AMBER_LAMP_ACTIVATION_DELAY
+
+        ID_CAN_RED_LAMP_ACTION
+        ID_CAN_RED_LAMP_ACTIVATION
+        ID_CAN_RED_LAMP_ACTIVATION_DELAY
+
+        ID_CAN_MIL_LAMP_ACTION
+        ID_CAN_MIL_LAMP_ACTIVATION
+        ID_CAN_MIL_LAMP_ACTIVATION_DELAY
+
+        ID_CAN_PROTECT_LAMP_ACTION
+        ID_CAN_PROTECT_LAMP_ACTIVATION
+        ID_CAN_PROTECT_LAMP_ACTIVATION_DELAY
+
+        'engine monitoing shutdown 
+        ID_LOP_RES_SHUTDOWN_EN
+        ID_LOP_RES_SHUTDOWN_THRESHOLD
+        ID_LOP_RES_WARNING_EN
+        ID_LOP_RES_WARNING_THRESHOLD
+
+        ID_ENG_TEMP_SHUTDOWN_EN
+        ID_ENG_TEMP_SHUTDOWN_THRESHOLD
+
+        ID_ENG_TEMP_WARNING_EN
+        ID_ENG_TEMP_WARNING_THRESHOLD
+
+        ID_FILT_MAINT_ACTION
+        ID_FILT_MAINT_THRESHOLD
+        ''' <summary>
+        ''' The maintenance date is held as three separate members, day, then month, then year, at
+        ''' 467, 468 and 469.
+        ''' </summary>
+        ID_FILT_MAINT_THRESHOLD_DAY
+        ID_FILT_MAINT_THRESHOLD_MONTH
+        ID_FILT_MAINT_THRESHOLD_YEAR
+
+
+        'Droop
+        ID_EGOV_ACT_APPLICATION
+        ID_EGOV_ACT_SPEED
+        ID_EGOV_DIR
+
+        ID_EGOV_GOV_MODE
+
+        ID_EGOV_RPM_RECOVERY
+        ID_EGOV_VLT_LOW_RECOVERY
+        ID_EGOV_LOW_LOAD_LIMIT_ENTRY
+        ID_EGOV_LOW_LOAD_LIMIT_EXIT
+        ID_EGOV_RECOVERY_TIME
+        ID_EGOV_VLT_LOW_SATURATION
+
+        ID_EGOV_RPM_LIMIT_UP
+        ID_EGOV_RPM_LIMIT_DOWN
+
+        ''' <summary>
+        ''' The governor table has eleven pairs, each an RPM and then a load, from 482
+        ''' (ID_EGOV_RPM_R1) to 503 (ID_EGOV_LOAD_L11). RPM point n is at 482 + 2 * (n - 1).
+        ''' </summary>
+        ID_EGOV_RPM_R1
+        ID_EGOV_LOAD_L1
+        ID_EGOV_RPM_R2
+        ID_EGOV_LOAD_L2
+        ID_EGOV_RPM_R3
+        ID_EGOV_LOAD_L3
+        ID_EGOV_RPM_R4
+        ID_EGOV_LOAD_L4
+        ID_EGOV_RPM_R5
+        ID_EGOV_LOAD_L5
+        ID_EGOV_RPM_R6
+        ID_EGOV_LOAD_L6
+        ID_EGOV_RPM_R7
+        ID_EGOV_LOAD_L7
+        ID_EGOV_RPM_R8
+        ID_EGOV_LOAD_L8
+        ID_EGOV_RPM_R9
+        ID_EGOV_LOAD_L9
+        ID_EGOV_RPM_R10
+        ID_EGOV_LOAD_L10
+        ID_EGOV_RPM_R11
+        ID_EGOV_LOAD_L11
+
+        ID_EGOV_SET_POINT_SELECTION
+        ID_EGOV_PERCENT_DROOP
+
+        ID_EGOV_SET_SPEED
+        ID_EGOV_GEN_KP
+        ID_EGOV_GEN_KI
+        ID_EGOV_GEN_KD
+
+        ID_EGOV_GEN_DITHER
+
+        ID_EGOV_GEN_GAIN_SCHEDULE
+
+        ID_EGOV_GEN_LOADING_FAC
+        ID_EGOV_GEN_UNLOADING_FAC
+
+        ID_EGOV_ENG_SET_SPEED
+        ID_EGOV_ENG_KP
+        ID_EGOV_ENG_KI
+        ID_EGOV_ENG_KD
+
+        ID_EGOV_ENG_DITHER
+
+        ID_EGOV_ENG_GAIN_SCHEDULE
+
+        ID_EGOV_ENG_LOADING_FAC
+        ID_EGOV_ENG_UNLOADING_FAC
+
+        ID_EGOV_CRANK_BOOST
+        ID_EGOV_INIT_LOW_SPEED_DELAY
+        ID_EGOV_INIT_LOW_SPEED
+        ID_EGOV_RPM_PID_ON
+        ID_EGOV_RAMP_UP_TIME
+        ID_EGOV_PID_ON_TIME
+
+        ''' <summary>
+        ''' This is the last member, value 528. Anything sized or looped by the highest member
+        ''' changes when members are added after it.
+        ''' </summary>
+        ID_EGOV_RUNNING_STEPS
+
+    End Enum
+
+#End Region
+
+End Module

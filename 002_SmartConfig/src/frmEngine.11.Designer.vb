@@ -1,0 +1,56 @@
+Partial Class frmEngine
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chEngHighLvlShut As System.Windows.Forms.CheckBox
+    Friend WithEvents lblEngHighLvlShut As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents udEngTargetSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEngSourceAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEngTargetSpeed As System.Windows.Forms.Label
+    Friend WithEvents lblEngSourceAddress As System.Windows.Forms.Label
+    Friend WithEvents ttEngine1 As System.Windows.Forms.ToolTip
+    Friend WithEvents tpEngNewEngCntrlUnit As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbEngNewMalfunLamp As System.Windows.Forms.GroupBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents udEngNewMalfunDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbEngNewMalfunActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbEngNewMalfunAct As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEngNewMalfunDelay As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewMalfunActiv As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewMalfunAct As System.Windows.Forms.Label
+    Friend WithEvents gbEngNewProtectLamp As System.Windows.Forms.GroupBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents udEngNewProtectDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbEngNewProtectActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbEngNewProtectAct As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEngNewProtectDelay As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewProtectActiv As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewProtectAct As System.Windows.Forms.Label
+    Friend WithEvents gbEngNewRedLamp As System.Windows.Forms.GroupBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents udEngNewRedDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbEngNewRedActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbEngNewRedAct As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEngNewRedDelay As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewRedActiv As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewRedAct As System.Windows.Forms.Label
+    Friend WithEvents gbEngNewAmberLamp As System.Windows.Forms.GroupBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents udEngNewAmberDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbEngNewAmberActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbEngNewAmberAct As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEngNewAmberDelay As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewAmberActiv As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewAmberAct As System.Windows.Forms.Label
+    Friend WithEvents gbEngNewComSetup As System.Windows.Forms.GroupBox
+    Friend WithEvents udEngNewEngSGCAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEngNewEngECUAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEngNewEngECUAddress As System.Windows.Forms.Label
+    Friend WithEvents lblEngNewEngSGCAddress As System.Windows.Forms.Label
+    Friend WithEvents gbEngNewECUCommFail As System.Windows.Forms.GroupBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents udEngNewComFailActivDelay As System.Windows.Forms.NumericUpDown
+End Class

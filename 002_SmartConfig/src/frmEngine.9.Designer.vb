@@ -1,0 +1,55 @@
+Partial Class frmEngine
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents trOvrSpdLmit2 As System.Windows.Forms.TrackBar
+    Friend WithEvents lbOSShutDelay As System.Windows.Forms.Label
+    Friend WithEvents trOSShutDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents lblHealthySpdThresh As System.Windows.Forms.Label
+    Friend WithEvents udHealthySpdThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udOvrSpdLmit2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udOSShutDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chChargAlter As System.Windows.Forms.CheckBox
+    Friend WithEvents lblChargAlter As System.Windows.Forms.Label
+    Friend WithEvents trEngMinAlterVolt As System.Windows.Forms.TrackBar
+    Friend WithEvents udEngMinAlterVolt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEngMinAlterVolt As System.Windows.Forms.Label
+    Friend WithEvents lblEngMinAlterVoltUnit As System.Windows.Forms.Label
+    Friend WithEvents tpEngCntrlUnit As System.Windows.Forms.TabPage
+    Friend WithEvents pEngContrlUnit As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents gbEngECU As System.Windows.Forms.GroupBox
+    Friend WithEvents lblEngSpeedFrmECU As System.Windows.Forms.Label
+    Friend WithEvents chEngStopCmdToECU As System.Windows.Forms.CheckBox
+    Friend WithEvents chEngSpeedFrmECU As System.Windows.Forms.CheckBox
+    Friend WithEvents lblEngCoolTempFrmECU As System.Windows.Forms.Label
+    Friend WithEvents lblEngStopCmdToECU As System.Windows.Forms.Label
+    Friend WithEvents chEngCoolTempFrmECU As System.Windows.Forms.CheckBox
+    Friend WithEvents chEngOilPressFrmECU As System.Windows.Forms.CheckBox
+    Friend WithEvents chEngStrtCmdToECU As System.Windows.Forms.CheckBox
+    Friend WithEvents lblEngOilPressFrmECU As System.Windows.Forms.Label
+    Friend WithEvents lblEngRunHrsFrmECU As System.Windows.Forms.Label
+    Friend WithEvents lblEngStrtCmdToECU As System.Windows.Forms.Label
+    Friend WithEvents chEngRunHrsFrmECU As System.Windows.Forms.CheckBox
+    Friend WithEvents lblEngBatVoltFrmECU As System.Windows.Forms.Label
+    Friend WithEvents chEngPreheatCmdToECU As System.Windows.Forms.CheckBox
+    Friend WithEvents chEngBatVoltFrmECU As System.Windows.Forms.CheckBox
+    Friend WithEvents lblEngPreheatCmdToECU As System.Windows.Forms.Label
+    Friend WithEvents gbEngComm As System.Windows.Forms.GroupBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents udEngCommActivDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbEngCommActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbEngCommAct As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEngCommActivDelay As System.Windows.Forms.Label
+    Friend WithEvents lblEngCommActiv As System.Windows.Forms.Label
+    Friend WithEvents lblEngCommAct As System.Windows.Forms.Label
+    Friend WithEvents cbEngType As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEngType As System.Windows.Forms.Label
+    Friend WithEvents gbECUProtect As System.Windows.Forms.GroupBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents udEngProActivDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbEngProActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents cbEngProAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEngProActivDelay As System.Windows.Forms.Label
+    Friend WithEvents lblEngProActiv As System.Windows.Forms.Label
+    Friend WithEvents lblEngProAction As System.Windows.Forms.Label
+End Class

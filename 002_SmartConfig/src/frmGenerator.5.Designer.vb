@@ -1,0 +1,57 @@
+Partial Class frmGenerator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tcGenrator As System.Windows.Forms.TabControl
+    Friend WithEvents tpGenAltConfig As System.Windows.Forms.TabPage
+    Friend WithEvents tpGenVoltMon As System.Windows.Forms.TabPage
+    Friend WithEvents tpGenFreqMon As System.Windows.Forms.TabPage
+    Friend WithEvents tpGenCurrMon As System.Windows.Forms.TabPage
+    Friend WithEvents tpGenLoadMon As System.Windows.Forms.TabPage
+    Friend WithEvents pAltConfig As System.Windows.Forms.Panel
+    Friend WithEvents trLoadFreq As System.Windows.Forms.TrackBar
+    Friend WithEvents trLoadVolt As System.Windows.Forms.TrackBar
+    Friend WithEvents cbDGPhaseRotAct As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDGPhaseRot As System.Windows.Forms.Label
+    Friend WithEvents cbDGPhaseSeq As System.Windows.Forms.ComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents lbMinHVolUnit As System.Windows.Forms.Label
+    Friend WithEvents udLoadFreq As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udLoadVolt As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbMinHealthyVolt As System.Windows.Forms.Label
+    Friend WithEvents lbMinHealthyFreq As System.Windows.Forms.Label
+    Friend WithEvents cbACSys As System.Windows.Forms.ComboBox
+    Friend WithEvents lbACSys As System.Windows.Forms.Label
+    Friend WithEvents cbPoles As System.Windows.Forms.ComboBox
+    Friend WithEvents lbPoles As System.Windows.Forms.Label
+    Friend WithEvents rbAltFitNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAltFitYes As System.Windows.Forms.RadioButton
+    Friend WithEvents lbAltFit As System.Windows.Forms.Label
+    Friend WithEvents lbAltConfig As System.Windows.Forms.Label
+    Friend WithEvents pVoltMon As System.Windows.Forms.Panel
+    Friend WithEvents lbOVolWarnUnit As System.Windows.Forms.Label
+    Friend WithEvents lbOVolShutUnit As System.Windows.Forms.Label
+    Friend WithEvents lbUVolWarnUnit As System.Windows.Forms.Label
+    Friend WithEvents lbUVolShutUnit As System.Windows.Forms.Label
+    Friend WithEvents trOVWarTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udOVWarTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbOVWarTh As System.Windows.Forms.Label
+    Friend WithEvents chOVWar As System.Windows.Forms.CheckBox
+    Friend WithEvents lbOVWar As System.Windows.Forms.Label
+    Friend WithEvents trOVShutTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udOVShutTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbOVShutTh As System.Windows.Forms.Label
+    Friend WithEvents chOVShut As System.Windows.Forms.CheckBox
+    Friend WithEvents lbOVShut As System.Windows.Forms.Label
+    Friend WithEvents trUVWarTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udUVWarTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbUVWarTh As System.Windows.Forms.Label
+    Friend WithEvents chUVWar As System.Windows.Forms.CheckBox
+    Friend WithEvents lbUVWar As System.Windows.Forms.Label
+    Friend WithEvents trUVShutTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udUVShutTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbUVShutTh As System.Windows.Forms.Label
+    Friend WithEvents chUVShut As System.Windows.Forms.CheckBox
+    Friend WithEvents lbUVShut As System.Windows.Forms.Label
+    Friend WithEvents lbVoltMon As System.Windows.Forms.Label
+    Friend WithEvents pLoadMon As System.Windows.Forms.Panel
+End Class

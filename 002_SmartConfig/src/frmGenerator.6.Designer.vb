@@ -1,0 +1,60 @@
+Partial Class frmGenerator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents cbOLAction As System.Windows.Forms.ComboBox
+    Friend WithEvents trOLDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents udOLDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lbOLDelay As System.Windows.Forms.Label
+    Friend WithEvents trLoadMonTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udLoadMonTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbLoadMonTh As System.Windows.Forms.Label
+    Friend WithEvents trGenRate As System.Windows.Forms.TrackBar
+    Friend WithEvents udGenRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbGenRate As System.Windows.Forms.Label
+    Friend WithEvents lbLoadMon As System.Windows.Forms.Label
+    Friend WithEvents pCurrMon As System.Windows.Forms.Panel
+    Friend WithEvents trFLRate As System.Windows.Forms.TrackBar
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents udFLRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbFLRate As System.Windows.Forms.Label
+    Friend WithEvents trCTPri As System.Windows.Forms.TrackBar
+    Friend WithEvents udCTPri As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbCTPri As System.Windows.Forms.Label
+    Friend WithEvents lbCurrMon As System.Windows.Forms.Label
+    Friend WithEvents pFreqMon As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents trOFWarTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udOFWarTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbOFWarTh As System.Windows.Forms.Label
+    Friend WithEvents chOFWar As System.Windows.Forms.CheckBox
+    Friend WithEvents lbOFWar As System.Windows.Forms.Label
+    Friend WithEvents trOFShutTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udOFShutTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbOFShutTh As System.Windows.Forms.Label
+    Friend WithEvents chOFShut As System.Windows.Forms.CheckBox
+    Friend WithEvents lbOFShut As System.Windows.Forms.Label
+    Friend WithEvents trUFWarTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udUFWarTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbUFWarTh As System.Windows.Forms.Label
+    Friend WithEvents chUFWar As System.Windows.Forms.CheckBox
+    Friend WithEvents lbUFWar As System.Windows.Forms.Label
+    Friend WithEvents trUFShutTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udUFShutTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbUFShutTh As System.Windows.Forms.Label
+    Friend WithEvents chUFShut As System.Windows.Forms.CheckBox
+    Friend WithEvents lbUFShut As System.Windows.Forms.Label
+    Friend WithEvents lbFreqMon As System.Windows.Forms.Label
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+
+End Class

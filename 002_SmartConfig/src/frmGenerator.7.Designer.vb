@@ -1,0 +1,54 @@
+Partial Class frmGenerator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents tpGenConfig As System.Windows.Forms.TabPage
+    Friend WithEvents pEGGenConfig As System.Windows.Forms.Panel
+    Friend WithEvents lblEcoGenRatingUnit As System.Windows.Forms.Label
+    Friend WithEvents udEcoGenRating As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEcoGenRating As System.Windows.Forms.Label
+    Friend WithEvents trEcoCTPrim As System.Windows.Forms.TrackBar
+    Friend WithEvents udEcoCTPrim As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEcoCTPrim As System.Windows.Forms.Label
+    Friend WithEvents EcoCTPrimUnit As System.Windows.Forms.Label
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents cbEcoAcSys As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEcoAcSys As System.Windows.Forms.Label
+    Friend WithEvents cbEcoPoles As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEcoPoles As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents chAltPhRevDetection As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ttGenerator As System.Windows.Forms.ToolTip
+    Friend WithEvents cbLMAutoLoadTfr As System.Windows.Forms.CheckBox
+    Friend WithEvents lblLMAutoLoadTfr As System.Windows.Forms.Label
+    Friend WithEvents lblExtOLTripThreshUnit As System.Windows.Forms.Label
+    Friend WithEvents trExtOLTripThresh As System.Windows.Forms.TrackBar
+    Friend WithEvents udExtOLTripThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblExtOLTripThresh As System.Windows.Forms.Label
+    Friend WithEvents chExtOLTripEn As System.Windows.Forms.CheckBox
+    Friend WithEvents lblExtOLTripEn As System.Windows.Forms.Label
+    Friend WithEvents trLoadUnbalDelay1 As System.Windows.Forms.TrackBar
+    Friend WithEvents udLoadUnbalDelay1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trLoadUnbalTh1 As System.Windows.Forms.TrackBar
+    Friend WithEvents udLoadUnbalTh1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbLoadUnbalAction1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lbLoadUnbalTh1Unit As System.Windows.Forms.Label
+    Friend WithEvents lblLoadUnbalDelay1Unit As System.Windows.Forms.Label
+    Friend WithEvents lbLoadUnbalTh1 As System.Windows.Forms.Label
+    Friend WithEvents lbLoadUnbalAction1 As System.Windows.Forms.Label
+    Friend WithEvents lblLoadUnbalDelay1 As System.Windows.Forms.Label
+    Friend WithEvents tpEarthCurrMon As System.Windows.Forms.TabPage
+    Friend WithEvents pEarthCurrMon As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents cbECMCurrActn As System.Windows.Forms.ComboBox
+    Friend WithEvents trECMCurrDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents udECMCurrDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblECMCurrActn As System.Windows.Forms.Label
+    Friend WithEvents lblECMCurrDelay As System.Windows.Forms.Label
+    Friend WithEvents trECMCurrThresh As System.Windows.Forms.TrackBar
+    Friend WithEvents udECMCurrThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblECMCurrThresh As System.Windows.Forms.Label
+    Friend WithEvents trEarthRatio As System.Windows.Forms.TrackBar
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmGenerator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents udEarthRatio As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEarthRatio As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents lblECMCurrThreshUnit As System.Windows.Forms.Label
+    Friend WithEvents lblECMCurrDelayUnit As System.Windows.Forms.Label
+    Friend WithEvents udEcoOCRating As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEcoOCUnit As System.Windows.Forms.Label
+    Friend WithEvents trEcoOCRating As System.Windows.Forms.TrackBar
+    Friend WithEvents lblEcoOCRating As System.Windows.Forms.Label
+    Friend WithEvents pFanCurrentMon As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents cbFanHighAction As System.Windows.Forms.ComboBox
+    Friend WithEvents trFanCurrDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents udFanCurrDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblFanHighAction As System.Windows.Forms.Label
+    Friend WithEvents lblFanCurrDelay As System.Windows.Forms.Label
+    Friend WithEvents trFanHighThreshold As System.Windows.Forms.TrackBar
+    Friend WithEvents udFanHighThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblFanHighThreshold As System.Windows.Forms.Label
+    Friend WithEvents trFanCtRatio As System.Windows.Forms.TrackBar
+    Friend WithEvents udFanCtRatio As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblFanCtRatio As System.Windows.Forms.Label
+    Friend WithEvents lbEarthFanCurrMon As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents cbFanLowAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFanLowAction As System.Windows.Forms.Label
+    Friend WithEvents trFanLowThreshold As System.Windows.Forms.TrackBar
+    Friend WithEvents udFanLowThreshold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblFanLowThreshold As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents chAltWaveDetection As System.Windows.Forms.CheckBox
+    Friend WithEvents lblAltWaveDetection As System.Windows.Forms.Label
+    Friend WithEvents chFanCurrMonEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents lblFanCurrMonEnable As System.Windows.Forms.Label
+    Friend WithEvents cpFanEarthCurrentMonitoring As System.Windows.Forms.Panel
+    Friend WithEvents cbFanEarthCurrentMonitoring As System.Windows.Forms.ComboBox
+    Friend WithEvents cpFanEarthCTRatio As System.Windows.Forms.Panel
+    Friend WithEvents cpFanEarthHighCurrThreshold As System.Windows.Forms.Panel
+    Friend WithEvents cpFanEarthHighCurrentAction As System.Windows.Forms.Panel
+    Friend WithEvents cpFanEarthLowCurrentThreshold As System.Windows.Forms.Panel
+    Friend WithEvents cpFanEarthLowCurrentAction As System.Windows.Forms.Panel
+    Friend WithEvents cpFanEarthCurrentDelay As System.Windows.Forms.Panel
+    Friend WithEvents pBAndSParameter As System.Windows.Forms.Panel
+    Friend WithEvents trNominalFreq As System.Windows.Forms.TrackBar
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents udNominalFreq As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lNominalFreq As System.Windows.Forms.Label
+    Friend WithEvents trNominalVoltage As System.Windows.Forms.TrackBar
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents udNominalVoltage As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lNominalVoltage As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmGenerator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pCM As System.Windows.Forms.Panel
+    Friend WithEvents pEngCTcorrectn As System.Windows.Forms.Panel
+    Friend WithEvents udCTCalibFac As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trCTCalibFac As System.Windows.Forms.TrackBar
+    Friend WithEvents lblCTCalibFac As System.Windows.Forms.Label
+    Friend WithEvents lbOCDelay As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lbOCTh As System.Windows.Forms.Label
+    Friend WithEvents udOCTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trOCTh As System.Windows.Forms.TrackBar
+    Friend WithEvents trLoadUnbalDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents udOCDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udLoadUnbalDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trOCDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents trLoadUnbalTh As System.Windows.Forms.TrackBar
+    Friend WithEvents cbOCAction As System.Windows.Forms.ComboBox
+    Friend WithEvents udLoadUnbalTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbOCAction As System.Windows.Forms.Label
+    Friend WithEvents cbLoadUnbalAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lbLoadUnbalThUnit As System.Windows.Forms.Label
+    Friend WithEvents lbLoadUnbalDelayUnit As System.Windows.Forms.Label
+    Friend WithEvents cbCTLoc As System.Windows.Forms.ComboBox
+    Friend WithEvents lbLoadUnbalTh As System.Windows.Forms.Label
+    Friend WithEvents lbLoadUnbalAction As System.Windows.Forms.Label
+    Friend WithEvents lbLoadUnbalDelay As System.Windows.Forms.Label
+    Friend WithEvents lbCTLoc As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents pCTLocation As System.Windows.Forms.Panel
+    Friend WithEvents lblCTLocation As System.Windows.Forms.Label
+    Friend WithEvents cbCTLocation As System.Windows.Forms.ComboBox
+    Friend WithEvents UnbalancedLoad As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents trLoadUnbalActThresh As System.Windows.Forms.TrackBar
+    Friend WithEvents udLoadUnbalActThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblLoadUnbalActThresh As System.Windows.Forms.Label
+    Friend WithEvents pFullLoadRating As System.Windows.Forms.Panel
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents trUnbalLoadActThresh11 As System.Windows.Forms.TrackBar
+    Friend WithEvents udUnbalLoadActThresh11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblUnbalLoadActThresh11 As System.Windows.Forms.Label
+    Friend WithEvents trLoadUnbalDelay11 As System.Windows.Forms.TrackBar
+    Friend WithEvents udLoadUnbalDelay11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trLoadUnbalTh11 As System.Windows.Forms.TrackBar
+    Friend WithEvents udLoadUnbalTh11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbLoadUnbalAction11 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents lblLoadUnbalAction11 As System.Windows.Forms.Label
+    Friend WithEvents lblLoadUnbalDelay11 As System.Windows.Forms.Label
+End Class

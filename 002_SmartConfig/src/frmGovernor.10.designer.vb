@@ -1,0 +1,57 @@
+Partial Class frmGovernor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pGovEngStrtStrtgy As System.Windows.Forms.Panel
+    Friend WithEvents lblInitFixPostn As System.Windows.Forms.Label
+    Friend WithEvents trInitFixPostn As System.Windows.Forms.TrackBar
+    Friend WithEvents udInitFixPostn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cpInitFixPosition As System.Windows.Forms.Panel
+    Friend WithEvents cpPIDOnTime As System.Windows.Forms.Panel
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents trPIDOnTime As System.Windows.Forms.TrackBar
+    Friend WithEvents udPIDOnTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblPIDOnTime As System.Windows.Forms.Label
+    Friend WithEvents flpVariableSpeed As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents cpRecoveryMode As System.Windows.Forms.Panel
+    Friend WithEvents cpRecoveryTime As System.Windows.Forms.Panel
+    Friend WithEvents cpLowVoltRecovery As System.Windows.Forms.Panel
+    Friend WithEvents cpLowLoadEntryLimit As System.Windows.Forms.Panel
+    Friend WithEvents cpLowLoadExitLimit As System.Windows.Forms.Panel
+    Friend WithEvents cpInitialIdleTime As System.Windows.Forms.Panel
+    Friend WithEvents cpLowSaturationVoltage As System.Windows.Forms.Panel
+    Friend WithEvents cpStepUpRate As System.Windows.Forms.Panel
+    Friend WithEvents udEcoStepUpRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trEcoStepUpRate As System.Windows.Forms.TrackBar
+    Friend WithEvents lblEcoStepUpRateUnit As System.Windows.Forms.Label
+    Friend WithEvents lblEcoStepUpRate As System.Windows.Forms.Label
+    Friend WithEvents cpStepDownRate As System.Windows.Forms.Panel
+    Friend WithEvents trEcoStepDownRate As System.Windows.Forms.TrackBar
+    Friend WithEvents udEcoStepDownRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents pGeneral As System.Windows.Forms.Panel
+    Friend WithEvents pGovGenGCUtility As System.Windows.Forms.Panel
+    Friend WithEvents pGovGen98Handle As System.Windows.Forms.Panel
+    Friend WithEvents udStepUpRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trStepUpRate As System.Windows.Forms.TrackBar
+    Friend WithEvents trStepDownRate As System.Windows.Forms.TrackBar
+    Friend WithEvents lblStepDownRate As System.Windows.Forms.Label
+    Friend WithEvents lblEcoSetSpeedUnit As System.Windows.Forms.Label
+    Friend WithEvents udStepDownRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblStepUpRate As System.Windows.Forms.Label
+    Friend WithEvents trEcoSetSpeed As System.Windows.Forms.TrackBar
+    Friend WithEvents lblStepUpRateUnit As System.Windows.Forms.Label
+    Friend WithEvents lblStepDownRateUnit As System.Windows.Forms.Label
+    Friend WithEvents udEcoSetSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEcoSetSpeed As System.Windows.Forms.Label
+    Friend WithEvents lbDroop As System.Windows.Forms.Label
+    Friend WithEvents trCrankBoost As System.Windows.Forms.TrackBar
+    Friend WithEvents chEcoVarSpeed As System.Windows.Forms.CheckBox
+    Friend WithEvents udDroop As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbCrankBoost As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents udCrankBoost As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEcoVarSpeed As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+End Class

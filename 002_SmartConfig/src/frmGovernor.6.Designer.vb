@@ -1,0 +1,57 @@
+Partial Class frmGovernor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tcGovernor As System.Windows.Forms.TabControl
+    Friend WithEvents tpGovGen As System.Windows.Forms.TabPage
+    Friend WithEvents tpGovGenPID As System.Windows.Forms.TabPage
+    Friend WithEvents tpGovEngPID As System.Windows.Forms.TabPage
+    Friend WithEvents pGenGains As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents trGenSetSpeed As System.Windows.Forms.TrackBar
+    Friend WithEvents udGenSetSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbGenGains As System.Windows.Forms.Label
+    Friend WithEvents lbGenSetSpeed As System.Windows.Forms.Label
+    Friend WithEvents pEngGains As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents trEngSetSpeed As System.Windows.Forms.TrackBar
+    Friend WithEvents udEngSetSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEngGains As System.Windows.Forms.Label
+    Friend WithEvents lbEngSetSpeed As System.Windows.Forms.Label
+    Friend WithEvents trEngUnloadFact As System.Windows.Forms.TrackBar
+    Friend WithEvents lbEngPIDKp As System.Windows.Forms.Label
+    Friend WithEvents udEngUnloadFact As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEngPIDKp As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEngUnloadFact As System.Windows.Forms.Label
+    Friend WithEvents trEngPIDKp As System.Windows.Forms.TrackBar
+    Friend WithEvents trEngLoadFact As System.Windows.Forms.TrackBar
+    Friend WithEvents lbEngPIDKd As System.Windows.Forms.Label
+    Friend WithEvents udEngLoadFact As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEngPIDKd As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEngLoadFact As System.Windows.Forms.Label
+    Friend WithEvents trEngPIDKd As System.Windows.Forms.TrackBar
+    Friend WithEvents trEngGSTrigger As System.Windows.Forms.TrackBar
+    Friend WithEvents lbEngPIDKi As System.Windows.Forms.Label
+    Friend WithEvents udEngGSTrigger As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEngPIDKi As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEngGSTrigger As System.Windows.Forms.Label
+    Friend WithEvents trEngPIDKi As System.Windows.Forms.TrackBar
+    Friend WithEvents trEngDither As System.Windows.Forms.TrackBar
+    Friend WithEvents lbEngDither As System.Windows.Forms.Label
+    Friend WithEvents udEngDither As System.Windows.Forms.NumericUpDown
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents pEGR As System.Windows.Forms.Panel
+    Friend WithEvents udEGRTempCutOff As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEGRLoadCutOffHigh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEGRLoadCutOffLow As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udEGRTrasnientOffTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEGRTempCutOff As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents udEGRTransientRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEGRLoadCutOffLow As System.Windows.Forms.Label
+    Friend WithEvents lbEGR As System.Windows.Forms.Label
+    Friend WithEvents lbEGRInitialOffTime As System.Windows.Forms.Label
+    Friend WithEvents udEGRInitialOffTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbEGRLoadCutOffHigh As System.Windows.Forms.Label
+    Friend WithEvents lbEGRTrasnientOffTime As System.Windows.Forms.Label
+End Class

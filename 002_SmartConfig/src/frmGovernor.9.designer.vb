@@ -1,0 +1,57 @@
+Partial Class frmGovernor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents udGenGSTrigger As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udGenPIDKi As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbGenGSTrigger As System.Windows.Forms.Label
+    Friend WithEvents trGenPIDKi As System.Windows.Forms.TrackBar
+    Friend WithEvents trGenDither As System.Windows.Forms.TrackBar
+    Friend WithEvents lbGenDither As System.Windows.Forms.Label
+    Friend WithEvents udGenDither As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tpGovStartStop As System.Windows.Forms.TabPage
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents trRunSteps As System.Windows.Forms.TrackBar
+    Friend WithEvents udRunSteps As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblRunSteps As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents tpEngStartStrategy As System.Windows.Forms.TabPage
+    Friend WithEvents pEngStrtStrtgy As System.Windows.Forms.Panel
+    Friend WithEvents udCrankBoost1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents trCrankBoost1 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblRampUpTimeUnit As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents lblInitLowSpdUnit As System.Windows.Forms.Label
+    Friend WithEvents lblInitLowSpdDelayUnit As System.Windows.Forms.Label
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents lblPidTrigSpd As System.Windows.Forms.Label
+    Friend WithEvents lblInitLowSpd As System.Windows.Forms.Label
+    Friend WithEvents lblInitLowSpdDelay As System.Windows.Forms.Label
+    Friend WithEvents udInitLowSpdDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trInitLowSpdDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents trRampUpTime As System.Windows.Forms.TrackBar
+    Friend WithEvents udRampUpTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trPidTrigSpd As System.Windows.Forms.TrackBar
+    Friend WithEvents trInitLowSpd As System.Windows.Forms.TrackBar
+    Friend WithEvents lblRampUpTime As System.Windows.Forms.Label
+    Friend WithEvents udPidTrigSpd As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udInitLowSpd As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pGenEgovEcono As System.Windows.Forms.Panel
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents udDroop1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents cbSetSpeedSel1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents lblSpdBiasNote1 As System.Windows.Forms.Label
+    Friend WithEvents lblDroopNote As System.Windows.Forms.Label
+    Friend WithEvents ttGov As System.Windows.Forms.ToolTip
+End Class

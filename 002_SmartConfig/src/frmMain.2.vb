@@ -1,0 +1,6 @@
+Imports System.Drawing.Printing
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+End Class

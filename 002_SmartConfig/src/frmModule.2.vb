@@ -1,0 +1,4 @@
+Partial Public Class frmModule
+    Inherits System.Windows.Forms.Form
+
+End Class

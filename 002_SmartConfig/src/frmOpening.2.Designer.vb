@@ -1,0 +1,49 @@
+Partial Class frmOpening
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents gpbNewConfig As System.Windows.Forms.GroupBox
+    Friend WithEvents gpbOpenConfig As System.Windows.Forms.GroupBox
+    Friend WithEvents btExistingConfig As System.Windows.Forms.Button
+    Friend WithEvents ofdExisting As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ms1xSeries As System.Windows.Forms.MenuStrip
+    Friend WithEvents GCSeriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R10ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R10ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2111R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EGSeriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EG1298ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EG1299R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2112R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2100R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LTSeriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LT500ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2599R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC711ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EG1299R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EG1299R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ATSeriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AT1000ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XSeriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500R10ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500R20ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC711R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC711R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XSeriesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R10ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmOpening
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GC1100R40ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R10ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R10ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R40ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2111ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2111R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2100R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2100R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2112ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2112R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2200ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2200R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2300ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2300R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2400ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2400R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2500ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2500R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2599ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2599R10ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2600ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2600R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2699ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2699R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AT1000R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2111ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2111R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2111R20ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1XSeriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC5XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC11XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC12XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1202ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1203ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2XSeriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC21XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC22XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2200ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC23XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2300ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC24XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2400ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC25XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2500ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

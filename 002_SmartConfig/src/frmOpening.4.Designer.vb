@@ -1,0 +1,51 @@
+Partial Class frmOpening
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GC26XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2600ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2112ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC6XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC600ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC7XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC700ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC9XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC900ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1211ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC8XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC800ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnCloseApplication As System.Windows.Forms.PictureBox
+    Friend WithEvents lblVersionInfo As System.Windows.Forms.Label
+    Friend WithEvents GC2399ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2500R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2699ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC10XXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1031ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC2100RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500R10ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC500R20ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC600R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC700R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC711ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC711R10ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC711R20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC800R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC811ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC811R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC900R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC901ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC901R10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R10ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R20ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R30ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R40ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1100R50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R10ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R20ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R30ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R40ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1200R50ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1202R1R7ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1202R20ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GC1202R80ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

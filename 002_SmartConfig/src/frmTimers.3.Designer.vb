@@ -1,0 +1,53 @@
+Partial Class frmTimers
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents udEcoStopHold As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblEcoStopHold As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents udEcoDeepSleep As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents trEcoDeepSleep As System.Windows.Forms.TrackBar
+    Friend WithEvents lblEcoDeepSleep As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents trEcoMonOn As System.Windows.Forms.TrackBar
+    Friend WithEvents udEcoMonOn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ttTimer As System.Windows.Forms.ToolTip
+    Friend WithEvents trStartDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents udStartDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbStartDelay As System.Windows.Forms.Label
+    Friend WithEvents lbStartDelayUnit As System.Windows.Forms.Label
+    Friend WithEvents pMonitoring As System.Windows.Forms.Panel
+    Friend WithEvents pWarmUpDelay As System.Windows.Forms.Panel
+    Friend WithEvents lbWarmUpDelay As System.Windows.Forms.Label
+    Friend WithEvents lbWarmUpDelayUnit As System.Windows.Forms.Label
+    Friend WithEvents udWarmUpDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trWarmUpDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents pGenAltDetDelay As System.Windows.Forms.Panel
+    Friend WithEvents lbGenTrans As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents udGenTrans As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trGenTrans As System.Windows.Forms.TrackBar
+    Friend WithEvents lbMainsTrans As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents trReturnDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents udReturnDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbReturnDelay As System.Windows.Forms.Label
+    Friend WithEvents trMainsTrans As System.Windows.Forms.TrackBar
+    Friend WithEvents trMonOn As System.Windows.Forms.TrackBar
+    Friend WithEvents udMainsTrans As System.Windows.Forms.NumericUpDown
+    Friend WithEvents udMonOn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents c As System.Windows.Forms.Label
+    Friend WithEvents lbMonitoring As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents pGenRestOfBasic As System.Windows.Forms.Panel
+    Friend WithEvents pNoLoadTransfer As System.Windows.Forms.Panel
+    Friend WithEvents pAudTim As System.Windows.Forms.Panel
+    Friend WithEvents lbPageDisplay As System.Windows.Forms.Label
+    Friend WithEvents lbPowerSave As System.Windows.Forms.Label
+    Friend WithEvents udPowerSave As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trPowerSave As System.Windows.Forms.TrackBar
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+End Class

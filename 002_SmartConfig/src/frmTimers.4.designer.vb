@@ -1,0 +1,53 @@
+Partial Class frmTimers
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents udPageDisplay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents trPageDisplay As System.Windows.Forms.TrackBar
+    Friend WithEvents lblDeepSleepUnit As System.Windows.Forms.Label
+    Friend WithEvents lbDeepSleepTmr As System.Windows.Forms.Label
+    Friend WithEvents trDeepSleep As System.Windows.Forms.TrackBar
+    Friend WithEvents udDeepSleep As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lbCoolTime As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents udCoolTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trCoolTime As System.Windows.Forms.TrackBar
+    Friend WithEvents lbStopSol As System.Windows.Forms.Label
+    Friend WithEvents udStopSol As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trStopSol As System.Windows.Forms.TrackBar
+    Friend WithEvents lbFailStop As System.Windows.Forms.Label
+    Friend WithEvents udFailStop As System.Windows.Forms.NumericUpDown
+    Friend WithEvents trFailStop As System.Windows.Forms.TrackBar
+    Friend WithEvents trTransTime As System.Windows.Forms.TrackBar
+    Friend WithEvents lbTransTime As System.Windows.Forms.Label
+    Friend WithEvents udTransTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pTestTimeOnly As System.Windows.Forms.Panel
+    Friend WithEvents lblTestMode As System.Windows.Forms.Label
+    Friend WithEvents lblTestModeUnit As System.Windows.Forms.Label
+    Friend WithEvents trTestMode As System.Windows.Forms.TrackBar
+    Friend WithEvents udTestMode As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pModuleTimers As System.Windows.Forms.Panel
+    Friend WithEvents tablayoutGeneral As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents tr6ModuleTimers As System.Windows.Forms.TrackBar
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents ud6ModuleTimers As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents lbl5ModuleTimers As System.Windows.Forms.Label
+    Friend WithEvents tr5ModuleTimers As System.Windows.Forms.TrackBar
+    Friend WithEvents lbl5ModuleTimersUnit As System.Windows.Forms.Label
+    Friend WithEvents ud5ModuleTimers As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents tr4ModuleTimers As System.Windows.Forms.TrackBar
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents ud4ModuleTimers As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ptimer3 As System.Windows.Forms.Panel
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents tr3ModuleTimers As System.Windows.Forms.TrackBar
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,17 @@
+using System.Data;
+
+namespace Cyberex.View
+{
+    /// <summary>
+    /// Fills the device information display from the given table.
+    /// </summary>
+    public interface IDeviceInfoView
+    {
+        #region Methods
+
+        // Methods
+        void GetDeviceInfo(DataTable GetInfo);
+
+        #endregion Methods
+    }
+}

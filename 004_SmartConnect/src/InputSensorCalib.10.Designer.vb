@@ -1,0 +1,55 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cbDIHAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIHActiv As System.Windows.Forms.Label
+    Friend WithEvents lbDIHDelay As System.Windows.Forms.Label
+    Friend WithEvents cbDIHPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIHAction As System.Windows.Forms.Label
+    Friend WithEvents lbDIHPol As System.Windows.Forms.Label
+    Friend WithEvents cbDIHSource As System.Windows.Forms.ComboBox
+    Friend WithEvents cbFSSensors As System.Windows.Forms.ComboBox
+    Friend WithEvents pAIA As System.Windows.Forms.Panel
+    Friend WithEvents tbDIFName As System.Windows.Forms.TextBox
+    Friend WithEvents lbDIFName As System.Windows.Forms.Label
+    Friend WithEvents cbLOPSensors As System.Windows.Forms.ComboBox
+    Friend WithEvents udDIFDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbAnaLOPSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbAIASource As System.Windows.Forms.Label
+    Friend WithEvents cbDIFActiv As System.Windows.Forms.ComboBox
+    Friend WithEvents lbAIA As System.Windows.Forms.Label
+    Friend WithEvents lbDIFSource As System.Windows.Forms.Label
+    Friend WithEvents cbDIFAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIFActiv As System.Windows.Forms.Label
+    Friend WithEvents lbDIFDelay As System.Windows.Forms.Label
+    Friend WithEvents cbDIFPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents lbDIFAction As System.Windows.Forms.Label
+    Friend WithEvents lbDIFPol As System.Windows.Forms.Label
+    Friend WithEvents cbDIFSource As System.Windows.Forms.ComboBox
+    Friend WithEvents pAIB As System.Windows.Forms.Panel
+    Friend WithEvents tlAIB As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tbETy1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents tbETx2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETx10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbETy2 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbLOPy6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPy5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPy4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPy3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPy2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPy1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbLOPx2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents tbLOPx1 As System.Windows.Forms.TextBox
+    Friend WithEvents gbEngTemp As System.Windows.Forms.GroupBox
+    Friend WithEvents gbFuellvl As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents tpBTS As System.Windows.Forms.TabPage
+    Friend WithEvents pBTS As System.Windows.Forms.Panel
+    Friend WithEvents trUVThres As System.Windows.Forms.TrackBar
+    Friend WithEvents udBTSUVThresh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbBtsAction As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBtsAction As System.Windows.Forms.Label
+    Friend WithEvents lblBtsSource As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents lblBTSUVThresh As System.Windows.Forms.Label
+    Friend WithEvents cbBtsSource As System.Windows.Forms.ComboBox
+    Friend WithEvents gbSheltTmp As System.Windows.Forms.GroupBox
+    Friend WithEvents btnShltSave As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tbShlty1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class InputSensorCalib
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents tbShltx2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShltx10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbShlty10 As System.Windows.Forms.TextBox
+    Friend WithEvents cbShltSensors As System.Windows.Forms.ComboBox
+    Friend WithEvents pAuxInput As System.Windows.Forms.Panel
+    Friend WithEvents tbAIDName As System.Windows.Forms.TextBox
+    Friend WithEvents lbAIDName As System.Windows.Forms.Label
+    Friend WithEvents trAIDTh As System.Windows.Forms.TrackBar
+    Friend WithEvents udAIDTh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents udAIDDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cbAIDAction As System.Windows.Forms.ComboBox
+    Friend WithEvents cbAIDPolarity As System.Windows.Forms.ComboBox
+    Friend WithEvents cbAIDSource As System.Windows.Forms.ComboBox
+    Friend WithEvents lbAIDDelay As System.Windows.Forms.Label
+    Friend WithEvents lbAIDTh As System.Windows.Forms.Label
+    Friend WithEvents lbAIDAction As System.Windows.Forms.Label
+    Friend WithEvents lbAIDPol As System.Windows.Forms.Label
+    Friend WithEvents lbAIDSource As System.Windows.Forms.Label
+    Friend WithEvents lbAID As System.Windows.Forms.Label
+    Friend WithEvents lblFuelCktOpenAlarm As System.Windows.Forms.Label
+    Friend WithEvents chFuelCktOpenAlarm As System.Windows.Forms.CheckBox
+    Friend WithEvents pLOPDigInp As System.Windows.Forms.Panel
+    Friend WithEvents pLOPAna As System.Windows.Forms.Panel
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents pETDigIn As System.Windows.Forms.Panel
+    Friend WithEvents pETAna As System.Windows.Forms.Panel
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents pFLSDigIn As System.Windows.Forms.Panel
+    Friend WithEvents pFLS As System.Windows.Forms.Panel
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+End Class
