@@ -3,6 +3,12 @@ Partial Module M_1100_R4
 #Region "VARIABLES"
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_1_84 member (296 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_1_84(295, 11) As Integer
+
+    ''' <summary>
     ''' Members have no explicit values, so each index is the member's position counting from 0. The
     ''' device exchanges data by these indices, so inserting, removing or reordering a member shifts
     ''' every later index. Only appending after the last member keeps existing indices.

@@ -3,6 +3,12 @@ Partial Module M_1200_R4
 #Region "ENUMERATIONS"
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_1_24 member (296 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_1_24(295, 11) As Integer
+
+    ''' <summary>
     ''' Members have no explicit values, so each takes its position from zero: ID_POWER_ON_MODE is 0
     ''' and ID_MODBUS_PARITYBIT is 11. The tool reads and writes settings by these numbers, so
     ''' inserting, removing or reordering a member shifts every later number. Older numbers stay the

@@ -1,10 +1,4 @@
 Module M_EG1299__R2
-    ''' <summary>
-    ''' The row index is the parameter number. Column 0 receives the value to send, and column 5
-    ''' must already hold each scaled row's multiplier before FinaliseConfiguration_EG1299_R2
-    ''' runs.
-    ''' </summary>
-    Friend Parameter_array_EG1299_R2(,) As Integer
 
     ''' <summary>
     ''' Returns False on the first exception, such as an empty combo selection, unparsable text

@@ -92,7 +92,7 @@ Partial Module M_EG1299__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(52).Item(3) = CType(frmTimers.udEcoAutoExitConfig.Value * Parameter_array_EG1299_R2(52, 5), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(53).Item(3) = frmGenerator.cbEcoPoles.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(54).Item(3) = frmGenerator.cbEcoAcSys.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(55).Item(3) = CType(frmGenerator.udEcoCTPrim.Value * Parameter_array_2_0(55, 5), UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(55).Item(3) = CType(frmGenerator.udEcoCTPrim.Value * Parameter_array_EG1299_R2(55, 5), UInt16)
             'Genset
             frmMain.FileSavingDataSet.Tables(0).Rows(56).Item(3) = CType(frmGenerator.udGenRate.Value * Parameter_array_EG1299_R2(56, 5), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(57).Item(3) = frmGenerator.cbOLAction.SelectedIndex

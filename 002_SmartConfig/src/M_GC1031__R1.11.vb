@@ -5,6 +5,12 @@ Partial Module M_GC1031__R1
 #Region "   CONSTANTS / ENUMs"
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC1031_R1 member (330 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC1031_R1(329, 11) As Integer
+
+    ''' <summary>
     ''' Members have no explicit values, so VB numbers them from 0 upward in declaration order.
     ''' Inserting, removing or reordering any member shifts the value of every member after it.
     ''' </summary>

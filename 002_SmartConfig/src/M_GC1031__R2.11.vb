@@ -1,5 +1,11 @@
 Partial Module M_GC1031__R2
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC1031_R2 member (312 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC1031_R2(311, 11) As Integer
+
+    ''' <summary>
     ''' Members carry no explicit values, so each one takes its position counting from zero as an
     ''' Integer. Inserting, removing or reordering a member shifts the value of every member after
     ''' it, and anything that stores or exchanges these settings by number will then point at a

@@ -1,5 +1,11 @@
 Partial Module M_GC1031__R3
 
+    ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC1031_R3 member (309 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC1031_R3(308, 11) As Integer
+
     Enum ID_CALIB_DATA_GC1031_R3
         ID_POWER_ON_MODE = 0        '     CBHMI_Settings.asp Page
         ID_POWER_ON_LAMP_TEST = 1

@@ -1,6 +1,12 @@
 Partial Friend Module M_GC1031__R4
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC1031_R4 member (309 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC1031_R4(308, 11) As Integer
+
+    ''' <summary>
     ''' No member has an explicit value, so each takes its position counting from zero.
     ''' ID_POWER_ON_MODE is 0 and ID_DUMMY2 is 308, giving 309 members. Adding, removing or moving
     ''' any member changes the value of every member after it, so anything that stores or exchanges

@@ -1,6 +1,12 @@
 Partial Module M_GC1031__R5
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC1031_R5 member (315 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC1031_R5(314, 11) As Integer
+
+    ''' <summary>
     ''' Members take implicit values counting up from zero in declaration order, and the tool uses
     ''' these numbers to read and write settings. Inserting, removing or reordering a member shifts
     ''' every value after it.

@@ -7,6 +7,12 @@ Partial Module M_GC1031__R6
     '******************************************************************
     '*                      ENUM Section
     '******************************************************************
+    ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC1031_R6 member (313 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC1031_R6(312, 11) As Integer
+
     Public Enum ID_CALIB_DATA_GC1031_R6
         ''' <summary>
         ''' No member has an explicit value, so each one takes the Integer after the previous

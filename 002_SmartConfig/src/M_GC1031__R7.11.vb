@@ -3,6 +3,12 @@ Imports System.Threading
 
 Partial Module M_GC1031__R7
 #Region "Enum"
+    ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC1031_R7 member (314 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC1031_R7(313, 11) As Integer
+
     Public Enum ID_CALIB_DATA_GC1031_R7
         ''' <summary>
         ''' Members carry no explicit values, so each gets the next Integer after the one before it,

@@ -348,6 +348,12 @@ Partial Module M_GC1111_R1
     End Enum
 
     ''' <summary>
+    ''' One row per CalibDataGC1111R1 member (284 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC1111_R1(283, 11) As Integer
+
+    ''' <summary>
     ''' Same numbering rule, but a different order and fewer members. ID_LANGUAGE is 0 here and 1 in
     ''' ConfigFileDataGC1111R1, and ID_ENG_CH11 is 283, giving 284 positions. A value of one enum is
     ''' never a position in the other, so map by member, not by number.

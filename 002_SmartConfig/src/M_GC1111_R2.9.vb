@@ -9,6 +9,12 @@ Partial Module M_GC1111_R2
 #End Region 'Properties
 
     ''' <summary>
+    ''' One row per CalibDataGC1111R2 member (287 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC1111_R2(286, 11) As Integer
+
+    ''' <summary>
     ''' Positions of the device calibration values. Only the first member has an explicit value, so
     ''' each value is its position. Inserting, removing or reordering a member renumbers every
     ''' member after it. ID_ENG_CH11 is 286, so the enum spans 287 positions, 0 to 286.

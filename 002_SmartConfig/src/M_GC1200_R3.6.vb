@@ -4,6 +4,12 @@ Partial Module M_GC1200_R3
 
 #Region "Enum Calibration data ID"
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_1_23 member (296 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_1_23(295, 11) As Integer
+
+    ''' <summary>
     ''' Every member carries an explicit value, and the values run without a gap from 0 to 294. A
     ''' new member placed in the middle therefore needs the values after it renumbered by hand. Keep
     ''' this order and numbering unchanged, or any stored or exchanged integer ID will name a

@@ -386,6 +386,12 @@ Partial Module M_GC1203__R3
 #Region "CALIBRATION ENUM"
 
     ''' <summary>
+    ''' One row per CalibData_GC1203_R3 member (300 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC1203_R3(299, 11) As Integer
+
+    ''' <summary>
     ''' This is the list exchanged with the device, with implicit values from 0 in listed order.
     ''' Relative to ConfigFileData_GC1203_R3 it drops the engine ID and phone number entries and
     ''' appends the engine curve channels at the end. Reordering here renumbers every later member.

@@ -359,6 +359,12 @@ Partial Module M_GC1204__R1
     End Enum
 
     ''' <summary>
+    ''' One row per CalibData_GC1204_R1 member (300 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC1204_R1(299, 11) As Integer
+
+    ''' <summary>
     ''' Same names and order as ConfigFileData_GC1204_R1, except ID_ENGINE_ID and the three phone
     ''' members are absent. The calibration channels are appended after the governor settings.
     ''' Same-named members agree only up to ID_DISPLAY_5; from ID_MODBUS_SLAVE_ID on, they are 4

@@ -1,6 +1,12 @@
 Partial Module M_GC1211_R6
 #Region "Enums"
     ''' <summary>
+    ''' One row per CalibDataGC1211R6 member (343 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC1211_R6(342, 11) As Integer
+
+    ''' <summary>
     ''' Returns the position of the calibration data on the HMI array
     ''' </summary>
     Public Enum CalibDataGC1211R6

@@ -4,6 +4,12 @@ Option Strict On
 
 Partial Module M_GC1211__R7
     ''' <summary>
+    ''' One row per CalibDataGC1211R7 member (316 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC1211_R7(315, 11) As Integer
+
+    ''' <summary>
     ''' Members take consecutive values from 0 in declaration order, so each parameter number is set
     ''' only by position. Inserting, removing or reordering a member shifts every later value. For
     ''' example, ID_ENG_CH11 is 315 and the enum holds 316 members. Append new members at the end

@@ -1,6 +1,12 @@
 Module M_GC1211__R8
 
     ''' <summary>
+    ''' One row per CalibDataGC1211R8 member (343 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC1211_R8(342, 11) As Integer
+
+    ''' <summary>
     ''' Members have no explicit values, so each one's number is its position counting from 0.
     ''' Inserting, deleting or reordering a member renumbers every member after it. Any code that
     ''' converts these members to Integer would then see different numbers.

@@ -1,6 +1,12 @@
 Partial Module M_GC1213_R1
 
     ''' <summary>
+    ''' One row per CalibDataGC1213R1 member (315 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArrayGC1213_R1(314, 11) As Integer
+
+    ''' <summary>
     ''' Members carry no explicit values, so each is numbered by its position from zero. Adding,
     ''' removing or moving one renumbers every member after it, including the whole block of channel
     ''' members at the end.

@@ -1,5 +1,11 @@
 Partial Module M_GC2100_R1
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_2_0 member (432 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_2_0(431, 11) As Integer
+
+    ''' <summary>
     ''' Each member's value is its position in this list, counting from ID_POWER_ON_MODE = 0, so the
     ''' order itself is the layout. Inserting, removing or reordering a member shifts the index of
     ''' every member after it. The list holds 432 members, so ID_FILT_MAINT_THRESHOLD_YEAR is 431.

@@ -1,4 +1,4 @@
-Partial Module M_GC2111
+Partial Module M_GC2111__R5
 
 #Region "CODE FOR INITIALISING DATASET_STRING DATA TABLE "
 

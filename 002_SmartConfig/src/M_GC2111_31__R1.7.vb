@@ -5,6 +5,12 @@ Partial Module M_GC2111_31__R1
 
 #Region "Enums"
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_2_1 member (346 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_2_1(345, 11) As Integer
+
+    ''' <summary>
     ''' Members carry no explicit values, so each one is numbered from 0 in declaration order as an
     ''' Integer. Inserting, removing or reordering a member shifts the value of every member after
     ''' it, so any code or saved data that relies on these numbers changes with it.

@@ -3,6 +3,12 @@ Imports SmartConfig.sCommonFunctions
 Partial Module M_GC2111_R99999
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_2_299999 member (377 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_2_299999(376, 11) As Integer
+
+    ''' <summary>
     ''' Define the calibration data parameters ID
     ''' </summary>
     Public Enum ID_CALIB_DATA_2_299999

@@ -1,5 +1,11 @@
 Partial Module M_GC2111__R2
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC2111_R2 member (362 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC2111_R2(361, 11) As Integer
+
+    ''' <summary>
     ''' Values run from 0 with no gaps, so each member's value is its position in this list, which
     ''' follows the device's order of settings. Inserting, removing or reordering a member shifts
     ''' every later value onto a different setting, so a new member belongs only where the device

@@ -1,5 +1,11 @@
 Partial Module M_GC2111__R4
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC2111_R4 member (392 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC2111_R4(391, 11) As Integer
+
+    ''' <summary>
     ''' Members carry no explicit values, so each one equals its position counted from zero:
     ''' ID_ACTIVE_PROFILE is 0 and ID_FILT_MAINT_THRESHOLD_YEAR is 391, giving 392 members.
     ''' Inserting, removing or reordering a member shifts the value of every member after it.

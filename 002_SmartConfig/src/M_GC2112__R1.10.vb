@@ -1,6 +1,12 @@
 Partial Module M_GC2112__R1
 #Region "Enum"
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_2_3 member (359 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_2_3(358, 11) As Integer
+
+    ''' <summary>
     ''' Members have no explicit values, so each is its predecessor plus one, starting at zero.
     ''' Adding, removing or reordering a member shifts every later value. The order is meant to stay
     ''' fixed, so new members belong just above ID_CALIB_PARAM_LAST.

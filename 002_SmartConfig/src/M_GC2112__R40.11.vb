@@ -5,6 +5,12 @@ Imports System.IO.Ports
 Imports System.Management
 Partial Module M_GC2112__R40
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC2112_R40 member (389 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArray_GC2112_R40(388, 11) As Integer
+
+    ''' <summary>
     ''' Each member's value is its position counted from 0, because no member sets a value
     ''' explicitly. Inserting, removing or reordering a member renumbers every member after it. Any
     ''' id already stored or exchanged by number would then name a different setting.

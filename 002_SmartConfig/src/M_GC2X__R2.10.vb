@@ -7,6 +7,12 @@ Partial Module M_GC2X__R2
 #Region "Calibration Data IDs Definition"
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC2X_R2 member (503 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC2X_R2(502, 11) As Integer
+
+    ''' <summary>
     ''' Calibration Data ID
     ''' </summary>
     Public Enum ID_CALIB_DATA_GC2X_R2

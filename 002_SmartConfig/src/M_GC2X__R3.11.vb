@@ -1,6 +1,12 @@
 Partial Module M_GC2X__R3
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC2X_R3 member (503 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC2X_R3(502, 11) As Integer
+
+    ''' <summary>
     ''' Every member has an explicit number, and the numbers run without gaps from 0 to 502, which
     ''' makes 503 settings. The number identifies a setting, not the position of the line. Moving a
     ''' line keeps its value, but inserting a member in the middle means renumbering every member

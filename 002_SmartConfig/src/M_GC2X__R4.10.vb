@@ -4,6 +4,12 @@ Imports SmartConfig.M_U_GC2X_BurnerR4
 Partial Module M_GC2X__R4
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC2X_R4 member (503 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC2X_R4(502, 11) As Integer
+
+    ''' <summary>
     ''' Members have no explicit values, so each takes its position counted from 0 as an Integer.
     ''' Inserting, removing or reordering a member renumbers every member after it, so any saved or
     ''' exchanged number taken from this enum would then refer to a different setting. Add new

@@ -3,6 +3,12 @@ Partial Module M_GC611_R2
 #Region "Definitions for calibration"
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC611_R2 member (259 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC611_R2(258, 11) As Integer
+
+    ''' <summary>
     ''' Members take implicit values from 0 upward in declaration order, so each value is a
     ''' setting's position in the calibration block. Inserting, removing or reordering a member
     ''' shifts every later value. With the members as listed, ID_POWER_ON_MODE is 0,

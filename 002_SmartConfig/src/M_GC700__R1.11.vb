@@ -3,6 +3,12 @@ Partial Module M_GC700__R1
 
 #Region "ENUMS - CALIB"
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC700_R1 member (331 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC700_R1(330, 11) As Integer
+
+    ''' <summary>
     ''' Members carry no explicit values, so Visual Basic numbers them from 0 in declaration order:
     ''' ID_POWER_ON_MODE is 0, ID_COMM_MODE is 8 and ID_SCHEDULER_EN_1 is 12. Inserting, removing or
     ''' moving a member shifts the value of every member after it. Any code or stored data that

@@ -1,6 +1,12 @@
 Partial Module M_GC711_R1
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC711_R1 member (281 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC711_R1(280, 11) As Integer
+
+    ''' <summary>
     ''' Members carry no explicit values, so each one's number is its position counting from 0.
     ''' Inserting, removing or reordering a member renumbers every member after it and breaks data
     ''' laid out by the old numbers. New settings belong only at the end of the matrix part.

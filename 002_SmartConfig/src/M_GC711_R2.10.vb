@@ -331,6 +331,12 @@ Partial Module M_GC711_R2
     End Enum
 
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_GC711_R2 member (285 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_GC711_R2(284, 11) As Integer
+
+    ''' <summary>
     ''' Positions in the calibration data sent to the device, again counting from 0. Profile name,
     ''' engine ID and the input names are left out, so the same value means different settings in
     ''' the two enums. For example, 6 is ID_DIG_IN_A_SOURCE here but ID_CONTRAST in the file enum.

@@ -1,6 +1,12 @@
 Partial Module M_GC811__R1
 
     ''' <summary>
+    ''' One row per CalibDataGC811R1 member (326 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend ParameterArrayGC811_R1(325, 11) As Integer
+
+    ''' <summary>
     ''' Only the first member has an explicit value. Every later member is one more than the one
     ''' above it, so a member's value is its position in the list. Inserting, removing or reordering
     ''' a member renumbers every member after it. Any saved or exchanged numeric ID would then point

@@ -1,5 +1,11 @@
 Partial Module M_GC_1141_R2
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_1_92 member (296 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_1_92(295, 11) As Integer
+
+    ''' <summary>
     ''' Copies every form setting into column 1 of Parameter_array_1_92, scaling numeric fields by
     ''' the factor held in column 5 of the same row. It then copies column 1 into column 0 and
     ''' builds the nine 20-character name labels. Returns True only if every step completes; any

@@ -1,5 +1,17 @@
 Partial Module M_SGC120_R2
     ''' <summary>
+    ''' Factory set copied into Parameter_array_SGC120_R2 by the voltage-source choice: one row per
+    ''' ID_CALIB_DATA_SGC120_R2 member (343), 12 columns. The values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_SGC120_R2_Non_Voltage_source(342, 11) As Integer
+
+    ''' <summary>
+    ''' Factory set copied into Parameter_array_SGC120_R2 by the voltage-source choice: one row per
+    ''' ID_CALIB_DATA_SGC120_R2 member (343), 12 columns. The values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_SGC120_R2_Voltage_source(342, 11) As Integer
+
+    ''' <summary>
     ''' Members take implicit values counting up from 0 in declaration order, and each value is a
     ''' row index into Parameter_array_SGC120_R2. Inserting, removing or reordering a member moves
     ''' every later member to another row, so this order must stay in step with the limits table.

@@ -4,6 +4,12 @@ Partial Module M_SGC421__R2
 
 #Region "ENUMS"
     ''' <summary>
+    ''' One row per ID_CALIB_DATA_SGC421_R2 member (529 rows) and 12 columns: value, second value, min, max, ...,
+    ''' scale divisor in column 5. The factory values are not held here yet.
+    ''' </summary>
+    Friend Parameter_array_SGC421_R2(528, 11) As Integer
+
+    ''' <summary>
     ''' No member has an explicit value, so each one takes its position from zero in declaration
     ''' order: ID_POWER_ON_MODE is 0 and ID_EGOV_RUNNING_STEPS is 528, for 529 members in all.
     ''' Inserting, removing or moving any member renumbers every member after it, so new members
