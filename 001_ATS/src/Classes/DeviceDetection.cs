@@ -61,6 +61,22 @@ namespace ATS.Classes
             public int dbchDeviceType;
             public int dbchReserved;
         }
+
+        /// <summary>
+        /// Window message and device-change event codes read by MainFormController.USBConnectionWatcher.
+        /// </summary>
+        public static class Const
+        {
+            public const int WM_DEVICECHANGE = 0x0219;
+        }
+
+        public const int DBT_DEVICEARRIVAL = 0x8000;
+        public const int DBT_DEVICEREMOVECOMPLETE = 0x8004;
+
+        public enum DEVTYPE
+        {
+            DEVTYPE_DEVICEINTERFACE = 5
+        }
         #endregion
 
         #region For Device Notification

@@ -1,5 +1,4 @@
 using ATS.Classes;
-using ATS.Models;
 using System;
 using System.Linq;
 

@@ -23,7 +23,7 @@ namespace ATS.Model
         /// isString marks settings whose real content is the display text. propertyScale defaults
         /// to 1, meaning no scaling.
         /// </summary>
-        public PropertyModel(string propertyType, string propertyCategory, string propertyName, string propertyDisplayName, int propertyValue, string propertyDisplayValue, bool isString = false, int propertyScale = 1)
+        public PropertyModel(string propertyType, string propertyCategory, string propertyName, string propertyDisplayName, int propertyValue, string propertyDisplayValue = "", bool isString = false, int propertyScale = 1)
         {
 
             this.PropertyType = propertyType;

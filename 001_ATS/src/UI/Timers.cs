@@ -3,7 +3,6 @@ using System.Windows.Forms;
 using ATS.Controller;
 using ATS.Model;
 using ATS.View;
-using ATS.Lib;
 
 namespace ATS.UI
 {
