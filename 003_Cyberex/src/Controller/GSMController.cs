@@ -1,4 +1,5 @@
 using Cyberex.Classes;
+using Cyberex.Model;
 using Cyberex.View;
 using System;
 using System.Linq;
@@ -23,6 +24,18 @@ namespace Cyberex.Controller
         private void Initialize()
         {
             LoadMasterData();
+
+            GSMModel gsm = MainFormController.gsm;
+            view.EnableGSMCommunication = gsm.EnableGSMCommunication.PropertyValue != 0;
+            view.MobileNumber = gsm.MobileNumber.PropertyValue;
+            view.AccessLevel = gsm.AccessLevel.PropertyValue;
+            view.EnableSMSAlarm = gsm.EnableSMSAlarm.PropertyValue != 0;
+            view.MessageCentreNumber = gsm.MessageCentreNumber.PropertyValue;
+            view.SimPin = gsm.SimPin.PropertyValue;
+            view.IMEINumber = gsm.IMEINumber.PropertyValue;
+            view.ServiceProvider = gsm.ServiceProvider.PropertyDisplayValue;
+            view.ModemLocationLatitude = gsm.ModemLocationLatitute.PropertyValue;
+            view.ModemLocationLongitude = gsm.ModemLocationLongitude.PropertyValue;
         }
 
         public void LoadMasterData()
@@ -31,11 +44,21 @@ namespace Cyberex.Controller
         }
 
         /// <summary>
-        /// The save handler currently does nothing with the view's data.
+        /// Copies the page's values into the held GSMModel.
         /// </summary>
         public void SaveData(object sender, EventArgs e)
         {
-
+            GSMModel gsm = MainFormController.gsm;
+            gsm.EnableGSMCommunication = new PropertyModel("", "", Convert.ToInt32(view.EnableGSMCommunication), "");
+            gsm.MobileNumber = new PropertyModel("", "", view.MobileNumber, "");
+            gsm.AccessLevel = new PropertyModel("", "", view.AccessLevel, "");
+            gsm.EnableSMSAlarm = new PropertyModel("", "", Convert.ToInt32(view.EnableSMSAlarm), "");
+            gsm.MessageCentreNumber = new PropertyModel("", "", view.MessageCentreNumber, "");
+            gsm.SimPin = new PropertyModel("", "", view.SimPin, "");
+            gsm.IMEINumber = new PropertyModel("", "", view.IMEINumber, "");
+            gsm.ServiceProvider = new PropertyModel("", "", 0, view.ServiceProvider);
+            gsm.ModemLocationLatitute = new PropertyModel("", "", view.ModemLocationLatitude, "");
+            gsm.ModemLocationLongitude = new PropertyModel("", "", view.ModemLocationLongitude, "");
         }
     }
 }

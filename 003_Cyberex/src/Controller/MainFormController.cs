@@ -40,6 +40,12 @@ namespace Cyberex.Controller
         false);
 
         /// <summary>
+        /// GSM page values. GSM is not part of LT500DeviceModel, so they stay out of files and the
+        /// device.
+        /// </summary>
+        public static GSMModel gsm = new GSMModel(0, 0, 0, 0, 0, 0, 0, string.Empty, 0, 0);
+
+        /// <summary>
         /// Crating and object for progress bar
         /// </summary>
         private ProgressBar progressBar;
@@ -97,6 +103,7 @@ namespace Cyberex.Controller
         new GPRSModel(0, "APN", 0, 0),
         new TestingConfigurationModel(string.Empty, string.Empty, string.Empty),
         true);
+            gsm = new GSMModel(0, 0, 0, 0, 0, 0, 0, string.Empty, 0, 0);
         }
 
         /// <summary>

@@ -25,7 +25,7 @@ namespace Cyberex.UI
         private IContainer components = null;
 
         internal Button btnUpdate;
-        internal ProgressBar pbUpdateFirmware;
+        internal System.Windows.Forms.ProgressBar pbUpdateFirmware;
 
         /// <summary>
         /// Gets or sets the progress bar value.
@@ -83,7 +83,7 @@ namespace Cyberex.UI
         {
             System.ComponentModel.ComponentResourceManager resources = new System.ComponentModel.ComponentResourceManager(typeof(UpdateFirmware));
             this.btnUpdate = new Button();
-            this.pbUpdateFirmware = new ProgressBar();
+            this.pbUpdateFirmware = new System.Windows.Forms.ProgressBar();
             this.SuspendLayout();
             // 
             // btnUpdate

@@ -1,0 +1,9 @@
+namespace Cyberex.View
+{
+    /// <summary>
+    /// Navigation tree of the main window.
+    /// </summary>
+    public interface IMainMenuView
+    {
+    }
+}
