@@ -1,4 +1,7 @@
 Partial Module M_1200_R4
+    ' Output source texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Output_Source1_24() As String
+
     ''' <summary>
     ''' Copies every setting on the module, input, sensor, output, timer, generator, mains, engine,
     ''' maintenance and governor screens into column 0 of Parameter_array_1_24. Scaled rows multiply

@@ -1,4 +1,7 @@
 Partial Module M_EG1299_R1
+    ' Source and event texts of this model: the same list as its sibling revision.
+    Friend Event_descrition_1_5() As String = CType(M_EG1298_R1.Event_descrition_1_7.Clone(), String())
+
 
     ''' <summary>
     ''' Parameter table read and written by FinaliseConfiguration_1_5. Column 1 receives each value

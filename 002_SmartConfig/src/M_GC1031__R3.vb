@@ -1,6 +1,13 @@
 Imports SmartConfig.myFunctions
 
 Partial Module M_GC1031__R3
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend EventLogArray_1031_R3() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings1X As Integer = 10
 
     ' Finalise Configuration
     '*****************************************************************************************

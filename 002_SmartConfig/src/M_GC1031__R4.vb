@@ -1,4 +1,11 @@
 Partial Module M_GC1031__R4
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend EventLogArray_1031_R4() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings1X As Integer = 10
     ''' <summary>
     ''' Copies every configuration screen into column 0 of Parameter_array_GC1031_R4 and then builds
     ''' the ten auxiliary input labels. Returns False if any conversion or string step throws. Rows

@@ -1,4 +1,7 @@
 Partial Module M_GC1031__R5
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend EventLogArray_1031_R5() As String
+
 
     '***********************************************
     '******** DO IT ONCE FOR PRODUCT ***************

@@ -1,4 +1,9 @@
 Partial Module M_GC1100_R6
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_GC1100_R6() As String
+    Friend DigitalOutputSources_GC1100_R6() As String
+    Friend EventLogArray_GC1100_R6() As String
+
 
 
 #Region "Constants"

@@ -1,4 +1,15 @@
 Partial Module M_GC1111_R1
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim tempEngineString As String = "ABCDEFGHIJ12"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_GC1111R1() As String
+    Friend DigitalOutputSources_GC1111R1() As String
+    Friend EventLogArray_GC1111R1() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 10
     ''' <summary>
     ''' Fills column 0 of ParameterArray_GC1111_R1 and the ten Aux_Inputs_Strings from the open
     ''' configuration forms. It returns True only when every step completes. Any exception returns

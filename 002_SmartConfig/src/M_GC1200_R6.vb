@@ -3,6 +3,10 @@ Imports iTextSharp.text.pdf
 
 
 Partial Module M_GC1200_R6
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_1200_R6() As String
+    Friend EventLogArray_1200_R6() As String
+
 
 
     ''' <summary>

@@ -2,6 +2,9 @@ Imports SmartConfig.MyFunctions
 Imports SmartConfig.myDefinitions
 
 Partial Module M_GC1200__R2
+    ' Output source texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Output_Source1_22() As String
+
 
 #Region "FinaliseConfiguration R2.22"
     ''' <summary>

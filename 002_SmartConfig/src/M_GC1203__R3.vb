@@ -1,5 +1,37 @@
 Partial Module M_GC1203__R3
     ''' <summary>
+    ''' Stores this model's file and routine names in frmMain.ProductProperties, as M_GC1213_R1 does.
+    ''' </summary>
+    Private Function SetProductFunctionNames()
+        frmMain.ProductProperties.FileName = "ParameterSet_GC1203_R3"
+        frmMain.ProductProperties.FinalizeConfiguration = "FinaliseConfiguration_GC1203_R3"
+        frmMain.ProductProperties.PrepareDatatable = "PrepareDataTable_GC1203_R3"
+        frmMain.ProductProperties.InitializeDatatable = "InitialiseDataTable_GC1203_R3()"
+        frmMain.ProductProperties.InitializeControlsFromFile = "InitialiseControlsFromFile_GC1203_R3()"
+        frmMain.ProductProperties.FinalizeXMLConfiguration = "FinaliseXmlConfig_GC1203_R3()"
+        frmMain.ProductProperties.InitializeXMLDatatable = "InitXmlDataTable_GC1203_R3()"
+        frmMain.ProductProperties.InitializeControlsFromXMLFile = "InitControlsFromXML_GC1203_R3()"
+        frmMain.ProductProperties.EventLogArrayName = "EventLogArray_GC1203_R3"
+        frmMain.ProductProperties.ClassName = "GC1203_R3"
+        Return True
+    End Function
+
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim tempEngineString As String = "ABCDEFGHIJ12"
+    ' The ten digits of each phone number are written into these texts one by one.
+    Dim tempPhone1String As String = "0000000000"
+    Dim tempPhone2String As String = "0000000000"
+    Dim tempPhone3String As String = "0000000000"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_GC1203_R3() As String
+    Friend DigitalOutputSources_GC1203_R3() As String
+    Friend EventLogArray_GC1203_R3() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 10
+    ''' <summary>
     ''' Copies every screen value into column 0 of ParameterArray_GC1203_R3. For scaled rows, column
     ''' 5 holds the factor, which is only read here. Returns True only if every assignment
     ''' completes. Any exception returns False, such as an empty list selection, unparsable text or

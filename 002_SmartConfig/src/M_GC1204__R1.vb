@@ -2,6 +2,38 @@ Option Strict Off
 Option Explicit On
 Partial Module M_GC1204__R1
     ''' <summary>
+    ''' Stores this model's file and routine names in frmMain.ProductProperties, as M_GC1213_R1 does.
+    ''' </summary>
+    Private Function SetProductFunctionNames()
+        frmMain.ProductProperties.FileName = "ParameterSet_GC1204_R1"
+        frmMain.ProductProperties.FinalizeConfiguration = "FinaliseConfiguration_GC1204_R1"
+        frmMain.ProductProperties.PrepareDatatable = "PrepareDataTable_GC1204_R1"
+        frmMain.ProductProperties.InitializeDatatable = "InitialiseDataTable_GC1204_R1()"
+        frmMain.ProductProperties.InitializeControlsFromFile = "InitialiseControlsFromFile_GC1204_R1()"
+        frmMain.ProductProperties.FinalizeXMLConfiguration = "FinaliseXmlConfig_GC1204_R1()"
+        frmMain.ProductProperties.InitializeXMLDatatable = "InitXmlDataTable_GC1204_R1()"
+        frmMain.ProductProperties.InitializeControlsFromXMLFile = "InitControlsFromXML_GC1204_R1()"
+        frmMain.ProductProperties.EventLogArrayName = "EventLogArray_GC1204_R1"
+        frmMain.ProductProperties.ClassName = "GC1204_R1"
+        Return True
+    End Function
+
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim tempEngineString As String = "ABCDEFGHIJ12"
+    ' The ten digits of each phone number are written into these texts one by one.
+    Dim tempPhone1String As String = "0000000000"
+    Dim tempPhone2String As String = "0000000000"
+    Dim tempPhone3String As String = "0000000000"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_GC1204_R1() As String
+    Friend DigitalOutputSources_GC1204_R1() As String
+    Friend EventLogArray_GC1204_R1() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 10
+    ''' <summary>
     ''' Copies every configuration control into column 0 of ParameterArray_GC1204_R1, one row per
     ''' device parameter. Column 5 of a row holds the factor that turns the entered value into the
     ''' stored integer, and this function only reads it. Returns True only when every row was

@@ -8,6 +8,17 @@ Imports ATS.AdvancedTechniqueSolution.CSharpClasses.CircutBraker.Visuals.V2
 Imports ATS.AdvancedTechniqueSolution.CSharpClasses.Protections.V2
 Imports ATS.AdvancedTechniqueSolution.CSharpClasses.CircutBraker.Visuals.V1F.Protections
 Partial Module M_GC1211_R6
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim tempEngineString As String = "ABCDEFGHIJ12"
+    ' The ten digits of each phone number are written into these texts one by one.
+    Dim tempPhone1String As String = "0000000000"
+    Dim tempPhone2String As String = "0000000000"
+    Dim tempPhone3String As String = "0000000000"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_GC1211R6() As String
+    Friend DigitalOutputSources_GC1211R6() As String
+    Friend EventLogArray_GC1211R6() As String
+
 
     ''' <summary>
     ''' Fixed count for this controller model and firmware revision; being Private, only the Partial

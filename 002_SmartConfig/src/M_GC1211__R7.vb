@@ -4,6 +4,13 @@ Imports System.Xml.Serialization
 Imports System.Net.Sockets
 
 Partial Module M_GC1211__R7
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim tempEngineString As String = "ABCDEFGHIJ12"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_GC1211R7() As String
+    Friend DigitalOutputSources_GC1211R7() As String
+    Friend EventLogArray_GC1211R7() As String
+
     ''' <summary>
     ''' Fixed count of auxiliary text entries for this model.
     ''' </summary>

@@ -3,6 +3,12 @@ Imports System.Math
 Imports ATS
 
 Partial Module M_GC1211__R8
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim tempEngineString As String = "ABCDEFGHIJ12"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend DigitalInputSources_GC1211R8() As String
+    Friend DigitalOutputSources_GC1211R8() As String
+
 
     ''' <summary>
     ''' Fixed count of auxiliary text entries for this controller model.

@@ -7,6 +7,13 @@ Imports VB = Microsoft.VisualBasic
 Imports System.Data.SqlClient
 Imports System.IO
 Module M_GC1213_R1
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim tempEngineString As String = "ABCDEFGHIJ12"
+    ' The ten digits of each phone number are written into these texts one by one.
+    Dim tempPhone1String As String = "0000000000"
+    Dim tempPhone2String As String = "0000000000"
+    Dim tempPhone3String As String = "0000000000"
+
 
 
 #Region "Product Properties"

@@ -1,4 +1,7 @@
 Partial Module M_GC1X_R1
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend EventLogArray_1X_R1() As String
+
 
 #Region "Constants"
 

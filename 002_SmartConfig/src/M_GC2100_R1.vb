@@ -1,4 +1,7 @@
 Partial Module M_GC2100_R1
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Event_descrition_2_0() As String
+
 
     ''' <summary>
     ''' The number of auxiliary alarms

@@ -1,5 +1,8 @@
 Imports PRIRIDOR_GC21
 Partial Module M_GC2111_31__R1
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Event_descrition_2_1() As String
+
 #Region "Configuration Initialize"
     ''' <summary>
     ''' Copies every setting from the form pages into column 1 of Parameter_array_2_1, mirrors rows

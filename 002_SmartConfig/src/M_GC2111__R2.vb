@@ -1,5 +1,12 @@
 Option Explicit On
 Partial Module M_GC2111__R2
+    ' Source and event texts of this model: the same list as its sibling revision.
+    Friend EventLogArray_GC2111_R2() As String = CType(M_GC2111__R5.EventLogArray_GC2111_R5.Clone(), String())
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 18
     ''' <summary>
     ''' Copies every setting from the configuration forms into column 0 of ParameterArray_GC2111_R2,
     ''' then rebuilds the 18 fixed-width entries of Aux_Inputs_Strings. Numeric entries are

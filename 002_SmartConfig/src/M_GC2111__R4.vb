@@ -1,4 +1,14 @@
 Partial Module M_GC2111__R4
+    Dim NightModeStartHour As Integer = 0
+    Dim NightModeStartMin As Integer = 0
+    Dim NightModeStartTime As Integer = 0
+    ' Source and event texts of this model: the same list as its sibling revision.
+    Friend EventLogArray_GC2111_R4() As String = CType(M_GC2111__R5.EventLogArray_GC2111_R5.Clone(), String())
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 18
     ''' <summary>
     ''' Copies every screen setting into column 0 of ParameterArray_GC2111_R4 and builds
     ''' Aux_Inputs_Strings. It returns True only if every step completes. Any exception makes it

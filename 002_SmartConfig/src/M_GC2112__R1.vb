@@ -1,4 +1,11 @@
 Partial Module M_GC2112__R1
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Event_descrition_2_3() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 18
 
     ''' <summary>
     ''' Copies the settings screens into column 0 of Parameter_array_2_3. Scaled rows multiply by

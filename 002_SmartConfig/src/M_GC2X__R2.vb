@@ -1,4 +1,14 @@
 Partial Module M_GC2X__R2
+    Dim NightModeStartHour As Integer = 0
+    Dim NightModeStartMin As Integer = 0
+    Dim NightModeStartTime As Integer = 0
+    ' Source and event texts of this model: the same list as its sibling revision.
+    Friend EventLogArray_2X_R2() As String = CType(M_GC2X__R1.EventLogArray_2X_R1.Clone(), String())
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 21
 
     '----------------------------------------------------------------------
     Public Function FinaliseConfiguration_GC2X_R2() As Boolean

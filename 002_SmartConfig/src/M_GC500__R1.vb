@@ -1,4 +1,7 @@
 Partial Module M_GC500__R1
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Event_descrition_0_5() As String
+
     ''' <summary>
     ''' This copies the setup screens into column 1 of the parameter table, scaling numeric values
     ''' by each row's column-5 factor. It then copies rows 0 to 209 into column 0 and builds nine

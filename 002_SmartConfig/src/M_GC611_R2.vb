@@ -10,6 +10,15 @@ Imports System.Data.SqlClient
 Imports System.Windows
 
 Partial Module M_GC611_R2
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim temp_string_engine As String = "ABCDEFGHIJ12"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Event_descrition_GC611_R2() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 10
 
     Function FinaliseConfiguration_GC611_R2() As Boolean
         ' Any exception (a combo with nothing selected, a text box that does not parse, or a

@@ -7,6 +7,15 @@ Imports SmartConfig.GC711_R1_Def.DigitalParams
 Imports SmartConfig.GC711_R1_Def.LogicParams
 
 Partial Module M_GC711_R1
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim temp_string_engine As String = "ABCDEFGHIJ12"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Event_descrition_GC711_R1() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 10
 
 #Region "GC711-R1 SFD Combined parameter Setup info"
     ''' <summary>

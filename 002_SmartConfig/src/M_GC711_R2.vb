@@ -1,4 +1,13 @@
 Partial Module M_GC711_R2
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim temp_string_engine As String = "ABCDEFGHIJ12"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend Event_descrition_GC711_R2() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 10
 
     ''' <summary>
     ''' Copies every screen setting into column 0 of Parameter_array_GC711_R2, then builds the ten

@@ -1,6 +1,15 @@
 Imports SmartConfig.myDefinitions
 
 Partial Module M_GC811__R1
+    ' Characters of the engine serial number are written into this text one by one.
+    Dim temp_string_engine As String = "ABCDEFGHIJ12"
+    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
+    Friend EventLogArray_GC811_R1() As String
+
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings As Integer = 10
 
     ''' <summary>
     ''' Copies every setting from the configuration screens into column 0 of ParameterArrayGC811_R1.

@@ -5,6 +5,11 @@ Imports System.Linq.Enumerable
 #End Region 'IMPORTS
 
 Partial Module M_SGC110__R2
+    ' Source and event texts of this model: the same list as its sibling revision.
+    Friend DigitalInputSources_SGC110_R2() As String = CType(M_SGC110__R3.DigitalInputSources_SGC110_R3.Clone(), String())
+    Friend DigitalOutputSources_SGC110_R2() As String = CType(M_SGC110__R3.DigitalOutputSources_SGC110_R3.Clone(), String())
+    Friend EventLogArray_SGC110_R2() As String = CType(M_SGC110__R3.EventLogArray_SGC110_R3.Clone(), String())
+
 
 #Region "CONSTANTS"
 

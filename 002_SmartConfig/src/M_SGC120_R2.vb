@@ -2,6 +2,11 @@ Imports ATS
 Imports System.Reflection
 
 Partial Module M_SGC120_R2
+    ' Source and event texts of this model: the same list as its sibling revision.
+    Friend DigitalInputSources_SGC120_R2() As String = CType(M_SGC120_R3.DigitalInputSources_SGC120_R3.Clone(), String())
+    Friend DigitalOutputSources_SGC120_R2() As String = CType(M_SGC120_R3.DigitalOutputSources_SGC120_R3.Clone(), String())
+    Friend EventLogArray_SGC120_R2() As String = CType(M_SGC120_R3.EventLogArray_SGC120_R3.Clone(), String())
+
     ''' <summary>
     ''' Fixed count of auxiliary text entries; visible only within this assembly.
     ''' </summary>

@@ -3,6 +3,10 @@
 ''' any member, so both large parameter tables are built even when only one of them is needed.
 ''' </summary>
 Module M_SGC120_R3
+    ''' <summary>
+    ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
+    ''' </summary>
+    Friend Const NumberOfAuxiliaryStings1X As Integer = 10
 
     ''' <summary>
     ''' Stays Nothing until other code stores a table in it. Indexing it before then throws a
