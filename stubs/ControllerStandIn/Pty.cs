@@ -8,7 +8,7 @@ namespace ControllerStandIn
 {
     internal sealed class Pty
     {
-        private const int O_RDWR = 2, O_NOCTTY = 0x100, POLLIN = 1, TCSANOW = 0;
+        private const int O_RDWR = 2, O_NOCTTY = 0x100, POLLIN = 1, TCSANOW = 0, EINTR = 4;
 
         [StructLayout(LayoutKind.Sequential)]
         private struct PollFd { public int fd; public short events; public short revents; }
@@ -56,11 +56,14 @@ namespace ControllerStandIn
             if (symlink(SlavePath, linkPath) != 0) throw new IOException("cannot link " + linkPath);
         }
 
-        /// <summary>Waits up to timeoutMs for bytes from the program.</summary>
+        /// <summary>Waits up to timeoutMs (-1: no limit) for bytes from the program.</summary>
         public bool WaitForInput(int timeoutMs)
         {
             var fds = new[] { new PollFd { fd = master, events = POLLIN } };
-            return poll(fds, 1, timeoutMs) > 0 && (fds[0].revents & POLLIN) != 0;
+            int n;
+            while ((n = poll(fds, 1, timeoutMs)) < 0 && Marshal.GetLastWin32Error() == EINTR) { }
+            if (n < 0) throw new IOException("poll failed: errno " + Marshal.GetLastWin32Error());
+            return n > 0 && (fds[0].revents & POLLIN) != 0;
         }
 
         /// <summary>Reads one message: the bytes the program wrote in one go, ended by a pause.</summary>
