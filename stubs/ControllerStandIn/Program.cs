@@ -145,6 +145,7 @@ namespace ControllerStandIn
             {
                 if (!pty.WaitForInput(options.SnifferMs > 0 ? options.SnifferMs : -1))
                 {
+                    if (options.SnifferMs <= 0) continue;
                     // A Modbus read request seen on the controller's bus: length N, then N + 1 bytes.
                     var frame = new byte[] { 5, 0x01, 0x03, 0x00, (byte)(sniffed++ % 100), 0x00, 0x0A };
                     pty.Write(frame);
