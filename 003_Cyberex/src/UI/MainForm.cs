@@ -199,6 +199,9 @@ namespace Cyberex.UI
         public MainForm()
         {
             InitializeComponent();
+            // Mono lists a SplitContainer's panels in reverse; the handlers reach them by index.
+            scMainMenu.Controls.SetChildIndex(scMainMenu.Panel1, 0);
+            scMainContainer.Controls.SetChildIndex(scMainContainer.Panel1, 0);
 
             // The controller must exist before Handle is read below. Reading Handle creates the
             // window if it is not yet created, and its messages reach WndProc, which calls the
