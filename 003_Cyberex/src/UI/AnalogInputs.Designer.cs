@@ -65,7 +65,7 @@ namespace Cyberex.UI {
         	this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None;
         	this.Name = "AnalogInputs";
         	this.Text = "AnalogInputs";
-        	this.Leave += new System.EventHandler(this.AnalogInputs_Leave);
+        	this.tcAnalogInputs.Leave += new System.EventHandler(this.AnalogInputs_Leave);
         	this.tcAnalogInputs.ResumeLayout(false);
         	this.tpAnalogInputs.ResumeLayout(false);
         	this.ResumeLayout(false);

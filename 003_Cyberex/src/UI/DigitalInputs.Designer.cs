@@ -76,7 +76,7 @@ namespace Cyberex.UI {
         	this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None;
         	this.Name = "DigitalInputs";
         	this.Text = "DigitalInputs";
-        	this.Leave += new System.EventHandler(this.DigitalInputs_Leave);
+        	this.tcDigitalInputs.Leave += new System.EventHandler(this.DigitalInputs_Leave);
         	this.tcDigitalInputs.ResumeLayout(false);
         	this.tpDigitalInputs.ResumeLayout(false);
         	this.ResumeLayout(false);

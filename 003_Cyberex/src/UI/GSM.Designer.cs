@@ -361,7 +361,7 @@ namespace Cyberex.UI
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None;
             this.Name = "GSM";
             this.Text = "GSM";
-            this.Leave += new System.EventHandler(this.GSM_Leave);
+            this.tcGSM.Leave += new System.EventHandler(this.GSM_Leave);
             this.tcGSM.ResumeLayout(false);
             this.tpGSM.ResumeLayout(false);
             this.tblGSM.ResumeLayout(false);

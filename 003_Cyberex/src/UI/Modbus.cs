@@ -195,7 +195,7 @@ namespace Cyberex.UI
             this.FormBorderStyle = FormBorderStyle.None;
             this.Name = "Modbus";
             this.Text = "Modbus";
-            this.Leave += new EventHandler(this.Modbus_Leave);
+            this.tcModbus.Leave += new EventHandler(this.Modbus_Leave);
             this.tcModbus.ResumeLayout(false);
             this.tpModbus.ResumeLayout(false);
             this.tblModbus.ResumeLayout(false);

@@ -136,7 +136,7 @@ namespace Cyberex.UI
             this.FormBorderStyle = FormBorderStyle.None;
             this.Name = "Outputs";
             this.Text = "Outputs";
-            this.Leave += new EventHandler(this.Outputs_Leave);
+            this.tcOutputs.Leave += new EventHandler(this.Outputs_Leave);
             this.tcOutputs.ResumeLayout(false);
             this.tpOutputs.ResumeLayout(false);
             this.ResumeLayout(false);

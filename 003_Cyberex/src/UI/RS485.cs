@@ -131,7 +131,7 @@ namespace Cyberex.UI
             this.FormBorderStyle = FormBorderStyle.None;
             this.Name = "RS485";
             this.Text = "RS485";
-            this.Leave += new EventHandler(this.RS485_Leave);
+            this.tcRS485.Leave += new EventHandler(this.RS485_Leave);
             this.tcRS485.ResumeLayout(false);
             this.tpRS485.ResumeLayout(false);
             this.tblRS485.ResumeLayout(false);

@@ -175,7 +175,7 @@ namespace Cyberex.UI
             this.ForeColor = System.Drawing.SystemColors.ControlText;
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None;
             this.Name = "TestingConfiguration";
-            this.Leave += new System.EventHandler(this.TempFormForTesting_Leave);
+            this.tcTestingConfiguration.Leave += new System.EventHandler(this.TempFormForTesting_Leave);
             this.tcTestingConfiguration.ResumeLayout(false);
             this.tpTestingConfiguration.ResumeLayout(false);
             this.tblTestingConfiguration.ResumeLayout(false);
