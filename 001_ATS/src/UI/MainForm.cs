@@ -531,9 +531,11 @@ namespace ATS.UI
             ShowIcon = false;
             StartPosition = FormStartPosition.CenterScreen;
 
-            // Sizes need the final client size, so the splitters are placed last.
+            // The splitters are placed within the sizes the docked containers get at this client size.
+            scMainMenu.Size = new Size(1230, 642);
             scMainMenu.SplitterDistance = 190;
-            scMainContainer.SplitterDistance = scMainContainer.Width - 275;
+            scMainContainer.Size = new Size(1036, 642);
+            scMainContainer.SplitterDistance = 757;
 
             ResumeLayout(false);
             PerformLayout();

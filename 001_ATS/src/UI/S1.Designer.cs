@@ -131,6 +131,10 @@ namespace ATS.UI
             control.ReturnUnit = unit;
             control.TripDecimalPlace = decimalPlaces;
             control.ReturnDecimalPlace = decimalPlaces;
+            // Wide start ranges, so the limits that keep trip and return apart can be applied
+            // while the controller sets each range in turn.
+            control.RangeTrip = new decimal[] { 1, 0, 1000 };
+            control.RangeReturn = new decimal[] { 1, 0, 1000 };
         }
 
         #endregion

@@ -72,7 +72,7 @@ namespace ATS.View
             this.tblS2.ColumnCount = 2;
             this.tblS2.ColumnStyles.Add(new System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 250F));
             this.tblS2.ColumnStyles.Add(new System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 200F));
-            this.tblS2.Location = new System.Drawing.Point(55, 15);
+            this.tblS2.Location = new System.Drawing.Point(10, 15);
             this.tblS2.Name = "tblS2";
             this.tblS2.Size = new System.Drawing.Size(460, 224);
             this.AddRow(this.lblS2ACSystem, "S2 AC System", this.cmbS2ACSystem, 0, this.lblS2ACSystem_Click);
@@ -136,13 +136,16 @@ namespace ATS.View
         private void SetMonitoring(ATS.UI.UserControls.ucMonitoringCtrl control, string typeName, string unit, int decimalPlaces, int top)
         {
             control.BackColor = System.Drawing.Color.White;
-            control.Location = new System.Drawing.Point(55, top);
+            control.Location = new System.Drawing.Point(10, top);
             control.Name = "uc" + typeName.Replace(" ", "");
             control.Size = new System.Drawing.Size(602, 65);
             control.TypeName = typeName;
             control.ThresholdName = typeName + " Threshold";
             control.ThresholdUnit = unit;
             control.ThresholdDecimalPlace = decimalPlaces;
+            // A wide start range, so the limits that keep the thresholds apart can be applied
+            // while the controller sets each range in turn.
+            control.RangeThreshold = new decimal[] { 1, 0, 1000 };
             this.tpS2.Controls.Add(control);
         }
 

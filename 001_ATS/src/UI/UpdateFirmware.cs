@@ -43,11 +43,11 @@ namespace ATS.UI
 
 
         /// <summary>
-        /// Shows the message and closes the form; UpdateFirmwareToDevice is not raised from here.
+        /// Starts the update through the controller, which reports the result, and closes the form.
         /// </summary>
         private void btnUpdate_Click(object sender, EventArgs e)
         {
-            Validation.ShowSuccessMessage("You have the latest firmware on your device.");
+            UpdateFirmwareToDevice?.Invoke(this, EventArgs.Empty);
             this.Close();
         }
     }
