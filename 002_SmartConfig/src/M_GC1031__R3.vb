@@ -1,6 +1,16 @@
 Imports SmartConfig.myFunctions
 
 Partial Module M_GC1031__R3
+    ''' <summary>
+    ''' Product feature flags of ProductProperties: 0 absent, 1 present.
+    ''' </summary>
+    Friend Class Enums
+        Friend Enum T_Value
+            NO = 0
+            YES = 1
+        End Enum
+    End Class
+
     ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
     Friend EventLogArray_1031_R3() As String
 

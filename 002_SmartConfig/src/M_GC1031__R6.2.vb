@@ -204,15 +204,15 @@ Partial Module M_GC1031__R6
         For t1 = 0 To 9
           ' In this branch x is converted with CShort, so negative points are accepted. Both x and
           ' y use the factors of the first pair, rows 154 and 155.
-          Parameter_array_GC1031_R6(154 + (2 * t1), 0) = CShort(Double.Parse(InputSensorCalib.tbS4x.Item(t1).Text) * Parameter_array_GC1031_R6(154, 5))
-          Parameter_array_GC1031_R6(155 + (2 * t1), 0) = CShort(Double.Parse(InputSensorCalib.tbS4y.Item(t1).Text) * Parameter_array_GC1031_R6(155, 5))
+          Parameter_array_GC1031_R6(154 + (2 * t1), 0) = CShort(Double.Parse(InputSensorCalib.tbS4x(t1).Text) * Parameter_array_GC1031_R6(154, 5))
+          Parameter_array_GC1031_R6(155 + (2 * t1), 0) = CShort(Double.Parse(InputSensorCalib.tbS4y(t1).Text) * Parameter_array_GC1031_R6(155, 5))
         Next 't1
       ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "0-5V Sensor" Then
         For t1 = 0 To 9
           ' In this branch x is multiplied by 10 and converted with CUShort, so 2.5 stores 25 and
           ' a negative x throws.
-          Parameter_array_GC1031_R6(154 + (2 * t1), 0) = CUShort(Double.Parse(InputSensorCalib.tbS4x.Item(t1).Text) * 10)
-          Parameter_array_GC1031_R6(155 + (2 * t1), 0) = CShort(Double.Parse(InputSensorCalib.tbS4y.Item(t1).Text) * Parameter_array_GC1031_R6(155, 5))
+          Parameter_array_GC1031_R6(154 + (2 * t1), 0) = CUShort(Double.Parse(InputSensorCalib.tbS4x(t1).Text) * 10)
+          Parameter_array_GC1031_R6(155 + (2 * t1), 0) = CShort(Double.Parse(InputSensorCalib.tbS4y(t1).Text) * Parameter_array_GC1031_R6(155, 5))
         Next 't1
       Else
         ' Any other sensor choice writes 40 and 100 into all ten pairs, rows 154-173.

@@ -1,6 +1,9 @@
 Option Strict Off
 Option Explicit On
 Partial Module M_GC1204__R1
+    ' Default text of the open-circuit alarm rows.
+    Friend Const DISABLE_MODE As String = "Disable"
+
     ''' <summary>
     ''' Stores this model's file and routine names in frmMain.ProductProperties, as M_GC1213_R1 does.
     ''' </summary>

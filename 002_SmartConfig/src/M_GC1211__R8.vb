@@ -3,6 +3,10 @@ Imports System.Math
 Imports ATS
 
 Partial Module M_GC1211__R8
+    ' Default LOP resistive curve (ohm, bar), the R1..R10 / P1..P10 defaults of InitialiseDataTable.
+    Dim LOP_Resistive_Default_X() As Integer = {10, 30, 48, 64, 80, 96, 96, 96, 96, 96}
+    Dim LOP_Resistive_Default_Y() As Double = {0, 1, 2, 3, 4, 5, 5, 5, 5, 5}
+
     ' Characters of the engine serial number are written into this text one by one.
     Dim tempEngineString As String = "ABCDEFGHIJ12"
     ' Source and event texts of this model: they get no contents here, as in its sibling revisions.

@@ -1,4 +1,9 @@
 Partial Module M_GC1X_R1
+    ''' <summary>
+    ''' Set True once M_SGC120_R3 has copied its limits table, as quatatraFlag is for this model.
+    ''' </summary>
+    Public mantracFlag As Boolean
+
     ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
     Friend EventLogArray_1X_R1() As String
 

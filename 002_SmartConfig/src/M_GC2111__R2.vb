@@ -293,38 +293,38 @@ Partial Module M_GC2111__R2
                 ' y at the next field. For example, point 3 of the LOP table writes fields 79 and
                 ' 80, and point 9 writes 91 and 92. Integer.Parse throws on empty or non-numeric
                 ' text, which makes the function return False.
-                ParameterArray_GC2111_R2(73 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbLOPx.Item(SensorPoint).Text), UInt16)
+                ParameterArray_GC2111_R2(73 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbLOPx(SensorPoint).Text), UInt16)
                 ' Every LOP y value is scaled by the column-5 factor of row 74, the first y field,
                 ' not by its own row. Point 4 writes field 82 but still uses row 74's factor.
                 ' Double.Parse follows the current culture, so the decimal separator typed must
                 ' match the Windows regional setting.
-                ParameterArray_GC2111_R2(74 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbLOPy.Item(SensorPoint).Text) * ParameterArray_GC2111_R2(74, 5), UInt16)
+                ParameterArray_GC2111_R2(74 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbLOPy(SensorPoint).Text) * ParameterArray_GC2111_R2(74, 5), UInt16)
                 ' FLS x values land on the even fields 108, 110, ... 126. The table ends at 127,
                 ' just before field 128, the HWT engine source.
-                ParameterArray_GC2111_R2(108 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbFLSx.Item(SensorPoint).Text), UInt16)
+                ParameterArray_GC2111_R2(108 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbFLSx(SensorPoint).Text), UInt16)
                 ' FLS y values go to the odd fields 109 to 127, and all ten use row 109's scale
                 ' factor.
-                ParameterArray_GC2111_R2(109 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbFLSy.Item(SensorPoint).Text) * ParameterArray_GC2111_R2(109, 5), UInt16)
+                ParameterArray_GC2111_R2(109 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbFLSy(SensorPoint).Text) * ParameterArray_GC2111_R2(109, 5), UInt16)
                 ' HWT x values occupy 137, 139, ... 155. The HWT pairs begin right after field
                 ' 136, the circuit-fault setting.
-                ParameterArray_GC2111_R2(137 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbETx.Item(SensorPoint).Text), UInt16)
+                ParameterArray_GC2111_R2(137 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbETx(SensorPoint).Text), UInt16)
                 ' Temperature y values get a fixed offset of 273 instead of a column-5 scale and
                 ' are stored as Int16. An entry of -40 becomes 233. 25.5 becomes 298.5, which the
                 ' conversion rounds to the even value 298.
-                ParameterArray_GC2111_R2(138 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbETy.Item(SensorPoint).Text) + 273, Int16)
+                ParameterArray_GC2111_R2(138 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbETy(SensorPoint).Text) + 273, Int16)
                 ' Shelter x values occupy 168, 170, ... 186, between field 167 (notification) and
                 ' field 188 (S2 sensor selection).
-                ParameterArray_GC2111_R2(168 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbS1x.Item(SensorPoint).Text), UInt16)
+                ParameterArray_GC2111_R2(168 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbS1x(SensorPoint).Text), UInt16)
                 ' Shelter y uses the same +273 offset and Int16 target as the HWT table. Values
                 ' that end up below -32768 or above 32767 throw and return False.
-                ParameterArray_GC2111_R2(169 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbS1y.Item(SensorPoint).Text) + 273, Int16)
+                ParameterArray_GC2111_R2(169 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbS1y(SensorPoint).Text) + 273, Int16)
                 ' S2 x values occupy 198, 200, ... 216. The table stops before field 218, the LOP
                 ' current sensor selection.
-                ParameterArray_GC2111_R2(198 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbS2x.Item(SensorPoint).Text), UInt16)
+                ParameterArray_GC2111_R2(198 + 2 * SensorPoint, 0) = CType(Integer.Parse(InputSensorCalib.tbS2x(SensorPoint).Text), UInt16)
                 ' S2 y values are scaled by row 199's factor and stored as Int16 rather than
                 ' UInt16. A negative product is therefore kept instead of throwing, within -32768
                 ' to 32767.
-                ParameterArray_GC2111_R2(199 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbS2y.Item(SensorPoint).Text) * ParameterArray_GC2111_R2(199, 5), Int16)
+                ParameterArray_GC2111_R2(199 + 2 * SensorPoint, 0) = CType(Double.Parse(InputSensorCalib.tbS2y(SensorPoint).Text) * ParameterArray_GC2111_R2(199, 5), Int16)
             Next
             'Field 230 - DOA Source ------------------------------------------------------
             ParameterArray_GC2111_R2(230, 0) = GetIntegerFromString((frmOutputs.cbDOASource.SelectedItem.ToString), 122)

@@ -535,7 +535,7 @@ Partial Module M_GC2X__R1
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Alarm Due Year", "")
 
             ' EGOV_CONTROL skips every rotary actuator setting and writes one "Reserved" row per
-            ' enum value from ID_EGOV_ACT_APPLICATION to EGOV_ENGINE_RPM_RECOVERY. The Else branch
+            ' enum value from ID_EGOV_ACT_APPLICATION to ID_EGOV_RUNNING_STEPS. The Else branch
             ' adds 58 rows: 4 general, 30 Econoseek or reserved, 10 generator, 8 engine, 5 start
             ' strategy and 1 start/stop. The table length matches across governing modes only
             ' while that enum span is 58 values.
@@ -545,7 +545,7 @@ Partial Module M_GC2X__R1
                 ' with no named member. If the upper bound were below the lower one, no row would
                 ' be added. The loop variable itself is never read; only the number of passes
                 ' matters.
-                For temp As ID_CALIB_DATA_GC2X_R1 = ID_CALIB_DATA_GC2X_R1.ID_EGOV_ACT_APPLICATION To ID_CALIB_DATA_GC2X_R1.EGOV_ENGINE_RPM_RECOVERY
+                For temp As ID_CALIB_DATA_GC2X_R1 = ID_CALIB_DATA_GC2X_R1.ID_EGOV_ACT_APPLICATION To ID_CALIB_DATA_GC2X_R1.ID_EGOV_RUNNING_STEPS
                     frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "1600")
                 Next
             Else
@@ -591,10 +591,10 @@ Partial Module M_GC2X__R1
                 Else
                     ' These rows stand in for the 30 Econoseek rows above: 8 settings plus 11
                     ' RPM/load pairs. Both branches add the same number of rows only while
-                    ' ID_EGOV_RPM_RECOVERY to RACT_RPM_LOAD_L11 spans 30 values. These reserved
+                    ' ID_EGOV_RPM_RECOVERY to ID_EGOV_LOAD_L11 spans 30 values. These reserved
                     ' rows carry an empty value, unlike the "1600" written by the EGOV_CONTROL
                     ' loop.
-                    For temp As ID_CALIB_DATA_GC2X_R1 = ID_CALIB_DATA_GC2X_R1.ID_EGOV_RPM_RECOVERY To ID_CALIB_DATA_GC2X_R1.RACT_RPM_LOAD_L11
+                    For temp As ID_CALIB_DATA_GC2X_R1 = ID_CALIB_DATA_GC2X_R1.ID_EGOV_RPM_RECOVERY To ID_CALIB_DATA_GC2X_R1.ID_EGOV_LOAD_L11
                         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "")
                     Next
                 End If

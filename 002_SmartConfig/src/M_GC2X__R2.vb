@@ -1,4 +1,13 @@
 Partial Module M_GC2X__R2
+    ''' <summary>
+    ''' Values of ProductProperties.GoverningMode: 0 no governing, 2 Econoseek (as the sibling
+    ''' revisions test them).
+    ''' </summary>
+    Friend Enum ENUM_GOV_MODE
+        ID_GOV_MODE_NONE = 0
+        ID_GOV_MODE_ECONOSEEK = 2
+    End Enum
+
     Dim NightModeStartHour As Integer = 0
     Dim NightModeStartMin As Integer = 0
     Dim NightModeStartTime As Integer = 0

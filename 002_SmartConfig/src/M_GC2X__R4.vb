@@ -1,6 +1,15 @@
 Imports SmartConfig.MyFunctions
 
 Partial Module M_GC2X__R4
+    ''' <summary>
+    ''' Values of ProductProperties.GoverningMode: 0 no governing, 2 Econoseek (as the sibling
+    ''' revisions test them).
+    ''' </summary>
+    Friend Enum GoverningMode_Enum
+        NoGoverning = 0
+        Econoseek = 2
+    End Enum
+
     Dim NightModeStartHour As Integer = 0
     Dim NightModeStartMin As Integer = 0
     Dim NightModeStartTime As Integer = 0
@@ -331,10 +340,10 @@ Partial Module M_GC2X__R4
                     ' number, because Integer.Parse throws FormatException on "12.5" or on a blank
                     ' box.
                     Parameter_array_GC2X_R4(192 + 2 * i, 0) = _
-                                    Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS1x.Item(i).Text))
+                                    Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS1x(i).Text))
                     ' Commas are swapped for dots before Double.Parse. The swapped text is kept in
                     ' frmMain.CommaConvDot, and each later row and table overwrites it.
-                    frmMain.CommaConvDot = InputSensorCalib.tbS1y.Item(i).Text.Replace(",", ".")
+                    frmMain.CommaConvDot = InputSensorCalib.tbS1y(i).Text.Replace(",", ".")
                     ' In the S1 branch, y is always multiplied by 10 rather than by a column-5
                     ' factor, so 12.3 becomes 123. The signed conversion lets negative points
                     ' through.
@@ -349,12 +358,12 @@ Partial Module M_GC2X__R4
 
                     For i = 0 To 9
                         Parameter_array_GC2X_R4(192 + 2 * i, 0) = _
-                                        Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS1x.Item(i).Text))
+                                        Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS1x(i).Text))
                         ' Shelter temperatures are offset by 273 instead of scaled, so 25 becomes
                         ' 298 and -40 becomes 233. Fractional entries are rounded to the nearest
                         ' whole number, with ties going to even.
                         Parameter_array_GC2X_R4(193 + 2 * i, 0) = _
-                                        Convert.ToInt16(Double.Parse(InputSensorCalib.tbS1y.Item(i).Text) + 273)
+                                        Convert.ToInt16(Double.Parse(InputSensorCalib.tbS1y(i).Text) + 273)
                     Next
 
 
@@ -436,22 +445,22 @@ Partial Module M_GC2X__R4
                 ' fuel level in 125 to 144, LOP in 90 to 109, and S2 in 224 to 243. In each table
                 ' x sits at the first slot of a pair and y at the one after it. Each table ends
                 ' exactly where the next block of settings begins.
-                Parameter_array_GC2X_R4(156 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx.Item(i).Text))
+                Parameter_array_GC2X_R4(156 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(i).Text))
                 ' Engine-temperature y uses the same offset of 273 as the shelter table, so 90
                 ' becomes 363.
-                Parameter_array_GC2X_R4(157 + 2 * i, 0) = Convert.ToInt16(Double.Parse(InputSensorCalib.tbETy.Item(i).Text) + 273)
-                Parameter_array_GC2X_R4(125 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx.Item(i).Text))
+                Parameter_array_GC2X_R4(157 + 2 * i, 0) = Convert.ToInt16(Double.Parse(InputSensorCalib.tbETy(i).Text) + 273)
+                Parameter_array_GC2X_R4(125 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx(i).Text))
                 ' All ten fuel-level y values are scaled by the factor of the first row, (126, 5),
                 ' not by each row's own column 5.
-                Parameter_array_GC2X_R4(126 + 2 * i, 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbFLSy.Item(i).Text) * Parameter_array_GC2X_R4(126, 5))
-                Parameter_array_GC2X_R4(90 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx.Item(i).Text))
-                frmMain.CommaConvDot = InputSensorCalib.tbLOPy.Item(i).Text.Replace(",", ".")
+                Parameter_array_GC2X_R4(126 + 2 * i, 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbFLSy(i).Text) * Parameter_array_GC2X_R4(126, 5))
+                Parameter_array_GC2X_R4(90 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx(i).Text))
+                frmMain.CommaConvDot = InputSensorCalib.tbLOPy(i).Text.Replace(",", ".")
                 ' Likewise, (91, 5) scales every LOP y value. The line continues after "=" without
                 ' an underscore, which the language accepts after an operator.
                 Parameter_array_GC2X_R4(91 + 2 * i, 0) =
                 Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(91, 5))
-                Parameter_array_GC2X_R4(224 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS2x.Item(i).Text))
-                frmMain.CommaConvDot = InputSensorCalib.tbS2y.Item(i).Text.Replace(",", ".")
+                Parameter_array_GC2X_R4(224 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS2x(i).Text))
+                frmMain.CommaConvDot = InputSensorCalib.tbS2y(i).Text.Replace(",", ".")
                 ' S2 y values use the signed conversion, so they may be negative, and every row
                 ' uses (225, 5) as its factor.
                 Parameter_array_GC2X_R4(225 + 2 * i, 0) =
@@ -467,8 +476,8 @@ Partial Module M_GC2X__R4
                     ' For these three selections, x is a whole number and y is scaled by (257, 5).
                     ' The table occupies 256 to 275.
                     Parameter_array_GC2X_R4(256 + 2 * i, 0) = _
-                                    Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPCurrx.Item(i).Text))
-                    frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry.Item(i).Text.Replace(",", ".")
+                                    Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPCurrx(i).Text))
+                    frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(257 + 2 * i, 0) = _
                                     Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(257, 5))
                 Next
@@ -477,14 +486,14 @@ Partial Module M_GC2X__R4
             ElseIf (InputSensorCalib.cbLOPCurrSelectn.SelectedItem = "0-5V Sensor") Then
                 For i = 0 To 9
 
-                    frmMain.CommaConvDot = InputSensorCalib.tbLOPCurrx.Item(i).Text.Replace(",", ".")
+                    frmMain.CommaConvDot = InputSensorCalib.tbLOPCurrx(i).Text.Replace(",", ".")
                     ' For "0-5V Sensor", x is read as a decimal and stored in tenths, so 2.5
                     ' becomes 25. Any selection other than the four listed leaves 256 to 275
                     ' untouched.
                     Parameter_array_GC2X_R4(256 + 2 * i, 0) = _
                                     Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
 
-                    frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry.Item(i).Text.Replace(",", ".")
+                    frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(257 + 2 * i, 0) = _
                 Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(257, 5))
 
@@ -502,8 +511,8 @@ Partial Module M_GC2X__R4
                     ' Sensor" and "4-20mA Sensor" take whole-number x, "0-5V Sensor" takes x in
                     ' tenths, and any other selection writes nothing.
                     Parameter_array_GC2X_R4(288 + 2 * i, 0) = _
-                                    Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS4x.Item(i).Text))
-                    frmMain.CommaConvDot = InputSensorCalib.tbS4y.Item(i).Text.Replace(",", ".")
+                                    Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS4x(i).Text))
+                    frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(",", ".")
                     ' Every S4 y value uses (289, 5) as its factor and may be negative.
                     Parameter_array_GC2X_R4(289 + 2 * i, 0) = _
                                  Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(289, 5))
@@ -513,11 +522,11 @@ Partial Module M_GC2X__R4
 
                 For i = 0 To 9
 
-                    frmMain.CommaConvDot = InputSensorCalib.tbS4x.Item(i).Text.Replace(",", ".")
+                    frmMain.CommaConvDot = InputSensorCalib.tbS4x(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(288 + 2 * i, 0) = _
                                     Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
 
-                    frmMain.CommaConvDot = InputSensorCalib.tbS4y.Item(i).Text.Replace(",", ".")
+                    frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(289 + 2 * i, 0) = _
                                  Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(289, 5))
 
@@ -923,11 +932,11 @@ Partial Module M_GC2X__R4
                 ' ending just before 478. All x values use (456, 5) and all y values use (457, 5).
                 ' These boxes are parsed without the comma-to-dot swap.
                 Parameter_array_GC2X_R4(456 + 2 * i, 0) = _
-                        Convert.ToUInt16(Double.Parse(frmGovernor.tbRpmLoadx.Item(i).Text) * _
+                        Convert.ToUInt16(Double.Parse(frmGovernor.tbRpmLoadx(i).Text) * _
                                                         Parameter_array_GC2X_R4(456, 5))
 
                 Parameter_array_GC2X_R4(457 + 2 * i, 0) = _
-                        Convert.ToUInt16(Double.Parse(frmGovernor.tbRpmLoady.Item(i).Text) * _
+                        Convert.ToUInt16(Double.Parse(frmGovernor.tbRpmLoady(i).Text) * _
                                                         Parameter_array_GC2X_R4(457, 5))
             Next
 

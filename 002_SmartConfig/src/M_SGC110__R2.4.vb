@@ -1,7 +1,6 @@
 Imports System.IO.Ports
 Imports System.Net.Sockets
 Imports System.Threading.Thread
-Imports System.Text.Encoding
 Partial Module M_SGC110__R2
 
     ''' <summary>
