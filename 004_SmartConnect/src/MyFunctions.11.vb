@@ -84,7 +84,7 @@ Partial Public Class MyFunctions
             ' Exactly 12 characters are taken. A shorter name throws, and extra characters are
             ' dropped.
             For aux = 0 To 11
-                myDefinitions.Parameter_array_1_5(109 + aux, 0) = BatteryNumber.ElementAt(aux)
+                myDefinitions.Parameter_array_1_5(109 + aux, 0) = AscW(BatteryNumber.ElementAt(aux))
             Next
 
             ' Center the input strings.

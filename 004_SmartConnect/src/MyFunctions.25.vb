@@ -9,7 +9,7 @@ Imports iTextSharp.text.pdf
 Imports iTextSharp.text.html
 
 
-Partial Public Module MyFunctions
+Partial Public Class MyFunctions
 
 
 #Region "Filling DataSet_String"
@@ -19,7 +19,7 @@ Partial Public Module MyFunctions
     ''' Each call to Rows.Add appends one row, and nothing here clears the table first. Calling this
     ''' again on a filled table therefore appends a second copy of every row.
     ''' </summary>
-    Friend Function InitialiseDataTable_1_2() As Boolean
+    Friend Shared Function InitialiseDataTable_1_2() As Boolean
         Try
 
             ' Tables(0) must already exist with at least four columns. Rows.Add throws if the
@@ -610,4 +610,4 @@ Partial Public Module MyFunctions
 
 #End Region
 
-End Module
+End Class

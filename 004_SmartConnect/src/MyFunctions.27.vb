@@ -7,14 +7,14 @@ Imports System.IO.Ports
 Imports System.Data.DataTable
 Imports System.Data.SqlClient
 
-Partial Public Module MyFunctions
+Partial Public Class MyFunctions
 
     ''' <summary>
     ''' Appends to Tables(0) without clearing it. The table must already exist with at least four
     ''' columns and should be empty, or a second call adds a second copy of every row. Every value
     ''' is stored as a string, numbers included.
     ''' </summary>
-    Friend Function InitialiseDataTable_1_5() As Boolean
+    Friend Shared Function InitialiseDataTable_1_5() As Boolean
         ' Renames whatever table sits at index 0 to the model name.
         frmMain.DataSet_string.Tables(0).TableName = "EG 1299"
         ' This first row is a header stored as ordinary data, so real parameters start at row
@@ -157,4 +157,4 @@ Partial Public Module MyFunctions
         Return True
     End Function
 
-End Module
+End Class

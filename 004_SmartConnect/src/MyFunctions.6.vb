@@ -1,13 +1,13 @@
 Imports System.Drawing.Printing
 Imports System.IO.Ports
 
-Partial Public Module MyFunctions
+Partial Public Class MyFunctions
     ''' <summary>
     ''' Reads every screen into column 1 of Parameter_array_1_5, then copies rows 0 to 120 into
     ''' column 0. It always returns True. An exception only shows the message box, and column 1
     ''' keeps whatever rows were filled before it.
     ''' </summary>
-    Friend Function FinaliseConfiguration_1_5() As Boolean
+    Friend Shared Function FinaliseConfiguration_1_5() As Boolean
         'THis function updates the main data array to be sent to the load point from all the form data.
         Try
             ' CheckState is cast to its enum value: Unchecked 0, Checked 1, Indeterminate 2.
@@ -203,4 +203,4 @@ Partial Public Module MyFunctions
         Return True
     End Function
 
-End Module
+End Class

@@ -43,23 +43,23 @@ Partial Public Class MyFunctions
 
             ' ElementAt throws if the serial number has fewer than 12 characters.
             For p As Integer = 0 To 11
-                myDefinitions.Parameter_array_1_01(0 + 254 + p, 0) = SerialNumber.ElementAt(p)
+                myDefinitions.Parameter_array_1_01(0 + 254 + p, 0) = AscW(SerialNumber.ElementAt(p))
             Next
 
             Femalecode = frmMain.DataSet_string.Tables(0).Rows(11).Item(3).ToString
 
             For p As Integer = 0 To 9
-                myDefinitions.Parameter_array_1_01(0 + 254 + 11 + p, 0) = Femalecode.ElementAt(p)
+                myDefinitions.Parameter_array_1_01(0 + 254 + 11 + p, 0) = AscW(Femalecode.ElementAt(p))
             Next
 
             Femalecode = frmMain.DataSet_string.Tables(0).Rows(12).Item(3).ToString
             For p As Integer = 0 To 9
-                myDefinitions.Parameter_array_1_01(0 + 254 + 21 + p, 0) = Femalecode.ElementAt(p) - 48
+                myDefinitions.Parameter_array_1_01(0 + 254 + 21 + p, 0) = AscW(Femalecode.ElementAt(p)) - 48
             Next
 
             Femalecode = frmMain.DataSet_string.Tables(0).Rows(13).Item(3).ToString
             For p As Integer = 0 To 9
-                myDefinitions.Parameter_array_1_01(0 + 254 + 31 + p, 0) = Femalecode.ElementAt(p) - 48
+                myDefinitions.Parameter_array_1_01(0 + 254 + 31 + p, 0) = AscW(Femalecode.ElementAt(p)) - 48
             Next
 
             ReadFromFile_1_01 = True

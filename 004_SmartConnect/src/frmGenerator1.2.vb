@@ -95,7 +95,8 @@ Partial Public Class frmGenerator1
     End Sub
 
     Private Sub udEcoLoadRating_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udEcoLoadRating.ValueChanged
-        trEcoLoadRating.Value = udEcoLoadRating.Value
+        ' Mono raises ValueChanged inside InitializeComponent (.NET defers it), before the track bar has its range.
+        If udEcoLoadRating.Value >= trEcoLoadRating.Minimum And udEcoLoadRating.Value <= trEcoLoadRating.Maximum Then trEcoLoadRating.Value = udEcoLoadRating.Value
         If f_frmGenerator1_init_complete = True Then frmMain.f_save_changes = True
     End Sub
 

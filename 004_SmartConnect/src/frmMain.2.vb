@@ -190,7 +190,12 @@ Partial Public Class frmMain
 
     '+++++++++++++++++++++++++++++++++++++++++++++++++
     ' Handling of SplashScreen on opening the application
-    Private Sub MainForm_Shown()
+    Private Sub MainForm_Shown() Handles Me.Shown
+        ' .NET raises Shown once per form; mono raises it again when the splash screen shows the
+        ' form after hiding it, so later calls are skipped.
+        Static shownOnce As Boolean = False
+        If shownOnce Then Exit Sub
+        shownOnce = True
         Dim args As String() = Environment.GetCommandLineArgs
         ' When started with a file argument the splash screen is skipped.
         If args.Length > 1 Then

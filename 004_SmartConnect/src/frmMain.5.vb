@@ -167,9 +167,6 @@ Partial Public Class frmMain
         FreeHGlobal(buffer)
     End Sub
 
-    Const WM_DEVICECHANGE As Integer = &H219
-    Const DBT_DEVICEARRIVAL As Integer = &H8000
-    Const DBT_DEVICEREMOVECOMPLETE As Integer = &H8004
 
     Private normalColor As Color = SystemColors.Control
     Private highlightColor As Color = Color.FromArgb(91, 153, 153)

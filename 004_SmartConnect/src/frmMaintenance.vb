@@ -37,7 +37,8 @@ Public Class frmMaintenance
         ' The spin box and track bar share the range 100..65000, so this assignment cannot go out
         ' of range. Setting the track bar in code raises no Scroll, so the two controls do not
         ' loop.
-        trOilFilter.Value = udOilFilter.Value
+        ' Mono raises ValueChanged inside InitializeComponent (.NET defers it), before the track bar has its range.
+        If udOilFilter.Value >= trOilFilter.Minimum And udOilFilter.Value <= trOilFilter.Maximum Then trOilFilter.Value = udOilFilter.Value
         If f_frmMaintenance_init_complete Then frmMain.f_save_changes = True
     End Sub
 
@@ -57,7 +58,8 @@ Public Class frmMaintenance
     End Sub
 
     Private Sub udAirFilter_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles udAirFilter.ValueChanged
-        trAirFilter.Value = udAirFilter.Value
+        ' Mono raises ValueChanged inside InitializeComponent (.NET defers it), before the track bar has its range.
+        If udAirFilter.Value >= trAirFilter.Minimum And udAirFilter.Value <= trAirFilter.Maximum Then trAirFilter.Value = udAirFilter.Value
         If f_frmMaintenance_init_complete Then frmMain.f_save_changes = True
     End Sub
 
@@ -73,7 +75,8 @@ Public Class frmMaintenance
     End Sub
 
     Private Sub udFuelFilter_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles udFuelFilter.ValueChanged
-        trFuelFilter.Value = udFuelFilter.Value
+        ' Mono raises ValueChanged inside InitializeComponent (.NET defers it), before the track bar has its range.
+        If udFuelFilter.Value >= trFuelFilter.Minimum And udFuelFilter.Value <= trFuelFilter.Maximum Then trFuelFilter.Value = udFuelFilter.Value
         If f_frmMaintenance_init_complete Then frmMain.f_save_changes = True
     End Sub
 
@@ -93,7 +96,8 @@ Public Class frmMaintenance
     End Sub
 
     Private Sub udMnanceHrsFilter_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles udMnanceHrsValue.ValueChanged
-        trMnanceHrsValue.Value = udMnanceHrsValue.Value
+        ' Mono raises ValueChanged inside InitializeComponent (.NET defers it), before the track bar has its range.
+        If udMnanceHrsValue.Value >= trMnanceHrsValue.Minimum And udMnanceHrsValue.Value <= trMnanceHrsValue.Maximum Then trMnanceHrsValue.Value = udMnanceHrsValue.Value
         If f_frmMaintenance_init_complete Then frmMain.f_save_changes = True
     End Sub
 

@@ -716,6 +716,13 @@ End Class
 ''' </summary>
 Public Class myDeviceDetection
 
+    ''' <summary>
+    ''' Device type and flag values used with RegisterDeviceNotification and DEV_BROADCAST_HDR.
+    ''' </summary>
+    Public Enum DEVICE_NOTIFY As Integer
+        DEVICE_NOTIFY_ALL_INTERFACE_CLASSES = 4
+        DBT_DEVTYP_DEVICEINTERFACE = 5
+    End Enum
 
     ''' <summary>
     ''' This is a Class rather than a Structure, so it is a reference type. To pass it through the
