@@ -3,7 +3,8 @@
 # (stubs/ControllerStandIn) with the given options, waits until it is ready, runs the program under
 # mono with the pseudo-terminal preload (stubs/native), and stops the stand-in when the program ends.
 # Usage: stubs/with-controller.sh [stand-in options] -- path/to/Program.exe [program arguments]
-# The stand-in's request log goes to $CONTROLLER_STANDIN_LOG (default /tmp/controller-standin.log).
+# The stand-in's request log goes to $CONTROLLER_STANDIN_LOG (default /tmp/controller-standin.log);
+# it announces itself in $CONTROLLER_STANDIN_DIR (default: a new folder for this run).
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 options=()
@@ -14,6 +15,8 @@ sh "$here/native/build.sh"
 standin=$here/ControllerStandIn/bin/Debug/net48/ControllerStandIn.exe
 [[ -f $standin ]] || dotnet build "$here/ControllerStandIn/ControllerStandIn.csproj" > /dev/null
 log=${CONTROLLER_STANDIN_LOG:-/tmp/controller-standin.log}
+# A folder of its own, so that only this program sees this stand-in (unless the caller sets one).
+export CONTROLLER_STANDIN_DIR=${CONTROLLER_STANDIN_DIR:-$(mktemp -d /tmp/controller-standin.XXXXXX)}
 mono "$standin" "${options[@]}" > "$log" 2>&1 &
 pid=$!
 trap 'kill $pid 2> /dev/null || true' EXIT
