@@ -1,4 +1,13 @@
 Partial Friend Module M_GC2112__R40
+    ''' <summary>
+    ''' InitControlsFromXML_GC2112_R40 counts rows from aux_ArrayValue (row 1, the power-on mode, as the
+    ''' module's other functions place it), reads the text of column aux_XMLColumn (3) and divides by the
+    ''' scale factor in column ParameterArrayRange (5).
+    ''' </summary>
+    Friend Const aux_ArrayValue As Integer = 1
+    Friend Const aux_XMLColumn As Integer = 3
+    Friend Const ParameterArrayRange As Integer = 5
+
     Dim NightModeStartHour As Integer = 0
     Dim NightModeStartMin As Integer = 0
     Dim NightModeStartTime As Integer = 0
