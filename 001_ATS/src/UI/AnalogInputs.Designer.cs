@@ -127,6 +127,8 @@ namespace ATS.UI
             this.Text = "Modbus";
             this.Load += new System.EventHandler(this.AnalogInputs_Load);
             this.Leave += new System.EventHandler(this.AnalogInputs_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcAnalogInputs.Leave += new System.EventHandler(this.AnalogInputs_Leave);
             this.tcAnalogInputs.ResumeLayout(false);
             this.tpAnalogInputs.ResumeLayout(false);
             this.tblAnalogInput.ResumeLayout(false);

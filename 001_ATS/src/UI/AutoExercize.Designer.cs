@@ -625,6 +625,8 @@ namespace ATS.UI
             this.Name = "AutoExercize";
             this.Text = "Modbus";
             this.Leave += new System.EventHandler(this.AutoExercize_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcAutoExercize.Leave += new System.EventHandler(this.AutoExercize_Leave);
             this.tcAutoExercize.ResumeLayout(false);
             this.tpAutoExercize.ResumeLayout(false);
             this.tabPage1.ResumeLayout(false);

@@ -104,6 +104,8 @@ namespace ATS.UI
             this.Name = "BatteryMonitoring";
             this.Text = "Modbus";
             this.Leave += new System.EventHandler(this.BatteryMonitoring_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcBatteryMonitoring.Leave += new System.EventHandler(this.BatteryMonitoring_Leave);
             this.tcBatteryMonitoring.ResumeLayout(false);
             this.tpBatteryMonitoring.ResumeLayout(false);
             this.ResumeLayout(false);

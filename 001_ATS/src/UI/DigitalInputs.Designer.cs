@@ -236,6 +236,8 @@ namespace ATS.UI
             this.Name = "DigitalInputs";
             this.Text = "Modbus";
             this.Leave += new System.EventHandler(this.DigitalInputs_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcDigitalInputs.Leave += new System.EventHandler(this.DigitalInputs_Leave);
             this.tcDigitalInputs.ResumeLayout(false);
             this.tpDigitalInputs.ResumeLayout(false);
             this.ResumeLayout(false);

@@ -789,6 +789,8 @@ namespace ATS.UI
             this.Text = "Modbus";
             this.Load += new System.EventHandler(this.LoadMonitoring_Load);
             this.Leave += new System.EventHandler(this.LoadMonitoring_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcLoadMonitoring.Leave += new System.EventHandler(this.LoadMonitoring_Leave);
             this.tcLoadMonitoring.ResumeLayout(false);
             this.tblOutput.ResumeLayout(false);
             ((System.ComponentModel.ISupportInitialize)(this.nudLoadCTRatio)).EndInit();

@@ -660,6 +660,8 @@ namespace ATS.UI
             this.Text = "Modbus";
             this.Load += new System.EventHandler(this.Module_Load);
             this.Leave += new System.EventHandler(this.Module_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcModule.Leave += new System.EventHandler(this.Module_Leave);
             this.tcModule.ResumeLayout(false);
             this.tpModule.ResumeLayout(false);
             this.tblSiteBattery.ResumeLayout(false);

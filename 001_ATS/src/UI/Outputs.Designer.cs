@@ -194,6 +194,8 @@ namespace ATS.UI
             this.Name = "Outputs";
             this.Text = "Modbus";
             this.Leave += new System.EventHandler(this.Outputs_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcOutputs.Leave += new System.EventHandler(this.Outputs_Leave);
             this.tcOutputs.ResumeLayout(false);
             this.tpOutputs.ResumeLayout(false);
             this.ResumeLayout(false);

@@ -94,6 +94,8 @@ namespace ATS.UI
             this.Text = "Source 1";
             this.Load += new System.EventHandler(this.S1_Load);
             this.Leave += new System.EventHandler(this.S1_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcS1.Leave += new System.EventHandler(this.S1_Leave);
             this.tcS1.ResumeLayout(false);
             this.tpS1.ResumeLayout(false);
             this.tblS1.ResumeLayout(false);

@@ -107,6 +107,8 @@ namespace ATS.View
             this.Text = "Source 2";
             this.Load += new System.EventHandler(this.S2_Load);
             this.Leave += new System.EventHandler(this.S2_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcS2.Leave += new System.EventHandler(this.S2_Leave);
             this.tcS2.ResumeLayout(false);
             this.tpS2.ResumeLayout(false);
             this.tblS2.ResumeLayout(false);

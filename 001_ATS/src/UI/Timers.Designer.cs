@@ -657,6 +657,8 @@ namespace ATS.UI
             this.Name = "Timers";
             this.Text = "Modbus";
             this.Leave += new System.EventHandler(this.Timers_Leave);
+            // mono raises no Leave on a form hosted in another form, but does on its tab control.
+            this.tcTimers.Leave += new System.EventHandler(this.Timers_Leave);
             this.tcTimers.ResumeLayout(false);
             this.pnlSourceControlTimers.ResumeLayout(false);
             this.pnlGeneralTimers.ResumeLayout(false);
