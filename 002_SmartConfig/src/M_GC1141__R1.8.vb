@@ -5,6 +5,9 @@ Partial Module M_GC1141__R1
     ''' this model's functions name; each is the number the model's other functions, or its sibling
     ''' revisions, use with the same control.
     ''' </summary>
+    Friend Const Source As Integer = 7
+    Friend Const Action As Integer = 157
+    Friend Const WeekDay As Integer = 199
     Friend Const ACSystem As Integer = 194
     Friend Const ActionThreePhase As Integer = 153
     Friend Const Activation As Integer = 55

@@ -353,3 +353,20 @@ Partial Module M_GC2X__R1
     End Enum
 
 End Module
+
+''' <summary>
+''' Numbers of the option lists (MyFunctions.GetStringFromInteger tables) of the sensor screen that
+''' InitControlsFromXML_GC2X_R1 reads through the form; the numbers the GC2X revisions use for the
+''' same controls.
+''' </summary>
+Partial Class InputSensorCalib
+    Friend Const LOPAnalogInputSources As Integer = 65
+    Friend Const FuelAnalogInputSources As Integer = 67
+    Friend Const EngineTempAnalogInputSources As Integer = 68
+    Friend Const S2SensorSelections As Integer = 63
+    Friend Const LOPCurrentSensorSelections As Integer = 73
+    Friend Const S4SensorSelections As Integer = 74
+    Friend Const S1SensorSelections As Integer = 76
+    Friend Const DIThresholdType As Integer = 203
+    Friend Const FuelSensorSelections As Integer = 204
+End Class

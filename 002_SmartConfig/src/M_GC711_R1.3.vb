@@ -282,7 +282,7 @@ Partial Module M_GC711_R1
             ' are ignored. A shorter text makes ElementAt throw, and the function returns False.
             ' temp_string_engine is not declared here, so the text stays visible after the call.
             For i As Integer = 0 To 11
-                Parameter_array_GC711_R1(269 + i, 0) = temp_string_engine.ElementAt(i)
+                Parameter_array_GC711_R1(269 + i, 0) = AscW(temp_string_engine.ElementAt(i))
             Next
 
             ' Every slot is reset to 20 spaces before centring. Only slots 0 to 8 are filled

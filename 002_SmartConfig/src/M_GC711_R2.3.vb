@@ -278,7 +278,7 @@ Partial Module M_GC711_R2
             ' fail, the function returns False, and column 1 has already been overwritten.
             ' Characters after the twelfth are dropped.
             For k = 0 To 11 ', Engine Name
-                Parameter_array_GC711_R2(273 + k, 0) = temp_string_engine(k) 'store the engine given name character by character
+                Parameter_array_GC711_R2(273 + k, 0) = AscW(temp_string_engine(k)) 'store the engine given name character by character
             Next
             ' __________________________________________________________________________________________________________
             '''''''''''''Auxiliary Strings Names for "EngineController" Screen'''''''''''''
