@@ -16,11 +16,12 @@ Partial Public Class frmEventLog
     ''' Shared by every instance of this form. Load clears its tables first so rows from an earlier
     ''' open do not mix with the new read.
     ''' </summary>
-    Public Shared data As DataSet
+    Public Shared data As New DataSet
 
     Private Sub frmEventLog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim noException As Boolean = False
+        SetEventLogMap()
         data.Tables.Clear()
         If My.Forms.frmMain.f_gcu_connected Then
             ' Live polling stays off for the whole read so it cannot run alongside the event log
