@@ -2,7 +2,7 @@
 ''' Holds the setting positions for this one controller and revision, so a different revision
 ''' needs its own enum rather than edits to this one.
 ''' </summary>
-Module M_GC2112__R40
+Partial Module M_GC2112__R40
 
     ''' <summary>
     ''' Each value is the position of a setting in the configuration file, numbered 0 to 406

@@ -17,7 +17,7 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 ''' Holds the default parameter set for the GC2112 and GC2111 at R40.0. It keeps no state of its own
 ''' and writes only into the main form's data set.
 ''' </summary>
-Module M_GC2112__R40
+Partial Module M_GC2112__R40
 
 #Region "Functions/Subs"
 

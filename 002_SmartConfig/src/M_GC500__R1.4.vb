@@ -1,4 +1,4 @@
-Module M_GC500__R1
+Partial Module M_GC500__R1
 
     ''' <summary>
     ''' Appends the factory default rows for this parameter layout to the first table of

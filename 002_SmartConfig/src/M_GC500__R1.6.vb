@@ -13,7 +13,7 @@ Imports itextsharp.text
 Imports itextsharp.text.pdf
 'file containing the function for GC 500
 
-Module M_GC500__R1
+Partial Module M_GC500__R1
     Public Source0_5() As String
     Public Output_Source0_5() As String
     Public Parameter_array_0_5(,) As Integer

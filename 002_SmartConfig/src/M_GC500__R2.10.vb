@@ -1,6 +1,6 @@
 Imports System.Management
 Imports System.IO.Ports
-Module M_GC500__R2
+Partial Module M_GC500__R2
     ''' <summary>
     ''' Parameter table indexed by parameter row and column. Only row 209, columns 2 and 3, are read
     ''' in this module.

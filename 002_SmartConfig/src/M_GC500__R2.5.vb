@@ -1,4 +1,4 @@
-Module M_GC500__R2
+Partial Module M_GC500__R2
 
     ''' <summary>
     ''' Appends this controller's factory-default parameter rows to the first table of

@@ -1,4 +1,4 @@
-Module M_SGC120_R3
+Partial Module M_SGC120_R3
 
     ''' <summary>
     ''' Appends the default parameter rows for this controller to the first table of

@@ -2,7 +2,7 @@
 ''' Every member of a VB module is Shared. The field initializers run once, before the first use of
 ''' any member, so both large parameter tables are built even when only one of them is needed.
 ''' </summary>
-Module M_SGC120_R3
+Partial Module M_SGC120_R3
     ''' <summary>
     ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.
     ''' </summary>
