@@ -236,9 +236,8 @@ namespace Cyberex.Controller
                 string ProductID;
                 if (deviceInfo.ProductIdMSB != "NA" && deviceInfo.ProductIdLSB != "NA")
                 {
-                    // ProductIdLSB is a string, so the LSB is appended as text rather than added.
-                    // For example, MSB 5 and LSB 12 give "500" + "12" = "50012".
-                    ProductID = Convert.ToString((Convert.ToInt32(deviceInfo.ProductIdMSB) * 100) + deviceInfo.ProductIdLSB);
+                    // MSB*100 + LSB, for example 5 and 0 give 500.
+                    ProductID = Convert.ToString((Convert.ToInt32(deviceInfo.ProductIdMSB) * 100) + Convert.ToInt32(deviceInfo.ProductIdLSB));
                 }
                 else
                 {
