@@ -5,7 +5,7 @@ Partial Module M_GC1031__R2
     ''' names: the numbers M_GC1031__R3 uses on the same rows; its own revision's input and output source
     ''' lists (20, 104) where R3 names its own (21, 105); PowerCT as R4 and R5.
     ''' </summary>
-    Friend Enum CommissioningScreens
+    Private Enum CommissioningScreens
         VF = 20
         ProtToUse = 55
         VCS_VS = 56

@@ -5,7 +5,7 @@ Partial Module M_GC1031__R3
     ''' module's other functions use for the same control (ID_CALIB_DATA_GC1031_R3 order for the rest).
     ''' The Rx1/Sx1 rows start curves whose points follow two rows apart.
     ''' </summary>
-    Friend Enum Module_params_GC1031_R3
+    Private Enum Module_params_GC1031_R3
         PowerOnMode = 0
         PowerOnLampTest = 1
         DeepSleepEn = 2
@@ -248,7 +248,7 @@ Partial Module M_GC1031__R3
     ''' <summary>
     ''' Slots of Aux_Inputs_Strings that hold the names, as M_GC1031__R4 fills them.
     ''' </summary>
-    Friend Enum message_params_GC1031_R3
+    Private Enum message_params_GC1031_R3
         DIA_Name = 0
         DIB_Name = 1
         DIC_Name = 2

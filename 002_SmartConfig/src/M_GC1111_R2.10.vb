@@ -5,7 +5,7 @@ Partial Module M_GC1111_R2
     ''' this model's functions name; each is the number the model's other functions, or its sibling
     ''' revisions, use with the same control.
     ''' </summary>
-    Friend Enum Condition
+    Private Enum Condition
         frmDIOFSource = 42
         frmDIOIdle = 55
         frmDOSource = 137

@@ -5,7 +5,7 @@ Partial Module M_GC1211_R6
     ''' this model's functions name; each is the number the model's other functions, or its sibling
     ''' revisions, use with the same control.
     ''' </summary>
-    Friend Enum GC1211_R6StringArray
+    Private Enum GC1211_R6StringArray
         PDINasources = 38
         POUTs = 133
         PolarityStates = 167

@@ -5,7 +5,7 @@ Partial Module M_GC1213_R1
     ''' this model's functions name; each is the number the model's other functions, or its sibling
     ''' revisions, use with the same control.
     ''' </summary>
-    Friend Enum enmComponent
+    Private Enum enmComponent
         PLC_NAME_DI = 35
         PLC_NAME_DO = 129
     End Enum

@@ -5,7 +5,7 @@ Partial Module M_GC2113__R1
     ''' this model's functions name; each is the number the model's other functions, or its sibling
     ''' revisions, use with the same control.
     ''' </summary>
-    Friend Enum COMBO_BOXES_GC2113_R1
+    Private Enum COMBO_BOXES_GC2113_R1
         INPUT_OUTPUT_MAPPING = 30
         ACTIVATION_CONFIG = 55
         S2_CODE = 63

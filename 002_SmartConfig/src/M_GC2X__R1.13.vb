@@ -6,7 +6,7 @@ Partial Module M_GC2X__R1
     ''' members are the first point of a curve whose points follow two rows apart. GC2X_COEFFICIENT_ADDR
     ''' is the column that holds each row's scale factor.
     ''' </summary>
-    Friend Enum Param_array_GC2X_Addr
+    Private Enum Param_array_GC2X_Addr
         GC2X_COEFFICIENT_ADDR = 5
         E_STARTUP_MODE_8BIT_ADDR = 0
         E_STARTUP_LED_TEST_8BIT_ADDR = 1
@@ -347,7 +347,7 @@ Partial Module M_GC2X__R1
     ''' is 0: InitialiseDataTable_GC2X_R1 then fills the governor rows as Reserved, as the sibling
     ''' revisions do for mode 0; 2 is Econoseek, as M_GC2X__R4 tests it.
     ''' </summary>
-    Friend Enum GovernigMode
+    Private Enum GovernigMode
         EGOV_CONTROL = 0
         ECONOSEEK = 2
     End Enum

@@ -4,7 +4,7 @@ Partial Module M_GC701__R1
     ''' Numbers of this model's input and output source lists (MyFunctions.GetStringFromInteger tables),
     ''' as the module's other functions use them for the same controls.
     ''' </summary>
-    Friend Enum Index
+    Private Enum Index
         DigiInSources = 34
         DigiOutSources = 114
     End Enum

@@ -5,8 +5,8 @@ Partial Module M_GC711_R1
     ''' this model's functions name; each is the number the model's other functions, or its sibling
     ''' revisions, use with the same control.
     ''' </summary>
-    Friend Const Digital_Input_1_2 As Integer = 53
-    Friend Const Output_1_4_And_ECU As Integer = 115
-    Friend Const Output_Polarity As Integer = 167
+    Private Const Digital_Input_1_2 As Integer = 53
+    Private Const Output_1_4_And_ECU As Integer = 115
+    Private Const Output_Polarity As Integer = 167
 
 End Module

@@ -5,7 +5,7 @@ Partial Module M_SGC110__R2
     ''' the row the module's other functions use for the same control (ID_CALIB_DATA_SGC110_R2 order
     ''' for the rest). The resistive and S4 rows start curves whose points follow two rows apart.
     ''' </summary>
-    Friend Class guide_SGC110_R2
+    Private Class guide_SGC110_R2
         Friend Enum g_MainAdjustPage
             LampInitModeId = 0
             LampInitTestID = 1
