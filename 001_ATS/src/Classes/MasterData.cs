@@ -15,13 +15,14 @@ namespace ATS.Classes
         public static readonly string[] Activation = { "Never", "From S2 Start", "From Monitoring On", "Always" };
 
         /// <summary>
-        /// "Not Used" and "User Configured" may be chosen by several inputs; every other source by one only.
+        /// "Not Used" and "User Configured" may be chosen by several inputs; every other source by
+        /// one only. The contactor feedbacks (positions 14 and 15) take no action, name or delay.
         /// </summary>
         public static readonly string[] InputSources =
         {
             "Not Used", "User Configured", "Remote Start Off Load", "Remote Start On Load", "Emergency Stop",
-            "S1 Contactor Feedback", "S2 Contactor Feedback", "Transfer Inhibit", "Return Inhibit", "Lamp Test",
-            "Auto Mode Select", "Manual Mode Select", "Test Mode Select", "Battery Charger Fail"
+            "Transfer Inhibit", "Return Inhibit", "Lamp Test", "Auto Mode Select", "Manual Mode Select", "Test Mode Select",
+            "Battery Charger Fail", "Load Shedding", "Alarm Mute", "S1 Contactor Feedback", "S2 Contactor Feedback"
         };
 
         /// <summary>
