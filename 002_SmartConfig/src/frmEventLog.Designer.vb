@@ -114,6 +114,8 @@ Partial Public Class frmEventLog
         eventLogTotalNumberOfEvents = ReadProductProperties.eventLogNumberOfEvents
         EXT_NO_OF_EVENTS = ReadProductProperties.eventLogNumberOfEvents
         eventLogLength = ReadProductProperties.eventLogLengthPerEvent
+        ' Read_Event_8bytes fills Event_array without sizing it; the other readers size it again.
+        ReDim Event_array(EXT_NO_OF_EVENTS)
         internalEepromEventLogAddress = &H14000028
         INT_EEPROM_EVENT_LOG_START_ADDR_2xSeries = &H14000028
         INT_NO_OF_EVENTS = 30
