@@ -2056,7 +2056,7 @@ Partial Public Class frmModule
         '
         Me.trBtsTh.AutoSize = False
         Me.trBtsTh.Location = New System.Drawing.Point(392, 92)
-        Me.trBtsTh.Maximum = 550
+        Me.trBtsTh.Maximum = 600
         Me.trBtsTh.Minimum = 120
         Me.trBtsTh.Name = "trBtsTh"
         Me.trBtsTh.Size = New System.Drawing.Size(158, 25)
@@ -3660,7 +3660,7 @@ Partial Public Class frmModule
         Me.udBtsTh.ForeColor = System.Drawing.Color.Black
         Me.udBtsTh.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udBtsTh.Location = New System.Drawing.Point(275, 92)
-        Me.udBtsTh.Maximum = New Decimal(New Integer() {55, 0, 0, 0})
+        Me.udBtsTh.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
         Me.udBtsTh.Minimum = New Decimal(New Integer() {120, 0, 0, 65536})
         Me.udBtsTh.Name = "udBtsTh"
         Me.udBtsTh.Size = New System.Drawing.Size(59, 25)
