@@ -398,7 +398,7 @@ Partial Public Class myDefinitions
         {40, 40, 5, 50, 1, 10, 4, 6, 0, 2, 0},             ' 187 ID_START_LOP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 3, 0},                 ' 188 ID_START_LOP_AT_CRANK
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 4, 0},                 ' 189 ID_START_USE_LLOP
-        {30, 30, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 190 ID_START_LLOP_DELAY
+        {15, 15, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 190 ID_START_LLOP_DELAY
         {20, 20, 0, 30, 1, 1, 8, 6, 0, 6, 0},              ' 191 ID_START_DISCONN_FREQ
         {600, 600, 0, 1300, 1, 1, 9, 6, 0, 7, 0},          ' 192 ID_START_DISCONN_RPM
         {1, 1, 0, 2, 1, 1, 0, 6, 1, 0, 0},                 ' 193 ID_USE_MPU
@@ -699,7 +699,7 @@ Partial Public Class myDefinitions
         {40, 40, 5, 50, 1, 10, 4, 6, 0, 2, 0},             ' 192 ID_START_LOP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 3, 0},                 ' 193 ID_START_LOP_AT_CRANK
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 4, 0},                 ' 194 ID_START_USE_LLOP
-        {30, 30, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 195 ID_START_LLOP_DELAY
+        {15, 15, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 195 ID_START_LLOP_DELAY
         {20, 20, 0, 30, 1, 1, 8, 6, 0, 6, 0},              ' 196 ID_START_DISCONN_FREQ
         {600, 600, 0, 1300, 1, 1, 9, 6, 0, 7, 0},          ' 197 ID_START_DISCONN_RPM
         {1, 1, 0, 2, 1, 1, 0, 6, 1, 0, 0},                 ' 198 ID_USE_MPU
@@ -812,8 +812,8 @@ Partial Public Class myDefinitions
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 4, 0},                 ' 4 ID_DEEP_SLEEP_ENABLE
         {50, 50, 0, 100, 1, 1, 1, 0, 1, 0, 0},             ' 5 ID_DISPLAY_4
         {1, 1, 0, 1, 1, 1, 0, 0, 1, 1, 0},                 ' 6 ID_DISPLAY_5
-        {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0},                 ' 7 ID_COMM_MODE
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0},                 ' 8 ID_MODBUS_SLAVE_ID
+        {0, 0, 0, 2, 1, 1, 0, 0, 4, 0, 0},                 ' 7 ID_COMM_MODE
+        {2, 2, 0, 0, 0, 1, 0, 0, 4, 1, 0},                 ' 8 ID_MODBUS_SLAVE_ID
         {3, 3, 0, 7, 1, 1, 0, 0, 4, 2, 0},                 ' 9 ID_MODBUS_BAUDRATE
         {2, 2, 0, 2, 1, 1, 0, 1, 0, 0, 0},                 ' 10 ID_LOP_ACTION
         {20, 20, 0, 50, 1, 10, 4, 1, 0, 1, 0},             ' 11 ID_LOP_THRESHOLD
@@ -1017,7 +1017,7 @@ Partial Public Class myDefinitions
         {40, 40, 5, 50, 1, 10, 4, 6, 0, 2, 0},             ' 209 ID_START_LOP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 3, 0},                 ' 210 ID_START_LOP_AT_CRANK
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 4, 0},                 ' 211 ID_START_USE_LLOP
-        {30, 30, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 212 ID_START_LLOP_DELAY
+        {15, 15, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 212 ID_START_LLOP_DELAY
         {20, 20, 0, 30, 1, 1, 8, 6, 0, 6, 0},              ' 213 ID_START_DISCONN_FREQ
         {600, 600, 0, 1300, 1, 1, 9, 6, 0, 7, 0},          ' 214 ID_START_DISCONN_RPM
         {1, 1, 0, 2, 1, 1, 0, 6, 1, 0, 0},                 ' 215 ID_USE_MPU
@@ -1086,7 +1086,7 @@ Partial Public Class myDefinitions
         {53, 53, 0, 255, 1, 1, 0, 0, 2, 1, 0},             ' 278 ID_ENG_CH8
         {67, 67, 0, 255, 1, 1, 0, 0, 2, 1, 0},             ' 279 ID_ENG_CH9
         {68, 68, 0, 255, 1, 1, 0, 0, 2, 1, 0},             ' 280 ID_ENG_CH10
-        {0, 0, 0, 255, 1, 1, 0, 0, 0, 0, 0},               ' 281 ID_ENG_CH11
+        {48, 48, 0, 255, 1, 1, 0, 0, 2, 1, 0},             ' 281 ID_ENG_CH11
         {0, 0, 0, 9, 1, 1, 0, 0, 3, 0, 0},                 ' 282 ID_PH_1_CH0
         {0, 0, 0, 9, 1, 1, 0, 0, 3, 0, 0},                 ' 283 ID_PH_1_CH1
         {0, 0, 0, 9, 1, 1, 0, 0, 3, 0, 0},                 ' 284 ID_PH_1_CH2
@@ -1290,7 +1290,7 @@ Partial Public Class myDefinitions
         {60, 60, 0, 0, 0, 1, 6, 3, 1, 12, 0},              ' 163 ID_TMR_OF_AUDIBLE_ALARM
         {600, 600, 0, 0, 0, 1, 12, 3, 1, 13, 0},           ' 164 ID_TMR_OF_TEST_MODE
         {1, 1, 0, 1, 1, 1, 0, 4, 0, 0, 0},                 ' 165 ID_ALT_TYPE
-        {3, 3, 0, 3, 1, 1, 0, 4, 0, 1, 0},                 ' 166 ID_ALT_POLES
+        {1, 1, 0, 3, 1, 1, 0, 4, 0, 1, 0},                 ' 166 ID_ALT_POLES
         {0, 0, 0, 0, 0, 1, 0, 4, 0, 2, 0},                 ' 167 ID_ALT_SYS
         {200, 200, 90, 250, 1, 1, 2, 4, 0, 3, 0},          ' 168 ID_ALT_LOADING_VOLT
         {50, 50, 40, 65, 1, 1, 8, 4, 0, 4, 0},             ' 169 ID_ALT_LOADING_FREQ
@@ -1347,7 +1347,7 @@ Partial Public Class myDefinitions
         {40, 40, 5, 50, 1, 10, 4, 6, 0, 2, 0},             ' 220 ID_START_LOP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 3, 0},                 ' 221 ID_START_LOP_AT_CRANK
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 4, 0},                 ' 222 ID_START_USE_LLOP
-        {30, 30, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 223 ID_START_LLOP_DELAY
+        {15, 15, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 223 ID_START_LLOP_DELAY
         {20, 20, 0, 30, 1, 1, 8, 6, 0, 6, 0},              ' 224 ID_START_DISCONN_FREQ
         {600, 600, 0, 900, 1, 1, 9, 6, 0, 7, 0},           ' 225 ID_START_DISCONN_RPM
         {0, 0, 0, 0, 0, 1, 0, 6, 0, 8, 0},                 ' 226 ID_START_USE_CA_VOLT
@@ -1379,7 +1379,7 @@ Partial Public Class myDefinitions
         {0, 0, 0, 0, 0, 1, 0, 7, 0, 3, 0},                 ' 252 ID_FILT_MAINT_THRESHOLD_MONTH
         {0, 0, 0, 0, 0, 1, 0, 7, 0, 4, 0},                 ' 253 ID_FILT_MAINT_THRESHOLD_YEAR
         {4, 4, 1, 10, 1, 1, 0, 8, 0, 0, 0},                ' 254 ID_EGOV_ACT_SPEED
-        {1, 1, 0, 1, 1, 1, 0, 8, 0, 1, 0},                 ' 255 ID_EGOV_DIR
+        {0, 0, 0, 1, 1, 1, 0, 8, 0, 1, 0},                 ' 255 ID_EGOV_DIR
         {0, 0, 0, 0, 0, 1, 0, 8, 0, 2, 0},                 ' 256 ID_EGOV_GOV_MODE
         {50, 50, 0, 0, 0, 1, 0, 8, 1, 0, 0},               ' 257 ID_EGOV_SET_POINT_SELECTION
         {4, 4, 0, 0, 0, 1, 0, 8, 1, 1, 0},                 ' 258 ID_EGOV_GOV_LIMIT_LOW
@@ -1387,7 +1387,7 @@ Partial Public Class myDefinitions
         {1000, 1000, 50, 5000, 1, 1, 0, 8, 1, 3, 0},       ' 260 ID_EGOV_CRANK_BOOST
         {0, 0, 0, 0, 0, 1, 0, 8, 1, 4, 0},                 ' 261 ID_EGOV_PERCENT_DROOP
         {1500, 1500, 500, 4000, 10, 1, 0, 8, 1, 5, 0},     ' 262 ID_EGOV_GEN_SET_SPEED
-        {1000, 1000, 0, 1000, 1, 1, 0, 8, 1, 6, 0},        ' 263 ID_EGOV_GEN_KP
+        {25, 25, 0, 1000, 1, 1, 0, 8, 1, 6, 0},            ' 263 ID_EGOV_GEN_KP
         {1600, 1600, 0, 2000, 1, 1, 0, 8, 1, 7, 0},        ' 264 ID_EGOV_GEN_KI
         {50, 50, 0, 1000, 1, 1, 0, 8, 1, 8, 0},            ' 265 ID_EGOV_GEN_KD
         {50, 50, 0, 1000, 1, 1, 0, 8, 1, 9, 0},            ' 266 ID_EGOV_GEN_DITHER
@@ -1395,7 +1395,7 @@ Partial Public Class myDefinitions
         {0, 0, 0, 1000, 1, 1, 0, 8, 1, 11, 0},             ' 268 ID_EGOV_GEN_LOADING_FAC
         {0, 0, 0, 1000, 1, 1, 0, 8, 2, 0, 0},              ' 269 ID_EGOV_GEN_UNLOADING_FAC
         {500, 500, 500, 4000, 10, 1, 0, 8, 2, 1, 0},       ' 270 ID_EGOV_ENG_SET_SPEED
-        {1000, 1000, 0, 1000, 1, 1, 0, 8, 2, 2, 0},        ' 271 ID_EGOV_ENG_KP
+        {25, 25, 0, 1000, 1, 1, 0, 8, 2, 2, 0},            ' 271 ID_EGOV_ENG_KP
         {25, 25, 0, 2000, 1, 1, 0, 8, 2, 3, 0},            ' 272 ID_EGOV_ENG_KI
         {100, 100, 0, 1000, 1, 1, 0, 8, 2, 4, 0},          ' 273 ID_EGOV_ENG_KD
         {50, 50, 0, 1000, 1, 1, 0, 8, 2, 5, 0},            ' 274 ID_EGOV_ENG_DITHER
@@ -1522,28 +1522,28 @@ Partial Public Class myDefinitions
         {2, 2, 0, 3, 1, 1, 0, 3, 2, 5, 0},                 ' 72 ID_DIG_IN_F_ACTIVATION
         {1, 1, 0, 60, 1, 1, 6, 3, 2, 6, 0},                ' 73 ID_DIG_IN_F_DELAY
         {0, 0, 0, 2, 1, 1, 0, 3, 3, 0, 0},                 ' 74 ID_LOP_ACTION
-        {50, 50, 0, 50, 1, 10, 5, 3, 3, 1, 0},             ' 75 ID_LOP_THRESHOLD
+        {12, 12, 0, 50, 1, 10, 5, 3, 3, 1, 0},             ' 75 ID_LOP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 3, 3, 2, 0},                 ' 76 ID_LOP_OC_EN
         {35, 35, 0, 1000, 1, 1, 7, 3, 3, 3, 0},            ' 77 ID_CUST_SENS_1_R1
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 4, 0},          ' 78 ID_CUST_SENS_1_V1
+        {0, 0, 0, 100, 1, 10, 5, 3, 3, 4, 0},              ' 78 ID_CUST_SENS_1_V1
         {50, 50, 0, 1000, 1, 1, 7, 3, 3, 5, 0},            ' 79 ID_CUST_SENS_1_R2
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 6, 0},          ' 80 ID_CUST_SENS_1_V2
+        {10, 10, 0, 100, 1, 10, 5, 3, 3, 6, 0},            ' 80 ID_CUST_SENS_1_V2
         {70, 70, 0, 1000, 1, 1, 7, 3, 3, 7, 0},            ' 81 ID_CUST_SENS_1_R3
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 8, 0},          ' 82 ID_CUST_SENS_1_V3
+        {20, 20, 0, 100, 1, 10, 5, 3, 3, 8, 0},            ' 82 ID_CUST_SENS_1_V3
         {93, 93, 0, 1000, 1, 1, 7, 3, 3, 9, 0},            ' 83 ID_CUST_SENS_1_R4
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 10, 0},         ' 84 ID_CUST_SENS_1_V4
+        {30, 30, 0, 100, 1, 10, 5, 3, 3, 10, 0},           ' 84 ID_CUST_SENS_1_V4
         {120, 120, 0, 1000, 1, 1, 7, 3, 3, 11, 0},         ' 85 ID_CUST_SENS_1_R5
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 12, 0},         ' 86 ID_CUST_SENS_1_V5
+        {40, 40, 0, 100, 1, 10, 5, 3, 3, 12, 0},           ' 86 ID_CUST_SENS_1_V5
         {220, 220, 0, 1000, 1, 1, 7, 3, 3, 13, 0},         ' 87 ID_CUST_SENS_1_R6
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 14, 0},         ' 88 ID_CUST_SENS_1_V6
+        {50, 50, 0, 100, 1, 10, 5, 3, 3, 14, 0},           ' 88 ID_CUST_SENS_1_V6
         {458, 458, 0, 1000, 1, 1, 7, 3, 3, 15, 0},         ' 89 ID_CUST_SENS_1_R7
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 16, 0},         ' 90 ID_CUST_SENS_1_V7
+        {50, 50, 0, 100, 1, 10, 5, 3, 3, 16, 0},           ' 90 ID_CUST_SENS_1_V7
         {700, 700, 0, 1000, 1, 1, 7, 3, 3, 17, 0},         ' 91 ID_CUST_SENS_1_R8
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 18, 0},         ' 92 ID_CUST_SENS_1_V8
+        {50, 50, 0, 100, 1, 10, 5, 3, 3, 18, 0},           ' 92 ID_CUST_SENS_1_V8
         {850, 850, 0, 1000, 1, 1, 7, 3, 3, 19, 0},         ' 93 ID_CUST_SENS_1_R9
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 20, 0},         ' 94 ID_CUST_SENS_1_V9
+        {50, 50, 0, 100, 1, 10, 5, 3, 3, 20, 0},           ' 94 ID_CUST_SENS_1_V9
         {1000, 1000, 0, 1000, 1, 1, 7, 3, 3, 21, 0},       ' 95 ID_CUST_SENS_1_R10
-        {100, 100, 0, 100, 1, 10, 5, 3, 3, 22, 0},         ' 96 ID_CUST_SENS_1_V10
+        {50, 50, 0, 100, 1, 10, 5, 3, 3, 22, 0},           ' 96 ID_CUST_SENS_1_V10
         {2, 2, 0, 2, 1, 1, 0, 3, 4, 0, 0},                 ' 97 ID_AN_IN_B_SENSOR
         {0, 0, 0, 14, 1, 1, 0, 3, 4, 1, 0},                ' 98 ID_DIG_IN_G_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 3, 4, 3, 0},                 ' 99 ID_DIG_IN_G_POLARITY
@@ -1623,11 +1623,11 @@ Partial Public Class myDefinitions
         {0, 0, 0, 1, 1, 1, 0, 6, 1, 6, 0},                 ' 173 ID_DIG_OUT_F_POLARITY
         {260, 260, 0, 0, 0, 1, 2, 6, 1, 7, 0},             ' 174 ID_DIG_OUT_G_SOURCE
         {0, 0, 0, 0, 0, 1, 0, 6, 2, 0, 0},                 ' 175 ID_DIG_OUT_G_POLARITY
-        {15, 15, 0, 15, 1, 1, 8, 6, 2, 1, 0},              ' 176 ID_TMR_OF_CRANKING
+        {5, 5, 0, 15, 1, 1, 8, 6, 2, 1, 0},                ' 176 ID_TMR_OF_CRANKING
         {5, 5, 0, 60, 1, 1, 0, 6, 2, 2, 0},                ' 177 ID_TMR_OF_CRANK_REST
         {45, 45, 0, 60, 1, 1, 8, 6, 2, 3, 0},              ' 178 ID_TMR_OF_MON_ON
         {2, 2, 0, 30, 1, 1, 0, 6, 2, 4, 0},                ' 179 ID_MON_COUNT_MAINS
-        {30, 30, 0, 30, 1, 1, 8, 6, 2, 5, 0},              ' 180 ID_MON_COUNT_DG
+        {3, 3, 0, 30, 1, 1, 8, 6, 2, 5, 0},                ' 180 ID_MON_COUNT_DG
         {3, 3, 0, 30, 1, 1, 0, 6, 2, 6, 0},                ' 181 ID_TMR_OF_START
         {55, 55, 0, 600, 1, 1, 8, 6, 2, 7, 0},             ' 182 ID_TMR_OF_RETURN
         {200, 200, 0, 300, 1, 1, 0, 6, 3, 0, 0},           ' 183 ID_TMR_OF_COOLING
@@ -1646,7 +1646,7 @@ Partial Public Class myDefinitions
         {180, 180, 90, 250, 1, 1, 2, 7, 1, 2, 0},          ' 196 ID_ALT_LOADING_VOLT
         {45, 45, 40, 65, 1, 1, 0, 7, 2, 0, 0},             ' 197 ID_ALT_LOADING_FREQ
         {1, 1, 0, 1, 1, 1, 2, 7, 2, 1, 0},                 ' 198 ID_UV_SHUT_EN
-        {250, 250, 0, 250, 1, 1, 2, 7, 2, 2, 0},           ' 199 ID_UV_SHUT_THRESHOLD
+        {150, 150, 0, 250, 1, 1, 2, 7, 2, 2, 0},           ' 199 ID_UV_SHUT_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 7, 3, 0, 0},                 ' 200 ID_UV_WARN_EN
         {20, 20, 0, 250, 1, 1, 8, 7, 3, 1, 0},             ' 201 ID_UV_WARN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 8, 7, 3, 2, 0},                 ' 202 ID_OV_SHUT_EN
@@ -1660,7 +1660,7 @@ Partial Public Class myDefinitions
         {1, 1, 0, 1, 1, 1, 0, 8, 0, 4, 0},                 ' 210 ID_OF_SHUT_EN
         {25, 25, 25, 70, 1, 1, 6, 8, 0, 5, 0},             ' 211 ID_OF_SHUT_THRESHOLD
         {0, 0, 0, 1, 1, 1, 8, 8, 0, 6, 0},                 ' 212 ID_OF_WARN_EN
-        {70, 70, 25, 70, 1, 1, 9, 8, 0, 7, 0},             ' 213 ID_OF_WARN_THRESHOLD
+        {55, 55, 25, 70, 1, 1, 9, 8, 0, 7, 0},             ' 213 ID_OF_WARN_THRESHOLD
         {200, 200, 0, 8000, 1, 1, 0, 8, 1, 0, 0},          ' 214 ID_CM_CR_PRIM
         {700, 700, 0, 8000, 1, 1, 9, 8, 1, 1, 0},          ' 215 ID_CM_OC_RATING
         {50, 50, 50, 130, 1, 1, 6, 8, 1, 2, 0},            ' 216 ID_CM_OC_THRESHOLD
@@ -2062,7 +2062,7 @@ Partial Public Class myDefinitions
         {40, 40, 5, 50, 1, 10, 4, 6, 0, 2, 0},             ' 209 ID_START_LOP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 3, 0},                 ' 210 ID_START_LOP_AT_CRANK
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 4, 0},                 ' 211 ID_START_USE_LLOP
-        {30, 30, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 212 ID_START_LLOP_DELAY
+        {15, 15, 0, 30, 1, 10, 6, 6, 0, 5, 0},             ' 212 ID_START_LLOP_DELAY
         {20, 20, 0, 30, 1, 1, 8, 6, 0, 6, 0},              ' 213 ID_START_DISCONN_FREQ
         {600, 600, 0, 1300, 1, 1, 9, 6, 0, 7, 0},          ' 214 ID_START_DISCONN_RPM
         {1, 1, 0, 2, 1, 1, 0, 6, 1, 0, 0},                 ' 215 ID_USE_MPU
