@@ -851,7 +851,7 @@ Partial Public Class frmModule
         Me.cbPowerOnMode.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbPowerOnMode.ForeColor = System.Drawing.Color.Black
         Me.cbPowerOnMode.FormattingEnabled = True
-        Me.cbPowerOnMode.Items.AddRange(New Object() {"Manual", "Auto"})
+        Me.cbPowerOnMode.Items.AddRange(New Object() {"Stop", "Manual", "Auto"})
         Me.cbPowerOnMode.Location = New System.Drawing.Point(275, 155)
         Me.cbPowerOnMode.Name = "cbPowerOnMode"
         Me.cbPowerOnMode.Size = New System.Drawing.Size(216, 30)
@@ -1298,7 +1298,7 @@ Partial Public Class frmModule
         Me.cbParityBit.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbParityBit.ForeColor = System.Drawing.Color.Black
         Me.cbParityBit.FormattingEnabled = True
-        Me.cbParityBit.Items.AddRange(New Object() {"None", "Even", "Odd"})
+        Me.cbParityBit.Items.AddRange(New Object() {"None", "Odd", "Even"})
         Me.cbParityBit.Location = New System.Drawing.Point(275, 158)
         Me.cbParityBit.Name = "cbParityBit"
         Me.cbParityBit.Size = New System.Drawing.Size(150, 30)
@@ -3224,7 +3224,7 @@ Partial Public Class frmModule
         Me.cbProActiv.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbProActiv.ForeColor = System.Drawing.Color.Black
         Me.cbProActiv.FormattingEnabled = True
-        Me.cbProActiv.Items.AddRange(New Object() {"Never", "From Engine Start", "From Monitoring On", "Always"})
+        Me.cbProActiv.Items.AddRange(New Object() {"Never", "From Start", "From Monitoring On", "Always"})
         Me.cbProActiv.Location = New System.Drawing.Point(112, 24)
         Me.cbProActiv.Name = "cbProActiv"
         Me.cbProActiv.Size = New System.Drawing.Size(180, 30)
@@ -3302,7 +3302,7 @@ Partial Public Class frmModule
         Me.cbRedActiv.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbRedActiv.ForeColor = System.Drawing.Color.Black
         Me.cbRedActiv.FormattingEnabled = True
-        Me.cbRedActiv.Items.AddRange(New Object() {"Never", "From Engine Start", "From Monitoring On", "Always"})
+        Me.cbRedActiv.Items.AddRange(New Object() {"Never", "From Start", "From Monitoring On", "Always"})
         Me.cbRedActiv.Location = New System.Drawing.Point(112, 24)
         Me.cbRedActiv.Name = "cbRedActiv"
         Me.cbRedActiv.Size = New System.Drawing.Size(180, 30)
@@ -3380,7 +3380,7 @@ Partial Public Class frmModule
         Me.cbMalfunActiv.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbMalfunActiv.ForeColor = System.Drawing.Color.Black
         Me.cbMalfunActiv.FormattingEnabled = True
-        Me.cbMalfunActiv.Items.AddRange(New Object() {"Never", "From Engine Start", "From Monitoring On", "Always"})
+        Me.cbMalfunActiv.Items.AddRange(New Object() {"Never", "From Start", "From Monitoring On", "Always"})
         Me.cbMalfunActiv.Location = New System.Drawing.Point(112, 24)
         Me.cbMalfunActiv.Name = "cbMalfunActiv"
         Me.cbMalfunActiv.Size = New System.Drawing.Size(180, 30)
@@ -3458,7 +3458,7 @@ Partial Public Class frmModule
         Me.cbAmberActiv.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbAmberActiv.ForeColor = System.Drawing.Color.Black
         Me.cbAmberActiv.FormattingEnabled = True
-        Me.cbAmberActiv.Items.AddRange(New Object() {"Never", "From Engine Start", "From Monitoring On", "Always"})
+        Me.cbAmberActiv.Items.AddRange(New Object() {"Never", "From Start", "From Monitoring On", "Always"})
         Me.cbAmberActiv.Location = New System.Drawing.Point(112, 24)
         Me.cbAmberActiv.Name = "cbAmberActiv"
         Me.cbAmberActiv.Size = New System.Drawing.Size(180, 30)
