@@ -26,7 +26,8 @@ Partial Module M_GC1211_R5_1212_R3vb
        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Power Save enable", "Enable")
        frmMain.DataSet_string.Tables(0).Rows.Add("", "IDs", "Profile ID", "Profile ID")
        ' This string is the default value as it stands and is not built from the other settings.
-       frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine ID", "ABXPW3505CD")
+       ' 12 characters: the set keeps the engine ID in 12 slots (271 to 282).
+       frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine ID", "ABXPW3505CD0")
        frmMain.DataSet_string.Tables(0).Rows.Add("", "Phone Numbers", "Server Number", "0000000000")
        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Dealer Number", "0000000000")
        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Owner Number", "0000000000")

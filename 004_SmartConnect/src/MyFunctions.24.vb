@@ -30,7 +30,8 @@ Partial Public Class MyFunctions
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Display", "Display Contrast (%)", "50")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Power Save enable", "Enable")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "IDs", "Profile ID", "Profile ID")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine ID", "ABXPW3505CD")
+        ' 12 characters: the set keeps the engine ID in 12 slots (270 to 281).
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine ID", "ABXPW3505CD0")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Phone Numbers", "Server Number", "0000000000")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Dealer Number", "0000000000")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Owner Number", "0000000000")

@@ -235,9 +235,10 @@ Partial Public Class frmMain
         ' All three tables share one Try, so the first file that fails to load skips the ones
         ' after it.
         Try
-            dsLOP.ReadXml(My.Application.Info.DirectoryPath & "\LOP_calib.cfs")
-            dsET.ReadXml(My.Application.Info.DirectoryPath & "\ET_calib.cfs")
-            dsFS.ReadXml(My.Application.Info.DirectoryPath & "\FS_calib.cfs")
+            ' Path.Combine instead of a "\" separator, so the files are found under mono too.
+            dsLOP.ReadXml(IO.Path.Combine(My.Application.Info.DirectoryPath, "LOP_calib.cfs"))
+            dsET.ReadXml(IO.Path.Combine(My.Application.Info.DirectoryPath, "ET_calib.cfs"))
+            dsFS.ReadXml(IO.Path.Combine(My.Application.Info.DirectoryPath, "FS_calib.cfs"))
         Catch ex As Exception
             MsgBox("Error in reading some files. Please reinstall the software.", MsgBoxStyle.Exclamation) 'Should NOT exit here
         End Try
@@ -252,6 +253,9 @@ Partial Public Class frmMain
         If args.Length > 1 Then
             filename = args(1).ToString
             If filename.Equals("") = False Then
+                ' GenerateDataTable replaces table 0, so the table is created first, as on the
+                ' CallingClass.path branch below.
+                MyFunctions.InitialiseDataTable()
                 If MyFunctions.GenerateDataTable(True, filename) = True Then
                     Call InitialiseControlsFromFile()
                     Me.Text = "PRIRIDOR SmartConfig (" + filename + " )"
@@ -290,6 +294,8 @@ Partial Public Class frmMain
         Me.Opacity = 100
         RegisterNotification(deviceGuid)
         frmStart.lblStart.Focus()
+        ' .NET shows the form after Load whatever Hide did above; mono keeps it hidden.
+        Me.Show()
     End Sub
     '+++++++++++++++++++++++++++++++++++++++++++++++++
 
@@ -425,6 +431,11 @@ Partial Public Class frmMain
         frmEngine1.Show()
         frmMaintenance.Show()
         frmGovernor1.Show()
+        ' .NET creates a shown panel's handle and raises its Load here; mono does so only once the
+        ' panel has a parent, so the handles are created explicitly (no effect on .NET).
+        For Each panel As Form In New Form() {Module1, DigitalInputs, InputSensorCalib, frmOutputs, frmTimers1, frmGenerator1, frmMains, frmEngine1, frmMaintenance, frmGovernor1}
+            panel.CreateControl()
+        Next
 
         ' Only frmStart is placed in lbMain here; the other screens are docked and shown but not
         ' attached.

@@ -208,7 +208,7 @@ Partial Public Class frmMain
             frmGovernor1.udEngUnloadFact.Value = Parameter_array_1_1(263, 0) / Parameter_array_1_1(263, 5)
 
             Module1.tbMBSlave.Text = Parameter_array_1_1(8, 0).ToString
-            Module1.mtEngNo.Mask = "AAAAAAAAAAA"
+            Module1.mtEngNo.Mask = "AAAAAAAAAAAA" ' 12 characters, rows 270 to 281
             Module1.mtEngNo.PromptChar = "_"
             Module1.mtEngNo.Text = DataSet_string.Tables(0).Rows(8)(3)
             Module1.mtServerPh.Text = DataSet_string.Tables(0).Rows(9)(3)
