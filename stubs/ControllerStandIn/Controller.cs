@@ -183,7 +183,7 @@ namespace ControllerStandIn
                 }
                 return Ack(2);
             }
-            if (address == options.InvalidAddress)
+            if (address == options.InvalidAddress || address == 0xFFFFFFFF)
             {
                 // Closing record: a checksum at 4..5, then sec min hour dow day month year16.
                 Array.Copy(m, 4, sessionCommand == 5 ? firmwareStamp : configurationStamp, 0, 10);

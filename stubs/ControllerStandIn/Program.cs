@@ -27,7 +27,7 @@ namespace ControllerStandIn
         public int Events;
         public uint EventAddress;
         public string EventLayout = "gc10";
-        public uint InvalidAddress = 0xFFFFFFFF;
+        public uint InvalidAddress = 0x0FFFFFFF;
         public int SnifferMs;
 
         public const string Usage =
@@ -48,7 +48,7 @@ namespace ControllerStandIn
   --events N              hold N event records ...
   --event-address HEX     ... in flash from this address ...
   --event-layout L        ... laid out as gc10, gc16 (id, type, seconds, hours), ats16 or gc1k10
-  --invalid-address HEX   address of the closing record of a write (default FFFFFFFF)
+  --invalid-address HEX   address of the closing record of a write (default 0FFFFFFF; FFFFFFFF too)
   --sniffer MS            send a sniffer frame every MS milliseconds while the line is idle";
 
         public static Options Parse(string[] args)
