@@ -169,12 +169,13 @@ namespace ControllerStandIn
             foreach (string stale in Directory.GetFiles(dir, "*.device"))
                 if (!Directory.Exists("/proc/" + Path.GetFileNameWithoutExtension(stale))) File.Delete(stale);
             announcement = Path.Combine(dir, System.Diagnostics.Process.GetCurrentProcess().Id + ".device");
-            File.WriteAllLines(announcement, new[]
+            File.WriteAllLines(announcement + ".new", new[]
             {
                 "Name=" + (options.Name ?? options.Description + " (" + port + ")"),
                 "Description=" + options.Description,
                 "PNPDeviceID=USB\\VID_15A2&PID_0500\\" + BitConverter.ToString(options.Serial, 0, 4).Replace("-", ""),
             });
+            File.Move(announcement + ".new", announcement); // seen whole or not at all
         }
 
         private static void Withdraw()
