@@ -8,9 +8,7 @@ Partial Public Class frmEventLog
 
 #Region "Variable initialization"
 
-    Protected totalEvents, loopCount As UInt16,
-        latestEventId As UInt16,
-         currentEvent, numberOfEvents As UInt16
+    Protected totalEvents As UInt16
 
 #End Region
 

@@ -12,7 +12,7 @@ Public Class frmFinalise
     Private Sub frmFinalise_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Cursor = Cursors.WaitCursor
 
-        Me.Icon = New System.Drawing.Icon(IO.Path.Combine(Directory, "AppIcon.ico"))
+        Me.Icon = New System.Drawing.Icon(IO.Path.Combine(myDefinitions.Directory, "AppIcon.ico"))
 
         InitialiseDataTable()
 

@@ -95,7 +95,7 @@ Partial Public Class frmMain
 
                             ' the conditions for selecting Initialise_Controls before ReadParameters are satisfied in SGC
                             Call Initialise_Controls()
-                            If ReadParameters(filename) = True Then
+                            If ReadWriteConfiguration.ReadParameters(filename) = True Then
                                 InitialiseControlsFromXMLFile()
                             End If
                         Case Else
@@ -266,12 +266,12 @@ Partial Public Class frmMain
                             ' read, for the comparison below.
                             Dim Pro_Dis_ID As String = lblProdDisp.Text
 
-                            ReadCfgcFromDevice()
+                            ReadWriteConfiguration.ReadCfgcFromDevice()
                             ' A device passes only when Product_ID equals the product text chosen
                             ' at start-up. For GC2112_R40 the customer code read from the device
                             ' must also equal frmPassword.CustomerCode. Product_ID must hold a
                             ' value here, or ToString throws.
-                            If Not ((Product_ID.ToString.Equals(Pro_Dis_ID) And Parameter_set <> "GC2112_R40") Or (Parameter_set = "GC2112_R40" And Product_ID.ToString.Equals(Pro_Dis_ID) And receive_fromcfgc_customercode = frmPassword.CustomerCode)) Then
+                            If Not ((Product_ID.ToString.Equals(Pro_Dis_ID) And Parameter_set <> "GC2112_R40") Or (Parameter_set = "GC2112_R40" And Product_ID.ToString.Equals(Pro_Dis_ID) And ReadWriteConfiguration.receive_fromcfgc_customercode = frmPassword.CustomerCode)) Then
 
                                 Dim result As DialogResult = MessageBox.Show("The selected Product Is Not compatible With the Device detected. " & Environment.NewLine & "Do you want Continue? ", "Smart Connect", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
                                 ToolStripStatusLabel.ForeColor = Color.Red

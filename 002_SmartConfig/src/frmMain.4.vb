@@ -15,9 +15,6 @@ Partial Public Class frmMain
     ' ''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ' This section looks for USB devices
     ' ''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Const WM_DEVICECHANGE As Int32 = &H219
-    Const DBT_DEVICEARRIVAL As Int32 = &H8000
-    Const DBT_DEVICEREMOVECOMPLETE As Int32 = &H8004
 
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         MyBase.WndProc(m)
@@ -299,6 +296,34 @@ Partial Public Class frmMain
         End Try
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Asks for a configuration file and loads it into the controls of the selected model, the way
+    ''' frmMain_Shown loads a file chosen in frmOpening. The caller has already reset the buffers.
+    ''' </summary>
+    Private Sub OpenFile()
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        filename = OpenFileDialog1.FileName
+
+        Dim loaded As Boolean
+        Select Case Parameter_set
+            Case "GC2X_R1", "GC2X_R2", "GC2X_R3", "GC2X_R4", "GC500_R2", _
+                "GC1X_R1", "GC700_R1", "GC701_R1", "GC1200_R6", "GC600_R1", "GC500_R3", "EG1299_R2", "GC1031_R1", "GC1031_R2", "GC1031_R3", "GC1031_R4", "GC1031_R5", "GC1031_R6", "GC1031_R7", "GC1100_R6", _
+                "GC1111_R1", "GC1111_R2", "GC1211_R6", "GC1211_R7", "GC1211_R8", "GC2111_R2", "GC2111_R3", "GC2111_R4", "GC2111_R5", "GC2111_R6", "GC2112_R40", "GC2113_R1", "GC711_R2", "GC611_R2", "152", "184", _
+                "124", "88", "23", "20", "GC1203_R3", "GC1213_R1", "GC1204_R1", "SGC110_R2", "SGC421_R2", "SGC120_R2", "SGC110_R3", "SGC120_R3", "SGC421_R3"
+                loaded = ReadWriteConfiguration.ReadParameters(filename) AndAlso InitialiseControlsFromXMLFile()
+            Case Else
+                loaded = GenerateDataTable(True, filename) AndAlso InitialiseControlsFromFile()
+        End Select
+
+        If loaded Then
+            f_save_changes = False
+            f_new_file = False
+            SaveToolStripButton.Enabled = False
+            Me.Text = My.Application.Info.Title & " (" & filename & " )"
+        End If
     End Sub
 
     Private Sub ReadEventLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadEventLogToolStripMenuItem.Click

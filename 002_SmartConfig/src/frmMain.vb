@@ -57,6 +57,11 @@ Partial Public Class frmMain
     Public Parameter_set As String = "0"
     Public Device_Parameter_set As String = "14"
     Public Device_Series As Integer = 1000
+    ''' <summary>Controller series a model belongs to; the value is stored in Device_Series.</summary>
+    Public Enum PRODUCT_SERIES As Integer
+        _1000 = 1000
+        _2000 = 2000
+    End Enum
     'Instance of product properties class to get/set various device properties
     '  like device type, device series etc...
     Public Shared ProductProperties As ProductProperties
