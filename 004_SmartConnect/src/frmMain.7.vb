@@ -97,16 +97,23 @@ Partial Public Class frmMain
     Sub Initialise_Controls()
         f_ProdAssign_complete = True
 
+        ' The first entry of each list is selected until a set's loader selects its value (the 1.0
+        ' loader sets no language).
         Module1.cbLanguage.Items.Clear()
         Module1.cbLanguage.Items.AddRange(Languages)
+        Module1.cbLanguage.SelectedIndex = 0
         Module1.cbSMode.Items.Clear()
         Module1.cbSMode.Items.AddRange(Start_Mode)
+        Module1.cbSMode.SelectedIndex = 0
         Module1.cbCommMode.Items.Clear()
         Module1.cbCommMode.Items.AddRange(Communication_Mode)
+        Module1.cbCommMode.SelectedIndex = 0
         Module1.cbMBBaudrate.Items.Clear()
         Module1.cbMBBaudrate.Items.AddRange(MB_Baudrate)
+        Module1.cbMBBaudrate.SelectedIndex = 0
         Module1.cbParityBit.Items.Clear()
         Module1.cbParityBit.Items.AddRange(Parity_Bit)
+        Module1.cbParityBit.SelectedIndex = 0
 
         lbMain.Controls.Clear()
         lbMain.Controls.Add(frmStart)
