@@ -256,6 +256,9 @@ namespace Cyberex.UI
                 // Set before raising the event, since handlers read the file name from this
                 // property.
                 ConfigurationFileName = ofdOpenConfigurationFile.FileName;
+                // Tree first, as the other commands do: the shown page saves before the file
+                // replaces the model, not over it when the page is removed.
+                this.Controls["scMainMenu"].Controls[0].Controls[0].Controls[0].Select();
                 ReadConfigurationFromFile.Invoke(this, EventArgs.Empty);
                 if (this.Controls["scMainMenu"].Controls[0].Controls[0].Controls[0].GetType() == typeof(TreeView))
                 {
@@ -474,6 +477,9 @@ namespace Cyberex.UI
             if (ofdOpenConfigurationFile.ShowDialog() == DialogResult.OK)
             {
                 ConfigurationFileName = ofdOpenConfigurationFile.FileName;
+                // Tree first, as the other commands do: the shown page saves before the file
+                // replaces the model, not over it when the page is removed.
+                this.Controls["scMainMenu"].Controls[0].Controls[0].Controls[0].Select();
                 ReadConfigurationFromFile.Invoke(this, EventArgs.Empty);
                 if (this.Controls["scMainMenu"].Controls[0].Controls[0].Controls[0].GetType() == typeof(TreeView))
                 {

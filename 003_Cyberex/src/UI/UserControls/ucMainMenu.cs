@@ -30,9 +30,6 @@ namespace Cyberex.UI.UserControls
                 return;
             }
 
-            // Focus first, as MainForm's handlers do, so the page being replaced saves on Leave.
-            this.tvMainMenu.Select();
-
             // Same index path as MainForm's handlers: scMainMenu.Panel2, scMainContainer, Panel1.
             Control pagePanel = mainForm.Controls["scMainMenu"].Controls[1].Controls[0].Controls[0];
             pagePanel.Controls.Clear();
