@@ -13,9 +13,13 @@ Partial Module M_GC1211_R5_1212_R3vb
         "Mains Phase Rotation", "DG Phase Rotation"}
 
     ''' <summary>
-    ''' Parameter table of GC1211 (R5.0)/GC1212 (R3.0) (set 113): one row per ID_CALIB_DATA_GC1212_GC1211 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of GC1211 (R5.0)/GC1212 (R3.0) (set 113): one row per ID_CALIB_DATA_GC1212_GC1211
+    ''' member, the columns of ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value
+    ''' times column 5), as the set's default table names it. Minimum, maximum and increment (raw) and the
+    ''' scale come from the screen control the set's FinaliseConfiguration reads, or the list length for a
+    ''' choice; unit and levels 0-2 from the default table's texts and groups. Rows that no screen or
+    ''' default names follow the same-named row of Parameter_array_103. No code reads a password level, so
+    ''' column 10 is 0.
     ''' </summary>
     Public ParameterArray_GC1211_R5_GC1212_R3(,) As Integer = {{0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0},                 ' 0 ID_DISPLAY_0
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 1, 0},                 ' 1 ID_DISPLAY_1

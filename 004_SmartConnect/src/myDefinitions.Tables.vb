@@ -204,9 +204,12 @@ Partial Public Class myDefinitions
 
 #Region "Parameter tables"
     ''' <summary>
-    ''' Parameter table of GC1201/02/03 V1.0 (sets 10 and 102): one row per ID_CALIB_DATA member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of GC1201/02/03 V1.0 (sets 10 and 102): one row per ID_CALIB_DATA member, the
+    ''' columns of ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5),
+    ''' as the set's default table names it. Minimum, maximum and increment (raw) and the scale come from
+    ''' the screen control the set's FinaliseConfiguration reads, or the list length for a choice; unit and
+    ''' levels 0-2 from the default table's texts and groups. Rows that no screen or default names follow
+    ''' the same-named row of Parameter_array_103. No code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array(,) As Integer = {{0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0},                 ' 0 ID_DISPLAY_0
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 1, 0},                 ' 1 ID_DISPLAY_1
@@ -500,9 +503,12 @@ Partial Public Class myDefinitions
         {0, 0, 0, 9, 1, 1, 0, 0, 3, 2, 0}}                 ' 289 ID_PH_3_CH9
 
     ''' <summary>
-    ''' Parameter table of GC901 (set 101): one row per ID_CALIB_DATA_1_01 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of GC901 (set 101): one row per ID_CALIB_DATA_1_01 member, the columns of
+    ''' ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5), as the
+    ''' set's default table names it. Minimum, maximum and increment (raw) and the scale come from the
+    ''' screen control the set's FinaliseConfiguration reads, or the list length for a choice; unit and
+    ''' levels 0-2 from the default table's texts and groups. Rows that no screen or default names follow
+    ''' the same-named row of Parameter_array_103. No code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array_1_01(,) As Integer = {{0, 0, 0, 1, 1, 1, 0, 0, 0, 1, 0},                 ' 0 ID_DISPLAY_0
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 2, 0},                 ' 1 ID_DISPLAY_1
@@ -801,9 +807,12 @@ Partial Public Class myDefinitions
         {0, 0, 0, 9, 1, 1, 0, 0, 3, 2, 0}}                 ' 294 ID_PH_3_CH9
 
     ''' <summary>
-    ''' Parameter table of GC1211/12 (sets 11 and 112): one row per ID_CALIB_DATA_1_1 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of GC1211/12 (sets 11 and 112): one row per ID_CALIB_DATA_1_1 member, the columns of
+    ''' ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5), as the
+    ''' set's default table names it. Minimum, maximum and increment (raw) and the scale come from the
+    ''' screen control the set's FinaliseConfiguration reads, or the list length for a choice; unit and
+    ''' levels 0-2 from the default table's texts and groups. Rows that no screen or default names follow
+    ''' the same-named row of Parameter_array_103. No code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array_1_1(,) As Integer = {{0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0},                 ' 0 ID_DISPLAY_0
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 1, 0},                 ' 1 ID_DISPLAY_1
@@ -1120,9 +1129,13 @@ Partial Public Class myDefinitions
         {200, 200, 0, 8000, 1, 1, 0, 4, 3, 0, 0}}          ' 312 ID_CM_CR_PRIM
 
     ''' <summary>
-    ''' Parameter table of GC 1200 (set 12): one row per ID_CALIB_DATA_1_2 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of GC 1200 (set 12): one row per ID_CALIB_DATA_1_2 member, the columns of
+    ''' ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5), as
+    ''' InitialiseDataTable_1_2 names it for the rows UpdateDataTablesForVals_1_2 fills. Minimum, maximum
+    ''' and increment (raw) and the scale come from the screen control the set's FinaliseConfiguration
+    ''' reads, or the list length for a choice; unit and levels 0-2 from the default table's texts and
+    ''' groups. Rows that no screen or default names follow the same-named row of Parameter_array_103. No
+    ''' code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array_1_2(,) As Integer = {{0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0},                 ' 0 ID_ACTIVE_PROFILE
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 2, 0},                 ' 1 ID_POWER_ON_MODE
@@ -1443,9 +1456,13 @@ Partial Public Class myDefinitions
         {0, 0, 0, 9, 1, 1, 0, 0, 0, 0, 0}}                 ' 316 ID_PH_3_CH9
 
     ''' <summary>
-    ''' Parameter table of layout 1.4: one row per ID_CALIB_DATA_1_4 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of layout 1.4: one row per ID_CALIB_DATA_1_4 member, the columns of
+    ''' ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5), as
+    ''' InitialiseDataTable_1_4 names it where its rows line up with PrepareDatatable_1_4, else from
+    ''' Parameter_array_103. Minimum, maximum and increment (raw) and the scale come from the screen control
+    ''' the set's FinaliseConfiguration reads, or the list length for a choice; unit and levels 0-2 from the
+    ''' default table's texts and groups. Rows that no screen or default names follow the same-named row of
+    ''' Parameter_array_103. No code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array_1_4(,) As Integer = {{0, 0, 0, 2, 1, 1, 0, 1, 0, 0, 0},                 ' 0 ID_POWER_ON_MODE
         {1, 1, 0, 1, 1, 1, 0, 1, 0, 1, 0},                 ' 1 ID_POWER_ON_LAMP_TEST
@@ -1719,9 +1736,12 @@ Partial Public Class myDefinitions
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0}}                 ' 269 ID_ACTIVE_PROFILE
 
     ''' <summary>
-    ''' Parameter table of EG1299 (set 15): one row per ID_CALIB_DATA_1_5 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of EG1299 (set 15): one row per ID_CALIB_DATA_1_5 member, the columns of
+    ''' ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5), as the
+    ''' set's default table names it. Minimum, maximum and increment (raw) and the scale come from the
+    ''' screen control the set's FinaliseConfiguration reads, or the list length for a choice; unit and
+    ''' levels 0-2 from the default table's texts and groups. Rows that no screen or default names follow
+    ''' the same-named row of Parameter_array_103. No code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array_1_5(,) As Integer = {{1, 1, 0, 1, 1, 1, 0, 0, 1, 0, 0},                 ' 0 ID_POWER_ON_LAMP_TEST
         {0, 0, 0, 1, 1, 1, 0, 0, 1, 1, 0},                 ' 1 ID_DEEP_SLEEP_ENABLE
@@ -1846,9 +1866,12 @@ Partial Public Class myDefinitions
         {51, 51, 0, 255, 1, 1, 0, 0, 4, 0, 0}}             ' 120 ID_ENG_CH11
 
     ''' <summary>
-    ''' Parameter table of GC1121 (set 16): one row per ID_CALIB_DATA_1_6 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of GC1121 (set 16): one row per ID_CALIB_DATA_1_6 member, the columns of
+    ''' ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5), as the
+    ''' set's default table names it. Minimum, maximum and increment (raw) and the scale come from the
+    ''' screen control the set's FinaliseConfiguration reads, or the list length for a choice; unit and
+    ''' levels 0-2 from the default table's texts and groups. Rows that no screen or default names follow
+    ''' the same-named row of Parameter_array_103. No code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array_1_6(,) As Integer = {{0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0},                 ' 0 ID_DISPLAY_0
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 1, 0},                 ' 1 ID_DISPLAY_1
@@ -2165,9 +2188,13 @@ Partial Public Class myDefinitions
         {200, 200, 0, 8000, 1, 1, 0, 4, 3, 0, 0}}          ' 312 ID_CM_CR_PRIM
 
     ''' <summary>
-    ''' Parameter table of layout 2.4: one row per ID_CALIB_DATA_2_4 member, columns as in
-    ''' ID_CALIB_COLUMNS (value, display value, min, max, increment, scale, unit, levels 0-2, password
-    ''' level). Value rows hold the defaults of the set's default table, raw (times the scale).
+    ''' Parameter table of layout 2.4: one row per ID_CALIB_DATA_2_4 member, the columns of
+    ''' ID_CALIB_COLUMNS. Columns 0 and 1 hold the default, raw (the shown value times column 5), taken from
+    ''' the same-named row of Parameter_array_103, as no default table exists for this layout. Minimum,
+    ''' maximum and increment (raw) and the scale come from the screen control the set's
+    ''' FinaliseConfiguration reads, or the list length for a choice; unit and levels 0-2 from the default
+    ''' table's texts and groups. Rows that no screen or default names follow the same-named row of
+    ''' Parameter_array_103. No code reads a password level, so column 10 is 0.
     ''' </summary>
     Public Shared Parameter_array_2_4(,) As Integer = {{0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0},                 ' 0 ID_LANGUAGE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0},                 ' 1 ID_POWER_ON_MODE
