@@ -377,9 +377,22 @@ namespace ATS.UI
             }
         }
 
+        /// <summary>
+        /// Polling stops and the port is given back when the window closes, so the program that
+        /// opened it can reach the device again.
+        /// </summary>
         protected override void OnFormClosed(FormClosedEventArgs e)
         {
             tPooling.Stop();
+            try
+            {
+                if (serialPort.IsOpen)
+                    serialPort.Close();
+            }
+            catch (Exception ex)
+            {
+                ExceptionLogger.LogWrite(ex);
+            }
             base.OnFormClosed(e);
         }
 
