@@ -193,18 +193,15 @@ namespace Cyberex.Tests
                     device.Send(new byte[] { 2, 0x1A, (byte)(i / 256), (byte)(i % 256) });
                 }
 
+                // The file is not read while the sniffer writes it (a reader would make an append fail).
                 DateTime end = DateTime.Now.AddSeconds(60);
-                while (DateTime.Now < end && !(File.Exists(file) && File.ReadLines(file).LastOrDefault() == "0x1A : 1 248 "))
+                while (DateTime.Now < end && MainForm.serialPort.BytesToRead > 0)
                 {
                     Thread.Sleep(100);
                 }
 
+                Thread.Sleep(1500);
                 main.IsSnifferStart = false;
-                while (DateTime.Now < end && File.ReadAllLines(file).Length != 500)
-                {
-                    Thread.Sleep(100);
-                }
-
                 Thread.Sleep(500);
             }
 
