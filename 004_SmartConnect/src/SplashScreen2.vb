@@ -14,6 +14,9 @@ Public NotInheritable Class SplashScreen2
     Private Sub SplashTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SplashTimer.Tick
         SplashTimer.Stop()
         frmMain.Show()
+        ' Close ends ShowDialog first: mono leaves the other windows disabled when a modal form is
+        ' only disposed (.NET ends the dialog either way).
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -361,7 +361,7 @@ Partial Public Class frmEngine1
 
     End Sub
 
-    Private Sub frmEngine1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmEngine1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The order here defines the pairing with Engtr below. A new setting needs its box and its
         ' slider at the same position in both arrays.
         Engud = {udDisOilTh, udDisFreq, udDisSpeed, udTeeth, udWpointFreq, udUSShutTh, udUSShutDelay, udOSShutTh, udOSShutDelay, udLowBatTh, udLowBatDelay, udHighBatTh, udHighBatDelay, udCADelay, udPHTime, udPHTemp}

@@ -432,10 +432,11 @@ Partial Public Class frmMain
         frmMaintenance.Show()
         frmGovernor1.Show()
         ' .NET creates a shown panel's handle and raises its Load here; mono does so only once the
-        ' panel has a parent, so the handles are created explicitly (no effect on .NET).
+        ' panel has a parent, so each panel is placed in lbMain once (no effect on .NET).
         For Each panel As Form In New Form() {Module1, DigitalInputs, InputSensorCalib, frmOutputs, frmTimers1, frmGenerator1, frmMains, frmEngine1, frmMaintenance, frmGovernor1}
-            panel.CreateControl()
+            lbMain.Controls.Add(panel)
         Next
+        lbMain.Controls.Clear()
 
         ' Only frmStart is placed in lbMain here; the other screens are docked and shown but not
         ' attached.

@@ -359,7 +359,7 @@ Public Class frmMains
     ''' This restores an emptied NumericUpDown text box from its trackbar, which holds the last
     ''' accepted value.
     ''' </summary>
-    Private Sub Mainsud_Leave(sender As Object, e As EventArgs)
+    Private Sub Mainsud_Leave(sender As Object, e As EventArgs) Handles udUVTrip.Leave, udUVReturn.Leave, udOVReturn.Leave, udOVTrip.Leave, udUFTrip.Leave, udUFReturn.Leave, udOFReturn.Leave, udOFTrip.Leave
         Dim num As Integer
         ' If sender is not in Mainsud, num stays 0 and the first pair is used.
         For i As Integer = 0 To Mainsud.GetUpperBound(0)
