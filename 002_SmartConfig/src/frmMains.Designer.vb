@@ -651,6 +651,8 @@ Partial Class frmMains
         Me.udOFTrip.Name = "udOFTrip"
         Me.udOFTrip.Size = New System.Drawing.Size(59, 26)
         Me.udOFTrip.TabIndex = 7
+        Me.udOFReturn.Maximum = New Decimal(New Integer() {74, 0, 0, 0})
+        Me.udOFReturn.Minimum = New Decimal(New Integer() {25, 0, 0, 0})
         Me.udOFTrip.Value = New Decimal(New Integer() {60, 0, 0, 0})
         '
         'udOFReturn
@@ -662,11 +664,11 @@ Partial Class frmMains
         Me.udOFReturn.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udOFReturn.Location = New System.Drawing.Point(158, 186)
         Me.udOFReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.udOFReturn.Maximum = New Decimal(New Integer() {74, 0, 0, 0})
-        Me.udOFReturn.Minimum = New Decimal(New Integer() {25, 0, 0, 0})
         Me.udOFReturn.Name = "udOFReturn"
         Me.udOFReturn.Size = New System.Drawing.Size(59, 26)
         Me.udOFReturn.TabIndex = 6
+        Me.udUFReturn.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.udUFReturn.Minimum = New Decimal(New Integer() {11, 0, 0, 0})
         Me.udOFReturn.Value = New Decimal(New Integer() {55, 0, 0, 0})
         '
         'chOFEnable
@@ -743,11 +745,11 @@ Partial Class frmMains
         Me.udUFReturn.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udUFReturn.Location = New System.Drawing.Point(158, 118)
         Me.udUFReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.udUFReturn.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
-        Me.udUFReturn.Minimum = New Decimal(New Integer() {11, 0, 0, 0})
         Me.udUFReturn.Name = "udUFReturn"
         Me.udUFReturn.Size = New System.Drawing.Size(59, 26)
         Me.udUFReturn.TabIndex = 4
+        Me.udUFTrip.Maximum = New Decimal(New Integer() {59, 0, 0, 0})
+        Me.udUFTrip.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.udUFReturn.Value = New Decimal(New Integer() {30, 0, 0, 0})
         '
         'udUFTrip
@@ -759,8 +761,6 @@ Partial Class frmMains
         Me.udUFTrip.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udUFTrip.Location = New System.Drawing.Point(158, 93)
         Me.udUFTrip.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.udUFTrip.Maximum = New Decimal(New Integer() {59, 0, 0, 0})
-        Me.udUFTrip.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.udUFTrip.Name = "udUFTrip"
         Me.udUFTrip.Size = New System.Drawing.Size(59, 26)
         Me.udUFTrip.TabIndex = 3
@@ -924,6 +924,8 @@ Partial Class frmMains
         Me.udOVTrip.Name = "udOVTrip"
         Me.udOVTrip.Size = New System.Drawing.Size(59, 26)
         Me.udOVTrip.TabIndex = 47
+        Me.udOVReturn.Maximum = New Decimal(New Integer() {348, 0, 0, 0})
+        Me.udOVReturn.Minimum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.udOVTrip.Value = New Decimal(New Integer() {350, 0, 0, 0})
         '
         'udOVReturn
@@ -933,11 +935,11 @@ Partial Class frmMains
         Me.udOVReturn.ForeColor = System.Drawing.Color.Black
         Me.udOVReturn.Location = New System.Drawing.Point(130, 183)
         Me.udOVReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.udOVReturn.Maximum = New Decimal(New Integer() {348, 0, 0, 0})
-        Me.udOVReturn.Minimum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.udOVReturn.Name = "udOVReturn"
         Me.udOVReturn.Size = New System.Drawing.Size(59, 26)
         Me.udOVReturn.TabIndex = 46
+        Me.udUVReturn.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
+        Me.udUVReturn.Minimum = New Decimal(New Integer() {52, 0, 0, 0})
         Me.udOVReturn.Value = New Decimal(New Integer() {348, 0, 0, 0})
         '
         'trUVReturn
@@ -973,11 +975,11 @@ Partial Class frmMains
         Me.udUVReturn.ForeColor = System.Drawing.Color.Black
         Me.udUVReturn.Location = New System.Drawing.Point(130, 120)
         Me.udUVReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.udUVReturn.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
-        Me.udUVReturn.Minimum = New Decimal(New Integer() {52, 0, 0, 0})
         Me.udUVReturn.Name = "udUVReturn"
         Me.udUVReturn.Size = New System.Drawing.Size(59, 26)
         Me.udUVReturn.TabIndex = 45
+        Me.udUVTrip.Maximum = New Decimal(New Integer() {298, 0, 0, 0})
+        Me.udUVTrip.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.udUVReturn.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'udUVTrip
@@ -987,8 +989,6 @@ Partial Class frmMains
         Me.udUVTrip.ForeColor = System.Drawing.Color.Black
         Me.udUVTrip.Location = New System.Drawing.Point(130, 95)
         Me.udUVTrip.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.udUVTrip.Maximum = New Decimal(New Integer() {298, 0, 0, 0})
-        Me.udUVTrip.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.udUVTrip.Name = "udUVTrip"
         Me.udUVTrip.Size = New System.Drawing.Size(59, 26)
         Me.udUVTrip.TabIndex = 44

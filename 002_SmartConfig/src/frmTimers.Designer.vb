@@ -520,6 +520,8 @@ Partial Class frmTimers
         Me.udCrankRest.Name = "udCrankRest"
         Me.udCrankRest.Size = New System.Drawing.Size(63, 26)
         Me.udCrankRest.TabIndex = 4
+        Me.trCrankRest.Maximum = 60
+        Me.trCrankRest.Minimum = 2
         Me.udCrankRest.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'udCrankTime
@@ -533,6 +535,8 @@ Partial Class frmTimers
         Me.udCrankTime.Name = "udCrankTime"
         Me.udCrankTime.Size = New System.Drawing.Size(63, 26)
         Me.udCrankTime.TabIndex = 3
+        Me.trCrankTime.Maximum = 15
+        Me.trCrankTime.Minimum = 1
         Me.udCrankTime.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'PictureBox1
@@ -550,8 +554,6 @@ Partial Class frmTimers
         '
         Me.trCrankRest.AutoSize = False
         Me.trCrankRest.Location = New System.Drawing.Point(311, 95)
-        Me.trCrankRest.Maximum = 60
-        Me.trCrankRest.Minimum = 2
         Me.trCrankRest.Name = "trCrankRest"
         Me.trCrankRest.Size = New System.Drawing.Size(205, 25)
         Me.trCrankRest.TabIndex = 7
@@ -562,8 +564,6 @@ Partial Class frmTimers
         '
         Me.trCrankTime.AutoSize = False
         Me.trCrankTime.Location = New System.Drawing.Point(311, 63)
-        Me.trCrankTime.Maximum = 15
-        Me.trCrankTime.Minimum = 1
         Me.trCrankTime.Name = "trCrankTime"
         Me.trCrankTime.Size = New System.Drawing.Size(205, 25)
         Me.trCrankTime.TabIndex = 6
@@ -722,13 +722,13 @@ Partial Class frmTimers
         Me.udWarmUpDelay.Name = "udWarmUpDelay"
         Me.udWarmUpDelay.Size = New System.Drawing.Size(63, 26)
         Me.udWarmUpDelay.TabIndex = 10
+        Me.trWarmUpDelay.Maximum = 60
         Me.udWarmUpDelay.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'trWarmUpDelay
         '
         Me.trWarmUpDelay.AutoSize = False
         Me.trWarmUpDelay.Location = New System.Drawing.Point(335, 3)
-        Me.trWarmUpDelay.Maximum = 60
         Me.trWarmUpDelay.Name = "trWarmUpDelay"
         Me.trWarmUpDelay.Size = New System.Drawing.Size(184, 25)
         Me.trWarmUpDelay.TabIndex = 11
@@ -838,6 +838,8 @@ Partial Class frmTimers
         Me.udAudAlarm.Name = "udAudAlarm"
         Me.udAudAlarm.Size = New System.Drawing.Size(63, 26)
         Me.udAudAlarm.TabIndex = 28
+        Me.trAudAlarm.Maximum = 300
+        Me.trAudAlarm.Minimum = 1
         Me.udAudAlarm.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'Label16
@@ -856,8 +858,6 @@ Partial Class frmTimers
         '
         Me.trAudAlarm.AutoSize = False
         Me.trAudAlarm.Location = New System.Drawing.Point(338, 3)
-        Me.trAudAlarm.Maximum = 300
-        Me.trAudAlarm.Minimum = 1
         Me.trAudAlarm.Name = "trAudAlarm"
         Me.trAudAlarm.Size = New System.Drawing.Size(184, 25)
         Me.trAudAlarm.TabIndex = 29
@@ -909,6 +909,8 @@ Partial Class frmTimers
         Me.trTestMode.Size = New System.Drawing.Size(184, 25)
         Me.trTestMode.TabIndex = 64
         Me.trTestMode.TickStyle = System.Windows.Forms.TickStyle.None
+        Me.udTestMode.Maximum = New Decimal(New Integer() {720, 0, 0, 0})
+        Me.udTestMode.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.trTestMode.Value = 5
         '
         'udTestMode
@@ -918,8 +920,6 @@ Partial Class frmTimers
         Me.udTestMode.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udTestMode.ForeColor = System.Drawing.Color.Black
         Me.udTestMode.Location = New System.Drawing.Point(220, 2)
-        Me.udTestMode.Maximum = New Decimal(New Integer() {720, 0, 0, 0})
-        Me.udTestMode.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.udTestMode.Name = "udTestMode"
         Me.udTestMode.Size = New System.Drawing.Size(63, 26)
         Me.udTestMode.TabIndex = 17
@@ -950,14 +950,16 @@ Partial Class frmTimers
         Me.udPowerSave.Name = "udPowerSave"
         Me.udPowerSave.Size = New System.Drawing.Size(63, 26)
         Me.udPowerSave.TabIndex = 22
+        ' The track bar's range comes first: mono raises ValueChanged inside BeginInit, and the
+        ' handler copies the value into the track bar.
+        Me.trPowerSave.Maximum = 1800
+        Me.trPowerSave.Minimum = 5
         Me.udPowerSave.Value = New Decimal(New Integer() {30, 0, 0, 0})
         '
         'trPowerSave
         '
         Me.trPowerSave.AutoSize = False
         Me.trPowerSave.Location = New System.Drawing.Point(338, 2)
-        Me.trPowerSave.Maximum = 1800
-        Me.trPowerSave.Minimum = 5
         Me.trPowerSave.Name = "trPowerSave"
         Me.trPowerSave.Size = New System.Drawing.Size(184, 25)
         Me.trPowerSave.TabIndex = 23
@@ -987,6 +989,8 @@ Partial Class frmTimers
         Me.udPageDisplay.Name = "udPageDisplay"
         Me.udPageDisplay.Size = New System.Drawing.Size(63, 26)
         Me.udPageDisplay.TabIndex = 24
+        Me.trPageDisplay.Maximum = 1800
+        Me.trPageDisplay.Minimum = 1
         Me.udPageDisplay.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'Label11
@@ -1005,8 +1009,6 @@ Partial Class frmTimers
         '
         Me.trPageDisplay.AutoSize = False
         Me.trPageDisplay.Location = New System.Drawing.Point(338, 34)
-        Me.trPageDisplay.Maximum = 1800
-        Me.trPageDisplay.Minimum = 1
         Me.trPageDisplay.Name = "trPageDisplay"
         Me.trPageDisplay.Size = New System.Drawing.Size(184, 25)
         Me.trPageDisplay.TabIndex = 25
@@ -1136,13 +1138,13 @@ Partial Class frmTimers
         Me.udCoolTime.Name = "udCoolTime"
         Me.udCoolTime.Size = New System.Drawing.Size(63, 26)
         Me.udCoolTime.TabIndex = 14
+        Me.trCoolTime.Maximum = 300
         Me.udCoolTime.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'trCoolTime
         '
         Me.trCoolTime.AutoSize = False
         Me.trCoolTime.Location = New System.Drawing.Point(338, 1)
-        Me.trCoolTime.Maximum = 300
         Me.trCoolTime.Name = "trCoolTime"
         Me.trCoolTime.Size = New System.Drawing.Size(184, 25)
         Me.trCoolTime.TabIndex = 15
@@ -1173,13 +1175,13 @@ Partial Class frmTimers
         Me.udStopSol.Name = "udStopSol"
         Me.udStopSol.Size = New System.Drawing.Size(63, 26)
         Me.udStopSol.TabIndex = 18
+        Me.trStopSol.Maximum = 120
         Me.udStopSol.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'trStopSol
         '
         Me.trStopSol.AutoSize = False
         Me.trStopSol.Location = New System.Drawing.Point(338, 63)
-        Me.trStopSol.Maximum = 120
         Me.trStopSol.Name = "trStopSol"
         Me.trStopSol.Size = New System.Drawing.Size(184, 25)
         Me.trStopSol.TabIndex = 19
@@ -1210,14 +1212,14 @@ Partial Class frmTimers
         Me.udFailStop.Name = "udFailStop"
         Me.udFailStop.Size = New System.Drawing.Size(63, 26)
         Me.udFailStop.TabIndex = 16
+        Me.trFailStop.Maximum = 120
+        Me.trFailStop.Minimum = 10
         Me.udFailStop.Value = New Decimal(New Integer() {30, 0, 0, 0})
         '
         'trFailStop
         '
         Me.trFailStop.AutoSize = False
         Me.trFailStop.Location = New System.Drawing.Point(338, 32)
-        Me.trFailStop.Maximum = 120
-        Me.trFailStop.Minimum = 10
         Me.trFailStop.Name = "trFailStop"
         Me.trFailStop.Size = New System.Drawing.Size(184, 25)
         Me.trFailStop.TabIndex = 17
@@ -1308,14 +1310,14 @@ Partial Class frmTimers
         Me.udGenTrans.Name = "udGenTrans"
         Me.udGenTrans.Size = New System.Drawing.Size(63, 26)
         Me.udGenTrans.TabIndex = 8
+        Me.trGenTrans.Maximum = 30
+        Me.trGenTrans.Minimum = 1
         Me.udGenTrans.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'trGenTrans
         '
         Me.trGenTrans.AutoSize = False
         Me.trGenTrans.Location = New System.Drawing.Point(336, 4)
-        Me.trGenTrans.Maximum = 30
-        Me.trGenTrans.Minimum = 1
         Me.trGenTrans.Name = "trGenTrans"
         Me.trGenTrans.Size = New System.Drawing.Size(184, 25)
         Me.trGenTrans.TabIndex = 9
@@ -2609,6 +2611,8 @@ Partial Class frmTimers
         Me.udEcoDeepSleep.Name = "udEcoDeepSleep"
         Me.udEcoDeepSleep.Size = New System.Drawing.Size(63, 26)
         Me.udEcoDeepSleep.TabIndex = 9
+        Me.trEcoDeepSleep.Maximum = 1800
+        Me.trEcoDeepSleep.Minimum = 5
         Me.udEcoDeepSleep.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'Label42
@@ -2626,8 +2630,6 @@ Partial Class frmTimers
         '
         Me.trEcoDeepSleep.AutoSize = False
         Me.trEcoDeepSleep.Location = New System.Drawing.Point(334, 230)
-        Me.trEcoDeepSleep.Maximum = 1800
-        Me.trEcoDeepSleep.Minimum = 5
         Me.trEcoDeepSleep.Name = "trEcoDeepSleep"
         Me.trEcoDeepSleep.Size = New System.Drawing.Size(184, 22)
         Me.trEcoDeepSleep.TabIndex = 57

@@ -1,0 +1,74 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+''' <summary>
+''' Runs test bodies on one STA thread, where the program's default form instances live, and closes
+''' every modal window they raise, keeping its title.
+''' </summary>
+Public Module Ui
+    Private ReadOnly work As New BlockingCollection(Of Action)()
+    Private ReadOnly started As Boolean = Start()
+
+    ''' <summary>Titles of the modal windows closed since the body began.</summary>
+    Public ReadOnly Closed As New List(Of String)()
+
+    Private Function Start() As Boolean
+        Dim thread As New Thread(
+            Sub()
+                Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler closer.Tick,
+                    Sub(s, e)
+                        For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                            Closed.Add(form.Text)
+                            form.Close()
+                        Next
+                    End Sub
+                closer.Start()
+                For Each action As Action In work.GetConsumingEnumerable()
+                    action()
+                Next
+            End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
+        thread.Start()
+        Return True
+    End Function
+
+    ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
+    Public Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Closed.Clear()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("UI body did not finish")
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    Friend ReadOnly Property F As Global.SmartConfig.My.MyProject.MyForms
+        Get
+            Return Global.SmartConfig.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Picks a model as frmOpening's menu does (parameter set and caption) and starts a new
+    ''' configuration for it, as frmMain_Shown does after the picker closes.
+    ''' </summary>
+    Public Function PickModel(ByVal parameterSet As String, ByVal caption As String) As frmMain
+        Dim main = F.frmMain
+        main.Parameter_set = parameterSet
+        main.tsslVersion.Text = caption
+        main.lblProdDisp.Text = caption
+        frmMain.ProductProperties = New ProductProperties With {.DeviceName = caption, .ParameterSet = parameterSet}
+        main.CreateNewFile()
+        Assert.True(main.f_ProdAssign_complete, "the model's controls were not set up: " & String.Join(vbLf, Closed))
+        Return main
+    End Function
+End Module
