@@ -42,8 +42,6 @@ Partial Class InputSensorCalib
         Me.udEngineTempWarningThreshold.Size = New System.Drawing.Size(66, 26)
         Me.udEngineTempWarningThreshold.TabIndex = 65
         Me.udEngineTempWarningThreshold.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.udEngineTempShutdownThreshold.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
-        Me.udEngineTempShutdownThreshold.Minimum = New Decimal(New Integer() {27, 0, 0, 0})
         Me.udEngineTempWarningThreshold.Value = New Decimal(New Integer() {25, 0, 0, 0})
         '
         'chEngineTempWarningEnable
@@ -129,6 +127,8 @@ Partial Class InputSensorCalib
         Me.udEngineTempShutdownThreshold.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udEngineTempShutdownThreshold.ForeColor = System.Drawing.Color.Black
         Me.udEngineTempShutdownThreshold.Location = New System.Drawing.Point(217, 28)
+        Me.udEngineTempShutdownThreshold.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
+        Me.udEngineTempShutdownThreshold.Minimum = New Decimal(New Integer() {27, 0, 0, 0})
         Me.udEngineTempShutdownThreshold.Name = "udEngineTempShutdownThreshold"
         Me.udEngineTempShutdownThreshold.Size = New System.Drawing.Size(66, 26)
         Me.udEngineTempShutdownThreshold.TabIndex = 63

@@ -916,7 +916,6 @@ Partial Class InputSensorCalib
         Me.udPumpStopThresh.Name = "udPumpStopThresh"
         Me.udPumpStopThresh.Size = New System.Drawing.Size(64, 26)
         Me.udPumpStopThresh.TabIndex = 77
-        Me.udPumpStrThresh.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         Me.udPumpStopThresh.Value = New Decimal(New Integer() {70, 0, 0, 0})
         '
         'pumpstart
@@ -961,6 +960,7 @@ Partial Class InputSensorCalib
         Me.udPumpStrThresh.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udPumpStrThresh.ForeColor = System.Drawing.Color.Black
         Me.udPumpStrThresh.Location = New System.Drawing.Point(222, 3)
+        Me.udPumpStrThresh.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
         Me.udPumpStrThresh.Name = "udPumpStrThresh"
         Me.udPumpStrThresh.Size = New System.Drawing.Size(64, 26)
         Me.udPumpStrThresh.TabIndex = 71

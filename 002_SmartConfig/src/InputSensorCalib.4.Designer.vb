@@ -544,8 +544,6 @@ Partial Class InputSensorCalib
         Me.udFuelShutThresh.Name = "udFuelShutThresh"
         Me.udFuelShutThresh.Size = New System.Drawing.Size(64, 26)
         Me.udFuelShutThresh.TabIndex = 35
-        Me.udFuelNotThresh.Maximum = New Decimal(New Integer() {80, 0, 0, 0})
-        Me.udFuelNotThresh.Minimum = New Decimal(New Integer() {2, 0, 0, 0})
         Me.udFuelShutThresh.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'lbFuelWarThreshUnit
@@ -619,6 +617,8 @@ Partial Class InputSensorCalib
         Me.udFuelNotThresh.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udFuelNotThresh.ForeColor = System.Drawing.Color.Black
         Me.udFuelNotThresh.Location = New System.Drawing.Point(230, 88)
+        Me.udFuelNotThresh.Maximum = New Decimal(New Integer() {80, 0, 0, 0})
+        Me.udFuelNotThresh.Minimum = New Decimal(New Integer() {2, 0, 0, 0})
         Me.udFuelNotThresh.Name = "udFuelNotThresh"
         Me.udFuelNotThresh.Size = New System.Drawing.Size(64, 26)
         Me.udFuelNotThresh.TabIndex = 47
@@ -1107,7 +1107,6 @@ Partial Class InputSensorCalib
         Me.udLOPFUELpumpstr.Name = "udLOPFUELpumpstr"
         Me.udLOPFUELpumpstr.Size = New System.Drawing.Size(64, 26)
         Me.udLOPFUELpumpstr.TabIndex = 77
-        Me.udLOPFUELpumpstop.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.udLOPFUELpumpstr.Value = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'pLOPFUELpumpstop
@@ -1152,6 +1151,7 @@ Partial Class InputSensorCalib
         Me.udLOPFUELpumpstop.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udLOPFUELpumpstop.ForeColor = System.Drawing.Color.Black
         Me.udLOPFUELpumpstop.Location = New System.Drawing.Point(222, 3)
+        Me.udLOPFUELpumpstop.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.udLOPFUELpumpstop.Name = "udLOPFUELpumpstop"
         Me.udLOPFUELpumpstop.Size = New System.Drawing.Size(64, 26)
         Me.udLOPFUELpumpstop.TabIndex = 71

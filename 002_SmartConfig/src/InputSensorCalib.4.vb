@@ -204,8 +204,6 @@ Partial Public Class InputSensorCalib
         Me.udS4FuelVoltShutThre.Name = "udS4FuelVoltShutThre"
         Me.udS4FuelVoltShutThre.Size = New System.Drawing.Size(64, 26)
         Me.udS4FuelVoltShutThre.TabIndex = 53
-        Me.udS4FuelVoltNotiThre.Maximum = New Decimal(New Integer() {80, 0, 0, 0})
-        Me.udS4FuelVoltNotiThre.Minimum = New Decimal(New Integer() {2, 0, 0, 0})
         Me.udS4FuelVoltShutThre.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'Label66
@@ -305,6 +303,8 @@ Partial Public Class InputSensorCalib
         Me.udS4FuelVoltNotiThre.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udS4FuelVoltNotiThre.ForeColor = System.Drawing.Color.Black
         Me.udS4FuelVoltNotiThre.Location = New System.Drawing.Point(258, 75)
+        Me.udS4FuelVoltNotiThre.Maximum = New Decimal(New Integer() {80, 0, 0, 0})
+        Me.udS4FuelVoltNotiThre.Minimum = New Decimal(New Integer() {2, 0, 0, 0})
         Me.udS4FuelVoltNotiThre.Name = "udS4FuelVoltNotiThre"
         Me.udS4FuelVoltNotiThre.Size = New System.Drawing.Size(64, 26)
         Me.udS4FuelVoltNotiThre.TabIndex = 65

@@ -466,8 +466,6 @@ Partial Class InputSensorCalib
         Me.udS1ShelterLowThreshold.Size = New System.Drawing.Size(66, 26)
         Me.udS1ShelterLowThreshold.TabIndex = 119
         Me.udS1ShelterLowThreshold.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.udS1ShelterHighThreshold.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
-        Me.udS1ShelterHighThreshold.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
         Me.udS1ShelterLowThreshold.Value = New Decimal(New Integer() {55, 0, 0, 0})
         '
         'udS1ShelterHighThreshold
@@ -476,6 +474,8 @@ Partial Class InputSensorCalib
         Me.udS1ShelterHighThreshold.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udS1ShelterHighThreshold.ForeColor = System.Drawing.Color.Black
         Me.udS1ShelterHighThreshold.Location = New System.Drawing.Point(232, 12)
+        Me.udS1ShelterHighThreshold.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.udS1ShelterHighThreshold.Minimum = New Decimal(New Integer() {20, 0, 0, 0})
         Me.udS1ShelterHighThreshold.Name = "udS1ShelterHighThreshold"
         Me.udS1ShelterHighThreshold.Size = New System.Drawing.Size(66, 26)
         Me.udS1ShelterHighThreshold.TabIndex = 119

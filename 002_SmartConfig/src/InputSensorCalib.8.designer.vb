@@ -890,7 +890,6 @@ Partial Class InputSensorCalib
         Me.udLOPCurWarnThresh.Size = New System.Drawing.Size(78, 26)
         Me.udLOPCurWarnThresh.TabIndex = 65
         Me.udLOPCurWarnThresh.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.udLOPCurShtThresh.Maximum = New Decimal(New Integer() {98, 0, 0, 65536})
         Me.udLOPCurWarnThresh.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'chLOPCurWarnEn
@@ -978,6 +977,7 @@ Partial Class InputSensorCalib
         Me.udLOPCurShtThresh.ForeColor = System.Drawing.Color.Black
         Me.udLOPCurShtThresh.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udLOPCurShtThresh.Location = New System.Drawing.Point(215, 32)
+        Me.udLOPCurShtThresh.Maximum = New Decimal(New Integer() {98, 0, 0, 65536})
         Me.udLOPCurShtThresh.Name = "udLOPCurShtThresh"
         Me.udLOPCurShtThresh.Size = New System.Drawing.Size(78, 26)
         Me.udLOPCurShtThresh.TabIndex = 63

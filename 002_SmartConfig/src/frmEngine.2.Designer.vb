@@ -105,9 +105,6 @@ Partial Class frmEngine
         Me.udOSShutTh.Name = "udOSShutTh"
         Me.udOSShutTh.Size = New System.Drawing.Size(60, 25)
         Me.udOSShutTh.TabIndex = 9
-        Me.trOSShutTh.Maximum = 4000
-        Me.trOSShutTh.Minimum = 700
-        Me.udUSShutTh.Maximum = New Decimal(New Integer() {3600, 0, 0, 0})
         Me.udOSShutTh.Value = New Decimal(New Integer() {1600, 0, 0, 0})
         '
         'lbOSShutTh
@@ -169,6 +166,8 @@ Partial Class frmEngine
         '
         Me.trOSShutTh.AutoSize = False
         Me.trOSShutTh.Location = New System.Drawing.Point(322, 7)
+        Me.trOSShutTh.Maximum = 4000
+        Me.trOSShutTh.Minimum = 700
         Me.trOSShutTh.Name = "trOSShutTh"
         Me.trOSShutTh.Size = New System.Drawing.Size(233, 25)
         Me.trOSShutTh.TabIndex = 35
@@ -401,6 +400,7 @@ Partial Class frmEngine
         Me.udUSShutTh.Font = New System.Drawing.Font("Trebuchet MS", 11.0!)
         Me.udUSShutTh.ForeColor = System.Drawing.Color.Black
         Me.udUSShutTh.Location = New System.Drawing.Point(215, 44)
+        Me.udUSShutTh.Maximum = New Decimal(New Integer() {3600, 0, 0, 0})
         Me.udUSShutTh.Name = "udUSShutTh"
         Me.udUSShutTh.Size = New System.Drawing.Size(60, 25)
         Me.udUSShutTh.TabIndex = 6
@@ -468,7 +468,6 @@ Partial Class frmEngine
         Me.udWpointFreq.Name = "udWpointFreq"
         Me.udWpointFreq.Size = New System.Drawing.Size(60, 25)
         Me.udWpointFreq.TabIndex = 4
-        Me.trWpointFreq.Maximum = 500
         Me.udWpointFreq.Value = New Decimal(New Integer() {110, 0, 0, 0})
         '
         'cbEngineSpeed
@@ -511,6 +510,7 @@ Partial Class frmEngine
         Me.trWpointFreq.AutoSize = False
         Me.trWpointFreq.Enabled = False
         Me.trWpointFreq.Location = New System.Drawing.Point(322, 123)
+        Me.trWpointFreq.Maximum = 500
         Me.trWpointFreq.Name = "trWpointFreq"
         Me.trWpointFreq.Size = New System.Drawing.Size(233, 25)
         Me.trWpointFreq.TabIndex = 32
@@ -771,8 +771,6 @@ Partial Class frmEngine
         Me.udHighBatTh.Name = "udHighBatTh"
         Me.udHighBatTh.Size = New System.Drawing.Size(56, 25)
         Me.udHighBatTh.TabIndex = 6
-        Me.udLowBatTh.Maximum = New Decimal(New Integer() {31, 0, 0, 0})
-        Me.udLowBatTh.Minimum = New Decimal(New Integer() {8, 0, 0, 0})
         Me.udHighBatTh.Value = New Decimal(New Integer() {15, 0, 0, 0})
         '
         'lbHighBatTh
@@ -874,6 +872,8 @@ Partial Class frmEngine
         Me.udLowBatTh.ForeColor = System.Drawing.Color.Black
         Me.udLowBatTh.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udLowBatTh.Location = New System.Drawing.Point(240, 92)
+        Me.udLowBatTh.Maximum = New Decimal(New Integer() {31, 0, 0, 0})
+        Me.udLowBatTh.Minimum = New Decimal(New Integer() {8, 0, 0, 0})
         Me.udLowBatTh.Name = "udLowBatTh"
         Me.udLowBatTh.Size = New System.Drawing.Size(56, 25)
         Me.udLowBatTh.TabIndex = 3

@@ -367,15 +367,14 @@ Partial Class frmGenerator
         Me.udFanHighThreshold.Name = "udFanHighThreshold"
         Me.udFanHighThreshold.Size = New System.Drawing.Size(66, 26)
         Me.udFanHighThreshold.TabIndex = 5
-        Me.trFanHighThreshold.Maximum = 100
-        Me.trFanHighThreshold.Minimum = 2
-        Me.udFanLowThreshold.Maximum = New Decimal(New Integer() {98, 0, 0, 65536})
         Me.udFanHighThreshold.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'trFanHighThreshold
         '
         Me.trFanHighThreshold.AutoSize = False
         Me.trFanHighThreshold.Location = New System.Drawing.Point(351, 4)
+        Me.trFanHighThreshold.Maximum = 100
+        Me.trFanHighThreshold.Minimum = 2
         Me.trFanHighThreshold.Name = "trFanHighThreshold"
         Me.trFanHighThreshold.Size = New System.Drawing.Size(150, 26)
         Me.trFanHighThreshold.TabIndex = 6
@@ -462,16 +461,17 @@ Partial Class frmGenerator
         Me.udFanLowThreshold.ForeColor = System.Drawing.Color.Black
         Me.udFanLowThreshold.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udFanLowThreshold.Location = New System.Drawing.Point(221, 4)
+        Me.udFanLowThreshold.Maximum = New Decimal(New Integer() {98, 0, 0, 65536})
         Me.udFanLowThreshold.Name = "udFanLowThreshold"
         Me.udFanLowThreshold.Size = New System.Drawing.Size(66, 26)
         Me.udFanLowThreshold.TabIndex = 25
-        Me.trFanLowThreshold.Maximum = 98
         Me.udFanLowThreshold.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'trFanLowThreshold
         '
         Me.trFanLowThreshold.AutoSize = False
         Me.trFanLowThreshold.Location = New System.Drawing.Point(351, 5)
+        Me.trFanLowThreshold.Maximum = 98
         Me.trFanLowThreshold.Name = "trFanLowThreshold"
         Me.trFanLowThreshold.Size = New System.Drawing.Size(150, 25)
         Me.trFanLowThreshold.TabIndex = 26
@@ -525,13 +525,13 @@ Partial Class frmGenerator
         Me.udFanCurrDelay.Name = "udFanCurrDelay"
         Me.udFanCurrDelay.Size = New System.Drawing.Size(66, 26)
         Me.udFanCurrDelay.TabIndex = 8
-        Me.trFanCurrDelay.Maximum = 180
         Me.udFanCurrDelay.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'trFanCurrDelay
         '
         Me.trFanCurrDelay.AutoSize = False
         Me.trFanCurrDelay.Location = New System.Drawing.Point(351, 4)
+        Me.trFanCurrDelay.Maximum = 180
         Me.trFanCurrDelay.Name = "trFanCurrDelay"
         Me.trFanCurrDelay.Size = New System.Drawing.Size(150, 26)
         Me.trFanCurrDelay.TabIndex = 9

@@ -282,14 +282,14 @@ Partial Class frmGenerator
         Me.udFullLoadCurr.Name = "udFullLoadCurr"
         Me.udFullLoadCurr.Size = New System.Drawing.Size(67, 26)
         Me.udFullLoadCurr.TabIndex = 20
-        Me.trFullLoadCurr.Maximum = 800
-        Me.trFullLoadCurr.Minimum = 1
         Me.udFullLoadCurr.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'trFullLoadCurr
         '
         Me.trFullLoadCurr.AutoSize = False
         Me.trFullLoadCurr.Location = New System.Drawing.Point(394, 5)
+        Me.trFullLoadCurr.Maximum = 800
+        Me.trFullLoadCurr.Minimum = 1
         Me.trFullLoadCurr.Name = "trFullLoadCurr"
         Me.trFullLoadCurr.Size = New System.Drawing.Size(104, 25)
         Me.trFullLoadCurr.TabIndex = 21

@@ -51,12 +51,6 @@ Partial Class frmGenerator
         Me.udOVWarTh.Name = "udOVWarTh"
         Me.udOVWarTh.Size = New System.Drawing.Size(51, 26)
         Me.udOVWarTh.TabIndex = 19
-        Me.udOVShutTh.Maximum = New Decimal(New Integer() {350, 0, 0, 0})
-        Me.udOVShutTh.Minimum = New Decimal(New Integer() {105, 0, 0, 0})
-        Me.udUVShutTh.Maximum = New Decimal(New Integer() {295, 0, 0, 0})
-        Me.udUVShutTh.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
-        Me.udUVWarTh.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
-        Me.udUVWarTh.Minimum = New Decimal(New Integer() {55, 0, 0, 0})
         Me.udOVWarTh.Value = New Decimal(New Integer() {249, 0, 0, 0})
         '
         'lbOVWarTh
@@ -117,6 +111,8 @@ Partial Class frmGenerator
         Me.udOVShutTh.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udOVShutTh.ForeColor = System.Drawing.Color.Black
         Me.udOVShutTh.Location = New System.Drawing.Point(109, 219)
+        Me.udOVShutTh.Maximum = New Decimal(New Integer() {350, 0, 0, 0})
+        Me.udOVShutTh.Minimum = New Decimal(New Integer() {105, 0, 0, 0})
         Me.udOVShutTh.Name = "udOVShutTh"
         Me.udOVShutTh.Size = New System.Drawing.Size(51, 26)
         Me.udOVShutTh.TabIndex = 14
@@ -180,6 +176,8 @@ Partial Class frmGenerator
         Me.udUVWarTh.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udUVWarTh.ForeColor = System.Drawing.Color.Black
         Me.udUVWarTh.Location = New System.Drawing.Point(109, 152)
+        Me.udUVWarTh.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
+        Me.udUVWarTh.Minimum = New Decimal(New Integer() {55, 0, 0, 0})
         Me.udUVWarTh.Name = "udUVWarTh"
         Me.udUVWarTh.Size = New System.Drawing.Size(51, 26)
         Me.udUVWarTh.TabIndex = 9
@@ -243,6 +241,8 @@ Partial Class frmGenerator
         Me.udUVShutTh.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udUVShutTh.ForeColor = System.Drawing.Color.Black
         Me.udUVShutTh.Location = New System.Drawing.Point(109, 85)
+        Me.udUVShutTh.Maximum = New Decimal(New Integer() {295, 0, 0, 0})
+        Me.udUVShutTh.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.udUVShutTh.Name = "udUVShutTh"
         Me.udUVShutTh.Size = New System.Drawing.Size(51, 26)
         Me.udUVShutTh.TabIndex = 4

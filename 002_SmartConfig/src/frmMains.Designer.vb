@@ -55,15 +55,15 @@ Partial Class frmMains
         Me.trOFReturn = New System.Windows.Forms.TrackBar()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.udOFTrip = New System.Windows.Forms.NumericUpDown()
-        Me.udOFReturn = New System.Windows.Forms.NumericUpDown()
+        Me.udOFTrip = New InitNumericUpDown()
+        Me.udOFReturn = New InitNumericUpDown()
         Me.chOFEnable = New System.Windows.Forms.CheckBox()
         Me.trUFReturn = New System.Windows.Forms.TrackBar()
         Me.trUFTrip = New System.Windows.Forms.TrackBar()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
-        Me.udUFReturn = New System.Windows.Forms.NumericUpDown()
-        Me.udUFTrip = New System.Windows.Forms.NumericUpDown()
+        Me.udUFReturn = New InitNumericUpDown()
+        Me.udUFTrip = New InitNumericUpDown()
         Me.chUFEnable = New System.Windows.Forms.CheckBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.tpVoltMon = New System.Windows.Forms.TabPage()
@@ -74,12 +74,12 @@ Partial Class frmMains
         Me.lbUVTripUnit = New System.Windows.Forms.Label()
         Me.trOVTrip = New System.Windows.Forms.TrackBar()
         Me.trOVReturn = New System.Windows.Forms.TrackBar()
-        Me.udOVTrip = New System.Windows.Forms.NumericUpDown()
-        Me.udOVReturn = New System.Windows.Forms.NumericUpDown()
+        Me.udOVTrip = New InitNumericUpDown()
+        Me.udOVReturn = New InitNumericUpDown()
         Me.trUVReturn = New System.Windows.Forms.TrackBar()
         Me.trUVTrip = New System.Windows.Forms.TrackBar()
-        Me.udUVReturn = New System.Windows.Forms.NumericUpDown()
-        Me.udUVTrip = New System.Windows.Forms.NumericUpDown()
+        Me.udUVReturn = New InitNumericUpDown()
+        Me.udUVTrip = New InitNumericUpDown()
         Me.chOVEnable = New System.Windows.Forms.CheckBox()
         Me.chUVEnable = New System.Windows.Forms.CheckBox()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -104,9 +104,9 @@ Partial Class frmMains
         Me.Label1 = New System.Windows.Forms.Label()
         Me.cbMainsSys = New System.Windows.Forms.ComboBox()
         Me.trMainsHigh = New System.Windows.Forms.TrackBar()
-        Me.udMainsHigh = New System.Windows.Forms.NumericUpDown()
+        Me.udMainsHigh = New InitNumericUpDown()
         Me.trMainsLow = New System.Windows.Forms.TrackBar()
-        Me.udMainsLow = New System.Windows.Forms.NumericUpDown()
+        Me.udMainsLow = New InitNumericUpDown()
         Me.chMainsEnable = New System.Windows.Forms.CheckBox()
         Me.lbMainsMon = New System.Windows.Forms.Label()
         Me.tcMains = New System.Windows.Forms.TabControl()
@@ -651,8 +651,6 @@ Partial Class frmMains
         Me.udOFTrip.Name = "udOFTrip"
         Me.udOFTrip.Size = New System.Drawing.Size(59, 26)
         Me.udOFTrip.TabIndex = 7
-        Me.udOFReturn.Maximum = New Decimal(New Integer() {74, 0, 0, 0})
-        Me.udOFReturn.Minimum = New Decimal(New Integer() {25, 0, 0, 0})
         Me.udOFTrip.Value = New Decimal(New Integer() {60, 0, 0, 0})
         '
         'udOFReturn
@@ -664,11 +662,11 @@ Partial Class frmMains
         Me.udOFReturn.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udOFReturn.Location = New System.Drawing.Point(158, 186)
         Me.udOFReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.udOFReturn.Maximum = New Decimal(New Integer() {74, 0, 0, 0})
+        Me.udOFReturn.Minimum = New Decimal(New Integer() {25, 0, 0, 0})
         Me.udOFReturn.Name = "udOFReturn"
         Me.udOFReturn.Size = New System.Drawing.Size(59, 26)
         Me.udOFReturn.TabIndex = 6
-        Me.udUFReturn.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
-        Me.udUFReturn.Minimum = New Decimal(New Integer() {11, 0, 0, 0})
         Me.udOFReturn.Value = New Decimal(New Integer() {55, 0, 0, 0})
         '
         'chOFEnable
@@ -745,11 +743,11 @@ Partial Class frmMains
         Me.udUFReturn.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udUFReturn.Location = New System.Drawing.Point(158, 118)
         Me.udUFReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.udUFReturn.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.udUFReturn.Minimum = New Decimal(New Integer() {11, 0, 0, 0})
         Me.udUFReturn.Name = "udUFReturn"
         Me.udUFReturn.Size = New System.Drawing.Size(59, 26)
         Me.udUFReturn.TabIndex = 4
-        Me.udUFTrip.Maximum = New Decimal(New Integer() {59, 0, 0, 0})
-        Me.udUFTrip.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.udUFReturn.Value = New Decimal(New Integer() {30, 0, 0, 0})
         '
         'udUFTrip
@@ -761,6 +759,8 @@ Partial Class frmMains
         Me.udUFTrip.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.udUFTrip.Location = New System.Drawing.Point(158, 93)
         Me.udUFTrip.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.udUFTrip.Maximum = New Decimal(New Integer() {59, 0, 0, 0})
+        Me.udUFTrip.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.udUFTrip.Name = "udUFTrip"
         Me.udUFTrip.Size = New System.Drawing.Size(59, 26)
         Me.udUFTrip.TabIndex = 3
@@ -924,8 +924,6 @@ Partial Class frmMains
         Me.udOVTrip.Name = "udOVTrip"
         Me.udOVTrip.Size = New System.Drawing.Size(59, 26)
         Me.udOVTrip.TabIndex = 47
-        Me.udOVReturn.Maximum = New Decimal(New Integer() {348, 0, 0, 0})
-        Me.udOVReturn.Minimum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.udOVTrip.Value = New Decimal(New Integer() {350, 0, 0, 0})
         '
         'udOVReturn
@@ -935,11 +933,11 @@ Partial Class frmMains
         Me.udOVReturn.ForeColor = System.Drawing.Color.Black
         Me.udOVReturn.Location = New System.Drawing.Point(130, 183)
         Me.udOVReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.udOVReturn.Maximum = New Decimal(New Integer() {348, 0, 0, 0})
+        Me.udOVReturn.Minimum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.udOVReturn.Name = "udOVReturn"
         Me.udOVReturn.Size = New System.Drawing.Size(59, 26)
         Me.udOVReturn.TabIndex = 46
-        Me.udUVReturn.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
-        Me.udUVReturn.Minimum = New Decimal(New Integer() {52, 0, 0, 0})
         Me.udOVReturn.Value = New Decimal(New Integer() {348, 0, 0, 0})
         '
         'trUVReturn
@@ -975,11 +973,11 @@ Partial Class frmMains
         Me.udUVReturn.ForeColor = System.Drawing.Color.Black
         Me.udUVReturn.Location = New System.Drawing.Point(130, 120)
         Me.udUVReturn.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.udUVReturn.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
+        Me.udUVReturn.Minimum = New Decimal(New Integer() {52, 0, 0, 0})
         Me.udUVReturn.Name = "udUVReturn"
         Me.udUVReturn.Size = New System.Drawing.Size(59, 26)
         Me.udUVReturn.TabIndex = 45
-        Me.udUVTrip.Maximum = New Decimal(New Integer() {298, 0, 0, 0})
-        Me.udUVTrip.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.udUVReturn.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'udUVTrip
@@ -989,6 +987,8 @@ Partial Class frmMains
         Me.udUVTrip.ForeColor = System.Drawing.Color.Black
         Me.udUVTrip.Location = New System.Drawing.Point(130, 95)
         Me.udUVTrip.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.udUVTrip.Maximum = New Decimal(New Integer() {298, 0, 0, 0})
+        Me.udUVTrip.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.udUVTrip.Name = "udUVTrip"
         Me.udUVTrip.Size = New System.Drawing.Size(59, 26)
         Me.udUVTrip.TabIndex = 44

@@ -16,15 +16,15 @@ Partial Class frmTimers
         Me.lblManStartDelay = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.trManStartDelay = New System.Windows.Forms.TrackBar()
-        Me.udAutoStartDelay = New System.Windows.Forms.NumericUpDown()
+        Me.udAutoStartDelay = New InitNumericUpDown()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.udManStartDelay = New System.Windows.Forms.NumericUpDown()
+        Me.udManStartDelay = New InitNumericUpDown()
         Me.trStartDelay = New System.Windows.Forms.TrackBar()
-        Me.udStartDelay = New System.Windows.Forms.NumericUpDown()
+        Me.udStartDelay = New InitNumericUpDown()
         Me.lbStartDelay = New System.Windows.Forms.Label()
         Me.lbStartDelayUnit = New System.Windows.Forms.Label()
-        Me.udCrankRest = New System.Windows.Forms.NumericUpDown()
-        Me.udCrankTime = New System.Windows.Forms.NumericUpDown()
+        Me.udCrankRest = New InitNumericUpDown()
+        Me.udCrankTime = New InitNumericUpDown()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.trCrankRest = New System.Windows.Forms.TrackBar()
         Me.trCrankTime = New System.Windows.Forms.TrackBar()
@@ -38,7 +38,7 @@ Partial Class frmTimers
         Me.pWarmUpDelay = New System.Windows.Forms.Panel()
         Me.lbWarmUpDelay = New System.Windows.Forms.Label()
         Me.lbWarmUpDelayUnit = New System.Windows.Forms.Label()
-        Me.udWarmUpDelay = New System.Windows.Forms.NumericUpDown()
+        Me.udWarmUpDelay = New InitNumericUpDown()
         Me.trWarmUpDelay = New System.Windows.Forms.TrackBar()
         Me.pGenRestOfBasic = New System.Windows.Forms.Panel()
         Me.pNoLoadTransfer = New System.Windows.Forms.Panel()
@@ -46,55 +46,55 @@ Partial Class frmTimers
         Me.pAudTim = New System.Windows.Forms.Panel()
         Me.pAudTimeOnly = New System.Windows.Forms.Panel()
         Me.lblAudAlarm = New System.Windows.Forms.Label()
-        Me.udAudAlarm = New System.Windows.Forms.NumericUpDown()
+        Me.udAudAlarm = New InitNumericUpDown()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.trAudAlarm = New System.Windows.Forms.TrackBar()
         Me.pTestTimeOnly = New System.Windows.Forms.Panel()
         Me.lblTestMode = New System.Windows.Forms.Label()
         Me.lblTestModeUnit = New System.Windows.Forms.Label()
         Me.trTestMode = New System.Windows.Forms.TrackBar()
-        Me.udTestMode = New System.Windows.Forms.NumericUpDown()
+        Me.udTestMode = New InitNumericUpDown()
         Me.lbPowerSave = New System.Windows.Forms.Label()
-        Me.udPowerSave = New System.Windows.Forms.NumericUpDown()
+        Me.udPowerSave = New InitNumericUpDown()
         Me.trPowerSave = New System.Windows.Forms.TrackBar()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.udPageDisplay = New System.Windows.Forms.NumericUpDown()
+        Me.udPageDisplay = New InitNumericUpDown()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.trPageDisplay = New System.Windows.Forms.TrackBar()
         Me.lblDeepSleepUnit = New System.Windows.Forms.Label()
         Me.lbDeepSleepTmr = New System.Windows.Forms.Label()
         Me.trDeepSleep = New System.Windows.Forms.TrackBar()
-        Me.udDeepSleep = New System.Windows.Forms.NumericUpDown()
+        Me.udDeepSleep = New InitNumericUpDown()
         Me.lbCoolTime = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
-        Me.udCoolTime = New System.Windows.Forms.NumericUpDown()
+        Me.udCoolTime = New InitNumericUpDown()
         Me.trCoolTime = New System.Windows.Forms.TrackBar()
         Me.lbStopSol = New System.Windows.Forms.Label()
-        Me.udStopSol = New System.Windows.Forms.NumericUpDown()
+        Me.udStopSol = New InitNumericUpDown()
         Me.trStopSol = New System.Windows.Forms.TrackBar()
         Me.lbFailStop = New System.Windows.Forms.Label()
-        Me.udFailStop = New System.Windows.Forms.NumericUpDown()
+        Me.udFailStop = New InitNumericUpDown()
         Me.trFailStop = New System.Windows.Forms.TrackBar()
         Me.trTransTime = New System.Windows.Forms.TrackBar()
         Me.lbTransTime = New System.Windows.Forms.Label()
-        Me.udTransTime = New System.Windows.Forms.NumericUpDown()
+        Me.udTransTime = New InitNumericUpDown()
         Me.pGenAltDetDelay = New System.Windows.Forms.Panel()
         Me.lbGenTrans = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.udGenTrans = New System.Windows.Forms.NumericUpDown()
+        Me.udGenTrans = New InitNumericUpDown()
         Me.trGenTrans = New System.Windows.Forms.TrackBar()
         Me.lbMainsTrans = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.trReturnDelay = New System.Windows.Forms.TrackBar()
-        Me.udReturnDelay = New System.Windows.Forms.NumericUpDown()
+        Me.udReturnDelay = New InitNumericUpDown()
         Me.lbReturnDelay = New System.Windows.Forms.Label()
         Me.trMainsTrans = New System.Windows.Forms.TrackBar()
         Me.trMonOn = New System.Windows.Forms.TrackBar()
-        Me.udMainsTrans = New System.Windows.Forms.NumericUpDown()
-        Me.udMonOn = New System.Windows.Forms.NumericUpDown()
+        Me.udMainsTrans = New InitNumericUpDown()
+        Me.udMonOn = New InitNumericUpDown()
         Me.c = New System.Windows.Forms.Label()
         Me.lbMonitoring = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -105,19 +105,19 @@ Partial Class frmTimers
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
         Me.lblAviatnStartUnit = New System.Windows.Forms.Label()
         Me.trAviatnStart = New System.Windows.Forms.TrackBar()
-        Me.udAviatnStart = New System.Windows.Forms.NumericUpDown()
+        Me.udAviatnStart = New InitNumericUpDown()
         Me.lblAviatnStart = New System.Windows.Forms.Label()
         Me.lblAviatnStopUnit = New System.Windows.Forms.Label()
         Me.trAviatnStop = New System.Windows.Forms.TrackBar()
-        Me.udAviatnStop = New System.Windows.Forms.NumericUpDown()
+        Me.udAviatnStop = New InitNumericUpDown()
         Me.lblAviatnStop = New System.Windows.Forms.Label()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.lblSheltTempTimerUnit = New System.Windows.Forms.Label()
         Me.lblBTSlowTimerUnit = New System.Windows.Forms.Label()
         Me.trSheltTempTimer = New System.Windows.Forms.TrackBar()
         Me.trBTSlowTimer = New System.Windows.Forms.TrackBar()
-        Me.udSheltTempTimer = New System.Windows.Forms.NumericUpDown()
-        Me.udBTSlowTimer = New System.Windows.Forms.NumericUpDown()
+        Me.udSheltTempTimer = New InitNumericUpDown()
+        Me.udBTSlowTimer = New InitNumericUpDown()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.lblSheltTempTimer = New System.Windows.Forms.Label()
         Me.lblBTSlowTimer = New System.Windows.Forms.Label()
@@ -129,62 +129,62 @@ Partial Class frmTimers
         Me.Label30 = New System.Windows.Forms.Label()
         Me.tr6ModuleTimers = New System.Windows.Forms.TrackBar()
         Me.Label31 = New System.Windows.Forms.Label()
-        Me.ud6ModuleTimers = New System.Windows.Forms.NumericUpDown()
+        Me.ud6ModuleTimers = New InitNumericUpDown()
         Me.Panel10 = New System.Windows.Forms.Panel()
         Me.lbl5ModuleTimers = New System.Windows.Forms.Label()
         Me.tr5ModuleTimers = New System.Windows.Forms.TrackBar()
         Me.lbl5ModuleTimersUnit = New System.Windows.Forms.Label()
-        Me.ud5ModuleTimers = New System.Windows.Forms.NumericUpDown()
+        Me.ud5ModuleTimers = New InitNumericUpDown()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.tr4ModuleTimers = New System.Windows.Forms.TrackBar()
         Me.Label29 = New System.Windows.Forms.Label()
-        Me.ud4ModuleTimers = New System.Windows.Forms.NumericUpDown()
+        Me.ud4ModuleTimers = New InitNumericUpDown()
         Me.ptimer3 = New System.Windows.Forms.Panel()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.tr3ModuleTimers = New System.Windows.Forms.TrackBar()
         Me.Label27 = New System.Windows.Forms.Label()
-        Me.ud3ModuleTimers = New System.Windows.Forms.NumericUpDown()
+        Me.ud3ModuleTimers = New InitNumericUpDown()
         Me.ptimer2 = New System.Windows.Forms.Panel()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.tr2ModuleTimers = New System.Windows.Forms.TrackBar()
         Me.Label23 = New System.Windows.Forms.Label()
-        Me.ud2ModuleTimers = New System.Windows.Forms.NumericUpDown()
+        Me.ud2ModuleTimers = New InitNumericUpDown()
         Me.ptimer1 = New System.Windows.Forms.Panel()
         Me.uClblTimerLabel = New System.Windows.Forms.Label()
         Me.tr1ModuleTimers = New System.Windows.Forms.TrackBar()
         Me.uClblTimerUnit = New System.Windows.Forms.Label()
-        Me.ud1ModuleTimers = New System.Windows.Forms.NumericUpDown()
+        Me.ud1ModuleTimers = New InitNumericUpDown()
         Me.PictureBox5 = New System.Windows.Forms.PictureBox()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.pEcoGenTimers = New System.Windows.Forms.Panel()
         Me.lblEcoAutoExitConfig = New System.Windows.Forms.Label()
         Me.trEcoAutoExitConfig = New System.Windows.Forms.TrackBar()
         Me.Label33 = New System.Windows.Forms.Label()
-        Me.udEcoAutoExitConfig = New System.Windows.Forms.NumericUpDown()
+        Me.udEcoAutoExitConfig = New InitNumericUpDown()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.trEcoMonOn = New System.Windows.Forms.TrackBar()
-        Me.udEcoMonOn = New System.Windows.Forms.NumericUpDown()
+        Me.udEcoMonOn = New InitNumericUpDown()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.trEcoChangeOver = New System.Windows.Forms.TrackBar()
-        Me.udEcoChangeOver = New System.Windows.Forms.NumericUpDown()
+        Me.udEcoChangeOver = New InitNumericUpDown()
         Me.lblEcoChangeOver = New System.Windows.Forms.Label()
         Me.trEcoPowerSave = New System.Windows.Forms.TrackBar()
-        Me.udEcoPowerSave = New System.Windows.Forms.NumericUpDown()
+        Me.udEcoPowerSave = New InitNumericUpDown()
         Me.lblEcoPowerSave = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.trEcoStopFail = New System.Windows.Forms.TrackBar()
-        Me.udEcoStopFail = New System.Windows.Forms.NumericUpDown()
+        Me.udEcoStopFail = New InitNumericUpDown()
         Me.lblEcoStopFail = New System.Windows.Forms.Label()
         Me.trEcoStopHold = New System.Windows.Forms.TrackBar()
-        Me.udEcoStopHold = New System.Windows.Forms.NumericUpDown()
+        Me.udEcoStopHold = New InitNumericUpDown()
         Me.lblEcoStopHold = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
-        Me.udEcoDeepSleep = New System.Windows.Forms.NumericUpDown()
+        Me.udEcoDeepSleep = New InitNumericUpDown()
         Me.Label42 = New System.Windows.Forms.Label()
         Me.trEcoDeepSleep = New System.Windows.Forms.TrackBar()
         Me.lblEcoDeepSleep = New System.Windows.Forms.Label()
@@ -520,8 +520,6 @@ Partial Class frmTimers
         Me.udCrankRest.Name = "udCrankRest"
         Me.udCrankRest.Size = New System.Drawing.Size(63, 26)
         Me.udCrankRest.TabIndex = 4
-        Me.trCrankRest.Maximum = 60
-        Me.trCrankRest.Minimum = 2
         Me.udCrankRest.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'udCrankTime
@@ -535,8 +533,6 @@ Partial Class frmTimers
         Me.udCrankTime.Name = "udCrankTime"
         Me.udCrankTime.Size = New System.Drawing.Size(63, 26)
         Me.udCrankTime.TabIndex = 3
-        Me.trCrankTime.Maximum = 15
-        Me.trCrankTime.Minimum = 1
         Me.udCrankTime.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'PictureBox1
@@ -554,6 +550,8 @@ Partial Class frmTimers
         '
         Me.trCrankRest.AutoSize = False
         Me.trCrankRest.Location = New System.Drawing.Point(311, 95)
+        Me.trCrankRest.Maximum = 60
+        Me.trCrankRest.Minimum = 2
         Me.trCrankRest.Name = "trCrankRest"
         Me.trCrankRest.Size = New System.Drawing.Size(205, 25)
         Me.trCrankRest.TabIndex = 7
@@ -564,6 +562,8 @@ Partial Class frmTimers
         '
         Me.trCrankTime.AutoSize = False
         Me.trCrankTime.Location = New System.Drawing.Point(311, 63)
+        Me.trCrankTime.Maximum = 15
+        Me.trCrankTime.Minimum = 1
         Me.trCrankTime.Name = "trCrankTime"
         Me.trCrankTime.Size = New System.Drawing.Size(205, 25)
         Me.trCrankTime.TabIndex = 6
@@ -722,13 +722,13 @@ Partial Class frmTimers
         Me.udWarmUpDelay.Name = "udWarmUpDelay"
         Me.udWarmUpDelay.Size = New System.Drawing.Size(63, 26)
         Me.udWarmUpDelay.TabIndex = 10
-        Me.trWarmUpDelay.Maximum = 60
         Me.udWarmUpDelay.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'trWarmUpDelay
         '
         Me.trWarmUpDelay.AutoSize = False
         Me.trWarmUpDelay.Location = New System.Drawing.Point(335, 3)
+        Me.trWarmUpDelay.Maximum = 60
         Me.trWarmUpDelay.Name = "trWarmUpDelay"
         Me.trWarmUpDelay.Size = New System.Drawing.Size(184, 25)
         Me.trWarmUpDelay.TabIndex = 11
@@ -838,8 +838,6 @@ Partial Class frmTimers
         Me.udAudAlarm.Name = "udAudAlarm"
         Me.udAudAlarm.Size = New System.Drawing.Size(63, 26)
         Me.udAudAlarm.TabIndex = 28
-        Me.trAudAlarm.Maximum = 300
-        Me.trAudAlarm.Minimum = 1
         Me.udAudAlarm.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'Label16
@@ -858,6 +856,8 @@ Partial Class frmTimers
         '
         Me.trAudAlarm.AutoSize = False
         Me.trAudAlarm.Location = New System.Drawing.Point(338, 3)
+        Me.trAudAlarm.Maximum = 300
+        Me.trAudAlarm.Minimum = 1
         Me.trAudAlarm.Name = "trAudAlarm"
         Me.trAudAlarm.Size = New System.Drawing.Size(184, 25)
         Me.trAudAlarm.TabIndex = 29
@@ -909,8 +909,6 @@ Partial Class frmTimers
         Me.trTestMode.Size = New System.Drawing.Size(184, 25)
         Me.trTestMode.TabIndex = 64
         Me.trTestMode.TickStyle = System.Windows.Forms.TickStyle.None
-        Me.udTestMode.Maximum = New Decimal(New Integer() {720, 0, 0, 0})
-        Me.udTestMode.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.trTestMode.Value = 5
         '
         'udTestMode
@@ -920,6 +918,8 @@ Partial Class frmTimers
         Me.udTestMode.Font = New System.Drawing.Font("Trebuchet MS", 12.0!)
         Me.udTestMode.ForeColor = System.Drawing.Color.Black
         Me.udTestMode.Location = New System.Drawing.Point(220, 2)
+        Me.udTestMode.Maximum = New Decimal(New Integer() {720, 0, 0, 0})
+        Me.udTestMode.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.udTestMode.Name = "udTestMode"
         Me.udTestMode.Size = New System.Drawing.Size(63, 26)
         Me.udTestMode.TabIndex = 17
@@ -950,16 +950,14 @@ Partial Class frmTimers
         Me.udPowerSave.Name = "udPowerSave"
         Me.udPowerSave.Size = New System.Drawing.Size(63, 26)
         Me.udPowerSave.TabIndex = 22
-        ' The track bar's range comes first: mono raises ValueChanged inside BeginInit, and the
-        ' handler copies the value into the track bar.
-        Me.trPowerSave.Maximum = 1800
-        Me.trPowerSave.Minimum = 5
         Me.udPowerSave.Value = New Decimal(New Integer() {30, 0, 0, 0})
         '
         'trPowerSave
         '
         Me.trPowerSave.AutoSize = False
         Me.trPowerSave.Location = New System.Drawing.Point(338, 2)
+        Me.trPowerSave.Maximum = 1800
+        Me.trPowerSave.Minimum = 5
         Me.trPowerSave.Name = "trPowerSave"
         Me.trPowerSave.Size = New System.Drawing.Size(184, 25)
         Me.trPowerSave.TabIndex = 23
@@ -989,8 +987,6 @@ Partial Class frmTimers
         Me.udPageDisplay.Name = "udPageDisplay"
         Me.udPageDisplay.Size = New System.Drawing.Size(63, 26)
         Me.udPageDisplay.TabIndex = 24
-        Me.trPageDisplay.Maximum = 1800
-        Me.trPageDisplay.Minimum = 1
         Me.udPageDisplay.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'Label11
@@ -1009,6 +1005,8 @@ Partial Class frmTimers
         '
         Me.trPageDisplay.AutoSize = False
         Me.trPageDisplay.Location = New System.Drawing.Point(338, 34)
+        Me.trPageDisplay.Maximum = 1800
+        Me.trPageDisplay.Minimum = 1
         Me.trPageDisplay.Name = "trPageDisplay"
         Me.trPageDisplay.Size = New System.Drawing.Size(184, 25)
         Me.trPageDisplay.TabIndex = 25
@@ -1138,13 +1136,13 @@ Partial Class frmTimers
         Me.udCoolTime.Name = "udCoolTime"
         Me.udCoolTime.Size = New System.Drawing.Size(63, 26)
         Me.udCoolTime.TabIndex = 14
-        Me.trCoolTime.Maximum = 300
         Me.udCoolTime.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'trCoolTime
         '
         Me.trCoolTime.AutoSize = False
         Me.trCoolTime.Location = New System.Drawing.Point(338, 1)
+        Me.trCoolTime.Maximum = 300
         Me.trCoolTime.Name = "trCoolTime"
         Me.trCoolTime.Size = New System.Drawing.Size(184, 25)
         Me.trCoolTime.TabIndex = 15
@@ -1175,13 +1173,13 @@ Partial Class frmTimers
         Me.udStopSol.Name = "udStopSol"
         Me.udStopSol.Size = New System.Drawing.Size(63, 26)
         Me.udStopSol.TabIndex = 18
-        Me.trStopSol.Maximum = 120
         Me.udStopSol.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'trStopSol
         '
         Me.trStopSol.AutoSize = False
         Me.trStopSol.Location = New System.Drawing.Point(338, 63)
+        Me.trStopSol.Maximum = 120
         Me.trStopSol.Name = "trStopSol"
         Me.trStopSol.Size = New System.Drawing.Size(184, 25)
         Me.trStopSol.TabIndex = 19
@@ -1212,14 +1210,14 @@ Partial Class frmTimers
         Me.udFailStop.Name = "udFailStop"
         Me.udFailStop.Size = New System.Drawing.Size(63, 26)
         Me.udFailStop.TabIndex = 16
-        Me.trFailStop.Maximum = 120
-        Me.trFailStop.Minimum = 10
         Me.udFailStop.Value = New Decimal(New Integer() {30, 0, 0, 0})
         '
         'trFailStop
         '
         Me.trFailStop.AutoSize = False
         Me.trFailStop.Location = New System.Drawing.Point(338, 32)
+        Me.trFailStop.Maximum = 120
+        Me.trFailStop.Minimum = 10
         Me.trFailStop.Name = "trFailStop"
         Me.trFailStop.Size = New System.Drawing.Size(184, 25)
         Me.trFailStop.TabIndex = 17
@@ -1310,14 +1308,14 @@ Partial Class frmTimers
         Me.udGenTrans.Name = "udGenTrans"
         Me.udGenTrans.Size = New System.Drawing.Size(63, 26)
         Me.udGenTrans.TabIndex = 8
-        Me.trGenTrans.Maximum = 30
-        Me.trGenTrans.Minimum = 1
         Me.udGenTrans.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'trGenTrans
         '
         Me.trGenTrans.AutoSize = False
         Me.trGenTrans.Location = New System.Drawing.Point(336, 4)
+        Me.trGenTrans.Maximum = 30
+        Me.trGenTrans.Minimum = 1
         Me.trGenTrans.Name = "trGenTrans"
         Me.trGenTrans.Size = New System.Drawing.Size(184, 25)
         Me.trGenTrans.TabIndex = 9
@@ -2611,8 +2609,6 @@ Partial Class frmTimers
         Me.udEcoDeepSleep.Name = "udEcoDeepSleep"
         Me.udEcoDeepSleep.Size = New System.Drawing.Size(63, 26)
         Me.udEcoDeepSleep.TabIndex = 9
-        Me.trEcoDeepSleep.Maximum = 1800
-        Me.trEcoDeepSleep.Minimum = 5
         Me.udEcoDeepSleep.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'Label42
@@ -2630,6 +2626,8 @@ Partial Class frmTimers
         '
         Me.trEcoDeepSleep.AutoSize = False
         Me.trEcoDeepSleep.Location = New System.Drawing.Point(334, 230)
+        Me.trEcoDeepSleep.Maximum = 1800
+        Me.trEcoDeepSleep.Minimum = 5
         Me.trEcoDeepSleep.Name = "trEcoDeepSleep"
         Me.trEcoDeepSleep.Size = New System.Drawing.Size(184, 22)
         Me.trEcoDeepSleep.TabIndex = 57
