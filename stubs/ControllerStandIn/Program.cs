@@ -116,6 +116,11 @@ namespace ControllerStandIn
 
         private static int Main(string[] args)
         {
+            if (args.Contains("--help"))
+            {
+                Console.WriteLine(Options.Usage);
+                return 0;
+            }
             Options options;
             try
             {
