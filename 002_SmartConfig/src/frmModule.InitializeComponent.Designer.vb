@@ -201,6 +201,9 @@ Partial Public Class frmModule
         Me.lb4stCy = New System.Windows.Forms.Label()
         Me.dpStart = New System.Windows.Forms.DateTimePicker()
         Me.lbl5stCy = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.chbECOcise = New System.Windows.Forms.CheckBox()
         Me.panel24 = New System.Windows.Forms.Panel()
         Me.panel23 = New System.Windows.Forms.Panel()
         Me.lbl1Ecocise = New System.Windows.Forms.Label()
@@ -238,9 +241,6 @@ Partial Public Class frmModule
         Me.lbl845minCy = New System.Windows.Forms.Label()
         Me.dpEvStart2 = New System.Windows.Forms.DateTimePicker()
         Me.label20 = New System.Windows.Forms.Label()
-        Me.Panel5 = New System.Windows.Forms.Panel()
-        Me.Label12 = New System.Windows.Forms.Label()
-        Me.chbECOcise = New System.Windows.Forms.CheckBox()
         Me.Panel6 = New System.Windows.Forms.Panel()
         Me.PictureBox9 = New System.Windows.Forms.PictureBox()
         Me.Label22 = New System.Windows.Forms.Label()
@@ -314,6 +314,7 @@ Partial Public Class frmModule
         Me.panel18.SuspendLayout()
         Me.panel19.SuspendLayout()
         Me.panel16.SuspendLayout()
+        Me.Panel5.SuspendLayout()
         Me.panel24.SuspendLayout()
         Me.panel23.SuspendLayout()
         Me.panel22.SuspendLayout()
@@ -327,7 +328,6 @@ Partial Public Class frmModule
         Me.panel28.SuspendLayout()
         Me.panel27.SuspendLayout()
         Me.panel26.SuspendLayout()
-        Me.Panel5.SuspendLayout()
         Me.Panel6.SuspendLayout()
         Me.tpECUProtect.SuspendLayout()
         Me.tpECURed.SuspendLayout()
@@ -2319,7 +2319,6 @@ Partial Public Class frmModule
         Me.pAutoExercise1031_r2.Controls.Add(Me.Panel4)
         Me.pAutoExercise1031_r2.Controls.Add(Me.Splitter2)
         Me.pAutoExercise1031_r2.Controls.Add(Me.Panel3)
-        Me.pAutoExercise1031_r2.Controls.Add(Me.Panel5)
         Me.pAutoExercise1031_r2.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.pAutoExercise1031_r2.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(245, Byte), Integer))
         Me.pAutoExercise1031_r2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -2388,7 +2387,7 @@ Partial Public Class frmModule
         Me.cbexOption.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbexOption.ForeColor = System.Drawing.Color.Black
         Me.cbexOption.FormattingEnabled = True
-        Me.cbexOption.Items.AddRange(New Object() {"Disable", "Standard Cycle", "ECOcise", "45 min Cycle"})
+        Me.cbexOption.Items.AddRange(New Object() {"No Exercise", "Standard Exercise", "ECOcise"})
         Me.cbexOption.Location = New System.Drawing.Point(275, 0)
         Me.cbexOption.Name = "cbexOption"
         Me.cbexOption.Size = New System.Drawing.Size(216, 30)
@@ -2403,7 +2402,7 @@ Partial Public Class frmModule
         Me.lbl45minBO.Name = "lbl45minBO"
         Me.lbl45minBO.Size = New System.Drawing.Size(266, 25)
         Me.lbl45minBO.TabIndex = 2
-        Me.lbl45minBO.Text = "45 min Cycle Option"
+        Me.lbl45minBO.Text = "45 min Cycle"
         Me.lbl45minBO.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'cb45minBO
@@ -2413,7 +2412,7 @@ Partial Public Class frmModule
         Me.cb45minBO.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cb45minBO.ForeColor = System.Drawing.Color.Black
         Me.cb45minBO.FormattingEnabled = True
-        Me.cb45minBO.Items.AddRange(New Object() {"Disable", "Enable"})
+        Me.cb45minBO.Items.AddRange(New Object() {"Disabled", "Enabled"})
         Me.cb45minBO.Location = New System.Drawing.Point(275, 34)
         Me.cb45minBO.Name = "cb45minBO"
         Me.cb45minBO.Size = New System.Drawing.Size(216, 30)
@@ -2436,7 +2435,7 @@ Partial Public Class frmModule
         Me.Panel3.ForeColor = System.Drawing.Color.Black
         Me.Panel3.Location = New System.Drawing.Point(0, 126)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(641, 360)
+        Me.Panel3.Size = New System.Drawing.Size(641, 400)
         Me.Panel3.TabIndex = 4
         '
         'tcAutoEx
@@ -2449,7 +2448,7 @@ Partial Public Class frmModule
         Me.tcAutoEx.Location = New System.Drawing.Point(0, 0)
         Me.tcAutoEx.Name = "tcAutoEx"
         Me.tcAutoEx.SelectedIndex = 0
-        Me.tcAutoEx.Size = New System.Drawing.Size(641, 360)
+        Me.tcAutoEx.Size = New System.Drawing.Size(641, 400)
         Me.tcAutoEx.TabIndex = 0
         '
         'tpstandrdCy
@@ -2494,12 +2493,13 @@ Partial Public Class frmModule
         Me.panel20.Controls.Add(Me.panel18)
         Me.panel20.Controls.Add(Me.panel19)
         Me.panel20.Controls.Add(Me.panel16)
+        Me.panel20.Controls.Add(Me.Panel5)
         Me.panel20.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(245, Byte), Integer))
         Me.panel20.Font = New System.Drawing.Font("Trebuchet MS", 11!)
         Me.panel20.ForeColor = System.Drawing.Color.Black
         Me.panel20.Location = New System.Drawing.Point(10, 10)
         Me.panel20.Name = "panel20"
-        Me.panel20.Size = New System.Drawing.Size(610, 150)
+        Me.panel20.Size = New System.Drawing.Size(610, 175)
         Me.panel20.TabIndex = 0
         '
         'panel17
@@ -2533,7 +2533,7 @@ Partial Public Class frmModule
         Me.cbCycl.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbCycl.ForeColor = System.Drawing.Color.Black
         Me.cbCycl.FormattingEnabled = True
-        Me.cbCycl.Items.AddRange(New Object() {"Without Load", "With Load"})
+        Me.cbCycl.Items.AddRange(New Object() {"No run", "Run without load", "Run with load"})
         Me.cbCycl.Location = New System.Drawing.Point(275, 0)
         Me.cbCycl.Name = "cbCycl"
         Me.cbCycl.Size = New System.Drawing.Size(216, 30)
@@ -2659,6 +2659,42 @@ Partial Public Class frmModule
         Me.lbl5stCy.Size = New System.Drawing.Size(60, 18)
         Me.lbl5stCy.TabIndex = 2
         Me.lbl5stCy.Text = "HH:MM"
+        '
+        'Panel5
+        '
+        Me.Panel5.Controls.Add(Me.Label12)
+        Me.Panel5.Controls.Add(Me.chbECOcise)
+        Me.Panel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(245, Byte), Integer))
+        Me.Panel5.Font = New System.Drawing.Font("Trebuchet MS", 11!)
+        Me.Panel5.ForeColor = System.Drawing.Color.Black
+        Me.Panel5.Location = New System.Drawing.Point(0, 136)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(600, 32)
+        Me.Panel5.TabIndex = 4
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.Transparent
+        Me.Label12.Font = New System.Drawing.Font("Trebuchet MS", 11!)
+        Me.Label12.ForeColor = System.Drawing.Color.Black
+        Me.Label12.Location = New System.Drawing.Point(3, 2)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(266, 25)
+        Me.Label12.TabIndex = 0
+        Me.Label12.Text = "Exercise Skip Enable"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'chbECOcise
+        '
+        Me.chbECOcise.AutoSize = True
+        Me.chbECOcise.BackColor = System.Drawing.Color.White
+        Me.chbECOcise.Font = New System.Drawing.Font("Trebuchet MS", 11!)
+        Me.chbECOcise.ForeColor = System.Drawing.Color.Black
+        Me.chbECOcise.Location = New System.Drawing.Point(275, 8)
+        Me.chbECOcise.Name = "chbECOcise"
+        Me.chbECOcise.Size = New System.Drawing.Size(15, 14)
+        Me.chbECOcise.TabIndex = 1
+        Me.chbECOcise.UseVisualStyleBackColor = False
         '
         'panel24
         '
@@ -2868,7 +2904,7 @@ Partial Public Class frmModule
         Me.lbl245minCy.Name = "lbl245minCy"
         Me.lbl245minCy.Size = New System.Drawing.Size(266, 25)
         Me.lbl245minCy.TabIndex = 0
-        Me.lbl245minCy.Text = "Event Month"
+        Me.lbl245minCy.Text = "Event Interval"
         Me.lbl245minCy.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'cbEvMon1
@@ -2878,7 +2914,7 @@ Partial Public Class frmModule
         Me.cbEvMon1.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbEvMon1.ForeColor = System.Drawing.Color.Black
         Me.cbEvMon1.FormattingEnabled = True
-        Me.cbEvMon1.Items.AddRange(New Object() {"January", "February", "March", "April", "May", "June", "July", "August", "September", "October", "November", "December"})
+        Me.cbEvMon1.Items.AddRange(New Object() {"Every Month", "Every 3 Months", "Every 6 Months", "Disabled"})
         Me.cbEvMon1.Location = New System.Drawing.Point(275, 0)
         Me.cbEvMon1.Name = "cbEvMon1"
         Me.cbEvMon1.Size = New System.Drawing.Size(216, 30)
@@ -2998,7 +3034,7 @@ Partial Public Class frmModule
         Me.lbl645minCy.Name = "lbl645minCy"
         Me.lbl645minCy.Size = New System.Drawing.Size(266, 25)
         Me.lbl645minCy.TabIndex = 0
-        Me.lbl645minCy.Text = "Event Month"
+        Me.lbl645minCy.Text = "Event Interval"
         Me.lbl645minCy.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'cbEvMon2
@@ -3008,7 +3044,7 @@ Partial Public Class frmModule
         Me.cbEvMon2.Font = New System.Drawing.Font("Trebuchet MS", 12!)
         Me.cbEvMon2.ForeColor = System.Drawing.Color.Black
         Me.cbEvMon2.FormattingEnabled = True
-        Me.cbEvMon2.Items.AddRange(New Object() {"January", "February", "March", "April", "May", "June", "July", "August", "September", "October", "November", "December"})
+        Me.cbEvMon2.Items.AddRange(New Object() {"Every Month", "Every 3 Months", "Every 6 Months", "Disabled"})
         Me.cbEvMon2.Location = New System.Drawing.Point(275, 0)
         Me.cbEvMon2.Name = "cbEvMon2"
         Me.cbEvMon2.Size = New System.Drawing.Size(216, 30)
@@ -3083,42 +3119,6 @@ Partial Public Class frmModule
         Me.label20.Size = New System.Drawing.Size(60, 18)
         Me.label20.TabIndex = 2
         Me.label20.Text = "HH:MM"
-        '
-        'Panel5
-        '
-        Me.Panel5.Controls.Add(Me.Label12)
-        Me.Panel5.Controls.Add(Me.chbECOcise)
-        Me.Panel5.BackColor = System.Drawing.Color.FromArgb(CType(CType(242, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(245, Byte), Integer))
-        Me.Panel5.Font = New System.Drawing.Font("Trebuchet MS", 11!)
-        Me.Panel5.ForeColor = System.Drawing.Color.Black
-        Me.Panel5.Location = New System.Drawing.Point(0, 490)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(641, 40)
-        Me.Panel5.TabIndex = 5
-        '
-        'Label12
-        '
-        Me.Label12.BackColor = System.Drawing.Color.Transparent
-        Me.Label12.Font = New System.Drawing.Font("Trebuchet MS", 11!)
-        Me.Label12.ForeColor = System.Drawing.Color.Black
-        Me.Label12.Location = New System.Drawing.Point(3, 6)
-        Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(266, 25)
-        Me.Label12.TabIndex = 0
-        Me.Label12.Text = "Exercise Skip Enable"
-        Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        '
-        'chbECOcise
-        '
-        Me.chbECOcise.AutoSize = True
-        Me.chbECOcise.BackColor = System.Drawing.Color.White
-        Me.chbECOcise.Font = New System.Drawing.Font("Trebuchet MS", 11!)
-        Me.chbECOcise.ForeColor = System.Drawing.Color.Black
-        Me.chbECOcise.Location = New System.Drawing.Point(275, 12)
-        Me.chbECOcise.Name = "chbECOcise"
-        Me.chbECOcise.Size = New System.Drawing.Size(15, 14)
-        Me.chbECOcise.TabIndex = 1
-        Me.chbECOcise.UseVisualStyleBackColor = False
         '
         'Panel6
         '
@@ -3857,8 +3857,6 @@ Partial Public Class frmModule
         Me.tpECUProtect.PerformLayout()
         Me.Panel6.ResumeLayout(False)
         Me.Panel6.PerformLayout()
-        Me.Panel5.ResumeLayout(False)
-        Me.Panel5.PerformLayout()
         Me.panel26.ResumeLayout(False)
         Me.panel26.PerformLayout()
         Me.panel27.ResumeLayout(False)
@@ -3884,6 +3882,8 @@ Partial Public Class frmModule
         Me.panel23.PerformLayout()
         Me.panel24.ResumeLayout(False)
         Me.panel24.PerformLayout()
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
         Me.panel16.ResumeLayout(False)
         Me.panel16.PerformLayout()
         Me.panel19.ResumeLayout(False)
