@@ -43,7 +43,7 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
         frmMain.DataSet_string.Tables(0).Rows.Add("Inputs", "Pressure Monitoring", "Low Oil Pressure Action", "Shutdown")
         ' Numeric values are stored as text, and "2.0" uses a dot as the decimal separator.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Threshold (bar)", "2.0")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Open circuit alarm", "")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Open circuit alarm", "Disable")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Temperature Monitoring", "High Engine Temperature Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "High Engine Temperature Threshold (degC)", "110")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine Temperature Circuit Open Alarm", "Enable")
@@ -55,32 +55,32 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
 
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Radiator Level Monitoring", "Low Radiator Level action", "Shutdown")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input A", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input A", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input B", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input B", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input C", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input C", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input D", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input D", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input E", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input E", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
@@ -90,24 +90,24 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
         ' sensor's group title occurs twice in the table.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Lube Oil Pressure Sensor", "Sensor Selection", "ANLG_IN LOP")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input F", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input F", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Engine Temperature Sensor", "Sensor selection", "ANLG_IN Eng_Temp")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input G", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input G", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Fuel Level Sensor", "Sensor selection", "ANLG_IN Fuel_Level")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input H", "Source", "Not Used")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input H", "Source", "Not used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
@@ -181,17 +181,17 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "R10", "184")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "L10", "100")
         frmMain.DataSet_string.Tables(0).Rows.Add("Outputs", "Digital Output A", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output B", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output C", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output D", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output E", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output F", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("Timers", "Cranking", "Crank time(sec)", "5")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Rest Time (sec)", "5")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Monitoring", "Monitoring On Delay (sec)", "10")
@@ -213,7 +213,7 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
         ' both governor target speeds. If the poles or frequency change without the speed rows,
         ' the two no longer agree.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Number of Poles", "4")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "AC System", "1ph 2wire")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "AC System", "1 Ph 2 Wire")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading voltage (volt)", "200")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading Frequency (Hz)", "50")
         ' Both rows carry the label "Reserved", so they can be told apart only by position and
@@ -257,7 +257,7 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Overload Action", "Shutdown")
 
         frmMain.DataSet_string.Tables(0).Rows.Add("Mains", "Mains Monitoring", "Mains Monitoring Enable", "Enable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3ph 4 wire")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3 Ph 4 Wire")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains phase Sequence", "Enable")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains phase rotation action ", "None")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains Low voltage (Volt)", "200")
@@ -268,7 +268,7 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect oil pressure threshold (bar)", "4")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure Monitoring before start", "Enable")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect on oil pressure switch", "Enable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure switch time (sec)", "4")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure switch time (sec)", "1.5")
         ' At 4 poles, 20 Hz is 120 × 20 / 4 = 600 rpm, the same as the engine speed disconnect
         ' value on the next row.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Crank Disconnect Frequency (Hz)", "20")
@@ -303,9 +303,9 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Transient High RPM Limit", "0")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Transient Time (sec)", "0")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Transient state", "Off")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Input Enable", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Input Enable", "Disable")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Preheat", "Preheat Timer (sec)", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Preheat", "Preheat Timer (sec)", "2")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Enable", "Disable")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Value (degC)", "60")
 

@@ -40,7 +40,7 @@ Partial Public Class MyFunctions
             '          ---------------------
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"Inputs", "Pressure Monitoring", "Low Oil Pressure Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Low Oil Pressure Threshold (bar)", "2.0"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Low Oil Pressure Open circuit alarm", ""})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Low Oil Pressure Open circuit alarm", "Disable"})
             '          ---------------------
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Temperature Monitoring", "High Engine Temperature Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "High Engine Temperature Threshold (degC)", "110"})
@@ -54,28 +54,28 @@ Partial Public Class MyFunctions
             '          ---------------------
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Radiator Level Monitoring", "Low Radiator Level action", "Shutdown"})
             '          ---------------------
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input A", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input A", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input B", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input B", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input C", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input C", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input D", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input D", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input E", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input E", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
@@ -85,8 +85,8 @@ Partial Public Class MyFunctions
 
             ' ---- SENSOR
 
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input F", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input F", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
@@ -95,16 +95,16 @@ Partial Public Class MyFunctions
 
             ' ---- SENSOR
 
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input G", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input G", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
             '          ----------
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Fuel Level Sensor", "Sensor selection", "ANLG_IN Fuel_Level"})
 
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input H", "Source", "Not Used"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close To Activate"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Input H", "Source", "Not used"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Close to Activate"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Action", "Shutdown"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation", "From Monitoring On"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Activation Delay(Sec)", "1"})
@@ -177,17 +177,17 @@ Partial Public Class MyFunctions
 
             '          ---------------------
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"Outputs", "Digital Output A", "Source", "Disable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Active High"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Energise"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Output B", "Source", "Disable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Active High"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Energise"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Output C", "Source", "Disable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Active High"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Energise"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Output D", "Source", "Disable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Active High"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Energise"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Output E", "Source", "Disable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Active High"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Energise"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Digital Output F", "Source", "Disable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Active High"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Polarity", "Energise"})
             '          ----------
 
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"Timers", "Cranking", "Crank time(sec)", "5"})
@@ -215,7 +215,7 @@ Partial Public Class MyFunctions
             ' That is the same value as both governor target speeds below, so the pole count, the
             ' frequency and the target speeds have to be changed together.
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Number of Poles", "4"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "AC System", "1ph 2wire"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "AC System", "1 Ph 2 Wire"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Loading voltage (volt)", "200"})
 
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Loading Frequency (Hz)", "50"})
@@ -269,7 +269,7 @@ Partial Public Class MyFunctions
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"Mains", "Mains Monitoring", "Mains Monitoring Enable", "Enable"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Mains Low voltage (Volt)", "200"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Mains High voltage (Volt)", "260"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Mains AC system", "3ph 4 wire"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Mains AC system", "3 Ph 4 Wire"})
             '      ============================          ----------
             '          ---------------------
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"Engine", "Crank Disconnect", "Start attempts", "3"})
@@ -281,7 +281,7 @@ Partial Public Class MyFunctions
             '          ---------------------
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Pressure Monitoring before start", "Enable"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Disconnect on oil pressure switch", "Enable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Pressure switch time (sec)", "4"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Pressure switch time (sec)", "1.5"})
 
             ' At 4 poles, the 20 Hz crank disconnect frequency equals 120 × 20 / 4 = 600 rpm,
             ' which is the crank disconnect engine speed on the next line.
@@ -331,9 +331,9 @@ Partial Public Class MyFunctions
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Transient High RPM Limit", "0"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Transient Time (sec)", "0"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Transient state", "Off"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Temperature Input Enable", "0"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Temperature Input Enable", "Disable"})
             '     ============================          ----------
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Preheat", "Preheat Timer (sec)", "0"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Preheat", "Preheat Timer (sec)", "2"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Temperature Enable", "Disable"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Temperature Value (degC)", "60"})
             '     ============================          ----------

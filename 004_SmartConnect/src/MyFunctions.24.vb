@@ -43,7 +43,7 @@ Partial Public Class MyFunctions
         frmMain.DataSet_string.Tables(0).Rows.Add("Inputs", "Pressure Monitoring", "Low Oil Pressure Action", "Shutdown")
         ' Numbers are stored as text. This value uses a period as the decimal mark.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Threshold (bar)", "2.0")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Open circuit alarm", "")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Open circuit alarm", "Disable")
 
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Temperature Monitoring", "High Engine Temperature Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "High Engine Temperature Threshold (degC)", "110")
@@ -60,63 +60,63 @@ Partial Public Class MyFunctions
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Fuel Theft Threshold (%/Hr)", "50")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Radiator Level Monitoring", "Low Radiator Level action", "Shutdown")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input A", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input A", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  A")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input B", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input B", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  B")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input C", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input C", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  C")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input D", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input D", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  D")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input E", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input E", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  E")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
         ' This group name reappears on the curve block further down. The group column alone does
         ' not identify a block; its position does.
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Lube Oil Pressure Sensor", "Sensor Selection", "Lube Oil Pressure Sensor")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input F", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Lube Oil Pressure Sensor", "Sensor Selection", "ANLG_IN LOP")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input F", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  F")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Engine Temperature Sensor", "Sensor selection", "Engine temperature Sensor")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input G", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Engine Temperature Sensor", "Sensor selection", "ANLG_IN Eng_Temp")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input G", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  G")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
 
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Fuel Level Sensor", "Sensor selection", "Fuel Level sensor")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input H", "Source", "Not Used")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Fuel Level Sensor", "Sensor selection", "ANLG_IN Fuel_Level")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Input H", "Source", "Not used")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary  Input  H")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close to Activate")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation Delay(Sec)", "1")
@@ -202,17 +202,17 @@ Partial Public Class MyFunctions
 
         '3.Outputs Page
         frmMain.DataSet_string.Tables(0).Rows.Add("Outputs", "Digital Output A", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output B", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output C", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output D", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output E", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Digital Output F", "Source", "Disable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Active High")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Energise")
 
         '4.Timers Page
         frmMain.DataSet_string.Tables(0).Rows.Add("Timers", "Cranking", "Crank time(sec)", "5")
@@ -238,7 +238,7 @@ Partial Public Class MyFunctions
         ' With 4 poles at 50 Hz, synchronous speed is 120 × 50 / 4 = 1500 rpm. The Engine page
         ' speed limits sit around it: under speed at 700 rpm, over speed at 1600 rpm.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Number of Poles", "4")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "AC System", "1ph 2wire")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "AC System", "1 Ph 2 Wire")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading voltage (volt)", "200")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Loading Frequency (Hz)", "50")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "DG phase Sequence", "Clockwise")
@@ -301,7 +301,7 @@ Partial Public Class MyFunctions
         ' These three rows have no group header of their own; the nearest one above is Over
         ' Frequency Monitoring. The mains default of 3ph 4 wire is set separately from the
         ' generator default of 1ph 2wire.
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3ph 4 wire")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3 Ph 4 Wire")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains phase Sequence", "Clockwise")
         ' The trailing space is part of the stored name, as on the generator row.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains phase rotation action ", "None")
@@ -314,7 +314,7 @@ Partial Public Class MyFunctions
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect oil pressure threshold (bar)", "4")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure Monitoring before start", "Enable")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect on oil pressure switch", "Enable")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure switch time (sec)", "4")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Pressure switch time (sec)", "1.5")
         ' 20 Hz on a 4-pole alternator is 120 × 20 / 4 = 600 rpm, the same figure as the engine
         ' speed row below. Changing the pole count or either of these rows breaks that match.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Crank Disconnect Frequency (Hz)", "20")
@@ -348,7 +348,7 @@ Partial Public Class MyFunctions
 
         ' A 0 s preheat timer, with temperature-based preheat disabled; the 60 degC value only
         ' matters once that is enabled.
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "Preheat", "Preheat Timer (sec)", "0")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "Preheat", "Preheat Timer (sec)", "2")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Enable", "Disable")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Temperature Value (degC)", "60")
 
@@ -364,8 +364,8 @@ Partial Public Class MyFunctions
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Engine Hours", "100")
         ''Reserved Parameter Page
         frmMain.DataSet_string.Tables(0).Rows.Add("Reserved Parameters", "Reserved A", "Reserved", "4")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "")
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "Clockwise")
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "PID isochronous")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "1400")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "1600")
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "50")

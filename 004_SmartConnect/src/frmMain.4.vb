@@ -120,6 +120,7 @@ Partial Public Class frmMain
             frmGenerator1.udOCTh.Value = Parameter_array(173, 0) / Parameter_array(173, 5)
             frmGenerator1.udOCDelay.Value = Parameter_array(174, 0) / Parameter_array(174, 5)
             frmGenerator1.cbOCAction.SelectedItem = GetStringFromInteger(Parameter_array(175, 0), 24)
+            frmGenerator1.cbCTLoc.SelectedItem = GetStringFromInteger(Parameter_array(176, 0), 32)
             frmGenerator1.udGenRate.Value = Parameter_array(177, 0) / Parameter_array(177, 5)
             frmGenerator1.udLoadMonTh.Value = Parameter_array(178, 0) / Parameter_array(178, 5)
             frmGenerator1.udOLDelay.Value = Parameter_array(179, 0) / Parameter_array(179, 5)

@@ -115,6 +115,23 @@ Partial Public Class frmMain
         Module1.cbParityBit.Items.AddRange(Parity_Bit)
         Module1.cbParityBit.SelectedIndex = 0
 
+        ' Source and mode lists that the designer leaves empty, with the tables FinaliseConfiguration
+        ' reads them by (outputs: 15 for the GC1211/12 sets, 14 for the others).
+        ' The forms' own flags keep the refill from starting their list rebuilds.
+        Dim outputSources As String() = If(Parameter_set = 11 Or Parameter_set = 112 Or Parameter_set = 113, Output_Source1_1, Output_Source)
+        DigitalInputs.f_change_in_source = False
+        frmOutputs.f_change_source = False
+        For Each cb As ComboBox In {DigitalInputs.cbDIASource, DigitalInputs.cbDIBSource, DigitalInputs.cbDICSource, DigitalInputs.cbDIDSource, DigitalInputs.cbDIESource, InputSensorCalib.cbDIFSource, InputSensorCalib.cbDIGSource, InputSensorCalib.cbDIHSource}
+            FillList(cb, If(Parameter_set = 12, Source1_2, Source))
+        Next
+        For Each cb As ComboBox In {frmOutputs.cbDOASource, frmOutputs.cbDOBSource, frmOutputs.cbDOCSource, frmOutputs.cbDODSource, frmOutputs.cbDOESource, frmOutputs.cbDOFSource}
+            FillList(cb, outputSources)
+        Next
+        FillList(frmGovernor1.cbGovMode, Gov_Modes)
+        FillList(frmMains.cbMainsSys11, AC_System)
+        DigitalInputs.f_change_in_source = True
+        frmOutputs.f_change_source = True
+
         lbMain.Controls.Clear()
         lbMain.Controls.Add(frmStart)
 
@@ -138,6 +155,12 @@ Partial Public Class frmMain
                     M_GC1211_R5_1212_R3vb.InitialiseControlsFromFile_GC1212_GC1211()
             End Select
         End If
+    End Sub
+
+    Private Shared Sub FillList(ByVal cb As ComboBox, ByVal items As String())
+        cb.Items.Clear()
+        cb.Items.AddRange(items)
+        cb.SelectedIndex = 0
     End Sub
 
     Private Sub UncheckPanelButtons()

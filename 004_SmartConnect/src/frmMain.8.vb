@@ -1,7 +1,8 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ' Printing of the finalised configuration grid (ported from 002_SmartConfig frmMain.5).
+    ' Printing of the finalised configuration grid (ported from 002_SmartConfig frmMain.5). Mono leaves
+    ' InheritedStyle.Font empty on a grid that was never shown, so the grid's own font stands in.
     Private Sub Config_print_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles Config_print.PrintPage
         Dim Top As Short = e.MarginBounds.Top
         Dim Left As Short = e.MarginBounds.Left
@@ -114,7 +115,7 @@ Partial Public Class frmMain
 
                             e.Graphics.DrawRectangle(Pens.Black, New Rectangle(CInt(ColumnLefts(i)), CInt(Top), CInt(ColumnWidths(i)), HeaderHeight))
 
-                            e.Graphics.DrawString(Column.HeaderText, Column.InheritedStyle.Font, New SolidBrush(Column.InheritedStyle.ForeColor), New RectangleF(ColumnLefts(i), Top, ColumnWidths(i), HeaderHeight), StrFormat)
+                            e.Graphics.DrawString(Column.HeaderText, If(Column.InheritedStyle.Font, frmFinalise.DataGridView1.Font), New SolidBrush(Column.InheritedStyle.ForeColor), New RectangleF(ColumnLefts(i), Top, ColumnWidths(i), HeaderHeight), StrFormat)
 
                             i += CShort(1)
                         End If
@@ -184,7 +185,7 @@ Partial Public Class frmMain
 
                             ' The text is drawn over the combo bitmap 1 unit in and 16 units
                             ' narrower, so it does not cover the right-hand end of the box.
-                            e.Graphics.DrawString(Cell.Value.ToString, Cell.InheritedStyle.Font, New SolidBrush(Cell.InheritedStyle.ForeColor), New RectangleF(ColumnLefts.Item(j) + 1, Top, ColumnWidths.Item(j) - 16, CellHeight), StrFormatComboBox)
+                            e.Graphics.DrawString(Cell.Value.ToString, If(Cell.InheritedStyle.Font, frmFinalise.DataGridView1.Font), New SolidBrush(Cell.InheritedStyle.ForeColor), New RectangleF(ColumnLefts.Item(j) + 1, Top, ColumnWidths.Item(j) - 16, CellHeight), StrFormatComboBox)
                         ElseIf ColumnTypes(j) Is GetType(DataGridViewImageColumn) Then
                             Dim CellSize As New Rectangle(ColumnLefts(j), Top, ColumnWidths(j), CellHeight)
                             Dim ImageSize As Size = CType(Cell.FormattedValue, Image).Size

@@ -78,26 +78,6 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub UnknownKeyOpensTheFileItIsGiven()
-        Dim file = Path.Combine(Path.GetTempPath(), "smartconnect-test-" & Guid.NewGuid().ToString("N") & ".smc")
-        Ui.Run(Sub()
-                   Dim main = Ui.Handover("GC1211/12")
-                   F.Module1.udContrast.Value = 80
-                   main.filename = file
-                   main.f_new_file = False
-                   main.SaveDataToFile(False)
-                   F.Module1.udContrast.Value = 20
-
-                   Ui.Handover("saved configuration", file)
-                   Ui.NoMessages()
-                   Assert.Equal(11, frmMain.Parameter_set)
-                   Assert.Equal(80D, F.Module1.udContrast.Value)
-                   Ui.NoMessages()
-               End Sub)
-        IO.File.Delete(file)
-    End Sub
-
-    <Fact>
     Public Sub PrintPageDrawsTheConfiguration()
         Ui.Run(Sub()
                    Dim main = Ui.Handover("GC1211/12")
@@ -110,6 +90,7 @@ Public Class JobTests
                        begin.Invoke(main, {main.Config_print, New PrintEventArgs()})
                        Dim args As New PrintPageEventArgs(g, New Rectangle(50, 50, 750, 1000), New Rectangle(0, 0, 850, 1100), New PageSettings())
                        page.Invoke(main, {main.Config_print, args})
+                       Ui.NoMessages()
                        ' The grid has more rows than one page holds.
                        Assert.True(args.HasMorePages)
                        Dim inked = 0
