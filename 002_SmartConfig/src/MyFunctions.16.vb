@@ -26,6 +26,12 @@ Partial Public Class MyFunctions
             frmModule.tcMod.TabPages.Remove(frmModule.tpBTS)
             frmModule.tcMod.TabPages.Remove(frmModule.AutoExercise1031_R2)
 
+            ' The engine number is sent as 12 characters.
+            frmModule.mtEngNo.Enabled = True
+            frmModule.mtEngNo.Mask = "AAAAAAAAAAAA"
+            frmModule.mtEngNo.PromptChar = "#"c
+            frmModule.mtEngNo.Text = "ABC123DE4567"
+
             SetModuleGeneral(Power_On_Modes_1_2)
             SetModuleDisp()
             SetModuleComm(Communication_Mode)
@@ -34,12 +40,12 @@ Partial Public Class MyFunctions
             SetDropDownProperties(frmModule.cbMBBaudrate, MB_Baudrate)
             SetDropDownProperties(frmModule.cbParityBit, Parity_Bit)
 
-            ' Digital inputs A to E (table ids 5, 166, 153 and 55).
+            ' Digital inputs A to E (table ids 5 and 6, 166, 153 and 55).
             DigitalInputs.tcInputDigi.TabPages.Remove(DigitalInputs.tpDigF)
             DigitalInputs.tcInputDigi.TabPages.Remove(DigitalInputs.tpDigG)
             DigitalInputs.tcInputDigi.TabPages.Remove(DigitalInputs.tpDigH)
             DigitalInputs.tcInputDigi.TabPages.Remove(DigitalInputs.tpDigI)
-            SetDigitalInputSources(Source1_5)
+            SetDigitalInputSources(If(frmMain.Parameter_set = "15", Source1_5, Source1_7))
             SetDigitalInputPolarities()
             SetDigitalInputAction(Warning1)
             SetDigitalInputActivation()

@@ -4,6 +4,15 @@ Partial Public Class frmGovernor
 #Region "VARIABLES"
 #End Region
 
+    ''' <summary>
+    ''' Gathers the eleven points of the speed/load curve, which the model modules read and write
+    ''' by index.
+    ''' </summary>
+    Private Sub frmGovernor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        tbRpmLoadx = New TextBox() {tbRpmLoadx1, tbRpmLoadx2, tbRpmLoadx3, tbRpmLoadx4, tbRpmLoadx5, tbRpmLoadx6, tbRpmLoadx7, tbRpmLoadx8, tbRpmLoadx9, tbRpmLoadx10, tbRpmLoadx11}
+        tbRpmLoady = New TextBox() {tbRpmLoady1, tbRpmLoady2, tbRpmLoady3, tbRpmLoady4, tbRpmLoady5, tbRpmLoady6, tbRpmLoady7, tbRpmLoady8, tbRpmLoady9, tbRpmLoady10, tbRpmLoady11}
+    End Sub
+
     Private Sub chNoLoadPIDGain_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Each up-down and its track bar toggle together; only Enabled changes, so entered values
         ' stay.

@@ -205,6 +205,11 @@ Partial Public Class frmMain
         frmEngine.Show()
         frmMaintenance.Show()
         frmGovernor.Show()
+        ' .NET creates a shown panel's handle and raises its Load here; mono does so only once the
+        ' panel has a parent, so each panel is placed in lbMain once (no effect on .NET).
+        For Each panel As Form In New Form() {frmModule, DigitalInputs, InputSensorCalib, frmOutputs, frmTimers, frmGenerator, frmMains, frmEngine, frmMaintenance, frmGovernor}
+            lbMain.Controls.Add(panel)
+        Next
         lbMain.Controls.Clear()
         lblStart.Show()
 

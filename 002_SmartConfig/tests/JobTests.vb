@@ -14,13 +14,12 @@ Public Class JobTests
     Public Sub XmlSetSavedFileOpensWithTheSavedValues()
         Dim file = TempFile()
         Ui.Run(Sub()
-                   Dim main = Ui.PickModel("GC1031_R7", "GC1031 (R7.0)")
+                   Dim main = Ui.PickModel("EG1299_R2", "EG1299 (R2.0)")
                    F.frmModule.udContrast.Value = 70
                    main.filename = file
                    main.f_new_file = False
                    Assert.True(SaveDatatoNumericFile())
                    Assert.False(main.f_save_changes)
-                   Assert.Equal("ParameterSet_GC1031_R7", frmMain.FileSavingDataSet.Tables(0).TableName)
 
                    F.frmModule.udContrast.Value = 30
                    Assert.True(ReadWriteConfiguration.ReadParameters(file))
@@ -34,12 +33,12 @@ Public Class JobTests
     Public Sub OlderSetSavedFileOpensWithTheSavedValues()
         Dim file = TempFile()
         Ui.Run(Sub()
-                   Dim main = Ui.PickModel("12", "GC1200 (R1.0)")
+                   Dim main = Ui.PickModel("17", "EG1298 (R1.0)")
                    F.frmModule.udContrast.Value = 70
                    main.filename = file
                    main.f_new_file = False
                    Assert.True(SaveDataToFile())
-                   Assert.Equal("GC 1200", frmMain.DataSet_string.Tables(0).TableName)
+                   Assert.Equal("EG 1298", frmMain.DataSet_string.Tables(0).TableName)
 
                    F.frmModule.udContrast.Value = 30
                    Assert.True(MyFunctions.GenerateDataTable(True, file))

@@ -63,6 +63,13 @@ Public Module Ui
     ''' </summary>
     Public Function PickModel(ByVal parameterSet As String, ByVal caption As String) As frmMain
         Dim main = F.frmMain
+        ' frmOpening_Shown places the settings screens in the main window before the model is picked.
+        main.Initialise_Forms_Panels2()
+        ' The main window is not shown here, so the screens get the handles (and Load) that lbMain
+        ' gives them in the running program.
+        For Each panel As Form In New Form() {F.frmModule, F.DigitalInputs, F.InputSensorCalib, F.frmOutputs, F.frmTimers, F.frmGenerator, F.frmMains, F.frmEngine, F.frmMaintenance, F.frmGovernor}
+            panel.CreateControl()
+        Next
         main.Parameter_set = parameterSet
         main.tsslVersion.Text = caption
         main.lblProdDisp.Text = caption
