@@ -5,7 +5,7 @@ Partial Public Class DigitalInputs
     ''' Builds the control lists so that one index points to the same input across them: index 0 is
     ''' input A, index 4 is input E, index 8 is input I.
     ''' </summary>
-    Private Sub DigitalInputs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DigitalInputs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Holds 16 entries: the 9 source boxes of this form (A to E, then 2F to 2I), followed by 7
         ' boxes from InputSensorCalib. The arrays store references to the same controls, so a
         ' change made through an index shows on that screen.

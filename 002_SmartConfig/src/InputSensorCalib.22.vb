@@ -194,7 +194,7 @@ Partial Public Class InputSensorCalib
         End If
     End Sub
 
-    Private Sub tbS2AuxName_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub tbS2AuxName_Leave(sender As System.Object, e As System.EventArgs) Handles tbS2AuxName.Leave
         If tbS2AuxName.Text = String.Empty Then
             tbS2AuxName.Text = "S2 Sensor"
         End If

@@ -390,7 +390,7 @@ Partial Public Class frmEngine
         End If
     End Sub
 
-    Private Sub trCAFailTh_Scroll(sender As Object, e As EventArgs)
+    Private Sub trCAFailTh_Scroll(sender As Object, e As EventArgs) Handles trCAFailTh.Scroll
         udCAFailTh.Value = (trCAFailTh.Value / 10)
     End Sub
 

@@ -145,7 +145,7 @@ Partial Public Class frmEngine
     ''' Engud_Leave reads the slider at the box's position. To add a pair, append it to both arrays
     ''' and raise both ReDim bounds.
     ''' </summary>
-    Private Sub frmEngine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmEngine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ReDim Engud(16)
 

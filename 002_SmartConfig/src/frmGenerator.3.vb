@@ -2,7 +2,7 @@ Imports System.Math
 Partial Public Class frmGenerator
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmGenerator1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmGenerator1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         cbPoles.SelectedIndex = 1 '***changed 15-4-14
 

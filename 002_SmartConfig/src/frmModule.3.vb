@@ -2,7 +2,7 @@ Partial Public Class frmModule
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Module1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Module1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' udVal_Leave finds the sender's position in this array. A sender missing from it leaves
@@ -85,12 +85,12 @@ Partial Public Class frmModule
             frmMain.f_save_changes = True
         End If
     End Sub
-    Private Sub mtEngNo_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub mtEngNo_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles mtEngNo.KeyPress
         ' The key is upper-cased before the field receives it, so the engine number is stored in
         ' capitals.
         e.KeyChar = UCase(e.KeyChar) ' change lower case to upper case
     End Sub
-    Private Sub mtEngNo_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mtEngNo_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles mtEngNo.Leave
         ' An underscore left in the text counts as an unfilled position. Focus goes back to the
         ' field, but the change is still marked below.
         If (mtEngNo.Text.Contains("_")) Then
@@ -272,7 +272,7 @@ Partial Public Class frmModule
         End If
     End Sub
 
-    Private Sub tbProfileId_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tbProfileId_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbProfileId.KeyPress
 
         If Asc(e.KeyChar) = 13 Then 'enter key
             e.Handled = True

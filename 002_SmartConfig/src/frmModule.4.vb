@@ -279,7 +279,7 @@ Partial Public Class frmModule
         End If
     End Sub
 
-    Private Sub cbCyclicModeStart_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cbCyclicModeStart_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbCyclicModeStart.SelectedIndexChanged
         If f_frmModule1_init_complete Then
             frmMain.f_save_changes = True
         End If

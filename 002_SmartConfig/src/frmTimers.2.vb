@@ -1,7 +1,7 @@
 Partial Public Class frmTimers
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmTimers1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTimers1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Timerud and Timertr are parallel arrays. Entry i of one is paired with entry i of the
         ' other, so both lists must keep the same order and length. The Leave handler finds the

@@ -166,7 +166,7 @@ Partial Public Class frmTimers
         trTestMode.Value = udTestMode.Value
         If f_frmTimers1_init_complete Then frmMain.f_save_changes = True
     End Sub
-    Private Sub trTestMode_Scroll(sender As Object, e As EventArgs)
+    Private Sub trTestMode_Scroll(sender As Object, e As EventArgs) Handles trTestMode.Scroll
         udTestMode.Value = trTestMode.Value
     End Sub
     Private Sub udEcoAutoExitConfig_ValueChanged(sender As Object, e As EventArgs) Handles udEcoAutoExitConfig.ValueChanged
