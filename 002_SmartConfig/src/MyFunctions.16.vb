@@ -65,6 +65,7 @@ Partial Public Class MyFunctions
             frmGenerator.tcGenrator.TabPages.Remove(frmGenerator.tpGenCurrMon)
             frmGenerator.tcGenrator.TabPages.Remove(frmGenerator.tpEarthCurrMon)
             SetDropDownProperties(frmGenerator.cbEcoAcSys, AC_System_1_2)
+            frmGenerator.cbEcoPoles.SelectedItem = "4"
             SetGeneratorLoadMon(Warning1, Warning1)
 
             ' Engine: speed sensing (table id 175) with under and over speed actions (153).

@@ -19,7 +19,9 @@ Public Module Ui
                 AddHandler closer.Tick,
                     Sub(s, e)
                         For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                            Closed.Add(form.Text)
+                            ' Mono's message box keeps its text in a private field.
+                            Dim field = form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                            Closed.Add(If(field IsNot Nothing, CStr(field.GetValue(form)), form.Text))
                             form.Close()
                         Next
                     End Sub
