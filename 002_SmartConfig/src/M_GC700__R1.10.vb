@@ -374,10 +374,10 @@ Partial Module M_GC700__R1
             .lblTestMode.Text = "Auto Exit Config Mode"
             .lblTestModeUnit.Text = "sec"
             .ttTimer.SetToolTip(.lblTestMode, "Time duration for which if the controller is idle, it saves the changes and automatically exits the configuration mode")
-            .udTestMode.Maximum = Parameter_array_GC701_R1(209, 3)
-            .udTestMode.Minimum = Parameter_array_GC701_R1(209, 2)
-            .trTestMode.Maximum = Parameter_array_GC701_R1(209, 3)
-            .trTestMode.Minimum = Parameter_array_GC701_R1(209, 2)
+            .udTestMode.Maximum = Parameter_array_GC700_R1(209, 3)
+            .udTestMode.Minimum = Parameter_array_GC700_R1(209, 2)
+            .trTestMode.Maximum = Parameter_array_GC700_R1(209, 3)
+            .trTestMode.Minimum = Parameter_array_GC700_R1(209, 2)
         End With
         Return True
     End Function
