@@ -1040,7 +1040,7 @@ Module M_EG1298_R1
             frmGovernor.udRampUpTime.Value = CDbl(Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_RAMP_UP_TIME, 0) / CDbl(Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_RAMP_UP_TIME, 5)))
 
 
-            frmGovernor.udGenSetSpeed.Value = CDbl(Parameter_array_1_2(71, 0) / CDbl(Parameter_array_1_2(71, 5)))
+            frmGovernor.udGenSetSpeed.Value = CDbl(Parameter_array_1_7(71, 0) / CDbl(Parameter_array_1_7(71, 5)))
 
             frmGovernor.udGenPIDKp.Value = CDbl(Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_GEN_KP, 0) / CDbl(Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_GEN_KP, 5)))
             frmGovernor.udGenPIDKi.Value = CDbl(Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_GEN_KI, 0) / CDbl(Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_GEN_KI, 5)))
