@@ -64,6 +64,10 @@ Public Module Ui
     ''' configuration for it, as frmMain_Shown does after the picker closes.
     ''' </summary>
     Public Function PickModel(ByVal parameterSet As String, ByVal caption As String) As frmMain
+        ' Each test starts from fresh windows, as the program does: one model per start.
+        F.frmModule = Nothing : F.DigitalInputs = Nothing : F.InputSensorCalib = Nothing : F.frmOutputs = Nothing
+        F.frmTimers = Nothing : F.frmGenerator = Nothing : F.frmMains = Nothing : F.frmEngine = Nothing
+        F.frmMaintenance = Nothing : F.frmGovernor = Nothing : F.frmMain = Nothing
         Dim main = F.frmMain
         ' frmOpening_Shown places the settings screens in the main window before the model is picked.
         main.Initialise_Forms_Panels2()
