@@ -225,6 +225,7 @@ Partial Class Module1
         Me.Controls.Add(Me.lbParityBit)
         Me.Controls.Add(Me.cbParityBit)
         Me.Font = New System.Drawing.Font("Trebuchet MS", 10.0!)
+        Me.ForeColor = System.Drawing.Color.Black
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Module1"
         Me.Text = "Module"
