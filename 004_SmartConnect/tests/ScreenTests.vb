@@ -86,6 +86,28 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub TableSaveStoresTheCalibration()
+        Dim file = IO.Path.Combine(Global.SmartConnect.My.MyProject.Application.Info.DirectoryPath, "LOP_calib.cfs")
+        Dim before = IO.File.ReadAllText(file)
+        Ui.Run(Sub()
+                   Ui.Handover("GC1211/12")
+                   Dim isc = F.InputSensorCalib
+                   isc.tbLOPx1.Text = "12"
+                   isc.tbLOPy10.Text = "6.5"
+                   Ui.Answer = "Test sensor"
+                   Raise(isc.btLOPSave, "OnClick", EventArgs.Empty)
+                   Ui.NoMessages()
+                   Assert.Equal("Test sensor", isc.cbLOPSensors.SelectedItem)
+                   Dim stored As New DataSet()
+                   stored.ReadXml(file)
+                   Assert.Equal("12", stored.Tables("Test sensor").Rows(0)(0))
+                   Assert.Equal("6.5", stored.Tables("Test sensor").Rows(1)(9))
+                   Assert.True(stored.Tables.Contains("Lube Oil Pressure Sensor"))
+               End Sub)
+        IO.File.WriteAllText(file, before)
+    End Sub
+
+    <Fact>
     Public Sub UnderVoltageTrackBarHoldsTenths()
         Ui.Run(Sub()
                    Ui.Handover("GC1211/12")

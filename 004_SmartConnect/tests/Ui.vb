@@ -10,6 +10,9 @@ Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)()
     Private ReadOnly started As Boolean = Start()
 
+    ''' <summary>Text typed into the next input box; other dialogs are closed.</summary>
+    Public Answer As String
+
     ''' <summary>Texts of the message boxes and dialogs closed since the body began.</summary>
     Public ReadOnly Closed As New List(Of String)()
 
@@ -21,6 +24,13 @@ Public Module Ui
                 AddHandler closer.Tick,
                     Sub(s, e)
                         For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                            Dim box = form.Controls.OfType(Of TextBox)().FirstOrDefault()
+                            If Answer IsNot Nothing AndAlso box IsNot Nothing AndAlso form.AcceptButton IsNot Nothing Then
+                                box.Text = Answer
+                                Answer = Nothing
+                                form.AcceptButton.PerformClick()
+                                Continue For
+                            End If
                             Dim field = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                             Closed.Add(If(field IsNot Nothing, CStr(field.GetValue(form)), form.Text) & If(Environment.GetEnvironmentVariable("UI_TRACE") <> "", String.Join(" < ", Environment.StackTrace.Split(ChrW(10)).Where(Function(l) l.Contains("SmartConnect.") And Not l.Contains("Tests")).Take(4)), ""))
                             form.Close()
