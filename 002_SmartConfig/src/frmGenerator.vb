@@ -62,11 +62,10 @@ Partial Public Class frmGenerator
     Public Gentr() As TrackBar
 #Region "Variables"
     ''' <summary>
-    ''' As an Integer field this starts at 0 until assigned. With the \ operator, an integer
-    ''' division by it throws DivideByZeroException while it is still 0. With the / operator the
-    ''' result becomes a Double and gives Infinity or NaN instead of an error.
+    ''' The frequency track bars are ten times finer than their boxes (the designer ranges, e.g.
+    ''' 10..59 Hz and 100..590); the models whose track bars step in whole hertz set 1.
     ''' </summary>
-    Public generatorFrequencyScale As Integer
+    Public generatorFrequencyScale As Integer = 10
 #End Region
 
 End Class
