@@ -37,6 +37,8 @@ namespace Cyberex.Tests
 
         public void New() { NewConfiguration(this, EventArgs.Empty); }
         public void Open(string file) { ConfigurationFileName = file; ReadConfigurationFromFile(this, EventArgs.Empty); }
+        public void Tick() { PoolingTimerTick(this, EventArgs.Empty); }
+        public void ReadFromDevice() { ReadConfigurationFromDevice(this, EventArgs.Empty); }
         public void StartSniffer() { IsSnifferStart = true; ReadBufferParametersFromDevice(this, EventArgs.Empty); }
     }
 
