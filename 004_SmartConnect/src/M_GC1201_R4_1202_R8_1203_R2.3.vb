@@ -269,9 +269,9 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
             ManufactureDate_BSC20 = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
 
             For k As Integer = 0 To 9
-                ' The first 10 characters of row 9 are kept as character codes, unlike rows 10 and
-                ' 11, which are turned into digit values.
-                Parameter_array_103(263 + k, 0) = AscW(ManufactureDate_BSC20.ElementAt(k))
+                ' The first 10 characters of row 9 (server number) are turned into digit values,
+                ' as are rows 10 and 11.
+                Parameter_array_103(263 + k, 0) = AscW(ManufactureDate_BSC20.ElementAt(k)) - 48
             Next
 
 

@@ -375,6 +375,7 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
             ' The raw value is stored as a Double without dividing by column 5.
             frmMain.DataSet_string.Tables(0).Rows.Item(236).Item(3) = Convert.ToDouble(Parameter_array_103(232, 0))
             frmMain.DataSet_string.Tables(0).Rows.Item(237).Item(3) = GetStringFromInteger(Parameter_array_103(233, 0), 34)
+            frmMain.DataSet_string.Tables(0).Rows.Item(238).Item(3) = GetStringFromInteger(Parameter_array_103(234, 0), 41)
 
             ' Parameters 235 and 236 are also stored as raw Doubles without a scale.
             frmMain.DataSet_string.Tables(0).Rows.Item(239).Item(3) = Convert.ToDouble(Parameter_array_103(235, 0))

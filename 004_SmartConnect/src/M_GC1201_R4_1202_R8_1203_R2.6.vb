@@ -293,8 +293,9 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
                 .mtServerPh.Text = frmMain.DataSet_string.Tables(0).Rows(9)(3)
                 .mtDealerPh.Text = frmMain.DataSet_string.Tables(0).Rows(10)(3)
                 .mtOwnerPh.Text = frmMain.DataSet_string.Tables(0).Rows(11)(3)
-                ' Index 1 holds the mode and 3 the communication setting. Indices 4 and 0 are not
+                ' Index 0 holds the language, 1 the mode and 3 the communication setting. Index 4 is not
                 ' read here.
+                .cbLanguage.SelectedItem = GetStringFromInteger(Parameter_array_103(0, 0), 21)
                 .cbSMode.SelectedItem = GetStringFromInteger(Parameter_array_103(1, 0), 33) ' enumerated value
                 .chLTest.CheckState = Parameter_array_103(2, 0)
                 .chDeepSleepEn.CheckState = Parameter_array_103(5, 0)

@@ -13,6 +13,8 @@ Partial Module M_GC1211_R5_1212_R3vb
             '-----------------------------------------------
             '=========== System ============================
             '-----------------------------------------------
+            '-----0 Language-------
+            Module1.cbLanguage.SelectedItem = GetStringFromInteger(ParameterArray_GC1211_R5_GC1212_R3(0, 0), 21)
             '-----1 Control mode-------
             Module1.cbSMode.SelectedItem = GetStringFromInteger(ParameterArray_GC1211_R5_GC1212_R3(1, 0), 33)
             '-----2 Lamp test-------

@@ -15,7 +15,7 @@ Partial Public Class MyFunctions
 
         ' Fills column 3 of frmMain.DataSet_string table 0 from Parameter_array_1_1 and
         ' Aux_Inputs_Strings, then shows the table on frmFinalise. The table needs at least 285
-        ' rows and 4 columns. The array is read at indices 0 to 6 and 9 to 312, in columns 0 and
+        ' rows and 4 columns. The array is read at indices 0 to 312, in columns 0 and
         ' 5. Aux_Inputs_Strings needs indices 0 to 9. Other columns of the table are left as they
         ' are.
         Try
@@ -92,9 +92,10 @@ Partial Public Class MyFunctions
             Next
 
             frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = Datecode_Parameters
-            ' Array indices 7 and 8 are not read by this method, and rows 12 and 13 are not
-            ' written, so those rows keep whatever the table held before. From here the row number
-            ' is the array index plus 5.
+            ' Rows 12 and 13 take array indices 7 and 8 (communication mode, MODBUS slave ID). From
+            ' here the row number is the array index plus 5.
+            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = GetStringFromInteger(Parameter_array_1_1(7, 0), 39)
+            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = Convert.ToDouble(Parameter_array_1_1(8, 0) / Parameter_array_1_1(8, 5))
             frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = GetStringFromInteger(Parameter_array_1_1(9, 0), 40)
             frmMain.DataSet_string.Tables(0).Rows(15).Item(3) = GetStringFromInteger(Parameter_array_1_1(10, 0), 23)
             frmMain.DataSet_string.Tables(0).Rows(16).Item(3) = Convert.ToDouble(Parameter_array_1_1(11, 0) / Parameter_array_1_1(11, 5))

@@ -262,6 +262,7 @@ Partial Public Class frmMain
             Module1.mtServerPh.Text = DataSet_string.Tables(0).Rows(9)(3)
             Module1.mtDealerPh.Text = DataSet_string.Tables(0).Rows(10)(3)
             Module1.mtOwnerPh.Text = DataSet_string.Tables(0).Rows(11)(3)
+            Module1.cbLanguage.SelectedItem = GetStringFromInteger(Parameter_array(0, 0), 21)
             Module1.cbSMode.SelectedItem = GetStringFromInteger(Parameter_array(1, 0), 33)
             Module1.chLTest.CheckState = Parameter_array(2, 0)
             Module1.chDeepSleepEn.CheckState = Parameter_array(5, 0)

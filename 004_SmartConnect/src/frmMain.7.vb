@@ -97,8 +97,7 @@ Partial Public Class frmMain
     Sub Initialise_Controls()
         f_ProdAssign_complete = True
 
-        ' The first entry of each list is selected until a set's loader selects its value (the 1.0
-        ' loader sets no language).
+        ' The first entry of each list is selected until a set's loader selects its value.
         Module1.cbLanguage.Items.Clear()
         Module1.cbLanguage.Items.AddRange(Languages)
         Module1.cbLanguage.SelectedIndex = 0

@@ -52,8 +52,8 @@ Public Class frmMains
 
     Private Sub udMainsHigh_ValueChanged(sender As System.Object, e As System.EventArgs) Handles udMainsHigh.ValueChanged
         If udMainsHigh.Value < udMainsLow.Value Then
-            trMainsLow.Value = trMainsHigh.Value - 5
-            udMainsLow.Value = trMainsHigh.Value - 5
+            trMainsLow.Value = udMainsHigh.Value - 5
+            udMainsLow.Value = udMainsHigh.Value - 5
         End If
         trMainsHigh.Value = udMainsHigh.Value
         If f_frmMains_init_complete Then

@@ -121,10 +121,10 @@ Public Class frmOutputs
             ' The text is kept before Clear, which drops the current selection.
             lcl_source = cbDOXSource(n).SelectedItem.ToString
             cbDOXSource(n).Items.Clear()
-            ' Parameter sets 11, 112 and 113 use Output_Source1_1, and sets 10 and 103 use
-            ' Output_Source. Any other value leaves the list empty.
+            ' Parameter sets 11, 112 and 113 use Output_Source1_1, and sets 10, 101, 102 and 103
+            ' use Output_Source. Any other value leaves the list empty.
             If frmMain.Parameter_set = 11 Or frmMain.Parameter_set = 112 Or frmMain.Parameter_set = 113 Then cbDOXSource(n).Items.AddRange(Output_Source1_1)
-            If frmMain.Parameter_set = 10 Or frmMain.Parameter_set = 103 Then cbDOXSource(n).Items.AddRange(Output_Source)
+            If frmMain.Parameter_set = 10 Or frmMain.Parameter_set = 101 Or frmMain.Parameter_set = 102 Or frmMain.Parameter_set = 103 Then cbDOXSource(n).Items.AddRange(Output_Source)
             ' Outputs already rebuilt earlier in this loop have had their own choice restored, so
             ' their selection can be read here.
             For n2 = 0 To cbDOXSource.Length - 1

@@ -404,9 +404,8 @@ Partial Public Class MyFunctions
             ' The serial number must have at least 10 characters. They fill parameters 260 to 269,
             ' and characters after the tenth are ignored.
             For x = 0 To 9
-                ' Each character is stored as its character code, with no offset. The character
-                ' "0" is therefore stored as 48.
-                myDefinitions.Parameter_array(260 + x, 0) = AscW(SerialNumber.ElementAt(x))
+                ' Each digit is stored as its value, as FinaliseConfiguration stores it.
+                myDefinitions.Parameter_array(260 + x, 0) = AscW(SerialNumber.ElementAt(x)) - 48
             Next
 
             'FPGA Revision
