@@ -292,6 +292,7 @@ Partial Public Class frmMain
         MenuStrip.BackColor = Color.FromArgb(228, 232, 239) ' your color
         MenuStrip.ForeColor = Color.Black
         Me.Opacity = 100
+        f_detect_device = True
         RegisterNotification(deviceGuid)
         frmStart.lblStart.Focus()
         ' .NET shows the form after Load whatever Hide did above; mono keeps it hidden.

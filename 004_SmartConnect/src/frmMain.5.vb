@@ -138,7 +138,7 @@ Partial Public Class frmMain
                 End If
             End If
         Else
-            ' Detection is attempted only after a matching arrival message.
+            ' Detection is attempted at start and after a matching arrival message.
             If f_detect_device = True Then
                 Detect_Device()
             End If

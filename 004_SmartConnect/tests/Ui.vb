@@ -17,6 +17,8 @@ Public Module Ui
     Public ReadOnly Closed As New List(Of String)()
 
     Private Function Start() As Boolean
+        ' No controller stand-in of another run may answer the polling of these tests.
+        Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "smartconnect-tests-no-device")).FullName)
         AddHandler AppDomain.CurrentDomain.FirstChanceException, Sub(o, a) If Environment.GetEnvironmentVariable("UI_TRACE") <> "" Then IO.File.AppendAllText("/tmp/sc/fce.log", a.Exception.GetType().Name & ": " & a.Exception.Message & vbLf & a.Exception.StackTrace & vbLf & Environment.StackTrace.Split(ChrW(10)).Where(Function(l) l.Contains("SmartConnect.")).FirstOrDefault() & vbLf)
         Dim thread As New Thread(
             Sub()
