@@ -1,6 +1,6 @@
 Partial Module M_1200_R4
     ' Output source texts of this model: they get no contents here, as in its sibling revisions.
-    Friend Output_Source1_24() As String
+    Friend Output_Source1_24() As String = CType(myDefinitions.Output_Source1_2.Clone(), String())
 
     ''' <summary>
     ''' Copies every setting on the module, input, sensor, output, timer, generator, mains, engine,

@@ -4,8 +4,8 @@ Partial Module M_GC1031__R1
     ''' These arrays get no contents here. The setup helpers receive whatever the fields hold when
     ''' they are called, so they must be filled before this function runs.
     ''' </summary>
-    Friend DigitalInputSources_1031_R1() As String
-    Public DigitalOutputSources_1031_R1() As String
+    Friend DigitalInputSources_1031_R1() As String = {"Not Used", "User Configured"}
+    Public DigitalOutputSources_1031_R1() As String = {"Disable"}
 #End Region
     ''' <summary>
     ''' Returns True once every step has run and False if any step inside the Try throws. The

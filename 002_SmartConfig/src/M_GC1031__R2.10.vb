@@ -8,8 +8,8 @@ Imports System.Security
 
 Partial Module M_GC1031__R2
 
-    Public DigitalOutputSources_1031_R2() As String
-    Friend DigitalInputSources_1031_R2() As String
+    Public DigitalOutputSources_1031_R2() As String = {"Disable"}
+    Friend DigitalInputSources_1031_R2() As String = {"Not Used", "User Configured"}
 
 
 #Region "Set up the control ranges - GC1031 R2"

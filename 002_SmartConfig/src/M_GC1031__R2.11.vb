@@ -315,7 +315,7 @@ Partial Module M_GC1031__R2
         {10, 10, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '308. ID_EGOV_GEN_GAIN_SCHEDULE
         {100, 100, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '309. ID_EGOV_GEN_LOADING_FAC
         {100, 100, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '310. ID_EGOV_GEN_UNLOADING_FAC
-        {1500, 1500, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '311. ID_EGOV_RUNNING_STEPS
+        {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '311. ID_EGOV_RUNNING_STEPS
     }
 
     ''' <summary>

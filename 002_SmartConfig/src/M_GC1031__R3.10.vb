@@ -313,7 +313,7 @@ Partial Module M_GC1031__R3
         {10, 10, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '305. ID_EGOV_GEN_GAIN_SCHEDULE
         {100, 100, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '306. ID_EGOV_GEN_LOADING_FAC
         {100, 100, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '307. ID_EGOV_GEN_UNLOADING_FAC
-        {1500, 1500, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '308. ID_EGOV_RUNNING_STEPS
+        {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '308. ID_EGOV_RUNNING_STEPS
     }
 
     Enum ID_CALIB_DATA_GC1031_R3

@@ -2,9 +2,9 @@ Partial Module M_GC1031__R3
 
 #Region " 7.0 Inilitization of Controls for GC1031 R3 Controller Type"
 
-    Friend DigitalInputSources_GC1031_R3() As String
+    Friend DigitalInputSources_GC1031_R3() As String = {"Not Used", "User Configured"}
 
-    Public DigitalOutputSources_GC1031_R3 As String()
+    Public DigitalOutputSources_GC1031_R3 As String() = {"Disable"}
     ''' <summary>
     ''' Sets up every editing screen for the GC1031 R3 model. It returns a Boolean boxed as Object:
     ''' True when all steps ran, False when any step inside the Try threw.

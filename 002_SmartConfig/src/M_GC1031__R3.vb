@@ -11,8 +11,9 @@ Partial Module M_GC1031__R3
         End Enum
     End Class
 
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend EventLogArray_1031_R3() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend EventLogArray_1031_R3() As String = {"No Alarm"}
 
     ''' <summary>
     ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.

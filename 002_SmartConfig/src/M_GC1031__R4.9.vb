@@ -9,7 +9,7 @@ Partial Module M_GC1031__R4
     ''' This file only declares the array. It is passed as the source list for both the digital
     ''' inputs and the analog inputs used as digital.
     ''' </summary>
-    Friend DigitalInputSources_GC1031_R4() As String
+    Friend DigitalInputSources_GC1031_R4() As String = {"Not Used", "User Configured"}
 
 #End Region
 #Region " Digital Outputs Sources "
@@ -17,7 +17,7 @@ Partial Module M_GC1031__R4
     ''' <summary>
     ''' This file only declares the array; it is passed to SetOutputs as the output source list.
     ''' </summary>
-    Public DigitalOutputSources_GC1031_R4 As String()
+    Public DigitalOutputSources_GC1031_R4 As String() = {"Disable"}
  
 #End Region
 #End Region

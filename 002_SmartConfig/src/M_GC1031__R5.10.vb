@@ -1,6 +1,6 @@
 Partial Module M_GC1031__R5
-    Friend DigitalInputSources_GC1031_R5() As String
-    Public DigitalOutputSources_GC1031_R5() As String
+    Friend DigitalInputSources_GC1031_R5() As String = {"Not Used", "User Configured"}
+    Public DigitalOutputSources_GC1031_R5() As String = {"Disable"}
 
     ''' <summary>
     ''' Returns True or False inside an Object. If any step throws, the steps after it are skipped,

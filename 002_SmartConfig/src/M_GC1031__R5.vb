@@ -1,6 +1,7 @@
 Partial Module M_GC1031__R5
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend EventLogArray_1031_R5() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend EventLogArray_1031_R5() As String = {"No Alarm"}
 
 
     '***********************************************

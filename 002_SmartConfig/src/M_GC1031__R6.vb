@@ -7,10 +7,11 @@ Partial Module M_GC1031__R6
         [True] = 1
     End Enum
 
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend DigitalInputSources_GC1031_R6() As String
-    Friend DigitalOutputSources_GC1031_R6() As String
-    Friend EventLogArray_1031_R6() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend DigitalInputSources_GC1031_R6() As String = CType(M_GC1031__R5.DigitalInputSources_GC1031_R5.Clone(), String())
+    Friend DigitalOutputSources_GC1031_R6() As String = {"Disable"}
+    Friend EventLogArray_1031_R6() As String = {"No Alarm"}
 
     ''' <summary>
     ''' Auxiliary text entries per controller; changing this affects every user.

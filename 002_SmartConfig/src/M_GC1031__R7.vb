@@ -4,10 +4,11 @@ Imports SmartConfig.Scripts
 Imports SmartConfig.My.Resources
 
 Partial Module M_GC1031__R7
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend DigitalInputSources_GC1031_R7() As String
-    Friend DigitalOutputSources_GC1031_R7() As String
-    Friend EventLogArray_1031_R7() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend DigitalInputSources_GC1031_R7() As String = CType(M_GC1031__R5.DigitalInputSources_GC1031_R5.Clone(), String())
+    Friend DigitalOutputSources_GC1031_R7() As String = {"Disable"}
+    Friend EventLogArray_1031_R7() As String = {"No Alarm"}
 
 
     ''' <summary>

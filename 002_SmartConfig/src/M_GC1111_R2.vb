@@ -1,10 +1,11 @@
 Partial Module M_GC1111_R2
     ' Characters of the engine serial number are written into this text one by one.
     Dim tempEngineString As String = "ABCDEFGHIJ12"
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend DigitalInputSources_GC1111R2() As String
-    Friend DigitalOutputSources_GC1111R2() As String
-    Friend EventLogArray_GC1111R2() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend DigitalInputSources_GC1111R2() As String = {"Not Used", "User Configured"}
+    Friend DigitalOutputSources_GC1111R2() As String = {"Disable"}
+    Friend EventLogArray_GC1111R2() As String = {"No Alarm"}
 
     ''' <summary>
     ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.

@@ -1002,7 +1002,7 @@ Partial Module M_GC1200_R6
         {100, 100, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '329. ID_EGOV_ENG_UNLOADING_FAC
         {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '330. ID_EGOV_RUNNING_STEPS
     }
-    Public DigitalOutputSources_1200_R6 As String()
+    Public DigitalOutputSources_1200_R6 As String() = CType(M_GC1X_R1.DigitalOutputSources_1X_R1.Clone(), String())
     ''' <summary>
     ''' Returns True once every screen is set up, or False if any step inside the Try throws.
     ''' </summary>

@@ -3,7 +3,7 @@ Imports SmartConfig.myDefinitions
 
 Partial Module M_GC1200__R2
     ' Output source texts of this model: they get no contents here, as in its sibling revisions.
-    Friend Output_Source1_22() As String
+    Friend Output_Source1_22() As String = CType(myDefinitions.Output_Source1_2.Clone(), String())
 
 
 #Region "FinaliseConfiguration R2.22"

@@ -22,10 +22,11 @@ Partial Module M_GC1203__R3
     Dim tempPhone1String As String = "0000000000"
     Dim tempPhone2String As String = "0000000000"
     Dim tempPhone3String As String = "0000000000"
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend DigitalInputSources_GC1203_R3() As String
-    Friend DigitalOutputSources_GC1203_R3() As String
-    Friend EventLogArray_GC1203_R3() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend DigitalInputSources_GC1203_R3() As String = {"Not Used", "User Configured"}
+    Friend DigitalOutputSources_GC1203_R3() As String = {"Disable"}
+    Friend EventLogArray_GC1203_R3() As String = {"No Alarm"}
 
     ''' <summary>
     ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.

@@ -14,10 +14,11 @@ Partial Module M_GC1211_R6
     Dim tempPhone1String As String = "0000000000"
     Dim tempPhone2String As String = "0000000000"
     Dim tempPhone3String As String = "0000000000"
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend DigitalInputSources_GC1211R6() As String
-    Friend DigitalOutputSources_GC1211R6() As String
-    Friend EventLogArray_GC1211R6() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend DigitalInputSources_GC1211R6() As String = {"Not Used", "User Configured"}
+    Friend DigitalOutputSources_GC1211R6() As String = {"Disable"}
+    Friend EventLogArray_GC1211R6() As String = {"No Alarm"}
 
 
     ''' <summary>

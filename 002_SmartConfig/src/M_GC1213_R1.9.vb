@@ -4,10 +4,10 @@ Partial Module M_GC1213_R1
 #Region "Initilisation"
 
     'Initialize digital input sources specific to this product
-    Friend DigitalInputSources_GC1213_R1() As String
+    Friend DigitalInputSources_GC1213_R1() As String = {"Not Used", "User Configured"}
 
     'Initialize digital output sources specific to this product
-    Public DigitalOutputSources_GC1213_R1() As String
+    Public DigitalOutputSources_GC1213_R1() As String = {"Disable"}
 
     ''' <summary>
     ''' Prepares every settings form for this controller model and returns True on success or False

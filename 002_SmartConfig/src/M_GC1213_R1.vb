@@ -19,7 +19,7 @@ Module M_GC1213_R1
 #Region "Product Properties"
 
     'GC1213_R1 Product Properties
-    Friend EventLogArray_GC1213_R1() As String
+    Friend EventLogArray_GC1213_R1() As String = {"No Alarm"}
     ''' <summary>
     ''' Every name is stored as a plain string, so renaming a routine is not caught at compile time
     ''' and these values must be changed by hand to match.

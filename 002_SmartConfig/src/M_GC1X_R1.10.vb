@@ -1008,8 +1008,8 @@ Partial Module M_GC1X_R1
         {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '329. ID_EGOV_RUNNING_STEPS
     }
 
-    Friend DigitalInputSources_1X_R1() As String
-    Public DigitalOutputSources_1X_R1() As String
+    Friend DigitalInputSources_1X_R1() As String = {"Not Used", "User Configured", "Input Source 2", "Input Source 3", "Input Source 4", "Input Source 5", "Input Source 6", "Input Source 7", "Input Source 8", "Input Source 9", "Input Source 10", "TR CloseBak", "Input Source 12", "Input Source 13", "TR SW Closed State"}
+    Public DigitalOutputSources_1X_R1() As String = {"Disable", "Output Source 1", "Output Source 2", "Output Source 3", "Output Source 4", "Output Source 5", "Output Source 6", "Earth Fault", "Phase Reversal", "Output Source 9", "Output Source 10", "Output Source 11", "Output Source 12", "Output Source 13", "Output Source 14", "Output Source 15", "Output Source 16", "Output Source 17", "Output Source 18", "Output Source 19", "Output Source 20", "Output Source 21", "Generator Contactor FB", "Output Source 23", "Output Source 24", "Output Source 25", "Output Source 26", "Output Source 27", "Output Source 28", "Output Source 29", "Output Source 30", "Output Source 31", "Output Source 32", "Output Source 33", "Output Source 34", "Loss of main single", "Output Source 36", "Output Source 37", "Output Source 38", "TR SW Closed State", "Mains Generator Sync", "Output Source 41", "Output Source 42", "Breaker control main side"}
 
 
     ''' <summary>

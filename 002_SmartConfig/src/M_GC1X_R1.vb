@@ -4,8 +4,9 @@ Partial Module M_GC1X_R1
     ''' </summary>
     Public mantracFlag As Boolean
 
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend EventLogArray_1X_R1() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend EventLogArray_1X_R1() As String = {"No Alarm"}
 
 
 #Region "Constants"

@@ -2,11 +2,11 @@ Module M_GC2100_R1
 
 #Region "Digital Input"
     ' Digital Input Sources Control 2 
-    Friend Source2_0() As String
+    Friend Source2_0() As String = CType(M_GC2X__R1.DigitalInputSources_2X_R1.Clone(), String())
 #End Region
 #Region "Digital Output"
     ' Digital Output Source Control
-    Public Output_Source2_0() As String
+    Public Output_Source2_0() As String = CType(M_GC2X__R1.DigitalOutputSources_2X_R1.Clone(), String())
 #End Region
 
 

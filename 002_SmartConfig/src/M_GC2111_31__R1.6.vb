@@ -4,8 +4,8 @@ Partial Module M_GC2111_31__R1
     ''' These are the source lists for this model. The arrays are passed as they are to the digital
     ''' input, analog-as-digital and output setup calls.
     ''' </summary>
-    Friend Source2_1() As String
-    Friend Output_Source2_1() As String
+    Friend Source2_1() As String = {"Not Used", "User Configured"}
+    Friend Output_Source2_1() As String = {"Disable"}
 
 #Region "Initialize "
 

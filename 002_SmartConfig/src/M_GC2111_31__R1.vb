@@ -1,7 +1,8 @@
 Imports PRIRIDOR_GC21
 Partial Module M_GC2111_31__R1
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend Event_descrition_2_1() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend Event_descrition_2_1() As String = {"No Alarm"}
 
 #Region "Configuration Initialize"
     ''' <summary>

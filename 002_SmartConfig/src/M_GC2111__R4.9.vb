@@ -3,8 +3,8 @@ Partial Module M_GC2111__R4
     ''' These arrays start as Nothing. The setup calls pass them on in whatever state they hold at
     ''' that time.
     ''' </summary>
-    Friend DigitalInputSources_GC2111_R4() As String
-    Friend DigitalOutputSources_GC2111_R4() As String
+    Friend DigitalInputSources_GC2111_R4() As String = CType(M_GC2111__R5.DigitalInputSources_GC2111_R5.Clone(), String())
+    Friend DigitalOutputSources_GC2111_R4() As String = CType(M_GC2111__R5.DigitalOutputSources_GC2111_R5.Clone(), String())
 
 
 #Region "INITILIZING ALL CONTROLS"

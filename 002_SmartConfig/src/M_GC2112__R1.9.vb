@@ -3,8 +3,8 @@ Partial Module M_GC2112__R1
     ''' These are declared without a size, so they are Nothing until assigned. They are passed on
     ''' below as the source lists for inputs and outputs.
     ''' </summary>
-    Friend Source2_3() As String
-    Friend Output_Source2_3() As String
+    Friend Source2_3() As String = {"Not Used", "User Configured"}
+    Friend Output_Source2_3() As String = {"Disable"}
     ''' <summary>
     ''' Returns True only when every step finishes. Any exception returns False, but the controls
     ''' changed before the failing step keep their new state.

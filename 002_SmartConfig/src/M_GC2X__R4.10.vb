@@ -452,9 +452,9 @@ Partial Module M_GC2X__R4
         {15, 15, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '441. ID_FILT_MAINT_THRESHOLD_DAY
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '442. ID_FILT_MAINT_THRESHOLD_MONTH
         {2020, 2020, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '443. ID_FILT_MAINT_THRESHOLD_YEAR
-        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '444. ID_EGOV_ACT_APPLICATION
-        {0, 0, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '445. ID_EGOV_ACT_SPEED
-        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '446. ID_EGOV_DIR
+        {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '444. ID_EGOV_ACT_APPLICATION
+        {4, 4, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '445. ID_EGOV_ACT_SPEED
+        {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '446. ID_EGOV_DIR
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '447. ID_EGOV_GOV_MODE
         {0, 0, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '448. ID_EGOV_RPM_RECOVERY
         {0, 0, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '449. ID_EGOV_VLT_LOW_RECOVERY
@@ -488,7 +488,7 @@ Partial Module M_GC2X__R4
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '477. ID_EGOV_LOAD_L11
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '478. ID_EGOV_SET_POINT_SELECTION
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '479. ID_EGOV_PERCENT_DROOP
-        {0, 0, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '480. ID_EGOV_SET_SPEED
+        {500, 500, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '480. ID_EGOV_SET_SPEED
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '481. ID_EGOV_GEN_KP
         {0, 0, 0, 2000, 1, 1, 0, 0, 0, 0, 0, 0}, '482. ID_EGOV_GEN_KI
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '483. ID_EGOV_GEN_KD
@@ -496,7 +496,7 @@ Partial Module M_GC2X__R4
         {0, 0, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '485. ID_EGOV_GEN_GAIN_SCHEDULE
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '486. ID_EGOV_GEN_LOADING_FAC
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '487. ID_EGOV_GEN_UNLOADING_FAC
-        {0, 0, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '488. ID_EGOV_ENG_SET_SPEED
+        {500, 500, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '488. ID_EGOV_ENG_SET_SPEED
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '489. ID_EGOV_ENG_KP
         {0, 0, 0, 2000, 1, 1, 0, 0, 0, 0, 0, 0}, '490. ID_EGOV_ENG_KI
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '491. ID_EGOV_ENG_KD
@@ -504,13 +504,13 @@ Partial Module M_GC2X__R4
         {0, 0, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '493. ID_EGOV_ENG_GAIN_SCHEDULE
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '494. ID_EGOV_ENG_LOADING_FAC
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '495. ID_EGOV_ENG_UNLOADING_FAC
-        {0, 0, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '496. ID_EGOV_CRANK_BOOST
-        {0, 0, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '497. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {0, 0, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '498. ID_EGOV_INIT_LOW_SPEED
-        {0, 0, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '499. ID_EGOV_RPM_PID_ON
-        {0, 0, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '500. ID_EGOV_RAMP_UP_TIME
-        {0, 0, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '501. ID_EGOV_PID_ON_TIME
-        {0, 0, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '502. ID_EGOV_RUNNING_STEPS
+        {50, 50, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '496. ID_EGOV_CRANK_BOOST
+        {2, 2, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '497. ID_EGOV_INIT_LOW_SPEED_DELAY
+        {1100, 1100, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '498. ID_EGOV_INIT_LOW_SPEED
+        {100, 100, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '499. ID_EGOV_RPM_PID_ON
+        {3, 3, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '500. ID_EGOV_RAMP_UP_TIME
+        {3, 3, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '501. ID_EGOV_PID_ON_TIME
+        {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '502. ID_EGOV_RUNNING_STEPS
     }
 
     ''' <summary>

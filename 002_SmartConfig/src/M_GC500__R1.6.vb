@@ -14,8 +14,8 @@ Imports itextsharp.text.pdf
 'file containing the function for GC 500
 
 Partial Module M_GC500__R1
-    Public Source0_5() As String
-    Public Output_Source0_5() As String
+    Public Source0_5() As String = {"Not Used", "User Configured"}
+    Public Output_Source0_5() As String = {"Disable"}
     Public Parameter_array_0_5(,) As Integer = {
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '0. ID_ACTIVE_PROFILE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '1. ID_POWER_ON_MODE

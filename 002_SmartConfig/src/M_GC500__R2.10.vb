@@ -338,8 +338,8 @@ Partial Module M_GC500__R2
         {100, 100, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '329. ID_EGOV_ENG_UNLOADING_FAC
         {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '330. ID_EGOV_RUNNING_STEPS
     }
-    Friend DigitalInputSources_GC500_R2() As String
-    Public DigitalOutputSources_GC500_R2() As String
+    Friend DigitalInputSources_GC500_R2() As String = {"Not Used", "User Configured"}
+    Public DigitalOutputSources_GC500_R2() As String = {"Disable"}
     ''' <summary>
     ''' Sets up every screen for this model. It returns True only when every step ran. Any exception
     ''' stops the rest of the setup, leaves the forms half set, and returns False without

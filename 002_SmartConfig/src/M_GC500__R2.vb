@@ -6,8 +6,9 @@ Imports ATS_S
 
 
 Partial Module M_GC500__R2
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend EventLogArray_GC500_R2() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend EventLogArray_GC500_R2() As String = {"No Alarm"}
 
 
 

@@ -342,8 +342,8 @@ Partial Module M_GC500__R3
     ''' Both source lists are passed to the setup calls, so they must be filled before
     ''' InitilizeControlsGC500_R3 runs.
     ''' </summary>
-    Friend DigitalInputSources_GC500_R3() As String
-    Public DigitalOutputSources_GC500_R3() As String
+    Friend DigitalInputSources_GC500_R3() As String = {"Not Used", "User Configured"}
+    Public DigitalOutputSources_GC500_R3() As String = {"Disable"}
 
 #Region "Set_Controls"
     ''' <summary>

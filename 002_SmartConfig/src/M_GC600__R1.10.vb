@@ -8,8 +8,8 @@ Partial Module M_GC600__R1
     ''' Both arrays are declared without elements and hold Nothing until assigned elsewhere. This
     ''' function passes them on unchanged.
     ''' </summary>
-    Public DigitalOutputSources_GC600_R1() As String
-    Friend DigitalInputSources_GC600_R1() As String
+    Public DigitalOutputSources_GC600_R1() As String = {"Disable"}
+    Friend DigitalInputSources_GC600_R1() As String = {"Not Used", "User Configured"}
 
 #Disable Warning BC42105 ' Function doesn't return a value on all code paths
 #Disable Warning BC42106 ' Function 'InitilizeControlsGC600_R1' doesn't return a value on all code paths. Are you missing a 'Return' statement?

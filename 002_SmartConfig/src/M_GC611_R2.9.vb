@@ -1,6 +1,6 @@
 Module M_GC611_R2
-    Public inputSource_GC611_R2() As String
-    Public Output_Source_GC611_R2() As String
+    Public inputSource_GC611_R2() As String = {"Not Used", "User Configured"}
+    Public Output_Source_GC611_R2() As String = {"Disable"}
 
     ''' <summary>
     ''' Returns False as soon as any step throws and True only when every step ran. After a failure

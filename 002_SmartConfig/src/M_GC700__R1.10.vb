@@ -3,8 +3,8 @@ Partial Module M_GC700__R1
     ''' <summary>
     ''' Source lists for this model, passed to the input and output setup calls below.
     ''' </summary>
-    Friend DigitalInputSources_GC700_R1() As String
-    Public DigitalOutputSources_GC700_R1() As String
+    Friend DigitalInputSources_GC700_R1() As String = {"Not Used", "User Configured"}
+    Public DigitalOutputSources_GC700_R1() As String = {"Disable"}
 
     ''' <summary>
     ''' Returns True when every step ran and False if any step threw. Steps after a failing one are

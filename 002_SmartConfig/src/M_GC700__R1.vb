@@ -5,8 +5,9 @@ Imports AccessDB
 Imports Microsoft.Win32
 
 Partial Module M_GC700__R1
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend EventLogArray_GC700_R1() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend EventLogArray_GC700_R1() As String = {"No Alarm"}
 
     ''' <summary>
     ''' Fixed count of auxiliary text strings, visible across this assembly.

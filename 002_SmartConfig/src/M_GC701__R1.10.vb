@@ -336,8 +336,8 @@ Partial Module M_GC701__R1
         {100, 100, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '329. ID_EGOV_ENG_UNLOADING_FAC
         {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '330. ID_EGOV_RUNNING_STEPS
     }
-    Friend DigitalInputSources_GC701_R1() As String
-    Public DigitalOutputSources_GC701_R1() As String
+    Friend DigitalInputSources_GC701_R1() As String = {"Not Used", "User Configured"}
+    Public DigitalOutputSources_GC701_R1() As String = {"Disable"}
 
     ''' <summary>
     ''' Returns True only when every step below finishes. Any exception ends setup early and returns

@@ -1,6 +1,6 @@
 Partial Module M_GC711_R1
-    Public inputSource_GC711_R1 As String()
-    Public Output_Source_GC711_R1 As String()
+    Public inputSource_GC711_R1 As String() = {"Not Used", "User Configured"}
+    Public Output_Source_GC711_R1 As String() = {"Disable"}
 
     ''' <summary>
     ''' Returns True only when every step below ran without an exception.

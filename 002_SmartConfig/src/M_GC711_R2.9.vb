@@ -1,7 +1,7 @@
 Partial Module M_GC711_R2
 
-    Public inputSource_GC711_R2 As String()
-    Public Output_Source_GC711_R2 As String()
+    Public inputSource_GC711_R2 As String() = CType(M_GC711_R1.inputSource_GC711_R1.Clone(), String())
+    Public Output_Source_GC711_R2 As String() = {"Disable"}
 
     ''' <summary>
     ''' Lays out every settings screen for the GC711_R2 model. Returns True when all steps finish;

@@ -1,6 +1,6 @@
 Partial Module M_GC811__R1
-    Friend DigitalInputSources_GC811_R1() As String
-    Public DigitalOutputSources_GC811_R1() As String
+    Friend DigitalInputSources_GC811_R1() As String = {"Not Used", "User Configured"}
+    Public DigitalOutputSources_GC811_R1() As String = {"Disable"}
 #Region "Initilization of Controls"
     ''' <summary>
     ''' Declared without a return type, so it returns an Object holding True when every step ran and

@@ -3,8 +3,9 @@ Imports SmartConfig.myDefinitions
 Partial Module M_GC811__R1
     ' Characters of the engine serial number are written into this text one by one.
     Dim temp_string_engine As String = "ABCDEFGHIJ12"
-    ' Source and event texts of this model: they get no contents here, as in its sibling revisions.
-    Friend EventLogArray_GC811_R1() As String
+    ' Source and event texts of this model: the sources hold none, so each list carries only the
+    ' entries the code names (first entry, "User Configured", the 1X entries named by index).
+    Friend EventLogArray_GC811_R1() As String = {"No Alarm"}
 
     ''' <summary>
     ''' Stands for a row and parameter index in this model's functions; their neighbouring rows give it.

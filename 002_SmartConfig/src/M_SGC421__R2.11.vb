@@ -478,9 +478,9 @@ Partial Module M_SGC421__R2
         {15, 15, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '467. ID_FILT_MAINT_THRESHOLD_DAY
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '468. ID_FILT_MAINT_THRESHOLD_MONTH
         {2020, 2020, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '469. ID_FILT_MAINT_THRESHOLD_YEAR
-        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '470. ID_EGOV_ACT_APPLICATION
-        {0, 0, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '471. ID_EGOV_ACT_SPEED
-        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '472. ID_EGOV_DIR
+        {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '470. ID_EGOV_ACT_APPLICATION
+        {4, 4, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '471. ID_EGOV_ACT_SPEED
+        {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '472. ID_EGOV_DIR
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '473. ID_EGOV_GOV_MODE
         {0, 0, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '474. ID_EGOV_RPM_RECOVERY
         {0, 0, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '475. ID_EGOV_VLT_LOW_RECOVERY
@@ -514,7 +514,7 @@ Partial Module M_SGC421__R2
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '503. ID_EGOV_LOAD_L11
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '504. ID_EGOV_SET_POINT_SELECTION
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '505. ID_EGOV_PERCENT_DROOP
-        {0, 0, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '506. ID_EGOV_SET_SPEED
+        {500, 500, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '506. ID_EGOV_SET_SPEED
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '507. ID_EGOV_GEN_KP
         {0, 0, 0, 2000, 1, 1, 0, 0, 0, 0, 0, 0}, '508. ID_EGOV_GEN_KI
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '509. ID_EGOV_GEN_KD
@@ -522,7 +522,7 @@ Partial Module M_SGC421__R2
         {0, 0, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '511. ID_EGOV_GEN_GAIN_SCHEDULE
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '512. ID_EGOV_GEN_LOADING_FAC
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '513. ID_EGOV_GEN_UNLOADING_FAC
-        {0, 0, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '514. ID_EGOV_ENG_SET_SPEED
+        {500, 500, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '514. ID_EGOV_ENG_SET_SPEED
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '515. ID_EGOV_ENG_KP
         {0, 0, 0, 2000, 1, 1, 0, 0, 0, 0, 0, 0}, '516. ID_EGOV_ENG_KI
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '517. ID_EGOV_ENG_KD
@@ -530,13 +530,13 @@ Partial Module M_SGC421__R2
         {0, 0, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '519. ID_EGOV_ENG_GAIN_SCHEDULE
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '520. ID_EGOV_ENG_LOADING_FAC
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '521. ID_EGOV_ENG_UNLOADING_FAC
-        {0, 0, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '522. ID_EGOV_CRANK_BOOST
-        {0, 0, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '523. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {0, 0, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '524. ID_EGOV_INIT_LOW_SPEED
-        {0, 0, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '525. ID_EGOV_RPM_PID_ON
-        {0, 0, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '526. ID_EGOV_RAMP_UP_TIME
-        {0, 0, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '527. ID_EGOV_PID_ON_TIME
-        {0, 0, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '528. ID_EGOV_RUNNING_STEPS
+        {50, 50, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '522. ID_EGOV_CRANK_BOOST
+        {2, 2, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '523. ID_EGOV_INIT_LOW_SPEED_DELAY
+        {1100, 1100, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '524. ID_EGOV_INIT_LOW_SPEED
+        {100, 100, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '525. ID_EGOV_RPM_PID_ON
+        {3, 3, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '526. ID_EGOV_RAMP_UP_TIME
+        {3, 3, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '527. ID_EGOV_PID_ON_TIME
+        {100, 100, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '528. ID_EGOV_RUNNING_STEPS
     }
 
     ''' <summary>

@@ -1,7 +1,7 @@
 Partial Module M_GC2111__R2
 
-    Friend DigitalInputSources_GC2111_R2() As String
-    Friend DigitalOutputSources_GC2111_R2() As String
+    Friend DigitalInputSources_GC2111_R2() As String = CType(M_GC2111__R5.DigitalInputSources_GC2111_R5.Clone(), String())
+    Friend DigitalOutputSources_GC2111_R2() As String = CType(M_GC2111__R5.DigitalOutputSources_GC2111_R5.Clone(), String())
 
     ''' <summary>
     ''' Returns True only when every step below completes. Any exception jumps to the Catch and

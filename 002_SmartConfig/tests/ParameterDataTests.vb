@@ -1,0 +1,136 @@
+Imports System.Data
+Imports System.IO
+
+''' <summary>
+''' The model modules' parameter data: screen values go through the module's array (scaled by the
+''' row's column 5) into the configuration table in their units and come back to the screens;
+''' rows that carry limits bound their screen control.
+''' </summary>
+Public Class ParameterDataTests
+
+    Private Shared Function Values(ByVal table As DataTable) As List(Of String)
+        Return table.Rows.Cast(Of DataRow)().Select(Function(r) r(3).ToString()).ToList()
+    End Function
+
+    ''' <summary>The values appear in their units, and no row shows a division by a zero scale.</summary>
+    Private Shared Sub AssertInUnits(ByVal texts As List(Of String), ByVal ParamArray expected As Decimal())
+        For Each v In expected
+            Assert.Contains(CDbl(v).ToString(), texts)
+        Next
+        Assert.DoesNotContain(texts, Function(t) t = "NaN" OrElse t.Contains("Infinity") OrElse t.Contains("∞"))
+    End Sub
+
+    ''' <summary>A value one step off the control's new-configuration value, so a decimal control gets a fraction.</summary>
+    Private Shared Function OneStepOff(ByVal ud As NumericUpDown) As Decimal
+        Return If(ud.Value + ud.Increment <= ud.Maximum, ud.Value + ud.Increment, ud.Value - ud.Increment)
+    End Function
+
+    ''' <summary>
+    ''' New configuration, a value changed on two screens, then the array handed back to the
+    ''' screens as the device read does it: FinaliseConfiguration (screens to array, review table),
+    ''' other screen values, InitialiseControlsFromFile (array to screens).
+    ''' </summary>
+    Private Shared Sub ArrayRoundTrip(ByVal parameterSet As String, ByVal caption As String,
+                                      ByVal a As Func(Of NumericUpDown), ByVal b As Func(Of NumericUpDown))
+        Ui.Run(Sub()
+                   Dim main = Ui.PickModel(parameterSet, caption)
+                   Dim oa = a().Value, ob = b().Value
+                   Dim va = OneStepOff(a()), vb = OneStepOff(b())
+                   a().Value = va
+                   b().Value = vb
+                   Assert.True(MyFunctions.FinaliseConfiguration())
+                   AssertInUnits(Values(frmMain.DataSet_string.Tables(0)), va, vb)
+
+                   a().Value = oa
+                   b().Value = ob
+                   Assert.True(main.InitialiseControlsFromFile())
+                   Assert.Equal(va, a().Value)
+                   Assert.Equal(vb, b().Value)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' New configuration, a value changed on two screens, saved as the older sets are
+    ''' (SaveDataToFile), opened as frmMain.OpenFile opens them (GenerateDataTable,
+    ''' InitialiseControlsFromFile).
+    ''' </summary>
+    Private Shared Sub FileRoundTrip(ByVal parameterSet As String, ByVal caption As String,
+                                     ByVal a As Func(Of NumericUpDown), ByVal b As Func(Of NumericUpDown))
+        Dim file = Path.Combine(Path.GetTempPath(), "smartconfig-data-" & Guid.NewGuid().ToString("N") & ".smc")
+        Try
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel(parameterSet, caption)
+                       Dim oa = a().Value, ob = b().Value
+                   Dim va = OneStepOff(a()), vb = OneStepOff(b())
+                       a().Value = va
+                       b().Value = vb
+                       main.filename = file
+                       main.f_new_file = False
+                       Assert.True(SaveDataToFile())
+                       Dim saved As New DataSet()
+                       saved.ReadXml(file)
+                       AssertInUnits(Values(saved.Tables(0)), va, vb)
+
+                       a().Value = oa
+                       b().Value = ob
+                       F.frmOpening.f_first_open = False
+                       Assert.True(MyFunctions.GenerateDataTable(True, file))
+                       Assert.True(main.InitialiseControlsFromFile())
+                       Assert.Equal(va, a().Value)
+                       Assert.Equal(vb, b().Value)
+                   End Sub)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GC1X_R1ValuesComeBackFromTheArray()
+        ArrayRoundTrip("GC1X_R1", "GC1200 (R5.0)", Function() F.frmModule.udContrast, Function() F.frmEngine.udDisOilTh)
+    End Sub
+
+    <Fact>
+    Public Sub GC2X_R2ValuesComeBackFromTheArray()
+        ArrayRoundTrip("GC2X_R2", "GC2100 (R3.0)", Function() F.frmModule.udBtsTh, Function() F.InputSensorCalib.udLOPWarningThreshold)
+    End Sub
+
+    <Fact>
+    Public Sub SGC120_R2ValuesComeBackFromTheArray()
+        ArrayRoundTrip("SGC120_R2", "SGC120 (R2.0)", Function() F.frmModule.udContrast, Function() F.frmEngine.udLowBatTh)
+    End Sub
+
+    <Fact>
+    Public Sub GC1031_R7ValuesComeBackFromTheArray()
+        ArrayRoundTrip("GC1031_R7", "GC1031 (R7.0)", Function() F.frmModule.udContrast, Function() F.frmEngine.udOSShutDelay)
+    End Sub
+
+    <Fact>
+    Public Sub GC500_R1ValuesComeBackFromTheSavedFile()
+        FileRoundTrip("5", "GC500 (R1.0)", Function() F.frmModule.udContrast, Function() F.frmEngine.udDisOilTh)
+    End Sub
+
+    <Fact>
+    Public Sub EG1298_R1ValuesComeBackFromTheSavedFile()
+        FileRoundTrip("17", "EG1298 (R1.0)", Function() F.frmModule.udContrast, Function() F.frmGovernor.udGenGSTrigger)
+    End Sub
+
+    ''' <summary>
+    ''' The test-mode exit time takes its limits from columns 2 and 3 of its row; a value past them
+    ''' is refused by the control.
+    ''' </summary>
+    <Fact>
+    Public Sub TestModeTimeOutsideItsRowLimitsIsRefused()
+        Ui.Run(Sub()
+                   Ui.PickModel("GC1X_R1", "GC1200 (R5.0)")
+                   Dim ud = F.frmTimers.udTestMode
+                   Assert.Equal(CDec(M_GC1X_R1.Parameter_array_GC1X_R1(209, 2)), ud.Minimum)
+                   Assert.Equal(CDec(M_GC1X_R1.Parameter_array_GC1X_R1(209, 3)), ud.Maximum)
+                   Assert.True(ud.Maximum > ud.Minimum)
+                   ud.Value = ud.Maximum
+                   Assert.Throws(Of ArgumentOutOfRangeException)(Sub() ud.Value = ud.Maximum + 1)
+                   Assert.Throws(Of ArgumentOutOfRangeException)(Sub() ud.Value = ud.Minimum - 1)
+                   Assert.Equal(ud.Maximum, ud.Value)
+               End Sub)
+    End Sub
+
+End Class
