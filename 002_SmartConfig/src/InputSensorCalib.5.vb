@@ -5,6 +5,15 @@ Imports System.IO.Ports
 Partial Public Class InputSensorCalib
     Inherits System.Windows.Forms.Form
 
+    ' mono raises Load again each time this screen gets a new handle (every placing in lbMain);
+    ' .NET raises it once, so later placings skip it.
+    Private f_load_raised As Boolean
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        If f_load_raised Then Exit Sub
+        f_load_raised = True
+        MyBase.OnLoad(e)
+    End Sub
+
     ''' <summary>
     ''' Groups the per-point text boxes and input controls into arrays so they can be handled by
     ''' index. These arrays are assigned here, so code that indexes them depends on Load having run.

@@ -2,6 +2,15 @@ Imports System.Math
 Partial Public Class frmGenerator
     Inherits System.Windows.Forms.Form
 
+    ' mono raises Load again each time this screen gets a new handle (every placing in lbMain);
+    ' .NET raises it once, so later placings skip it.
+    Private f_load_raised As Boolean
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        If f_load_raised Then Exit Sub
+        f_load_raised = True
+        MyBase.OnLoad(e)
+    End Sub
+
     Private Sub frmGenerator1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         cbPoles.SelectedIndex = 1 '***changed 15-4-14

@@ -15,6 +15,15 @@ Public Class frmMaintenance
     Public AirDate() As System.Windows.Forms.TextBox
     Public FuelDate() As System.Windows.Forms.TextBox
 
+    ' mono raises Load again each time this screen gets a new handle (every placing in lbMain);
+    ' .NET raises it once, so later placings skip it.
+    Private f_load_raised As Boolean
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        If f_load_raised Then Exit Sub
+        f_load_raised = True
+        MyBase.OnLoad(e)
+    End Sub
+
     Private Sub frmMaintenance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The service due date defaults to 90 days from today each time the form loads.
         Me.dpMnanceSerDueDate.Value = Date.Now.AddDays(90)

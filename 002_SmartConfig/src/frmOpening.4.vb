@@ -96,6 +96,11 @@ Partial Public Class frmOpening
 
 
     Private Sub frmOpening_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        ' .NET raises Shown once; mono raises it again on the Me.Show() below, which would place
+        ' the panels (and raise their Load) a second time.
+        Static shownOnce As Boolean
+        If shownOnce Then Return
+        shownOnce = True
 
         Me.Hide()
         frmMain.Initialise_Forms_Panels2()
