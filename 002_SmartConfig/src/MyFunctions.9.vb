@@ -16,11 +16,11 @@ Partial Public Class MyFunctions
         ' Case runs, so a repeated key would never reach its later routine.
         Select Case frmMain.Parameter_set
             ' Numeric keys do not spell out the routine they select. For example, "17" runs
-            ' FinaliseConfiguration_1_7, "1" runs _1_5 and "5" runs _0_5. Keep each key equal to
+            ' FinaliseConfiguration_1_7, "15" runs _1_5 and "5" runs _0_5. Keep each key equal to
             ' the value the main screen stores.
             Case "17"
                 result = M_EG1298_R1.FinaliseConfiguration_1_7()
-            Case "1"
+            Case "15"
                 result = M_EG1299_R1.FinaliseConfiguration_1_5()
             Case "5"
                 result = M_GC500__R1.FinaliseConfiguration_0_5()
