@@ -13,7 +13,7 @@ Partial Public Class frmGovernor
         tbRpmLoady = New TextBox() {tbRpmLoady1, tbRpmLoady2, tbRpmLoady3, tbRpmLoady4, tbRpmLoady5, tbRpmLoady6, tbRpmLoady7, tbRpmLoady8, tbRpmLoady9, tbRpmLoady10, tbRpmLoady11}
     End Sub
 
-    Private Sub chNoLoadPIDGain_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chNoLoadPIDGain_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chNoLoadPIDGain.CheckedChanged
         ' Each up-down and its track bar toggle together; only Enabled changes, so entered values
         ' stay.
         If chNoLoadPIDGain.Checked = False Then
