@@ -117,6 +117,9 @@ Partial Public Class frmOpening
                                                            ' and that ends the ShowDialog below.
                                                            Splash.BeginInvoke(New Action(Sub() Splash.Close()))
                                                        End Function))
+        ' The worker's first BeginInvoke comes 50 ms after it starts; its window must exist by then
+        ' (mono may not have made it yet), so the handle is made here.
+        Dim splashHandle As IntPtr = Splash.Handle
         splashThread.Start()
 
         ' Blocks this handler until the worker thread closes the splash.
