@@ -23,46 +23,46 @@ Partial Module M_GC1031__R1
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '11. ID_MODBUS_PARITYBIT
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_SCHEDULER_EN_1
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_SCHEDULER_OCCR_1
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_SCHEDULER_START_DAY_1
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_SCHEDULER_START_DAY_1
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '15. ID_SCHEDULER_START_TIME_1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '16. ID_SCHEDULER_DG_ON_TIME_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '17. ID_SCHEDULER_LOAD_EN_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_SCHEDULER_EN_2
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_SCHEDULER_OCCR_2
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '20. ID_SCHEDULER_START_DAY_2
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '20. ID_SCHEDULER_START_DAY_2
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_TIME_2
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '22. ID_SCHEDULER_DG_ON_TIME_2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '23. ID_SCHEDULER_LOAD_EN_2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '24. ID_CYCLIC_TIMER_EN
         {1, 1, 0, 9999, 1, 1, 0, 0, 0, 0, 0, 0}, '25. ID_CYCLIC_DG_OFF_TIME
         {1, 1, 0, 9999, 1, 1, 0, 0, 0, 0, 0, 0}, '26. ID_CYCLIC_DG_ON_TIME
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '27. ID_DIG_IN_A_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_DIG_IN_A_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '28. ID_DIG_IN_A_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '29. ID_DIG_IN_A_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '30. ID_DIG_IN_A_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '31. ID_DIG_IN_A_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '32. ID_DIG_IN_B_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '32. ID_DIG_IN_B_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '33. ID_DIG_IN_B_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '34. ID_DIG_IN_B_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '35. ID_DIG_IN_B_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '36. ID_DIG_IN_B_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '37. ID_DIG_IN_C_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '37. ID_DIG_IN_C_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '38. ID_DIG_IN_C_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '39. ID_DIG_IN_C_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '40. ID_DIG_IN_C_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '41. ID_DIG_IN_C_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '42. ID_DIG_IN_D_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '42. ID_DIG_IN_D_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '43. ID_DIG_IN_D_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '44. ID_DIG_IN_D_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '45. ID_DIG_IN_D_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '46. ID_DIG_IN_D_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '47. ID_DIG_IN_E_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '47. ID_DIG_IN_E_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '48. ID_DIG_IN_E_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '49. ID_DIG_IN_E_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '50. ID_DIG_IN_E_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '51. ID_DIG_IN_E_DELAY
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '52. ID_AN_IN_G_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '53. ID_DIG_IN_G_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '53. ID_DIG_IN_G_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '54. ID_DIG_IN_G_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '55. ID_DIG_IN_G_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '56. ID_DIG_IN_G_ACTIVATION
@@ -93,7 +93,7 @@ Partial Module M_GC1031__R1
         {1000, 1000, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '81. ID_CUST_SENS_2_R10
         {25, 25, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '82. ID_CUST_SENS_2_V10
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '83. ID_AN_IN_H_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '84. ID_DIG_IN_H_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '84. ID_DIG_IN_H_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '85. ID_DIG_IN_H_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '86. ID_DIG_IN_H_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '87. ID_DIG_IN_H_ACTIVATION
@@ -128,15 +128,15 @@ Partial Module M_GC1031__R1
         {184, 184, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '116. ID_CUST_SENS_3_R10
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '117. ID_CUST_SENS_3_V10
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '118. ID_AN_IN_F_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '119. ID_DIG_IN_F_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '119. ID_DIG_IN_F_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '120. ID_DIG_IN_F_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '121. ID_DIG_IN_F_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '122. ID_DIG_IN_F_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '123. ID_DIG_IN_F_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '124. ID_LOP_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '125. ID_LOP_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '125. ID_LOP_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '126. ID_LOP_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '127. ID_LOP_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '127. ID_LOP_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '128. ID_LOP_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '129. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '130. ID_CUST_SENS_4_V1
@@ -159,7 +159,7 @@ Partial Module M_GC1031__R1
         {96, 96, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '147. ID_CUST_SENS_4_R10
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '148. ID_CUST_SENS_4_V10
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '149. ID_AN_IN_I_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '150. ID_DIG_IN_I_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '150. ID_DIG_IN_I_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '151. ID_DIG_IN_I_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '152. ID_DIG_IN_I_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '153. ID_DIG_IN_I_ACTIVATION
@@ -189,17 +189,17 @@ Partial Module M_GC1031__R1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '177. ID_CUST_SENS_1_O9
         {96, 96, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '178. ID_CUST_SENS_1_I10
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '179. ID_CUST_SENS_1_O10
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '180. ID_DIG_OUT_A_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '180. ID_DIG_OUT_A_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '181. ID_DIG_OUT_A_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '182. ID_DIG_OUT_B_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '182. ID_DIG_OUT_B_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '183. ID_DIG_OUT_B_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '184. ID_DIG_OUT_C_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '184. ID_DIG_OUT_C_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '185. ID_DIG_OUT_C_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '186. ID_DIG_OUT_D_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '186. ID_DIG_OUT_D_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_DIG_OUT_D_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '188. ID_DIG_OUT_E_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_DIG_OUT_E_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '189. ID_DIG_OUT_E_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '190. ID_DIG_OUT_F_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_DIG_OUT_F_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '191. ID_DIG_OUT_F_POLARITY
         {5, 5, 1, 15, 1, 1, 0, 0, 0, 0, 0, 0}, '192. ID_TMR_OF_CRANKING
         {5, 5, 2, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '193. ID_TMR_OF_CRANK_REST
@@ -211,7 +211,7 @@ Partial Module M_GC1031__R1
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '199. ID_TMR_OF_WARMUP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '200. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '201. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '202. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '202. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '203. ID_TMR_OF_STOP_HOLD
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '204. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '205. ID_TMR_OF_POWER_SAVE
@@ -222,13 +222,13 @@ Partial Module M_GC1031__R1
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '210. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '211. ID_ALT_POLES
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '212. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '213. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '213. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '214. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '215. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '216. ID_DG_PHASE_ROT_ACTION
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '217. ID_AUTO_LOAD_TRANSFER
-        {230, 230, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '218. ID_GENSET_NOMINAL_VOLTAGE
-        {500, 500, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '219. ID_GENSET_NOMINAL_FREQUENCY
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '218. ID_GENSET_NOMINAL_VOLTAGE
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '219. ID_GENSET_NOMINAL_FREQUENCY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '220. ID_UV_SHUT_EN
         {180, 180, 50, 295, 1, 1, 0, 0, 0, 0, 0, 0}, '221. ID_UV_SHUT_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '222. ID_UV_WARN_EN
@@ -258,7 +258,7 @@ Partial Module M_GC1031__R1
         {10, 10, 5, 200, 1, 1, 0, 0, 0, 0, 0, 0}, '246. ID_LM_UNBALANCE_TH
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '247. ID_LM_UNBALANCE_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '248. ID_LM_EXT_OVLD_TRIP_EN
-        {10, 10, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '249. ID_LM_EXT_OVLD_TRIP_THRESH
+        {50, 50, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '249. ID_LM_EXT_OVLD_TRIP_THRESH
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '250. ID_MAINS_MON_ON
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '251. ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '252. ID_MAINS_PHASE_ROT_EN
@@ -281,11 +281,11 @@ Partial Module M_GC1031__R1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '269. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '270. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '271. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '272. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '272. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '273. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '274. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '275. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '276. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '276. ID_START_CA_THRESHOLD
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '277. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '278. ID_MPU_TEETH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '279. ID_US_EN
@@ -303,7 +303,7 @@ Partial Module M_GC1031__R1
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '291. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '292. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '293. ID_CA_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '294. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '294. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '295. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '296. ID_PH_TEMP_VALUE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '297. ID_FILT_MAINT_ACTION
@@ -316,9 +316,9 @@ Partial Module M_GC1031__R1
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '304. ID_EGOV_DIR
         {50, 50, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '305. ID_EGOV_CRANK_BOOST
         {0, 0, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '306. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {1, 1, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '307. ID_EGOV_INIT_LOW_SPEED
+        {500, 500, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '307. ID_EGOV_INIT_LOW_SPEED
         {1600, 1600, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '308. ID_EGOV_RPM_PID_ON
-        {1600, 1600, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '309. ID_EGOV_RAMP_UP_TIME
+        {180, 180, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '309. ID_EGOV_RAMP_UP_TIME
         {60, 60, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '310. ID_EGOV_PID_ON_TIME
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '311. ID_EGOV_SET_POINT_SELECTION
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '312. ID_EGOV_PERCENT_DROOP

@@ -127,9 +127,9 @@ Partial Module M_GC1031__R7
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '116. ID_DIG_IN_F_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '117. ID_DIG_IN_F_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '118. ID_LOP_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '119. ID_LOP_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '119. ID_LOP_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '120. ID_LOP_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '121. ID_LOP_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '121. ID_LOP_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '122. ID_LOP_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '123. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '124. ID_CUST_SENS_4_V1
@@ -182,17 +182,17 @@ Partial Module M_GC1031__R7
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '171. ID_CUST_SENS_1_O9
         {96, 96, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '172. ID_CUST_SENS_1_I10
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '173. ID_CUST_SENS_1_O10
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '174. ID_DIG_OUT_A_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '174. ID_DIG_OUT_A_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '175. ID_DIG_OUT_A_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '176. ID_DIG_OUT_B_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '176. ID_DIG_OUT_B_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '177. ID_DIG_OUT_B_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '178. ID_DIG_OUT_C_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '178. ID_DIG_OUT_C_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '179. ID_DIG_OUT_C_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '180. ID_DIG_OUT_D_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '180. ID_DIG_OUT_D_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '181. ID_DIG_OUT_D_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '182. ID_DIG_OUT_E_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '182. ID_DIG_OUT_E_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '183. ID_DIG_OUT_E_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '184. ID_DIG_OUT_F_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '184. ID_DIG_OUT_F_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '185. ID_DIG_OUT_F_POLARITY
         {5, 5, 3, 15, 1, 1, 0, 0, 0, 0, 0, 0}, '186. ID_TMR_OF_CRANKING
         {5, 5, 2, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_TMR_OF_CRANK_REST
@@ -204,24 +204,24 @@ Partial Module M_GC1031__R7
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '193. ID_TMR_OF_WARMUP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '194. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '195. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '196. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '196. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '197. ID_TMR_OF_STOP_HOLD
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '198. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '199. ID_TMR_OF_POWER_SAVE
         {5, 5, 1, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '200. ID_TMR_OF_PAGE
-        {60, 60, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '201. ID_TMR_LIM_RAMP_TIME
+        {10, 10, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '201. ID_TMR_LIM_RAMP_TIME
         {60, 60, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '202. ID_TMR_OF_AUDIBLE_ALARM
         {60, 60, 1, 720, 1, 1, 0, 0, 0, 0, 0, 0}, '203. ID_TMR_OF_AUTO_EXIT
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '204. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '205. ID_ALT_POLES
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '206. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '207. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '207. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '208. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '209. ID_PHASE_REVERSE_ENABLE
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '210. ID_DG_PHASE_ROT_ACTION
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '211. ID_AUTO_LOAD_TRANSFER
-        {230, 230, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '212. ID_GENSET_NOMINAL_VOLTAGE
-        {500, 500, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '213. ID_GENSET_NOMINAL_FREQUENCY
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '212. ID_GENSET_NOMINAL_VOLTAGE
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '213. ID_GENSET_NOMINAL_FREQUENCY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '214. ID_UV_SHUT_EN
         {180, 180, 50, 295, 1, 1, 0, 0, 0, 0, 0, 0}, '215. ID_UV_SHUT_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '216. ID_UV_WARN_EN
@@ -251,7 +251,7 @@ Partial Module M_GC1031__R7
         {10, 10, 5, 200, 1, 1, 0, 0, 0, 0, 0, 0}, '240. ID_LM_UNBALANCE_TH
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '241. ID_LM_UNBALANCE_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '242. ID_LM_EXT_OVLD_TRIP_EN
-        {10, 10, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '243. ID_LM_EXT_OVLD_TRIP_THRESH
+        {50, 50, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '243. ID_LM_EXT_OVLD_TRIP_THRESH
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '244. ID_MAINS_MON_ON
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '245. ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '246. ID_MAINS_PHASE_REVERSE_ENABLE
@@ -274,7 +274,7 @@ Partial Module M_GC1031__R7
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '263. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '264. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '265. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '266. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '266. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '267. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '268. ID_START_DISCONN_RPM
         {30, 30, 5, 90, 1, 1, 0, 0, 0, 0, 0, 0}, '269. ID_MIN_ALTER_VOLT
@@ -302,9 +302,9 @@ Partial Module M_GC1031__R7
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '291. ID_EGOV_DIR
         {50, 50, 5, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '292. ID_EGOV_CRANK_BOOST
         {0, 0, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '293. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {1, 1, 500, 3600, 1, 1, 0, 0, 0, 0, 0, 0}, '294. ID_EGOV_INIT_LOW_SPEED
+        {500, 500, 500, 3600, 1, 1, 0, 0, 0, 0, 0, 0}, '294. ID_EGOV_INIT_LOW_SPEED
         {1600, 1600, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '295. ID_EGOV_RPM_PID_ON
-        {1600, 1600, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '296. ID_EGOV_RAMP_UP_TIME
+        {180, 180, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '296. ID_EGOV_RAMP_UP_TIME
         {60, 60, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '297. ID_EGOV_PID_ON_TIME
         {150, 150, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '298. ID_IDLE_MODE_P_GAIN
         {100, 100, 0, 2000, 1, 1, 0, 0, 0, 0, 0, 0}, '299. ID_IDLE_MODE_I_GAIN

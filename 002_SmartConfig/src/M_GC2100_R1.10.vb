@@ -17,7 +17,7 @@ Partial Module M_GC2100_R1
         {3, 3, 0, 7, 1, 1, 0, 0, 0, 0, 0, 0}, '10. ID_MODBUS_BAUDRATE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '11. ID_MODBUS_PARITYBIT
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_BTS_FUEL_SAVER_EN
-        {20, 20, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '13. ID_BTS_VOLT_THRESH
+        {120, 120, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '13. ID_BTS_VOLT_THRESH
         {2, 2, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_TMR_BTS_MON_ON
         {1, 1, 0, 999, 1, 1, 0, 0, 0, 0, 0, 0}, '15. ID_TMR_BTS_BATT_CHARG
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '16. ID_CYCLIC_TIMER_EN
@@ -25,13 +25,13 @@ Partial Module M_GC2100_R1
         {1, 1, 0, 9999, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_CYCLIC_DG_ON_TIME
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_SCHEDULER_EN_1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '20. ID_SCHEDULER_OCCR_1
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '22. ID_SCHEDULER_START_TIME_1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '23. ID_SCHEDULER_DG_ON_TIME_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '24. ID_SCHEDULER_LOAD_EN_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '25. ID_SCHEDULER_EN_2
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '26. ID_SCHEDULER_OCCR_2
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '28. ID_SCHEDULER_START_TIME_2
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '29. ID_SCHEDULER_DG_ON_TIME_2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '30. ID_SCHEDULER_LOAD_EN_2
@@ -87,9 +87,9 @@ Partial Module M_GC2100_R1
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '80. ID_DIG_IN_J_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '81. ID_DIG_IN_J_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '82. ID_LOP_RES_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '83. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '83. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '84. ID_LOP_RES_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '85. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '85. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '86. ID_LOP_RES_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '87. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '88. ID_CUST_SENS_4_V1
@@ -185,13 +185,13 @@ Partial Module M_GC2100_R1
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '178. ID_DIG_IN_M_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '179. ID_ANLG_S1_THRESHOLD_TYPE
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '180. ID_ANLG_S1_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '181. ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '181. ID_ANLG_S1_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '182. ID_ANLG_S1_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '183. ID_ANLG_S1_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '183. ID_ANLG_S1_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '184. ID_ANLG_S1_OC_EN
         {110, 110, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '185. ID_ANLG_SHELT_TEMP_THRESHOLD
         {10, 10, 1, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '186. ID_ANLG_SHELT_TEMP_HYSTERESIS
-        {1, 1, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_ANLG_SHELT_TEMP_DELAY
+        {5, 5, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_ANLG_SHELT_TEMP_DELAY
         {1, 1, 1, 720, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_ANLG_SHELT_TEMP_RUN_DURATION
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '189. ID_SENS_S1_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '190. ID_SENS_S1_V1
@@ -221,9 +221,9 @@ Partial Module M_GC2100_R1
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '214. ID_DIG_IN_N_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '215. ID_ANLG_S2_THRESHOLD_TYPE
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '216. ID_ANLG_S2_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '217. ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '217. ID_ANLG_S2_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '218. ID_ANLG_S2_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '219. ID_ANLG_S2_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '219. ID_ANLG_S2_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '220. ID_ANLG_S2_OC_EN
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '221. ID_SENS_S2_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '222. ID_SENS_S2_V1
@@ -253,9 +253,9 @@ Partial Module M_GC2100_R1
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '246. ID_DIG_IN_O_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '247. ID_ANLG_S3_THRESHOLD_TYPE
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '248. ID_ANLG_S3_CURR_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '249. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '249. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '250. ID_ANLG_S3_CURR_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '251. ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '251. ID_ANLG_S3_CURR_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '252. ID_ANLG_S3_CURR_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '253. ID_SENS_S3_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '254. ID_SENS_S3_V1
@@ -333,7 +333,7 @@ Partial Module M_GC2100_R1
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '326. ID_TMR_OF_WARM_UP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '327. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '328. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '329. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '329. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '330. ID_TMR_OF_STOP_HOLD
         {5, 5, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '331. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '332. ID_TMR_OF_POWER_SAVE
@@ -345,7 +345,7 @@ Partial Module M_GC2100_R1
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '338. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '339. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '340. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '341. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '341. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '342. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '343. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '344. ID_DG_PHASE_ROT_ACTION
@@ -372,7 +372,7 @@ Partial Module M_GC2100_R1
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '365. ID_CM_OC_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '366. ID_CT_LOCATION
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '367. ID_EARTH_CT_RATIO
-        {110, 110, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '368. ID_EARTH_LEAK_CURR_ACTION
+        {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '368. ID_EARTH_LEAK_CURR_ACTION
         {300, 300, 1, 10000, 1, 10, 0, 0, 0, 0, 0, 0}, '369. ID_EARTH_LEAK_CURR_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '370. ID_EARTH_LEAK_CURR_DELAY
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '371. ID_LM_RATING
@@ -383,7 +383,7 @@ Partial Module M_GC2100_R1
         {10, 10, 5, 200, 1, 1, 0, 0, 0, 0, 0, 0}, '376. ID_LM_UNBALANCE_TH
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '377. ID_LM_UNBALANCE_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '378. ID_LM_EXT_OVLD_TRIP_EN
-        {10, 10, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '379. ID_LM_EXT_OVLD_TRIP_THRESH
+        {50, 50, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '379. ID_LM_EXT_OVLD_TRIP_THRESH
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '380. ID_MAINS_MON_ON
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '381. ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '382. ID_MAINS_PHASE_ROT_EN
@@ -406,11 +406,11 @@ Partial Module M_GC2100_R1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '399. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '400. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '401. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '402. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '402. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '403. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '404. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '405. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '406. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '406. ID_START_CA_THRESHOLD
         {1, 1, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '407. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '408. ID_MPU_TEETH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '409. ID_US_EN
@@ -428,7 +428,7 @@ Partial Module M_GC2100_R1
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '421. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '422. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '423. ID_CA_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '424. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '424. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '425. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '426. ID_PH_TEMP_VALUE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '427. ID_FILT_MAINT_ACTION

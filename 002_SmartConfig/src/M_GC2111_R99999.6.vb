@@ -17,7 +17,7 @@ Partial Module M_GC2111_R99999
         {3, 3, 0, 7, 1, 1, 0, 0, 0, 0, 0, 0}, '7. ID_MODBUS_BAUDRATE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '8. ID_MODBUS_PARITYBIT
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '9. ID_BTS_FUEL_SAVER_EN
-        {20, 20, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '10. ID_BTS_VOLT_THRESH
+        {120, 120, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '10. ID_BTS_VOLT_THRESH
         {2, 2, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '11. ID_TMR_BTS_MON_ON
         {1, 1, 0, 999, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_TMR_BTS_BATT_CHARG
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_CYCLIC_TIMER_EN
@@ -75,9 +75,9 @@ Partial Module M_GC2111_R99999
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '65. ID_DIG_IN_J_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '66. ID_DIG_IN_J_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '67. ID_LOP_RES_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '68. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '68. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '69. ID_LOP_RES_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '70. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '70. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '71. ID_LOP_RES_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '72. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '73. ID_CUST_SENS_4_V1
@@ -141,7 +141,7 @@ Partial Module M_GC2111_R99999
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '131. ID_DIG_IN_L_ACTIVATION
         {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '132. ID_DIG_IN_L_DELAY
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '133. ID_ENG_TEMP_ACTION
-        {10, 10, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '134. ID_ENG_TEMP_THRESHOLD
+        {25, 25, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '134. ID_ENG_TEMP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '135. ID_ENG_TEMP_OC_EN
         {35, 35, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '136. ID_CUST_SENS_2_R1
         {125, 125, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '137. ID_CUST_SENS_2_V1
@@ -230,9 +230,9 @@ Partial Module M_GC2111_R99999
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '220. ID_DIG_IN_O_ACTIVATION
         {1, 1, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '221. ID_DIG_IN_O_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '222. ID_ANLG_S3_CURR_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '223. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '223. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '224. ID_ANLG_S3_CURR_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '225. ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '225. ID_ANLG_S3_CURR_WARNING_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '226. ID_ANLG_S3_CURR_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '227. ID_SENS_S3_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '228. ID_SENS_S3_V1
@@ -282,7 +282,7 @@ Partial Module M_GC2111_R99999
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '272. ID_TMR_OF_WARM_UP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '273. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '274. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '275. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '275. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '276. ID_TMR_OF_STOP_HOLD
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '277. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '278. ID_TMR_OF_POWER_SAVE
@@ -293,7 +293,7 @@ Partial Module M_GC2111_R99999
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '283. ID_ALT_TYPE
         {4, 4, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '284. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '285. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '286. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '286. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '287. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '288. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '289. ID_DG_PHASE_ROT_ACTION
@@ -321,7 +321,7 @@ Partial Module M_GC2111_R99999
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '311. ID_CM_OC_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '312. ID_CT_LOCATION
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '313. ID_EARTH_CT_RATIO
-        {110, 110, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '314. ID_EARTH_LEAK_CURR_ACTION
+        {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '314. ID_EARTH_LEAK_CURR_ACTION
         {300, 300, 1, 10000, 1, 10, 0, 0, 0, 0, 0, 0}, '315. ID_EARTH_LEAK_CURR_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '316. ID_EARTH_LEAK_CURR_DELAY
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '317. ID_LM_RATING
@@ -353,11 +353,11 @@ Partial Module M_GC2111_R99999
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '343. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '344. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '345. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '346. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '346. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '347. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '348. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '349. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '350. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '350. ID_START_CA_THRESHOLD
         {1, 1, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '351. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '352. ID_MPU_TEETH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '353. ID_US_EN
@@ -375,7 +375,7 @@ Partial Module M_GC2111_R99999
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '365. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '366. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '367. ID_CA_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '368. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '368. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '369. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '370. ID_PH_TEMP_VALUE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '371. ID_FILT_MAINT_ACTION

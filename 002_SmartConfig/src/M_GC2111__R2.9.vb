@@ -15,7 +15,7 @@ Partial Module M_GC2111__R2
         {3, 3, 0, 7, 1, 1, 0, 0, 0, 0, 0, 0}, '8. ID_MODBUS_BAUDRATE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '9. ID_MODBUS_PARITYBIT
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '10. ID_BTS_FUEL_SAVER_EN
-        {20, 20, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '11. ID_BTS_VOLT_THRESH
+        {120, 120, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '11. ID_BTS_VOLT_THRESH
         {2, 2, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_TMR_BTS_MON_ON
         {1, 1, 0, 999, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_TMR_BTS_BATT_CHARG
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_CYCLIC_TIMER_EN
@@ -73,9 +73,9 @@ Partial Module M_GC2111__R2
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '66. ID_DIG_IN_J_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '67. ID_DIG_IN_J_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '68. ID_LOP_RES_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '69. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '69. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '70. ID_LOP_RES_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '71. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '71. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '72. ID_LOP_RES_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '73. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '74. ID_CUST_SENS_4_V1
@@ -139,7 +139,7 @@ Partial Module M_GC2111__R2
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '132. ID_DIG_IN_L_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '133. ID_DIG_IN_L_DELAY
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '134. ID_ENG_TEMP_ACTION
-        {10, 10, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '135. ID_ENG_TEMP_THRESHOLD
+        {25, 25, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '135. ID_ENG_TEMP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '136. ID_ENG_TEMP_OC_EN
         {35, 35, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '137. ID_CUST_SENS_2_R1
         {125, 125, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '138. ID_CUST_SENS_2_V1
@@ -167,9 +167,9 @@ Partial Module M_GC2111__R2
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '160. ID_DIG_IN_M_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '161. ID_DIG_IN_M_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '162. ID_DIG_IN_M_DELAY
-        {10, 10, 20, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '163. ID_ANLG_HIGH_SHELT_THRESH
-        {10, 10, 18, 55, 1, 1, 0, 0, 0, 0, 0, 0}, '164. ID_ANLG_LOW_SHELT_THRESH
-        {1, 1, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '165. ID_ANLG_SHELT_MON_DELAY
+        {20, 20, 20, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '163. ID_ANLG_HIGH_SHELT_THRESH
+        {18, 18, 18, 55, 1, 1, 0, 0, 0, 0, 0, 0}, '164. ID_ANLG_LOW_SHELT_THRESH
+        {5, 5, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '165. ID_ANLG_SHELT_MON_DELAY
         {10, 10, 1, 720, 1, 1, 0, 0, 0, 0, 0, 0}, '166. ID_ANLG_SHELT_RUN_TIME
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '167. ID_ANLG_SHELT_TEMP_OC_EN
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '168. ID_SENS_S1_R1
@@ -262,7 +262,7 @@ Partial Module M_GC2111__R2
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '255. ID_TMR_OF_WARM_UP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '256. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '257. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '258. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '258. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '259. ID_TMR_OF_STOP_HOLD
         {5, 5, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '260. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '261. ID_TMR_OF_POWER_SAVE
@@ -273,7 +273,7 @@ Partial Module M_GC2111__R2
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '266. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '267. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '268. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '269. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '269. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '270. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '271. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '272. ID_DG_PHASE_ROT_ACTION
@@ -302,10 +302,10 @@ Partial Module M_GC2111__R2
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '295. ID_CT_LOCATION
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '296. ID_FAN_CURR_MON_EN
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '297. ID_FAN_CURR_CT_RATIO
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '298. ID_FAN_CURR_HIGH_THRESHOLD
-        {110, 110, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '299. ID_FAN_CURR_HIGH_ACTION
-        {300, 300, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '300. ID_FAN_CURR_LOW_THRESHOLD
-        {110, 110, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '301. ID_FAN_CURR_LOW_ACTION
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '298. ID_FAN_CURR_HIGH_THRESHOLD
+        {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '299. ID_FAN_CURR_HIGH_ACTION
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '300. ID_FAN_CURR_LOW_THRESHOLD
+        {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '301. ID_FAN_CURR_LOW_ACTION
         {30, 30, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '302. ID_FAN_CURR_MON_DELAY
         {40, 40, 0, 800, 1, 1, 0, 0, 0, 0, 0, 0}, '303. ID_LM_RATING
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '304. ID_LM_ACTION
@@ -336,11 +336,11 @@ Partial Module M_GC2111__R2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '329. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '330. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '331. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '332. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '332. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '333. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '334. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '335. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '336. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '336. ID_START_CA_THRESHOLD
         {1, 1, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '337. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '338. ID_MPU_TEETH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '339. ID_US_EN
@@ -358,7 +358,7 @@ Partial Module M_GC2111__R2
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '351. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '352. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '353. ID_CA_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '354. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '354. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '355. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '356. ID_PH_TEMP_VALUE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '357. ID_FILT_MAINT_ACTION

@@ -15,7 +15,7 @@ Partial Module M_GC2111__R4
         {3, 3, 0, 7, 1, 1, 0, 0, 0, 0, 0, 0}, '8. ID_MODBUS_BAUDRATE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '9. ID_MODBUS_PARITYBIT
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '10. ID_BTS_FUEL_SAVER_EN
-        {20, 20, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '11. ID_BTS_VOLT_THRESH
+        {120, 120, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '11. ID_BTS_VOLT_THRESH
         {2, 2, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_TMR_BTS_MON_ON
         {1, 1, 0, 999, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_TMR_BTS_BATT_CHARG
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_CYCLIC_TIMER_EN
@@ -76,9 +76,9 @@ Partial Module M_GC2111__R4
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '69. ID_DIG_IN_J_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '70. ID_DIG_IN_J_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '71. ID_LOP_RES_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '72. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '72. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '73. ID_LOP_RES_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '74. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '74. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '75. ID_LOP_RES_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '76. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '77. ID_CUST_SENS_4_V1
@@ -142,7 +142,7 @@ Partial Module M_GC2111__R4
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '135. ID_DIG_IN_L_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '136. ID_DIG_IN_L_DELAY
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '137. ID_ENG_TEMP_ACTION
-        {10, 10, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '138. ID_ENG_TEMP_THRESHOLD
+        {25, 25, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '138. ID_ENG_TEMP_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '139. ID_ENG_TEMP_OC_EN
         {35, 35, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '140. ID_CUST_SENS_2_R1
         {125, 125, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '141. ID_CUST_SENS_2_V1
@@ -170,9 +170,9 @@ Partial Module M_GC2111__R4
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '163. ID_DIG_IN_M_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '164. ID_DIG_IN_M_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '165. ID_DIG_IN_M_DELAY
-        {10, 10, 20, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '166. ID_ANLG_HIGH_SHELT_THRESH
-        {10, 10, 18, 55, 1, 1, 0, 0, 0, 0, 0, 0}, '167. ID_ANLG_LOW_SHELT_THRESH
-        {1, 1, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '168. ID_ANLG_SHELT_MON_DELAY
+        {20, 20, 20, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '166. ID_ANLG_HIGH_SHELT_THRESH
+        {18, 18, 18, 55, 1, 1, 0, 0, 0, 0, 0, 0}, '167. ID_ANLG_LOW_SHELT_THRESH
+        {5, 5, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '168. ID_ANLG_SHELT_MON_DELAY
         {10, 10, 1, 720, 1, 1, 0, 0, 0, 0, 0, 0}, '169. ID_ANLG_SHELT_RUN_TIME
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '170. ID_ANLG_SHELT_TEMP_OC_EN
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '171. ID_SENS_S1_R1
@@ -232,9 +232,9 @@ Partial Module M_GC2111__R4
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '225. ID_DIG_IN_O_ACTIVATION
         {1, 1, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '226. ID_DIG_IN_O_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '227. ID_ANLG_S3_CURR_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '228. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '228. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '229. ID_ANLG_S3_CURR_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '230. ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '230. ID_ANLG_S3_CURR_WARNING_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '231. ID_ANLG_S3_CURR_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '232. ID_SENS_S3_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '233. ID_SENS_S3_V1
@@ -290,7 +290,7 @@ Partial Module M_GC2111__R4
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '283. ID_TMR_OF_WARM_UP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '284. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '285. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '286. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '286. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '287. ID_TMR_OF_STOP_HOLD
         {5, 5, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '288. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '289. ID_TMR_OF_POWER_SAVE
@@ -301,7 +301,7 @@ Partial Module M_GC2111__R4
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '294. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '295. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '296. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '297. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '297. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '298. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '299. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '300. ID_DG_PHASE_ROT_ACTION
@@ -327,14 +327,14 @@ Partial Module M_GC2111__R4
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '320. ID_CM_OC_ACTION
         {120, 120, 5, 10000, 1, 1, 0, 0, 0, 0, 0, 0}, '321. ID_CM_OC_THRESHOLD
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '322. ID_CM_OC_DELAY
-        {100, 100, 900, 1100, 1, 1000, 0, 0, 0, 0, 0, 0}, '323. ID_CM_CT_CORRECTION
+        {900, 900, 900, 1100, 1, 1000, 0, 0, 0, 0, 0, 0}, '323. ID_CM_CT_CORRECTION
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '324. ID_CT_LOCATION
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '325. ID_FAN_CURR_MON_EN
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '326. ID_FAN_CURR_CT_RATIO
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '327. ID_FAN_CURR_HIGH_THRESHOLD
-        {110, 110, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '328. ID_FAN_CURR_HIGH_ACTION
-        {300, 300, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '329. ID_FAN_CURR_LOW_THRESHOLD
-        {110, 110, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '330. ID_FAN_CURR_LOW_ACTION
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '327. ID_FAN_CURR_HIGH_THRESHOLD
+        {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '328. ID_FAN_CURR_HIGH_ACTION
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '329. ID_FAN_CURR_LOW_THRESHOLD
+        {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '330. ID_FAN_CURR_LOW_ACTION
         {30, 30, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '331. ID_FAN_CURR_MON_DELAY
         {40, 40, 0, 800, 1, 1, 0, 0, 0, 0, 0, 0}, '332. ID_LM_RATING
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '333. ID_LM_ACTION
@@ -365,11 +365,11 @@ Partial Module M_GC2111__R4
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '358. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '359. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '360. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '361. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '361. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '362. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '363. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '364. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '365. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '365. ID_START_CA_THRESHOLD
         {1, 1, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '366. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '367. ID_MPU_TEETH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '368. ID_US_EN
@@ -387,7 +387,7 @@ Partial Module M_GC2111__R4
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '380. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '381. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '382. ID_CA_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '383. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '383. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '384. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '385. ID_PH_TEMP_VALUE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '386. ID_AMB_TEMP_EN_DIS

@@ -24,7 +24,7 @@ Partial Module M_GC2X__R2
         {3, 3, 0, 7, 1, 1, 0, 0, 0, 0, 0, 0}, '10. ID_MODBUS_BAUDRATE
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '11. ID_MODBUS_PARITYBIT
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_BTS_FUEL_SAVER_EN
-        {20, 20, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '13. ID_BTS_VOLT_THRESH
+        {120, 120, 120, 600, 1, 10, 0, 0, 0, 0, 0, 0}, '13. ID_BTS_VOLT_THRESH
         {2, 2, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_TMR_BTS_MON_ON
         {1, 1, 0, 999, 1, 1, 0, 0, 0, 0, 0, 0}, '15. ID_TMR_BTS_BATT_CHARG
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '16. ID_CYCLIC_TIMER_EN
@@ -32,13 +32,13 @@ Partial Module M_GC2X__R2
         {1, 1, 0, 9999, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_CYCLIC_DG_ON_TIME
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_SCHEDULER_EN_1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '20. ID_SCHEDULER_OCCR_1
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '22. ID_SCHEDULER_START_TIME_1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '23. ID_SCHEDULER_DG_ON_TIME_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '24. ID_SCHEDULER_LOAD_EN_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '25. ID_SCHEDULER_EN_2
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '26. ID_SCHEDULER_OCCR_2
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '28. ID_SCHEDULER_START_TIME_2
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '29. ID_SCHEDULER_DG_ON_TIME_2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '30. ID_SCHEDULER_LOAD_EN_2
@@ -97,9 +97,9 @@ Partial Module M_GC2X__R2
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '83. ID_DIG_IN_J_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '84. ID_DIG_IN_J_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '85. ID_LOP_RES_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '86. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '86. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '87. ID_LOP_RES_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '88. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '88. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '89. ID_LOP_RES_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '90. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '91. ID_CUST_SENS_4_V1
@@ -195,13 +195,13 @@ Partial Module M_GC2X__R2
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '181. ID_DIG_IN_M_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '182. ID_ANLG_S1_THRESHOLD_TYPE
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '183. ID_ANLG_S1_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '184. ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '184. ID_ANLG_S1_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '185. ID_ANLG_S1_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '186. ID_ANLG_S1_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '186. ID_ANLG_S1_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_ANLG_S1_OC_EN
         {110, 110, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_ANLG_SHELT_TEMP_THRESHOLD
         {10, 10, 1, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '189. ID_ANLG_SHELT_TEMP_HYSTERESIS
-        {1, 1, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_ANLG_SHELT_TEMP_DELAY
+        {5, 5, 5, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_ANLG_SHELT_TEMP_DELAY
         {1, 1, 1, 720, 1, 1, 0, 0, 0, 0, 0, 0}, '191. ID_ANLG_SHELT_TEMP_RUN_DURATION
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '192. ID_SENS_S1_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '193. ID_SENS_S1_V1
@@ -231,9 +231,9 @@ Partial Module M_GC2X__R2
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '217. ID_DIG_IN_N_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '218. ID_ANLG_S2_THRESHOLD_TYPE
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '219. ID_ANLG_S2_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '220. ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '220. ID_ANLG_S2_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '221. ID_ANLG_S2_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '222. ID_ANLG_S2_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '222. ID_ANLG_S2_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '223. ID_ANLG_S2_OC_EN
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '224. ID_SENS_S2_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '225. ID_SENS_S2_V1
@@ -263,9 +263,9 @@ Partial Module M_GC2X__R2
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '249. ID_DIG_IN_O_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '250. ID_ANLG_S3_THRESHOLD_TYPE
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '251. ID_ANLG_S3_CURR_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '252. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '252. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '253. ID_ANLG_S3_CURR_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '254. ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '254. ID_ANLG_S3_CURR_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '255. ID_ANLG_S3_CURR_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '256. ID_SENS_S3_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '257. ID_SENS_S3_V1
@@ -347,7 +347,7 @@ Partial Module M_GC2X__R2
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '333. ID_TMR_OF_WARM_UP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '334. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '335. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '336. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '336. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '337. ID_TMR_OF_STOP_HOLD
         {5, 5, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '338. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '339. ID_TMR_OF_POWER_SAVE
@@ -359,7 +359,7 @@ Partial Module M_GC2X__R2
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '345. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '346. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '347. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '348. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '348. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '349. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '350. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '351. ID_DG_PHASE_ROT_ACTION
@@ -388,11 +388,11 @@ Partial Module M_GC2X__R2
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '374. ID_CT_LOCATION
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '375. ID_CURR_MONITOR
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '376. ID_EARTH_CT_RATIO
-        {110, 110, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '377. ID_HIGH_CURR_ACTION
-        {300, 300, 1, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '378. ID_HIGH_CURR_THRESHOLD
+        {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '377. ID_HIGH_CURR_ACTION
+        {100, 100, 1, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '378. ID_HIGH_CURR_THRESHOLD
         {30, 30, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '379. ID_CURR_DELAY
-        {110, 110, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '380. ID_LOW_CURR_ACTION
-        {300, 300, 0, 99, 1, 10, 0, 0, 0, 0, 0, 0}, '381. ID_LOW_CURR_THRESHOLD
+        {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '380. ID_LOW_CURR_ACTION
+        {99, 99, 0, 99, 1, 10, 0, 0, 0, 0, 0, 0}, '381. ID_LOW_CURR_THRESHOLD
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '382. ID_LM_RATING
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '383. ID_LM_ACTION
         {110, 110, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '384. ID_LM_THRESHOLD
@@ -401,7 +401,7 @@ Partial Module M_GC2X__R2
         {10, 10, 5, 200, 1, 1, 0, 0, 0, 0, 0, 0}, '387. ID_LM_UNBALANCE_TH
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '388. ID_LM_UNBALANCE_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '389. ID_LM_EXT_OVLD_TRIP_EN
-        {10, 10, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '390. ID_LM_EXT_OVLD_TRIP_THRESH
+        {50, 50, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '390. ID_LM_EXT_OVLD_TRIP_THRESH
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '391. ID_MAINS_MON_ON
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '392. ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '393. ID_MAINS_PHASE_ROT_EN
@@ -425,11 +425,11 @@ Partial Module M_GC2X__R2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '411. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '412. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '413. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '414. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '414. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '415. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '416. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '417. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '418. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '418. ID_START_CA_THRESHOLD
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '419. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '420. ID_MPU_TEETH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '421. ID_US_EN
@@ -447,7 +447,7 @@ Partial Module M_GC2X__R2
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '433. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '434. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '435. ID_CA_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '436. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '436. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '437. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '438. ID_PH_TEMP_VALUE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '439. ID_FILT_MAINT_ACTION
@@ -459,14 +459,14 @@ Partial Module M_GC2X__R2
         {4, 4, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '445. ID_EGOV_ACT_SPEED
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '446. ID_EGOV_DIR
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '447. ID_EGOV_GOV_MODE
-        {0, 0, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '448. ID_EGOV_RPM_RECOVERY
+        {600, 600, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '448. ID_EGOV_RPM_RECOVERY
         {0, 0, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '449. ID_EGOV_VLT_LOW_RECOVERY
         {0, 0, 0, 100, 10, 1, 0, 0, 0, 0, 0, 0}, '450. ID_EGOV_LOW_LOAD_LIMIT_ENTRY
-        {1500, 1500, 0, 100, 10, 1, 0, 0, 0, 0, 0, 0}, '451. ID_EGOV_LOW_LOAD_LIMIT_EXIT
+        {100, 100, 0, 100, 10, 1, 0, 0, 0, 0, 0, 0}, '451. ID_EGOV_LOW_LOAD_LIMIT_EXIT
         {25, 25, 10, 300, 15, 1, 0, 0, 0, 0, 0, 0}, '452. ID_EGOV_RECOVERY_TIME
         {100, 100, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '453. ID_EGOV_VLT_LOW_SATURATION
         {50, 50, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '454. ID_EGOV_RPM_LIMIT_UP
-        {100, 100, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '455. ID_EGOV_RPM_LIMIT_DOWN
+        {50, 50, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '455. ID_EGOV_RPM_LIMIT_DOWN
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '456. ID_EGOV_RPM_R1
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '457. ID_EGOV_LOAD_L1
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '458. ID_EGOV_RPM_R2
@@ -491,7 +491,7 @@ Partial Module M_GC2X__R2
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '477. ID_EGOV_LOAD_L11
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '478. ID_EGOV_SET_POINT_SELECTION
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '479. ID_EGOV_PERCENT_DROOP
-        {0, 0, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '480. ID_EGOV_SET_SPEED
+        {500, 500, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '480. ID_EGOV_SET_SPEED
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '481. ID_EGOV_GEN_KP
         {0, 0, 0, 2000, 1, 1, 0, 0, 0, 0, 0, 0}, '482. ID_EGOV_GEN_KI
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '483. ID_EGOV_GEN_KD
@@ -499,7 +499,7 @@ Partial Module M_GC2X__R2
         {0, 0, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '485. ID_EGOV_GEN_GAIN_SCHEDULE
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '486. ID_EGOV_GEN_LOADING_FAC
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '487. ID_EGOV_GEN_UNLOADING_FAC
-        {0, 0, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '488. ID_EGOV_ENG_SET_SPEED
+        {500, 500, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '488. ID_EGOV_ENG_SET_SPEED
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '489. ID_EGOV_ENG_KP
         {0, 0, 0, 2000, 1, 1, 0, 0, 0, 0, 0, 0}, '490. ID_EGOV_ENG_KI
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '491. ID_EGOV_ENG_KD
@@ -507,12 +507,12 @@ Partial Module M_GC2X__R2
         {0, 0, 0, 1000, 1, 10, 0, 0, 0, 0, 0, 0}, '493. ID_EGOV_ENG_GAIN_SCHEDULE
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '494. ID_EGOV_ENG_LOADING_FAC
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '495. ID_EGOV_ENG_UNLOADING_FAC
-        {0, 0, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '496. ID_EGOV_CRANK_BOOST
+        {50, 50, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '496. ID_EGOV_CRANK_BOOST
         {0, 0, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '497. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {0, 0, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '498. ID_EGOV_INIT_LOW_SPEED
-        {0, 0, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '499. ID_EGOV_RPM_PID_ON
-        {0, 0, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '500. ID_EGOV_RAMP_UP_TIME
-        {0, 0, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '501. ID_EGOV_PID_ON_TIME
+        {500, 500, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '498. ID_EGOV_INIT_LOW_SPEED
+        {20, 20, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '499. ID_EGOV_RPM_PID_ON
+        {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '500. ID_EGOV_RAMP_UP_TIME
+        {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '501. ID_EGOV_PID_ON_TIME
         {0, 0, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0} '502. ID_EGOV_RUNNING_STEPS
     }
 

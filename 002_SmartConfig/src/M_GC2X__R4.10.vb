@@ -29,13 +29,13 @@ Partial Module M_GC2X__R4
         {15, 15, 0, 9999, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_CYCLIC_DG_ON_TIME
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_SCHEDULER_EN_1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '20. ID_SCHEDULER_OCCR_1
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '22. ID_SCHEDULER_START_TIME_1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '23. ID_SCHEDULER_DG_ON_TIME_1
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '24. ID_SCHEDULER_LOAD_EN_1
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '25. ID_SCHEDULER_EN_2
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '26. ID_SCHEDULER_OCCR_2
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '28. ID_SCHEDULER_START_TIME_2
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '29. ID_SCHEDULER_DG_ON_TIME_2
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '30. ID_SCHEDULER_LOAD_EN_2
@@ -94,9 +94,9 @@ Partial Module M_GC2X__R4
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '83. ID_DIG_IN_J_ACTIVATION
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '84. ID_DIG_IN_J_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '85. ID_LOP_RES_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '86. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '86. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '87. ID_LOP_RES_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '88. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '88. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '89. ID_LOP_RES_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '90. ID_CUST_SENS_4_R1
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '91. ID_CUST_SENS_4_V1
@@ -192,9 +192,9 @@ Partial Module M_GC2X__R4
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '181. ID_DIG_IN_M_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '182. ID_ANLG_S1_THRESHOLD_TYPE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '183. ID_ANLG_S1_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '184. ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '184. ID_ANLG_S1_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '185. ID_ANLG_S1_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '186. ID_ANLG_S1_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '186. ID_ANLG_S1_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_ANLG_S1_OC_EN
         {60, 60, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_ANLG_SHELT_TEMP_THRESHOLD
         {5, 5, 1, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '189. ID_ANLG_SHELT_TEMP_HYSTERESIS
@@ -228,9 +228,9 @@ Partial Module M_GC2X__R4
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '217. ID_DIG_IN_N_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '218. ID_ANLG_S2_THRESHOLD_TYPE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '219. ID_ANLG_S2_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '220. ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '220. ID_ANLG_S2_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '221. ID_ANLG_S2_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '222. ID_ANLG_S2_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '222. ID_ANLG_S2_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '223. ID_ANLG_S2_OC_EN
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '224. ID_SENS_S2_R1
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '225. ID_SENS_S2_V1
@@ -260,9 +260,9 @@ Partial Module M_GC2X__R4
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '249. ID_DIG_IN_O_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '250. ID_ANLG_S3_THRESHOLD_TYPE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '251. ID_ANLG_S3_CURR_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '252. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '252. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '253. ID_ANLG_S3_CURR_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '254. ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '254. ID_ANLG_S3_CURR_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '255. ID_ANLG_S3_CURR_OC_EN
         {4, 4, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '256. ID_SENS_S3_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '257. ID_SENS_S3_V1
@@ -398,7 +398,7 @@ Partial Module M_GC2X__R4
         {5, 5, 5, 200, 1, 1, 0, 0, 0, 0, 0, 0}, '387. ID_LM_UNBALANCE_TH
         {1, 1, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '388. ID_LM_UNBALANCE_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '389. ID_LM_EXT_OVLD_TRIP_EN
-        {10, 10, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '390. ID_LM_EXT_OVLD_TRIP_THRESH
+        {50, 50, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '390. ID_LM_EXT_OVLD_TRIP_THRESH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '391. ID_MAINS_MON_ON
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '392. ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '393. ID_MAINS_PHASE_ROT_EN
@@ -426,7 +426,7 @@ Partial Module M_GC2X__R4
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '415. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '416. ID_START_DISCONN_RPM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '417. ID_START_USE_CA_VOLT
-        {500, 500, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '418. ID_START_CA_THRESHOLD
+        {300, 300, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '418. ID_START_CA_THRESHOLD
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '419. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '420. ID_MPU_TEETH
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '421. ID_US_EN
@@ -456,14 +456,14 @@ Partial Module M_GC2X__R4
         {4, 4, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '445. ID_EGOV_ACT_SPEED
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '446. ID_EGOV_DIR
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '447. ID_EGOV_GOV_MODE
-        {0, 0, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '448. ID_EGOV_RPM_RECOVERY
+        {600, 600, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '448. ID_EGOV_RPM_RECOVERY
         {0, 0, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '449. ID_EGOV_VLT_LOW_RECOVERY
         {0, 0, 0, 100, 10, 1, 0, 0, 0, 0, 0, 0}, '450. ID_EGOV_LOW_LOAD_LIMIT_ENTRY
         {0, 0, 0, 100, 10, 1, 0, 0, 0, 0, 0, 0}, '451. ID_EGOV_LOW_LOAD_LIMIT_EXIT
-        {0, 0, 10, 300, 15, 1, 0, 0, 0, 0, 0, 0}, '452. ID_EGOV_RECOVERY_TIME
+        {10, 10, 10, 300, 15, 1, 0, 0, 0, 0, 0, 0}, '452. ID_EGOV_RECOVERY_TIME
         {0, 0, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '453. ID_EGOV_VLT_LOW_SATURATION
-        {0, 0, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '454. ID_EGOV_RPM_LIMIT_UP
-        {0, 0, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '455. ID_EGOV_RPM_LIMIT_DOWN
+        {1, 1, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '454. ID_EGOV_RPM_LIMIT_UP
+        {1, 1, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '455. ID_EGOV_RPM_LIMIT_DOWN
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '456. ID_EGOV_RPM_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '457. ID_EGOV_LOAD_L1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '458. ID_EGOV_RPM_R2

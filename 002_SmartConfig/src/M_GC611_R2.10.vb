@@ -13,33 +13,33 @@ Partial Module M_GC611_R2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '3. ID_WARNING_AUTOCLEAR
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '4. ID_CONTRAST
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '5. ID_POWER_SAVE_MODE
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '6. ID_DIG_IN_A_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '6. ID_DIG_IN_A_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '7. ID_DIG_IN_A_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '8. ID_DIG_IN_A_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '9. ID_DIG_IN_A_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '10. ID_DIG_IN_A_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '11. ID_DIG_IN_B_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '11. ID_DIG_IN_B_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_DIG_IN_B_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_DIG_IN_B_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_DIG_IN_B_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '15. ID_DIG_IN_B_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '16. ID_DIG_IN_C_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '16. ID_DIG_IN_C_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '17. ID_DIG_IN_C_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_DIG_IN_C_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_DIG_IN_C_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '20. ID_DIG_IN_C_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '21. ID_DIG_IN_D_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_DIG_IN_D_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '22. ID_DIG_IN_D_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '23. ID_DIG_IN_D_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '24. ID_DIG_IN_D_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '25. ID_DIG_IN_D_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '26. ID_DIG_IN_E_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '26. ID_DIG_IN_E_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_DIG_IN_E_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '28. ID_DIG_IN_E_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '29. ID_DIG_IN_E_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '30. ID_DIG_IN_E_DELAY
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '31. ID_AN_IN_G_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '32. ID_DIG_IN_G_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '32. ID_DIG_IN_G_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '33. ID_DIG_IN_G_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '34. ID_DIG_IN_G_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '35. ID_DIG_IN_G_ACTIVATION
@@ -70,7 +70,7 @@ Partial Module M_GC611_R2
         {1000, 1000, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '60. ID_CUST_SENS_2_R10
         {25, 25, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '61. ID_CUST_SENS_2_V10
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '62. ID_AN_IN_H_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '63. ID_DIG_IN_H_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '63. ID_DIG_IN_H_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '64. ID_DIG_IN_H_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '65. ID_DIG_IN_H_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '66. ID_DIG_IN_H_ACTIVATION
@@ -105,15 +105,15 @@ Partial Module M_GC611_R2
         {184, 184, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '95. ID_CUST_SENS_3_R10
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '96. ID_CUST_SENS_3_V10
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '97. ID_AN_IN_F_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '98. ID_DIG_IN_F_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '98. ID_DIG_IN_F_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '99. ID_DIG_IN_F_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '100. ID_DIG_IN_F_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '101. ID_DIG_IN_F_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '102. ID_DIG_IN_F_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '103. ID_LOP_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '104. ID_LOP_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '104. ID_LOP_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '105. ID_LOP_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '106. ID_LOP_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '106. ID_LOP_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '107. ID_LOP_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '108. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '109. ID_CUST_SENS_4_V1
@@ -136,15 +136,15 @@ Partial Module M_GC611_R2
         {96, 96, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '126. ID_CUST_SENS_4_R10
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '127. ID_CUST_SENS_4_V10
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '128. ID_AN_IN_I_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '129. ID_DIG_IN_I_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '129. ID_DIG_IN_I_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '130. ID_DIG_IN_I_POLARITY
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '131. ID_DIG_IN_I_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '132. ID_DIG_IN_I_ACTIVATION
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '133. ID_DIG_IN_I_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '134. ID_ADDITIONAL_LOP_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '135. ID_ADDITIONAL_LOP_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '135. ID_ADDITIONAL_LOP_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '136. ID_ADDITIONAL_LOP_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '137. ID_ADDITIONAL_LOP_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '137. ID_ADDITIONAL_LOP_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '138. ID_ADDITIONAL_LOP_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '139. ID_CUST_SENS_1_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '140. ID_CUST_SENS_1_O1
@@ -166,17 +166,17 @@ Partial Module M_GC611_R2
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '156. ID_CUST_SENS_1_O9
         {96, 96, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '157. ID_CUST_SENS_1_I10
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '158. ID_CUST_SENS_1_O10
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '159. ID_DIG_OUT_A_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '159. ID_DIG_OUT_A_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '160. ID_DIG_OUT_A_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '161. ID_DIG_OUT_B_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '161. ID_DIG_OUT_B_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '162. ID_DIG_OUT_B_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '163. ID_DIG_OUT_C_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '163. ID_DIG_OUT_C_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '164. ID_DIG_OUT_C_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '165. ID_DIG_OUT_D_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '165. ID_DIG_OUT_D_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '166. ID_DIG_OUT_D_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '167. ID_DIG_OUT_E_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '167. ID_DIG_OUT_E_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '168. ID_DIG_OUT_E_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '169. ID_DIG_OUT_F_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '169. ID_DIG_OUT_F_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '170. ID_DIG_OUT_F_POLARITY
         {5, 5, 1, 15, 1, 1, 0, 0, 0, 0, 0, 0}, '171. ID_TMR_OF_CRANKING
         {5, 5, 2, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '172. ID_TMR_OF_CRANK_REST
@@ -197,7 +197,7 @@ Partial Module M_GC611_R2
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '187. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '189. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '191. ID_ALT_LOADING_FREQ
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '192. ID_UV_SHUT_EN
         {180, 180, 50, 295, 1, 1, 0, 0, 0, 0, 0, 0}, '193. ID_UV_SHUT_THRESHOLD
@@ -230,7 +230,7 @@ Partial Module M_GC611_R2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '220. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '221. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '222. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '223. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '223. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '224. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '225. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '226. ID_USE_MPU
@@ -245,7 +245,7 @@ Partial Module M_GC611_R2
         {2, 2, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '235. ID_HIGH_VBAT_ACTION
         {180, 180, 90, 320, 1, 10, 0, 0, 0, 0, 0, 0}, '236. ID_HIGH_VBAT_THRESHOLD
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '237. ID_HIGH_VBAT_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '238. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '238. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '239. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '240. ID_PH_TEMP_VALUE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '241. ID_MAINT_OIL_ACTION

@@ -11,33 +11,33 @@ Partial Module M_GC711_R1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '3. ID_WARNING_AUTOCLEAR
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '4. ID_CONTRAST
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '5. ID_POWER_SAVE_MODE
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '6. ID_DIG_IN_A_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '6. ID_DIG_IN_A_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '7. ID_DIG_IN_A_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '8. ID_DIG_IN_A_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '9. ID_DIG_IN_A_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '10. ID_DIG_IN_A_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '11. ID_DIG_IN_B_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '11. ID_DIG_IN_B_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_DIG_IN_B_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_DIG_IN_B_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '14. ID_DIG_IN_B_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '15. ID_DIG_IN_B_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '16. ID_DIG_IN_C_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '16. ID_DIG_IN_C_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '17. ID_DIG_IN_C_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_DIG_IN_C_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_DIG_IN_C_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '20. ID_DIG_IN_C_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '21. ID_DIG_IN_D_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_DIG_IN_D_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '22. ID_DIG_IN_D_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '23. ID_DIG_IN_D_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '24. ID_DIG_IN_D_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '25. ID_DIG_IN_D_DELAY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '26. ID_DIG_IN_E_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '26. ID_DIG_IN_E_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_DIG_IN_E_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '28. ID_DIG_IN_E_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '29. ID_DIG_IN_E_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '30. ID_DIG_IN_E_DELAY
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '31. ID_AN_IN_G_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '32. ID_DIG_IN_G_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '32. ID_DIG_IN_G_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '33. ID_DIG_IN_G_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '34. ID_DIG_IN_G_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '35. ID_DIG_IN_G_ACTIVATION
@@ -68,7 +68,7 @@ Partial Module M_GC711_R1
         {1000, 1000, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '60. ID_CUST_SENS_2_R10
         {25, 25, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '61. ID_CUST_SENS_2_V10
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '62. ID_AN_IN_H_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '63. ID_DIG_IN_H_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '63. ID_DIG_IN_H_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '64. ID_DIG_IN_H_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '65. ID_DIG_IN_H_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '66. ID_DIG_IN_H_ACTIVATION
@@ -103,15 +103,15 @@ Partial Module M_GC711_R1
         {184, 184, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '95. ID_CUST_SENS_3_R10
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '96. ID_CUST_SENS_3_V10
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '97. ID_AN_IN_F_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '98. ID_DIG_IN_F_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '98. ID_DIG_IN_F_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '99. ID_DIG_IN_F_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '100. ID_DIG_IN_F_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '101. ID_DIG_IN_F_ACTIVATION
         {1, 1, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '102. ID_DIG_IN_F_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '103. ID_LOP_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '104. ID_LOP_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '104. ID_LOP_SHUTDOWN_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '105. ID_LOP_WARNING_EN
-        {150, 150, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '106. ID_LOP_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '106. ID_LOP_WARNING_THRESHOLD
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '107. ID_LOP_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '108. ID_CUST_SENS_4_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '109. ID_CUST_SENS_4_V1
@@ -134,15 +134,15 @@ Partial Module M_GC711_R1
         {96, 96, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '126. ID_CUST_SENS_4_R10
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '127. ID_CUST_SENS_4_V10
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '128. ID_AN_IN_I_SENSOR
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '129. ID_DIG_IN_I_SOURCE
+        {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '129. ID_DIG_IN_I_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '130. ID_DIG_IN_I_POLARITY
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '131. ID_DIG_IN_I_ACTION
         {2, 2, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '132. ID_DIG_IN_I_ACTIVATION
         {1, 1, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '133. ID_DIG_IN_I_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '134. ID_ADDITIONAL_LOP_SHUTDOWN_EN
-        {100, 100, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '135. ID_ADDITIONAL_LOP_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '135. ID_ADDITIONAL_LOP_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '136. ID_ADDITIONAL_LOP_WARNING_EN
-        {200, 200, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '137. ID_ADDITIONAL_LOP_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '137. ID_ADDITIONAL_LOP_WARNING_THRESHOLD
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '138. ID_ADDITIONAL_LOP_OC_EN
         {10, 10, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '139. ID_CUST_SENS_1_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '140. ID_CUST_SENS_1_O1
@@ -164,17 +164,17 @@ Partial Module M_GC711_R1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '156. ID_CUST_SENS_1_O9
         {96, 96, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '157. ID_CUST_SENS_1_I10
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '158. ID_CUST_SENS_1_O10
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '159. ID_DIG_OUT_A_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '159. ID_DIG_OUT_A_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '160. ID_DIG_OUT_A_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '161. ID_DIG_OUT_B_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '161. ID_DIG_OUT_B_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '162. ID_DIG_OUT_B_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '163. ID_DIG_OUT_C_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '163. ID_DIG_OUT_C_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '164. ID_DIG_OUT_C_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '165. ID_DIG_OUT_D_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '165. ID_DIG_OUT_D_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '166. ID_DIG_OUT_D_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '167. ID_DIG_OUT_E_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '167. ID_DIG_OUT_E_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '168. ID_DIG_OUT_E_POLARITY
-        {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '169. ID_DIG_OUT_F_SOURCE
+        {0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0, 0}, '169. ID_DIG_OUT_F_SOURCE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '170. ID_DIG_OUT_F_POLARITY
         {5, 5, 1, 15, 1, 1, 0, 0, 0, 0, 0, 0}, '171. ID_TMR_OF_CRANKING
         {5, 5, 2, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '172. ID_TMR_OF_CRANK_REST
@@ -183,7 +183,7 @@ Partial Module M_GC711_R1
         {10, 10, 10, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '175. ID_TMR_OF_MON_ON
         {3, 3, 1, 30, 1, 1, 0, 0, 0, 0, 0, 0}, '176. ID_MON_COUNT_DG
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '177. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '178. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '178. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '179. ID_TMR_OF_STOP_HOLD
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '180. ID_TMR_OF_POWER_SAVE
         {5, 5, 3, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '181. ID_TMR_OF_PAGE
@@ -193,7 +193,7 @@ Partial Module M_GC711_R1
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '185. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '186. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '189. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '191. ID_DG_PHASE_ROT_ACTION
@@ -219,11 +219,11 @@ Partial Module M_GC711_R1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '211. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '212. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '213. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '214. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '214. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '215. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '216. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '217. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '218. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '218. ID_START_CA_THRESHOLD
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '219. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '220. ID_MPU_TEETH
         {0, 0, 0, 1000, 1, 1, 0, 0, 0, 0, 0, 0}, '221. ID_WPOINT_FACTOR
@@ -242,7 +242,7 @@ Partial Module M_GC711_R1
         {3, 3, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '234. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '235. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '236. ID_CA_DELAY
-        {0, 0, 2, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '237. ID_PH_TIMER
+        {2, 2, 2, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '237. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '238. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '239. ID_PH_TEMP_VALUE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '240. ID_FILT_MAINT_ACTION
@@ -251,10 +251,10 @@ Partial Module M_GC711_R1
         {4, 4, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '243. ID_EGOV_ACT_SPEED
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '244. ID_EGOV_DIR
         {50, 50, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '245. ID_EGOV_CRANK_BOOST
-        {0, 0, 2, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '246. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {1, 1, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '247. ID_EGOV_INIT_LOW_SPEED
+        {2, 2, 2, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '246. ID_EGOV_INIT_LOW_SPEED_DELAY
+        {500, 500, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '247. ID_EGOV_INIT_LOW_SPEED
         {1600, 1600, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '248. ID_EGOV_RPM_PID_ON
-        {1600, 1600, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '249. ID_EGOV_RAMP_UP_TIME
+        {180, 180, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '249. ID_EGOV_RAMP_UP_TIME
         {60, 60, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '250. ID_EGOV_PID_ON_TIME
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '251. ID_EGOV_SET_POINT_SELECTION
         {1500, 1500, 500, 4000, 10, 1, 0, 0, 0, 0, 0, 0}, '252. ID_EGOV_GEN_SET_SPEED

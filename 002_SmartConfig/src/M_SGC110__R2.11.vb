@@ -419,13 +419,13 @@ Partial Module M_SGC110__R2
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '10. ID_MODBUS_PARITYBIT
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '11. ID_SCHEDULER_EN_1
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '12. ID_SCHEDULER_OCCR_1
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_SCHEDULER_START_DAY_1
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '13. ID_SCHEDULER_START_DAY_1
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '14. ID_SCHEDULER_START_TIME_1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '15. ID_SCHEDULER_DG_ON_TIME_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '16. ID_SCHEDULER_LOAD_EN_1
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '17. ID_SCHEDULER_EN_2
         {2, 2, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_SCHEDULER_OCCR_2
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_SCHEDULER_START_DAY_2
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_SCHEDULER_START_DAY_2
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '20. ID_SCHEDULER_START_TIME_2
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_DG_ON_TIME_2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '22. ID_SCHEDULER_LOAD_EN_2
@@ -596,7 +596,7 @@ Partial Module M_SGC110__R2
         {5, 5, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '187. ID_TMR_OF_WARMUP
         {5, 5, 0, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '188. ID_TMR_OF_RETURN
         {5, 5, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '189. ID_TMR_OF_COOLING
-        {5, 5, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_TMR_OF_FAIL_TO_STOP
+        {10, 10, 10, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '190. ID_TMR_OF_FAIL_TO_STOP
         {5, 5, 0, 120, 1, 1, 0, 0, 0, 0, 0, 0}, '191. ID_TMR_OF_STOP_HOLD
         {5, 5, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '192. ID_TMR_OF_TRANSFER
         {30, 30, 5, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '193. ID_TMR_OF_POWER_SAVE
@@ -607,7 +607,7 @@ Partial Module M_SGC110__R2
         {1, 1, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '198. ID_ALT_TYPE
         {1, 1, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '199. ID_ALT_POLES
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '200. ID_ALT_SYS
-        {200, 200, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '201. ID_ALT_LOADING_VOLT
+        {100, 100, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '201. ID_ALT_LOADING_VOLT
         {50, 50, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '202. ID_ALT_LOADING_FREQ
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '203. ID_DG_PHASE_ROT_EN
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '204. ID_DG_PHASE_ROT_ACTION
@@ -632,7 +632,7 @@ Partial Module M_SGC110__R2
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '223. ID_CM_OC_ACTION
         {120, 120, 5, 10000, 1, 1, 0, 0, 0, 0, 0, 0}, '224. ID_CM_OC_THRESHOLD
         {10, 10, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '225. ID_CM_OC_DELAY
-        {100, 100, 900, 1100, 1, 1000, 0, 0, 0, 0, 0, 0}, '226. ID_CM_CT_CORRECTION
+        {900, 900, 900, 1100, 1, 1000, 0, 0, 0, 0, 0, 0}, '226. ID_CM_CT_CORRECTION
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '227. ID_CT_LOCATION
         {40, 40, 0, 8000, 1, 1, 0, 0, 0, 0, 0, 0}, '228. ID_LM_RATING
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '229. ID_LM_ACTION
@@ -664,11 +664,11 @@ Partial Module M_SGC110__R2
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '255. ID_MON_LLOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '256. ID_MON_LOP_BEFORE_CRANK
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '257. ID_START_USE_LLOP
-        {40, 40, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '258. ID_START_LLOP_DELAY
+        {30, 30, 0, 30, 1, 10, 0, 0, 0, 0, 0, 0}, '258. ID_START_LLOP_DELAY
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '259. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '260. ID_START_DISCONN_RPM
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '261. ID_START_USE_CA_VOLT
-        {10, 10, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '262. ID_START_CA_THRESHOLD
+        {50, 50, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '262. ID_START_CA_THRESHOLD
         {1, 1, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '263. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '264. ID_MPU_TEETH
         {110, 110, 0, 500, 1, 1, 0, 0, 0, 0, 0, 0}, '265. ID_WPOINT_FACTOR
@@ -687,7 +687,7 @@ Partial Module M_SGC110__R2
         {4, 4, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '278. ID_CA_ACTION
         {100, 100, 0, 350, 1, 10, 0, 0, 0, 0, 0, 0}, '279. ID_CA_THRESHOLD
         {30, 30, 5, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '280. ID_CA_DELAY
-        {0, 0, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '281. ID_PH_TIMER
+        {1, 1, 1, 900, 1, 1, 0, 0, 0, 0, 0, 0}, '281. ID_PH_TIMER
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '282. ID_PH_TEMP_EN
         {60, 60, 10, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '283. ID_PH_TEMP_VALUE
         {0, 0, 0, 7, 1, 1, 0, 0, 0, 0, 0, 0}, '284. ID_ENGINE_TYPE
@@ -703,7 +703,7 @@ Partial Module M_SGC110__R2
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '294. ID_STOP_ENG_CMD_ECU
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '295. ID_COMM_FAILURE_ALARM_ACTION
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '296. ID_COMM_FAILURE_ACTIVATION
-        {0, 0, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '297. ID_COMM_FAILURE_ACTIVATION_DELAY
+        {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '297. ID_COMM_FAILURE_ACTIVATION_DELAY
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '298. ID_CAN_AMBER_LAMP_ACTION
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '299. ID_CAN_AMBER_LAMP_ACTIVATION
         {0, 0, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '300. ID_CAN_AMBER_LAMP_ACTIVATION_DELAY
@@ -717,9 +717,9 @@ Partial Module M_SGC110__R2
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '308. ID_CAN_PROTECT_LAMP_ACTIVATION
         {0, 0, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '309. ID_CAN_PROTECT_LAMP_ACTIVATION_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '310. ID_LOP_RES_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '311. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '311. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '312. ID_LOP_RES_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '313. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '313. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '314. ID_ENG_TEMP_SHUTDOWN_EN
         {27, 27, 27, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '315. ID_ENG_TEMP_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '316. ID_ENG_TEMP_WARNING_EN
@@ -734,9 +734,9 @@ Partial Module M_SGC110__R2
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '325. ID_EGOV_DIR
         {50, 50, 50, 5000, 10, 1, 0, 0, 0, 0, 0, 0}, '326. ID_EGOV_CRANK_BOOST
         {0, 0, 0, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '327. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {1, 1, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '328. ID_EGOV_INIT_LOW_SPEED
+        {500, 500, 500, 1800, 1, 1, 0, 0, 0, 0, 0, 0}, '328. ID_EGOV_INIT_LOW_SPEED
         {1600, 1600, 20, 2800, 1, 1, 0, 0, 0, 0, 0, 0}, '329. ID_EGOV_RPM_PID_ON
-        {1600, 1600, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '330. ID_EGOV_RAMP_UP_TIME
+        {180, 180, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '330. ID_EGOV_RAMP_UP_TIME
         {60, 60, 1, 180, 1, 1, 0, 0, 0, 0, 0, 0}, '331. ID_EGOV_PID_ON_TIME
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '332. ID_EGOV_SET_POINT_SELECTION
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '333. ID_EGOV_PERCENT_DROOP

@@ -29,13 +29,13 @@ Partial Module M_SGC421__R2
         {15, 15, 0, 9999, 1, 1, 0, 0, 0, 0, 0, 0}, '18. ID_CYCLIC_DG_ON_TIME
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '19. ID_SCHEDULER_EN_1
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '20. ID_SCHEDULER_OCCR_1
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '21. ID_SCHEDULER_START_DAY_1
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '22. ID_SCHEDULER_START_TIME_1
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '23. ID_SCHEDULER_DG_ON_TIME_1
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '24. ID_SCHEDULER_LOAD_EN_1
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '25. ID_SCHEDULER_EN_2
         {0, 0, 0, 2, 1, 1, 0, 0, 0, 0, 0, 0}, '26. ID_SCHEDULER_OCCR_2
-        {0, 0, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
+        {1, 1, 1, 31, 1, 1, 0, 0, 0, 0, 0, 0}, '27. ID_SCHEDULER_START_DAY_2
         {1200, 1200, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '28. ID_SCHEDULER_START_TIME_2
         {5, 5, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '29. ID_SCHEDULER_DG_ON_TIME_2
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '30. ID_SCHEDULER_LOAD_EN_2
@@ -184,9 +184,9 @@ Partial Module M_SGC421__R2
         {1, 1, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '173. ID_DIG_IN_M_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '174. ID_ANLG_S1_THRESHOLD_TYPE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '175. ID_ANLG_S1_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '176. ID_ANLG_S1_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '176. ID_ANLG_S1_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '177. ID_ANLG_S1_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '178. ID_ANLG_S1_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '178. ID_ANLG_S1_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '179. ID_ANLG_S1_OC_EN
         {60, 60, 25, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '180. ID_ANLG_SHELT_TEMP_THRESHOLD
         {5, 5, 1, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '181. ID_ANLG_SHELT_TEMP_HYSTERESIS
@@ -220,9 +220,9 @@ Partial Module M_SGC421__R2
         {1, 1, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '209. ID_DIG_IN_N_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '210. ID_ANLG_S2_THRESHOLD_TYPE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '211. ID_ANLG_S2_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '212. ID_ANLG_S2_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '212. ID_ANLG_S2_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '213. ID_ANLG_S2_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '214. ID_ANLG_S2_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '214. ID_ANLG_S2_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '215. ID_ANLG_S2_OC_EN
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '216. ID_SENS_S2_R1
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '217. ID_SENS_S2_V1
@@ -252,9 +252,9 @@ Partial Module M_SGC421__R2
         {1, 1, 0, 100, 1, 1, 0, 0, 0, 0, 0, 0}, '241. ID_DIG_IN_O_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '242. ID_ANLG_S3_THRESHOLD_TYPE
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '243. ID_ANLG_S3_CURR_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '244. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '244. ID_ANLG_S3_CURR_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '245. ID_ANLG_S3_CURR_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '246. ID_ANLG_S3_CURR_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '246. ID_ANLG_S3_CURR_WARNING_THRESHOLD
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '247. ID_ANLG_S3_CURR_OC_EN
         {4, 4, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '248. ID_SENS_S3_I1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '249. ID_SENS_S3_V1
@@ -390,7 +390,7 @@ Partial Module M_SGC421__R2
         {5, 5, 5, 200, 1, 1, 0, 0, 0, 0, 0, 0}, '379. ID_LM_UNBALANCE_TH
         {1, 1, 1, 600, 1, 1, 0, 0, 0, 0, 0, 0}, '380. ID_LM_UNBALANCE_DELAY
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '381. ID_LM_EXT_OVLD_TRIP_EN
-        {10, 10, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '382. ID_LM_EXT_OVLD_TRIP_THRESH
+        {50, 50, 50, 150, 1, 1, 0, 0, 0, 0, 0, 0}, '382. ID_LM_EXT_OVLD_TRIP_THRESH
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '383. ID_MAINS_MON_ON
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '384. ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '385. ID_MAINS_PHASE_ROT_EN
@@ -418,7 +418,7 @@ Partial Module M_SGC421__R2
         {20, 20, 10, 70, 1, 1, 0, 0, 0, 0, 0, 0}, '407. ID_START_DISCONN_FREQ
         {600, 600, 150, 4000, 1, 1, 0, 0, 0, 0, 0, 0}, '408. ID_START_DISCONN_RPM
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '409. ID_START_USE_CA_VOLT
-        {500, 500, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '410. ID_START_CA_THRESHOLD
+        {300, 300, 50, 300, 1, 10, 0, 0, 0, 0, 0, 0}, '410. ID_START_CA_THRESHOLD
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '411. ID_USE_MPU
         {110, 110, 1, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '412. ID_MPU_TEETH
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '413. ID_US_EN
@@ -452,7 +452,7 @@ Partial Module M_SGC421__R2
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '441. ID_STOP_ENG_CMD_ECU
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '442. ID_COMM_FAILURE_ALARM_ACTION
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '443. ID_COMM_FAILURE_ACTIVATION
-        {0, 0, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '444. ID_COMM_FAILURE_ACTIVATION_DELAY
+        {1, 1, 1, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '444. ID_COMM_FAILURE_ACTIVATION_DELAY
         {0, 0, 0, 4, 1, 1, 0, 0, 0, 0, 0, 0}, '445. ID_CAN_AMBER_LAMP_ACTION
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '446. ID_CAN_AMBER_LAMP_ACTIVATION
         {0, 0, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '447. ID_CAN_AMBER_LAMP_ACTIVATION_DELAY
@@ -466,9 +466,9 @@ Partial Module M_SGC421__R2
         {0, 0, 0, 3, 1, 1, 0, 0, 0, 0, 0, 0}, '455. ID_CAN_PROTECT_LAMP_ACTIVATION
         {0, 0, 0, 60, 1, 1, 0, 0, 0, 0, 0, 0}, '456. ID_CAN_PROTECT_LAMP_ACTIVATION_DELAY
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '457. ID_LOP_RES_SHUTDOWN_EN
-        {200, 200, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '458. ID_LOP_RES_SHUTDOWN_THRESHOLD
+        {98, 98, 0, 98, 1, 10, 0, 0, 0, 0, 0, 0}, '458. ID_LOP_RES_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '459. ID_LOP_RES_WARNING_EN
-        {300, 300, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '460. ID_LOP_RES_WARNING_THRESHOLD
+        {100, 100, 2, 100, 1, 10, 0, 0, 0, 0, 0, 0}, '460. ID_LOP_RES_WARNING_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '461. ID_ENG_TEMP_SHUTDOWN_EN
         {27, 27, 27, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '462. ID_ENG_TEMP_SHUTDOWN_THRESHOLD
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '463. ID_ENG_TEMP_WARNING_EN
@@ -482,14 +482,14 @@ Partial Module M_SGC421__R2
         {4, 4, 1, 10, 1, 1, 0, 0, 0, 0, 0, 0}, '471. ID_EGOV_ACT_SPEED
         {1, 1, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '472. ID_EGOV_DIR
         {0, 0, 0, 1, 1, 1, 0, 0, 0, 0, 0, 0}, '473. ID_EGOV_GOV_MODE
-        {0, 0, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '474. ID_EGOV_RPM_RECOVERY
+        {600, 600, 600, 3000, 10, 1, 0, 0, 0, 0, 0, 0}, '474. ID_EGOV_RPM_RECOVERY
         {0, 0, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '475. ID_EGOV_VLT_LOW_RECOVERY
         {0, 0, 0, 100, 10, 1, 0, 0, 0, 0, 0, 0}, '476. ID_EGOV_LOW_LOAD_LIMIT_ENTRY
         {0, 0, 0, 100, 10, 1, 0, 0, 0, 0, 0, 0}, '477. ID_EGOV_LOW_LOAD_LIMIT_EXIT
-        {0, 0, 10, 300, 15, 1, 0, 0, 0, 0, 0, 0}, '478. ID_EGOV_RECOVERY_TIME
+        {10, 10, 10, 300, 15, 1, 0, 0, 0, 0, 0, 0}, '478. ID_EGOV_RECOVERY_TIME
         {0, 0, 0, 300, 1, 1, 0, 0, 0, 0, 0, 0}, '479. ID_EGOV_VLT_LOW_SATURATION
-        {0, 0, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '480. ID_EGOV_RPM_LIMIT_UP
-        {0, 0, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '481. ID_EGOV_RPM_LIMIT_DOWN
+        {1, 1, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '480. ID_EGOV_RPM_LIMIT_UP
+        {1, 1, 1, 50, 1, 1, 0, 0, 0, 0, 0, 0}, '481. ID_EGOV_RPM_LIMIT_DOWN
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '482. ID_EGOV_RPM_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '483. ID_EGOV_LOAD_L1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '484. ID_EGOV_RPM_R2
