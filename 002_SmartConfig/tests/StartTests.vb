@@ -1,0 +1,107 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' What a start with a picked model reads: the device map and capabilities of its series, and the
+''' event log of a connected controller (the stand-in, stubs/ControllerStandIn) read at the map's
+''' address into the event-log window's rows.
+''' </summary>
+Public Class StartTests
+
+    ''' <summary>Reads the device map as Initialise_Controls and FlashDataToDevice do.</summary>
+    Private Shared Function ReadMap(ByVal parameterSet As String, ByVal caption As String) As Boolean
+        F.frmMain.Parameter_set = parameterSet
+        F.frmMain.tsslVersion.Text = caption
+        frmMain.ProductProperties = New ProductProperties With {.DeviceName = caption, .ParameterSet = parameterSet}
+        Return ReadProductProperties.ReadProductAttributeFile()
+    End Function
+
+    <Fact>
+    Public Sub A1XModelReadsItsAddressesAndCapabilities()
+        Ui.Run(Sub()
+                   ' GC1031_DeviceMap.xml, revision R7, and GC1031 revision 7 of 1XSeries_ProductConfig.xml.
+                   Assert.True(ReadMap("GC1031_R7", "GC1031 (R7.0)"))
+                   Assert.Equal("GC1031_R7", ReadProductProperties.parameterSet)
+                   Assert.Equal(&H8000, ReadProductProperties.firmwareStartAddress)
+                   Assert.Equal(&H10000400, ReadProductProperties.integerParamsStartAddress)
+                   Assert.Equal(&H10003800, ReadProductProperties.auxStringParamsStartAddress)
+                   Assert.Equal(32, ReadProductProperties.auxStringParamLengthPerString)
+                   Assert.Equal(&H3EC00, ReadProductProperties.eventLogStartAddress)
+                   Assert.Equal(100, ReadProductProperties.eventLogNumberOfEvents)
+                   ' Only the newer sets read the profile maximums (children 12 and 13).
+                   Assert.Equal(400, ReadProductProperties.GUIMaxIntegerParamsPerProfile)
+                   Assert.Equal(1, frmMain.ProductProperties.RTC)
+                   Assert.Equal("ParameterSet_GC1031_R7", frmMain.ProductProperties.FileName)
+
+                   ' A revision the map does not hold fails the read.
+                   Assert.False(ReadMap("GC1031_R7", "GC1031 (R9.0)"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A2XModelReadsItsAddressesAndCapabilities()
+        Ui.Run(Sub()
+                   ' GC2100_DeviceMap.xml, revision R2, and GC2100 revision 2 of 2XSeries_ProductConfig.xml.
+                   Assert.True(ReadMap("GC2X_R1", "GC2100 (R2.0)"))
+                   Assert.Equal("GC2X_R1", ReadProductProperties.parameterSet)
+                   Assert.Equal(&H10000800, ReadProductProperties.integerParamsStartAddress)
+                   Assert.Equal(&H10008400, ReadProductProperties.auxStringParamsStartAddress)
+                   Assert.Equal(20, ReadProductProperties.auxStringParamLengthPerString)
+                   Assert.Equal(10, ReadProductProperties.eventLogLengthPerEvent)
+                   Assert.Equal(1, frmMain.ProductProperties.MPUSupport)
+                   Assert.Equal("ParameterSet_GC2100_R2", frmMain.ProductProperties.FileName)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EventLogOfTheConnectedControllerBecomesRows()
+        Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim before = Environment.GetEnvironmentVariable("CONTROLLER_STANDIN_DIR")
+        Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir)
+        ' A GC2100 (R2.0) holding five 10-byte records at the event-log address of its device map.
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 --product 21:0 --revision 2 --events 5 --event-address 3EC00 --event-layout gc10",
+            Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
+        Dim standIn = Process.Start(start)
+        standIn.BeginOutputReadLine()
+        Try
+            For i = 1 To 100
+                If IO.Directory.GetFiles(dir, "*.device").Length > 0 Then Exit For
+                Thread.Sleep(100)
+            Next
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel("GC2X_R1", "GC2100 (R2.0)")
+                       ' The program's polling finds the controller, then connects to it.
+                       Dim tick = GetType(frmMain).GetMethod("PollingTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                       main.f_detect_device = True
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       Assert.True(main.f_gcu_connected)
+
+                       main.ReadEventLogToolStripMenuItem.PerformClick()
+                       Dim rows = frmEventLog.data.Tables(0).Rows
+                       ' One row per slot of the map's 100, newest record first; empty slots read "No Alarm".
+                       Assert.Equal(100, rows.Count)
+                       Assert.Equal({"1", "Over Speed", myDefinitions.Event_Type(0), New DateTime(2026, 1, 2, 12, 52, 0).ToString(), "6  hrs 20  min"}, rows(0).ItemArray)
+                       Assert.Equal({"5", "Low Oil Pressure", myDefinitions.Event_Type(0), New DateTime(2026, 1, 1, 8, 0, 0).ToString(), "0  hrs 0  min"}, rows(4).ItemArray)
+                       Assert.Equal({"6", "No Alarm", "NA", "NA", "NA"}, rows(5).ItemArray)
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       frmMain.com1.Close()
+                       F.frmMain.f_detect_device = False
+                       F.frmMain.f_gcu_present = False
+                       F.frmMain.f_gcu_connected = False
+                   End Sub)
+            standIn.Kill()
+            standIn.WaitForExit()
+            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", before)
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+End Class
