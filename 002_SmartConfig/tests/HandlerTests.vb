@@ -52,7 +52,7 @@ Public Class HandlerTests
     End Sub
 
     <Theory>
-    <InlineData("GC1031_R7", "GC1031 (R7.0)", "tsGovernor", "trActSpeed1", 7, "udActSpeed1", 7, 290, 7)>
+    <InlineData("EG1299_R2", "EG1299 (R2.0)", "tsGovernor", "trGenGSTrigger", 25, "udGenGSTrigger", 2.5, 116, 25)>
     <InlineData("GC1100_R6", "GC1100 (R6.0)", "tsEngine", "trCAFailTh", 35, "udCAFailTh", 3.5, 293, 35)>
     <InlineData("GC1100_R6", "GC1100 (R6.0)", "tsTimers", "trTestMode", 7, "udTestMode", 7, 209, 7)>
     <InlineData("GC1100_R6", "GC1100 (R6.0)", "tsGenerator", "trLoadVolt", 230, "udLoadVolt", 230, 213, 230)>
