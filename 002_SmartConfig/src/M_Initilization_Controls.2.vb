@@ -66,6 +66,10 @@ Partial Module M_Initilization_Controls
             frmModule.mtServerPh.Text = "0000000000"
             frmModule.mtDealerPh.Text = "0000000000"
             frmModule.mtOwnerPh.Text = "0000000000"
+            ' Sets 12 and 18 save the 13-digit fields (the ones their GSM mode shows).
+            frmModule.mtServerPhInt.Text = "0000000000000"
+            frmModule.mtDealerPhInt.Text = "0000000000000"
+            frmModule.mtOwnerPhInt.Text = "0000000000000"
             frmModule.udMBSlave.Text = "2"
             frmModule.cbMBBaudrate.SelectedItem = "9600"
             frmModule.mtEngNo.Mask = ("AAAAAAAAAAAA")

@@ -430,7 +430,8 @@ Partial Public Class frmGenerator
     ''' waits for it.
     ''' </summary>
     Private Sub cbACSys_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbACSys.SelectedIndexChanged
-
+        ' Mono clears the selection (and raises this) when SelectedItem is set to a text the list lacks; .NET keeps it.
+        If Me.cbACSys.SelectedItem Is Nothing Then Exit Sub
         If (Me.cbACSys.SelectedItem.ToString.Equals("3 Ph 4 Wire") Or Me.cbACSys.SelectedItem.ToString.Equals("3 Phase") Or Me.cbACSys.SelectedItem.ToString.Equals("Three Phase 4 Wire")) And Me.cbACSys.Enabled Then
             ' Only these parameter sets show phase-to-phase voltage units on a three-phase system.
             ' All others keep phase-to-neutral.

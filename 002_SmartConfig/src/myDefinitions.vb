@@ -166,7 +166,7 @@ Public Module myDefinitions
 
 #Region "Governor"
     Public Direction() As String = {"Clockwise", "Anti clockwise"}
-    Public Actuator_Mode() As String = {"PID", "As Start/Stop Device"}
+    Public Actuator_Mode() As String = {"As E-Governor", "As Start / Stop Device"}
     Public PIDGoverningModes() As String = {"PID isochronous", "PID paralleling", "PID droop"}
     Public Gov_Modes_Universal() As String = {"Universal isochronous", "Universal paralleling", "Universal droop"}
     Public Gov_Modes() As String = PIDGoverningModes.Concat(Gov_Modes_Universal).ToArray()
