@@ -105,7 +105,7 @@ Public Module myDefinitions
     Public Sensor_Selection22() As String = {"Not used", "Digital Input L", "Engine Coolant Temperature Sensor"}
     Public Sensor_Selection23() As String = {"Not used", "Digital Input H", "Fuel Level Sensor", "Fuel Lvl 0-5V Sensor"}
     Public Sensor_Selection26() As String = {"Not used", "Digital Input J", "Lube Oil Pressure"}
-    Public Sensor_Selection27() As String = {"Not used", "Digital Input O", "S3 Sensor", "Lube Oil Pressure"}
+    Public Sensor_Selection27() As String = {"Not used", "Digital Input O", "S3 Sensor", "Lube Oil Pressure", "0-5V Sensor"}
     Public Sensor_Selection28() As String = {"Not used", "Digital Input P", "S4 Sensor (4-20 mA LOP)", "0-5V Sensor"}
     Public Sensor_Selection29() As String = {"Not used", "Digital Input M", "S1 Sensor", "Shelter Temperature Sensor"}
     Public Sensor_Selection30() As String = {"Not used", "Digital Input M", "Shelter Temperature Sensor"}
