@@ -278,9 +278,9 @@ Partial Module M_GC1100_R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '261. ID_EGOV_DIR
         {50, 50, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '262. ID_EGOV_CRANK_BOOST
         {100, 100, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '263. ID_EGOV_INIT_LOW_SPEED_DELAY
-        {25, 25, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '264. ID_EGOV_INIT_LOW_SPEED
+        {500, 500, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '264. ID_EGOV_INIT_LOW_SPEED
         {1600, 1600, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '265. ID_EGOV_RPM_PID_ON
-        {1600, 1600, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '266. ID_EGOV_RAMP_UP_TIME
+        {180, 180, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '266. ID_EGOV_RAMP_UP_TIME
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '267. ID_EGOV_SET_POINT_SELECTION
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '268. ID_EGOV_PERCENT_DROOP
         {1500, 1500, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0}, '269. ID_EGOV_GEN_SET_SPEED
