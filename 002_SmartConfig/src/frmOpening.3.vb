@@ -636,6 +636,7 @@ Partial Public Class frmOpening
                 frmMain.Parameter_set = "AT1000_R1"
                 ' The AT1000 form is shown before this form closes and the main window hides, so a
                 ' visible window exists throughout the switch.
+                frmMain.PollingTimer.Stop()
                 Dim frm As New ATS.UI.MainForm(frmMain.tsslVersion.Text)
                 frm.Show()
                 Me.Close()
