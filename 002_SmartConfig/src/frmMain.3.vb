@@ -91,7 +91,7 @@ Partial Public Class frmMain
                         Case "GC2X_R1", "GC2X_R2", "GC2X_R3", "GC2X_R4", "GC500_R2", _
                             "GC1X_R1", "GC700_R1", "GC701_R1", "GC1200_R6", "GC600_R1", "GC500_R3", "EG1299_R2", "GC1031_R1", "GC1031_R2", "GC1031_R3", "GC1031_R4", "GC1031_R5", "GC1031_R6", "GC1031_R7", "GC1100_R6", _
                             "GC1111_R1", "GC1111_R2", "GC1211_R6", "GC1211_R7", "GC1211_R8", "GC2111_R2", "GC2111_R3", "GC2111_R4", "GC2111_R5", "GC2111_R6", "GC2112_R40", "GC2113_R1", "GC711_R2", "GC611_R2", "152", "184", _
-                            "124", "88", "23", "20", "GC1203_R3", "GC1213_R1", "GC1204_R1", "SGC110_R2", "SGC421_R2", "SGC120_R2", "SGC110_R3", "SGC120_R3", "SGC421_R3"
+                            "124", "88", "23", "20", "GC811_R1", "GC1203_R3", "GC1213_R1", "GC1204_R1", "SGC110_R2", "SGC421_R2", "SGC120_R2", "SGC110_R3", "SGC120_R3", "SGC421_R3"
 
                             ' the conditions for selecting Initialise_Controls before ReadParameters are satisfied in SGC
                             Call Initialise_Controls()

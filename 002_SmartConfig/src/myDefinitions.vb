@@ -53,9 +53,9 @@ Public Module myDefinitions
     End Property
 
     ''' <summary>Names of the auxiliary inputs, 20 characters each, as they are sent to the controller.</summary>
-    Public Aux_Inputs_Strings() As String = Enumerable.Repeat(Space(20), 22).ToArray()
+    Public Aux_Inputs_Strings() As Object = Enumerable.Repeat(Of Object)(Space(20), 22).ToArray()
     ''' <summary>Names of the auxiliary inputs, 32 characters each, for the sets with longer names.</summary>
-    Public Aux_Inputs_Strings32() As String = Enumerable.Repeat(Space(32), 22).ToArray()
+    Public Aux_Inputs_Strings32() As Object = Enumerable.Repeat(Of Object)(Space(32), 22).ToArray()
 
 #Region "Digital input sources"
     Public Source() As String = {"Not used", "User configured", "Low fuel level switch", "Oil pressure switch", "High temp switch",
