@@ -1,0 +1,61 @@
+Imports System.IO
+
+''' <summary>
+''' New configuration, a value changed on two screens, saved through frmMain.SaveFile and opened
+''' as frmMain.OpenFile opens it: the model is set up again (CreateNewFile) before the file is read.
+''' </summary>
+Public Class ModelRoundTripTests
+
+    Private Shared Function OneStepOff(ByVal ud As NumericUpDown) As Decimal
+        Return If(ud.Value + ud.Increment <= ud.Maximum, ud.Value + ud.Increment, ud.Value - ud.Increment)
+    End Function
+
+    Private Shared Sub SaveAndOpen(ByVal parameterSet As String, ByVal caption As String, ByVal xml As Boolean,
+                                   ByVal a As Func(Of NumericUpDown), ByVal b As Func(Of NumericUpDown))
+        Dim file = Path.Combine(Path.GetTempPath(), "smartconfig-model-" & Guid.NewGuid().ToString("N") & ".smc")
+        Try
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel(parameterSet, caption)
+                       Dim oa = a().Value, ob = b().Value
+                       Dim va = OneStepOff(a()), vb = OneStepOff(b())
+                       a().Value = va
+                       b().Value = vb
+                       main.filename = file
+                       main.f_new_file = False
+                       main.SaveFile()
+                       Assert.True(IO.File.Exists(file), "not saved: " & String.Join(vbLf, Ui.Closed))
+
+                       Ui.Closed.Clear()
+                       main.CreateNewFile()
+                       Assert.Empty(Ui.Closed)
+                       a().Value = oa
+                       b().Value = ob
+                       If xml Then
+                           Assert.True(ReadWriteConfiguration.ReadParameters(file))
+                           Assert.True(MyFunctions.InitialiseControlsFromXMLFile())
+                       Else
+                           F.frmOpening.f_first_open = False
+                           Assert.True(MyFunctions.GenerateDataTable(True, file))
+                           Assert.True(main.InitialiseControlsFromFile())
+                       End If
+                       Assert.Equal(va, a().Value)
+                       Assert.Equal(vb, b().Value)
+                   End Sub)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    ''' <summary>GC1200 R1 saves its 13-digit phone fields and sets its screens up a second time.</summary>
+    <Fact>
+    Public Sub GC1200_R1FileOpensAfterTheModelIsSetUpAgain()
+        SaveAndOpen("12", "GC1200 (R1.0)", False, Function() F.frmModule.udContrast, Function() F.frmEngine.udDisOilTh)
+    End Sub
+
+    ''' <summary>GC1031 R2, a model only a controller or a file leads to, takes its table from the device map.</summary>
+    <Fact>
+    Public Sub GC1031_R2FileOpensWithTheSavedValues()
+        SaveAndOpen("GC1031_R2", "GC1031 (R2.0)", True, Function() F.frmModule.udContrast, Function() F.frmEngine.udOSShutDelay)
+    End Sub
+
+End Class
