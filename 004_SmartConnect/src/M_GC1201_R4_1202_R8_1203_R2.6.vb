@@ -135,6 +135,7 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
                 .udOCTh.Value = Parameter_array_103(174, 0) / Parameter_array_103(174, 5)
                 .udOCDelay.Value = Parameter_array_103(175, 0) / Parameter_array_103(175, 5)
                 .cbOCAction.SelectedItem = GetStringFromInteger(Parameter_array_103(176, 0), 24) ' enumerated value
+                .cbCTLoc.SelectedItem = GetStringFromInteger(Parameter_array_103(177, 0), 32)
                 .udGenRate.Value = Parameter_array_103(178, 0) / Parameter_array_103(178, 5)
                 .udLoadMonTh.Value = Parameter_array_103(179, 0) / Parameter_array_103(179, 5)
                 .udOLDelay.Value = Parameter_array_103(180, 0) / Parameter_array_103(180, 5)

@@ -50,6 +50,7 @@ Public Class RoundTripTests
         Ui.Run(Sub()
                    Dim main = Ui.Handover(key)
                    Assert.Equal(parameterSet, frmMain.Parameter_set)
+                   Assert.True(MyFunctions.SetFinalizeConfigurations(), "the handed-over screens do not finalise")
                    Dim defaults = frmMain.DataSet_string.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) r(3).ToString()).ToList()
                    ChangeScreens(main)
                    Ui.Closed.Clear()
@@ -60,6 +61,8 @@ Public Class RoundTripTests
                    Dim savedArray = CType(SetArray(parameterSet).Clone(), Integer(,))
                    Assert.True(saved.Where(Function(v, i) v <> defaults(i)).Count() > 20, "screens changed too few rows")
 
+                   ' Off the saved values again, so that only what the open sets comes back.
+                   ChangeScreens(main)
                    main.CreateNewFile()
                    main.OpenFile(file)
                    Ui.NoMessages()
