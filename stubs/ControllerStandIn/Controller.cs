@@ -211,7 +211,7 @@ namespace ControllerStandIn
             r[25] = (byte)options.FirmwareVersion;
             Array.Copy(firmwareStamp, 0, r, 26, 10);       // checksum 26..27, date 28..35
             Array.Copy(configurationStamp, 0, r, 36, 2);   // CFGZ checksum
-            r[38] = r[39] = 1;                             // language, icons and strings written
+            r[38] = 2; r[39] = 6;                          // language set 1, icons and strings written
             r[40] = (byte)options.Series[0];
             r[41] = (byte)options.Series[1];
             r[42] = (byte)options.ParameterSetRevision;
