@@ -134,6 +134,19 @@ namespace Cyberex.Tests
         }
 
         [Fact]
+        public void GsmPage_LeftWithAMobileNumberThatDoesNotFit_KeepsTheHeldNumber()
+        {
+            MainFormController.gsm.MobileNumber = new PropertyModel("", "", 12345, "");
+            GSM gsm = new GSM { AccessLevel = 1 };
+            Control<TextBox>(gsm, "txtMobileNumber").Text = "9876543210";
+
+            Leave(gsm, "GSM_Leave");
+
+            Assert.Equal(12345, new GSM().MobileNumber);
+            Assert.Equal(1, MainFormController.gsm.AccessLevel.PropertyValue);
+        }
+
+        [Fact]
         public void Summary_ListsEveryParameterWithItsShownValue()
         {
             SummaryView summary = new SummaryView();

@@ -44,21 +44,28 @@ namespace Cyberex.Controller
         }
 
         /// <summary>
-        /// Copies the page's values into the held GSMModel.
+        /// Copies the page's values into the held GSMModel; a box whose text is not a number that
+        /// fits keeps the value held before.
         /// </summary>
         public void SaveData(object sender, EventArgs e)
         {
             GSMModel gsm = MainFormController.gsm;
             gsm.EnableGSMCommunication = new PropertyModel("", "", Convert.ToInt32(view.EnableGSMCommunication), "");
-            gsm.MobileNumber = new PropertyModel("", "", view.MobileNumber, "");
+            gsm.MobileNumber = Read(() => view.MobileNumber, gsm.MobileNumber);
             gsm.AccessLevel = new PropertyModel("", "", view.AccessLevel, "");
             gsm.EnableSMSAlarm = new PropertyModel("", "", Convert.ToInt32(view.EnableSMSAlarm), "");
-            gsm.MessageCentreNumber = new PropertyModel("", "", view.MessageCentreNumber, "");
-            gsm.SimPin = new PropertyModel("", "", view.SimPin, "");
-            gsm.IMEINumber = new PropertyModel("", "", view.IMEINumber, "");
+            gsm.MessageCentreNumber = Read(() => view.MessageCentreNumber, gsm.MessageCentreNumber);
+            gsm.SimPin = Read(() => view.SimPin, gsm.SimPin);
+            gsm.IMEINumber = Read(() => view.IMEINumber, gsm.IMEINumber);
             gsm.ServiceProvider = new PropertyModel("", "", 0, view.ServiceProvider);
-            gsm.ModemLocationLatitute = new PropertyModel("", "", view.ModemLocationLatitude, "");
-            gsm.ModemLocationLongitude = new PropertyModel("", "", view.ModemLocationLongitude, "");
+            gsm.ModemLocationLatitute = Read(() => view.ModemLocationLatitude, gsm.ModemLocationLatitute);
+            gsm.ModemLocationLongitude = Read(() => view.ModemLocationLongitude, gsm.ModemLocationLongitude);
+        }
+
+        private static PropertyModel Read(Func<int> box, PropertyModel held)
+        {
+            try { return new PropertyModel("", "", box(), ""); }
+            catch (Exception ex) when (ex is FormatException || ex is OverflowException) { return held; }
         }
     }
 }
