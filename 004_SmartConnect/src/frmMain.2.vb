@@ -282,7 +282,7 @@ Partial Public Class frmMain
                 Me.SaveToolStripButton.Enabled = False
             Else 'new configuration file
                 MyFunctions.InitialiseDataTable()
-                Call Initialise_Controls()
+                Call InitialiseControlsFromFile()
                 Me.f_save_changes = False
             End If
         End If

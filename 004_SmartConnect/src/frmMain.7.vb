@@ -18,7 +18,7 @@ Partial Public Class frmMain
         ' The table is rebuilt with the set's default rows before the controls are filled from it.
         MyFunctions.InitialiseDataTable()
 
-        Initialise_Controls()
+        InitialiseControlsFromFile()
 
         Me.Text = My.Application.Info.Title
         filename = Nothing
@@ -91,8 +91,8 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Common set-up of the screens for the selected parameter set. It makes product select live,
-    ''' fills the Module lists from the string tables and, for a new configuration, shows the set's
-    ''' default values.
+    ''' fills the Module lists from the string tables and, for a new configuration, reads the set's
+    ''' default values (InitialiseControlsFromFile shows them).
     ''' </summary>
     Sub Initialise_Controls()
         f_ProdAssign_complete = True
@@ -135,23 +135,18 @@ Partial Public Class frmMain
         lbMain.Controls.Add(frmStart)
 
         If f_new_file Then
-            ' The default rows just built by InitialiseDataTable are read into the set's array and
-            ' shown. Set 101 has no reader for its own default rows, so its array defaults are shown.
+            ' The default rows just built by InitialiseDataTable are read into the set's array, which
+            ' InitialiseControlsFromFile then shows. Set 101 has no reader for its own default rows, so
+            ' its array defaults are shown.
             Select Case Parameter_set
                 Case 10, 102
                     MyFunctions.ReadFromFile_1_0()
-                    InitialiseControlsFromFile_1_0()
-                Case 101
-                    InitialiseControlsFromFile_1_01()
                 Case 11, 112
                     MyFunctions.ReadFromFile_1_1()
-                    InitialiseControlsFromFile_1_1()
                 Case 103
                     M_GC1201_R4_1202_R8_1203_R2.ReadFromFile_103()
-                    M_GC1201_R4_1202_R8_1203_R2.InitialiseControlsFromFile_103()
                 Case 113
                     M_GC1211_R5_1212_R3vb.ReadFromFile_GC1212_GC1211()
-                    M_GC1211_R5_1212_R3vb.InitialiseControlsFromFile_GC1212_GC1211()
             End Select
         End If
     End Sub

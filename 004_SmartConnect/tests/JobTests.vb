@@ -52,6 +52,19 @@ Public Class JobTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EditOfAHandedOverConfigurationIsAChange()
+        Ui.Run(Sub()
+                   ' The screens' flags as at a start before any file was opened.
+                   F.frmMains.f_frmMains_init_complete = False
+                   Dim main = Ui.Handover("GC1201 (R4.0)/GC1202 (R8.0)/GC1203 (R2.0)")
+                   F.frmMains.udOVTrip.Value += 1
+                   Assert.Equal(CInt(F.frmMains.udOVTrip.Value), F.frmMains.trOVTrip.Value)
+                   Assert.True(main.f_save_changes)
+                   Ui.NoMessages()
+               End Sub)
+    End Sub
+
     <Theory>
     <InlineData("GC1211/12")>
     <InlineData("GC1201/02/03")>
