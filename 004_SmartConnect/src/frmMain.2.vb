@@ -217,6 +217,11 @@ Partial Public Class frmMain
         Me.Show()
 
         selectedDevice = CallingClass.deviceName
+        ' Started alone with a file argument, the file is opened as a path SmartConfig hands over.
+        If selectedDevice Is Nothing And Environment.GetCommandLineArgs.Length > 1 Then
+            CallingClass.path = Environment.GetCommandLineArgs(1)
+            selectedDevice = ""
+        End If
 
         If selectedDevice IsNot Nothing Then
             NewProductSelected()

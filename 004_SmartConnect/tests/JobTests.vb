@@ -91,6 +91,31 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub FileOnTheCommandLineOpensWithItsModel()
+        ' The program's first argument (the test host's) names the file, relative to the host's folder.
+        Dim file = Environment.GetCommandLineArgs()(1)
+        Assert.False(IO.File.Exists(file))
+        Ui.Run(Sub()
+                   Try
+                       Dim main = Ui.Handover("GC1211 (R5.0)")
+                       F.Module1.udContrast.Value = 70
+                       main.filename = file
+                       main.f_new_file = False
+                       main.SaveDataToFile(False)
+                       F.Module1.udContrast.Value = 30
+                       ' Started alone: no model handed over.
+                       frmMain.Parameter_set = 0
+                       Ui.Handover(Nothing, "")
+                       Ui.NoMessages()
+                       Assert.Equal(113, frmMain.Parameter_set)
+                       Assert.Equal(70D, F.Module1.udContrast.Value)
+                   Finally
+                       IO.File.Delete(file)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintPageDrawsTheConfiguration()
         Ui.Run(Sub()
                    Dim main = Ui.Handover("GC1211/12")
