@@ -217,6 +217,11 @@ Partial Public Class frmMain
         Me.Show()
 
         selectedDevice = CallingClass.deviceName
+        ' Started alone with a file argument, the file is opened as a path SmartConfig hands over.
+        If selectedDevice Is Nothing And Environment.GetCommandLineArgs.Length > 1 Then
+            CallingClass.path = Environment.GetCommandLineArgs(1)
+            selectedDevice = ""
+        End If
 
         If selectedDevice IsNot Nothing Then
             NewProductSelected()
@@ -282,7 +287,7 @@ Partial Public Class frmMain
                 Me.SaveToolStripButton.Enabled = False
             Else 'new configuration file
                 MyFunctions.InitialiseDataTable()
-                Call Initialise_Controls()
+                Call InitialiseControlsFromFile()
                 Me.f_save_changes = False
             End If
         End If

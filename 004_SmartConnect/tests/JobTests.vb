@@ -52,6 +52,19 @@ Public Class JobTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EditOfAHandedOverConfigurationIsAChange()
+        Ui.Run(Sub()
+                   ' The screens' flags as at a start before any file was opened.
+                   F.frmMains.f_frmMains_init_complete = False
+                   Dim main = Ui.Handover("GC1201 (R4.0)/GC1202 (R8.0)/GC1203 (R2.0)")
+                   F.frmMains.udOVTrip.Value += 1
+                   Assert.Equal(CInt(F.frmMains.udOVTrip.Value), F.frmMains.trOVTrip.Value)
+                   Assert.True(main.f_save_changes)
+                   Ui.NoMessages()
+               End Sub)
+    End Sub
+
     <Theory>
     <InlineData("GC1211/12")>
     <InlineData("GC1201/02/03")>
@@ -75,6 +88,31 @@ Public Class JobTests
                    Ui.NoMessages()
                End Sub)
         IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub FileOnTheCommandLineOpensWithItsModel()
+        ' The program's first argument (the test host's) names the file, relative to the host's folder.
+        Dim file = Environment.GetCommandLineArgs()(1)
+        Assert.False(IO.File.Exists(file))
+        Ui.Run(Sub()
+                   Try
+                       Dim main = Ui.Handover("GC1211 (R5.0)")
+                       F.Module1.udContrast.Value = 70
+                       main.filename = file
+                       main.f_new_file = False
+                       main.SaveDataToFile(False)
+                       F.Module1.udContrast.Value = 30
+                       ' Started alone: no model handed over.
+                       frmMain.Parameter_set = 0
+                       Ui.Handover(Nothing, "")
+                       Ui.NoMessages()
+                       Assert.Equal(113, frmMain.Parameter_set)
+                       Assert.Equal(70D, F.Module1.udContrast.Value)
+                   Finally
+                       IO.File.Delete(file)
+                   End Try
+               End Sub)
     End Sub
 
     <Fact>
