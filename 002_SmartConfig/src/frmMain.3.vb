@@ -63,61 +63,48 @@ Partial Public Class frmMain
             '*********actions are to be performed if file is started with loading a cfg file
             Dim args As String() = Environment.GetCommandLineArgs()
             ' Element 0 is the executable path, so args(1) is the first argument, a cfg file to
-            ' open at start-up. Any further arguments are ignored.
+            ' open at start-up, loaded below as a file picked at start. Any further arguments are
+            ' ignored.
             If args.Length > 1 Then
-
-
                 filename = args(1).ToString
-                If Not filename.Equals("") Then
+                If Not filename.Equals("") Then frmOpening.f_open_file = True
+            End If
+            Me.Opacity = 50
+            If frmOpening.f_open_file = True Then
 
-                    ' Controls are filled only if the data table was built. The save flags below
-                    ' are cleared either way.
-                    If GenerateDataTable(True, filename) = True Then InitialiseControlsFromFile()
+                ' Listed sets take the XML path, where controls are created before
+                ' ReadParameters. All others build the data table first and load the file
+                ' through it.
+                Select Case Parameter_set
+                    Case "GC2X_R1", "GC2X_R2", "GC2X_R3", "GC2X_R4", "GC500_R2", _
+                        "GC1X_R1", "GC700_R1", "GC701_R1", "GC1200_R6", "GC600_R1", "GC500_R3", "EG1299_R2", "GC1031_R1", "GC1031_R2", "GC1031_R3", "GC1031_R4", "GC1031_R5", "GC1031_R6", "GC1031_R7", "GC1100_R6", _
+                        "GC1111_R1", "GC1111_R2", "GC1211_R6", "GC1211_R7", "GC1211_R8", "GC2111_R2", "GC2111_R3", "GC2111_R4", "GC2111_R5", "GC2111_R6", "GC2112_R40", "GC2113_R1", "GC711_R2", "GC611_R2", "152", "184", _
+                        "124", "88", "23", "20", "GC811_R1", "GC1203_R3", "GC1213_R1", "GC1204_R1", "SGC110_R2", "SGC421_R2", "SGC120_R2", "SGC110_R3", "SGC120_R3", "SGC421_R3"
 
-                    f_save_changes = False
-                    f_new_file = False
-                    SaveToolStripButton.Enabled = False
-                    Me.Text = My.Application.Info.Title & " (" & filename & " )"
-
-                End If
-            Else
-                Me.Opacity = 50
-                If frmOpening.f_open_file = True Then
-
-                    ' Listed sets take the XML path, where controls are created before
-                    ' ReadParameters. All others build the data table first and load the file
-                    ' through it.
-                    Select Case Parameter_set
-                        Case "GC2X_R1", "GC2X_R2", "GC2X_R3", "GC2X_R4", "GC500_R2", _
-                            "GC1X_R1", "GC700_R1", "GC701_R1", "GC1200_R6", "GC600_R1", "GC500_R3", "EG1299_R2", "GC1031_R1", "GC1031_R2", "GC1031_R3", "GC1031_R4", "GC1031_R5", "GC1031_R6", "GC1031_R7", "GC1100_R6", _
-                            "GC1111_R1", "GC1111_R2", "GC1211_R6", "GC1211_R7", "GC1211_R8", "GC2111_R2", "GC2111_R3", "GC2111_R4", "GC2111_R5", "GC2111_R6", "GC2112_R40", "GC2113_R1", "GC711_R2", "GC611_R2", "152", "184", _
-                            "124", "88", "23", "20", "GC811_R1", "GC1203_R3", "GC1213_R1", "GC1204_R1", "SGC110_R2", "SGC421_R2", "SGC120_R2", "SGC110_R3", "SGC120_R3", "SGC421_R3"
-
-                            ' the conditions for selecting Initialise_Controls before ReadParameters are satisfied in SGC
-                            Call Initialise_Controls()
-                            If ReadWriteConfiguration.ReadParameters(filename) = True Then
-                                InitialiseControlsFromXMLFile()
-                            End If
-                        Case Else
-                            Call InitialiseDataTable()
-                            If GenerateDataTable(True, filename) = True Then InitialiseControlsFromFile()
-
-                    End Select
-
-                    f_save_changes = False
-                    f_new_file = False
-
-                    SaveToolStripButton.Enabled = False
-                    Me.Text = My.Application.Info.Title & " (" & filename & " )"
-
-                Else
-                    ' When no file is opened, AT1000_R1, "71" and "0" get no control or data table
-                    ' setup.
-                    If Parameter_set <> "AT1000_R1" And Parameter_set <> "71" And Parameter_set <> "0" Then ' Initialize the controls only when the device selected is not of type AT1000 or GC71 or GC
+                        ' the conditions for selecting Initialise_Controls before ReadParameters are satisfied in SGC
                         Call Initialise_Controls()
+                        If ReadWriteConfiguration.ReadParameters(filename) = True Then
+                            InitialiseControlsFromXMLFile()
+                        End If
+                    Case Else
                         Call InitialiseDataTable()
-                        f_save_changes = False
-                    End If
+                        If GenerateDataTable(True, filename) = True Then InitialiseControlsFromFile()
+
+                End Select
+
+                f_save_changes = False
+                f_new_file = False
+
+                SaveToolStripButton.Enabled = False
+                Me.Text = My.Application.Info.Title & " (" & filename & " )"
+
+            Else
+                ' When no file is opened, AT1000_R1, "71" and "0" get no control or data table
+                ' setup.
+                If Parameter_set <> "AT1000_R1" And Parameter_set <> "71" And Parameter_set <> "0" Then ' Initialize the controls only when the device selected is not of type AT1000 or GC71 or GC
+                    Call Initialise_Controls()
+                    Call InitialiseDataTable()
+                    f_save_changes = False
                 End If
             End If
             Me.Opacity = 100

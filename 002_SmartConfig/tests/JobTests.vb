@@ -1,4 +1,6 @@
 Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.InteropServices
 
 ''' <summary>
 ''' Save and open of a .smc configuration file, for an XML parameter set and for an older set, and
@@ -25,6 +27,41 @@ Public Class JobTests
                    Assert.True(ReadWriteConfiguration.ReadParameters(file))
                    Assert.True(MyFunctions.InitialiseControlsFromXMLFile())
                    Assert.Equal(70D, F.frmModule.udContrast.Value)
+               End Sub)
+        IO.File.Delete(file)
+    End Sub
+
+    <DllImport("__Internal")>
+    Private Shared Function mono_runtime_set_main_args(ByVal argc As Integer, ByVal argv As String()) As Integer
+    End Function
+
+    <Fact>
+    Public Sub FileNamedOnTheCommandLineOpensWithTheSavedValues()
+        Dim file = TempFile()
+        Dim args = Environment.GetCommandLineArgs()
+        Ui.Run(Sub()
+                   Dim main = Ui.PickModel("EG1299_R2", "EG1299 (R2.0)")
+                   F.frmModule.udContrast.Value = 70
+                   main.filename = file
+                   main.f_new_file = False
+                   Assert.True(SaveDatatoNumericFile())
+
+                   ' A new start with the file as its argument (no table yet), where the user picks
+                   ' EG1299 (R2.0); FreshWindows places the screens, so frmOpening_Shown (and its
+                   ' splash) is marked as run. Mono's own call sets the command line the program reads.
+                   main = Ui.FreshWindows()
+                   frmMain.DataSet_string.Tables.Clear()
+                   GetType(frmOpening).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Single(Function(x) x.Name.EndsWith("$shownOnce")).SetValue(F.frmOpening, True)
+                   AddHandler F.frmOpening.Shown, Sub() F.frmOpening.EG1299R20ToolStripMenuItem.PerformClick()
+                   mono_runtime_set_main_args(2, {args(0), file})
+                   Try
+                       GetType(frmMain).GetMethod("OnShown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, {EventArgs.Empty})
+                   Finally
+                       mono_runtime_set_main_args(args.Length, args)
+                       main.f_detect_device = False
+                   End Try
+                   Assert.Equal(70D, F.frmModule.udContrast.Value)
+                   Assert.Contains(file, main.Text)
                End Sub)
         IO.File.Delete(file)
     End Sub

@@ -64,6 +64,18 @@ Public Module Ui
     ''' configuration for it, as frmMain_Shown does after the picker closes.
     ''' </summary>
     Public Function PickModel(ByVal parameterSet As String, ByVal caption As String) As frmMain
+        Dim main = FreshWindows()
+        main.Parameter_set = parameterSet
+        main.tsslVersion.Text = caption
+        main.lblProdDisp.Text = caption
+        frmMain.ProductProperties = New ProductProperties With {.DeviceName = caption, .ParameterSet = parameterSet}
+        main.CreateNewFile()
+        Assert.True(main.f_ProdAssign_complete, "the model's controls were not set up: " & String.Join(vbLf, Closed))
+        Return main
+    End Function
+
+    ''' <summary>The windows of a new start, with the settings screens placed, before a model is picked.</summary>
+    Public Function FreshWindows() As frmMain
         ' Each test starts from fresh windows, as the program does: one model per start.
         F.frmModule = Nothing : F.DigitalInputs = Nothing : F.InputSensorCalib = Nothing : F.frmOutputs = Nothing
         F.frmTimers = Nothing : F.frmGenerator = Nothing : F.frmMains = Nothing : F.frmEngine = Nothing
@@ -76,12 +88,6 @@ Public Module Ui
         For Each panel As Form In New Form() {F.frmModule, F.DigitalInputs, F.InputSensorCalib, F.frmOutputs, F.frmTimers, F.frmGenerator, F.frmMains, F.frmEngine, F.frmMaintenance, F.frmGovernor}
             panel.CreateControl()
         Next
-        main.Parameter_set = parameterSet
-        main.tsslVersion.Text = caption
-        main.lblProdDisp.Text = caption
-        frmMain.ProductProperties = New ProductProperties With {.DeviceName = caption, .ParameterSet = parameterSet}
-        main.CreateNewFile()
-        Assert.True(main.f_ProdAssign_complete, "the model's controls were not set up: " & String.Join(vbLf, Closed))
         Return main
     End Function
 End Module
