@@ -74,4 +74,50 @@ Public Class DeviceJobTests
             Directory.Delete(dir, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub EventLogOfThreeRecordsReadsThreeRows()
+        Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Ui.Run(Sub()
+               End Sub)
+        Dim before = Environment.GetEnvironmentVariable("CONTROLLER_STANDIN_DIR")
+        Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir)
+        ' A GC1202 (R8.0) holding three 10-byte records at the external log address SmartConnect reads.
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 --product 12:1 --param-revision 4 --events 3 --event-address 3EC00",
+            Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
+        Dim standIn = Process.Start(start)
+        standIn.BeginOutputReadLine()
+        Try
+            For i = 1 To 100
+                If Directory.GetFiles(dir, "*.device").Length > 0 Then Exit For
+                Thread.Sleep(100)
+            Next
+            Ui.Run(Sub()
+                       Dim main = Ui.Handover("GC1201 (R4.0)/GC1202 (R8.0)/GC1203 (R2.0)")
+                       Dim tick = GetType(frmMain).GetMethod("PollingTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       Assert.True(main.f_gcu_connected)
+                       Assert.True(F.frmEventLog.Read_Event_Log_V1_1())
+                       Dim rows = CType(F.frmEventLog.DataGridView1.DataSource, DataTable).Rows
+                       ' Newest first: the records' times, then the first empty slot.
+                       Assert.Equal({New DateTime(2026, 1, 1, 22, 26, 0).ToString(), New DateTime(2026, 1, 1, 15, 13, 0).ToString(), New DateTime(2026, 1, 1, 8, 0, 0).ToString(), "NA"},
+                                    Enumerable.Range(0, 4).Select(Function(i) CStr(rows(i)(3))).ToArray())
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       frmMain.com1.Close()
+                       F.frmMain.f_detect_device = False
+                       F.frmMain.f_gcu_present = False
+                       F.frmMain.f_gcu_connected = False
+                   End Sub)
+            standIn.Kill()
+            standIn.WaitForExit()
+            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", before)
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
 End Class

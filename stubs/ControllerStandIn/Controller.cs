@@ -116,7 +116,7 @@ namespace ControllerStandIn
                     what = string.Format("event log ({0} records)", eventCount);
                     StartRead(0, true);
                     var ack = Ack(7);
-                    ack[2] = (byte)eventCount;
+                    ack[2] = (byte)(options.EventAddress == 0x14000028 ? 0 : 1);   // log format: 0 internal EEPROM, 1 external
                     ack[3] = LatestEventId;
                     return ack;
                 case 0x0E:
