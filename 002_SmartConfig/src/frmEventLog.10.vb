@@ -392,7 +392,7 @@ Partial Public Class frmEventLog
                 DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
                 ' The width covers all columns plus a vertical scroll bar and a 3-pixel margin,
                 ' and the grid is then centred on the form.
-                DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + _
+                DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + _
                                         System.Windows.Forms.SystemInformation.VerticalScrollBarWidth + 3
                 DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)
             Else

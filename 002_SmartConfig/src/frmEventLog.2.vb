@@ -299,7 +299,7 @@ Partial Public Class frmEventLog
                 DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
                 ' The width is the sum of the columns plus the scroll bar plus 3 px, so the grid
                 ' can be centred on the form.
-                DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
                 DataGridView1.Location = New Point((Me.Width / 2) - (DataGridView1.Width / 2), DataGridView1.Location.Y)
             Else
                 Return True
@@ -465,7 +465,7 @@ Partial Public Class frmEventLog
                         column.SortMode = DataGridViewColumnSortMode.NotSortable
                     Next
 
-                    DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                    DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
 
                     ' The form is resized to the grid plus 30 px before centring, so the grid
                     ' always fits.

@@ -236,7 +236,7 @@ Partial Public Class frmEventLog
 
             ' The grid is made wide enough for every column plus the vertical scroll bar. The form
             ' is then 30 px wider, and the grid is centred in it.
-            DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+            DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
 
             Me.Width = DataGridView1.Width + 30
             DataGridView1.Location = New System.Drawing.Point((((Me.Width / 2) - (DataGridView1.Width / 2))), DataGridView1.Location.Y)

@@ -286,7 +286,7 @@ Partial Public Class frmEventLog
 
                 ' The grid is as wide as its columns plus a vertical scroll bar and 3 pixels; the
                 ' form is 30 pixels wider and the grid is centred in it.
-                DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
                 Me.Width = DataGridView1.Width + 30
                 DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)
             Catch ex As Exception
@@ -636,7 +636,7 @@ Partial Public Class frmEventLog
                 col.SortMode = DataGridViewColumnSortMode.NotSortable
             Next
 
-            DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+            DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
             Me.Width = DataGridView1.Width + 30
             DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)
         Catch ex As Exception

@@ -310,7 +310,7 @@ Partial Public Class frmEventLog
 
             ' The grid is as wide as its columns plus a vertical scroll bar and 3 pixels. The form
             ' is then made 30 pixels wider and the grid is centred in it.
-            DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+            DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
 
             Me.Width = DataGridView1.Width + 30
             DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)
@@ -582,7 +582,7 @@ Partial Public Class frmEventLog
                 dataGridViewColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
             Next
 
-            DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+            DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
 
             Me.Width = DataGridView1.Width + 30
             DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)

@@ -263,7 +263,7 @@ Partial Public Class frmEventLog
                 DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
                 ' Width is the sum of column widths plus room for the vertical scroll bar and a
                 ' small margin. The grid is then centred on the form.
-                DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 2
+                DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 2
                 DataGridView1.Location = New Point((Me.Width / 2) - (DataGridView1.Width / 2), DataGridView1.Location.Y)
             Else
                 Return True
@@ -499,7 +499,7 @@ Partial Public Class frmEventLog
                 column.SortMode = DataGridViewColumnSortMode.NotSortable
             Next column
 
-            DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+            DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
             ' The form is resized to the grid plus 30 pixels first, so the centring below uses the
             ' new width.
             Me.Width = DataGridView1.Width + 30

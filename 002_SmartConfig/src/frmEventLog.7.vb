@@ -252,7 +252,7 @@ Partial Public Class frmEventLog
 
             ' Grid width is the sum of the column widths plus the vertical scroll bar and a small
             ' margin. The form is then widened and the grid centred.
-            DataGridView1.Width = Me.DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+            DataGridView1.Width = Me.DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
             Me.Width = DataGridView1.Width + 30
             DataGridView1.Location = New Point((Me.Width / 2) - (DataGridView1.Width / 2), DataGridView1.Location.Y)
         Catch ex As Exception
@@ -468,7 +468,7 @@ Partial Public Class frmEventLog
 
                 DataGridView1.AutoResizeColumns()
                 DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
-                DataGridView1.Width = Me.DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 2
+                DataGridView1.Width = Me.DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 2
                 DataGridView1.Location = New Point((Me.Width / 2) - (DataGridView1.Width / 2), DataGridView1.Location.Y)
             Else
                 Return True

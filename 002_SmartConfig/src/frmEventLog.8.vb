@@ -191,7 +191,7 @@ Partial Public Class frmEventLog
 
                     ' None filters on no state, so every column counts. The scroll bar width
                     ' reserves room for the vertical bar.
-                    DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                    DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
 
                     Me.Width = DataGridView1.Width + 30
                     ' The form is 30 wider than the grid, so X always works out to 15.
@@ -357,7 +357,7 @@ Partial Public Class frmEventLog
                         column.SortMode = DataGridViewColumnSortMode.NotSortable
                     Next
 
-                    DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                    DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
 
                     Me.Width = DataGridView1.Width + 30
                     DataGridView1.Location = New System.Drawing.Point(CInt((Me.Width / 2) - (DataGridView1.Width / 2)), DataGridView1.Location.Y)
@@ -552,7 +552,7 @@ Partial Public Class frmEventLog
                         column.SortMode = DataGridViewColumnSortMode.NotSortable
                     Next
 
-                    DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                    DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
 
                     Me.Width = DataGridView1.Width + 30
                     DataGridView1.Location = New System.Drawing.Point(CInt((Me.Width / 2) - (DataGridView1.Width / 2)), DataGridView1.Location.Y)

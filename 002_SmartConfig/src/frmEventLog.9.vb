@@ -230,7 +230,7 @@ Partial Public Class frmEventLog
                 ' column widths plus a vertical scrollbar and 3 px, the form is 30 px wider, and
                 ' the grid is centred. Columns totalling 900 px with a 17 px scrollbar give a 920
                 ' px grid, a 950 px form and X = 15.
-                DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
                 Me.Width = DataGridView1.Width + 30
                 DataGridView1.Location = New System.Drawing.Point(CInt(Me.Width / 2 - DataGridView1.Width / 2), DataGridView1.Location.Y)
             Else
@@ -431,7 +431,7 @@ Partial Public Class frmEventLog
                     column_.SortMode = DataGridViewColumnSortMode.NotSortable
                 Next
 
-                DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
                 Me.Width = DataGridView1.Width + 30
                 DataGridView1.Location = New System.Drawing.Point(CInt(Me.Width / 2 - DataGridView1.Width / 2), DataGridView1.Location.Y)
             Else
@@ -568,7 +568,7 @@ Partial Public Class frmEventLog
                     column_.SortMode = DataGridViewColumnSortMode.NotSortable
                 Next
 
-                DataGridView1.Width = DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+                DataGridView1.Width = DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
                 Me.Width = DataGridView1.Width + 30
                 DataGridView1.Location = New System.Drawing.Point(CInt(Me.Width / 2 - DataGridView1.Width / 2), DataGridView1.Location.Y)
             Else

@@ -350,7 +350,7 @@ Public Class frmEventLog
 
             ' The grid is made as wide as its columns plus a scrollbar and 3 pixels. The form is
             ' then widened to fit, and the grid is centred in it.
-            Me.DataGridView1.Width = Me.DataGridView1.Columns.GetColumnsWidth(DataGridViewElementStates.None) + SystemInformation.VerticalScrollBarWidth + 3
+            Me.DataGridView1.Width = Me.DataGridView1.Columns.Cast(Of DataGridViewColumn).Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 3
             Me.Width = Me.DataGridView1.Width + 30
             DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)
 

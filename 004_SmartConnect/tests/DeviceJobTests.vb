@@ -106,6 +106,7 @@ Public Class DeviceJobTests
                        ' Newest first: the records' times, then the first empty slot.
                        Assert.Equal({New DateTime(2026, 1, 1, 22, 26, 0).ToString(), New DateTime(2026, 1, 1, 15, 13, 0).ToString(), New DateTime(2026, 1, 1, 8, 0, 0).ToString(), "NA"},
                                     Enumerable.Range(0, 4).Select(Function(i) CStr(rows(i)(3))).ToArray())
+                       Assert.True(F.frmEventLog.DataGridView1.Width > 100, "the grid is as wide as its columns")
                    End Sub)
         Finally
             Ui.Run(Sub()
