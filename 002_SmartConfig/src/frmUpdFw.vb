@@ -748,10 +748,10 @@ Reset_flag:
             data_array = BitConverter.GetBytes(address_record)
             If Not First_packet Then
                 ' A record extends the open block only when its address equals the last accepted
-                ' record's address plus that record's length field minus 4. For example, a last
-                ' record at &H1000 with length &H14 (20) means the next record must start at
+                ' record's address plus that record's length field minus 3. For example, a last
+                ' record at &H1000 with length &H13 (19) means the next record must start at
                 ' &H1010. Any other address sends the partial block first.
-                If (address_record = (address_last_record + length_last_record - 4)) Then
+                If (address_record = (address_last_record + length_last_record - 3)) Then
                     new_block = False
                 Else
                     new_block = True
@@ -812,10 +812,10 @@ Reset_flag:
                     send_block(i) = &HFF
                 Next
             End If
-            ' Data bytes are read as hex pairs starting at character 10 of the line. length_reduce
+            ' Data bytes are read as hex pairs starting at character 8 of the line. length_reduce
             ' counts how many bytes are in the open block.
-            For i As Integer = 0 To length_record - 3
-                temp_str = Current_line.Substring(10 + (2 * i), 2)
+            For i As Integer = 0 To length_record - 4
+                temp_str = Current_line.Substring(8 + (2 * i), 2)
 
                 send_block(4 + length_reduce) = Convert.ToByte(Convert.ToInt16(temp_str, 16))
 
@@ -1102,7 +1102,7 @@ Reset_flag:
 
     ''' <summary>
     ''' Same packing as Send_data_1, for S3 records with an 8-digit address field; the data loop
-    ''' bound is length_record3 - 7.
+    ''' bound is length_record3 - 6.
     ''' </summary>
     Private Function Send_data_3(ByVal Current_line As String) As Boolean
         Static length_record3 As Byte
@@ -1123,7 +1123,7 @@ Reset_flag:
         If (address_record3 >= firmwareImageAddress) Then
             data_array = BitConverter.GetBytes(address_record3)
             If Not First_packet Then
-                If (address_record3 = (address_last_record3 + length_last_record3 - 4)) Then
+                If (address_record3 = (address_last_record3 + length_last_record3 - 5)) Then
                     new_block = False
                 Else
                     new_block = True
@@ -1172,8 +1172,8 @@ Reset_flag:
                 Next
             End If
 
-            For i As Integer = 0 To length_record3 - 7
-                temp_str = Current_line.Substring(10 + (2 * i), 2)
+            For i As Integer = 0 To length_record3 - 6
+                temp_str = Current_line.Substring(12 + (2 * i), 2)
 
                 send_block(4 + length_reduce3) = Convert.ToByte(Convert.ToInt16(temp_str, 16))
 

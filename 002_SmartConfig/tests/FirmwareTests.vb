@@ -28,9 +28,10 @@ Public Class FirmwareTests
     Public Sub DroppedFirmwareFileIsFlashedToTheController()
         Dim dir = Path.Combine(Path.GetTempPath(), "smartconfig-fw-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
-        ' One S3 record of 16 bytes at the GC1031 firmware start (0x8000), between header and end.
+        ' Bytes 01-30 at the GC1031 firmware start (0x8000): two S3 records and an S2 record of 16 bytes.
         Dim image = Path.Combine(dir, "firmware.hex")
-        File.WriteAllText(image, "S00600004844521B" & vbCrLf & "S315000080000102030405060708090A0B0C0D0E0F1038" & vbCrLf & "S70500008000FA" & vbCrLf)
+        File.WriteAllText(image, "S00600004844521B" & vbCrLf & "S315000080000102030405060708090A0B0C0D0E0F1038" & vbCrLf & "S315000080101112131415161718191A1B1C1D1E1F20D2" & vbCrLf &
+                          "S2140080202122232425262728292A2B2C2D2E2F30C3" & vbCrLf & "S70500008000FA" & vbCrLf)
         Dim port = Path.Combine(dir, "ttyGC0")
         Dim log As New List(Of String)()
         Dim start As New ProcessStartInfo("mono", """" & StandInExe() & """ --port " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True}
@@ -60,6 +61,9 @@ Public Class FirmwareTests
                        Assert.Equal(image, update.tbOpenFw.Text)
                        Raise(update.btDownloadFw, "OnClick", EventArgs.Empty)
                        Assert.Contains("Firmware update completed.", Ui.Closed)
+                       frmMain.com1.Write(New Byte() {0, &H12, 0, &H80, 0, 0}, 0, 6)
+                       Dim flash = Enumerable.Range(0, 62).Select(Function(n) CByte(frmMain.com1.ReadByte())).ToArray()
+                       Assert.Equal(Enumerable.Range(1, 48).Select(Function(b) CByte(b)), flash.Take(48))
                        frmMain.com1.Close()
                    End Sub)
             Thread.Sleep(300)

@@ -1,7 +1,10 @@
 using System;
 using System.Diagnostics;
 using System.IO;
+using System.Linq;
+using System.Reflection;
 using System.Threading;
+using System.Windows.Forms;
 using Cyberex.Controller;
 using Cyberex.UI;
 using Cyberex.View;
@@ -66,6 +69,49 @@ namespace Cyberex.Tests
                 standIn.WaitForExit();
                 Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", null);
                 Directory.Delete(dir, true);
+            }
+        }
+
+        [Fact]
+        public void Firmware_FileIsFlashedToTheController()
+        {
+            string dir = Path.Combine(Path.GetTempPath(), "standin-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(dir);
+            // Bytes 01-30 at the firmware start (0x8000): two S3 records and an S2 record of 16 bytes.
+            string image = AppDomain.CurrentDomain.BaseDirectory + "Firmware/LT500_R1.s19";   // the path the program reads
+            Directory.CreateDirectory(Path.GetDirectoryName(image));
+            File.WriteAllText(image, "S315000080000102030405060708090A0B0C0D0E0F10E2\r\nS315000080101112131415161718191A1B1C1D1E1F20D2\r\n" +
+                "S2140080202122232425262728292A2B2C2D2E2F30C3\r\nS70500008000FA\r\n");
+            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir);
+            ProcessStartInfo start = new ProcessStartInfo("mono", string.Format("\"{0}\" --port {1}/ttyGC0 --series LT --product 5:0",
+                Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir))
+            { UseShellExecute = false, RedirectStandardOutput = true };
+            start.EnvironmentVariables["CONTROLLER_STANDIN_DIR"] = dir;
+            Process standIn = Process.Start(start);
+            standIn.BeginOutputReadLine();
+            try
+            {
+                for (int i = 0; i < 100 && Directory.GetFiles(dir, "*.device").Length == 0; i++) Thread.Sleep(100);
+                FakeMainView main = new FakeMainView();
+                new MainFormController(main);
+                main.New();
+                main.Tick();
+                main.Tick();
+                UpdateFirmware update = new UpdateFirmware();
+                MethodInfo click = typeof(Button).GetMethod("OnClick", BindingFlags.NonPublic | BindingFlags.Instance);
+                Assert.Equal(new[] { "Success" }, MessageBoxes.Answer(() => click.Invoke(update.btnUpdate, new object[] { EventArgs.Empty })));
+                MainForm.serialPort.Write(new byte[] { 0, 0x12, 0, 0x80, 0, 0 }, 0, 6);
+                byte[] flash = Enumerable.Range(0, 62).Select(n => (byte)MainForm.serialPort.ReadByte()).ToArray();
+                Assert.Equal(Enumerable.Range(1, 48).Select(b => (byte)b), flash.Take(48));
+            }
+            finally
+            {
+                MainForm.serialPort.Close();
+                standIn.Kill();
+                standIn.WaitForExit();
+                Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", null);
+                Directory.Delete(dir, true);
+                File.Delete(image);
             }
         }
     }

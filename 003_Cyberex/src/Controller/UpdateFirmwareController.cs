@@ -241,8 +241,8 @@ namespace Cyberex.Controller
                                     {
                                         // Address field widths in hex characters are 4, 6 and 8
                                         // for S1, S2 and S3. Each counter is the address byte
-                                        // count plus the checksum byte.
-                                        addressBytesCount = 4; counter = 3;
+                                        // count plus the checksum byte, plus one.
+                                        addressBytesCount = 4; counter = 4;
                                     }
                                     else if (checkRecord == '2')
                                     {
@@ -250,7 +250,7 @@ namespace Cyberex.Controller
                                     }
                                     else if (checkRecord == '3')
                                     {
-                                        addressBytesCount = 8; counter = 7;
+                                        addressBytesCount = 8; counter = 6;
                                     }
 
                                     #region SendDataTillBlockEnds
@@ -409,7 +409,7 @@ namespace Cyberex.Controller
             subString = currentLine.Substring(2, 2);
             // The record's byte count covers the address, the data and the checksum. For example,
             // S1 with count 0x13 gives 19 - 3 = 16 data bytes, so the loop below runs from 0 to
-            // 16.
+            // 15.
             currentRecordTotalBytesCount = Convert.ToByte(Convert.ToInt16(subString, 16));
 
             // Total address in bytes of the hex file
@@ -424,9 +424,9 @@ namespace Cyberex.Controller
                 if (!isFirstPacket)
                 {
                     // A record continues the current block when it starts where the last one
-                    // ended. The previous count minus 4 gives its data length, which holds for S1:
-                    // count minus 2 address bytes minus 1 checksum byte, minus one more.
-                    if (currentRecordAddressInBytes == (previousRecordAddressInBytes + previousRecordTotalBytesCount - 4u))
+                    // ended. The previous count minus counter - 1 (address bytes and checksum byte
+                    // of this record's type) gives its data length.
+                    if (currentRecordAddressInBytes == (previousRecordAddressInBytes + previousRecordTotalBytesCount + 1 - counter))
                     {
                         isNewBlock = false;
                     }
@@ -473,11 +473,11 @@ namespace Cyberex.Controller
                 }
 
                 byteCounter = 0;
-                // The loop bound uses <=, so it runs counter - 1 more times than the data length.
-                // For S1 it reads one character pair past the data, which is the checksum.
+                // The loop bound uses <=, so it runs once per data byte; the data follows the
+                // address field.
                 while (byteCounter <= currentRecordTotalBytesCount - counter)
                 {
-                    subString = currentLine.Substring(10 + (2 * byteCounter), 2);
+                    subString = currentLine.Substring(4 + addressBytesCount + (2 * byteCounter), 2);
                     sendBlock[4 + packetBytesCounter] = Convert.ToByte(Convert.ToInt16(subString, 16));
                     packetBytesCounter++;
 
