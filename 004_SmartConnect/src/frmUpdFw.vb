@@ -80,11 +80,12 @@ Public Class frmUpdFw
     End Sub
 
     ''' <summary>
-    ''' On failure the message is shown and the form closes. The selection flag is cleared either
-    ''' way.
+    ''' A file picked by Browse or dropped on the form is flashed by WriteFirmware; otherwise the
+    ''' bundled file of the model. On failure the message is shown and the form closes. The
+    ''' selection flag is cleared either way.
     ''' </summary>
     Private Sub btDownloadFw_Click(sender As Object, e As EventArgs) Handles btDownloadFw.Click
-        If updateProductFirmware() = False Then
+        If If(flagFirmwareFileIsSelected, WriteFirmware(), updateProductFirmware()) = False Then
             MsgBox("Unable to update the firmware on your device.", MsgBoxStyle.Information)
             tspb.Visible = False
             tbOpenFw.Clear()
@@ -1272,7 +1273,7 @@ Reset_flag:
     End Function
 
     ''' <summary>
-    ''' Browse is the only place that sets flagFirmwareFileIsSelected.
+    ''' Browse and a drop on the form set flagFirmwareFileIsSelected.
     ''' </summary>
     Private Sub btOpenFw_Click(sender As Object, e As EventArgs) Handles btOpenFw.Click
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -1330,13 +1331,13 @@ Reset_flag:
 
     ''' <summary>
     ''' Only the first dropped file is looked at. The extension comparison is case-sensitive, so
-    ''' only ".hex" in lowercase is accepted. The drop fills the text box but leaves
-    ''' flagFirmwareFileIsSelected unchanged.
+    ''' only ".hex" in lowercase is accepted. The drop selects the file as Browse does.
     ''' </summary>
     Private Sub tbOpenFw_DragDrop(sender As Object, e As DragEventArgs) Handles tbOpenFw.DragDrop, Me.DragDrop
         Dim files() As String = e.Data.GetData(DataFormats.FileDrop)
         If Path.GetExtension(files(0)) = ".hex" Then
             tbOpenFw.Text = files(0)
+            flagFirmwareFileIsSelected = True
         Else
             MsgBox("Not valid file format. Select another file.")
         End If

@@ -74,4 +74,52 @@ Public Class DeviceJobTests
             Directory.Delete(dir, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DroppedFirmwareFileIsFlashedToTheController()
+        Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        ' Bytes 01-20 at the firmware start (0x10004000) in two S3 records.
+        Dim image = Path.Combine(dir, "firmware.hex")
+        File.WriteAllText(image, "S315100040000102030405060708090A0B0C0D0E0F1012" & vbCrLf & "S315100040101112131415161718191A1B1C1D1E1F2002" & vbCrLf & "S70510004000AA" & vbCrLf)
+        Ui.Run(Sub()
+               End Sub)
+        Dim before = Environment.GetEnvironmentVariable("CONTROLLER_STANDIN_DIR")
+        Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir)
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 --product 12:11", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
+        Dim standIn = Process.Start(start)
+        standIn.BeginOutputReadLine()
+        Try
+            For i = 1 To 100
+                If Directory.GetFiles(dir, "*.device").Length > 0 Then Exit For
+                Thread.Sleep(100)
+            Next
+            Ui.Run(Sub()
+                       Dim main = Ui.Handover("GC1211/12")
+                       Dim tick = GetType(frmMain).GetMethod("PollingTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       Dim drop As New DataObject(DataFormats.FileDrop, New String() {image})
+                       GetType(Control).GetMethod("OnDragDrop", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.frmUpdFw, {New DragEventArgs(drop, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                       GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.frmUpdFw.btDownloadFw, {EventArgs.Empty})
+                       Assert.Contains("Firmware update completed.", Ui.Closed)
+                       frmMain.com1.Write(New Byte() {0, &H12, 0, &H40, 0, &H10}, 0, 6)
+                       Dim flash = Enumerable.Range(0, 62).Select(Function(n) CByte(frmMain.com1.ReadByte())).ToArray()
+                       Assert.Equal(Enumerable.Range(1, 32).Select(Function(b) CByte(b)), flash.Take(32))
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       frmMain.com1.Close()
+                       F.frmMain.f_detect_device = False
+                       F.frmMain.f_gcu_present = False
+                       F.frmMain.f_gcu_connected = False
+                   End Sub)
+            standIn.Kill()
+            standIn.WaitForExit()
+            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", before)
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
 End Class
