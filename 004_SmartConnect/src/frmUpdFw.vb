@@ -80,11 +80,12 @@ Public Class frmUpdFw
     End Sub
 
     ''' <summary>
-    ''' On failure the message is shown and the form closes. The selection flag is cleared either
-    ''' way.
+    ''' A file picked by Browse or dropped on the form is flashed by WriteFirmware; otherwise the
+    ''' bundled file of the model. On failure the message is shown and the form closes. The
+    ''' selection flag is cleared either way.
     ''' </summary>
     Private Sub btDownloadFw_Click(sender As Object, e As EventArgs) Handles btDownloadFw.Click
-        If updateProductFirmware() = False Then
+        If If(flagFirmwareFileIsSelected, WriteFirmware(), updateProductFirmware()) = False Then
             MsgBox("Unable to update the firmware on your device.", MsgBoxStyle.Information)
             tspb.Visible = False
             tbOpenFw.Clear()
@@ -749,10 +750,10 @@ Reset_flag:
             data_array = BitConverter.GetBytes(address_record)
             If Not First_packet Then
                 ' A record extends the open block only when its address equals the last accepted
-                ' record's address plus that record's length field minus 4. For example, a last
-                ' record at &H1000 with length &H14 (20) means the next record must start at
+                ' record's address plus that record's length field minus 3. For example, a last
+                ' record at &H1000 with length &H13 (19) means the next record must start at
                 ' &H1010. Any other address sends the partial block first.
-                If (address_record = (address_last_record + length_last_record - 4)) Then
+                If (address_record = (address_last_record + length_last_record - 3)) Then
                     new_block = False
                 Else
                     new_block = True
@@ -813,10 +814,10 @@ Reset_flag:
                     send_block(i) = &HFF
                 Next
             End If
-            ' Data bytes are read as hex pairs starting at character 10 of the line. length_reduce
+            ' Data bytes are read as hex pairs starting at character 8 of the line. length_reduce
             ' counts how many bytes are in the open block.
-            For i As Integer = 0 To length_record - 3
-                temp_str = Current_line.Substring(10 + (2 * i), 2)
+            For i As Integer = 0 To length_record - 4
+                temp_str = Current_line.Substring(8 + (2 * i), 2)
 
                 send_block(4 + length_reduce) = Convert.ToByte(Convert.ToInt16(temp_str, 16))
 
@@ -1103,7 +1104,7 @@ Reset_flag:
 
     ''' <summary>
     ''' Same packing as Send_data_1, for S3 records with an 8-digit address field; the data loop
-    ''' bound is length_record3 - 7.
+    ''' bound is length_record3 - 6.
     ''' </summary>
     Private Function Send_data_3(ByVal Current_line As String) As Boolean
         Static length_record3 As Byte
@@ -1124,7 +1125,7 @@ Reset_flag:
         If (address_record3 >= firmwareImageAddress) Then
             data_array = BitConverter.GetBytes(address_record3)
             If Not First_packet Then
-                If (address_record3 = (address_last_record3 + length_last_record3 - 4)) Then
+                If (address_record3 = (address_last_record3 + length_last_record3 - 5)) Then
                     new_block = False
                 Else
                     new_block = True
@@ -1173,8 +1174,8 @@ Reset_flag:
                 Next
             End If
 
-            For i As Integer = 0 To length_record3 - 7
-                temp_str = Current_line.Substring(10 + (2 * i), 2)
+            For i As Integer = 0 To length_record3 - 6
+                temp_str = Current_line.Substring(12 + (2 * i), 2)
 
                 send_block(4 + length_reduce3) = Convert.ToByte(Convert.ToInt16(temp_str, 16))
 
@@ -1272,7 +1273,7 @@ Reset_flag:
     End Function
 
     ''' <summary>
-    ''' Browse is the only place that sets flagFirmwareFileIsSelected.
+    ''' Browse and a drop on the form set flagFirmwareFileIsSelected.
     ''' </summary>
     Private Sub btOpenFw_Click(sender As Object, e As EventArgs) Handles btOpenFw.Click
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -1330,13 +1331,13 @@ Reset_flag:
 
     ''' <summary>
     ''' Only the first dropped file is looked at. The extension comparison is case-sensitive, so
-    ''' only ".hex" in lowercase is accepted. The drop fills the text box but leaves
-    ''' flagFirmwareFileIsSelected unchanged.
+    ''' only ".hex" in lowercase is accepted. The drop selects the file as Browse does.
     ''' </summary>
     Private Sub tbOpenFw_DragDrop(sender As Object, e As DragEventArgs) Handles tbOpenFw.DragDrop, Me.DragDrop
         Dim files() As String = e.Data.GetData(DataFormats.FileDrop)
         If Path.GetExtension(files(0)) = ".hex" Then
             tbOpenFw.Text = files(0)
+            flagFirmwareFileIsSelected = True
         Else
             MsgBox("Not valid file format. Select another file.")
         End If

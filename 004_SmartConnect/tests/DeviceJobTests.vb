@@ -77,15 +77,44 @@ Public Class DeviceJobTests
 
     <Fact>
     Public Sub EventLogOfThreeRecordsReadsThreeRows()
+        ' A GC1202 (R8.0) holding three 10-byte records at the external log address SmartConnect reads.
+        WithStandIn("--product 12:1 --param-revision 4 --events 3 --event-address 3EC00", "GC1201 (R4.0)/GC1202 (R8.0)/GC1203 (R2.0)",
+                    Sub(dir)
+                        Assert.True(F.frmEventLog.Read_Event_Log_V1_1())
+                        Dim rows = CType(F.frmEventLog.DataGridView1.DataSource, DataTable).Rows
+                        ' Newest first: the records' times, then the first empty slot.
+                        Assert.Equal({New DateTime(2026, 1, 1, 22, 26, 0).ToString(), New DateTime(2026, 1, 1, 15, 13, 0).ToString(), New DateTime(2026, 1, 1, 8, 0, 0).ToString(), "NA"},
+                                     Enumerable.Range(0, 4).Select(Function(i) CStr(rows(i)(3))).ToArray())
+                        Assert.True(F.frmEventLog.DataGridView1.Width > 100, "the grid is as wide as its columns")
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DroppedFirmwareFileIsFlashedToTheController()
+        WithStandIn("--product 12:11", "GC1211/12",
+                    Sub(dir)
+                        ' Bytes 01-20 at the firmware start (0x10004000) in two S3 records.
+                        Dim image = Path.Combine(dir, "firmware.hex")
+                        File.WriteAllText(image, "S315100040000102030405060708090A0B0C0D0E0F1012" & vbCrLf & "S315100040101112131415161718191A1B1C1D1E1F2002" & vbCrLf & "S70510004000AA" & vbCrLf)
+                        Dim drop As New DataObject(DataFormats.FileDrop, New String() {image})
+                        GetType(Control).GetMethod("OnDragDrop", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.frmUpdFw, {New DragEventArgs(drop, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                        GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.frmUpdFw.btDownloadFw, {EventArgs.Empty})
+                        Assert.Contains("Firmware update completed.", Ui.Closed)
+                        frmMain.com1.Write(New Byte() {0, &H12, 0, &H40, 0, &H10}, 0, 6)
+                        Dim flash = Enumerable.Range(0, 62).Select(Function(n) CByte(frmMain.com1.ReadByte())).ToArray()
+                        Assert.Equal(Enumerable.Range(1, 32).Select(Function(b) CByte(b)), flash.Take(32))
+                    End Sub)
+    End Sub
+
+    ''' <summary>Runs a job on the model handed over, connected by the program's polling to a stand-in started with the options given.</summary>
+    Private Sub WithStandIn(options As String, model As String, job As Action(Of String))
         Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Ui.Run(Sub()
                End Sub)
         Dim before = Environment.GetEnvironmentVariable("CONTROLLER_STANDIN_DIR")
         Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir)
-        ' A GC1202 (R8.0) holding three 10-byte records at the external log address SmartConnect reads.
-        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 --product 12:1 --param-revision 4 --events 3 --event-address 3EC00",
-            Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir)) With {
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 {2}", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir, options)) With {
             .UseShellExecute = False, .RedirectStandardOutput = True}
         start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
         Dim standIn = Process.Start(start)
@@ -96,17 +125,12 @@ Public Class DeviceJobTests
                 Thread.Sleep(100)
             Next
             Ui.Run(Sub()
-                       Dim main = Ui.Handover("GC1201 (R4.0)/GC1202 (R8.0)/GC1203 (R2.0)")
+                       Dim main = Ui.Handover(model)
                        Dim tick = GetType(frmMain).GetMethod("PollingTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
                        tick.Invoke(main, {main, EventArgs.Empty})
                        tick.Invoke(main, {main, EventArgs.Empty})
                        Assert.True(main.f_gcu_connected)
-                       Assert.True(F.frmEventLog.Read_Event_Log_V1_1())
-                       Dim rows = CType(F.frmEventLog.DataGridView1.DataSource, DataTable).Rows
-                       ' Newest first: the records' times, then the first empty slot.
-                       Assert.Equal({New DateTime(2026, 1, 1, 22, 26, 0).ToString(), New DateTime(2026, 1, 1, 15, 13, 0).ToString(), New DateTime(2026, 1, 1, 8, 0, 0).ToString(), "NA"},
-                                    Enumerable.Range(0, 4).Select(Function(i) CStr(rows(i)(3))).ToArray())
-                       Assert.True(F.frmEventLog.DataGridView1.Width > 100, "the grid is as wide as its columns")
+                       job(dir)
                    End Sub)
         Finally
             Ui.Run(Sub()
