@@ -31,26 +31,8 @@ namespace Cyberex.Tests
         [Fact]
         public void Configuration_WrittenToTheControllerReadsBack()
         {
-            string dir = Path.Combine(Path.GetTempPath(), "standin-" + Guid.NewGuid().ToString("N"));
-            Directory.CreateDirectory(dir);
-            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir);
-            ProcessStartInfo start = new ProcessStartInfo("mono", string.Format("\"{0}\" --port {1}/ttyGC0 --series LT --product 5:0",
-                Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir))
-            { UseShellExecute = false, RedirectStandardOutput = true };
-            start.EnvironmentVariables["CONTROLLER_STANDIN_DIR"] = dir;
-            Process standIn = Process.Start(start);
-            standIn.BeginOutputReadLine();
-            try
+            WithStandIn(main =>
             {
-                for (int i = 0; i < 100 && Directory.GetFiles(dir, "*.device").Length == 0; i++) Thread.Sleep(100);
-
-                FakeMainView main = new FakeMainView();
-                MainFormController controller = new MainFormController(main);
-                main.New();
-                main.Tick();
-                main.Tick();
-                Assert.True(main.IsDeviceConnected && main.IsDeviceDetected);
-
                 MainFormController.lt500Device.Output1.Logic.PropertyValue = 1;
                 MainFormController.lt500Device.GPRS.APN.PropertyDisplayValue = "standin.apn";
                 SummaryView summary = new SummaryView();
@@ -61,27 +43,40 @@ namespace Cyberex.Tests
                 Assert.Equal(new[] { "Success" }, MessageBoxes.Answer(main.ReadFromDevice));
                 Assert.Equal(1, MainFormController.lt500Device.Output1.Logic.PropertyValue);
                 Assert.Equal("standin.apn", MainFormController.lt500Device.GPRS.APN.PropertyDisplayValue.Trim());
-            }
-            finally
-            {
-                MainForm.serialPort.Close();
-                standIn.Kill();
-                standIn.WaitForExit();
-                Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", null);
-                Directory.Delete(dir, true);
-            }
+            });
         }
 
         [Fact]
         public void Firmware_FileIsFlashedToTheController()
         {
-            string dir = Path.Combine(Path.GetTempPath(), "standin-" + Guid.NewGuid().ToString("N"));
-            Directory.CreateDirectory(dir);
             // Bytes 01-30 at the firmware start (0x8000): two S3 records and an S2 record of 16 bytes.
             string image = AppDomain.CurrentDomain.BaseDirectory + "Firmware/LT500_R1.s19";   // the path the program reads
             Directory.CreateDirectory(Path.GetDirectoryName(image));
             File.WriteAllText(image, "S315000080000102030405060708090A0B0C0D0E0F10E2\r\nS315000080101112131415161718191A1B1C1D1E1F20D2\r\n" +
                 "S2140080202122232425262728292A2B2C2D2E2F30C3\r\nS70500008000FA\r\n");
+            try
+            {
+                WithStandIn(main =>
+                {
+                    UpdateFirmware update = new UpdateFirmware();
+                    MethodInfo click = typeof(Button).GetMethod("OnClick", BindingFlags.NonPublic | BindingFlags.Instance);
+                    Assert.Equal(new[] { "Success" }, MessageBoxes.Answer(() => click.Invoke(update.btnUpdate, new object[] { EventArgs.Empty })));
+                    MainForm.serialPort.Write(new byte[] { 0, 0x12, 0, 0x80, 0, 0 }, 0, 6);
+                    byte[] flash = Enumerable.Range(0, 62).Select(n => (byte)MainForm.serialPort.ReadByte()).ToArray();
+                    Assert.Equal(Enumerable.Range(1, 48).Select(b => (byte)b), flash.Take(48));
+                });
+            }
+            finally
+            {
+                File.Delete(image);
+            }
+        }
+
+        /// <summary>Runs a job once the program's own detection has connected to an LT500 stand-in.</summary>
+        private static void WithStandIn(Action<FakeMainView> job)
+        {
+            string dir = Path.Combine(Path.GetTempPath(), "standin-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(dir);
             Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir);
             ProcessStartInfo start = new ProcessStartInfo("mono", string.Format("\"{0}\" --port {1}/ttyGC0 --series LT --product 5:0",
                 Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir))
@@ -97,12 +92,8 @@ namespace Cyberex.Tests
                 main.New();
                 main.Tick();
                 main.Tick();
-                UpdateFirmware update = new UpdateFirmware();
-                MethodInfo click = typeof(Button).GetMethod("OnClick", BindingFlags.NonPublic | BindingFlags.Instance);
-                Assert.Equal(new[] { "Success" }, MessageBoxes.Answer(() => click.Invoke(update.btnUpdate, new object[] { EventArgs.Empty })));
-                MainForm.serialPort.Write(new byte[] { 0, 0x12, 0, 0x80, 0, 0 }, 0, 6);
-                byte[] flash = Enumerable.Range(0, 62).Select(n => (byte)MainForm.serialPort.ReadByte()).ToArray();
-                Assert.Equal(Enumerable.Range(1, 48).Select(b => (byte)b), flash.Take(48));
+                Assert.True(main.IsDeviceConnected && main.IsDeviceDetected);
+                job(main);
             }
             finally
             {
@@ -111,7 +102,6 @@ namespace Cyberex.Tests
                 standIn.WaitForExit();
                 Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", null);
                 Directory.Delete(dir, true);
-                File.Delete(image);
             }
         }
     }

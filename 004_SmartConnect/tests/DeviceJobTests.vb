@@ -16,63 +16,33 @@ Public Class DeviceJobTests
 
     <Fact>
     Public Sub ConfigurationWrittenToTheControllerReadsBack()
-        Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        Ui.Run(Sub()
-               End Sub)
-        Dim before = Environment.GetEnvironmentVariable("CONTROLLER_STANDIN_DIR")
-        Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir)
-        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 --product 12:11",
-            Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir)) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True}
-        start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
-        Dim standIn = Process.Start(start)
-        standIn.BeginOutputReadLine()
         ' The dialogs' buttons are pressed as soon as the dialogs show.
         Dim finalise As EventHandler = Sub(s, e) F.frmFinalise.BeginInvoke(New Action(AddressOf F.frmFinalise.btWrite.PerformClick))
         Dim transfer As EventHandler = Sub(s, e) F.frmParaUpDnld.BeginInvoke(New Action(AddressOf F.frmParaUpDnld.btDnUpld.PerformClick))
-        Try
-            For i = 1 To 100
-                If Directory.GetFiles(dir, "*.device").Length > 0 Then Exit For
-                Thread.Sleep(100)
-            Next
-            Ui.Run(Sub()
-                       Dim main = Ui.Handover("GC1211/12")
-                       Dim tick = GetType(frmMain).GetMethod("PollingTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
-                       tick.Invoke(main, {main, EventArgs.Empty})
-                       tick.Invoke(main, {main, EventArgs.Empty})
-                       Assert.True(main.f_gcu_connected)
-                       Assert.Equal("GC1211/12 Device Is connected", main.ToolStripStatusLabel.Text)
+        WithStandIn("--product 12:11", "GC1211/12",
+                    Sub(dir)
+                        Dim main = F.frmMain
+                        Assert.Equal("GC1211/12 Device Is connected", main.ToolStripStatusLabel.Text)
+                        AddHandler F.frmFinalise.Shown, finalise
+                        AddHandler F.frmParaUpDnld.Shown, transfer
+                        Try
+                            F.Module1.udContrast.Value = 70
+                            main.tsbtWriteGCU.PerformClick()
+                            Assert.Contains("Successfully written the configuration to the device.", Ui.Closed)
 
-                       AddHandler F.frmFinalise.Shown, finalise
-                       AddHandler F.frmParaUpDnld.Shown, transfer
-                       F.Module1.udContrast.Value = 70
-                       main.tsbtWriteGCU.PerformClick()
-                       Assert.Contains("Successfully written the configuration to the device.", Ui.Closed)
-
-                       main.f_save_changes = False
-                       main.CreateNewFile()
-                       Assert.NotEqual(70D, F.Module1.udContrast.Value)
-                       Ui.Closed.Clear()
-                       main.tsbtReadGCU.PerformClick()
-                       Assert.Contains("Successfully read the configuration from the device.", Ui.Closed)
-                       Assert.Equal(70D, F.Module1.udContrast.Value)
-                   End Sub)
-        Finally
-            Ui.Run(Sub()
-                       RemoveHandler F.frmFinalise.Shown, finalise
-                       RemoveHandler F.frmParaUpDnld.Shown, transfer
-                       F.frmFinalise.f_finalised = False
-                       frmMain.com1.Close()
-                       F.frmMain.f_detect_device = False
-                       F.frmMain.f_gcu_present = False
-                       F.frmMain.f_gcu_connected = False
-                   End Sub)
-            standIn.Kill()
-            standIn.WaitForExit()
-            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", before)
-            Directory.Delete(dir, True)
-        End Try
+                            main.f_save_changes = False
+                            main.CreateNewFile()
+                            Assert.NotEqual(70D, F.Module1.udContrast.Value)
+                            Ui.Closed.Clear()
+                            main.tsbtReadGCU.PerformClick()
+                            Assert.Contains("Successfully read the configuration from the device.", Ui.Closed)
+                            Assert.Equal(70D, F.Module1.udContrast.Value)
+                        Finally
+                            RemoveHandler F.frmFinalise.Shown, finalise
+                            RemoveHandler F.frmParaUpDnld.Shown, transfer
+                            F.frmFinalise.f_finalised = False
+                        End Try
+                    End Sub)
     End Sub
 
     <Fact>
