@@ -102,9 +102,8 @@ namespace ATS.Classes
                         bytes to flash*/
                         if (loopIndex == 56)
                         {
-                            // Up to five attempts are made. This branch has no early return, so if
-                            // every attempt fails, loopIndex stays at 56 and the next parameter
-                            // writes past the payload into the CRC slot.
+                            // Up to four attempts are made, and the method reports failure if
+                            // every attempt fails.
                             for (int configurationSectionburnAttemptCounter = 0; configurationSectionburnAttemptCounter <= 4; configurationSectionburnAttemptCounter++)
                             {
                                 MainForm.serialPort.DiscardInBuffer();
@@ -141,6 +140,10 @@ namespace ATS.Classes
                                     // does not change the retry count.
                                     configurationSectionburnAttemptCounter = 0;
                                     break;
+                                }
+                                else if (configurationSectionburnAttemptCounter == 3)
+                                {
+                                   return false;
                                 }
                             }
                         }
@@ -993,9 +996,9 @@ namespace ATS.Classes
                         MainForm.serialPort.DiscardInBuffer();
                         MainForm.serialPort.Write(dataRequestPacket, 0, 2);
 
-                        // This loop runs only once, so the loopIndex == 3 check inside it never
-                        // triggers. A bad CRC resends the request and the while loop reads again.
-                        for (int loopIndex = 0; loopIndex < 1; loopIndex++)
+                        // A bad CRC resends the request and reads again. Reading gives up after
+                        // the fourth bad CRC in a row.
+                        for (int loopIndex = 0; loopIndex <= 4; loopIndex++)
                         {
                             MainForm.serialPort.DiscardOutBuffer();
                             System.Threading.Thread.Sleep(60);
@@ -1007,18 +1010,19 @@ namespace ATS.Classes
                             if (crc1 == deviceCRC) //The CRC of the packet received is equal to the one calculated by the software.
                             {
                                 // Characters are regrouped into fixed-length strings. A string is
-                                // added only when the next character arrives, so the final string
-                                // is never added to the list.
-                                for (int aPayLoadByteCounter = 0; aPayLoadByteCounter <= 59; aPayLoadByteCounter++)
+                                // added once it is complete, and bytes beyond the profile's
+                                // string area are ignored.
+                                for (int aPayLoadByteCounter = 0; aPayLoadByteCounter <= 59 && currentCharacterCount < numberOfStringsPerProfile * stringParameterLengthPerString; aPayLoadByteCounter++)
                                 {
+                                    aStringParameter.Append(Convert.ToChar(readPacket[aPayLoadByteCounter]));
+                                    currentCharacterCount++;
                                     if (aStringParameter.Length == stringParameterLengthPerString)
                                     {
                                         deviceParameters.Add(aStringParameter.ToString());
                                         aStringParameter.Clear();
                                     }
-                                    aStringParameter.Append(Convert.ToChar(readPacket[aPayLoadByteCounter]));
-                                    currentCharacterCount++;
                                 }
+                                break;
                             }
                             else
                             {
@@ -1029,19 +1033,22 @@ namespace ATS.Classes
 
                                 Array.Clear(dataRequestPacket, 0, 7);
                                 dataRequestPacket[0] = 0xF; //Host response packet
-                                dataRequestPacket[1] = 0xF; // Packet Sub-type = 15
+                                dataRequestPacket[1] = 0x00; // Packet Sub-type = 0
 
                                 MainForm.serialPort.DiscardInBuffer();
                                 MainForm.serialPort.Write(dataRequestPacket, 0, 2);
                             }
                         }
                     }
-                    dataRequestPacket[0] = 0xF; //Host response packet
-                    dataRequestPacket[1] = 0xF; // Packet Sub-type = 15
+                    dataRequestPacket[0] = 0x00; //Packet Type = 0
+                    dataRequestPacket[1] = 0x00; // Packet Sub-type = 0
+                }
+                else
+                {
+                    return false;
                 }
 
-                // This closing exchange also runs when the start reply was rejected, and the
-                // method then still returns true.
+                // This closing exchange runs only after the start reply was accepted.
                 MainForm.serialPort.DiscardInBuffer();
                 MainForm.serialPort.Write(dataRequestPacket, 0, 2);
                 MainForm.serialPort.DiscardOutBuffer();
