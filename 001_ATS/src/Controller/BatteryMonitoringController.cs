@@ -80,11 +80,11 @@ namespace ATS.Controller
             MainFormController.at1000Device.BatteryMonitoring.HighVoltageDelay =  new Model.PropertyModel("", "", "", "", view.HighVoltageDelay, "", false,1);
             // The scale is read from the property before it is replaced, so the old scale converts
             // the value; 24.5 times 10 stores 245. Convert.ToInt32 rounds a half to the even
-            // value, and the new property's scale is fixed at 10.
-            MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.HighVoltageThreshold * ((decimal)MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale)), "",false,10);
+            // value, and the new property keeps that same scale.
+            MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.HighVoltageThreshold * ((decimal)MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale)), "",false,MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale);
             MainFormController.at1000Device.BatteryMonitoring.LowVoltageAction = new Model.PropertyModel("", "", "", "", view.LowVoltageAction, "", false,1);
             MainFormController.at1000Device.BatteryMonitoring.LowVoltageDelay = new Model.PropertyModel("", "", "", "", view.LowVoltageDelay, "", false,1);
-            MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.LowVoltageThreshold * ((decimal)MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale)), "",false,10);
+            MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.LowVoltageThreshold * ((decimal)MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale)), "",false,MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale);
         }
 
     }
