@@ -230,14 +230,15 @@ namespace ATS.Controller
             // DataSource and SelectedItem raises selection events on the combo boxes; it is set
             // back to true only after every box is done.
             view.LoadSourceAgain = false;
-            // selectedItem is declared outside the loop, so a box with no selection reuses the
-            // value left by the previous box when its selection is restored.
+            // selectedItem is declared outside the loop and cleared for each box, so a box with
+            // no selection restores no value.
             string selectedItem = string.Empty;
             for (int currentIndex = 0; currentIndex < inputSourceFields.Count; currentIndex++)
             {
                 // Each box gets a fresh copy of the full source list, so removing entries for one
                 // box never shortens the list another box is bound to.
                 List<string> inputSources = new List<string>();
+                selectedItem = string.Empty;
                 inputSources = MasterData.InputSources.ToList<string>();
 
                 if (inputSourceFields.ElementAt<ComboBox>(currentIndex).SelectedItem != null)
