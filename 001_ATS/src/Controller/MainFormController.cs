@@ -185,7 +185,15 @@ namespace ATS.Controller
             // Setting XmlResolver to null stops the document from fetching external entities or
             // DTDs while loading a user-chosen file.
             document.XmlResolver = null;
-            document.Load(view.ConfigurationFileName);
+            try
+            {
+                document.Load(view.ConfigurationFileName);
+            }
+            catch (XmlException)
+            {
+                Validation.ShowErrorMessage("Imcompatible configuration file selected");
+                return;
+            }
 
             string parameterSet = string.Empty;
 
@@ -440,7 +448,7 @@ namespace ATS.Controller
                             // String values are stored with a numeric value of 0 and a scale of 1
                             // regardless of the model's scale.
                             property.SetValue(at1000Obj
-                            , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyDisplayName, dr["Level 2"].ToString(), 0
+                            , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyName, dr["Level 2"].ToString(), 0
                             , Convert.ToString(dr["Value"])
                             , true, 1)
                             , null);
@@ -452,7 +460,7 @@ namespace ATS.Controller
                             // range; the catch below logs it and the property keeps its previous
                             // value.
                             property.SetValue(at1000Obj
-                                    , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyDisplayName, dr["Level 2"].ToString(), Convert.ToInt32(dr["Value"]), Convert.ToString(dr["Value"]), false, m_PropertyModel.PropertyScale)
+                                    , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyName, dr["Level 2"].ToString(), Convert.ToInt32(dr["Value"]), Convert.ToString(dr["Value"]), false, m_PropertyModel.PropertyScale)
                                     , null);
                         }
                     }
