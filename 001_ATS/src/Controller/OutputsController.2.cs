@@ -156,6 +156,7 @@ namespace ATS.Controller
                 // another box becomes available again.
                 List<String> targetList = new List<String>();
                 targetList = Classes.MasterData.OutputSources.ToList<String>();
+                selectedItem = string.Empty;
                 if (outputSourceFields.ElementAt(i).SelectedItem != null)
                 {
                     selectedItem = outputSourceFields.ElementAt(i).SelectedItem.ToString();
