@@ -284,7 +284,7 @@ namespace ATS.Model
             {
                 overVoltageDetection.PropertyType = "S1";
                 overVoltageDetection.PropertyCategory = "Over Voltage";
-                overVoltageDetection.PropertyName = "underVoltageDetection";
+                overVoltageDetection.PropertyName = "overVoltageDetection";
                 overVoltageDetection.PropertyDisplayName = "Over Voltage Detection";
                 overVoltageDetection.PropertyValue = value.PropertyValue;
                 overVoltageDetection.PropertyDisplayValue =
