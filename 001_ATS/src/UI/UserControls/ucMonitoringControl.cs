@@ -149,7 +149,7 @@ namespace ATS.UI.UserControls
         {
             // Scroll fires only on user movement, so writing tbTrip.Value from
             // nudTrip_ValueChanged does not loop back here.
-            nudTrip.Value = tbTrip.Value;
+            nudTrip.Value = Math.Max(nudTrip.Minimum, Math.Min(nudTrip.Maximum, tbTrip.Value));
         }
 
         private void nudTrip_ValueChanged(object sender, EventArgs e)
@@ -224,7 +224,7 @@ namespace ATS.UI.UserControls
 
         private void tbReturn_Scroll(object sender, EventArgs e)
         {
-            nudReturn.Value = tbReturn.Value;
+            nudReturn.Value = Math.Max(nudReturn.Minimum, Math.Min(nudReturn.Maximum, tbReturn.Value));
         }
 
         private void nudReturn_ValueChanged(object sender, EventArgs e)
