@@ -86,7 +86,7 @@ namespace ATS.UI.UserControls
         //whenever trackbar value is change
         private void tbThreshold_Scroll(object sender, EventArgs e)
         {
-            nudThreshold.Value = tbThreshold.Value;
+            nudThreshold.Value = Math.Max(tbThreshold.Value, nudThreshold.Minimum);
         }
 
         //whenever value is input, update the trackbar value
