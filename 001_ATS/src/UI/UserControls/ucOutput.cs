@@ -41,6 +41,8 @@ namespace ATS.UI.UserControls
         {
             get
             {
+                if (cmbOutputSource.SelectedItem == null)
+                    return -1;
                 return MasterData.OutputSources.ToList<string>().FindIndex(a => a.ToString() == cmbOutputSource.SelectedItem.ToString());
             }
             set
