@@ -346,7 +346,7 @@ namespace ATS.UI.UserControls
 			this.tblCalibrationTable.ColumnStyles.Add(new System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33334F));
 			this.tblCalibrationTable.Controls.Add(this.lblTemperature, 2, 1);
 			this.tblCalibrationTable.Controls.Add(this.lblResistance, 1, 1);
-			this.tblCalibrationTable.Controls.Add(this.nudResistancePoint10, 0, 11);
+			this.tblCalibrationTable.Controls.Add(this.nudResistancePoint10, 1, 11);
 			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint9, 2, 10);
 			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint8, 2, 9);
 			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint7, 2, 8);
@@ -356,7 +356,7 @@ namespace ATS.UI.UserControls
 			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint3, 2, 4);
 			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint2, 2, 3);
 			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint1, 2, 2);
-			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint10, 1, 11);
+			this.tblCalibrationTable.Controls.Add(this.nudTemperaturePoint10, 2, 11);
 			this.tblCalibrationTable.Controls.Add(this.nudResistancePoint9, 1, 10);
 			this.tblCalibrationTable.Controls.Add(this.nudResistancePoint8, 1, 9);
 			this.tblCalibrationTable.Controls.Add(this.nudResistancePoint7, 1, 8);
