@@ -100,7 +100,7 @@ namespace Cyberex.Classes
                     // Later steps only clear the flag; the loop keeps going after a mismatch so
                     // every mismatch is still visited.
                     result = true; // assume by default they are equal
-                    foreach (PropertyInfo propertyInfo in objectType.GetProperties(BindingFlags.Public | BindingFlags.Instance).Where(p => p.CanRead))
+                    foreach (PropertyInfo propertyInfo in objectType.GetProperties(BindingFlags.Public | BindingFlags.Instance).Where(p => p.CanRead && (ignoreList == null || !ignoreList.Contains(p.Name))))
                     {
                         object selfValue = null;
                         object toValue = null;
