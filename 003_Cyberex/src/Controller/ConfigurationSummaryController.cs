@@ -52,7 +52,9 @@ namespace Cyberex.Controller
         /// <param name="e">Event Arguments</param>
         public void GetFinalConfiguration(object sender, EventArgs e)
         {
-            view.SetGridViewData(CreateDataTable(MainFormController.lt500Device, false));
+            DataTable dt = CreateDataTable(MainFormController.lt500Device, false);
+            if (dt != null)
+                view.SetGridViewData(dt);
         }
 
         /// <summary>
@@ -65,9 +67,14 @@ namespace Cyberex.Controller
             // The true flag adds the delimiter row and string rows, and refills
             // integerParameterArray and stringParameterArray as a side effect.
             DataTable dt = CreateDataTable(MainFormController.lt500Device, true);
+            if (dt == null)
+            {
+                Validation.ShowErrorMessage("Parameters failed to save");
+                return;
+            }
 
             // WriteXml needs a table name, which CreateDataTable sets to "LT500"; if the table
-            // build failed partway, whatever rows were made are still written.
+            // build failed, nothing is written.
             dt.WriteXml(view.FileName);
             Validation.ShowSuccessMessage("Parameters saved successfully");
         }
@@ -164,7 +171,7 @@ namespace Cyberex.Controller
                 foreach (PropertyInfo pInfo in obj.GetType().GetProperties())
                 {
                     // A child property that returns null throws here; the catch below then returns
-                    // a partly filled table and partly filled lists.
+                    // null and empty lists.
                     if (pInfo.GetValue(obj, null).GetType() != typeof(GSMModel))
                     {
                         object ob = pInfo.GetValue(obj, null);
@@ -218,6 +225,9 @@ namespace Cyberex.Controller
             catch (Exception ex)
             {
                 ExceptionLogger.LogWrite(ex);
+                dt = null;
+                integerParameterArray = new List<int>();
+                stringParameterArray = new List<string>();
             }
 
             return dt;
@@ -349,9 +359,7 @@ namespace Cyberex.Controller
                         if (bytesDictated == 56) // writing to buff is done
                         {
 
-                            // If all five tries fail in this branch, the loop falls through
-                            // without returning, and the next parameters are written over the same
-                            // buffer position.
+                            // If the tries fail in this branch, the write is reported as failed.
                             for (int tryCount = 0; tryCount <= 4; ++tryCount)
                             {
 
@@ -392,6 +400,10 @@ namespace Cyberex.Controller
                                     // breaks on the next line.
                                     tryCount = 0;
                                     break;
+                                }
+                                if (tryCount == 3)
+                                {
+                                    return false;
                                 }
 
 
