@@ -23,7 +23,7 @@ namespace Cyberex.Controller
         byte[] bytesCount = new byte[3];
         /// <summary>
         /// Payload bytes start at index 4, so the image holds at most 996 bytes. A larger map
-        /// throws IndexOutOfRange, and GetOneByte or GetTwoByte logs it and goes on.
+        /// throws IndexOutOfRange, and GetOneByte or GetTwoByte logs it and rethrows it.
         /// </summary>
         byte[] totalDataPacket = new byte[1000];
         int totalBytesCounter = 0;
@@ -48,7 +48,7 @@ namespace Cyberex.Controller
             {
                 try
                 {
-                    FileStream stream = File.Open(path, FileMode.Open, FileAccess.Read);
+                    using (FileStream stream = File.Open(path, FileMode.Open, FileAccess.Read))
                     if (stream != null)
                     {
                         IExcelDataReader excelReader;
@@ -62,6 +62,7 @@ namespace Cyberex.Controller
                         }
                         excelReader.IsFirstRowAsColumnNames = true;
                         System.Data.DataSet result = excelReader.AsDataSet();
+                        excelReader.Dispose();
                         if (result.Tables[0].Rows.Count > 0)
                         {
                             GetDataPackets(result.Tables[0]);
@@ -180,6 +181,7 @@ namespace Cyberex.Controller
             catch (Exception ex)
             {
                 ExceptionLogger.LogWrite(ex);
+                throw;
             }
         }
 
@@ -197,6 +199,7 @@ namespace Cyberex.Controller
             catch (Exception ex)
             {
                 ExceptionLogger.LogWrite(ex);
+                throw;
             }
         }
 
@@ -252,8 +255,7 @@ namespace Cyberex.Controller
                         dataPacketCounter++;
                         currentPacketPosition++;
                         // A full 56-byte packet is sent with a CRC over its first 60 bytes. If all
-                        // five attempts go unacknowledged, no failure is returned, and the
-                        // following bytes overwrite the same packet.
+                        // five attempts go unacknowledged, the write fails.
                         if (dataPacketCounter == 56)
                         {
                             for (int l = 0; l <= 4; l++)
@@ -294,6 +296,10 @@ namespace Cyberex.Controller
                                     break;
                                 }
                             } //For No.2
+                            if (dataPacketCounter == 56)
+                            {
+                                return false;
+                            }
                         }
                         else if ((currentAddress + dataPacketCounter) == ((int)(flashStartAddress + 1024)))
                         {
