@@ -184,6 +184,7 @@ namespace Cyberex.Controller
                             else
                             {
                                 view.IsDeviceDetected = false;
+                                view.IsDeviceConnected = false;
                                 break;
                             }
                         }
@@ -297,8 +298,13 @@ namespace Cyberex.Controller
                     catch (Exception ex)
                     {
                         // Read timeouts and I/O errors are only logged, and the loop carries on
-                        // with the next read.
+                        // with the next read; a closed port is waited for, so reading goes on
+                        // once the port opens again.
                         ExceptionLogger.LogWrite(ex);
+                        while (view.IsSnifferStart && !MainForm.serialPort.IsOpen)
+                        {
+                            System.Threading.Thread.Sleep(100);
+                        }
                     }
                 }
             });
@@ -685,7 +691,7 @@ namespace Cyberex.Controller
                         MainForm.serialPort.DiscardInBuffer();
                         MainForm.serialPort.Write(sendPacket, 0, 2);
 
-                        for (int counter = 0; counter < 1; counter++)
+                        for (int counter = 0; counter <= 4; counter++)
                         {
                             MainForm.serialPort.DiscardOutBuffer();
 
@@ -697,19 +703,21 @@ namespace Cyberex.Controller
 
                             if (local_CRC == device_CRC)
                             {
-                                for (int loop = 0; loop <= 59; loop++)
+                                for (int loop = 0; loop <= 59 && stringIndex < totalNumberOfStringParameters * 20; loop++)
                                 {
-                                    // A string is flushed only when the next byte arrives, so the
-                                    // final 20-character chunk is never added to the list.
+                                    stringBuilder.Append(Convert.ToChar(receiveBlock[loop]));
+                                    stringIndex++;
+
+                                    // A string is added to the list as soon as its 20th character
+                                    // arrives.
                                     if (stringBuilder.Length == 20)
                                     {
                                         deviceParameters.Add(stringBuilder.ToString());
                                         stringBuilder.Clear();
                                     }
-
-                                    stringBuilder.Append(Convert.ToChar(receiveBlock[loop]));
-                                    stringIndex++;
                                 }
+
+                                break;
                             }
                             else
                             {
@@ -720,19 +728,22 @@ namespace Cyberex.Controller
 
                                 Array.Clear(sendPacket, 0, 7);
                                 sendPacket[0] = 15;
-                                sendPacket[1] = 15;
+                                sendPacket[1] = 0;
                                 MainForm.serialPort.DiscardInBuffer();
                                 MainForm.serialPort.Write(sendPacket, 0, 2);
                             }
                         }
                     }
 
-                    sendPacket[0] = 15;
-                    sendPacket[1] = 15;
+                    sendPacket[0] = 0;
+                    sendPacket[1] = 0;
+                }
+                else
+                {
+                    return false;
                 }
 
-                // This closing write happens even when the acknowledgement failed; in that case it
-                // resends the start of the original request packet.
+                // This closing write runs only after the request was acknowledged.
                 MainForm.serialPort.DiscardInBuffer();
                 MainForm.serialPort.Write(sendPacket, 0, 2);
 
