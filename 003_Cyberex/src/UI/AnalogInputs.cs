@@ -32,7 +32,6 @@ namespace Cyberex.UI {
         {
             set{
                 objAnalogInput1.SetStatus = value;
-                objAnalogInput1.SetAlarm = value;
                }
         }
         
