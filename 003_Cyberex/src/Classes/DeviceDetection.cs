@@ -348,9 +348,9 @@ namespace Cyberex.Classes
                     }
                     deviceInfo.ParameterSetRevision = GetValue(response[42].ToString());
                     deviceInfo.ProductRevision = GetValue(response[43].ToString());
-                    // Only byte 44 is checked for unset, but the number shown is the 16-bit word
-                    // at offsets 2..3.
-                    deviceInfo.PcbpId = GetValue(response[44].ToString()) != "NA" ? BitConverter.ToUInt16(response, 2).ToString() : "NA";
+                    // Only byte 44 is checked for unset, and the number shown is the 16-bit word
+                    // at offsets 44..45.
+                    deviceInfo.PcbpId = GetValue(response[44].ToString()) != "NA" ? BitConverter.ToUInt16(response, 44).ToString() : "NA";
                     deviceInfo.PcbpIdRevision = GetValue(response[48].ToString());
                     // Same date layout as the firmware date, shifted to seconds at 49 and a year
                     // word at 55..56.
