@@ -127,8 +127,9 @@ namespace ATS.UI.UserControls
             {
                 // Matches the selected text against MasterData.InputSources, so this returns the
                 // master-list index even when the combo holds a shorter or reordered list. Returns
-                // -1 if the text is not in the master list. Throws if nothing is selected, because
-                // SelectedItem is then null.
+                // -1 if the text is not in the master list or nothing is selected.
+                if (cmbDigitalInputSource.SelectedItem == null)
+                    return -1;
                 return MasterData.InputSources.ToList().FindIndex(a => a.ToString() == cmbDigitalInputSource.SelectedItem.ToString());
             }
             set
