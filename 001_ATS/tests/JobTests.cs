@@ -85,7 +85,15 @@ namespace ATS.Tests
         [Fact]
         public void AnalogInputsScreenSavesDigitalInputF()
         {
-            EditScreen<AnalogInputs>("Analog Inputs", a => { a.InputTypeSelection = 1; a.DigitalInputFActivationDelay = 20; });
+            EditScreen<AnalogInputs>("Analog Inputs", a =>
+            {
+                // Point 10 of the shelter sensor's calibration table stands in the resistance and temperature columns.
+                var shelter = new ucShelterTemperature();
+                var table = Ui.Find<TableLayoutPanel>(shelter, "tblCalibrationTable");
+                Assert.Equal(new[] { 1, 2 }, new[] { table.GetColumn(Ui.Find<Control>(shelter, "nudResistancePoint10")), table.GetColumn(Ui.Find<Control>(shelter, "nudTemperaturePoint10")) });
+                a.InputTypeSelection = 1;
+                a.DigitalInputFActivationDelay = 20;
+            });
             Assert.Equal(1, Device.AnalogInputF.InputTypeSelection.PropertyValue);
             Assert.Equal(20, Device.AnalogInputF.DigitalInputF.ActivationDelay.PropertyValue);
         }

@@ -87,6 +87,12 @@ namespace ATS.Tests
                     Assert.Contains("Not Used", offered);
                     Assert.Contains("User Configured", offered);
                 }
+
+                // An input left without a source takes none from the input before it.
+                int source = inputs.DigitalInputBSource;
+                inputs.DigitalInputBSource = -1;
+                Assert.NotEqual(inputs.DigitalInputASource, inputs.DigitalInputBSource);
+                inputs.DigitalInputBSource = source;
             });
         }
 
@@ -103,6 +109,12 @@ namespace ATS.Tests
                 string[] offered = Offered(outputs, "ucOutput4", "cmbOutputSource");
                 Assert.DoesNotContain("Close S1 Contactor", offered);
                 Assert.Contains("Disable", offered);
+
+                // An output left without a source takes none from the output before it.
+                int source = outputs.OutputDSource;
+                outputs.OutputDSource = -1;
+                Assert.NotEqual(outputs.OutputCSource, outputs.OutputDSource);
+                outputs.OutputDSource = source;
             });
         }
 
@@ -122,6 +134,14 @@ namespace ATS.Tests
             {
                 Ui.Raise(main, "ReadConfigurationFromFile", other);
                 Assert.Equal("Profile 1", Device.Module.ProfileName.PropertyDisplayValue);
+                Assert.Equal(new[] { "Error" }, Ui.Closed);
+            });
+
+            // A file that is not XML at all is refused the same way.
+            File.WriteAllText(other, "Profile 1");
+            Ui.Run(main =>
+            {
+                Ui.Raise(main, "ReadConfigurationFromFile", other);
                 Assert.Equal(new[] { "Error" }, Ui.Closed);
             });
         }

@@ -190,6 +190,17 @@ namespace Cyberex.Tests
             Assert.Equal(new byte[] { 0xFF, 0xFF, 0xFF, 0xFF }, closing.Take(4));
             Assert.Equal(BitConverter.ToUInt16(frame, frame.Length - 2), BitConverter.ToUInt16(closing, 4));
             Assert.Equal(3, device.Messages.Count);
+
+            // A map longer than the 1000-byte image is not flashed cut short.
+            sheet.Rows.RemoveAt(sheet.Rows.Count - 1);
+            for (int i = 0; i < 250; i++) sheet.Rows.Add("3", 3, 100, 1);
+            using (device = new PtyPeer())
+            {
+                boxes = MessageBoxes.Answer(() => new FlashModbusMapController(new FlashView()).GetDataPackets(sheet));
+            }
+
+            Assert.DoesNotContain("Success", boxes);
+            Assert.Empty(device.Messages);
         }
 
         [Fact]
