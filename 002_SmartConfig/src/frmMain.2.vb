@@ -1,6 +1,0 @@
-Imports System.Drawing.Printing
-
-Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmModule
-    Inherits System.Windows.Forms.Form
-
-End Class
