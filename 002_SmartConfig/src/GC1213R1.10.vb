@@ -370,7 +370,7 @@ Partial Public Class GC1213R1
 
             frmMains.tcMains.TabPages.Remove(frmMains.tppMainsMon)
 
-            'These changes are made for the new GCU functionality Change request: PR-16746
+            'These changes are made for the new GCU functionality
 
             frmMains.cbMainsPhaseSeq.Visible = True
             frmMains.cbMainsPhaseSeq.SelectedIndex = 0

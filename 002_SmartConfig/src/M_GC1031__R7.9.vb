@@ -46,7 +46,7 @@ Partial Module M_GC1031__R7
 
 			' Row 15 holds a combo index when the occurrence is at index 0 and a day number
 			' otherwise. cbEvOcc must therefore be set before this test reads it.
-			If frmModule.cbEvOcc.SelectedIndex = 0 Then 'SM_Ticket #347
+			If frmModule.cbEvOcc.SelectedIndex = 0 Then
 				frmModule.cbEvDay.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3)
 			Else
 				frmModule.ndEvDay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3)
@@ -296,7 +296,7 @@ Partial Module M_GC1031__R7
 			frmTimers.udTestMode.Value = frmMain.FileSavingDataSet.Tables(0).Rows(203).Item(3) / Parameter_array_GC1031_R7(203, 5)
 
 			'tab generator
-			If frmMain.FileSavingDataSet.Tables(0).Rows(204).Item(3) = 1 Then 'SM_Ticket #347
+			If frmMain.FileSavingDataSet.Tables(0).Rows(204).Item(3) = 1 Then
 				frmGenerator.rbAltFitYes.Checked = True
 				frmGenerator.rbAltFitNo.Checked = False
 			Else

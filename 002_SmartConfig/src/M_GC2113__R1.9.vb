@@ -11,7 +11,6 @@ Partial Module M_GC2113__R1
     Public Function InitControlsFromXML_GC2113_R1() As Boolean
         Try
             'module 
-            'see bug 417
             frmModule.cbPowerOnMode.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(1).Item(3)), COMBO_BOXES_GC2113_R1.POWER_ON_MODE)
             ' The stored number becomes the CheckState value directly: 0 is Unchecked, 1 Checked
             ' and 2 Indeterminate. Any other number throws InvalidEnumArgumentException. Every
@@ -23,45 +22,45 @@ Partial Module M_GC2113__R1
             ' Convert.ToUInt16, which rounds halves to even (2.5 gives 2, 3.5 gives 4). It throws
             ' OverflowException below 0 or above 65535, and a scale of 0 gives infinity, which
             ' throws as well.
-            frmModule.udContrast.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(4).Item(3)) / ParameterArray_GC2113_R1(4, 5)) 'see bug 417
+            frmModule.udContrast.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(4).Item(3)) / ParameterArray_GC2113_R1(4, 5))
             frmModule.chPowerSaveMode.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(5).Item(3)
-            frmModule.cbCommMode.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(6).Item(3)), COMBO_BOXES_GC2113_R1.COMMUNICATION_MODE)  'see bug 417
-            frmModule.udMBSlave.Text = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(7).Item(3)) / ParameterArray_GC2113_R1(7, 5)) 'see bug 417
-            frmModule.cbMBBaudrate.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(8).Item(3)), COMBO_BOXES_GC2113_R1.COMMONLY_USED_BAUDRATES_3_VALUES)  'see bug 417
-            frmModule.cbParityBit.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(9).Item(3)), COMBO_BOXES_GC2113_R1.PARITY_CONFIG)  'see bug 417
+            frmModule.cbCommMode.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(6).Item(3)), COMBO_BOXES_GC2113_R1.COMMUNICATION_MODE)
+            frmModule.udMBSlave.Text = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(7).Item(3)) / ParameterArray_GC2113_R1(7, 5))
+            frmModule.cbMBBaudrate.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(8).Item(3)), COMBO_BOXES_GC2113_R1.COMMONLY_USED_BAUDRATES_3_VALUES)
+            frmModule.cbParityBit.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(9).Item(3)), COMBO_BOXES_GC2113_R1.PARITY_CONFIG)
             frmModule.chCANJ1939.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(10).Item(3)
 
             ' Amber reads action, activation and delay from rows 11 to 13, and red reads them from
             ' rows 14 to 16.
-            frmModule.cbAmberAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(11).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)  'see bug 417
-            frmModule.cbAmberActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(12).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)  'see bug 417
+            frmModule.cbAmberAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(11).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmModule.cbAmberActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(12).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)
             ' The division on the stored object is late-bound and keeps its fraction. The result
             ' is converted to Decimal for Value, and a result outside the control's
             ' Minimum..Maximum throws ArgumentOutOfRangeException. The same holds for every Value
             ' assignment below.
-            frmModule.udAmberDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(13).Item(3) / ParameterArray_GC2113_R1(13, 5) 'see bug 417
+            frmModule.udAmberDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(13).Item(3) / ParameterArray_GC2113_R1(13, 5)
 
-            frmModule.cbRedAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(14).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)  'see bug 417
-            frmModule.cbRedActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)  'see bug 417
-            frmModule.udRedDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) / ParameterArray_GC2113_R1(16, 5) 'see bug 417
+            frmModule.cbRedAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(14).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmModule.cbRedActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)
+            frmModule.udRedDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) / ParameterArray_GC2113_R1(16, 5)
 
-            frmModule.cbMalfunAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)  'see bug 417
-            frmModule.cbMalfunActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(NumberOfAuxiliaryStings).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)  'see bug 417
-            frmModule.udMalfunDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) / ParameterArray_GC2113_R1(19, 5) 'see bug 417
+            frmModule.cbMalfunAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmModule.cbMalfunActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(NumberOfAuxiliaryStings).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)
+            frmModule.udMalfunDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) / ParameterArray_GC2113_R1(19, 5)
 
-            frmModule.cbProAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)  'see bug 417
-            frmModule.cbProActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)  'see bug 417
-            frmModule.udProDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) / ParameterArray_GC2113_R1(22, 5) 'see bug 417
+            frmModule.cbProAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmModule.cbProActiv.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3)), COMBO_BOXES_GC2113_R1.ACTIVATION_CONFIG)
+            frmModule.udProDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) / ParameterArray_GC2113_R1(22, 5)
 
             frmModule.chBtsEn.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3)
             ' Unlike the rows around it, this threshold is not rounded to an integer, so a
             ' fractional scaled value is kept.
-            frmModule.udBtsTh.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3)) / ParameterArray_GC2113_R1(24, 5) 'see bug 417
-            frmModule.udBtsDelay.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3)) / ParameterArray_GC2113_R1(25, 5)) 'see bug 417
-            frmModule.udBtsDGDuratn.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3)) / ParameterArray_GC2113_R1(26, 5)) 'see bug 417
+            frmModule.udBtsTh.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3)) / ParameterArray_GC2113_R1(24, 5)
+            frmModule.udBtsDelay.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3)) / ParameterArray_GC2113_R1(25, 5))
+            frmModule.udBtsDGDuratn.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3)) / ParameterArray_GC2113_R1(26, 5))
             frmModule.cbCyclicDGMode.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(27).Item(3)
-            frmModule.udCyclicDGModeOff.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3)) / ParameterArray_GC2113_R1(28, 5)) 'see bug 417
-            frmModule.udCyclicDGModeOn.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3)) / ParameterArray_GC2113_R1(29, 5)) 'see bug 417
+            frmModule.udCyclicDGModeOff.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3)) / ParameterArray_GC2113_R1(28, 5))
+            frmModule.udCyclicDGModeOn.Value = Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3)) / ParameterArray_GC2113_R1(29, 5))
 
             frmModule.chNightModeEnable.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(30).Item(3)
 
@@ -300,26 +299,26 @@ Partial Module M_GC2113__R1
             frmOutputs.cbDOGPol.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(300).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_OUTPUT_PATTERN)
 
             'timers
-            frmTimers.udCrankTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(301).Item(3) / ParameterArray_GC2113_R1(301, 5) 'see bug 417
-            frmTimers.udCrankRest.Value = frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3) / ParameterArray_GC2113_R1(302, 5) 'see bug 417
-            frmTimers.udManStartDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(303).Item(3) / ParameterArray_GC2113_R1(303, 5) 'see bug 417
-            frmTimers.udAutoStartDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(304).Item(3) / ParameterArray_GC2113_R1(304, 5) 'see bug 417
-            frmTimers.udMonOn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(305).Item(3) / ParameterArray_GC2113_R1(305, 5) 'see bug 417
-            frmTimers.udMainsTrans.Value = frmMain.FileSavingDataSet.Tables(0).Rows(306).Item(3) / ParameterArray_GC2113_R1(306, 5) 'see bug 417
-            frmTimers.udGenTrans.Value = frmMain.FileSavingDataSet.Tables(0).Rows(307).Item(3) / ParameterArray_GC2113_R1(307, 5) 'see bug 417
-            frmTimers.udWarmUpDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(308).Item(3) / ParameterArray_GC2113_R1(308, 5) 'see bug 417
-            frmTimers.udReturnDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(309).Item(3) / ParameterArray_GC2113_R1(309, 5) 'see bug 417
-            frmTimers.udCoolTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(310).Item(3) / ParameterArray_GC2113_R1(310, 5) 'see bug 417
+            frmTimers.udCrankTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(301).Item(3) / ParameterArray_GC2113_R1(301, 5)
+            frmTimers.udCrankRest.Value = frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3) / ParameterArray_GC2113_R1(302, 5)
+            frmTimers.udManStartDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(303).Item(3) / ParameterArray_GC2113_R1(303, 5)
+            frmTimers.udAutoStartDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(304).Item(3) / ParameterArray_GC2113_R1(304, 5)
+            frmTimers.udMonOn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(305).Item(3) / ParameterArray_GC2113_R1(305, 5)
+            frmTimers.udMainsTrans.Value = frmMain.FileSavingDataSet.Tables(0).Rows(306).Item(3) / ParameterArray_GC2113_R1(306, 5)
+            frmTimers.udGenTrans.Value = frmMain.FileSavingDataSet.Tables(0).Rows(307).Item(3) / ParameterArray_GC2113_R1(307, 5)
+            frmTimers.udWarmUpDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(308).Item(3) / ParameterArray_GC2113_R1(308, 5)
+            frmTimers.udReturnDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(309).Item(3) / ParameterArray_GC2113_R1(309, 5)
+            frmTimers.udCoolTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(310).Item(3) / ParameterArray_GC2113_R1(310, 5)
             ' Row 312 feeds udStopSol and row 311 feeds udFailStop. The statement order does not
             ' follow the row order; only the index decides the mapping.
-            frmTimers.udStopSol.Value = frmMain.FileSavingDataSet.Tables(0).Rows(312).Item(3) / ParameterArray_GC2113_R1(312, 5) 'see bug 417
-            frmTimers.udFailStop.Value = frmMain.FileSavingDataSet.Tables(0).Rows(311).Item(3) / ParameterArray_GC2113_R1(311, 5) 'see bug 417
-            frmTimers.udTransTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(313).Item(3) / ParameterArray_GC2113_R1(313, 5) 'see bug 417
-            frmTimers.udPowerSave.Value = frmMain.FileSavingDataSet.Tables(0).Rows(314).Item(3) / ParameterArray_GC2113_R1(314, 5) 'see bug 417
-            frmTimers.udPageDisplay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(315).Item(3) / ParameterArray_GC2113_R1(315, 5) 'see bug 417
-            frmTimers.udDeepSleep.Value = frmMain.FileSavingDataSet.Tables(0).Rows(316).Item(3) / ParameterArray_GC2113_R1(316, 5) 'see bug 417
-            frmTimers.udAudAlarm.Value = frmMain.FileSavingDataSet.Tables(0).Rows(317).Item(3) / ParameterArray_GC2113_R1(317, 5) 'see bug 417
-            frmTimers.udTestMode.Value = frmMain.FileSavingDataSet.Tables(0).Rows(318).Item(3) / ParameterArray_GC2113_R1(318, 5) 'see bug 417
+            frmTimers.udStopSol.Value = frmMain.FileSavingDataSet.Tables(0).Rows(312).Item(3) / ParameterArray_GC2113_R1(312, 5)
+            frmTimers.udFailStop.Value = frmMain.FileSavingDataSet.Tables(0).Rows(311).Item(3) / ParameterArray_GC2113_R1(311, 5)
+            frmTimers.udTransTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(313).Item(3) / ParameterArray_GC2113_R1(313, 5)
+            frmTimers.udPowerSave.Value = frmMain.FileSavingDataSet.Tables(0).Rows(314).Item(3) / ParameterArray_GC2113_R1(314, 5)
+            frmTimers.udPageDisplay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(315).Item(3) / ParameterArray_GC2113_R1(315, 5)
+            frmTimers.udDeepSleep.Value = frmMain.FileSavingDataSet.Tables(0).Rows(316).Item(3) / ParameterArray_GC2113_R1(316, 5)
+            frmTimers.udAudAlarm.Value = frmMain.FileSavingDataSet.Tables(0).Rows(317).Item(3) / ParameterArray_GC2113_R1(317, 5)
+            frmTimers.udTestMode.Value = frmMain.FileSavingDataSet.Tables(0).Rows(318).Item(3) / ParameterArray_GC2113_R1(318, 5)
 
             'Generator properties
             If frmMain.FileSavingDataSet.Tables(0).Rows(319).Item(3) = 1 Then
@@ -334,113 +333,113 @@ Partial Module M_GC2113__R1
             ' through GetStringFromInteger. A number below -1, or at or past the item count,
             ' throws ArgumentOutOfRangeException.
             frmGenerator.cbPoles.SelectedIndex = CInt(frmMain.FileSavingDataSet.Tables(0).Rows(320).Item(3))
-            frmGenerator.cbACSys.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(321).Item(3)), COMBO_BOXES_GC2113_R1.POLES_CONFIG) 'see bug 417
-            frmGenerator.udLoadVolt.Value = frmMain.FileSavingDataSet.Tables(0).Rows(322).Item(3) / ParameterArray_GC2113_R1(322, 5) 'see bug 417
-            frmGenerator.udLoadFreq.Value = frmMain.FileSavingDataSet.Tables(0).Rows(323).Item(3) / ParameterArray_GC2113_R1(323, 5) 'see bug 417
+            frmGenerator.cbACSys.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(321).Item(3)), COMBO_BOXES_GC2113_R1.POLES_CONFIG)
+            frmGenerator.udLoadVolt.Value = frmMain.FileSavingDataSet.Tables(0).Rows(322).Item(3) / ParameterArray_GC2113_R1(322, 5)
+            frmGenerator.udLoadFreq.Value = frmMain.FileSavingDataSet.Tables(0).Rows(323).Item(3) / ParameterArray_GC2113_R1(323, 5)
             frmGenerator.chAltPhRevDetection.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(324).Item(3)
-            frmGenerator.cbDGPhaseRotAct.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(325).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION) 'see bug 417
+            frmGenerator.cbDGPhaseRotAct.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(325).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
             frmGenerator.cbLMAutoLoadTfr.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(326).Item(3)
             frmGenerator.chAltWaveDetection.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(327).Item(3)
             frmGenerator.chUVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(328).Item(3)
-            frmGenerator.udUVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(329).Item(3) / ParameterArray_GC2113_R1(329, 5) 'see bug 417
+            frmGenerator.udUVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(329).Item(3) / ParameterArray_GC2113_R1(329, 5)
             frmGenerator.chUVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(330).Item(3)
-            frmGenerator.udUVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(331).Item(3) / ParameterArray_GC2113_R1(331, 5) 'see bug 417
+            frmGenerator.udUVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(331).Item(3) / ParameterArray_GC2113_R1(331, 5)
             frmGenerator.chOVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(332).Item(3)
-            frmGenerator.udOVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(333).Item(3) / ParameterArray_GC2113_R1(333, 5) 'see bug 417
+            frmGenerator.udOVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(333).Item(3) / ParameterArray_GC2113_R1(333, 5)
             frmGenerator.chOVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(334).Item(3)
-            frmGenerator.udOVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(335).Item(3) / ParameterArray_GC2113_R1(335, 5) 'see bug 417
+            frmGenerator.udOVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(335).Item(3) / ParameterArray_GC2113_R1(335, 5)
             frmGenerator.chUFShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(336).Item(3)
-            frmGenerator.udUFShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(337).Item(3) / ParameterArray_GC2113_R1(337, 5) 'see bug 417
+            frmGenerator.udUFShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(337).Item(3) / ParameterArray_GC2113_R1(337, 5)
             frmGenerator.chUFWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(338).Item(3)
-            frmGenerator.udUFWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(339).Item(3) / ParameterArray_GC2113_R1(339, 5) 'see bug 417
+            frmGenerator.udUFWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(339).Item(3) / ParameterArray_GC2113_R1(339, 5)
             frmGenerator.chOFShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(340).Item(3)
-            frmGenerator.udOFShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(341).Item(3) / ParameterArray_GC2113_R1(341, 5) 'see bug 417
+            frmGenerator.udOFShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(341).Item(3) / ParameterArray_GC2113_R1(341, 5)
             frmGenerator.chOFWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(342).Item(3)
-            frmGenerator.udOFWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(343).Item(3) / ParameterArray_GC2113_R1(343, 5) 'see bug 417
-            frmGenerator.udCTPri.Value = frmMain.FileSavingDataSet.Tables(0).Rows(344).Item(3) / ParameterArray_GC2113_R1(344, 5) 'see bug 417
-            frmGenerator.cbOCAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(345).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION_WITHOUT_NO_ACTION_AND_WARNING) 'see bug 417
-            frmGenerator.udOCTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(346).Item(3) / ParameterArray_GC2113_R1(346, 5) 'see bug 417
-            frmGenerator.udOCDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(347).Item(3) / ParameterArray_GC2113_R1(347, 5) 'see bug 417
-            frmGenerator.udCTCalibFac.Value = frmMain.FileSavingDataSet.Tables(0).Rows(348).Item(3) / ParameterArray_GC2113_R1(348, 5) 'see bug 417
-            frmGenerator.cbCTLocation.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(349).Item(3)), COMBO_BOXES_GC2113_R1.CT_LOCATION) 'see bug 417
-            frmGenerator.udGrossOverCurrent.Value = frmMain.FileSavingDataSet.Tables(0).Rows(350).Item(3) / ParameterArray_GC2113_R1(350, 5) 'see bug 417
+            frmGenerator.udOFWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(343).Item(3) / ParameterArray_GC2113_R1(343, 5)
+            frmGenerator.udCTPri.Value = frmMain.FileSavingDataSet.Tables(0).Rows(344).Item(3) / ParameterArray_GC2113_R1(344, 5)
+            frmGenerator.cbOCAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(345).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION_WITHOUT_NO_ACTION_AND_WARNING)
+            frmGenerator.udOCTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(346).Item(3) / ParameterArray_GC2113_R1(346, 5)
+            frmGenerator.udOCDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(347).Item(3) / ParameterArray_GC2113_R1(347, 5)
+            frmGenerator.udCTCalibFac.Value = frmMain.FileSavingDataSet.Tables(0).Rows(348).Item(3) / ParameterArray_GC2113_R1(348, 5)
+            frmGenerator.cbCTLocation.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(349).Item(3)), COMBO_BOXES_GC2113_R1.CT_LOCATION)
+            frmGenerator.udGrossOverCurrent.Value = frmMain.FileSavingDataSet.Tables(0).Rows(350).Item(3) / ParameterArray_GC2113_R1(350, 5)
             frmGenerator.chFanCurrMonEnable.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(351).Item(3)
-            frmGenerator.udFanCtRatio.Value = frmMain.FileSavingDataSet.Tables(0).Rows(352).Item(3) / ParameterArray_GC2113_R1(352, 5) 'see bug 417
+            frmGenerator.udFanCtRatio.Value = frmMain.FileSavingDataSet.Tables(0).Rows(352).Item(3) / ParameterArray_GC2113_R1(352, 5)
             ' In the fan rows each threshold comes before its action: high threshold 353, high
             ' action 354, low threshold 355, low action 356.
-            frmGenerator.cbFanHighAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(354).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION) 'see bug 417
-            frmGenerator.udFanHighThreshold.Value = frmMain.FileSavingDataSet.Tables(0).Rows(353).Item(3) / ParameterArray_GC2113_R1(353, 5) 'see bug 417
-            frmGenerator.cbFanLowAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(356).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION) 'see bug 417
-            frmGenerator.udFanLowThreshold.Value = frmMain.FileSavingDataSet.Tables(0).Rows(355).Item(3) / ParameterArray_GC2113_R1(355, 5) 'see bug 417
-            frmGenerator.udFanCurrDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(357).Item(3) / ParameterArray_GC2113_R1(357, 5) 'see bug 417
-            frmGenerator.udGenRate.Value = frmMain.FileSavingDataSet.Tables(0).Rows(358).Item(3) / ParameterArray_GC2113_R1(358, 5) 'see bug 417
-            frmGenerator.udFullLoadCurr.Value = frmMain.FileSavingDataSet.Tables(0).Rows(359).Item(3) / ParameterArray_GC2113_R1(359, 5) 'see bug 417
-            frmGenerator.cbOLAction1.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(360).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION_WITHOUT_NO_ACTION_AND_WARNING) 'see bug 417
-            frmGenerator.udLoadMonTh1.Value = frmMain.FileSavingDataSet.Tables(0).Rows(361).Item(3) / ParameterArray_GC2113_R1(361, 5) 'see bug 417
-            frmGenerator.udOLDelay1.Value = frmMain.FileSavingDataSet.Tables(0).Rows(362).Item(3) / ParameterArray_GC2113_R1(362, 5) 'see bug 417
-            frmGenerator.cbLoadUnbalAction11.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(363).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION) 'see bug 417
-            frmGenerator.udLoadUnbalTh11.Value = frmMain.FileSavingDataSet.Tables(0).Rows(364).Item(3) / ParameterArray_GC2113_R1(364, 5) 'see bug 417
-            frmGenerator.udLoadUnbalDelay11.Value = frmMain.FileSavingDataSet.Tables(0).Rows(365).Item(3) / ParameterArray_GC2113_R1(365, 5) 'see bug 417
-            frmGenerator.udUnbalLoadActThresh11.Value = frmMain.FileSavingDataSet.Tables(0).Rows(366).Item(3) / ParameterArray_GC2113_R1(366, 5) 'see bug 417
-            frmGenerator.cbDGIdleRun.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(367).Item(3)), COMBO_BOXES_GC2113_R1.GMSATB1_CONFIG) 'see bug 417
-            frmGenerator.udDGIdleRunThresh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(368).Item(3) / ParameterArray_GC2113_R1(368, 5) 'see bug 417
-            frmGenerator.udDGIdleRunDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(369).Item(3) / ParameterArray_GC2113_R1(369, 5) 'see bug 417
-            frmGenerator.cbDGIdleRunAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(370).Item(3)), COMBO_BOXES_GC2113_R1.OLPROT) 'see bug 417
-            frmGenerator.udGrossOverLoadUpDn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(371).Item(3) / ParameterArray_GC2113_R1(371, 5) 'see bug 417
+            frmGenerator.cbFanHighAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(354).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmGenerator.udFanHighThreshold.Value = frmMain.FileSavingDataSet.Tables(0).Rows(353).Item(3) / ParameterArray_GC2113_R1(353, 5)
+            frmGenerator.cbFanLowAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(356).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmGenerator.udFanLowThreshold.Value = frmMain.FileSavingDataSet.Tables(0).Rows(355).Item(3) / ParameterArray_GC2113_R1(355, 5)
+            frmGenerator.udFanCurrDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(357).Item(3) / ParameterArray_GC2113_R1(357, 5)
+            frmGenerator.udGenRate.Value = frmMain.FileSavingDataSet.Tables(0).Rows(358).Item(3) / ParameterArray_GC2113_R1(358, 5)
+            frmGenerator.udFullLoadCurr.Value = frmMain.FileSavingDataSet.Tables(0).Rows(359).Item(3) / ParameterArray_GC2113_R1(359, 5)
+            frmGenerator.cbOLAction1.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(360).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION_WITHOUT_NO_ACTION_AND_WARNING)
+            frmGenerator.udLoadMonTh1.Value = frmMain.FileSavingDataSet.Tables(0).Rows(361).Item(3) / ParameterArray_GC2113_R1(361, 5)
+            frmGenerator.udOLDelay1.Value = frmMain.FileSavingDataSet.Tables(0).Rows(362).Item(3) / ParameterArray_GC2113_R1(362, 5)
+            frmGenerator.cbLoadUnbalAction11.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(363).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmGenerator.udLoadUnbalTh11.Value = frmMain.FileSavingDataSet.Tables(0).Rows(364).Item(3) / ParameterArray_GC2113_R1(364, 5)
+            frmGenerator.udLoadUnbalDelay11.Value = frmMain.FileSavingDataSet.Tables(0).Rows(365).Item(3) / ParameterArray_GC2113_R1(365, 5)
+            frmGenerator.udUnbalLoadActThresh11.Value = frmMain.FileSavingDataSet.Tables(0).Rows(366).Item(3) / ParameterArray_GC2113_R1(366, 5)
+            frmGenerator.cbDGIdleRun.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(367).Item(3)), COMBO_BOXES_GC2113_R1.GMSATB1_CONFIG)
+            frmGenerator.udDGIdleRunThresh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(368).Item(3) / ParameterArray_GC2113_R1(368, 5)
+            frmGenerator.udDGIdleRunDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(369).Item(3) / ParameterArray_GC2113_R1(369, 5)
+            frmGenerator.cbDGIdleRunAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(370).Item(3)), COMBO_BOXES_GC2113_R1.OLPROT)
+            frmGenerator.udGrossOverLoadUpDn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(371).Item(3) / ParameterArray_GC2113_R1(371, 5)
 
             'mains'
             frmMains.chMainsMonEn.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(372).Item(3)
-            frmMains.cbMainsSys11.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(373).Item(3)), COMBO_BOXES_GC2113_R1.POLES_CONFIG) 'see bug 417
+            frmMains.cbMainsSys11.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(373).Item(3)), COMBO_BOXES_GC2113_R1.POLES_CONFIG)
             frmMains.cbMainsPhRevDetection.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(374).Item(3)
-            frmMains.cbMainsPhaseRotAct.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(375).Item(3)), COMBO_BOXES_GC2113_R1.WARNING_AND_SHUTDOWN) 'see bug 417
+            frmMains.cbMainsPhaseRotAct.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(375).Item(3)), COMBO_BOXES_GC2113_R1.WARNING_AND_SHUTDOWN)
             frmMains.chMainsPartialHealthyDetect.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(376).Item(3)
             frmMains.chUVEnable.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(377).Item(3)
-            frmMains.udUVTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(378).Item(3) / ParameterArray_GC2113_R1(378, 5) 'see bug 417
-            frmMains.udUVReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(379).Item(3) / ParameterArray_GC2113_R1(379, 5) 'see bug 417
+            frmMains.udUVTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(378).Item(3) / ParameterArray_GC2113_R1(378, 5)
+            frmMains.udUVReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(379).Item(3) / ParameterArray_GC2113_R1(379, 5)
             frmMains.chOVEnable.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(380).Item(3)
-            frmMains.udOVTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(381).Item(3) / ParameterArray_GC2113_R1(381, 5) 'see bug 417
-            frmMains.udOVReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(382).Item(3) / ParameterArray_GC2113_R1(382, 5) 'see bug 417
+            frmMains.udOVTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(381).Item(3) / ParameterArray_GC2113_R1(381, 5)
+            frmMains.udOVReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(382).Item(3) / ParameterArray_GC2113_R1(382, 5)
             frmMains.chUFEnable.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(383).Item(3)
-            frmMains.udUFTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(384).Item(3) / ParameterArray_GC2113_R1(384, 5) 'see bug 417
-            frmMains.udUFReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(385).Item(3) / ParameterArray_GC2113_R1(385, 5) 'see bug 417
+            frmMains.udUFTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(384).Item(3) / ParameterArray_GC2113_R1(384, 5)
+            frmMains.udUFReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(385).Item(3) / ParameterArray_GC2113_R1(385, 5)
             frmMains.chOFEnable.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(386).Item(3)
-            frmMains.udOFTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(387).Item(3) / ParameterArray_GC2113_R1(387, 5) 'see bug 417
-            frmMains.udOFReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(388).Item(3) / ParameterArray_GC2113_R1(388, 5) 'see bug 417
+            frmMains.udOFTrip.Value = frmMain.FileSavingDataSet.Tables(0).Rows(387).Item(3) / ParameterArray_GC2113_R1(387, 5)
+            frmMains.udOFReturn.Value = frmMain.FileSavingDataSet.Tables(0).Rows(388).Item(3) / ParameterArray_GC2113_R1(388, 5)
 
             'engine page
             frmEngine.udStartAttempts.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(389).Item(3))
             frmEngine.chDisOil.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(390).Item(3)
-            frmEngine.udDisOilTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(391).Item(3) / ParameterArray_GC2113_R1(391, 5) 'see bug 417
+            frmEngine.udDisOilTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(391).Item(3) / ParameterArray_GC2113_R1(391, 5)
             frmEngine.chPresMonStartSwitch.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(392).Item(3)
             frmEngine.chPresMonStartSensor.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(393).Item(3)
             frmEngine.chDisOilSwitch.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(394).Item(3)
-            frmEngine.udPresTranTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(395).Item(3) / ParameterArray_GC2113_R1(395, 5) 'see bug 417
-            frmEngine.udDisFreq.Value = frmMain.FileSavingDataSet.Tables(0).Rows(396).Item(3) / ParameterArray_GC2113_R1(396, 5) 'see bug 417
-            frmEngine.udDisSpeed.Value = frmMain.FileSavingDataSet.Tables(0).Rows(397).Item(3) / ParameterArray_GC2113_R1(397, 5) 'see bug 417
+            frmEngine.udPresTranTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(395).Item(3) / ParameterArray_GC2113_R1(395, 5)
+            frmEngine.udDisFreq.Value = frmMain.FileSavingDataSet.Tables(0).Rows(396).Item(3) / ParameterArray_GC2113_R1(396, 5)
+            frmEngine.udDisSpeed.Value = frmMain.FileSavingDataSet.Tables(0).Rows(397).Item(3) / ParameterArray_GC2113_R1(397, 5)
             frmEngine.cbChrgAltVolten.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(398).Item(3)
-            frmEngine.udChrgAltVoltThresh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(399).Item(3) / ParameterArray_GC2113_R1(399, 5) 'see bug 417
-            frmEngine.cbEngineSpeed.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(400).Item(3)), COMBO_BOXES_GC2113_R1.ENGINE_SPEED_TYPE) 'see bug 417
-            frmEngine.udTeeth.Value = frmMain.FileSavingDataSet.Tables(0).Rows(401).Item(3) / ParameterArray_GC2113_R1(401, 5) 'see bug 417
+            frmEngine.udChrgAltVoltThresh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(399).Item(3) / ParameterArray_GC2113_R1(399, 5)
+            frmEngine.cbEngineSpeed.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(400).Item(3)), COMBO_BOXES_GC2113_R1.ENGINE_SPEED_TYPE)
+            frmEngine.udTeeth.Value = frmMain.FileSavingDataSet.Tables(0).Rows(401).Item(3) / ParameterArray_GC2113_R1(401, 5)
             frmEngine.chUSShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(402).Item(3)
-            frmEngine.udUSShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(403).Item(3) / ParameterArray_GC2113_R1(403, 5) 'see bug 417
-            frmEngine.udUSShutDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(404).Item(3) / ParameterArray_GC2113_R1(404, 5) 'see bug 417
-            frmEngine.udOSShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(405).Item(3) / ParameterArray_GC2113_R1(405, 5) 'see bug 417
-            frmEngine.udOSShutDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(406).Item(3) / ParameterArray_GC2113_R1(406, 5) 'see bug 417
-            frmEngine.udOvrSpdLmit2.Value = frmMain.FileSavingDataSet.Tables(0).Rows(407).Item(3) / ParameterArray_GC2113_R1(407, 5) 'see bug 417
-            frmEngine.cbLowBatAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(408).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION) 'see bug 417
-            frmEngine.udLowBatTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(409).Item(3) / ParameterArray_GC2113_R1(409, 5) 'see bug 417
-            frmEngine.udLowBatDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(410).Item(3) / ParameterArray_GC2113_R1(410, 5) 'see bug 417
-            frmEngine.cbHighBatAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(411).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION) 'see bug 417
-            frmEngine.udHighBatTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(412).Item(3) / ParameterArray_GC2113_R1(412, 5) 'see bug 417
-            frmEngine.udHighBatDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(413).Item(3) / ParameterArray_GC2113_R1(413, 5) 'see bug 417
+            frmEngine.udUSShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(403).Item(3) / ParameterArray_GC2113_R1(403, 5)
+            frmEngine.udUSShutDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(404).Item(3) / ParameterArray_GC2113_R1(404, 5)
+            frmEngine.udOSShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(405).Item(3) / ParameterArray_GC2113_R1(405, 5)
+            frmEngine.udOSShutDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(406).Item(3) / ParameterArray_GC2113_R1(406, 5)
+            frmEngine.udOvrSpdLmit2.Value = frmMain.FileSavingDataSet.Tables(0).Rows(407).Item(3) / ParameterArray_GC2113_R1(407, 5)
+            frmEngine.cbLowBatAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(408).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmEngine.udLowBatTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(409).Item(3) / ParameterArray_GC2113_R1(409, 5)
+            frmEngine.udLowBatDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(410).Item(3) / ParameterArray_GC2113_R1(410, 5)
+            frmEngine.cbHighBatAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(411).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmEngine.udHighBatTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(412).Item(3) / ParameterArray_GC2113_R1(412, 5)
+            frmEngine.udHighBatDelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(413).Item(3) / ParameterArray_GC2113_R1(413, 5)
             frmEngine.cbBattCharg.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(414).Item(3)
-            frmEngine.cbCAAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(415).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION) 'see bug 417
-            frmEngine.udCAFailTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(416).Item(3) / ParameterArray_GC2113_R1(416, 5) 'see bug 417
-            frmEngine.udCADelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(417).Item(3) / ParameterArray_GC2113_R1(417, 5) 'see bug 417
+            frmEngine.cbCAAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(415).Item(3)), COMBO_BOXES_GC2113_R1.DIGITAL_INPUTS_ACTION)
+            frmEngine.udCAFailTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(416).Item(3) / ParameterArray_GC2113_R1(416, 5)
+            frmEngine.udCADelay.Value = frmMain.FileSavingDataSet.Tables(0).Rows(417).Item(3) / ParameterArray_GC2113_R1(417, 5)
             frmEngine.chChargAlter.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(418).Item(3)
-            frmEngine.udPHTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(419).Item(3) / ParameterArray_GC2113_R1(419, 5) 'see bug 417
+            frmEngine.udPHTime.Value = frmMain.FileSavingDataSet.Tables(0).Rows(419).Item(3) / ParameterArray_GC2113_R1(419, 5)
             frmEngine.chPHTempEn.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(420).Item(3)
-            frmEngine.udPHTemp.Value = frmMain.FileSavingDataSet.Tables(0).Rows(421).Item(3) / ParameterArray_GC2113_R1(421, 5) 'see bug 417
+            frmEngine.udPHTemp.Value = frmMain.FileSavingDataSet.Tables(0).Rows(421).Item(3) / ParameterArray_GC2113_R1(421, 5)
             frmEngine.chAmbienttemp.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(422).Item(3)
 
             ' maintenance
@@ -452,8 +451,8 @@ Partial Module M_GC2113__R1
             dateFormatInfo.ShortDatePattern = "dd/MM/yyyy"
             dateFormatInfo.DateSeparator = "/"
 
-            frmMaintenance.cbMnanceAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(423).Item(3)), COMBO_BOXES_GC2113_R1.ACTION_STATUS) 'see bug 417
-            frmMaintenance.udMnanceHrsValue.Value = frmMain.FileSavingDataSet.Tables(0).Rows(424).Item(3) / ParameterArray_GC2113_R1(424, 5) 'see bug 417
+            frmMaintenance.cbMnanceAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(423).Item(3)), COMBO_BOXES_GC2113_R1.ACTION_STATUS)
+            frmMaintenance.udMnanceHrsValue.Value = frmMain.FileSavingDataSet.Tables(0).Rows(424).Item(3) / ParameterArray_GC2113_R1(424, 5)
             Dim ddxt As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(425).Item(3))
             Dim ddxt1 As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(426).Item(3))
             Dim ddxt2 As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(427).Item(3))
@@ -462,7 +461,7 @@ Partial Module M_GC2113__R1
             ' scale. An impossible combination, such as day 31 in month 2, makes parsing throw
             ' FormatException, and the load returns False.
             Dim serDate As String = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(425).Item(3) / ParameterArray_GC2113_R1(425, 5)) & "/" & Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(426).Item(3) / ParameterArray_GC2113_R1(426, 5)) & "/" & Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(427).Item(3) / ParameterArray_GC2113_R1(427, 5))
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(serDate, dateFormatInfo) 'see bug 417
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(serDate, dateFormatInfo)
 
             Dim tempString As String = String.Empty
             Dim tempBy As Integer = CInt(tempString.Length / 2)
@@ -493,7 +492,7 @@ Partial Module M_GC2113__R1
 
             'input names from 0 to 17
 
-            DigitalInputs.tbDIAName.Text = Aux_Inputs_Strings(0).ToString.TrimEnd() 'see bug 417
+            DigitalInputs.tbDIAName.Text = Aux_Inputs_Strings(0).ToString.TrimEnd()
             DigitalInputs.tbDIBName.Text = Aux_Inputs_Strings(1).ToString.TrimEnd()
             DigitalInputs.tbDICName.Text = Aux_Inputs_Strings(2).ToString.TrimEnd()
             DigitalInputs.tbDIDName.Text = Aux_Inputs_Strings(3).ToString.TrimEnd()

@@ -321,15 +321,15 @@ Partial Module M_GC2X__R2
 
             'function Called to set Generator 
             frmGenerator.tcGenrator.TabPages.Remove(frmGenerator.tpGenConfig)
-            'Bug 6137 - Engine Phase Rotation is not available in GC2x
+            'Engine Phase Rotation is not available in GC2x
             frmGenerator.pEngCTcorrectn.Visible = True
-            'Bug 6599 - to enable/disable load unbalance
+            'to enable/disable load unbalance
             frmGenerator.cbLoadUnbalAction.Enabled = True
             frmGenerator.udLoadUnbalTh.Enabled = True
             frmGenerator.trLoadUnbalTh.Enabled = True
             frmGenerator.udLoadUnbalDelay.Enabled = True
             frmGenerator.trLoadUnbalDelay.Enabled = True
-            'Bug 6710 - Di over current should be constant
+            'Di over current should be constant
             frmGenerator.udOCTh.Enabled = True
             frmGenerator.udOCTh.Enabled = True
             frmGenerator.trOCTh.Enabled = True

@@ -182,7 +182,7 @@ Module M_GC611_R2
             frmTimers.trDeepSleep.Maximum = 300
             frmTimers.udAudAlarm.Minimum = 5
             frmTimers.trAudAlarm.Minimum = 5
-            'Changing the sensor defect Delay label (Fixed defect Id-0023169)
+            'Changing the sensor defect Delay label
             frmTimers.lblTestMode.Text = "Sensor Activation Delay"
             frmTimers.ttTimer.SetToolTip(frmTimers.lblTestMode, "Time duration after which the analog sensor's action will be taken.")
             frmTimers.lblTestModeUnit.Text = "sec"
