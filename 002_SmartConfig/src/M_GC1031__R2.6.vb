@@ -239,7 +239,7 @@ Partial Module M_GC1031__R2
 
                     ' For any other S4 selection the table is not read from the array. Every row
                     ' gets the same fixed x and y entries.
-                    InputSensorCalib.tbS4x(index).Text = CStr(4) ' S4 LOP values
+                    InputSensorCalib.tbS4x(index).Text = "4" ' S4 LOP values
                     InputSensorCalib.tbS4y(index).Text = CStr(NumberOfAuxiliaryStings1X) ' S4 sensor current values
 
                 Next

@@ -225,7 +225,7 @@ Partial Module M_GC1031__R2
                     ' For any other selection the stored S4 points are ignored. Every point gets
                     ' the fixed text 4 for x and NumberOfAuxiliaryStings1X for y.
                     For i = 0 To 9
-                        InputSensorCalib.tbS4x(i).Text = CStr(4)
+                        InputSensorCalib.tbS4x(i).Text = "4"
                         InputSensorCalib.tbS4y(i).Text = CStr(NumberOfAuxiliaryStings1X)
                     Next
                 End If

@@ -259,7 +259,7 @@ Partial Module M_GC1031__R3
                 ' Any other selection, including none, ignores the stored S4 curve and writes the
                 ' same fixed values into all ten points.
                 For i As Integer = 0 To 9
-                    InputSensorCalib.tbS4x(i).Text = CStr(4)
+                    InputSensorCalib.tbS4x(i).Text = "4"
                     InputSensorCalib.tbS4y(i).Text = CStr(NumberOfAuxiliaryStings1X)
                 Next i
 

@@ -242,9 +242,9 @@ Partial Module M_GC1031__R7
             ' Row 204 is written only when exactly one of the two radio buttons is checked. If
             ' neither is checked, or both are, the row keeps whatever value it already had.
             If frmGenerator.rbAltFitYes.Checked = True And frmGenerator.rbAltFitNo.Checked = False Then
-                FileSavingDataSet.Tables(0).Rows(204).Item(3) = CInt(1)
+                FileSavingDataSet.Tables(0).Rows(204).Item(3) = 1
             ElseIf frmGenerator.rbAltFitNo.Checked = True And frmGenerator.rbAltFitYes.Checked = False Then
-                FileSavingDataSet.Tables(0).Rows(204).Item(3) = CInt(0)
+                FileSavingDataSet.Tables(0).Rows(204).Item(3) = 0
             End If
 
             FileSavingDataSet.Tables(0).Rows(205).Item(3) = frmGenerator.cbPoles.SelectedIndex

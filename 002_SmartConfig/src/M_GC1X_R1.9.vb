@@ -227,7 +227,7 @@ Partial Module M_GC1X_R1
                 ' Every point of the S4 table gets the same fixed pair, 4 and
                 ' NumberOfAuxiliaryStings1X, and rows 160 to 179 are not read.
                 For i As Integer = 0 To 9
-                    InputSensorCalib.tbS4x(i).Text = CStr(4)
+                    InputSensorCalib.tbS4x(i).Text = "4"
                     InputSensorCalib.tbS4y(i).Text = CStr(NumberOfAuxiliaryStings1X)
                 Next
             End If

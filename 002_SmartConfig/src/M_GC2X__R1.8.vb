@@ -496,7 +496,7 @@ Partial Module M_GC2X__R1
             frmMain.FileSavingDataSet.Tables(0).Rows(436).Item(3) = frmGovernor.cbGovActApp.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(437).Item(3) = CType(frmGovernor.udActSpeed1.Value * Parameter_array_GC2X_R1(437, 5), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(438).Item(3) = frmGovernor.cbActDir1.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(439).Item(3) = GetIntegerFromString(CType(frmGovernor.cbGoverningModepGen1.SelectedItem.ToString, String), 187)
+            frmMain.FileSavingDataSet.Tables(0).Rows(439).Item(3) = GetIntegerFromString(frmGovernor.cbGoverningModepGen1.SelectedItem.ToString, 187)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(440).Item(3) = CType(frmGovernor.udEcoRPMRecovery.Value * Parameter_array_GC2X_R1(440, 5), UInt16)
 
@@ -525,7 +525,7 @@ Partial Module M_GC2X__R1
 
             ' Row 470 follows directly after the last curve row, 469, so the loop's point count
             ' and this fixed index must stay in step.
-            frmMain.FileSavingDataSet.Tables(0).Rows(470).Item(3) = GetIntegerFromString(CType(frmGovernor.cbSetSpeedSel1.SelectedItem.ToString, String), 202)
+            frmMain.FileSavingDataSet.Tables(0).Rows(470).Item(3) = GetIntegerFromString(frmGovernor.cbSetSpeedSel1.SelectedItem.ToString, 202)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(471).Item(3) = CType(frmGovernor.udDroop1.Value * Parameter_array_GC2X_R1(471, 5), UInt16)
 

@@ -316,8 +316,8 @@ Partial Module M_GC2X__R3
                 ' are ignored and all ten points are set to 0.
                 InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedItem = GetStringFromInteger((frmMain.FileSavingDataSet.Tables(0).Rows(187).Item(3)), 157)
                 For n = 0 To 9
-                    InputSensorCalib.tbS1x(n).Text = CStr(0)
-                    InputSensorCalib.tbS1y(n).Text = CStr(0)
+                    InputSensorCalib.tbS1x(n).Text = "0"
+                    InputSensorCalib.tbS1y(n).Text = "0"
                 Next n
             End If
 
@@ -340,8 +340,8 @@ Partial Module M_GC2X__R3
                 For n = 0 To 9
                     ' Any other selection ignores rows 256 to 275 and sets every point to 4 and
                     ' 40.
-                    InputSensorCalib.tbLOPCurrx(n).Text = CStr(4)
-                    InputSensorCalib.tbLOPCurry(n).Text = CStr(40)
+                    InputSensorCalib.tbLOPCurrx(n).Text = "4"
+                    InputSensorCalib.tbLOPCurry(n).Text = "40"
                 Next n
             End If
 
@@ -359,8 +359,8 @@ Partial Module M_GC2X__R3
                 Next n
             Else
                 For n = 0 To 9
-                    InputSensorCalib.tbS4x(n).Text = CStr(4)
-                    InputSensorCalib.tbS4y(n).Text = CStr(40)
+                    InputSensorCalib.tbS4x(n).Text = "4"
+                    InputSensorCalib.tbS4y(n).Text = "40"
                 Next n
             End If
 

@@ -260,7 +260,7 @@ Partial Module M_GC700__R1
                 ' For any other selection the stored S4 curve is not read. Every point is set to
                 ' the same fixed pair.
                 For i_1_To_n = 0 To 9 Step 1
-                    InputSensorCalib.tbS4x(i_1_To_n).Text = CStr(4)
+                    InputSensorCalib.tbS4x(i_1_To_n).Text = "4"
                     InputSensorCalib.tbS4y(i_1_To_n).Text = CStr(NumberOfAuxiliaryStings1X)
                 Next
             End If

@@ -208,7 +208,7 @@ Partial Module M_GC701__R1
                 Next
             Else
                 For i As Integer = 0 To 9
-                    InputSensorCalib.tbS4x(i).Text = CStr(4)
+                    InputSensorCalib.tbS4x(i).Text = "4"
                     InputSensorCalib.tbS4y(i).Text = CStr(NumberOfAuxiliaryStings1X)
                 Next
             End If

@@ -152,8 +152,8 @@ Partial Module M_GC711_R1
                 Next
             Else
                 For ch As Integer = 0 To 9
-                    InputSensorCalib.tbLOPCurrx(ch).Text = CStr(4)
-                    InputSensorCalib.tbLOPCurry(ch).Text = CStr(40)
+                    InputSensorCalib.tbLOPCurrx(ch).Text = "4"
+                    InputSensorCalib.tbLOPCurry(ch).Text = "40"
                 Next
             End If
 

@@ -32,7 +32,7 @@ Partial Module M_GC711_R2
 
             ' SelectedItem is Nothing when no entry is chosen, so .ToString throws and the save
             ' returns False. The SelectedIndex rows below store -1 in that case instead.
-            frmMain.FileSavingDataSet.Tables(0).Rows(6).Item(3) = GetIntegerFromString(CStr(DigitalInputs.cbDIASource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(6).Item(3) = GetIntegerFromString(DigitalInputs.cbDIASource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(7).Item(3) = DigitalInputs.cbDIAPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(8).Item(3) = DigitalInputs.cbDIAAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(9).Item(3) = DigitalInputs.cbDIAActiv.SelectedIndex
@@ -42,25 +42,25 @@ Partial Module M_GC711_R2
             ' result or one above 65535. Every scaled row below follows this pattern.
             frmMain.FileSavingDataSet.Tables(0).Rows(10).Item(3) = Convert.ToUInt16(DigitalInputs.udDIADelay.Value * Parameter_array_GC711_R2(10, 5))
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(11).Item(3) = GetIntegerFromString(CStr(DigitalInputs.cbDIBSource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(11).Item(3) = GetIntegerFromString(DigitalInputs.cbDIBSource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(12).Item(3) = DigitalInputs.cbDIBPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(13).Item(3) = DigitalInputs.cbDIBAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(14).Item(3) = DigitalInputs.cbDIBActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(DigitalInputs.udDIBDelay.Value * Parameter_array_GC711_R2(15, 5))
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = GetIntegerFromString(CStr(DigitalInputs.cbDICSource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = GetIntegerFromString(DigitalInputs.cbDICSource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = DigitalInputs.cbDICPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = DigitalInputs.cbDICAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) = DigitalInputs.cbDICActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = Convert.ToUInt16(DigitalInputs.udDICDelay.Value * Parameter_array_GC711_R2(20, 5))
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = GetIntegerFromString(CStr(DigitalInputs.cbDIDSource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = GetIntegerFromString(DigitalInputs.cbDIDSource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = DigitalInputs.cbDIDPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = DigitalInputs.cbDIDAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = DigitalInputs.cbDIDActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3) = Convert.ToUInt16(DigitalInputs.udDIDDelay.Value * Parameter_array_GC711_R2(25, 5))
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3) = GetIntegerFromString(CStr(DigitalInputs.cbDIESource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3) = GetIntegerFromString(DigitalInputs.cbDIESource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(27).Item(3) = DigitalInputs.cbDIEPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = DigitalInputs.cbDIEAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = DigitalInputs.cbDIEActiv.SelectedIndex
@@ -69,7 +69,7 @@ Partial Module M_GC711_R2
             ' This stores the raw SelectedIndex, while the source row after it goes through
             ' GetIntegerFromString. The two rows are filled differently and must not be swapped.
             frmMain.FileSavingDataSet.Tables(0).Rows(31).Item(3) = InputSensorCalib.cbAnalogHwtSource.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(32).Item(3) = GetIntegerFromString(CStr(InputSensorCalib.cbEngineTempDISource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(32).Item(3) = GetIntegerFromString(InputSensorCalib.cbEngineTempDISource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(33).Item(3) = InputSensorCalib.cbEngineTempDIPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(34).Item(3) = InputSensorCalib.cbEngineTempDIAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(35).Item(3) = InputSensorCalib.cbEngineTempDIActivation.SelectedIndex
@@ -82,7 +82,7 @@ Partial Module M_GC711_R2
 
             ' Rows 42 to 61 are left out here because the curve loop below fills them.
             frmMain.FileSavingDataSet.Tables(0).Rows(62).Item(3) = InputSensorCalib.cbAnalogFLSSource.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(63).Item(3) = GetIntegerFromString(CStr(InputSensorCalib.cbDIHSource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(63).Item(3) = GetIntegerFromString(InputSensorCalib.cbDIHSource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(64).Item(3) = InputSensorCalib.cbDIHPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(65).Item(3) = InputSensorCalib.cbDIHAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(66).Item(3) = InputSensorCalib.cbDIHActiv.SelectedIndex
@@ -99,7 +99,7 @@ Partial Module M_GC711_R2
 
             ' Rows 77 to 96 are left out here because the curve loop below fills them.
             frmMain.FileSavingDataSet.Tables(0).Rows(97).Item(3) = InputSensorCalib.cbAnalogLOPResSource.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(98).Item(3) = GetIntegerFromString(CStr(InputSensorCalib.cbLOPResistiveDISource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(98).Item(3) = GetIntegerFromString(InputSensorCalib.cbLOPResistiveDISource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(99).Item(3) = InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(100).Item(3) = InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(101).Item(3) = InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex
@@ -112,7 +112,7 @@ Partial Module M_GC711_R2
 
             ' Rows 108 to 127 are left out here because the curve loop below fills them.
             frmMain.FileSavingDataSet.Tables(0).Rows(128).Item(3) = InputSensorCalib.cbLOPCurrSelectn.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(129).Item(3) = GetIntegerFromString(CStr(InputSensorCalib.cbDIOSource.SelectedItem.ToString), 53)
+            frmMain.FileSavingDataSet.Tables(0).Rows(129).Item(3) = GetIntegerFromString(InputSensorCalib.cbDIOSource.SelectedItem.ToString, 53)
             frmMain.FileSavingDataSet.Tables(0).Rows(130).Item(3) = InputSensorCalib.cbDIOPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(131).Item(3) = InputSensorCalib.cbDIOAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(132).Item(3) = InputSensorCalib.cbDIOActivation.SelectedIndex
@@ -169,23 +169,23 @@ Partial Module M_GC711_R2
 
             ' Source rows call the lookup with 116 and polarity rows with 167. Each output takes
             ' two adjacent rows, which gives rows 159 to 170 for the six outputs.
-            frmMain.FileSavingDataSet.Tables(0).Rows(159).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOASource.SelectedItem.ToString), 116)
-            frmMain.FileSavingDataSet.Tables(0).Rows(160).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOAPol.SelectedItem.ToString), 167)
+            frmMain.FileSavingDataSet.Tables(0).Rows(159).Item(3) = GetIntegerFromString(frmOutputs.cbDOASource.SelectedItem.ToString, 116)
+            frmMain.FileSavingDataSet.Tables(0).Rows(160).Item(3) = GetIntegerFromString(frmOutputs.cbDOAPol.SelectedItem.ToString, 167)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(161).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOBSource.SelectedItem.ToString), 116)
-            frmMain.FileSavingDataSet.Tables(0).Rows(162).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOBPol.SelectedItem.ToString), 167)
+            frmMain.FileSavingDataSet.Tables(0).Rows(161).Item(3) = GetIntegerFromString(frmOutputs.cbDOBSource.SelectedItem.ToString, 116)
+            frmMain.FileSavingDataSet.Tables(0).Rows(162).Item(3) = GetIntegerFromString(frmOutputs.cbDOBPol.SelectedItem.ToString, 167)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(163).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOCSource.SelectedItem.ToString), 116)
-            frmMain.FileSavingDataSet.Tables(0).Rows(164).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOCPol.SelectedItem.ToString), 167)
+            frmMain.FileSavingDataSet.Tables(0).Rows(163).Item(3) = GetIntegerFromString(frmOutputs.cbDOCSource.SelectedItem.ToString, 116)
+            frmMain.FileSavingDataSet.Tables(0).Rows(164).Item(3) = GetIntegerFromString(frmOutputs.cbDOCPol.SelectedItem.ToString, 167)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(165).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDODSource.SelectedItem.ToString), 116)
-            frmMain.FileSavingDataSet.Tables(0).Rows(166).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDODPol.SelectedItem.ToString), 167)
+            frmMain.FileSavingDataSet.Tables(0).Rows(165).Item(3) = GetIntegerFromString(frmOutputs.cbDODSource.SelectedItem.ToString, 116)
+            frmMain.FileSavingDataSet.Tables(0).Rows(166).Item(3) = GetIntegerFromString(frmOutputs.cbDODPol.SelectedItem.ToString, 167)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(167).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOESource.SelectedItem.ToString), 116)
-            frmMain.FileSavingDataSet.Tables(0).Rows(168).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOEPol.SelectedItem.ToString), 167)
+            frmMain.FileSavingDataSet.Tables(0).Rows(167).Item(3) = GetIntegerFromString(frmOutputs.cbDOESource.SelectedItem.ToString, 116)
+            frmMain.FileSavingDataSet.Tables(0).Rows(168).Item(3) = GetIntegerFromString(frmOutputs.cbDOEPol.SelectedItem.ToString, 167)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(169).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOFSource.SelectedItem.ToString), 116)
-            frmMain.FileSavingDataSet.Tables(0).Rows(170).Item(3) = GetIntegerFromString(CStr(frmOutputs.cbDOFPol.SelectedItem.ToString), 167)
+            frmMain.FileSavingDataSet.Tables(0).Rows(169).Item(3) = GetIntegerFromString(frmOutputs.cbDOFSource.SelectedItem.ToString, 116)
+            frmMain.FileSavingDataSet.Tables(0).Rows(170).Item(3) = GetIntegerFromString(frmOutputs.cbDOFPol.SelectedItem.ToString, 167)
 
             ' Timer rows 171 to 184 are each scaled by their own row's factor in column 5. A timer
             ' whose product passes 65535 stops the save.

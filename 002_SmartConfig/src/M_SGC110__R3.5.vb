@@ -375,7 +375,7 @@ Partial Module M_SGC110__R3
             ' Half the text length, rounded half to even, is taken off the midpoint 16. Five
             ' characters give 2.5, rounded to 2, so the text starts at 14 and fills 14 to 18.
             ' Seven characters give 3.5, rounded to 4, so the text starts at 12.
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             ' Removing exactly as many spaces as the text is long before inserting it keeps the
             ' label at 32 characters. Text of exactly 32 characters fills the label from position
@@ -384,51 +384,51 @@ Partial Module M_SGC110__R3
             Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(aux_int, aux_str)
             aux_str = frmMain.DataSet_string.Tables(0).Rows(31).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(aux_int, aux_str)
             aux_str = frmMain.DataSet_string.Tables(0).Rows(37).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(aux_int, aux_str)
             aux_str = frmMain.DataSet_string.Tables(0).Rows(43).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(aux_int, aux_str)
             aux_str = frmMain.DataSet_string.Tables(0).Rows(49).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(aux_int, aux_str)
             ' Label 5 comes from row 120, the row the indexes 110 to 115 block skips.
             aux_str = frmMain.DataSet_string.Tables(0).Rows(120).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(aux_int, aux_str)
             ' Labels 6, 7 and 8 use rows 56, 84 and 148, the rows skipped by the three blocks that
             ' start at indexes 48, 75 and 137.
             aux_str = frmMain.DataSet_string.Tables(0).Rows(56).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(aux_int, aux_str)
             aux_str = frmMain.DataSet_string.Tables(0).Rows(84).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(aux_int, aux_str)
             aux_str = frmMain.DataSet_string.Tables(0).Rows(148).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(aux_int, aux_str)
             ' Label 9 uses row 0, the only row below 354 that is never read as a parameter.
             aux_str = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            aux_int = CInt(CDbl(aux_str.Length / 2))
+            aux_int = CInt(aux_str.Length / 2)
             aux_int = 16 - aux_int
             Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(aux_int, aux_str.Length)
             Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(aux_int, aux_str)

@@ -249,7 +249,7 @@ Partial Module M_SGC120_R3
                 ' Any other selection ignores rows 148 to 167 and fills all ten points with fixed
                 ' text. Each x gets 4 and each y gets the value of NumberOfAuxiliaryStings1X.
                 For c1 = 0 To 9
-                    InputSensorCalib.tbS4x(c1).Text = CStr(4)
+                    InputSensorCalib.tbS4x(c1).Text = "4"
                     InputSensorCalib.tbS4y(c1).Text = CStr(NumberOfAuxiliaryStings1X)
                 Next
             End If
