@@ -8,13 +8,13 @@ Partial Module M_GC1200_R1
     Friend Function FinaliseConfiguration_1_2() As Boolean
         Try
             ' These four locals only hold the packed scheduler start times and durations below.
-            Dim OVRSPDLevel1, OVRSPDLevel2 As Integer
-            Dim OVRSPDDelay1, OVRSPDDelay2 As Integer
+            Dim SchedStartTime1, SchedStartTime2 As Integer
+            Dim SchedDuration1, SchedDuration2 As Integer
 
-            OVRSPDLevel1 = 0
-            OVRSPDLevel2 = 0
-            OVRSPDDelay1 = 0
-            OVRSPDDelay2 = 0
+            SchedStartTime1 = 0
+            SchedStartTime2 = 0
+            SchedDuration1 = 0
+            SchedDuration2 = 0
 
             Parameter_array_1_2(0, &H1) = 1 'Version
 
@@ -67,10 +67,10 @@ Partial Module M_GC1200_R1
             ' Times are packed as hours × 100 + minutes, so a start at 14:30 becomes 1430 and a
             ' duration of 2 h 15 min becomes 215. The packed duration must fit in UInt16 or the
             ' conversion throws.
-            OVRSPDLevel1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute 'START TIME
-            OVRSPDDelay1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value 'DURATION
-            Parameter_array_1_2(14, &H1) = Convert.ToUInt16(OVRSPDLevel1) 'START TIME
-            Parameter_array_1_2(15, &H1) = Convert.ToUInt16(OVRSPDDelay1) 'DURATION
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute 'START TIME
+            SchedDuration1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value 'DURATION
+            Parameter_array_1_2(14, &H1) = Convert.ToUInt16(SchedStartTime1) 'START TIME
+            Parameter_array_1_2(15, &H1) = Convert.ToUInt16(SchedDuration1) 'DURATION
             Parameter_array_1_2(16, &H1) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
             Parameter_array_1_2(17, &H1) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -80,10 +80,10 @@ Partial Module M_GC1200_R1
             Else
                 Parameter_array_1_2(19, &H1) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
-            OVRSPDLevel2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute 'START TIME
-            OVRSPDDelay2 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value 'DURATION
-            Parameter_array_1_2(20, &H1) = Convert.ToUInt16(OVRSPDLevel2) 'START TIME
-            Parameter_array_1_2(21, &H1) = Convert.ToUInt16(OVRSPDDelay2) 'DURATION
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute 'START TIME
+            SchedDuration2 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value 'DURATION
+            Parameter_array_1_2(20, &H1) = Convert.ToUInt16(SchedStartTime2) 'START TIME
+            Parameter_array_1_2(21, &H1) = Convert.ToUInt16(SchedDuration2) 'DURATION
             Parameter_array_1_2(22, &H1) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
             'DI A

@@ -32,19 +32,19 @@ Partial Module M_GC2X__R4
     ''' </summary>
     Public Function FinaliseConfiguration_GC2X_R4() As Boolean
         Dim i As Integer
-        Dim Timestamp1 As Integer
-        Dim Timestamp2 As Integer
-        Dim StartTime1 As Integer
-        Dim StartTime2 As Integer
-        Dim StartTime As Integer
+        Dim SchedStartTime1 As Integer
+        Dim SchedStartTime2 As Integer
+        Dim SchedDuration1 As Integer
+        Dim SchedDuration2 As Integer
+        Dim textStart As Integer
 
 
         Try
             ' The locals are set to zero here, and each is assigned again before it is used below.
-            Timestamp1 = 0
-            Timestamp2 = 0
-            StartTime2 = 0
-            StartTime1 = 0
+            SchedStartTime1 = 0
+            SchedStartTime2 = 0
+            SchedDuration2 = 0
+            SchedDuration1 = 0
 
             'Start Generating Chunks
 
@@ -95,17 +95,17 @@ Partial Module M_GC2X__R4
 
             ' Clock time is packed as hours * 100 + minutes, so 14:30 becomes 1430. The largest
             ' value, 2359, fits in UInt16.
-            Timestamp1 = CInt((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + _
+            SchedStartTime1 = CInt((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + _
                                 frmModule.dtpSchedulerStartTime1.Value.Minute)
 
             ' The duration uses the same packing, so 2 h 15 min becomes 215. A minutes entry of
             ' 100 or more would carry into the hour digits: 2 h 100 min packs to 300, the same as
             ' 3 h 0 min.
-            StartTime1 = CInt(frmModule.udSchedDurationHrs1.Value * 100 + _
+            SchedDuration1 = CInt(frmModule.udSchedDurationHrs1.Value * 100 + _
                                                         frmModule.udSchedDurationMins1.Value)
 
-            Parameter_array_GC2X_R4(22, 0) = Convert.ToUInt16(Timestamp1)
-            Parameter_array_GC2X_R4(23, 0) = Convert.ToUInt16(StartTime1)
+            Parameter_array_GC2X_R4(22, 0) = Convert.ToUInt16(SchedStartTime1)
+            Parameter_array_GC2X_R4(23, 0) = Convert.ToUInt16(SchedDuration1)
 
             Parameter_array_GC2X_R4(24, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
@@ -120,14 +120,14 @@ Partial Module M_GC2X__R4
                 Parameter_array_GC2X_R4(27, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
 
-            Timestamp2 = CInt((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + _
+            SchedStartTime2 = CInt((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + _
                                 frmModule.dtpSchedulerStartTime2.Value.Minute)
 
-            StartTime2 = CInt(frmModule.udSchedDurationHrs2.Value * 100 + _
+            SchedDuration2 = CInt(frmModule.udSchedDurationHrs2.Value * 100 + _
                                                         frmModule.udSchedDurationMins2.Value)
 
-            Parameter_array_GC2X_R4(28, 0) = Convert.ToUInt16(Timestamp2)
-            Parameter_array_GC2X_R4(29, 0) = Convert.ToUInt16(StartTime2)
+            Parameter_array_GC2X_R4(28, 0) = Convert.ToUInt16(SchedStartTime2)
+            Parameter_array_GC2X_R4(29, 0) = Convert.ToUInt16(SchedDuration2)
 
             Parameter_array_GC2X_R4(30, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             'night mode timer
@@ -1031,194 +1031,194 @@ Partial Module M_GC2X__R4
 
             'Theft Alarm string input DIA 
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(0).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(0).Length / 2
+            textStart = 16 - textStart
 
             ' Remove takes out as many template spaces as the name has characters, and Insert puts
             ' the name in their place, so the label stays exactly 32 characters. A name longer
             ' than 32 characters makes Remove throw ArgumentOutOfRangeException, which makes the
             ' whole routine return False. An empty name removes and inserts nothing, so that label
             ' stays as 32 spaces.
-            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).Remove(StartTime, DigitalInputs.tbDIAName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).Insert(StartTime, DigitalInputs.tbDIAName.Text)
+            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).Remove(textStart, DigitalInputs.tbDIAName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).Insert(textStart, DigitalInputs.tbDIAName.Text)
 
 
             'Theft Alarm string input DIB
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(1).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(1).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).Remove(StartTime, DigitalInputs.tbDIBName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).Remove(textStart, DigitalInputs.tbDIBName.Text.Length)
             ' Each remaining label follows the same Remove-then-Insert pair. The same 32-character
             ' limit applies to each name, and the same failure occurs when a name is longer.
-            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).Insert(StartTime, DigitalInputs.tbDIBName.Text)
+            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).Insert(textStart, DigitalInputs.tbDIBName.Text)
 
             'Theft Alarm string input DIC
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(2).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(2).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).Remove(StartTime, DigitalInputs.tbDICName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).Insert(StartTime, DigitalInputs.tbDICName.Text)
+            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).Remove(textStart, DigitalInputs.tbDICName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).Insert(textStart, DigitalInputs.tbDICName.Text)
 
             'Theft Alarm string input DID
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(3).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(3).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).Remove(StartTime, DigitalInputs.tbDIDName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).Insert(StartTime, DigitalInputs.tbDIDName.Text)
+            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).Remove(textStart, DigitalInputs.tbDIDName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).Insert(textStart, DigitalInputs.tbDIDName.Text)
 
             'Theft Alarm string input DIE
 
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(4).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(4).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).Remove(StartTime, DigitalInputs.tbDIEName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).Insert(StartTime, DigitalInputs.tbDIEName.Text)
+            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).Remove(textStart, DigitalInputs.tbDIEName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).Insert(textStart, DigitalInputs.tbDIEName.Text)
 
             'Theft Alarm string input DI2F
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(5).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(5).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).Remove(StartTime, DigitalInputs.tbDI2FName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).Insert(StartTime, DigitalInputs.tbDI2FName.Text)
+            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).Remove(textStart, DigitalInputs.tbDI2FName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).Insert(textStart, DigitalInputs.tbDI2FName.Text)
 
             'Theft Alarm string input DI2G
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(6).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(6).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).Remove(StartTime, DigitalInputs.tbDI2GName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).Insert(StartTime, DigitalInputs.tbDI2GName.Text)
+            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).Remove(textStart, DigitalInputs.tbDI2GName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).Insert(textStart, DigitalInputs.tbDI2GName.Text)
 
             'Theft Alarm string input DI2H
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(7).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(7).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).Remove(StartTime, DigitalInputs.tbDI2HName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).Insert(StartTime, DigitalInputs.tbDI2HName.Text)
+            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).Remove(textStart, DigitalInputs.tbDI2HName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).Insert(textStart, DigitalInputs.tbDI2HName.Text)
 
             'Theft Alarm string input DI2I
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(8).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(8).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).Remove(StartTime, DigitalInputs.tbDI2IName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).Insert(StartTime, DigitalInputs.tbDI2IName.Text)
+            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).Remove(textStart, DigitalInputs.tbDI2IName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).Insert(textStart, DigitalInputs.tbDI2IName.Text)
 
             ' Analog Input
 
             'Theft Alarm string input DIF
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(9).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(9).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).Remove(StartTime, InputSensorCalib.tbDIFName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).Insert(StartTime, InputSensorCalib.tbDIFName.Text)
+            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).Remove(textStart, InputSensorCalib.tbDIFName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).Insert(textStart, InputSensorCalib.tbDIFName.Text)
 
             'Theft Alarm string input DIH
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(10).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(10).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).Remove(StartTime, InputSensorCalib.tbDIHName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).Insert(StartTime, InputSensorCalib.tbDIHName.Text)
+            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).Remove(textStart, InputSensorCalib.tbDIHName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).Insert(textStart, InputSensorCalib.tbDIHName.Text)
 
             'Theft Alarm string input ETempDI
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(11).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(11).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).Remove(StartTime, InputSensorCalib.tbEngTempDIName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).Insert(StartTime, InputSensorCalib.tbEngTempDIName.Text)
+            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).Remove(textStart, InputSensorCalib.tbEngTempDIName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).Insert(textStart, InputSensorCalib.tbEngTempDIName.Text)
 
 
             'DIM
             'Theft Alarm string input DIM
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(12).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(12).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).Remove(StartTime, InputSensorCalib.tbDIMName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).Insert(StartTime, InputSensorCalib.tbDIMName.Text)
+            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).Remove(textStart, InputSensorCalib.tbDIMName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).Insert(textStart, InputSensorCalib.tbDIMName.Text)
 
             'DIN
             'Theft Alarm string input DIN
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(13).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(13).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).Remove(StartTime, InputSensorCalib.tbDINName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).Insert(StartTime, InputSensorCalib.tbDINName.Text)
+            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).Remove(textStart, InputSensorCalib.tbDINName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).Insert(textStart, InputSensorCalib.tbDINName.Text)
 
             'DIO
             'Theft Alarm string input DIO
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(14).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(14).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).Remove(StartTime, InputSensorCalib.tbDIOName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).Insert(StartTime, InputSensorCalib.tbDIOName.Text)
+            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).Remove(textStart, InputSensorCalib.tbDIOName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).Insert(textStart, InputSensorCalib.tbDIOName.Text)
 
             'S4DigitalInputName
             'Theft Alarm string input S4DigitalInputName
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(15).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(15).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).Remove(StartTime, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).Insert(StartTime, InputSensorCalib.tbS4DigitalInputName.Text)
+            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).Remove(textStart, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).Insert(textStart, InputSensorCalib.tbS4DigitalInputName.Text)
 
             'S1AuxiliaryName
             'Thefe Alarm string input S1AuxiliaryName
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(16).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(16).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).Remove(StartTime, InputSensorCalib.tbS1AuxiliaryName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).Insert(StartTime, InputSensorCalib.tbS1AuxiliaryName.Text)
+            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).Remove(textStart, InputSensorCalib.tbS1AuxiliaryName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).Insert(textStart, InputSensorCalib.tbS1AuxiliaryName.Text)
 
             'S2AuxName
             'Thefe Alarm string input S2AuxName
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(17).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(17).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).Remove(StartTime, InputSensorCalib.tbS2AuxName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).Insert(StartTime, InputSensorCalib.tbS2AuxName.Text)
+            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).Remove(textStart, InputSensorCalib.tbS2AuxName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).Insert(textStart, InputSensorCalib.tbS2AuxName.Text)
 
             'S3AuxSensorAlarmName
             'Theft Alarm string input S3AuxSensorAlarmName
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(18).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(18).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).Remove(StartTime, InputSensorCalib.tbS3AuxSensorAlarmName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).Insert(StartTime, InputSensorCalib.tbS3AuxSensorAlarmName.Text)
+            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).Remove(textStart, InputSensorCalib.tbS3AuxSensorAlarmName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).Insert(textStart, InputSensorCalib.tbS3AuxSensorAlarmName.Text)
 
             'S4AuxSensorAlarmName
             'Thefe Alarm string input S4AuxSensorAlarmName
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(19).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(19).Length / 2
+            textStart = 16 - textStart
 
-            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).Remove(StartTime, InputSensorCalib.tbS4AuxSensorAlarmName.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).Insert(StartTime, InputSensorCalib.tbS4AuxSensorAlarmName.Text)
+            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).Remove(textStart, InputSensorCalib.tbS4AuxSensorAlarmName.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).Insert(textStart, InputSensorCalib.tbS4AuxSensorAlarmName.Text)
 
             'Custom string input
 
-            StartTime = myDefinitions.Aux_Inputs_Strings32(20).Length / 2
-            StartTime = 16 - StartTime
+            textStart = myDefinitions.Aux_Inputs_Strings32(20).Length / 2
+            textStart = 16 - textStart
 
             ' The profile id goes into label slot 20 under the same rule. An id longer than 32
             ' characters makes the routine return False even though every parameter above was
             ' already written.
-            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).Remove(StartTime, frmModule.tbProfileId.Text.Length)
-            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).Insert(StartTime, frmModule.tbProfileId.Text)
+            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).Remove(textStart, frmModule.tbProfileId.Text.Length)
+            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).Insert(textStart, frmModule.tbProfileId.Text)
         Catch ex As Exception
             ' Any exception thrown above ends up here, so False means the table is only partly
             ' refreshed. Every slot written before the failing line already holds its new value,

@@ -22,13 +22,13 @@ Partial Module M_SGC110__R2
             ShedOccuPatternID1 = 12
             Shed1DayWeekID = 13
             Sched1StartID = 14
-            Sched1StopID = 15
+            Sched1DurationID = 15
             LoadControlSchedul1 = 16
             SchedEnaID2 = 17
             ShedOccuPatternID2 = 18
             Shed2DayWeekID = 19
             Sched2StartID = 20
-            Sched2StopID = 21
+            Sched2DurationID = 21
             LoadControlSchedul2 = 22
         End Enum
         Friend Enum g_DinputMapPage

@@ -19,7 +19,7 @@ Partial Module M_SGC110__R2
             ' These hold clock values packed as hours * 100 + minutes before conversion to 16
             ' bits.
             Dim Occ1STime, Occ2STime As Integer
-            Dim Occ1StopTime, Occ2StopTime As Integer
+            Dim Occ1Duration, Occ2Duration As Integer
 
             Dim Occ As Integer
 
@@ -70,9 +70,9 @@ Partial Module M_SGC110__R2
             ' The duration is packed the same way as a clock time, as hours * 100 + minutes. For
             ' example, 2 h 30 min gives 230. The minutes field is added without a carry, so the
             ' packed value goes into one 16-bit row.
-            Occ1StopTime = (frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value
+            Occ1Duration = (frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value
             Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.Sched1StartID, 0) = Convert.ToUInt16(Occ1STime)
-            Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.Sched1StopID, 0) = Convert.ToUInt16(Occ1StopTime)
+            Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.Sched1DurationID, 0) = Convert.ToUInt16(Occ1Duration)
             Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.LoadControlSchedul1, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
             Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.SchedEnaID2, 0) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -89,9 +89,9 @@ Partial Module M_SGC110__R2
             End If
 
             Occ2STime = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
-            Occ2StopTime = (frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value
+            Occ2Duration = (frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value
             Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.Sched2StartID, 0) = Convert.ToUInt16(Occ2STime)
-            Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.Sched2StopID, 0) = Convert.ToUInt16(Occ2StopTime)
+            Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.Sched2DurationID, 0) = Convert.ToUInt16(Occ2Duration)
             Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.LoadControlSchedul2, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
 

@@ -27,11 +27,11 @@ Partial Module M_SGC110__R2
             ' HoursTmp first holds the packed scheduler 1 start time. It is reused further down as
             ' the insert offset for the name strings.
             Dim HoursTmp As Integer = 0
-            Dim StartTimeTmp As Integer = 0
+            Dim DurationTmp As Integer = 0
 
             Dim sHours As Integer = 0
 
-            Dim s11sStart As Integer = 0
+            Dim sDuration As Integer = 0
 
             If (frmMain.ProductProperties.DeviceName = "SGC110 (R2.0)") Then
                 ' The table is renamed only for this exact device name. For any other name it
@@ -81,11 +81,11 @@ Partial Module M_SGC110__R2
             HoursTmp = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute             ' Parameter #14 : Scheduler 1 Start time
             ' Times are packed as hours * 100 + minutes. A start of 14:30 becomes 1430, and a
             ' duration of 2 h 15 min becomes 215.
-            StartTimeTmp = CInt(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)                   ' Parameter #15 : Scheduler 1 Duration
+            DurationTmp = CInt(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)                   ' Parameter #15 : Scheduler 1 Duration
             ' CType to UInt16 throws OverflowException for results below 0 or above 65535, which
             ' makes the function return False.
             frmMain.FileSavingDataSet.Tables(0).Rows(14).Item(3) = CType(HoursTmp, UInt16)
-            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = CType(StartTimeTmp, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = CType(DurationTmp, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = CType(frmModule.chSchdLoadEn1.CheckState, UInt16)           ' Parameter #16 : Scheduler 1 Load control Enable
 
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = CType(frmModule.cbSchedEnable2.CheckState, UInt16)          ' Parameter #17 : Scheduler 2 Enable
@@ -103,9 +103,9 @@ Partial Module M_SGC110__R2
             sHours = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute                ' Parameter #20 : Scheduler 2 Start time
             ' Same packing for scheduler 2: a start of 06:05 is stored as 605, and a duration of 1
             ' h 30 min as 130.
-            s11sStart = CInt(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)                         ' Parameter #21 : Scheduler 2 Duration
+            sDuration = CInt(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)                         ' Parameter #21 : Scheduler 2 Duration
             frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = CType(sHours, UInt16)
-            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = CType(s11sStart, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = CType(sDuration, UInt16)
             ' ================================================================================================== 20100831
             frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = CType(frmModule.chSchdLoadEn2.CheckState, UInt16)           ' Parameter #22 : Scheduler 2 Load control Enable
 

@@ -10,10 +10,10 @@ Partial Module M_SGC120_R3
             Dim Index0 As UInt16
             ' These four integers only carry the packed start times and durations of the two
             ' schedules between calculation and storage.
-            Dim int_InitLowSpdDelay As Integer = 0
-            Dim int_InitLowSpd As Integer = 0
-            Dim IntMinut_ANHr As Integer = 0
-            Dim IntMinut_ANMin As Integer = 0
+            Dim schedStartTime1 As Integer = 0
+            Dim schedDuration1 As Integer = 0
+            Dim schedStartTime2 As Integer = 0
+            Dim schedDuration2 As Integer = 0
 
             ' SelectedIndex is -1 when nothing is selected in the list.
             Parameter_array_SGC120_R3(0, 0) = frmModule.cbPowerOnMode.SelectedIndex
@@ -43,13 +43,13 @@ Partial Module M_SGC120_R3
                 Parameter_array_SGC120_R3(13, 0) = CUShort(frmModule.udSchedulerMonthDay1.Value)
             End If
             ' The start time is packed as hours times 100 plus minutes, so 14:30 becomes 1430.
-            int_InitLowSpdDelay = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
-            int_InitLowSpdDelay = int_InitLowSpdDelay + frmModule.dtpSchedulerStartTime1.Value.Minute
+            schedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
+            schedStartTime1 = schedStartTime1 + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration is packed the same way, so 2 hours 15 minutes becomes 215. A minutes
             ' value of 100 or more would spill into the hours digits.
-            int_InitLowSpd = (frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value
-            Parameter_array_SGC120_R3(14, 0) = CUShort(int_InitLowSpdDelay)
-            Parameter_array_SGC120_R3(15, 0) = CUShort(int_InitLowSpd)
+            schedDuration1 = (frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value
+            Parameter_array_SGC120_R3(14, 0) = CUShort(schedStartTime1)
+            Parameter_array_SGC120_R3(15, 0) = CUShort(schedDuration1)
             Parameter_array_SGC120_R3(16, 0) = frmModule.chSchdLoadEn1.CheckState
             Parameter_array_SGC120_R3(17, 0) = frmModule.cbSchedEnable2.CheckState
             Parameter_array_SGC120_R3(18, 0) = frmModule.cbShedOccur2.SelectedIndex
@@ -60,15 +60,15 @@ Partial Module M_SGC120_R3
             Else
                 Parameter_array_SGC120_R3(19, 0) = CUShort(frmModule.udSchedulerMonthDay2.Value)
             End If
-            ' The second schedule packs time and duration exactly as the first does. IntMinut_ANHr
-            ' ends as the packed start time, and IntMinut_ANMin is then reused for the packed
-            ' duration.
-            IntMinut_ANHr = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
-            IntMinut_ANMin = frmModule.dtpSchedulerStartTime2.Value.Minute
-            IntMinut_ANHr = IntMinut_ANHr + IntMinut_ANMin
-            IntMinut_ANMin = (frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value
-            Parameter_array_SGC120_R3(20, 0) = CUShort(IntMinut_ANHr)
-            Parameter_array_SGC120_R3(21, 0) = CUShort(IntMinut_ANMin)
+            ' The second schedule packs time and duration exactly as the first does. schedStartTime2
+            ' ends as the packed start time; schedDuration2 first carries the start minutes and
+            ' then the packed duration.
+            schedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
+            schedDuration2 = frmModule.dtpSchedulerStartTime2.Value.Minute
+            schedStartTime2 = schedStartTime2 + schedDuration2
+            schedDuration2 = (frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value
+            Parameter_array_SGC120_R3(20, 0) = CUShort(schedStartTime2)
+            Parameter_array_SGC120_R3(21, 0) = CUShort(schedDuration2)
             Parameter_array_SGC120_R3(22, 0) = frmModule.chSchdLoadEn2.CheckState
             ' SelectedItem is Nothing when no entry is chosen, so ToString throws and the function
             ' returns False. GetIntegerFromString receives 46 for every input source list, 143 for
