@@ -11,10 +11,10 @@ Partial Module M_1100_R4
 
         Try
             Dim ucntr As UInt16
-            Dim shed_duration As Int32 = 0
-            Dim shed_start As Int32 = 0
-            Dim shed_duration_1 As Int32 = 0
-            Dim shed_start_1 As Int32 = 0
+            Dim SchedDuration1 As Int32 = 0
+            Dim SchedStartTime1 As Int32 = 0
+            Dim SchedDuration2 As Int32 = 0
+            Dim SchedStartTime2 As Int32 = 0
 
             ' The table is renamed on every call, so the saved set carries this layout's name
             ' whatever the table was called before.
@@ -59,15 +59,15 @@ Partial Module M_1100_R4
 
             ' The start time is packed as HHMM in decimal. For example, 14:30 becomes 14 * 100 +
             ' 30 = 1430. The largest value, 2359, fits in UInt16.
-            shed_start = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
-            shed_start += frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
+            SchedStartTime1 += frmModule.dtpSchedulerStartTime1.Value.Minute
 
             ' The duration uses the same packing, so 2 h 15 min gives 215. Minutes must stay below
             ' 100 or they carry into the hours digits. A total above 65535 throws in
             ' Convert.ToUInt16 below.
-            shed_duration = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
-            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(shed_start)
-            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(shed_duration)
+            SchedDuration1 = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
+            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(SchedStartTime1)
+            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
             '''''''''''''''''''''scheduler 2'
@@ -85,13 +85,13 @@ Partial Module M_1100_R4
             End If
 
             ' Same HHMM packing as scheduler 1, written to row 21.
-            shed_start_1 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
-            shed_start_1 += frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
+            SchedStartTime2 += frmModule.dtpSchedulerStartTime2.Value.Minute
 
             ' Same hours * 100 + minutes packing, written to row 22.
-            shed_duration_1 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
-            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(shed_start_1)
-            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(shed_duration_1)
+            SchedDuration2 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)

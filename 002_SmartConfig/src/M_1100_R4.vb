@@ -11,10 +11,10 @@ Partial Module M_1100_R4
         Try
             Dim i As UInt16
             Dim tempDO As Integer
-            Dim Tempval As Integer = 0
-            Dim TempVar2 As Integer = 0
-            Dim Tempval1 As Integer = 0
-            Dim TempVar3 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
 
             'Assign all the values from the configuration parameters on the screen to the parameters on "PageArray"
             'Code start
@@ -50,11 +50,11 @@ Partial Module M_1100_R4
             ' Start time is packed as HHMM, so 14:30 becomes 1430 and the maximum is 2359.
             ' Duration uses the same packing, so 2 h 15 min gives 215. Hours above 655 would
             ' exceed UInt16 and return False.
-            Tempval = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute    'For_Versions_1_84
-            Tempval1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value ' For_Versions_1_84
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute    'For_Versions_1_84
+            SchedDuration1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value ' For_Versions_1_84
 
-            Parameter_array_1_84(15, 0) = Convert.ToUInt16(Tempval) 'For_Versions_1_84
-            Parameter_array_1_84(16, 0) = Convert.ToUInt16(Tempval1) 'For_Versions_1_84
+            Parameter_array_1_84(15, 0) = Convert.ToUInt16(SchedStartTime1) 'For_Versions_1_84
+            Parameter_array_1_84(16, 0) = Convert.ToUInt16(SchedDuration1) 'For_Versions_1_84
             Parameter_array_1_84(17, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState) 'For_Versions_1_84
 
             Parameter_array_1_84(18, 0) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState) 'For_Versions_1_84
@@ -65,11 +65,11 @@ Partial Module M_1100_R4
             Else
                 Parameter_array_1_84(20, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value) ' For_Versions_1_84
             End If
-            TempVar2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute    'For_Versions_1_84
-            TempVar3 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value ' For_Versions_1_84
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute    'For_Versions_1_84
+            SchedDuration2 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value ' For_Versions_1_84
 
-            Parameter_array_1_84(21, 0) = Convert.ToUInt16(TempVar2) 'For_Versions_1_84
-            Parameter_array_1_84(22, 0) = Convert.ToUInt16(TempVar3) 'For_Versions_1_84
+            Parameter_array_1_84(21, 0) = Convert.ToUInt16(SchedStartTime2) 'For_Versions_1_84
+            Parameter_array_1_84(22, 0) = Convert.ToUInt16(SchedDuration2) 'For_Versions_1_84
             Parameter_array_1_84(23, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState) 'For_Versions_1_84
 
             Parameter_array_1_84(24, 0) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState) 'For_Versions_1_84

@@ -30,10 +30,10 @@ Partial Module M_1200_R4
             Dim Counter1 As UInt16
 
             'Variables for profile file
-            Dim LFSC As Integer = 0
-            Dim UFSC As Integer = 0
-            Dim LFSC2 As Integer = 0
-            Dim UFSC2 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
 
             ' The table is named after this parameter layout. The row numbers used below belong to
             ' this layout, so they must be kept in step with it.
@@ -74,14 +74,14 @@ Partial Module M_1200_R4
 
             ' The start time is packed as hours times 100 plus minutes, so 14:30 is stored as
             ' 1430. The largest value, 2359, fits in UInt16.
-            LFSC = ((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + (frmModule.dtpSchedulerStartTime1.Value.Minute))
+            SchedStartTime1 = ((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + (frmModule.dtpSchedulerStartTime1.Value.Minute))
             ' The duration uses the same packing, so 2 hours 15 minutes becomes 215. Minutes are
             ' not carried into hours, so 1 hour 75 minutes would become 175. A result above 65535
             ' makes the UInt16 conversion below throw.
-            UFSC = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
 
-            FileSavingDataSet.Tables(0).Rows(15)(3) = Convert.ToUInt16(LFSC)
-            FileSavingDataSet.Tables(0).Rows(16)(3) = Convert.ToUInt16(UFSC)
+            FileSavingDataSet.Tables(0).Rows(15)(3) = Convert.ToUInt16(SchedStartTime1)
+            FileSavingDataSet.Tables(0).Rows(16)(3) = Convert.ToUInt16(SchedDuration1)
 
             FileSavingDataSet.Tables(0).Rows(17)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
@@ -100,11 +100,11 @@ Partial Module M_1200_R4
             End If
 
             ' Same packing as scheduler 1, so 06:05 gives 605.
-            LFSC2 = ((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + (frmModule.dtpSchedulerStartTime2.Value.Minute))
-            UFSC2 = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
+            SchedStartTime2 = ((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + (frmModule.dtpSchedulerStartTime2.Value.Minute))
+            SchedDuration2 = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
 
-            FileSavingDataSet.Tables(0).Rows(21)(3) = Convert.ToUInt16(LFSC2)
-            FileSavingDataSet.Tables(0).Rows(22)(3) = Convert.ToUInt16(UFSC2)
+            FileSavingDataSet.Tables(0).Rows(21)(3) = Convert.ToUInt16(SchedStartTime2)
+            FileSavingDataSet.Tables(0).Rows(22)(3) = Convert.ToUInt16(SchedDuration2)
 
             FileSavingDataSet.Tables(0).Rows(23)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             FileSavingDataSet.Tables(0).Rows(24)(3) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)

@@ -18,9 +18,9 @@ Partial Module M_1200_R4
         ' A failed conversion, an empty list selection or badly formatted text all throw inside
         ' this block and land in the Catch, so no single bad entry raises an error to the caller.
         Try
-            Dim SchedDurationMins As Integer = 0
+            Dim SchedDuration1 As Integer = 0
             Dim SchedStartTimeHrMin As Integer = 0
-            Dim SchedDurationMins2 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
             Dim SchedStartTimeHrMin2 As Integer = 0
 
             Parameter_array_1_24(0, 0) = frmModule.cbPowerOnMode.SelectedIndex
@@ -52,9 +52,9 @@ Partial Module M_1200_R4
             SchedStartTimeHrMin = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing, so 2 h 45 min becomes 245, not a count of minutes. A
             ' result above 65535 makes the CUShort below throw.
-            SchedDurationMins = ((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = ((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
             Parameter_array_1_24(15, 0) = CUShort(SchedStartTimeHrMin)
-            Parameter_array_1_24(16, 0) = CUShort(SchedDurationMins)
+            Parameter_array_1_24(16, 0) = CUShort(SchedDuration1)
             Parameter_array_1_24(17, 0) = CUShort(frmModule.chSchdLoadEn1.CheckState)
 
             Parameter_array_1_24(18, 0) = CUShort(frmModule.cbSchedEnable2.CheckState)
@@ -66,9 +66,9 @@ Partial Module M_1200_R4
             Else : Parameter_array_1_24(20, 0) = CUShort(frmModule.udSchedulerMonthDay2.Value)
             End If
             SchedStartTimeHrMin2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
-            SchedDurationMins2 = ((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
+            SchedDuration2 = ((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
             Parameter_array_1_24(21, 0) = CUShort(SchedStartTimeHrMin2)
-            Parameter_array_1_24(22, 0) = CUShort(SchedDurationMins2)
+            Parameter_array_1_24(22, 0) = CUShort(SchedDuration2)
             Parameter_array_1_24(23, 0) = CUShort(frmModule.chSchdLoadEn2.CheckState)
             Parameter_array_1_24(24, 0) = CUShort(frmModule.cbCyclicDGMode.CheckState)
             ' The cyclic off and on times are scaled by their own factors and stored signed. A

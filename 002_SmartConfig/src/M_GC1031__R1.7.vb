@@ -13,10 +13,10 @@ Partial Module M_GC1031__R1
         Try
             Dim iLoop As UInt16
 
-            Dim iPMSPTime As Integer = 0
-            Dim iPMSCTime As Integer = 0
-            Dim iPMSPTime2 As Integer = 0
-            Dim iPMSCTime2 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
 
             ' The table is renamed after the product file name. A DataSet will not hold two tables
             ' with the same name, so a clash throws and the function returns False before any row
@@ -57,13 +57,13 @@ Partial Module M_GC1031__R1
 
             ' The start time is packed as decimal HHMM: 14:30 becomes 14 * 100 + 30 = 1430. The
             ' largest value, 23:59, gives 2359 and fits the UInt16 row.
-            iPMSPTime = (((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute))
+            SchedStartTime1 = (((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute))
             ' The duration uses the same packing, hours * 100 + minutes: 2 h 15 min becomes 215.
             ' Minutes must stay below 100 or they spill into the hours digits. A total above 65535
             ' makes the UInt16 conversion below throw.
-            iPMSCTime = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
-            frmMain.FileSavingDataSet.Tables(0).Rows(15)(3) = Convert.ToUInt16(iPMSPTime)
-            frmMain.FileSavingDataSet.Tables(0).Rows(16)(3) = Convert.ToUInt16(iPMSCTime)
+            SchedDuration1 = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
+            frmMain.FileSavingDataSet.Tables(0).Rows(15)(3) = Convert.ToUInt16(SchedStartTime1)
+            frmMain.FileSavingDataSet.Tables(0).Rows(16)(3) = Convert.ToUInt16(SchedDuration1)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(17)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(18)(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -76,10 +76,10 @@ Partial Module M_GC1031__R1
                 frmMain.FileSavingDataSet.Tables(0).Rows(20)(3) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
             ' Same HHMM packing as schedule 1: 06:05 becomes 605.
-            iPMSPTime2 = ((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute)
-            iPMSCTime2 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
-            frmMain.FileSavingDataSet.Tables(0).Rows(21)(3) = Convert.ToUInt16(iPMSPTime2)
-            frmMain.FileSavingDataSet.Tables(0).Rows(22)(3) = Convert.ToUInt16(iPMSCTime2)
+            SchedStartTime2 = ((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute)
+            SchedDuration2 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21)(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables(0).Rows(22)(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables(0).Rows(23)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(24)(3) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)

@@ -11,10 +11,10 @@ Partial Module M_GC1100_R6
     ''' </summary>
     Function FinaliseXmlConfig_GC1100_R6() As Boolean
         Try
-            Dim ComingOffTimeInMins2_int As Integer = 0
-            Dim ComingOffTimeInMins_int As Integer = 0
-            Dim myStartTimeInMinutesON1_int As Integer = 0
-            Dim myStartTimeInMinutesON2_int As Integer = 0
+            Dim SchedDuration2 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
 
             ' The table name comes from an exact comparison with one device name string. Any other
             ' device is saved under the GC1100 R6 name, and every row below is filled the same way
@@ -63,12 +63,12 @@ Partial Module M_GC1100_R6
             ' The start time is stored as hours times 100 plus minutes, not as minutes since
             ' midnight. Example: 14:35 becomes 1435. The largest possible value, 2359, fits in
             ' UInt16.
-            myStartTimeInMinutesON1_int = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration uses the same packing, so 2 hours 30 minutes becomes 230. The packed
             ' result must stay within 0 to 65535 or Convert.ToUInt16 throws.
-            ComingOffTimeInMins_int = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value
-            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(myStartTimeInMinutesON1_int)
-            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(ComingOffTimeInMins_int)
+            SchedDuration1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value
+            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(SchedStartTime1)
+            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -79,11 +79,11 @@ Partial Module M_GC1100_R6
             Else
                 frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
-            myStartTimeInMinutesON2_int = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
-            ComingOffTimeInMins2_int = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedDuration2 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value
             ' The second schedule uses the same hours-times-100 packing: 9:05 is stored as 905.
-            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(myStartTimeInMinutesON2_int)
-            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(ComingOffTimeInMins2_int)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)

@@ -18,10 +18,10 @@ Partial Module M_GC1200__R2
         ' gets no sign of which field failed.
         Try
             Dim i As UShort
-            Dim iSchHrsVal1 As Integer = 0
-            Dim iSchMinsVal1 As Integer = 0
-            Dim iSchHrsVal2 As Integer = 0
-            Dim iSchMinsVal2 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
 
             ' Row 0 is always set to 1, whatever the controls hold.
             Parameter_array_1_22(0, 1) = 1
@@ -57,13 +57,13 @@ Partial Module M_GC1200__R2
             End If
             ' Start time is packed as hour times 100 plus minute, so 14:35 becomes 1435. The
             ' largest possible value, 2359, fits in a UInt16.
-            iSchMinsVal1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing, so 2 hours 30 minutes becomes 230. The conversion to
             ' UInt16 below throws if the total is above 65535, that is beyond 655 hours 35
             ' minutes.
-            iSchHrsVal1 = System.Convert.ToInt32(((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value))
-            Parameter_array_1_22(14, 1) = System.Convert.ToUInt16(iSchMinsVal1) 'sched start time
-            Parameter_array_1_22(15, 1) = System.Convert.ToUInt16(iSchHrsVal1) 'sched duration
+            SchedDuration1 = System.Convert.ToInt32(((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value))
+            Parameter_array_1_22(14, 1) = System.Convert.ToUInt16(SchedStartTime1) 'sched start time
+            Parameter_array_1_22(15, 1) = System.Convert.ToUInt16(SchedDuration1) 'sched duration
             Parameter_array_1_22(16, 1) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState) 'condition load sched 1
 
             '---- SCHDUKDLER 2-----
@@ -76,10 +76,10 @@ Partial Module M_GC1200__R2
             Else
                 Parameter_array_1_22(19, 1) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value) 'sched month
             End If
-            iSchMinsVal2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
-            iSchHrsVal2 = System.Convert.ToInt32(((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value))
-            Parameter_array_1_22(20, 1) = System.Convert.ToUInt16(iSchMinsVal2) 'sched start time
-            Parameter_array_1_22(21, 1) = System.Convert.ToUInt16(iSchHrsVal2) 'sched duration
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedDuration2 = System.Convert.ToInt32(((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value))
+            Parameter_array_1_22(20, 1) = System.Convert.ToUInt16(SchedStartTime2) 'sched start time
+            Parameter_array_1_22(21, 1) = System.Convert.ToUInt16(SchedDuration2) 'sched duration
             Parameter_array_1_22(22, 1) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState) 'condition load sched 2
 
             '------------- DIGI IP----------------

@@ -13,19 +13,19 @@ Partial Module M_GC1X_R1
 
             ' ************************************************************************************************
 
-            Dim MyHour As Integer
-            Dim MyDurationHrs1 As Integer
-            Dim MyHour2 As Integer
-            Dim MyDurationHrs2 As Integer
+            Dim SchedStartTime1 As Integer
+            Dim SchedDuration1 As Integer
+            Dim SchedStartTime2 As Integer
+            Dim SchedDuration2 As Integer
 
-            MyDurationHrs1 = 0
+            SchedDuration1 = 0
 
-            MyHour = 0
+            SchedStartTime1 = 0
 
 
-            MyDurationHrs2 = 0
+            SchedDuration2 = 0
 
-            MyHour2 = 0
+            SchedStartTime2 = 0
 
             ' The table is renamed to the product's file name before the rows are filled.
             frmMain.FileSavingDataSet.Tables(0).TableName = frmMain.ProductProperties.FileName
@@ -61,13 +61,13 @@ Partial Module M_GC1X_R1
             End If
             ' Start time is packed as HHMM in decimal, so 14:30 becomes 1430 and 23:59, the
             ' largest value, becomes 2359. That fits in UInt16.
-            MyHour = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing: 2 h 15 min becomes 215. Minutes are added as they
             ' are, so a minutes value of 60 or more runs into the hours digits. For example, 1 h
             ' 75 min gives 175.
-            MyDurationHrs1 = ((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
-            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(MyHour)
-            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(MyDurationHrs1)
+            SchedDuration1 = ((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(SchedStartTime1)
+            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             'Shced start 2
             frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -81,11 +81,11 @@ Partial Module M_GC1X_R1
             End If
 
             ' Packed as HHMM like the first schedule; for example, 06:05 becomes 605.
-            MyHour2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
-            MyDurationHrs2 = ((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
+            SchedStartTime2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedDuration2 = ((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(MyHour2)
-            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(MyDurationHrs2)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             ' Cyclic Mode
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)

@@ -54,22 +54,22 @@ Partial Module M_GC2100_R1
             Else
                 Parameter_array_2_0(NumberOfAuxiliaryStings, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay1.Value)
             End If
-            Dim SchedTimeMSB As Integer
-            Dim SchedDurationLSB As Integer
+            Dim SchedStartTime1 As Integer
+            Dim SchedDuration1 As Integer
 
-            SchedTimeMSB = 0
-            SchedDurationLSB = 0
+            SchedStartTime1 = 0
+            SchedDuration1 = 0
 
             ' Start time is packed as hour * 100 + minute, so 14:35 is stored as 1435. The largest
             ' value, 2359, fits UInt16.
-            SchedTimeMSB = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration is packed the same way, so 2 hours 30 minutes is stored as 230. The minutes
             ' are not carried into hours. Hours above 655 push the value past 65535, and the
             ' routine returns False.
-            SchedDurationLSB = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
 
-            Parameter_array_2_0(22, 0) = Convert.ToUInt16(SchedTimeMSB)
-            Parameter_array_2_0(23, 0) = Convert.ToUInt16(SchedDurationLSB)
+            Parameter_array_2_0(22, 0) = Convert.ToUInt16(SchedStartTime1)
+            Parameter_array_2_0(23, 0) = Convert.ToUInt16(SchedDuration1)
             Parameter_array_2_0(24, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             '    '--Sched 2
             Parameter_array_2_0(25, 0) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -81,19 +81,19 @@ Partial Module M_GC2100_R1
             Else
                 Parameter_array_2_0(27, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
-            Dim SchedTimeMSB1 As Integer
-            Dim SchedDurationLSB1 As Integer
+            Dim SchedStartTime2 As Integer
+            Dim SchedDuration2 As Integer
 
-            SchedTimeMSB1 = 0
-            SchedDurationLSB1 = 0
+            SchedStartTime2 = 0
+            SchedDuration2 = 0
 
             ' Same hour * 100 + minute packing as schedule 1.
-            SchedTimeMSB1 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
             ' Same hours * 100 + minutes packing as schedule 1.
-            SchedDurationLSB1 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
+            SchedDuration2 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
 
-            Parameter_array_2_0(28, 0) = Convert.ToUInt16(SchedTimeMSB1)
-            Parameter_array_2_0(29, 0) = Convert.ToUInt16(SchedDurationLSB1)
+            Parameter_array_2_0(28, 0) = Convert.ToUInt16(SchedStartTime2)
+            Parameter_array_2_0(29, 0) = Convert.ToUInt16(SchedDuration2)
 
             Parameter_array_2_0(30, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 

@@ -11,8 +11,8 @@ Partial Module M_GC2X__R1
             ' TempInt is reused for both scheduler durations and then for every label offset, so
             ' its earlier value is never relied on.
             Dim TempInt As Integer = 0
-            Dim MinutesStTime1 As Integer = 0
-            Dim MinutesStTime2 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
 
             ' Combo entries are stored as SelectedIndex, so the order of items in each list is the
             ' value sent. Reordering a list changes the stored codes, and an empty selection
@@ -83,14 +83,14 @@ Partial Module M_GC2X__R1
             ' The start time is stored as hour × 100 + minute rather than as minutes since
             ' midnight. For example, 14:35 gives 1435, 00:05 gives 5 and 23:59 gives 2359, which
             ' always fits in UInt16.
-            MinutesStTime1 = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
 
             ' The duration uses the same hundreds packing. 2 h 30 min gives 230. Minutes are not
             ' carried into hours, so 1 h 90 min would give 190.
             TempInt = CInt((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
 
             'Value 1
-            Parameter_array_GC2X_R1(Param_array_GC2X_Addr.E_SCHEDULER_START_16BIT_ADDR, 0) = Convert.ToUInt16(MinutesStTime1)
+            Parameter_array_GC2X_R1(Param_array_GC2X_Addr.E_SCHEDULER_START_16BIT_ADDR, 0) = Convert.ToUInt16(SchedStartTime1)
 
             'Scheduler1
             Parameter_array_GC2X_R1(Param_array_GC2X_Addr.E_SCHEDULER_DURATION_16BIT_ADDR, 0) = Convert.ToUInt16(TempInt)
@@ -112,10 +112,10 @@ Partial Module M_GC2X__R1
             End If
 
             ' This uses the same hour × 100 + minute packing as scheduler 1, so 06:15 gives 615.
-            MinutesStTime2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedStartTime2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
             ' The duration is packed the same way: 3 h 5 min gives 305.
             TempInt = CInt((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
-            Parameter_array_GC2X_R1(Param_array_GC2X_Addr.E_SCHEDULER_START2_16BIT_ADDR, 0) = Convert.ToUInt16(MinutesStTime2)
+            Parameter_array_GC2X_R1(Param_array_GC2X_Addr.E_SCHEDULER_START2_16BIT_ADDR, 0) = Convert.ToUInt16(SchedStartTime2)
             Parameter_array_GC2X_R1(Param_array_GC2X_Addr.E_SCHEDULER_DURATION2_16BIT_ADDR, 0) = Convert.ToUInt16(TempInt)
             Parameter_array_GC2X_R1(Param_array_GC2X_Addr.E_SCHDULER_LOAD_EN2_8BIT_ADDR, 0) = frmModule.chSchdLoadEn2.CheckState
 

@@ -12,7 +12,7 @@ Partial Module M_GC2X__R1
         ' text offset.
         Dim str_hours As Integer = 0
         Dim str_minutes As Integer = 0
-        Dim end_hours As Integer = 0
+        Dim SchedDuration As Integer = 0
         Dim end_minutes As Integer = 0
 
         Try
@@ -67,9 +67,9 @@ Partial Module M_GC2X__R1
             str_minutes = str_hours + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing from the two spin boxes, so 2 h 15 min becomes 215. A
             ' total outside 0 to 65535 makes the UInt16 conversion below throw.
-            end_hours = CType((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value, Integer)
+            SchedDuration = CType((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value, Integer)
             frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = CType(str_minutes, UInt16)
-            frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = CType(end_hours, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = CType(SchedDuration, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = CType(frmModule.chSchdLoadEn1.CheckState, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3) = CType(frmModule.cbSchedEnable2.CheckState, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3) = frmModule.cbShedOccur2.SelectedIndex
@@ -83,9 +83,9 @@ Partial Module M_GC2X__R1
             ' The second schedule packs its times the same way as the first, into rows 28 and 29.
             str_hours = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
             str_minutes = str_hours + frmModule.dtpSchedulerStartTime2.Value.Minute
-            end_hours = CType((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value, Integer)
+            SchedDuration = CType((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value, Integer)
             frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = CType(str_minutes, UInt16)
-            frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = CType(end_hours, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = CType(SchedDuration, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(30).Item(3) = CType(frmModule.chSchdLoadEn2.CheckState, UInt16)
             ' Digital Inputs configuration
 

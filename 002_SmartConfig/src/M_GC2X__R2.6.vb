@@ -8,11 +8,11 @@ Partial Module M_GC2X__R2
     Function FinaliseXmlConfig_GC2X_R2() As Boolean
         Try
 
-            Dim andLtime As Integer = 0
-            Dim andLTimeInDay As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
             Dim NumberOfAuxiliaryStings As Integer
-            Dim andLtime2 As Integer = 0
-            Dim andLTimeInDay2 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
 
 
             ' The table is renamed before any value is written. If another table in the same set
@@ -65,15 +65,15 @@ Partial Module M_GC2X__R2
             End If
             ' The start time is packed as hours * 100 + minutes, with seconds dropped, so 14:30
             ' becomes 1430.
-            andLtime = CInt(((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute))
+            SchedStartTime1 = CInt(((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute))
             ' The duration is packed the same way, so 2 h 45 min becomes 245. Minutes are not
             ' carried into hours, so 1 h 75 min gives 175.
-            andLTimeInDay = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
 
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows(22).Item(3) = Convert.ToUInt16(andLtime)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows(22).Item(3) = Convert.ToUInt16(SchedStartTime1)
             ' UInt16 holds up to 65535, so a duration of 656 hours or more overflows and fails the
             ' save.
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows(23).Item(3) = Convert.ToUInt16(andLTimeInDay)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows(23).Item(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows(24).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows(25).Item(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows(26).Item(3) = frmModule.cbShedOccur2.SelectedIndex
@@ -83,10 +83,10 @@ Partial Module M_GC2X__R2
             Else
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows(27).Item(3) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
-            andLtime2 = CInt(((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute))
-            andLTimeInDay2 = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows(28).Item(3) = Convert.ToUInt16(andLtime2)
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows(29).Item(3) = Convert.ToUInt16(andLTimeInDay2)
+            SchedStartTime2 = CInt(((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute))
+            SchedDuration2 = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows(28).Item(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows(29).Item(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows(30).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
             frmMain.FileSavingDataSet.Tables.Item(0).Rows(31).Item(3) = Convert.ToUInt16(frmModule.chNightModeEnable.CheckState)

@@ -31,12 +31,12 @@ Partial Module M_GC2X__R2
         Dim i As Integer
         Try
 
-            ' M2/E2 carry schedule 1 and M1/E1 carry schedule 2 as packed hour-minute codes. The
+            ' The start times and durations of schedules 1 and 2, as packed hour-minute codes. The
             ' zero starting values are always overwritten before use.
-            Dim M1 As Integer = 0
-            Dim M2 As Integer = 0
-            Dim E1 As Integer = 0
-            Dim E2 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
 
 
             '================================
@@ -89,14 +89,14 @@ Partial Module M_GC2X__R2
 
             ' Times are packed as hour * 100 + minute. 14:35 becomes 1435, and the largest
             ' possible time, 23:59, becomes 2359, which fits the UInt16 row.
-            M2 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100 + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration uses the same packing, so 2 hours 30 minutes becomes 230. The Decimal
             ' spin-box values are converted to Integer on assignment, which rounds any fraction to
             ' a whole number.
-            E2 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value
+            SchedDuration1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value
 
-            Parameter_array_GC2X_R2(22, 0) = Convert.ToUInt16(M2)
-            Parameter_array_GC2X_R2(23, 0) = Convert.ToUInt16(E2)
+            Parameter_array_GC2X_R2(22, 0) = Convert.ToUInt16(SchedStartTime1)
+            Parameter_array_GC2X_R2(23, 0) = Convert.ToUInt16(SchedDuration1)
             Parameter_array_GC2X_R2(24, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             Parameter_array_GC2X_R2(25, 0) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
             Parameter_array_GC2X_R2(26, 0) = frmModule.cbShedOccur2.SelectedIndex
@@ -108,11 +108,11 @@ Partial Module M_GC2X__R2
             End If
 
 
-            M1 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
-            E1 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedDuration2 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value
 
-            Parameter_array_GC2X_R2(28, 0) = Convert.ToUInt16(M1)
-            Parameter_array_GC2X_R2(29, 0) = Convert.ToUInt16(E1)
+            Parameter_array_GC2X_R2(28, 0) = Convert.ToUInt16(SchedStartTime2)
+            Parameter_array_GC2X_R2(29, 0) = Convert.ToUInt16(SchedDuration2)
             Parameter_array_GC2X_R2(30, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
             ' NightModeStartTime is not local to this function. The packed start time (22:00

@@ -8,10 +8,10 @@ Partial Module M_GC500__R2
     Public Function FinaliseConfiguration_GC500_R2() As Boolean
         Try
             Dim i As UInt16
-            Dim j As Integer = 0
-            Dim tmp As Integer = 0
-            Dim tmpL As Integer = 0
-            Dim tmpLP As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
             Dim str_position As Integer
 
             Parameter_array_GC500_R2(0, 0) = frmModule.cbPowerOnMode.SelectedIndex
@@ -45,12 +45,12 @@ Partial Module M_GC500__R2
 
             ' Start time is packed as hours * 100 + minutes, so 14:35 becomes 1435. The largest
             ' value, 2359, fits in UInt16.
-            tmp = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing, so 2 h 30 min becomes 230. If the result is negative
             ' or above 65535, Convert.ToUInt16 throws and the method returns False.
-            j = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
-            Parameter_array_GC500_R2(15, 0) = Convert.ToUInt16(tmp)
-            Parameter_array_GC500_R2(16, 0) = Convert.ToUInt16(j)
+            SchedDuration1 = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            Parameter_array_GC500_R2(15, 0) = Convert.ToUInt16(SchedStartTime1)
+            Parameter_array_GC500_R2(16, 0) = Convert.ToUInt16(SchedDuration1)
             Parameter_array_GC500_R2(17, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
             Parameter_array_GC500_R2(18, 0) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -62,10 +62,10 @@ Partial Module M_GC500__R2
             Else
                 Parameter_array_GC500_R2(20, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
-            tmpLP = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
-            tmpL = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
-            Parameter_array_GC500_R2(21, 0) = Convert.ToUInt16(tmpLP)
-            Parameter_array_GC500_R2(22, 0) = Convert.ToUInt16(tmpL)
+            SchedStartTime2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedDuration2 = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
+            Parameter_array_GC500_R2(21, 0) = Convert.ToUInt16(SchedStartTime2)
+            Parameter_array_GC500_R2(22, 0) = Convert.ToUInt16(SchedDuration2)
             Parameter_array_GC500_R2(23, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             Parameter_array_GC500_R2(24, 0) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)
             ' These two use ToInt16, so scaled values from -32768 to 32767 are accepted. The

@@ -14,7 +14,7 @@ Partial Module M_GC500__R2
         ' scaled value outside the target integer range. Rows assigned before the failure keep
         ' their new values, so a False result can leave the table partly old and partly new.
         Try
-            Dim TimeInMinutes As Integer = 0
+            Dim SchedDuration1 As Integer = 0
             Dim EndTime As Integer = 0		' End Time for the schedule	
             Dim StartTime As Integer = 0		' Start Time for the schedule	
             Dim SchedDuration As Integer = 0		' Schedule Duration
@@ -80,10 +80,10 @@ Partial Module M_GC500__R2
             ' The duration is packed the same way, hours × 100 + minutes, and is not turned into a
             ' total. So 2 h 30 min stores 230, not 150. Minutes of 100 or more would run into the
             ' hours digits. A packed value above 65535 makes the UInt16 conversion throw.
-            TimeInMinutes = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(StartTime)
-            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(TimeInMinutes)
+            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState())
 
             frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState()) ''GC 10 function parameter

@@ -8,14 +8,14 @@ Partial Module M_GC500__R3
     ''' </summary>
     Function FinaliseXmlConfig_GC500_R3() As Boolean
 
-        ' counter walks the name buffers and l is the insert position for a name. m/n and o/p hold
-        ' the packed start time and duration of schedules 1 and 2.
+        ' counter walks the name buffers and l is the insert position for a name. The Sched*
+        ' locals hold the packed start time and duration of schedules 1 and 2.
         Dim counter As UInt16 = 0
         Dim l As Integer
-        Dim m As Integer = 0
-        Dim n As Integer = 0
-        Dim o As Integer = 0
-        Dim p As Integer = 0
+        Dim SchedStartTime1 As Integer = 0
+        Dim SchedDuration1 As Integer = 0
+        Dim SchedStartTime2 As Integer = 0
+        Dim SchedDuration2 As Integer = 0
         Try
 
             ' Loop indices for the sensor curve points; offset drives three curves filled in the
@@ -65,14 +65,14 @@ Partial Module M_GC500__R3
 
             ' The start time is packed as hour*100+minute, so 14:30 becomes 1430. The result stays
             ' within 0..2359 and fits UInt16.
-            m = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration is packed the same way, so 2 h 15 min becomes 215. Converting to an
             ' integer rounds to nearest with ties to even. The UInt16 conversion below throws if
             ' the result passes 65535.
-            n = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = Convert.ToInt32((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(m)
-            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(n)
+            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = Convert.ToUInt16(SchedStartTime1)
+            frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -87,11 +87,11 @@ Partial Module M_GC500__R3
             End If
 
             ' Same packing as schedule 1, so 08:05 becomes 805.
-            o = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
-            p = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
+            SchedStartTime2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedDuration2 = Convert.ToInt32((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(o)
-            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(p)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)
             ' Column 5 of Parameter_array_GC500_R3 holds the multiplier for the row with the same

@@ -10,10 +10,10 @@ Partial Module M_GC600__R1
         Try
             Dim Index As UShort
             Dim i As Integer
-            Dim StrTime As Integer = 0
-            Dim StrStart As Integer = 0
-            Dim StrTime1 As Integer = 0
-            Dim StrStart1 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
             Dim StrPos As Integer
             'frmModule----------------------------
             Parameter_array_GC600_R1(0, 0) = frmModule.cbPowerOnMode.SelectedIndex
@@ -41,13 +41,13 @@ Partial Module M_GC600__R1
             If Parameter_array_GC600_R1(13, 0) = 1 Then Parameter_array_GC600_R1(14, 0) = frmModule.cbSchedulerWeekDay1.SelectedIndex Else Parameter_array_GC600_R1(14, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay1.Value)
             ' The start time is packed as hours * 100 + minutes, so 14:30 becomes 1430 and 00:05
             ' becomes 5.
-            StrStart = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration is packed the same way, hours * 100 + minutes, so 2 h 45 min becomes
             ' 245. A total above 65535 makes the Convert.ToUInt16 below throw, and the function
             ' returns False.
-            StrTime = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
-            Parameter_array_GC600_R1(15, 0) = Convert.ToUInt16(StrStart)
-            Parameter_array_GC600_R1(16, 0) = Convert.ToUInt16(StrTime)
+            SchedDuration1 = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
+            Parameter_array_GC600_R1(15, 0) = Convert.ToUInt16(SchedStartTime1)
+            Parameter_array_GC600_R1(16, 0) = Convert.ToUInt16(SchedDuration1)
             Parameter_array_GC600_R1(17, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             Parameter_array_GC600_R1(18, 0) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
             Parameter_array_GC600_R1(19, 0) = frmModule.cbShedOccur2.SelectedIndex
@@ -55,11 +55,11 @@ Partial Module M_GC600__R1
             ' is 1, and a month day otherwise.
             If Parameter_array_GC600_R1(19, 0) = 1 Then Parameter_array_GC600_R1(20, 0) = frmModule.cbSchedulerWeekDay2.SelectedIndex Else Parameter_array_GC600_R1(20, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             ' Packed as HHMM, for example 06:00 becomes 600.
-            StrStart1 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedStartTime2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
             ' Packed as hours * 100 + minutes, for example 0 h 30 min becomes 30.
-            StrTime1 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
-            Parameter_array_GC600_R1(21, 0) = Convert.ToUInt16(StrStart1)
-            Parameter_array_GC600_R1(22, 0) = Convert.ToUInt16(StrTime1)
+            SchedDuration2 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
+            Parameter_array_GC600_R1(21, 0) = Convert.ToUInt16(SchedStartTime2)
+            Parameter_array_GC600_R1(22, 0) = Convert.ToUInt16(SchedDuration2)
             Parameter_array_GC600_R1(23, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             Parameter_array_GC600_R1(24, 0) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)
             ' Column 5 holds the scale factor for each entry, and column 0 receives the scaled

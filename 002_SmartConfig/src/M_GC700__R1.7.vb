@@ -11,10 +11,10 @@ Partial Module M_GC700__R1
             ' Temp_Word only serves as the 0 to 9 loop counter over the name buffers.
             Dim Temp_Word As UInt16
             Dim Temp_Integer As Integer = 0
-            Dim Temp_Time_0800 As Integer = 0
-            Dim Temp_Time_1600 As Integer = 0
-            Dim Temp_SchedDuration_0800 As Integer = 0
-            Dim Temp_SchedDuration_1600 As Integer = 0
+            Dim SchedStartTime1 As Integer = 0
+            Dim SchedStartTime2 As Integer = 0
+            Dim SchedDuration1 As Integer = 0
+            Dim SchedDuration2 As Integer = 0
             ' Modify FileSavingDataSet contents from controls
 
             frmMain.FileSavingDataSet.Tables.Item(0).TableName = frmMain.ProductProperties.FileName
@@ -48,13 +48,13 @@ Partial Module M_GC700__R1
             End If
             ' The start time is packed as HHMM in one number. For example, 08:30 gives 8 * 100 +
             ' 30 = 830 and 16:05 gives 1605.
-            Temp_Time_0800 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
-            Temp_Time_0800 = Temp_Time_0800 + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime1 = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
+            SchedStartTime1 = SchedStartTime1 + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration uses the same hours * 100 + minutes packing: 2 h 15 min gives 215. If
             ' the result exceeds 65535, the ToUInt16 below throws and the save returns False.
-            Temp_SchedDuration_0800 = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(15).Item(3) = Convert.ToUInt16(Temp_Time_0800)
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(16).Item(3) = Convert.ToUInt16(Temp_SchedDuration_0800)
+            SchedDuration1 = Convert.ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(15).Item(3) = Convert.ToUInt16(SchedStartTime1)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(16).Item(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(17).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(18).Item(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(19).Item(3) = frmModule.cbShedOccur2.SelectedIndex
@@ -63,11 +63,11 @@ Partial Module M_GC700__R1
             Else
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(20).Item(3) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
-            Temp_Time_1600 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
-            Temp_Time_1600 = Temp_Time_1600 + frmModule.dtpSchedulerStartTime2.Value.Minute
-            Temp_SchedDuration_1600 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(21).Item(3) = Convert.ToUInt16(Temp_Time_1600)
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(22).Item(3) = Convert.ToUInt16(Temp_SchedDuration_1600)
+            SchedStartTime2 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
+            SchedStartTime2 = SchedStartTime2 + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedDuration2 = Convert.ToInt32(frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(21).Item(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(22).Item(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(23).Item(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Item(24).Item(3) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)
             ' Int16 is used here rather than UInt16, so a negative result is accepted, but the

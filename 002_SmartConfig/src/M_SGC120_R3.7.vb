@@ -22,10 +22,10 @@ Partial Module M_SGC120_R3
             Dim i As UInt16
             ' These hold the packed start times and durations for the two schedules, computed
             ' where each schedule is written.
-            Dim j_Scl As Int32 = 0
-            Dim l_Scl As Int32 = 0
-            Dim m_Scl As Int32 = 0
-            Dim n_sCl As Int32 = 0
+            Dim SchedStartTime1 As Int32 = 0
+            Dim SchedDuration2 As Int32 = 0
+            Dim SchedDuration1 As Int32 = 0
+            Dim SchedStartTime2 As Int32 = 0
 
             ' The table name is set only for this device name; for any other device the table
             ' keeps its existing name.
@@ -71,13 +71,13 @@ Partial Module M_SGC120_R3
             Dim m As Int32
             ' Start time is packed as hour * 100 + minute, so 14:35 is stored as 1435. The largest
             ' possible value, 2359, fits in UInt16.
-            j_Scl = ((frmModule.dtpSchedulerStartTime1.Value.Hour) * 100) + (frmModule.dtpSchedulerStartTime1.Value.Minute)
+            SchedStartTime1 = ((frmModule.dtpSchedulerStartTime1.Value.Hour) * 100) + (frmModule.dtpSchedulerStartTime1.Value.Minute)
             ' Duration uses the same packing, so 2 hours 30 minutes becomes 230. The sum is a
             ' Decimal assigned to an Int32, so any fraction is rounded on assignment. A result
             ' above 65535 makes the conversion below throw.
-            m_Scl = Convert.ToDecimal(frmModule.udSchedDurationHrs1.Value * 100) + Convert.ToDecimal(frmModule.udSchedDurationMins1.Value)
-            frmMain.FileSavingDataSet.Tables(0).Rows(14)(3) = Convert.ToUInt16(j_Scl)
-            frmMain.FileSavingDataSet.Tables(0).Rows(15)(3) = Convert.ToUInt16(m_Scl)
+            SchedDuration1 = Convert.ToDecimal(frmModule.udSchedDurationHrs1.Value * 100) + Convert.ToDecimal(frmModule.udSchedDurationMins1.Value)
+            frmMain.FileSavingDataSet.Tables(0).Rows(14)(3) = Convert.ToUInt16(SchedStartTime1)
+            frmMain.FileSavingDataSet.Tables(0).Rows(15)(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables(0).Rows(16)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(17)(3) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
@@ -98,10 +98,10 @@ Partial Module M_SGC120_R3
 
 
             ' Same packing as schedule 1: 06:05 becomes 605, and 1 hour 15 minutes becomes 115.
-            n_sCl = ((frmModule.dtpSchedulerStartTime2.Value.Hour) * 100) + (frmModule.dtpSchedulerStartTime2.Value.Minute)
-            l_Scl = Convert.ToDecimal(frmModule.udSchedDurationHrs2.Value * 100) + Convert.ToDecimal(frmModule.udSchedDurationMins2.Value)
-            frmMain.FileSavingDataSet.Tables(0).Rows(20)(3) = Convert.ToUInt16(n_sCl)
-            frmMain.FileSavingDataSet.Tables(0).Rows(21)(3) = Convert.ToUInt16(l_Scl)
+            SchedStartTime2 = ((frmModule.dtpSchedulerStartTime2.Value.Hour) * 100) + (frmModule.dtpSchedulerStartTime2.Value.Minute)
+            SchedDuration2 = Convert.ToDecimal(frmModule.udSchedDurationHrs2.Value * 100) + Convert.ToDecimal(frmModule.udSchedDurationMins2.Value)
+            frmMain.FileSavingDataSet.Tables(0).Rows(20)(3) = Convert.ToUInt16(SchedStartTime2)
+            frmMain.FileSavingDataSet.Tables(0).Rows(21)(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables(0).Rows(22)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
 
             ' SelectedItem must not be Nothing. Calling ToString on an empty selection throws and

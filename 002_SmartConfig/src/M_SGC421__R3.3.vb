@@ -17,8 +17,8 @@ Partial Module M_SGC421__R3
             Dim mins As Integer
             Dim SchedulerStartTime As Integer
             Dim SchedulerStartTime2 As Integer
-            Dim schedDuratnInMins As Integer
-            Dim schedDuratnInMins2 As Integer
+            Dim SchedDuration1 As Integer
+            Dim SchedDuration2 As Integer
 
             Parameter_array_SGC421_R3(0, 0) = frmModule.cbPowerOnMode.SelectedIndex
             ' CheckState converts to 0 for Unchecked, 1 for Checked and 2 for Indeterminate, so a
@@ -69,10 +69,10 @@ Partial Module M_SGC421__R3
             SchedulerStartTime = (hours * 100) + mins
             ' The duration uses the same packing as the start time. For example, 2 hours 30
             ' minutes becomes 230, not 150.
-            schedDuratnInMins = ((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = ((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value)
 
             Parameter_array_SGC421_R3(22, 0) = CType(SchedulerStartTime, UInt16)
-            Parameter_array_SGC421_R3(23, 0) = CType(schedDuratnInMins, UInt16)
+            Parameter_array_SGC421_R3(23, 0) = CType(SchedDuration1, UInt16)
             Parameter_array_SGC421_R3(24, 0) = CType(frmModule.chSchdLoadEn1.CheckState, UInt16)
 
 
@@ -95,9 +95,9 @@ Partial Module M_SGC421__R3
 
 
             SchedulerStartTime2 = (hours * 100) + mins
-            schedDuratnInMins2 = ((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
+            SchedDuration2 = ((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value)
             Parameter_array_SGC421_R3(28, 0) = CType(SchedulerStartTime2, UInt16)
-            Parameter_array_SGC421_R3(29, 0) = CType(schedDuratnInMins2, UInt16)
+            Parameter_array_SGC421_R3(29, 0) = CType(SchedDuration2, UInt16)
 
             Parameter_array_SGC421_R3(30, 0) = CType(frmModule.chSchdLoadEn2.CheckState, UInt16)
 
