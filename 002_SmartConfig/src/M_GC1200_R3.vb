@@ -62,7 +62,6 @@ Partial Module M_GC1200_R3
             'Start Time 1---------------------------------------------------------
             Dim t1 As Integer
             Dim t2 As Integer
-            Dim MinutesFromMidnight As Integer
             ' The start time is packed as HHMM in decimal, so 14:35 becomes 14 × 100 + 35 = 1435.
             ' The largest possible value is 2359, which fits in UInt16.
             t1 = (frmModule.dtpSchedulerStartTime1.Value.Hour) * 100
@@ -99,7 +98,6 @@ Partial Module M_GC1200_R3
             'Start Time 2---------------------------------------------------------
             Dim t3 As Integer
             Dim t4 As Integer
-            Dim MinutesFromMidnight2 As Integer
             ' Scheduler 2 packs its start time the same way as scheduler 1, so 06:05 becomes 605.
             t3 = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
             t4 = frmModule.dtpSchedulerStartTime2.Value.Minute

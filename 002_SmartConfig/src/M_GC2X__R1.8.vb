@@ -13,7 +13,6 @@ Partial Module M_GC2X__R1
         Dim str_hours As Integer = 0
         Dim str_minutes As Integer = 0
         Dim SchedDuration As Integer = 0
-        Dim end_minutes As Integer = 0
 
         Try
             ' The table is renamed before any value is written, so the new name stays even when

@@ -15,7 +15,6 @@ Partial Module M_GC500__R2
         ' their new values, so a False result can leave the table partly old and partly new.
         Try
             Dim SchedDuration1 As Integer = 0
-            Dim EndTime As Integer = 0		' End Time for the schedule	
             Dim StartTime As Integer = 0		' Start Time for the schedule	
             Dim SchedDuration As Integer = 0		' Schedule Duration
             Dim index As UInt16

@@ -408,7 +408,6 @@ Partial Module M_GC701__R1
                 Aux_Inputs_Strings(InAuxInstance) = "                    "   ' 20 spaces to initialize the table
             Next
 
-            Dim AuxInputIndex As Int32
             Dim PrintString As String
             Dim StringCenter As Int32
             '*****************Auxiliary Inputs A****************************

@@ -640,12 +640,9 @@ Public Class ReadWriteConfiguration
                         Return False
                     End Try
 
-                    Dim stringParameterCount As Integer = 0                                         'A variable used to index through the above array
-                    Dim stringParameterLengthCount As Integer = 0                                   'A variable used to index into each string parameter one character at a time
                     Dim stringCounter As Integer = 0                                                'A variable used to index through the long string array in order to send the string parameters
 
                     Dim intParameter As Integer = 0                                                 'Int 16 variable to hold a temporary integer parameter
-                    Dim intConverter As Int16 = 0                                                   'Int 16 variable to convert the long array to int16 via readint16 bit function
 
                     Try
                         ' Only the first auxStringsPerProfile strings and their first

@@ -23,7 +23,6 @@ Partial Public Class frmEventLog
         Dim temp() As Byte = New Byte(64) {}
         Dim recievedCRC As UInt16
         Dim StartAdderessByteArray As Byte() = New Byte(4) {}
-        Dim availableBytesinBuffer As Integer
         Dim dataStartIndex As Integer = startIndex
 
         ReadPacketRequest(0) = &H0
@@ -122,7 +121,6 @@ Partial Public Class frmEventLog
         Dim ReadPacketResponse() As Byte = New Byte(7) {}
         Dim TempByte() As Byte = New Byte(64) {}
         Dim recievedCRC As UInt16
-        Dim tempAdr As Integer
         Dim StartAdderessByteArray As Byte() = New Byte(4) {}
         Dim numberOfRetries As Byte = 0
         Dim dataStartIndex As Integer = startIndex
@@ -248,7 +246,6 @@ Partial Public Class frmEventLog
             Dim numberOfPackets As Integer = 5
             Dim dataIndex As Integer = 0
             Dim index As Integer = 0
-            Dim eventNumber As String = String.Empty
 
 
             dtWrongData.Clear()

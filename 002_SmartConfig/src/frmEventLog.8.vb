@@ -37,7 +37,6 @@ Partial Public Class frmEventLog
             Dim hh, mm As Long
             Dim ss As UInt16
             Dim mon, date1 As UInt16
-            Dim eventHoursTotal As Integer
             Dim e_hours As Integer = 0
             Dim e_minutes As Integer = 0
             Dim numberOfEventsstored As Integer = 0

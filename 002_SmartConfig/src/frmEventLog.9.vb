@@ -14,11 +14,9 @@ Partial Public Class frmEventLog
             Dim eventLogDataList As New List(Of Event_Log)(EXT_NO_OF_EVENTS)
 
             Dim i As Integer
-            Dim lsbByte_ As UInt16
             Dim numberOfEventsPerModule As Integer
             Dim UnixTime(9) As Byte
             Dim UnixTimeString(7) As Byte
-            Dim t As String
 
             Dim UnixEventTime(64) As Byte   'unix time converted to bytes
             Dim UnixEventId(4) As Byte
@@ -38,8 +36,6 @@ Partial Public Class frmEventLog
 
             Dim engineHrsString As String = String.Empty
             Dim SBV_ As Double = 0
-            Dim SBVString As String = String.Empty
-            Dim eventTimeString As String = String.Empty
             'Process readdata
 
             Dim dtEvents As DataTable = New DataTable
@@ -257,7 +253,6 @@ Partial Public Class frmEventLog
 
             Dim UnixTime(9) As Byte
             Dim UnixTimeString(7) As Byte
-            Dim t As String
 
             Dim UnixEventTime(64) As Byte   'unix time converted to bytes
             Dim UnixEventId(4) As Byte
@@ -270,9 +265,7 @@ Partial Public Class frmEventLog
             Dim Event_EMonth_byte1 As UInt16
             Dim EDate_byte1 As UInt16
             Dim EHour_byte1 As UInt16
-            Dim EMins_byte1 As UInt16
             Dim ESeconds_byte1 As UInt16
-            Dim Event_EYear_byte2 As UInt16
             Dim KW_ As Double = 0
             Dim LOP_ As Double = 0
             Dim engineHrs_ As Integer = 0
