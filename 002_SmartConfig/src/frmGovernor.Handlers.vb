@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Handlers of the Rotary Actuator screen: each up-down box and its track bar move together, and
 ''' every edit after initialisation marks the configuration unsaved, in the pattern of
-''' 004's frmGovernor1 (GenPIDud_ValueChanged, GenPIDtr_Scroll) and chNoLoadPIDGain_CheckedChanged.
+''' SmartConnect's frmGovernor1 (GenPIDud_ValueChanged, GenPIDtr_Scroll) and chNoLoadPIDGain_CheckedChanged.
 ''' </summary>
 Partial Public Class frmGovernor
     Inherits System.Windows.Forms.Form
