@@ -12,8 +12,7 @@ Partial Module M_GC2X__R1
         ' text offset.
         Dim str_hours As Integer = 0
         Dim str_minutes As Integer = 0
-        Dim end_hours As Integer = 0
-        Dim end_minutes As Integer = 0
+        Dim SchedDuration As Integer = 0
 
         Try
             ' The table is renamed before any value is written, so the new name stays even when
@@ -67,9 +66,9 @@ Partial Module M_GC2X__R1
             str_minutes = str_hours + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing from the two spin boxes, so 2 h 15 min becomes 215. A
             ' total outside 0 to 65535 makes the UInt16 conversion below throw.
-            end_hours = CType((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value, Integer)
+            SchedDuration = CType((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value, Integer)
             frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = CType(str_minutes, UInt16)
-            frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = CType(end_hours, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = CType(SchedDuration, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = CType(frmModule.chSchdLoadEn1.CheckState, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3) = CType(frmModule.cbSchedEnable2.CheckState, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3) = frmModule.cbShedOccur2.SelectedIndex
@@ -83,9 +82,9 @@ Partial Module M_GC2X__R1
             ' The second schedule packs its times the same way as the first, into rows 28 and 29.
             str_hours = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
             str_minutes = str_hours + frmModule.dtpSchedulerStartTime2.Value.Minute
-            end_hours = CType((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value, Integer)
+            SchedDuration = CType((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value, Integer)
             frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = CType(str_minutes, UInt16)
-            frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = CType(end_hours, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = CType(SchedDuration, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(30).Item(3) = CType(frmModule.chSchdLoadEn2.CheckState, UInt16)
             ' Digital Inputs configuration
 
@@ -496,7 +495,7 @@ Partial Module M_GC2X__R1
             frmMain.FileSavingDataSet.Tables(0).Rows(436).Item(3) = frmGovernor.cbGovActApp.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(437).Item(3) = CType(frmGovernor.udActSpeed1.Value * Parameter_array_GC2X_R1(437, 5), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(438).Item(3) = frmGovernor.cbActDir1.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(439).Item(3) = GetIntegerFromString(CType(frmGovernor.cbGoverningModepGen1.SelectedItem.ToString, String), 187)
+            frmMain.FileSavingDataSet.Tables(0).Rows(439).Item(3) = GetIntegerFromString(frmGovernor.cbGoverningModepGen1.SelectedItem.ToString, 187)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(440).Item(3) = CType(frmGovernor.udEcoRPMRecovery.Value * Parameter_array_GC2X_R1(440, 5), UInt16)
 
@@ -525,7 +524,7 @@ Partial Module M_GC2X__R1
 
             ' Row 470 follows directly after the last curve row, 469, so the loop's point count
             ' and this fixed index must stay in step.
-            frmMain.FileSavingDataSet.Tables(0).Rows(470).Item(3) = GetIntegerFromString(CType(frmGovernor.cbSetSpeedSel1.SelectedItem.ToString, String), 202)
+            frmMain.FileSavingDataSet.Tables(0).Rows(470).Item(3) = GetIntegerFromString(frmGovernor.cbSetSpeedSel1.SelectedItem.ToString, 202)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(471).Item(3) = CType(frmGovernor.udDroop1.Value * Parameter_array_GC2X_R1(471, 5), UInt16)
 
