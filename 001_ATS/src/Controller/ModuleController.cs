@@ -60,7 +60,7 @@ namespace ATS.Controller
             // The device stores the threshold as a scaled integer, and the screen shows it as a
             // decimal. For example, a stored value of 125 with a scale of 10 displays as 12.5. A
             // PropertyScale of zero makes this decimal division throw a DivideByZeroException.
-            view.LowBatteryThreshold = Convert.ToDecimal(MainFormController.at1000Device.Module.LowBatteryThreshold.PropertyValue) / (decimal)MainFormController.at1000Device.Module.LowBatteryThreshold.PropertyScale;
+            view.LowBatteryThreshold = Convert.ToDecimal(MainFormController.at1000Device.Module.LowBatteryThreshold.PropertyValue) / MainFormController.at1000Device.Module.LowBatteryThreshold.PropertyScale;
             view.LowBatteryMonitoringDelay = MainFormController.at1000Device.Module.LowBatteryMonitoringDelay.PropertyValue;
             view.S2RunDuration = MainFormController.at1000Device.Module.S2RunDuration.PropertyValue;
         }
@@ -111,7 +111,7 @@ namespace ATS.Controller
             // assignment. For example, 12.5 times 10 gives 125. Convert.ToInt32 rounds halves to
             // the nearest even number, so 12.45 times 10 = 124.5 is stored as 124. A result beyond
             // the Int32 range throws an OverflowException.
-            MainFormController.at1000Device.Module.LowBatteryThreshold = new PropertyModel("", "", "", "", Convert.ToInt32(view.LowBatteryThreshold * (decimal)MainFormController.at1000Device.Module.LowBatteryThreshold.PropertyScale), "", false, 10);
+            MainFormController.at1000Device.Module.LowBatteryThreshold = new PropertyModel("", "", "", "", Convert.ToInt32(view.LowBatteryThreshold * MainFormController.at1000Device.Module.LowBatteryThreshold.PropertyScale), "", false, 10);
             MainFormController.at1000Device.Module.LowBatteryMonitoringDelay = new PropertyModel("", "", "", "", view.LowBatteryMonitoringDelay, "", false, 1);
             MainFormController.at1000Device.Module.S2RunDuration = new PropertyModel("", "", "", "", view.S2RunDuration, "", false, 1);
         }

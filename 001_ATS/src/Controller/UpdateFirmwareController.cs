@@ -344,7 +344,7 @@ namespace ATS.Controller
                                 sendBlock[61] = tempBuffer[1];
 
                                 MainForm.serialPort.Write(sendBlock, 0, 62);
-                                view.ProgressBarValue = (Int32)(100);
+                                view.ProgressBarValue = 100;
                                 Thread.Sleep(200);
 
                                 MainForm.serialPort.DiscardOutBuffer();

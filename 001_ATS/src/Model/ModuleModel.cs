@@ -272,7 +272,7 @@ namespace ATS.Model
                   // Divides by PropertyScale and rounds to one decimal place. For example, 125
                   // with scale 10 shows as "12.5", with the decimal separator of the current
                   // culture. A scale of 0 throws DivideByZeroException.
-                  lowBatteryThreshold.PropertyDisplayValue = (Convert.ToDecimal(value.PropertyValue)/(decimal)value.PropertyScale).ToString("N1");
+                  lowBatteryThreshold.PropertyDisplayValue = (Convert.ToDecimal(value.PropertyValue)/value.PropertyScale).ToString("N1");
                   // On self-assignment the default becomes the scaled text, e.g. "12.5", not the
                   // raw "125" the PropertyModel constructor stored.
                   lowBatteryThreshold.DefaultValue = value.PropertyDisplayValue; }

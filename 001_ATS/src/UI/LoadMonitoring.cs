@@ -432,7 +432,7 @@ namespace ATS.UI
 			SetRangeS2SupplyRating.GetValue(0).ToString(),
 			InformationPanelStrings.S2SupplyRating,
 			"S2SupplyRating", "");
-			mainFormController.SetForeColor((object)sender);
+			mainFormController.SetForeColor(sender);
 		}
 
 		/// <summary>
@@ -449,7 +449,7 @@ namespace ATS.UI
 			InformationPanelStrings.NAString,
 			InformationPanelStrings.CTLocation,
 			"CTLocation", "");
-			mainFormController.SetForeColor((object)sender);
+			mainFormController.SetForeColor(sender);
 		}
 
 		private void lblLoadCTRatio_Click(object sender, EventArgs e)
@@ -462,7 +462,7 @@ namespace ATS.UI
 			SetRangeLoadCTRatio.GetValue(0).ToString(),
 			InformationPanelStrings.LoadCTRatio,
 			"LoadCTRatio", "");
-			mainFormController.SetForeColor((object)sender);
+			mainFormController.SetForeColor(sender);
 		}
 
 		#region Windows Form Designer generated code
