@@ -50,46 +50,45 @@ namespace ATS.Controller {
         /// </summary>
         /// <param name="filePath"></param>
         public void SaveEventLog(string filePath) {
-            DataTable dtLog = dtEventLog;
             Document doc = new Document();
             // FileMode.Create truncates an existing file at this path without asking.
             PdfWriter.GetInstance(doc, new FileStream(filePath, FileMode.Create));
             doc.Open();
-            Font FuenteNegrita = FontFactory.GetFont(FontFactory.HELVETICA, 10, Font.ITALIC);
-            Font Fuenteletra = FontFactory.GetFont(FontFactory.HELVETICA, 8);
+            Font headerFont = FontFactory.GetFont(FontFactory.HELVETICA, 10, Font.ITALIC);
+            Font cellFont = FontFactory.GetFont(FontFactory.HELVETICA, 8);
             // One PDF column per DataTable column; this count must match the five widths below and
             // the five fields written per row, or SetWidths and the row loop fail.
-            PdfPTable tblPrueba = new PdfPTable(dtLog.Columns.Count);
+            PdfPTable pdfTable = new PdfPTable(dtEventLog.Columns.Count);
             // widht of the table's columns
             float[] widths = new float[] { 4F, 4F, 4F, 4F,4F };
-            tblPrueba.SetWidths(widths);
-            tblPrueba.WidthPercentage = 100;
+            pdfTable.SetWidths(widths);
+            pdfTable.WidthPercentage = 100;
             // The title row carries the export time, so two exports of the same log differ in this
             // cell.
             var cell = new PdfPCell(new Phrase("Priridor Controller Event Log   " +
             DateTime.Now));
             // the header spans all columns
-            cell.Colspan = dtLog.Columns.Count;
-            tblPrueba.AddCell(cell);
-            foreach (DataColumn c in dtLog.Columns) {
+            cell.Colspan = dtEventLog.Columns.Count;
+            pdfTable.AddCell(cell);
+            foreach (DataColumn c in dtEventLog.Columns) {
                 PdfPCell header;
-                header = new PdfPCell(new Phrase(c.ColumnName, FuenteNegrita));
+                header = new PdfPCell(new Phrase(c.ColumnName, headerFont));
                 header.BackgroundColor = new iTextSharp.text.BaseColor(51, 102, 102);
-                tblPrueba.AddCell(header);
+                pdfTable.AddCell(header);
             }
             // With no rows the PDF still holds the title and column headers.
-            foreach (DataRow fila in dtLog.Rows) {
-                if (dtLog.Rows.Count > 0) {
+            foreach (DataRow row in dtEventLog.Rows) {
+                if (dtEventLog.Rows.Count > 0) {
                     // Cells are taken by position 0 to 4, so the column order of the table read
                     // from the controller decides the PDF column order.
-                    tblPrueba.AddCell(new Phrase(fila[0].ToString(), Fuenteletra));
-                    tblPrueba.AddCell(new Phrase(fila[1].ToString(), Fuenteletra));
-                    tblPrueba.AddCell(new Phrase(fila[2].ToString(), Fuenteletra));
-                    tblPrueba.AddCell(new Phrase(fila[3].ToString(), Fuenteletra));
-                    tblPrueba.AddCell(new Phrase(fila[4].ToString(), Fuenteletra));
+                    pdfTable.AddCell(new Phrase(row[0].ToString(), cellFont));
+                    pdfTable.AddCell(new Phrase(row[1].ToString(), cellFont));
+                    pdfTable.AddCell(new Phrase(row[2].ToString(), cellFont));
+                    pdfTable.AddCell(new Phrase(row[3].ToString(), cellFont));
+                    pdfTable.AddCell(new Phrase(row[4].ToString(), cellFont));
                 }
             }
-            doc.Add(tblPrueba);
+            doc.Add(pdfTable);
             doc.Close();
             Validation.ShowSuccessMessage("Event log saved successfully.");
         }
