@@ -11,7 +11,7 @@ namespace ATS.Classes
     /// </summary>
     public class ExceptionLogger
     {
-        public static void LogWrite(Exception ErrorMessage)
+        public static void LogWrite(Exception exception)
         {
             // Plain string concatenation, so the logFileAT1000 setting must end in a path
             // separator or the file name runs into the folder name.
@@ -30,7 +30,7 @@ namespace ATS.Classes
                 char seperator = ' ';
                 using (StreamWriter outputFile = File.AppendText(path))
                 {
-                    StackTrace stackTrace = new StackTrace(ErrorMessage, true);
+                    StackTrace stackTrace = new StackTrace(exception, true);
                     // Frame 0 is the method where the exception was thrown. The line number is 0
                     // when no symbol file is available.
                     string Class_Name = stackTrace.GetFrame(0).GetMethod().ReflectedType.FullName;
@@ -57,7 +57,7 @@ namespace ATS.Classes
                     outputFile.Write(Class_Name.PadRight(60, seperator));
                     outputFile.Write(Function_Name.PadRight(50, seperator));
                     outputFile.Write(LineNoInFile.PadRight(10, seperator));
-                    outputFile.WriteLine(ErrorMessage.Message.ToString());
+                    outputFile.WriteLine(exception.Message.ToString());
                 }
             }
             catch (Exception)

@@ -22,7 +22,7 @@ namespace ATS.Controller
     /// </summary>
     public class AnalogInputsController
     {
-        #region Vairables & Constructors
+        #region Variables & Constructors
 
         /// <summary>
         /// instance of AnalogInputView
@@ -356,19 +356,19 @@ namespace ATS.Controller
             List<string> allInputs = MasterData.InputSources.ToList();
 
             /* house keeping of coflicted inputs after change */
-            List<int> analogDigitalInputArr = new List<int>();
+            List<int> otherInputSources = new List<int>();
             // Input F is left out of this list, so the source it holds now always stays offered to
             // it.
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputA.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputB.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputC.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputD.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputE.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputG.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputH.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputI.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputA.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputB.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputC.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputD.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputE.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputG.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputH.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputI.Source.PropertyValue);
 
-            foreach (int source in analogDigitalInputArr)
+            foreach (int source in otherInputSources)
             {
                 if (allInputs.ElementAt(source).ToString().ToUpper() != "NOT USED" && allInputs.ElementAt(source).ToString().ToUpper() != "USER CONFIGURED")
                 {

@@ -146,7 +146,7 @@ namespace ATS.Controller
                 totalBytesCounter = 0; 
                 isNewBlock = true;
                 Array.Clear(completeFirmwareDataPacketsArray, 0, completeFirmwareDataPacketsArray.Length);
-                #region intitembleArray
+                #region InitializeArray
                 // Bytes not covered by any record stay 0xFF, so they match erased flash when the
                 // whole-image CRC is computed.
                 for (int index1 = 0; index1 <= completeFirmwareDataPacketsArray.GetUpperBound(0) - 1; index1++)

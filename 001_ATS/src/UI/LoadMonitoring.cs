@@ -396,7 +396,7 @@ namespace ATS.UI
 		/// This assumes an item is selected. With a plain string list and no ValueMember,
 		/// SelectedValue is the string itself.
 		/// </summary>
-		public string CTLoactionValue
+		public string CTLocationValue
 		{
 			get
 			{

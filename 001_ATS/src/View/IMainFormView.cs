@@ -50,7 +50,7 @@ namespace ATS.View
 
         #endregion
 
-        #region MyRegion
+        #region Information Panel
 
         void SetForeColor(Object sender);
 

@@ -38,7 +38,7 @@ namespace ATS.UI.UserControls
 			{
 				// With a List<string> as DataSource and no ValueMember, each item's text is also
 				// its SelectedValue. Bind the list before applying CircuitFaultAction or
-				// CircuiFaultActionValue. An index is only valid within the bound list, and
+				// CircuitFaultActionValue. An index is only valid within the bound list, and
 				// rebinding can reset the selection.
 				cmbCircuitFaultAction.DataSource = value;
 			}
@@ -441,7 +441,7 @@ namespace ATS.UI.UserControls
 			}
 		}
 
-		public string CircuiFaultActionValue
+		public string CircuitFaultActionValue
 		{
 			// Call this only while an item is selected. With no selection, SelectedValue is null.
 			get { return cmbCircuitFaultAction.SelectedValue.ToString(); }
