@@ -223,7 +223,7 @@ namespace ATS.UI
         50M};
             this.ucDigitalInputA.Size = new System.Drawing.Size(603, 220);
             this.ucDigitalInputA.TabIndex = 0;
-            this.ucDigitalInputA.SizeChanged += new System.EventHandler(this.ucDigitalInput1_SizeChanged);
+            this.ucDigitalInputA.SizeChanged += new System.EventHandler(this.ucDigitalInputA_SizeChanged);
             // 
             // DigitalInputs
             // 

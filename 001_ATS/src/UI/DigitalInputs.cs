@@ -778,7 +778,7 @@ namespace ATS.UI
         /// </summary>
         /// <param name="sender"></param>
         /// <param name="e"></param>
-        private void ucDigitalInput1_SizeChanged(object sender, EventArgs e)
+        private void ucDigitalInputA_SizeChanged(object sender, EventArgs e)
         {
             if (ucDigitalInputA.Height == 30)
             {

@@ -261,7 +261,7 @@ namespace ATS.UI
             this.btnUpdateFactoryProfile.TabIndex = 19;
             this.btnUpdateFactoryProfile.Text = "Update Factory Profile";
             this.btnUpdateFactoryProfile.UseVisualStyleBackColor = true;
-            this.btnUpdateFactoryProfile.Click += new System.EventHandler(this.button2_Click);
+            this.btnUpdateFactoryProfile.Click += new System.EventHandler(this.btnUpdateFactoryProfile_Click);
             // 
             // button1
             // 

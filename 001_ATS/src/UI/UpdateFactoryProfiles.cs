@@ -59,7 +59,7 @@ namespace ATS.UI
         /// Collects each chosen file into ProfileFiles keyed by profile number, then raises
         /// SaveData; files picked in slots 2 and 7 give keys "2" and "7".
         /// </summary>
-        private void button2_Click(object sender, EventArgs e)
+        private void btnUpdateFactoryProfile_Click(object sender, EventArgs e)
         {
             if (ucBrowseFile1.ProfileFileName == string.Empty && ucBrowseFile2.ProfileFileName == string.Empty &&
                 ucBrowseFile3.ProfileFileName == string.Empty && ucBrowseFile4.ProfileFileName == string.Empty &&
