@@ -105,7 +105,7 @@ namespace ATS.Controller
         {
             view.SetCircuitFaultAction = MasterData.Switch.ToList();
             view.SetRangeHighTemperatureThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureTripThreshold.SetRange;
-            view.SetRangeShelterTemperatureHytersis = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureReturnThreshold.SetRange;
+            view.SetRangeHighTemperatureReturnThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureReturnThreshold.SetRange;
             view.SetRangeShelterTemperatureMonitoringDelay = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureMonitoringDelay.SetRange;
             view.SetRangeS2RunDuration = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeS2RunDuration.SetRange;
 
@@ -132,7 +132,7 @@ namespace ATS.Controller
             view.SetRangeTemperaturePoint10 = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeTemperaturePoint10.SetRange;
 
             view.HighTemperatureThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureTripThreshold.PropertyValue;
-            view.ShelterTemperatureHytersis = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureReturnThreshold.PropertyValue;
+            view.HighTemperatureReturnThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureReturnThreshold.PropertyValue;
             view.ShelterTemperatureMonitoringDelay = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureMonitoringDelay.PropertyValue;
             view.S2RunDuration = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.S2RunDuration.PropertyValue;
             view.CircuitFaultAction = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.CircuitFaultAction.PropertyValue;
@@ -297,7 +297,7 @@ namespace ATS.Controller
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureTripThreshold =
                     new PropertyModel("", "", "", "", view.HighTemperatureThreshold, "", false, 1);
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureReturnThreshold =
-                    new PropertyModel("", "", "", "", view.ShelterTemperatureHytersis, "", false, 1);
+                    new PropertyModel("", "", "", "", view.HighTemperatureReturnThreshold, "", false, 1);
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureMonitoringDelay =
                     new PropertyModel("", "", "", "", view.ShelterTemperatureMonitoringDelay, "", false, 1);
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.S2RunDuration =

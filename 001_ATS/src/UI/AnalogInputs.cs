@@ -184,10 +184,10 @@ namespace ATS.UI
             set { objShelterTemperature.HighTemperatureThreshold = value; }
         }
         /// <summary>
-        /// Exposed to the view under this name but backed by HighTemperatureReturnThreshold in the
-        /// control. The same pairing holds for its range property below.
+        /// Backed by HighTemperatureReturnThreshold in the control. The same pairing holds for its
+        /// range property below.
         /// </summary>
-        public int ShelterTemperatureHytersis
+        public int HighTemperatureReturnThreshold
         {
             get { return objShelterTemperature.HighTemperatureReturnThreshold; }
             set { objShelterTemperature.HighTemperatureReturnThreshold = value; }
@@ -325,7 +325,7 @@ namespace ATS.UI
             get { return objShelterTemperature.RangeHighTemperatureThreshold; }
             set { objShelterTemperature.RangeHighTemperatureThreshold = value; }
         }
-        public decimal[] SetRangeShelterTemperatureHytersis
+        public decimal[] SetRangeHighTemperatureReturnThreshold
         {
             get { return objShelterTemperature.RangeHighTemperatureReturnThreshold; }
             set { objShelterTemperature.RangeHighTemperatureReturnThreshold = value; }

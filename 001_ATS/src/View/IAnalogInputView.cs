@@ -26,7 +26,7 @@ namespace ATS.View
         int DigitalInputFActivation { get; set; }
         int DigitalInputFActivationDelay { get; set; }
         int HighTemperatureThreshold { get; set; }
-        int ShelterTemperatureHytersis { get; set; }
+        int HighTemperatureReturnThreshold { get; set; }
         int ShelterTemperatureMonitoringDelay { get; set; }
         int S2RunDuration { get; set; }
         int CircuitFaultAction { get; set; }
@@ -52,7 +52,7 @@ namespace ATS.View
         int TemperaturePoint10 { get; set; }
         decimal[] SetRangeFActivationDelay { get; set; }
         decimal[] SetRangeHighTemperatureThreshold { get; set; }
-        decimal[] SetRangeShelterTemperatureHytersis { get; set; }
+        decimal[] SetRangeHighTemperatureReturnThreshold { get; set; }
         decimal[] SetRangeShelterTemperatureMonitoringDelay { get; set; }
         decimal[] SetRangeS2RunDuration { get; set; }
         decimal[] SetRangeResistancePoint1 { get; set; }
