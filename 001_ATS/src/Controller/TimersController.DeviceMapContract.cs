@@ -36,7 +36,7 @@ namespace ATS.Controller
             this.frmTimers.TimerS1TransientDelayValue = (int)dmContract.GetData("ATS_OT_S1_TransitionTimeSetting", DeviceMapModel.DataId.ValueTemp);
             this.frmTimers.TimerAutoStartDelayValue = (int)dmContract.GetData("ATS_OT_AutoStartTimeSetting", DeviceMapModel.DataId.ValueTemp);
             this.frmTimers.TimerWarmingUpTimeValue = (int)dmContract.GetData("ATS_OT_GenEngWarmUpTimeSetting", DeviceMapModel.DataId.ValueTemp);
-            this.frmTimers.TimrS2FailDelayValue = (int)dmContract.GetData("ATS_OT_S2_FailTimeSetting", DeviceMapModel.DataId.ValueTemp);
+            this.frmTimers.TimerS2FailDelayValue = (int)dmContract.GetData("ATS_OT_S2_FailTimeSetting", DeviceMapModel.DataId.ValueTemp);
             this.frmTimers.TimerTransferTimeValue = (int)dmContract.GetData("ATS_OT_TransferTimeSetting", DeviceMapModel.DataId.ValueTemp);
             this.frmTimers.TimerReturnDelayValue = (int)dmContract.GetData("ATS_OT_BackTimeSetting", DeviceMapModel.DataId.ValueTemp);
             this.frmTimers.TimerCoolingTimeValue = (int)dmContract.GetData("ATS_OT_CoolingTimeSetting", DeviceMapModel.DataId.ValueTemp);
@@ -66,7 +66,7 @@ namespace ATS.Controller
             dmContract.SetData("ATS_OT_GenEngWarmUpTimeSetting", (int)frmTimers.TimerWarmingUpTimeValue);
             // The (int) casts on the other lines are applied to int properties and change nothing.
             // These lines without them behave the same.
-            dmContract.SetData("ATS_OT_S2_FailTimeSetting", frmTimers.TimrS2FailDelayValue);
+            dmContract.SetData("ATS_OT_S2_FailTimeSetting", frmTimers.TimerS2FailDelayValue);
             dmContract.SetData("ATS_OT_TransferTimeSetting", frmTimers.TimerTransferTimeValue);
             dmContract.SetData("ATS_OT_BackTimeSetting", frmTimers.TimerReturnDelayValue);
             dmContract.SetData("ATS_OT_CoolingTimeSetting", frmTimers.TimerCoolingTimeValue);

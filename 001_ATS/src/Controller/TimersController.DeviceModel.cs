@@ -37,7 +37,7 @@ namespace ATS.Controller
             view.SetRangeTimerS1TransientDelay = MainFormController.at1000Device.TimerS1TransientDelay.RangeTimerValue.SetRange;
             view.SetRangeTimerAutoStartDelay = MainFormController.at1000Device.TimerStartDelay.RangeTimerValue.SetRange;
             view.SetRangeTimerWarmingUpTime = MainFormController.at1000Device.TimerWarmingUpTime.RangeTimerValue.SetRange;
-            view.SetRangeTimrS2FailDelay = MainFormController.at1000Device.TimerS2FailDelay.RangeTimerValue.SetRange;
+            view.SetRangeTimerS2FailDelay = MainFormController.at1000Device.TimerS2FailDelay.RangeTimerValue.SetRange;
             view.SetRangeTimerTransferTime = MainFormController.at1000Device.TimerTransferTime.RangeTimerValue.SetRange;
             view.SetRangeTimerReturnDelay = MainFormController.at1000Device.TimerReturnDelay.RangeTimerValue.SetRange;
             view.SetRangeTimerCoolingTime = MainFormController.at1000Device.TimerCoolingTime.RangeTimerValue.SetRange;
@@ -57,7 +57,7 @@ namespace ATS.Controller
             view.TimerS1TransientDelayValue = MainFormController.at1000Device.TimerS1TransientDelay.Duration.PropertyValue;
             view.TimerAutoStartDelayValue = MainFormController.at1000Device.TimerStartDelay.Duration.PropertyValue;
             view.TimerWarmingUpTimeValue = MainFormController.at1000Device.TimerWarmingUpTime.Duration.PropertyValue;
-            view.TimrS2FailDelayValue = MainFormController.at1000Device.TimerS2FailDelay.Duration.PropertyValue;
+            view.TimerS2FailDelayValue = MainFormController.at1000Device.TimerS2FailDelay.Duration.PropertyValue;
             view.TimerTransferTimeValue = MainFormController.at1000Device.TimerTransferTime.Duration.PropertyValue;
             view.TimerReturnDelayValue = MainFormController.at1000Device.TimerReturnDelay.Duration.PropertyValue;
             view.TimerCoolingTimeValue = MainFormController.at1000Device.TimerCoolingTime.Duration.PropertyValue;
@@ -90,9 +90,8 @@ namespace ATS.Controller
             // "TimerWarmingUpTime". Anything that looks up this timer by key must use this exact
             // string.
             MainFormController.at1000Device.TimerWarmingUpTime.Duration = new PropertyModel(String.Empty, "Source Control", "TimerWarmingTimeUp", "Warming Up Time", view.TimerWarmingUpTimeValue, String.Empty, false, 1);
-            // The "TimrS2FailDelay" spelling matches the view property name and is stored as the
-            // key as written.
-            MainFormController.at1000Device.TimerS2FailDelay.Duration = new PropertyModel(String.Empty, "Source Control", "TimrS2FailDelay", "S2 Fail Delay", view.TimrS2FailDelayValue, String.Empty, false, 1);
+            // The key is stored as written, spelt "TimrS2FailDelay".
+            MainFormController.at1000Device.TimerS2FailDelay.Duration = new PropertyModel(String.Empty, "Source Control", "TimrS2FailDelay", "S2 Fail Delay", view.TimerS2FailDelayValue, String.Empty, false, 1);
             MainFormController.at1000Device.TimerTransferTime.Duration = new PropertyModel(String.Empty, "Source Control", "TimerTransferTime", "Transfer Time", view.TimerTransferTimeValue, String.Empty, false, 1);
             MainFormController.at1000Device.TimerReturnDelay.Duration = new PropertyModel(String.Empty, "Source Control", "TimerReturnDelay", "Return Delay", view.TimerReturnDelayValue, String.Empty, false, 1);
             MainFormController.at1000Device.TimerCoolingTime.Duration = new PropertyModel(String.Empty, "Source Control", "TimerCoolingTime", "Cooling Time", view.TimerCoolingTimeValue, String.Empty, false, 1);

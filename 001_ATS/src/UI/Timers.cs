@@ -54,11 +54,7 @@ namespace ATS.UI
             set { this.ucTimerWarmingUpTime.TimerValue = value; }
         }
 
-        /// <summary>
-        /// The "Timr" spelling matches ITimersView and TimersController. A rename has to change all
-        /// three together.
-        /// </summary>
-        public int TimrS2FailDelayValue
+        public int TimerS2FailDelayValue
         {
             get { return this.ucTimerS2FailDelay.TimerValue; }
             set { this.ucTimerS2FailDelay.TimerValue = value; }
@@ -176,7 +172,7 @@ namespace ATS.UI
             set { this.ucTimerWarmingUpTime.RangeTimerValue = value; }
         }
 
-        public decimal[] SetRangeTimrS2FailDelay
+        public decimal[] SetRangeTimerS2FailDelay
         {
             get { return this.ucTimerS2FailDelay.RangeTimerValue; }
             set { this.ucTimerS2FailDelay.RangeTimerValue = value; }

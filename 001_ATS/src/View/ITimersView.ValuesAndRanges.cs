@@ -14,11 +14,7 @@ namespace ATS.View
 
         int TimerWarmingUpTimeValue { get; set; }
 
-        /// <summary>
-        /// Name is spelt Timr here and in SetRangeTimrS2FailDelay; renaming either one changes the
-        /// contract for every implementer.
-        /// </summary>
-        int TimrS2FailDelayValue { get; set; }
+        int TimerS2FailDelayValue { get; set; }
 
         int TimerTransferTimeValue { get; set; }
 
@@ -58,7 +54,7 @@ namespace ATS.View
 
         decimal[] SetRangeTimerWarmingUpTime { get; set; }
 
-        decimal[] SetRangeTimrS2FailDelay { get; set; }
+        decimal[] SetRangeTimerS2FailDelay { get; set; }
 
         decimal[] SetRangeTimerTransferTime { get; set; }
 

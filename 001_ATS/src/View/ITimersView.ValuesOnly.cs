@@ -9,11 +9,7 @@ namespace ATS.View
         int TimerS1TransientDelayValue { get; set; }
         int TimerAutoStartDelayValue { get; set; }
         int TimerWarmingUpTimeValue { get; set; }
-        /// <summary>
-        /// The "Timr" spelling is matched in Timers and TimersController, so renaming it here
-        /// breaks both.
-        /// </summary>
-        int TimrS2FailDelayValue { get; set; }
+        int TimerS2FailDelayValue { get; set; }
         int TimerTransferTimeValue { get; set; }
         int TimerReturnDelayValue { get; set; }
         int TimerCoolingTimeValue { get; set; }
