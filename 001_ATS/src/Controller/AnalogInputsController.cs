@@ -22,7 +22,7 @@ namespace ATS.Controller
     /// </summary>
     public class AnalogInputsController
     {
-        #region Vairables & Constructors
+        #region Variables & Constructors
 
         /// <summary>
         /// instance of AnalogInputView
@@ -105,7 +105,7 @@ namespace ATS.Controller
         {
             view.SetCircuitFaultAction = MasterData.Switch.ToList();
             view.SetRangeHighTemperatureThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureTripThreshold.SetRange;
-            view.SetRangeShelterTemperatureHytersis = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureReturnThreshold.SetRange;
+            view.SetRangeHighTemperatureReturnThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureReturnThreshold.SetRange;
             view.SetRangeShelterTemperatureMonitoringDelay = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeHighTemperatureMonitoringDelay.SetRange;
             view.SetRangeS2RunDuration = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeS2RunDuration.SetRange;
 
@@ -132,7 +132,7 @@ namespace ATS.Controller
             view.SetRangeTemperaturePoint10 = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.SetRangeTemperaturePoint10.SetRange;
 
             view.HighTemperatureThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureTripThreshold.PropertyValue;
-            view.ShelterTemperatureHytersis = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureReturnThreshold.PropertyValue;
+            view.HighTemperatureReturnThreshold = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureReturnThreshold.PropertyValue;
             view.ShelterTemperatureMonitoringDelay = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureMonitoringDelay.PropertyValue;
             view.S2RunDuration = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.S2RunDuration.PropertyValue;
             view.CircuitFaultAction = MainFormController.at1000Device.AnalogInputF.ShelterTemperature.CircuitFaultAction.PropertyValue;
@@ -297,7 +297,7 @@ namespace ATS.Controller
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureTripThreshold =
                     new PropertyModel("", "", "", "", view.HighTemperatureThreshold, "", false, 1);
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureReturnThreshold =
-                    new PropertyModel("", "", "", "", view.ShelterTemperatureHytersis, "", false, 1);
+                    new PropertyModel("", "", "", "", view.HighTemperatureReturnThreshold, "", false, 1);
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureMonitoringDelay =
                     new PropertyModel("", "", "", "", view.ShelterTemperatureMonitoringDelay, "", false, 1);
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.S2RunDuration =
@@ -356,19 +356,19 @@ namespace ATS.Controller
             List<string> allInputs = MasterData.InputSources.ToList();
 
             /* house keeping of coflicted inputs after change */
-            List<int> analogDigitalInputArr = new List<int>();
+            List<int> otherInputSources = new List<int>();
             // Input F is left out of this list, so the source it holds now always stays offered to
             // it.
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputA.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputB.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputC.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputD.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputE.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputG.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputH.Source.PropertyValue);
-            analogDigitalInputArr.Add(MainFormController.at1000Device.DigitalInputI.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputA.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputB.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputC.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputD.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputE.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputG.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputH.Source.PropertyValue);
+            otherInputSources.Add(MainFormController.at1000Device.DigitalInputI.Source.PropertyValue);
 
-            foreach (int source in analogDigitalInputArr)
+            foreach (int source in otherInputSources)
             {
                 if (allInputs.ElementAt(source).ToString().ToUpper() != "NOT USED" && allInputs.ElementAt(source).ToString().ToUpper() != "USER CONFIGURED")
                 {
