@@ -40,12 +40,12 @@ namespace Cyberex.Controller
             {
                 byte[] DataOut = new byte[9];
                 byte[] DataIn = new byte[64];
-                int NOSPC = Convert.ToInt32(0x0F);
-                String LtUnqiueId = "";
+                int commByte = 0x0F;
+                String ltUniqueId = "";
                 deviceInfo = new DeviceInformationModel();
 
-                DataOut[0] = (byte)0;
-                DataOut[1] = (byte)10;
+                DataOut[0] = 0;
+                DataOut[1] = 10;
 
                 MainForm.serialPort.DiscardInBuffer();
                 // Only the first 7 of the 9 bytes are sent. Every byte after DataOut[1] stays
@@ -58,16 +58,16 @@ namespace Cyberex.Controller
 
                 // A reply is accepted only when its first two bytes are both 0x0F. Otherwise
                 // nothing is shown and the method returns false.
-                if (DataIn[0] == NOSPC && DataIn[1] == NOSPC)
+                if (DataIn[0] == commByte && DataIn[1] == commByte)
                 {
                     deviceInfo.ProductIdMSB = GetValue(DataIn[2].ToString());
                     deviceInfo.ProductIdLSB = GetValue(DataIn[3].ToString());
                     // The serial number is four 32-bit words taken from bytes 4 to 19 in machine
                     // byte order. Each word is shown in hex with no leading zeros.
-                    deviceInfo.SerialNumberPartA = BitConverter.ToInt32(DataIn, 4).ToString("X").ToString();
-                    deviceInfo.SerialNumberPartB = BitConverter.ToInt32(DataIn, 8).ToString("X").ToString();
-                    deviceInfo.SerialNumberPartC = BitConverter.ToInt32(DataIn, 12).ToString("X").ToString();
-                    deviceInfo.SerialNumberPartD = BitConverter.ToInt32(DataIn, 16).ToString("X").ToString();
+                    deviceInfo.SerialNumberPartA = BitConverter.ToInt32(DataIn, 4).ToString("X");
+                    deviceInfo.SerialNumberPartB = BitConverter.ToInt32(DataIn, 8).ToString("X");
+                    deviceInfo.SerialNumberPartC = BitConverter.ToInt32(DataIn, 12).ToString("X");
+                    deviceInfo.SerialNumberPartD = BitConverter.ToInt32(DataIn, 16).ToString("X");
 
                     deviceInfo.BootloaderRevision = GetValue(DataIn[20].ToString());
                     deviceInfo.BootloaderVersion = GetValue(DataIn[21].ToString());
@@ -77,7 +77,7 @@ namespace Cyberex.Controller
                     deviceInfo.FirmwareVersion = GetValue(DataIn[25].ToString());
                     // The checksum is read as a 16-bit value from bytes 26 and 27. Only the low
                     // byte is tested against 255 and 0 before it is read.
-                    deviceInfo.FirmwareChecksum = DataIn[26].ToString() != "255" && DataIn[26].ToString() != "0" ? BitConverter.ToInt16(DataIn, 26).ToString("X").ToString() : "NA";
+                    deviceInfo.FirmwareChecksum = DataIn[26].ToString() != "255" && DataIn[26].ToString() != "0" ? BitConverter.ToInt16(DataIn, 26).ToString("X") : "NA";
 
                     DateTime dtFirmwareLastUpdatedTime;
                     
@@ -101,7 +101,7 @@ namespace Cyberex.Controller
                     {
                         deviceInfo.FirmwareUpdatedDate = "NA";
                     }
-                    deviceInfo.CfgzChecksum = DataIn[36].ToString() != "255" && DataIn[36].ToString() != "0"? BitConverter.ToInt16(DataIn, 36).ToString("X").ToString() : "NA";
+                    deviceInfo.CfgzChecksum = DataIn[36].ToString() != "255" && DataIn[36].ToString() != "0"? BitConverter.ToInt16(DataIn, 36).ToString("X") : "NA";
                     deviceInfo.LanguageWritingStatus = GetValue(DataIn[38].ToString());
                     deviceInfo.IconAndStringsWritingStatus = GetValue(DataIn[39].ToString());
                     if (DataIn[40].ToString() != "255" || DataIn[41].ToString() != "255")
@@ -149,8 +149,8 @@ namespace Cyberex.Controller
                     // Here an unset value of 255 becomes "0" rather than "NA".
                     deviceInfo.ProductVersion = DataIn[57].ToString() != "255" && DataIn[57].ToString() != "0" ? DataIn[57].ToString() : "0";
                     // DataOut is reused. Only the request code changes to 14.
-                    DataOut[0] = (byte)0;
-                    DataOut[1] = (byte)14;
+                    DataOut[0] = 0;
+                    DataOut[1] = 14;
                     try
                     {
                         MainForm.serialPort.DiscardInBuffer();
@@ -162,18 +162,18 @@ namespace Cyberex.Controller
                         // If this reply lacks the 0x0F header, the PLM ids, product info checksum,
                         // product info date and unique id stay null. The table is still built and
                         // shown.
-                        if (DataIn[0] == NOSPC && DataIn[1] == NOSPC)
+                        if (DataIn[0] == commByte && DataIn[1] == commByte)
                         {
                             deviceInfo.FirmwarePLMId = GetValue(DataIn[2].ToString());
                             deviceInfo.BootloaderPLMId = GetValue(DataIn[6].ToString());
-                            deviceInfo.CfgcChecksum = DataIn[10].ToString() != "255" ? BitConverter.ToInt16(DataIn, 10).ToString("X").ToString() : "NA";
+                            deviceInfo.CfgcChecksum = DataIn[10].ToString() != "255" ? BitConverter.ToInt16(DataIn, 10).ToString("X") : "NA";
                             // Bytes 20 to 39 become a 20-character unique id, one character per
                             // byte. Zero bytes are kept as characters.
                             for (int i = 20; i <= 39; i++)
                             {
-                                LtUnqiueId = LtUnqiueId + Convert.ToChar(DataIn[i]);
+                                ltUniqueId = ltUniqueId + Convert.ToChar(DataIn[i]);
                             }
-                            deviceInfo.LtUniqueId = LtUnqiueId;
+                            deviceInfo.LtUniqueId = ltUniqueId;
 
                             DateTime dtCfgcLastUpdatedTime;
 
@@ -244,10 +244,10 @@ namespace Cyberex.Controller
                     ProductID = "NA";
                 }
 
-                dtDeviceInfo.Rows.Add("Product Id", ProductID.ToString() != "NA" ? deviceInfo.ProductSeries + ProductID + " (R" + deviceInfo.ProductRevision + "." + deviceInfo.ProductVersion + ")": "NA");
+                dtDeviceInfo.Rows.Add("Product Id", ProductID != "NA" ? deviceInfo.ProductSeries + ProductID + " (R" + deviceInfo.ProductRevision + "." + deviceInfo.ProductVersion + ")": "NA");
 
                 dtDeviceInfo.Rows.Add("Serial No.", deviceInfo.SerialNumberPartD + "-" + deviceInfo.SerialNumberPartC + "-" +
-                    deviceInfo.SerialNumberPartB + "-" + deviceInfo.SerialNumberPartA).ToString();
+                    deviceInfo.SerialNumberPartB + "-" + deviceInfo.SerialNumberPartA);
                 // A bootloader version of "NA" is shown as 0.
                 dtDeviceInfo.Rows.Add("Bootloader PLM id", deviceInfo.BootloaderRevision != "NA" ? "SM" + deviceInfo.BootloaderPLMId + " (R" + deviceInfo.BootloaderRevision + "." + (deviceInfo.BootloaderVersion != "NA" ? deviceInfo.BootloaderVersion : "0") + ")" : "Bootloader Id Not Found");
                 dtDeviceInfo.Rows.Add("Firmware PLM id", deviceInfo.FirmwareRevision != "NA" ? "SM" + deviceInfo.FirmwarePLMId + " (R" + deviceInfo.FirmwareRevision + "." + (deviceInfo.FirmwareVersion != "NA" ? deviceInfo.FirmwareVersion : "0") + ")" : "No Firmware Found");
