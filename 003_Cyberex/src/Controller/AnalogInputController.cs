@@ -51,10 +51,9 @@ namespace Cyberex.Controller
         public void SaveData(object sender, EventArgs e)
         {
                 // Status and alarm are saved as integers in the numeric slot of the PropertyModel,
-                // with empty text. Convert.ToInt32 throws if the view value cannot be converted,
-                // and nothing here catches it.
-                MainFormController.lt500Device.AnalogInput.Status = new PropertyModel("", "", Convert.ToInt32(view.AnalogInput1Status), "", false);
-                MainFormController.lt500Device.AnalogInput.Alarm = new PropertyModel("", "", Convert.ToInt32(view.AnalogInput1Alarm), "", false);
+                // with empty text.
+                MainFormController.lt500Device.AnalogInput.Status = new PropertyModel("", "", view.AnalogInput1Status, "", false);
+                MainFormController.lt500Device.AnalogInput.Alarm = new PropertyModel("", "", view.AnalogInput1Alarm, "", false);
                 MainFormController.lt500Device.AnalogInput.AlarmThreshold = new PropertyModel("", "", view.AnalogInput1AlarmThreshold, "", false);
         }
 

@@ -74,7 +74,7 @@ namespace Cyberex.Controller
         {
             // The saved models carry empty display names. This replaces the originals, so a later
             // file load cannot match them by "Level 2" name.
-            MainFormController.lt500Device.Modbus.ParameterComparision = new PropertyModel(string.Empty, string.Empty, Convert.ToInt32(view.ParameterComparision), string.Empty, false);
+            MainFormController.lt500Device.Modbus.ParameterComparision = new PropertyModel(string.Empty, string.Empty, view.ParameterComparision, string.Empty, false);
             MainFormController.lt500Device.Modbus.GCUPollingRate = new PropertyModel(string.Empty, string.Empty, view.GCUPollingRate, string.Empty, false);
             MainFormController.lt500Device.Modbus.MaximumRepeatedAttempts = new PropertyModel(string.Empty, string.Empty, view.MaxRepeatedAttempts, string.Empty, false);
             MainFormController.lt500Device.Modbus.ModbusMapSource = new PropertyModel(string.Empty, string.Empty, view.ModbusMapSource, string.Empty, false);

@@ -64,10 +64,10 @@ namespace Cyberex.Controller
         {
             // The new models have empty display names and IsString false, so later file loads by
             // name no longer reach these properties.
-            MainFormController.lt500Device.Output1.Status = new PropertyModel(string.Empty, string.Empty, Convert.ToInt32(view.Output1Status), string.Empty, false);
+            MainFormController.lt500Device.Output1.Status = new PropertyModel(string.Empty, string.Empty, view.Output1Status, string.Empty, false);
             MainFormController.lt500Device.Output1.Logic = new PropertyModel(string.Empty, string.Empty, view.Output1Logic, string.Empty, false);
 
-            MainFormController.lt500Device.Output2.Status = new PropertyModel(string.Empty, string.Empty, Convert.ToInt32(view.Output2Status), string.Empty, false);
+            MainFormController.lt500Device.Output2.Status = new PropertyModel(string.Empty, string.Empty, view.Output2Status, string.Empty, false);
             MainFormController.lt500Device.Output2.Logic = new PropertyModel(string.Empty, string.Empty, view.Output2Logic, string.Empty, false);
         }
 

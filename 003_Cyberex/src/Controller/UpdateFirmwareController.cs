@@ -139,7 +139,7 @@ namespace Cyberex.Controller
                 bool isResponseReceived = false;
                 // 15 is the acknowledgement value. The device must return it in both of the first
                 // two response bytes.
-                int expectedResponse = Convert.ToInt32("15");
+                int expectedResponse = 15;
                 int invalidFlashAddress = Convert.ToInt32(DeviceMapModel.InvalidFlashAddress, 16);
                 #endregion
                 // Initializations
@@ -179,7 +179,7 @@ namespace Cyberex.Controller
                         // Lines end at a carriage return, and the index is advanced again to skip
                         // the following line feed. This assumes CRLF endings. A final line with no
                         // CR is dropped.
-                        if (hexFileAllLines[index] == Convert.ToChar(13))
+                        if (hexFileAllLines[index] == '\r')
                         {
                             hexFileLinesArray.Add(hexFileAllLines.Substring(index - addressLength, addressLength));
                             addressLength = 0;
@@ -344,7 +344,7 @@ namespace Cyberex.Controller
                                 sendBlock[61] = tempBuffer[1];
 
                                 MainForm.serialPort.Write(sendBlock, 0, 62);
-                                view.ProgressBarValue = (Int32)(100);
+                                view.ProgressBarValue = 100;
                                 Thread.Sleep(200);
 
                                 MainForm.serialPort.DiscardOutBuffer();
@@ -580,7 +580,7 @@ namespace Cyberex.Controller
         private bool WriteDataPacket(byte[] sentBlock, int packetBytesCounter)
         {
             #region variables
-            int expectedResponse = Convert.ToInt32("15");
+            int expectedResponse = 15;
 
             MainForm.serialPort.DiscardInBuffer();
             // The CRC is computed over the first 60 bytes and stored at offsets 60 and 61, before
