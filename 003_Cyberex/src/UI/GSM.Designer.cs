@@ -40,7 +40,7 @@ namespace Cyberex.UI
             this.txtSIMPIN = new System.Windows.Forms.TextBox();
             this.txtMessageCentreNumber = new System.Windows.Forms.TextBox();
             this.chkEnableSMSAlarm = new System.Windows.Forms.CheckBox();
-            this.checkBox1 = new System.Windows.Forms.CheckBox();
+            this.chkEnableGSMCommunication = new System.Windows.Forms.CheckBox();
             this.cmbAccessLevel = new System.Windows.Forms.ComboBox();
             this.lblEnableSMSAlarm = new System.Windows.Forms.Label();
             this.lblGSM = new System.Windows.Forms.Label();
@@ -94,7 +94,7 @@ namespace Cyberex.UI
             this.tblGSM.Controls.Add(this.txtSIMPIN, 1, 6);
             this.tblGSM.Controls.Add(this.txtMessageCentreNumber, 1, 5);
             this.tblGSM.Controls.Add(this.chkEnableSMSAlarm, 1, 4);
-            this.tblGSM.Controls.Add(this.checkBox1, 1, 1);
+            this.tblGSM.Controls.Add(this.chkEnableGSMCommunication, 1, 1);
             this.tblGSM.Controls.Add(this.cmbAccessLevel, 1, 3);
             this.tblGSM.Controls.Add(this.lblEnableSMSAlarm, 0, 4);
             this.tblGSM.Controls.Add(this.lblGSM, 0, 0);
@@ -184,15 +184,15 @@ namespace Cyberex.UI
             this.chkEnableSMSAlarm.TabIndex = 32;
             this.chkEnableSMSAlarm.UseVisualStyleBackColor = true;
             // 
-            // checkBox1
+            // chkEnableGSMCommunication
             // 
-            this.checkBox1.Anchor = ((System.Windows.Forms.AnchorStyles)((System.Windows.Forms.AnchorStyles.Top | System.Windows.Forms.AnchorStyles.Bottom)));
-            this.checkBox1.AutoSize = true;
-            this.checkBox1.Location = new System.Drawing.Point(503, 35);
-            this.checkBox1.Name = "checkBox1";
-            this.checkBox1.Size = new System.Drawing.Size(15, 24);
-            this.checkBox1.TabIndex = 30;
-            this.checkBox1.UseVisualStyleBackColor = true;
+            this.chkEnableGSMCommunication.Anchor = ((System.Windows.Forms.AnchorStyles)((System.Windows.Forms.AnchorStyles.Top | System.Windows.Forms.AnchorStyles.Bottom)));
+            this.chkEnableGSMCommunication.AutoSize = true;
+            this.chkEnableGSMCommunication.Location = new System.Drawing.Point(503, 35);
+            this.chkEnableGSMCommunication.Name = "chkEnableGSMCommunication";
+            this.chkEnableGSMCommunication.Size = new System.Drawing.Size(15, 24);
+            this.chkEnableGSMCommunication.TabIndex = 30;
+            this.chkEnableGSMCommunication.UseVisualStyleBackColor = true;
             // 
             // cmbAccessLevel
             // 
@@ -386,7 +386,7 @@ namespace Cyberex.UI
         private System.Windows.Forms.Label lblMessageCentreNumber;
         private System.Windows.Forms.Label lblIMEINumber;
         private System.Windows.Forms.Label lblServiceProvider;
-        private System.Windows.Forms.CheckBox checkBox1;
+        private System.Windows.Forms.CheckBox chkEnableGSMCommunication;
         private System.Windows.Forms.TextBox txtMobileNumber;
         private System.Windows.Forms.CheckBox chkEnableSMSAlarm;
         private System.Windows.Forms.TextBox txtMessageCentreNumber;

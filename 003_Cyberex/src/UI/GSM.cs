@@ -32,7 +32,7 @@ namespace Cyberex.UI
 
         #region IGSM Members
 
-        public bool EnableGSMCommunication { get { return checkBox1.Checked; } set { checkBox1.Checked = value; } }
+        public bool EnableGSMCommunication { get { return chkEnableGSMCommunication.Checked; } set { chkEnableGSMCommunication.Checked = value; } }
         /// <summary>
         /// Convert.ToInt32 throws on empty or non-digit text and on values above Int32.MaxValue,
         /// such as any 11-digit number.
