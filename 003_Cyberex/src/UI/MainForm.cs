@@ -428,7 +428,6 @@ namespace Cyberex.UI
 
         private void getDeviceInfoToolStripMenuItem_Click(object sender, EventArgs e)
         {
-            Form frm = new Form();
             DeviceInformation devInfo = new DeviceInformation();
             // Shown modeless on a new instance, so each click opens another information window.
             devInfo.Show();
@@ -444,8 +443,7 @@ namespace Cyberex.UI
             }
             this.Controls["scMainMenu"].Controls[1].Controls[0].Controls[0].Controls.Clear();
 
-            Form fm = new Form();
-            fm = new TestingConfiguration();
+            Form fm = new TestingConfiguration();
             // As with the configuration summary, TopLevel must be false before the form is added
             // to the panel.
             fm.TopLevel = false;
@@ -553,7 +551,6 @@ namespace Cyberex.UI
 
         private void tsbGetDeviceInfo_Click(object sender, EventArgs e)
         {
-            Form frm = new Form();
             DeviceInformation devInfo = new DeviceInformation();
             devInfo.Show();
         }
