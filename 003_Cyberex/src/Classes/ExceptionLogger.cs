@@ -11,7 +11,7 @@ namespace Cyberex.Classes
     /// </summary>
     public class ExceptionLogger
     {
-        public static void LogWrite(Exception ErrorMessage)
+        public static void LogWrite(Exception exception)
         {
             // Plain string concatenation, so the logFileAT1000 setting must end in a path
             // separator or the file name runs into the folder name.
@@ -30,7 +30,7 @@ namespace Cyberex.Classes
                 char seperator = ' ';
                 using (StreamWriter outputFile = File.AppendText(path))
                 {
-                    StackTrace stackTrace = new StackTrace(ErrorMessage, true);
+                    StackTrace stackTrace = new StackTrace(exception, true);
                     // Frame 0 is the method where the exception was thrown. The line number is 0
                     // when no symbol file is available.
                     string Class_Name = stackTrace.GetFrame(0).GetMethod().ReflectedType.FullName;
@@ -39,17 +39,11 @@ namespace Cyberex.Classes
 
                     if (!isfileExists)
                     {
-                        string header1 = "DateTime";
-                        string header2 = "Form";
-                        string header3 = "Method";
-                        string header4 = "LineNo";
-                        string header5 = "Error";
-
-                        outputFile.Write(header1.PadRight(25, seperator));
-                        outputFile.Write(header2.PadRight(60, seperator));
-                        outputFile.Write(header3.PadRight(50, seperator));
-                        outputFile.Write(header4.PadRight(10, seperator));
-                        outputFile.WriteLine(header5);
+                        outputFile.Write("DateTime".PadRight(25, seperator));
+                        outputFile.Write("Form".PadRight(60, seperator));
+                        outputFile.Write("Method".PadRight(50, seperator));
+                        outputFile.Write("LineNo".PadRight(10, seperator));
+                        outputFile.WriteLine("Error");
                     }
 
                     // Column widths 25, 60, 50 and 10 line up with the header row.
@@ -57,7 +51,7 @@ namespace Cyberex.Classes
                     outputFile.Write(Class_Name.PadRight(60, seperator));
                     outputFile.Write(Function_Name.PadRight(50, seperator));
                     outputFile.Write(LineNoInFile.PadRight(10, seperator));
-                    outputFile.WriteLine(ErrorMessage.Message.ToString());
+                    outputFile.WriteLine(exception.Message.ToString());
                 }
             }
             catch (Exception)
