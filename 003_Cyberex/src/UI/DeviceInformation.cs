@@ -18,9 +18,9 @@ namespace Cyberex.UI {
         /// The widths are set after binding because binding creates the columns. The table needs at
         /// least two columns.
         /// </summary>
-        public void GetDeviceInfo(DataTable GetInfo)
+        public void GetDeviceInfo(DataTable deviceInfoTable)
         {
-        	dgvDeviceInfo.DataSource = GetInfo;
+        	dgvDeviceInfo.DataSource = deviceInfoTable;
         	dgvDeviceInfo.Columns[0].Width = 180;
         	dgvDeviceInfo.Columns[1].Width = 280;
         }

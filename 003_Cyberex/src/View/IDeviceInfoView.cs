@@ -10,7 +10,7 @@ namespace Cyberex.View
         #region Methods
 
         // Methods
-        void GetDeviceInfo(DataTable GetInfo);
+        void GetDeviceInfo(DataTable deviceInfoTable);
 
         #endregion Methods
     }
