@@ -201,36 +201,36 @@ namespace Cyberex.UI.UserControls
         /// </summary>
         private void InitializeComponent()
         {
-            this.tblDigitalInput1 = new System.Windows.Forms.TableLayoutPanel();
+            this.tblDigitalInput = new System.Windows.Forms.TableLayoutPanel();
             this.lblDigitalInput = new System.Windows.Forms.Label();
             this.lblDigitalInputStatus = new System.Windows.Forms.Label();
             this.cmbDigitalInputStatus = new System.Windows.Forms.ComboBox();
             this.cmbDigitalInputAlarm = new System.Windows.Forms.ComboBox();
             this.lblDigitalInputAlarm = new System.Windows.Forms.Label();
-            this.tblDigitalInput1.SuspendLayout();
+            this.tblDigitalInput.SuspendLayout();
             this.SuspendLayout();
             // 
-            // tblDigitalInput1
+            // tblDigitalInput
             // 
-            this.tblDigitalInput1.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single;
-            this.tblDigitalInput1.ColumnCount = 2;
-            this.tblDigitalInput1.ColumnStyles.Add(new System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 70F));
-            this.tblDigitalInput1.ColumnStyles.Add(new System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30F));
-            this.tblDigitalInput1.Controls.Add(this.lblDigitalInput, 0, 0);
-            this.tblDigitalInput1.Controls.Add(this.lblDigitalInputStatus, 0, 1);
-            this.tblDigitalInput1.Controls.Add(this.cmbDigitalInputStatus, 1, 1);
-            this.tblDigitalInput1.Controls.Add(this.cmbDigitalInputAlarm, 1, 2);
-            this.tblDigitalInput1.Controls.Add(this.lblDigitalInputAlarm, 0, 2);
-            this.tblDigitalInput1.Dock = System.Windows.Forms.DockStyle.Fill;
-            this.tblDigitalInput1.Location = new System.Drawing.Point(0, 0);
-            this.tblDigitalInput1.Name = "tblDigitalInput1";
-            this.tblDigitalInput1.RowCount = 3;
-            this.tblDigitalInput1.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333F));
-            this.tblDigitalInput1.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 34.83146F));
-            this.tblDigitalInput1.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 32.58427F));
-            this.tblDigitalInput1.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20F));
-            this.tblDigitalInput1.Size = new System.Drawing.Size(602, 90);
-            this.tblDigitalInput1.TabIndex = 3;
+            this.tblDigitalInput.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.Single;
+            this.tblDigitalInput.ColumnCount = 2;
+            this.tblDigitalInput.ColumnStyles.Add(new System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 70F));
+            this.tblDigitalInput.ColumnStyles.Add(new System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30F));
+            this.tblDigitalInput.Controls.Add(this.lblDigitalInput, 0, 0);
+            this.tblDigitalInput.Controls.Add(this.lblDigitalInputStatus, 0, 1);
+            this.tblDigitalInput.Controls.Add(this.cmbDigitalInputStatus, 1, 1);
+            this.tblDigitalInput.Controls.Add(this.cmbDigitalInputAlarm, 1, 2);
+            this.tblDigitalInput.Controls.Add(this.lblDigitalInputAlarm, 0, 2);
+            this.tblDigitalInput.Dock = System.Windows.Forms.DockStyle.Fill;
+            this.tblDigitalInput.Location = new System.Drawing.Point(0, 0);
+            this.tblDigitalInput.Name = "tblDigitalInput";
+            this.tblDigitalInput.RowCount = 3;
+            this.tblDigitalInput.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333F));
+            this.tblDigitalInput.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 34.83146F));
+            this.tblDigitalInput.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 32.58427F));
+            this.tblDigitalInput.RowStyles.Add(new System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20F));
+            this.tblDigitalInput.Size = new System.Drawing.Size(602, 90);
+            this.tblDigitalInput.TabIndex = 3;
             // 
             // lblDigitalInput
             // 
@@ -238,7 +238,7 @@ namespace Cyberex.UI.UserControls
             | System.Windows.Forms.AnchorStyles.Left) 
             | System.Windows.Forms.AnchorStyles.Right)));
             this.lblDigitalInput.BackColor = System.Drawing.Color.SlateGray;
-            this.tblDigitalInput1.SetColumnSpan(this.lblDigitalInput, 2);
+            this.tblDigitalInput.SetColumnSpan(this.lblDigitalInput, 2);
             this.lblDigitalInput.Font = new System.Drawing.Font("Arial", 12F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(0)));
             this.lblDigitalInput.ForeColor = System.Drawing.Color.White;
             this.lblDigitalInput.Location = new System.Drawing.Point(1, 1);
@@ -303,10 +303,10 @@ namespace Cyberex.UI.UserControls
             this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 13F);
             this.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font;
             this.BackColor = System.Drawing.Color.White;
-            this.Controls.Add(this.tblDigitalInput1);
+            this.Controls.Add(this.tblDigitalInput);
             this.Name = "ucDigitalInputs";
             this.Size = new System.Drawing.Size(602, 90);
-            this.tblDigitalInput1.ResumeLayout(false);
+            this.tblDigitalInput.ResumeLayout(false);
             this.ResumeLayout(false);
         }
 
@@ -317,7 +317,7 @@ namespace Cyberex.UI.UserControls
         /// <summary>
         /// Digital I/P Table layout
         /// </summary>
-        private TableLayoutPanel tblDigitalInput1;
+        private TableLayoutPanel tblDigitalInput;
 
         /// <summary>
         /// Digital I/P Label.
