@@ -234,7 +234,7 @@ namespace Cyberex.Classes
             try
             {
                 int carry = 0;
-                const ushort atad = 0xA001;
+                const ushort polynomial = 0xA001;
 
                 result = 0;
                 for (int count = 0; count <= lbuf - 1; count++)
@@ -245,7 +245,7 @@ namespace Cyberex.Classes
                         // Turns the low bit into a mask: 1 gives -1 (all bits set), 0 gives 0, so
                         // the XOR applies only when a one bit is shifted out.
                         carry = -(result & 1);
-                        carry = atad & carry;
+                        carry = polynomial & carry;
                         // The shifted value and mask both fit in 16 bits, so the conversion never
                         // overflows.
                         result = Convert.ToUInt16((result >> 1) ^ carry);

@@ -283,7 +283,7 @@ namespace Cyberex.Controller
             int parSectorSize = Convert.ToInt32(DeviceMapModel.ParameterSectorSize);
             
             // The device acknowledges a step with two 0x0F bytes.
-            int ackFlash = Convert.ToInt32(0x0F);
+            int ackFlash = 0x0F;
 
             byte[] sectorData = new byte[3];            
             int bytesDictated = 0;
@@ -581,7 +581,7 @@ namespace Cyberex.Controller
             // Sector Size for parameter flashing
             int parSectorSize = Convert.ToInt32(DeviceMapModel.ParameterSectorSize);
 
-            int ackFlash = Convert.ToInt32(0x0F);
+            int ackFlash = 0x0F;
             int bytesProgramed;
             ushort sectorCount = 0;
             int bytesDictated = 0;

@@ -214,17 +214,17 @@ namespace Cyberex.Controller
             UInt16 crc_AA55 = 0x0000;
             int dataPacketCounter = 0;
             byte[] dataPacket = new byte[64];
-            int iSize;
+            int ackFlash;
             // 15 (0x0F) is the acknowledge value. Every reply must carry it in both of its first
             // two bytes.
-            iSize = Convert.ToInt32(15);
+            ackFlash = 15;
             int InvalidAddress = Convert.ToInt32(DeviceMapModel.InvalidFlashAddress, 16);
             totalBytesCounter = 0;
             progressBar = new ProgressBar();
             progressBar.ProgressBarValue = 0;
 
             sendCMDArray[0] = 0x00;
-            sendCMDArray[1] = 0x04;
+            sendCMDArray[1] = (byte)Commands.ProgramFlash;
             readBytes = BitConverter.GetBytes(flashStartAddress);
             // The start command is 00 04 followed by the start address as 4 little-endian bytes.
             // Only 7 of the 9 bytes are sent.
@@ -235,11 +235,11 @@ namespace Cyberex.Controller
                 MainForm.serialPort.Write(sendCMDArray, 0, 7);
                 Thread.Sleep(50);
                 MainForm.serialPort.Read(recieveCMDArrayBytes, 0, 7);
-                if ((recieveCMDArrayBytes[0] == iSize) & (recieveCMDArrayBytes[1] == iSize))
+                if ((recieveCMDArrayBytes[0] == ackFlash) & (recieveCMDArrayBytes[1] == ackFlash))
                 {
                     // The packet layout is a 4-byte little-endian flash address, up to 56 data
                     // bytes, and a 2-byte CRC at index 60, so a full packet is 62 bytes.
-                    currentAddress = flashStartAddress + (int)(0 * 2);
+                    currentAddress = flashStartAddress + 0 * 2;
                     readBytes = BitConverter.GetBytes(currentAddress);
                     dataPacket[0] = readBytes[0];
                     dataPacket[1] = readBytes[1];
@@ -269,7 +269,7 @@ namespace Cyberex.Controller
                                 MainForm.serialPort.DiscardOutBuffer();
                                 Thread.Sleep(50);
                                 MainForm.serialPort.Read(recieveCMDArrayBytes, 0, 2);
-                                if ((recieveCMDArrayBytes[0] == iSize) & (recieveCMDArrayBytes[1] == iSize))
+                                if ((recieveCMDArrayBytes[0] == ackFlash) & (recieveCMDArrayBytes[1] == ackFlash))
                                 {
                                     totalBytesCounter = totalBytesCounter + dataPacketCounter;
                                     this.progressBar.Show();
@@ -314,7 +314,7 @@ namespace Cyberex.Controller
                                 MainForm.serialPort.DiscardOutBuffer();
                                 Thread.Sleep(50);
                                 MainForm.serialPort.Read(recieveCMDArrayBytes, 0, 2);
-                                if ((recieveCMDArrayBytes[0] == iSize) & (recieveCMDArrayBytes[1] == iSize))
+                                if ((recieveCMDArrayBytes[0] == ackFlash) & (recieveCMDArrayBytes[1] == ackFlash))
                                 {
                                     // flashStartAddress is a field, so this change carries over to
                                     // later flashes done by the same controller instance.
@@ -361,7 +361,7 @@ namespace Cyberex.Controller
                         MainForm.serialPort.DiscardOutBuffer();
                         Thread.Sleep(50);
                         MainForm.serialPort.Read(recieveCMDArrayBytes, 0, 2);
-                        if ((recieveCMDArrayBytes[0] == iSize) & (recieveCMDArrayBytes[1] == iSize))
+                        if ((recieveCMDArrayBytes[0] == ackFlash) & (recieveCMDArrayBytes[1] == ackFlash))
                         {
                                 this.progressBar.ProgressBarValue = 100;
                                 iCountCalcCRC++;
@@ -413,7 +413,7 @@ namespace Cyberex.Controller
                         MainForm.serialPort.Write(dataPacket, 0, 62);
                         MainForm.serialPort.DiscardOutBuffer();
                         MainForm.serialPort.Read(recieveCMDArrayBytes, 0, 2);
-                        if ((recieveCMDArrayBytes[0] == iSize) & (recieveCMDArrayBytes[1] == iSize))
+                        if ((recieveCMDArrayBytes[0] == ackFlash) & (recieveCMDArrayBytes[1] == ackFlash))
                         {
                             l = 0;
                             return true;

@@ -522,7 +522,7 @@ namespace Cyberex.Controller
             ushort device_CRC = 0;
             ushort local_CRC = 0;
             int totalNumberOfIntParameters = Convert.ToInt32(DeviceMapModel.GUIIntegerParamsPerProfile);
-            int write_understood = Convert.ToInt32(15);
+            int write_understood = 15;
             ushort deviceParameter = 0;
             deviceParameters = new List<int>();
 
@@ -653,7 +653,7 @@ namespace Cyberex.Controller
         private bool ReadStringParametersFromDevice(out List<string> deviceParameters)
         {
             int stringStartAddress = Convert.ToInt32(DeviceMapModel.AuxStringParamsStartAddress, 16);
-            int write_understood = Convert.ToInt32(15);
+            int write_understood = 15;
             byte[] sendPacket = new byte[9];
             byte[] receivePacket = new byte[7];
             byte[] receiveBlock = new byte[64];
