@@ -213,7 +213,7 @@ namespace ATS.Classes
             IntPtr Buffer = new IntPtr();
 
             Data.dbccSize = Marshal.SizeOf(Data);
-            Data.dbccDeviceType = 0x5;
+            Data.dbccDeviceType = (int)DEVTYPE.DEVTYPE_DEVICEINTERFACE;
             Data.dbccReserved = 0;
             Data.dbccClassguid = guid;
             Buffer = Marshal.AllocHGlobal(Data.dbccSize);
@@ -302,7 +302,7 @@ namespace ATS.Classes
             {
                 byte[] newDeviceRequestDatagram = new byte[9];
                 byte[] response = new byte[64];
-                int commByte = Convert.ToInt32(0x0F);
+                int commByte = 0x0F;
 
                 deviceInfo = new DeviceInformationModel();
 

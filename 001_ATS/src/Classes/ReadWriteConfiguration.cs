@@ -33,7 +33,7 @@ namespace ATS.Classes
             int numericParameterStartAddress = Convert.ToInt32(DeviceMapModel.IntegerParamsStartAddress, 16);
             int InvalidAddress = Convert.ToInt32(DeviceMapModel.InvalidFlashAddress, 16);
             int lastWriteAddress = Convert.ToInt32(DeviceMapModel.IntegerParamsStartAddress, 16);
-            int parameterWriteConfirmation = Convert.ToInt32(0x0F);
+            int parameterWriteConfirmation = 0x0F;
             byte[] parameter = new byte[3];
 
             int loopIndex = 0;
@@ -196,7 +196,7 @@ namespace ATS.Classes
                         // Progress is measured against parameterPerProfile, not the list length. A
                         // list of a different size can therefore end off 100 until the final
                         // packet sets it.
-                        progressBar.ProgressBarValue = Convert.ToInt32((float)parameterIndex / (float)parameterPerProfile * 100);
+                        progressBar.ProgressBarValue = Convert.ToInt32((float)parameterIndex / parameterPerProfile * 100);
                     }
 
 
@@ -340,7 +340,7 @@ namespace ATS.Classes
             int stringParameterLengthPerString = Convert.ToInt32(DeviceMapModel.AuxStringParamLengthPerString);
             ushort crc = 0x0000;
             int parameterSectorSize = Convert.ToInt32(DeviceMapModel.ParameterSectorSize);
-            int parameterWriteConfirmation = Convert.ToInt32(0x0F);
+            int parameterWriteConfirmation = 0x0F;
 
             // The string area is sized as strings per profile times the fixed length per string,
             // and the sector start is rounded down to 1024 bytes as in the numeric write.
@@ -838,7 +838,7 @@ namespace ATS.Classes
             ushort deviceCRC = 0x0000;
             ushort temp = 0x0000;
             int numericParameterPerProfile = Convert.ToInt32(DeviceMapModel.GUIIntegerParamsPerProfile);
-            int parameterOperationConfirmation = Convert.ToInt32(0x0F);
+            int parameterOperationConfirmation = 0x0F;
 
             deviceParameters = new List<int>();
 
@@ -927,7 +927,7 @@ namespace ATS.Classes
                                 MainForm.serialPort.Write(dataRequestPacket, 0, 2);
                             }
                         }
-                        progressBar.ProgressBarValue = Convert.ToInt32((float)loopCounter / (float)numericParameterPerProfile * 100);
+                        progressBar.ProgressBarValue = Convert.ToInt32((float)loopCounter / numericParameterPerProfile * 100);
                     }
 
                     dataRequestPacket[0] = 0x00; //Packet Type = 0
@@ -966,7 +966,7 @@ namespace ATS.Classes
             ushort deviceCRC = 0x0000;
             StringBuilder aStringParameter = new StringBuilder();
 
-            int parameterOperationConfirmation = Convert.ToInt32(0x0F);
+            int parameterOperationConfirmation = 0x0F;
 
             deviceParameters = new List<string>();
 
@@ -1074,7 +1074,7 @@ namespace ATS.Classes
             byte[] writePacket = new byte[65];
             byte[] newPacket = new byte[65];
             byte[] crc = new byte[3];
-            int parameterOperationConfirmation = Convert.ToInt32(0x0F);
+            int parameterOperationConfirmation = 0x0F;
             DateTime dt = new DateTime();
             byte[] data = new byte[3];
 

@@ -48,11 +48,11 @@ namespace ATS.Controller
             // The model stores the threshold as a scaled integer, so it is divided by
             // PropertyScale for display; a stored 245 with scale 10 shows as 24.5.
             view.HighVoltageThreshold = Convert.ToDecimal(MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyValue) /
-                                        ((decimal)MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale);
+                                        (MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale);
             view.LowVoltageAction =   MainFormController.at1000Device.BatteryMonitoring.LowVoltageAction.PropertyValue;
             view.LowVoltageDelay =   MainFormController.at1000Device.BatteryMonitoring.LowVoltageDelay.PropertyValue;
             view.LowVoltageThreshold =  Convert.ToDecimal(MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyValue)/
-                                        ((decimal)MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale);
+                                        (MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale);
 
         }
         /// <summary>
@@ -81,10 +81,10 @@ namespace ATS.Controller
             // The scale is read from the property before it is replaced, so the old scale converts
             // the value; 24.5 times 10 stores 245. Convert.ToInt32 rounds a half to the even
             // value, and the new property keeps that same scale.
-            MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.HighVoltageThreshold * ((decimal)MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale)), "",false,MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale);
+            MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.HighVoltageThreshold * (MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale)), "",false,MainFormController.at1000Device.BatteryMonitoring.HighVoltageThreshold.PropertyScale);
             MainFormController.at1000Device.BatteryMonitoring.LowVoltageAction = new Model.PropertyModel("", "", "", "", view.LowVoltageAction, "", false,1);
             MainFormController.at1000Device.BatteryMonitoring.LowVoltageDelay = new Model.PropertyModel("", "", "", "", view.LowVoltageDelay, "", false,1);
-            MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.LowVoltageThreshold * ((decimal)MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale)), "",false,MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale);
+            MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold = new Model.PropertyModel("", "", "", "", Convert.ToInt32(view.LowVoltageThreshold * (MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale)), "",false,MainFormController.at1000Device.BatteryMonitoring.LowVoltageThreshold.PropertyScale);
         }
 
     }

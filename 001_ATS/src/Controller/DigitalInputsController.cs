@@ -237,9 +237,8 @@ namespace ATS.Controller
             {
                 // Each box gets a fresh copy of the full source list, so removing entries for one
                 // box never shortens the list another box is bound to.
-                List<string> inputSources = new List<string>();
                 selectedItem = string.Empty;
-                inputSources = MasterData.InputSources.ToList<string>();
+                List<string> inputSources = MasterData.InputSources.ToList<string>();
 
                 if (inputSourceFields.ElementAt<ComboBox>(currentIndex).SelectedItem != null)
                 {

@@ -765,8 +765,8 @@ namespace ATS.Controller
                 dynamic secondProperties = propertyValue.GetType().GetProperty(secondSubProperty).GetValue(propertyValue, null);
                 // The DefaultValue property is looked up on the first sub property's type but read
                 // from the second object, so both must be of the same type.
-                dynamic pt_res = propertiesValue.GetType().GetProperty("DefaultValue").GetValue(secondProperties, null).ToString();
-                defaultValue = InformationPanelStrings.PointRes_TempMerge(defaultValue, pt_res);
+                dynamic secondDefaultValue = propertiesValue.GetType().GetProperty("DefaultValue").GetValue(secondProperties, null).ToString();
+                defaultValue = InformationPanelStrings.PointRes_TempMerge(defaultValue, secondDefaultValue);
             }
 
             view.SetInformation(parameterName, defaultValue, minimumValue, maximumValue, incrementValue, description);

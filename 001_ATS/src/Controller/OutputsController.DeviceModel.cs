@@ -154,8 +154,7 @@ namespace ATS.Controller
             {
                 // Every box starts again from the full master list, so a source released by
                 // another box becomes available again.
-                List<String> targetList = new List<String>();
-                targetList = Classes.MasterData.OutputSources.ToList<String>();
+                List<String> targetList = Classes.MasterData.OutputSources.ToList<String>();
                 selectedItem = string.Empty;
                 if (outputSourceFields.ElementAt(i).SelectedItem != null)
                 {
