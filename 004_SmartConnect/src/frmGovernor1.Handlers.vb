@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Handlers of the governor screen's engine PID, eco mode, paralleling, step-rate and speed/load
-''' table controls, in the pattern of GenPIDud_ValueChanged and GenPIDtr_Scroll (frmGovernor1.3).
+''' table controls, in the pattern of GenPIDud_ValueChanged and GenPIDtr_Scroll (frmGovernor1.GeneralGenPIDHandlers).
 ''' </summary>
 Partial Public Class frmGovernor1
     Inherits System.Windows.Forms.Form

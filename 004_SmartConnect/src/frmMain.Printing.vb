@@ -1,7 +1,7 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ' Printing of the finalised configuration grid (ported from 002_SmartConfig frmMain.5). Mono leaves
+    ' Printing of the finalised configuration grid (ported from 002_SmartConfig's frmMain). Mono leaves
     ' InheritedStyle.Font empty on a grid that was never shown, so the grid's own font stands in.
     Private Sub Config_print_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles Config_print.PrintPage
         Dim Top As Short = e.MarginBounds.Top

@@ -2,7 +2,7 @@ Imports System.IO
 
 ''' <summary>
 ''' File jobs of frmMain (new, open, save, save as), the common control set-up, the toolbar panel
-''' buttons and the save-button timer. Pattern: 002_SmartConfig frmMain.5 (CreateNewFile, SaveFile,
+''' buttons and the save-button timer. Pattern: 002_SmartConfig's frmMain (CreateNewFile, SaveFile,
 ''' SaveFileClick) and frmStart.lblStart_Click (panel buttons).
 ''' </summary>
 Partial Public Class frmMain
