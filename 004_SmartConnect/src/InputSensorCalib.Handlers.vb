@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Load and event handlers of the analog input screen: the sensor tables (LOP, ET, FLS, shelter), the
-''' inputs used as digital inputs F/G/H/P/Q/R, the fuel and under-voltage fields. Pattern: 002_SmartConfig
-''' InputSensorCalib.5 (Load), .7 (LOP table), .11 (ET table and save), .12/.13 (fuel).
+''' inputs used as digital inputs F/G/H/P/Q/R, the fuel and under-voltage fields. Pattern: 002_SmartConfig's
+''' InputSensorCalib (Load, LOP table, ET table and save, fuel).
 ''' </summary>
 Partial Public Class InputSensorCalib
     Inherits System.Windows.Forms.Form

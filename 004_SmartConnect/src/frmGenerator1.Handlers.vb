@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Load and event handlers of the generator screen: each up-down and its track bar move together, an
 ''' emptied up-down is refilled from its track bar, the enable boxes enable their thresholds. Pattern:
-''' 002_SmartConfig frmGenerator.3 to .5.
+''' 002_SmartConfig's frmGenerator.
 ''' </summary>
 Partial Public Class frmGenerator1
     Inherits System.Windows.Forms.Form
