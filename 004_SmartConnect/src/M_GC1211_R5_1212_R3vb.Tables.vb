@@ -1,7 +1,7 @@
 Partial Module M_GC1211_R5_1212_R3vb
 
     ''' <summary>Event id texts of set 113 (GC1211 R5.0/GC1212 R3.0): the codes of Event_descrition_1_1.</summary>
-    Friend EventArray_GC1121_R5_GC1212_R3() As String = {"No Alarm", "Low Oil Pressure", "Fuel level",
+    Friend EventArray_GC1211_R5_GC1212_R3() As String = {"No Alarm", "Low Oil Pressure", "Fuel level",
         "High Water Temp", "Radiator Water Level", "Over Speed", "Under Speed", "Over Volt", "Under Volt",
         "Over Frequency", "Under Frequency", "Emergency Stop", "Charge Fail", "Battery Over Volt",
         "Battery Under Volt", "Over Current", "Air Filt Maintainance", "Oil Filt Maintainance",

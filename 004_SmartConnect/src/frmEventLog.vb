@@ -15,7 +15,7 @@ Public Class frmEventLog
     ''' <summary>
     ''' Slots 0 to 500 cover EXT_NO_OF_EVENTS records.
     ''' </summary>
-    Public Event_array(500) As Event_Log
+    Public Event_array(EXT_NO_OF_EVENTS) As Event_Log
     ''' <summary>
     ''' Days per month in a non-leap year, indexed 1 to 12; index 0 is not used. The 29 February
     ''' case is handled before this table is used.
@@ -52,14 +52,14 @@ Public Class frmEventLog
     End Sub
 
     Public Function Read_Event_Log_V1_1() As Boolean
-        Dim ra As Boolean
+        Dim result As Boolean
         Dim command(9) As Byte
         Dim resp(7) As Byte
         Dim bufferarray(64) As Byte
         Dim format_version As UInt16 = &HFFFF
         Dim tempbyte(4) As Byte
         Dim calculated_crc As UInt16
-        Dim price_table As New DataTable
+        Dim event_table As New DataTable
         NoEventFound = False
         ' The request 00 0C asks for the log header. A good reply starts with 0F 0F, followed by
         ' the format version and the latest event id.
@@ -69,8 +69,8 @@ Public Class frmEventLog
             frmMain.com1.DiscardInBuffer()
             frmMain.com1.Write(command, 0, 7)
         Catch ex As Exception
-            ra = False
-            Return ra
+            result = False
+            Return result
         End Try
 
         Try
@@ -81,19 +81,19 @@ Public Class frmEventLog
                 format_version = resp(2)
                 Latest_event_id = resp(3)
             Else
-                ra = False
-                Return ra
+                result = False
+                Return result
             End If
         Catch ex As Exception
-            ra = False
-            Return ra
+            result = False
+            Return result
         End Try
         ' FF in either the version or the id means nothing has been logged. This sets NoEventFound
         ' so the caller can show that message instead of the read error.
         If (format_version = 255) Or (Latest_event_id = 255) Then
             NoEventFound = True
-            ra = False
-            Return ra
+            result = False
+            Return result
         End If
         command(0) = &HF
         command(1) = &HF
@@ -112,8 +112,8 @@ Public Class frmEventLog
             frmMain.com1.DiscardInBuffer()
             frmMain.com1.Write(command, 0, 7)
         Catch ex As Exception
-            ra = False
-            Return ra
+            result = False
+            Return result
         End Try
 
         Dim retry_count As Integer
@@ -145,7 +145,7 @@ Public Class frmEventLog
                         ' Each 62-byte packet holds six 10-byte records followed by a 2-byte CRC
                         ' at offset 60. A record is: id, type, 4-byte time, 4-byte engine time.
                         ' BitConverter reads these in the machine's byte order.
-                        Dim HighLowValue As UInt32 = BitConverter.ToUInt32(bufferarray, 10 * h + 2)
+                        Dim event_seconds As UInt32 = BitConverter.ToUInt32(bufferarray, 10 * h + 2)
 
 
                         Dim dy As UInt16
@@ -161,8 +161,8 @@ Public Class frmEventLog
                         ' The time field counts seconds from 1 January 2000 00:00:00. X becomes
                         ' whole days and Y the seconds into that day. For example, 5187661 gives X
                         ' = 60 and Y = 3661, which is 01:01:01.
-                        X = HighLowValue \ (24 * 60 * 60)
-                        Y = HighLowValue Mod (24 * 60 * 60)
+                        X = event_seconds \ (24 * 60 * 60)
+                        Y = event_seconds Mod (24 * 60 * 60)
 
                         th = Y \ (60 * 60)
                         z = Y Mod (60 * 60)
@@ -228,8 +228,8 @@ Public Class frmEventLog
                     ' A bad CRC sends 0F 00 and reads again. The fifth bad packet in a row makes
                     ' the whole read fail.
                     If retry_count = 4 Then
-                        ra = False
-                        Return ra
+                        result = False
+                        Return result
                     End If
                     System.Array.Clear(command, 0, 7)
                     command(0) = &HF
@@ -250,8 +250,8 @@ Public Class frmEventLog
                 frmMain.com1.Write(command, 0, 7)
 
             Catch ex As Exception
-                ra = False
-                Return ra
+                result = False
+                Return result
             End Try
         End While
 
@@ -268,8 +268,8 @@ Public Class frmEventLog
         Catch ex As Exception
             MsgBox("Cannot communicate with GCU. Please try removing and insert again.", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "Upload parameters")
 
-            ra = False
-            Return ra
+            result = False
+            Return result
         End Try
 
 
@@ -279,15 +279,15 @@ Public Class frmEventLog
             frmMain.com1.Read(resp, 0, 2)
 
         Catch ex As Exception
-            ra = False
-            Return ra
+            result = False
+            Return result
         End Try
 
-        price_table.Columns.Add("Sr. No.")
-        price_table.Columns.Add("Event Description")
-        price_table.Columns.Add("Event Type")
-        price_table.Columns.Add("Event Date and Time")
-        price_table.Columns.Add("Event Engine Hours")
+        event_table.Columns.Add("Sr. No.")
+        event_table.Columns.Add("Event Description")
+        event_table.Columns.Add("Event Type")
+        event_table.Columns.Add("Event Date and Time")
+        event_table.Columns.Add("Event Engine Hours")
 
         ' The log is a ring, and the rows are listed newest first. With Latest_event_id = 5 the
         ' first row is slot 3, then 2, 1, 0, and then it wraps to Total_events - 1.
@@ -298,8 +298,8 @@ Public Class frmEventLog
             current_event = Latest_event_id - 2
         End If
 
-        Dim bbb As Integer = 0
-        Dim ccc As Integer = 0
+        Dim hours As Integer = 0
+        Dim minutes As Integer = 0
 
 
         Try
@@ -311,28 +311,28 @@ Public Class frmEventLog
                 If Event_array(current_event).Event_id = &H0 Then
 
                     If (frmMain.Parameter_set = 10) Or (frmMain.Parameter_set = 103) Then
-                        price_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_0(Event_array(current_event).Event_id), "NA", "NA", "NA")
+                        event_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_0(Event_array(current_event).Event_id), "NA", "NA", "NA")
                     ElseIf (frmMain.Parameter_set = 103) Then
-                        price_table.Rows.Add((cnt + 1).ToString, M_GC1201_R4_1202_R8_1203_R2.Event_descrition_1_03(Event_array(current_event).Event_id), "NA", "NA", "NA")
+                        event_table.Rows.Add((cnt + 1).ToString, M_GC1201_R4_1202_R8_1203_R2.Event_descrition_1_03(Event_array(current_event).Event_id), "NA", "NA", "NA")
                     ElseIf (frmMain.Parameter_set = 113) Then
-                        price_table.Rows.Add((cnt + 1).ToString, M_GC1211_R5_1212_R3vb.EventArray_GC1121_R5_GC1212_R3(Event_array(current_event).Event_id), "NA", "NA", "NA")
+                        event_table.Rows.Add((cnt + 1).ToString, M_GC1211_R5_1212_R3vb.EventArray_GC1211_R5_GC1212_R3(Event_array(current_event).Event_id), "NA", "NA", "NA")
 
                     ElseIf (frmMain.Parameter_set = 11) Then
-                        price_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_1(Event_array(current_event).Event_id), "NA", "NA", "NA")
+                        event_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_1(Event_array(current_event).Event_id), "NA", "NA", "NA")
                     End If
                 ElseIf Not (Event_array(current_event).Event_id = &HFF) Or (Event_array(current_event).Event_id <> &H0) Then
-                    bbb = Int(Event_array(current_event).Engine_Hours / 60)
+                    hours = Int(Event_array(current_event).Engine_Hours / 60)
                     ' Engine time is held in minutes. For example, 125 is shown as "2 hrs 5 min".
-                    ccc = Event_array(current_event).Engine_Hours Mod 60
+                    minutes = Event_array(current_event).Engine_Hours Mod 60
                     If (frmMain.Parameter_set = 10) Then
-                        price_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_0(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, bbb.ToString & "  hrs " & ccc.ToString & "  min")
+                        event_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_0(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, hours.ToString & "  hrs " & minutes.ToString & "  min")
                     ElseIf (frmMain.Parameter_set = 103) Then
-                        price_table.Rows.Add((cnt + 1).ToString, M_GC1201_R4_1202_R8_1203_R2.Event_descrition_1_03(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, bbb.ToString & "  hrs " & ccc.ToString & "  min")
+                        event_table.Rows.Add((cnt + 1).ToString, M_GC1201_R4_1202_R8_1203_R2.Event_descrition_1_03(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, hours.ToString & "  hrs " & minutes.ToString & "  min")
 
                     ElseIf (frmMain.Parameter_set = 113) Then
-                        price_table.Rows.Add((cnt + 1).ToString, M_GC1211_R5_1212_R3vb.EventArray_GC1121_R5_GC1212_R3(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, bbb.ToString & "  hrs " & ccc.ToString & "  min")
+                        event_table.Rows.Add((cnt + 1).ToString, M_GC1211_R5_1212_R3vb.EventArray_GC1211_R5_GC1212_R3(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, hours.ToString & "  hrs " & minutes.ToString & "  min")
                     ElseIf (frmMain.Parameter_set = 11) Then
-                        price_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_1(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, bbb.ToString & "  hrs " & ccc.ToString & "  min")
+                        event_table.Rows.Add((cnt + 1).ToString, Event_descrition_1_1(Event_array(current_event).Event_id), Event_Type(Event_array(current_event).Event_Type), Event_array(current_event).Event_time.ToString, hours.ToString & "  hrs " & minutes.ToString & "  min")
                     End If
                 End If
                 If current_event = 0 Then
@@ -341,7 +341,7 @@ Public Class frmEventLog
                     current_event = current_event - 1
                 End If
             Next
-            DataGridView1.DataSource = price_table
+            DataGridView1.DataSource = event_table
 
             ' Sorting is turned off so the rows keep their newest-first order.
             For Each column As Object In DataGridView1.Columns
@@ -355,11 +355,11 @@ Public Class frmEventLog
             DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)
 
         Catch ex As Exception
-            ra = False
-            Return ra
+            result = False
+            Return result
         End Try
-        ra = True
-        Return ra
+        result = True
+        Return result
     End Function
 
     Private Sub btnSaveLog_Click(sender As Object, e As EventArgs) Handles btnSaveLog.Click
