@@ -33,38 +33,38 @@ Module M_GC1201_R4_1202_R8_1203_R2
             Parameter_array_103(6, 1) = Convert.ToInt16(Module1.udContrast.Value)
             Parameter_array_103(7, 1) = Convert.ToUInt16(Module1.chPSave.CheckState)
 
-            Dim OwnerSizeArray As Integer
-            OwnerSizeArray = 0
-            Do While OwnerSizeArray <= 10
+            Dim position As Integer
+            position = 0
+            Do While position <= 10
                 ' Stores the character code of each of the first 11 characters in rows 252 to 262,
                 ' e.g. '5' as 53. Text shorter than 11 characters makes ElementAt throw, and the
                 ' function returns False.
-                Parameter_array_103(252 + OwnerSizeArray, 1) = Convert.ToInt16(Module1.mtEngNo.Text.ElementAt(OwnerSizeArray))
-                OwnerSizeArray = OwnerSizeArray + 1
+                Parameter_array_103(252 + position, 1) = Convert.ToInt16(Module1.mtEngNo.Text.ElementAt(position))
+                position = position + 1
             Loop
 
             ' Server Number
-            OwnerSizeArray = 0
-            Do While OwnerSizeArray <= 9
+            position = 0
+            Do While position <= 9
                 ' Unlike the engine number, each phone character goes through Val, so a digit is
                 ' stored as its value 0 to 9 rather than its character code. Server uses rows 263
                 ' to 272, dealer 273 to 282 and owner 283 to 292. Each number needs at least 10
                 ' characters, or ElementAt throws.
-                Parameter_array_103(263 + OwnerSizeArray, 1) = Val(Module1.mtServerPh.Text.ElementAt(OwnerSizeArray))
-                OwnerSizeArray = OwnerSizeArray + 1
+                Parameter_array_103(263 + position, 1) = Val(Module1.mtServerPh.Text.ElementAt(position))
+                position = position + 1
             Loop
 
             ' Dealer No.
-            OwnerSizeArray = 0
-            Do While OwnerSizeArray <= 9
-                Parameter_array_103(273 + OwnerSizeArray, 1) = Val(Module1.mtDealerPh.Text.ElementAt(OwnerSizeArray))
-                OwnerSizeArray = OwnerSizeArray + 1
+            position = 0
+            Do While position <= 9
+                Parameter_array_103(273 + position, 1) = Val(Module1.mtDealerPh.Text.ElementAt(position))
+                position = position + 1
             Loop
             ' Owner No.
-            OwnerSizeArray = 0
-            Do While OwnerSizeArray <= 9
-                Parameter_array_103(283 + OwnerSizeArray, 1) = Val(Module1.mtOwnerPh.Text.ElementAt(OwnerSizeArray))
-                OwnerSizeArray = OwnerSizeArray + 1
+            position = 0
+            Do While position <= 9
+                Parameter_array_103(283 + position, 1) = Val(Module1.mtOwnerPh.Text.ElementAt(position))
+                position = position + 1
             Loop
 
             ' Input Sensor Calibration

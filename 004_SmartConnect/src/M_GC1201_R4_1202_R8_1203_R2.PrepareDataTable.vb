@@ -11,15 +11,15 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
     ''' </summary>
     Function PrepareDataTable_103() As Boolean
         Try
-            ' ANSI holds one rebuilt character at a time and is shared by all four character
+            ' CurrentChar holds one rebuilt character at a time and is shared by all four character
             ' loops.
-            Dim ANSI As Char
+            Dim CurrentChar As Char
             ' Only the length of this mask matters, not its letters. The loop replaces all 11
             ' positions, so it sets the field to exactly 11 characters.
-            Dim NAC_Mask As String = "ABC123DE456"
+            Dim EngineId As String = "ABC123DE456"
             ' The mask is 10 characters long and is reused for three fields. Each loop replaces
             ' all 10 positions, so nothing from the previous field carries over.
-            Dim APN_Mask As String = "0000000000"
+            Dim PhoneNumber As String = "0000000000"
             ' The name is set before any value is read, so it stays changed even if a later line
             ' throws.
             frmMain.DataSet_string.Tables(0).TableName = "ParameterSet_v1_03"
@@ -45,47 +45,47 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
                 ' Convert.ToChar reads the stored number as a UTF-16 character code, so 65 gives
                 ' 'A'. For integral types, a value outside 0 to 65535 throws OverflowException.
                 ' The Catch below then turns that into a False result.
-                ANSI = Convert.ToChar(Parameter_array_103(252 + i, 0))
+                CurrentChar = Convert.ToChar(Parameter_array_103(252 + i, 0))
                 ' Remove followed by Insert at the same index swaps exactly one character, so the
                 ' mask stays 11 long. If the mask were shorter than the loop range, Remove would
                 ' throw and the whole method would return False.
-                NAC_Mask = NAC_Mask.Remove(i, 1)
-                NAC_Mask = NAC_Mask.Insert(i, ANSI)
+                EngineId = EngineId.Remove(i, 1)
+                EngineId = EngineId.Insert(i, CurrentChar)
             Next
             ' The finished 11-character text goes into row 8.
-            frmMain.DataSet_string.Tables(0).Rows.Item(8).Item(3) = NAC_Mask
+            frmMain.DataSet_string.Tables(0).Rows.Item(8).Item(3) = EngineId
             ' Parameters 263 to 272 give the 10 characters of row 9.
             For i As Integer = 0 To 9
                 ' Unlike the loop above, the number is first turned into its decimal text, and
                 ' CChar keeps only the first character of that text. So a stored 7 gives '7', 65
                 ' gives '6', and -3 gives '-'. Each stored value therefore adds at most one
                 ' visible digit to the field.
-                ANSI = CChar(Convert.ToString(Parameter_array_103(263 + i, 0)))
-                APN_Mask = APN_Mask.Remove(i, 1)
-                APN_Mask = APN_Mask.Insert(i, ANSI)
+                CurrentChar = CChar(Convert.ToString(Parameter_array_103(263 + i, 0)))
+                PhoneNumber = PhoneNumber.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Insert(i, CurrentChar)
             Next
-            ' Row 9 keeps this text even though APN_Mask is rebuilt by the next loop. The row
+            ' Row 9 keeps this text even though PhoneNumber is rebuilt by the next loop. The row
             ' holds the finished String, and a String cannot change in place; Remove and Insert
             ' always return a new one.
-            frmMain.DataSet_string.Tables(0).Rows.Item(9).Item(3) = APN_Mask
+            frmMain.DataSet_string.Tables(0).Rows.Item(9).Item(3) = PhoneNumber
 
             ' Parameters 273 to 282 give the 10 characters of row 10, written over the text built
             ' for row 9.
             For i As Integer = 0 To 9
-                ANSI = CChar(Convert.ToString(Parameter_array_103(273 + i, 0)))
-                APN_Mask = APN_Mask.Remove(i, 1)
-                APN_Mask = APN_Mask.Insert(i, ANSI)
+                CurrentChar = CChar(Convert.ToString(Parameter_array_103(273 + i, 0)))
+                PhoneNumber = PhoneNumber.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Insert(i, CurrentChar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows.Item(10).Item(3) = APN_Mask
+            frmMain.DataSet_string.Tables(0).Rows.Item(10).Item(3) = PhoneNumber
 
             ' Parameters 283 to 292 give the 10 characters of row 11. Index 292 is the highest
             ' first index this method reads.
             For i As Integer = 0 To 9
-                ANSI = CChar(Convert.ToString(Parameter_array_103(283 + i, 0)))
-                APN_Mask = APN_Mask.Remove(i, 1)
-                APN_Mask = APN_Mask.Insert(i, ANSI)
+                CurrentChar = CChar(Convert.ToString(Parameter_array_103(283 + i, 0)))
+                PhoneNumber = PhoneNumber.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Insert(i, CurrentChar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows.Item(11).Item(3) = APN_Mask
+            frmMain.DataSet_string.Tables(0).Rows.Item(11).Item(3) = PhoneNumber
 
             ' From here the numeric parameters resume at index 8, so the row index is the
             ' parameter index plus 4.

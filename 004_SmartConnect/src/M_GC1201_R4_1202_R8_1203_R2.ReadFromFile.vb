@@ -16,8 +16,8 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
 
         Try
 
-            Dim SerialNumber_BSC20 As String = "ABC123DE4567"
-            Dim ManufactureDate_BSC20 As String = "0000000000"
+            Dim EngineId As String = "ABC123DE4567"
+            Dim PhoneNumber As String = "0000000000"
 
 
             'Converted parameters from energise to stop
@@ -51,7 +51,7 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
             ' conversion with False.
             Parameter_array_103(6, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(6).Item(3)) * Parameter_array_103(6, 5))
             Parameter_array_103(7, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(7).Item(3), 22)
-            ' Rows 8 to 11 hold the serial number and dates and are skipped here. From this point
+            ' Rows 8 to 11 hold the engine ID and phone numbers and are skipped here. From this point
             ' parameter index i reads row i + 4, e.g. index 8 reads row 12 and index 251 reads row
             ' 255.
             Parameter_array_103(8, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(12).Item(3), 23)
@@ -257,39 +257,39 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
             Parameter_array_103(250, 0) = ((frmMain.DataSet_string.Tables(0).Rows(254).Item(3)) * Parameter_array_103(250, 5))
             Parameter_array_103(251, 0) = ((frmMain.DataSet_string.Tables(0).Rows(255).Item(3)) * Parameter_array_103(251, 5))
 
-            SerialNumber_BSC20 = frmMain.DataSet_string.Tables(0).Rows(8).Item(3).ToString
-            ' Exactly the first 11 characters of the serial number go to indices 252 to 262 as
+            EngineId = frmMain.DataSet_string.Tables(0).Rows(8).Item(3).ToString
+            ' Exactly the first 11 characters of the engine ID go to indices 252 to 262 as
             ' character codes. A shorter text, including an empty cell, makes ElementAt throw and
             ' the function return False. Anything past the 11th character is dropped.
             For k As Integer = 0 To 10
-                Parameter_array_103(252 + k, 0) = AscW(SerialNumber_BSC20.ElementAt(k))
+                Parameter_array_103(252 + k, 0) = AscW(EngineId.ElementAt(k))
 
             Next
 
-            ManufactureDate_BSC20 = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
 
             For k As Integer = 0 To 9
                 ' The first 10 characters of row 9 (server number) are turned into digit values,
                 ' as are rows 10 and 11.
-                Parameter_array_103(263 + k, 0) = AscW(ManufactureDate_BSC20.ElementAt(k)) - 48
+                Parameter_array_103(263 + k, 0) = AscW(PhoneNumber.ElementAt(k)) - 48
             Next
 
 
             ' The same variable is reused for rows 10 and 11; each read replaces the previous
             ' text.
-            ManufactureDate_BSC20 = frmMain.DataSet_string.Tables(0).Rows(10).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(10).Item(3).ToString
 
             For k As Integer = 0 To 9
                 ' Subtracting 48, the code of "0", turns a digit character into its value, e.g.
                 ' "2" (code 50) becomes 2. Any non-digit gives some other number, such as "/"
                 ' giving -1. Rows 10 and 11 must each be at least 10 characters long.
-                Parameter_array_103(273 + k, 0) = AscW(ManufactureDate_BSC20.ElementAt(k)) - 48
+                Parameter_array_103(273 + k, 0) = AscW(PhoneNumber.ElementAt(k)) - 48
             Next
 
-            ManufactureDate_BSC20 = frmMain.DataSet_string.Tables(0).Rows(11).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(11).Item(3).ToString
 
             For k As Integer = 0 To 9
-                Parameter_array_103(283 + k, 0) = AscW(ManufactureDate_BSC20.ElementAt(k)) - 48
+                Parameter_array_103(283 + k, 0) = AscW(PhoneNumber.ElementAt(k)) - 48
             Next
 
 

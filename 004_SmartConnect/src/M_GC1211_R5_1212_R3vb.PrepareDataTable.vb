@@ -10,17 +10,17 @@ Partial Module M_GC1211_R5_1212_R3vb
         Try
             ' k is shared by all four character loops, and each loop restarts it at 0.
             Dim k As Int32
-            ' Holds one character at a time for the serial number and date loops.
+            ' Holds one character at a time for the serial number and phone number loops.
             Dim ch As Char
             ' Only the length of this placeholder matters, because the loop overwrites all 12
             ' positions and its text never reaches the table. It must stay exactly 12 characters,
             ' one per parameter 271 to 282. A shorter string makes Remove throw, and a longer one
             ' keeps its trailing placeholder characters in the serial number.
             Dim myDeviceSerialNumber As String = "ABC123DE4567"
-            ' The same length rule applies to this ten-character date buffer. Each of the day,
-            ' month and year loops overwrites all ten positions. So the buffer carries nothing
+            ' The same length rule applies to this ten-character phone number buffer. Each of the
+            ' server, dealer and owner loops overwrites all ten positions. So the buffer carries nothing
             ' from one field to the next, and its initial characters never appear in a row.
-            Dim MyDateString As String = "0000000000"
+            Dim PhoneNumber As String = "0000000000"
             ' The name is set on the existing table; no new table is created. Tables(0) must
             ' already hold at least 286 rows and four columns, since rows up to 285 and column
             ' index 3 are written. Renaming happens before any value is written, so even a failed
@@ -55,44 +55,44 @@ Partial Module M_GC1211_R5_1212_R3vb
             ' the characters taken from the parameters.
             frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = myDeviceSerialNumber
 
-            ' Day, month and year each take ten consecutive parameters and fill the same
-            ' ten-character buffer in turn.
-            For k = 0 To 9 ' Day
-                ' Each date parameter becomes its decimal text, and only the first character of
+            ' The server, dealer and owner numbers each take ten consecutive parameters and fill
+            ' the same ten-character buffer in turn.
+            For k = 0 To 9 ' Server
+                ' Each phone number parameter becomes its decimal text, and only the first character of
                 ' that text is kept. 7 gives '7', but 12 gives '1' and -3 gives '-'. So each
-                ' parameter adds exactly one character to the date field, and a value of 10 or
+                ' parameter adds exactly one character to the phone number, and a value of 10 or
                 ' more is cut to its leading digit. The serial number loop above works
                 ' differently: it reads values as character codes, not as digits.
                 ch = CChar(Convert.ToString(ParameterArray_GC1211_R5_GC1212_R3(283 + k, 0)))
                 ' The same replace-in-place step as for the serial number keeps the string at ten
                 ' characters, one per parameter 283 to 292.
-                MyDateString = MyDateString.Remove(k, 1)
-                MyDateString = MyDateString.Insert(k, ch)
+                PhoneNumber = PhoneNumber.Remove(k, 1)
+                PhoneNumber = PhoneNumber.Insert(k, ch)
             Next k
-            ' The day text is stored before the buffer is reused for the month. Remove and Insert
+            ' The server number is stored before the buffer is reused for the dealer. Remove and Insert
             ' build a new string each time, so the stored value is not changed by the next loop.
-            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = MyDateString
+            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = PhoneNumber
 
-            ' Month characters come from parameters 293 to 302, directly after the ten day
-            ' parameters. The serial range and the three date ranges follow each other without
-            ' gaps and must not overlap.
-            For k = 0 To 9 ' Month
-                ' As for the day, only the first character of each value's decimal text is kept.
+            ' Dealer number characters come from parameters 293 to 302, directly after the ten
+            ' server parameters. The serial range and the three phone ranges follow each other
+            ' without gaps and must not overlap.
+            For k = 0 To 9 ' Dealer
+                ' As for the server, only the first character of each value's decimal text is kept.
                 ch = CChar(Convert.ToString(ParameterArray_GC1211_R5_GC1212_R3(293 + k, 0)))
-                MyDateString = MyDateString.Remove(k, 1)
-                MyDateString = MyDateString.Insert(k, ch)
+                PhoneNumber = PhoneNumber.Remove(k, 1)
+                PhoneNumber = PhoneNumber.Insert(k, ch)
             Next k
-            ' Stored before the year loop reuses the buffer.
-            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = MyDateString
+            ' Stored before the owner loop reuses the buffer.
+            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = PhoneNumber
 
-            ' Year characters come from parameters 303 to 312. Parameter 313, the next one, is
-            ' read separately for row 196.
-            For k = 0 To 9 ' Year
+            ' Owner number characters come from parameters 303 to 312. Parameter 313, the next
+            ' one, is read separately for row 196.
+            For k = 0 To 9 ' Owner
                 ch = CChar(Convert.ToString(ParameterArray_GC1211_R5_GC1212_R3(303 + k, 0)))
-                MyDateString = MyDateString.Remove(k, 1)
-                MyDateString = MyDateString.Insert(k, ch)
+                PhoneNumber = PhoneNumber.Remove(k, 1)
+                PhoneNumber = PhoneNumber.Insert(k, ch)
             Next k
-            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = MyDateString
+            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = PhoneNumber
 
             ' row 12
             frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = GetStringFromInteger(ParameterArray_GC1211_R5_GC1212_R3(7, 0), 39)

@@ -157,42 +157,42 @@ Partial Public Class MyFunctions
                 Aux_Inputs_Strings(newarraycounter) = "                    "
             Next
 
-            ' The string is always 20 long here, so s1U is 20 / 2 = 10 and then 10 - 10 = 0. The
+            ' The string is always 20 long here, so start_index is 20 / 2 = 10 and then 10 - 10 = 0. The
             ' name is written from index 0.
-            Dim s1U = CInt(Aux_Inputs_Strings(0).ToString.Length / 2)
-            s1U = 10 - s1U
+            Dim start_index = CInt(Aux_Inputs_Strings(0).ToString.Length / 2)
+            start_index = 10 - start_index
             ' Removing as many spaces as the name has characters, then inserting the name, keeps
             ' the length at 20. A name longer than 20 makes Remove throw. An empty name leaves 20
             ' spaces.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(s1U, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(s1U, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(start_index, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(start_index, DigitalInputs.tbDIAName.Text)
 
-            s1U = CInt(Aux_Inputs_Strings(1).ToString.Length / 2)
-            s1U = 10 - s1U
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(s1U, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(s1U, DigitalInputs.tbDIBName.Text)
+            start_index = CInt(Aux_Inputs_Strings(1).ToString.Length / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(start_index, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(start_index, DigitalInputs.tbDIBName.Text)
 
-            s1U = CInt(Aux_Inputs_Strings(2).ToString.Length / 2)
-            s1U = 10 - s1U
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(s1U, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(s1U, DigitalInputs.tbDICName.Text)
+            start_index = CInt(Aux_Inputs_Strings(2).ToString.Length / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(start_index, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(start_index, DigitalInputs.tbDICName.Text)
 
-            s1U = CInt(Aux_Inputs_Strings(3).ToString.Length / 2)
-            s1U = 10 - s1U
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(s1U, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(s1U, DigitalInputs.tbDIDName.Text)
+            start_index = CInt(Aux_Inputs_Strings(3).ToString.Length / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(start_index, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(start_index, DigitalInputs.tbDIDName.Text)
 
-            s1U = CInt(Aux_Inputs_Strings(4).ToString.Length / 2)
-            s1U = 10 - s1U
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(s1U, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(s1U, DigitalInputs.tbDIEName.Text)
+            start_index = CInt(Aux_Inputs_Strings(4).ToString.Length / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(start_index, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(start_index, DigitalInputs.tbDIEName.Text)
 
-            s1U = CInt(Aux_Inputs_Strings(5).ToString.Length / 2)
-            s1U = 10 - s1U
+            start_index = CInt(Aux_Inputs_Strings(5).ToString.Length / 2)
+            start_index = 10 - start_index
             ' The profile id goes into the sixth entry under the same 20-character rule as the
             ' input names.
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(s1U, Module1.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(s1U, Module1.tbProfileId.Text)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(start_index, Module1.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(start_index, Module1.tbProfileId.Text)
 
         Catch ex As Exception
             ' The same message is shown for every kind of exception, including bad form input and

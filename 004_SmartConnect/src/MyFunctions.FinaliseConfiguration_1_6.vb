@@ -308,54 +308,54 @@ Partial Public Class MyFunctions
                 Aux_Inputs_Strings(n) = "                    "
 
             Next
-            Dim sot As Integer
+            Dim start_index As Integer
 
-            ' With 20-character entries, sot is 20 / 2 = 10 and then 10 - 10 = 0, so each name
+            ' With 20-character entries, start_index is 20 / 2 = 10 and then 10 - 10 = 0, so each name
             ' starts at column 0. Remove followed by Insert overwrites the leading spaces with the
             ' name and keeps the length at 20 for names of up to 20 characters, so "OIL" becomes
             ' "OIL" followed by 17 spaces. An empty name leaves 20 spaces, and a name longer than
             ' 20 characters makes Remove throw.
-            sot = CInt(Aux_Inputs_Strings(0).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(sot, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(sot, DigitalInputs.tbDIAName.Text)
-            sot = CInt(Aux_Inputs_Strings(1).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(sot, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(sot, DigitalInputs.tbDIBName.Text)
-            sot = CInt(Aux_Inputs_Strings(2).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(sot, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(sot, DigitalInputs.tbDICName.Text)
-            sot = CInt(Aux_Inputs_Strings(3).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(sot, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(sot, DigitalInputs.tbDIDName.Text)
-            sot = CInt(Aux_Inputs_Strings(4).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(sot, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(sot, DigitalInputs.tbDIEName.Text)
-            sot = CInt(Aux_Inputs_Strings(5).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(sot, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(sot, InputSensorCalib.tbDIFName.Text)
-            sot = CInt(Aux_Inputs_Strings(6).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(sot, InputSensorCalib.tbDIGName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(sot, InputSensorCalib.tbDIGName.Text)
-            sot = CInt(Aux_Inputs_Strings(7).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(sot, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(sot, InputSensorCalib.tbDIHName.Text)
-            sot = CInt(Aux_Inputs_Strings(8).ToString.Length() / 2)
-            sot = 10 - sot
+            start_index = CInt(Aux_Inputs_Strings(0).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(start_index, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(start_index, DigitalInputs.tbDIAName.Text)
+            start_index = CInt(Aux_Inputs_Strings(1).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(start_index, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(start_index, DigitalInputs.tbDIBName.Text)
+            start_index = CInt(Aux_Inputs_Strings(2).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(start_index, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(start_index, DigitalInputs.tbDICName.Text)
+            start_index = CInt(Aux_Inputs_Strings(3).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(start_index, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(start_index, DigitalInputs.tbDIDName.Text)
+            start_index = CInt(Aux_Inputs_Strings(4).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(start_index, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(start_index, DigitalInputs.tbDIEName.Text)
+            start_index = CInt(Aux_Inputs_Strings(5).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(start_index, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(start_index, InputSensorCalib.tbDIFName.Text)
+            start_index = CInt(Aux_Inputs_Strings(6).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(start_index, InputSensorCalib.tbDIGName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(start_index, InputSensorCalib.tbDIGName.Text)
+            start_index = CInt(Aux_Inputs_Strings(7).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(start_index, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(start_index, InputSensorCalib.tbDIHName.Text)
+            start_index = CInt(Aux_Inputs_Strings(8).ToString.Length() / 2)
+            start_index = 10 - start_index
             ' Entry 8 holds the profile id text, not an input name.
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(sot, Module1.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(sot, Module1.tbProfileId.Text)
-            sot = CInt(Aux_Inputs_Strings(9).ToString.Length() / 2)
-            sot = 10 - sot
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(sot, InputSensorCalib.tbAIDName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(sot, InputSensorCalib.tbAIDName.Text)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(start_index, Module1.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(start_index, Module1.tbProfileId.Text)
+            start_index = CInt(Aux_Inputs_Strings(9).ToString.Length() / 2)
+            start_index = 10 - start_index
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(start_index, InputSensorCalib.tbAIDName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(start_index, InputSensorCalib.tbAIDName.Text)
 
         Catch ex As Exception
             ' The same message appears whatever failed, and the exception itself is neither shown

@@ -17,9 +17,9 @@ Partial Public Class MyFunctions
             ' Only the lengths of these templates matter, 11 and 10 characters. Each loop
             ' overwrites every position before the string is stored, and an exception skips the
             ' store, so the template characters never reach the table.
-            Dim tempstring_tssn As String = "ABC123DE456"
-            Dim tempstring_vssn As String = "0000000000"
-            ' Rows 0 to 7 take parameters 0 to 7 at the same index. Rows 8 to 11 hold serial
+            Dim EngineId As String = "ABC123DE456"
+            Dim PhoneNumber As String = "0000000000"
+            ' Rows 0 to 7 take parameters 0 to 7 at the same index. Rows 8 to 11 hold ID and phone
             ' strings built from parameters 249 to 289, so from row 12 on the row index is the
             ' parameter index plus 4. Inserting or removing a row here shifts every later pairing.
             frmMain.DataSet_string.Tables(0).Rows(0).Item(3) = GetStringFromInteger(Parameter_array(0, 0), 21)
@@ -33,48 +33,48 @@ Partial Public Class MyFunctions
             ' 123.4, not 123.
             frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = Convert.ToDouble(Parameter_array(6, 0) / Parameter_array(6, 5))
             frmMain.DataSet_string.Tables(0).Rows(7).Item(3) = GetStringFromInteger(Parameter_array(7, 0), 22)
-            ' Builds the 11-character serial from parameters 249 to 259, one character per
+            ' Builds the 11-character engine ID from parameters 249 to 259, one character per
             ' parameter, in order.
-            For dimme As Integer = 0 To 10
+            For i As Integer = 0 To 10
                 ' Each value is taken as a character code. For an integer below 0 or above 65535,
                 ' Convert.ToChar throws OverflowException, which ends the whole fill through the
                 ' Catch.
-                tempchar = Convert.ToChar(Parameter_array(249 + dimme, 0))
+                tempchar = Convert.ToChar(Parameter_array(249 + i, 0))
                 ' Remove then Insert at the same index replaces one character and keeps the length
                 ' at 11, so the next index stays in range.
-                tempstring_tssn = tempstring_tssn.Remove(dimme, 1)
-                tempstring_tssn = tempstring_tssn.Insert(dimme, tempchar)
+                EngineId = EngineId.Remove(i, 1)
+                EngineId = EngineId.Insert(i, tempchar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = tempstring_tssn
+            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = EngineId
 
             ' Three 10-character strings follow. They come from parameters 260 to 269, 270 to 279
             ' and 280 to 289, and are written to rows 9, 10 and 11.
-            For dimme As Integer = 0 To 9
+            For i As Integer = 0 To 9
                 ' Here the value becomes decimal text, and under Option Strict Off it is narrowed
                 ' to its first character. Each position therefore expects a single digit 0 to 9: a
                 ' stored 7 gives "7", while 12 gives "1" and -3 gives "-".
-                tempchar = Convert.ToString(Parameter_array(260 + dimme, 0))
-                tempstring_vssn = tempstring_vssn.Remove(dimme, 1)
-                tempstring_vssn = tempstring_vssn.Insert(dimme, tempchar)
+                tempchar = Convert.ToString(Parameter_array(260 + i, 0))
+                PhoneNumber = PhoneNumber.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Insert(i, tempchar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = tempstring_vssn
+            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = PhoneNumber
 
             ' The same variable is reused for rows 10 and 11. Remove and Insert return new
             ' strings, so the value already stored in row 9 is not changed. All ten positions are
-            ' overwritten before each store, so nothing from the previous serial carries over.
-            For dimme As Integer = 0 To 9
-                tempchar = Convert.ToString(Parameter_array(270 + dimme, 0))
-                tempstring_vssn = tempstring_vssn.Remove(dimme, 1)
-                tempstring_vssn = tempstring_vssn.Insert(dimme, tempchar)
+            ' overwritten before each store, so nothing from the previous number carries over.
+            For i As Integer = 0 To 9
+                tempchar = Convert.ToString(Parameter_array(270 + i, 0))
+                PhoneNumber = PhoneNumber.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Insert(i, tempchar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = tempstring_vssn
+            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = PhoneNumber
 
-            For dimme As Integer = 0 To 9
-                tempchar = Convert.ToString(Parameter_array(280 + dimme, 0))
-                tempstring_vssn = tempstring_vssn.Remove(dimme, 1)
-                tempstring_vssn = tempstring_vssn.Insert(dimme, tempchar)
+            For i As Integer = 0 To 9
+                tempchar = Convert.ToString(Parameter_array(280 + i, 0))
+                PhoneNumber = PhoneNumber.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Insert(i, tempchar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = tempstring_vssn
+            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = PhoneNumber
 
             ' Parameter 8 lands in row 12. From here to row 252 the row index is always the
             ' parameter index plus 4.
@@ -337,7 +337,7 @@ Partial Public Class MyFunctions
             frmMain.DataSet_string.Tables(0).Rows(250).Item(3) = Convert.ToDouble(Parameter_array(246, 0) / Parameter_array(246, 5))
             frmMain.DataSet_string.Tables(0).Rows(251).Item(3) = Convert.ToDouble(Parameter_array(247, 0) / Parameter_array(247, 5))
             ' Row 252 with parameter 248 is the last row filled. Parameters 249 and above are used
-            ' only for the serial strings in rows 8 to 11.
+            ' only for the ID and phone strings in rows 8 to 11.
             frmMain.DataSet_string.Tables(0).Rows(252).Item(3) = Convert.ToDouble(Parameter_array(248, 0) / Parameter_array(248, 5))
 
             ' This binding runs only when every row above was written without an exception.

@@ -26,27 +26,27 @@ Partial Public Class MyFunctions
             ' position, so none of its characters survive. Remove followed by Insert at the same
             ' index swaps one character and keeps the length, e.g. putting "x" at index 0 turns
             ' "ABC123DE456" into "xBC123DE456".
-            Dim default_plu As String = "ABC123DE456"
-            ' This ten-character buffer is reused for all three serial numbers. Each loop
+            Dim EngineId As String = "ABC123DE456"
+            ' This ten-character buffer is reused for all three phone numbers. Each loop
             ' overwrites all ten positions before its row is written, so no digit of an earlier
-            ' serial carries over. Strings are immutable, so rows already written are not changed
+            ' number carries over. Strings are immutable, so rows already written are not changed
             ' by the next loop.
-            Dim MySerialNo As String = "0000000000"
+            Dim PhoneNumber As String = "0000000000"
             ' Index 0 to 10 covers exactly the 11 template positions. Remove throws once the index
             ' reaches the string length, so a longer code also needs a longer template.
             For index = 0 To 10
-                ' Entries 254 to 264 hold the product code, one character per entry. Each value is
-                ' converted as a character code, not as digit text as with the serial numbers
+                ' Entries 254 to 264 hold the engine ID, one character per entry. Each value is
+                ' converted as a character code, not as digit text as with the phone numbers
                 ' below. A value Convert.ToChar cannot turn into a character throws and lands in
                 ' the Catch branch.
                 valuechar = Convert.ToChar(Parameter_array_1_01(254 + index, 0))
-                default_plu = default_plu.Remove(index, 1)
-                default_plu = default_plu.Insert(index, valuechar)
+                EngineId = EngineId.Remove(index, 1)
+                EngineId = EngineId.Insert(index, valuechar)
             Next
             ' Every value goes to column 3, and the other columns of each row are never touched
             ' here. Column 3 receives Strings on some rows and Doubles on others, so it has to
             ' accept both.
-            frmMain.DataSet_string.Tables(0).Rows(0)(3) = default_plu
+            frmMain.DataSet_string.Tables(0).Rows(0)(3) = EngineId
             ' GetStringFromInteger turns a coded value into text. Its second argument is passed
             ' through unchanged, and rows that share an argument repeat it. Rows 1 to 10 read
             ' entries 0 to 9, one below the row number.
@@ -68,28 +68,28 @@ Partial Public Class MyFunctions
             For index = 0 To 9
                 ' Only the first character of the value's decimal text is kept, so each entry is
                 ' expected to hold one digit: 7 gives "7", but 12 gives "1" and -3 gives "-".
-                ' Entries 265 to 274 make up the first serial number.
+                ' Entries 265 to 274 make up the first phone number.
                 valuechar = CChar(Convert.ToString(Parameter_array_1_01(265 + index, 0)))
-                MySerialNo = MySerialNo.Remove(index, 1)
-                MySerialNo = MySerialNo.Insert(index, valuechar)
+                PhoneNumber = PhoneNumber.Remove(index, 1)
+                PhoneNumber = PhoneNumber.Insert(index, valuechar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(11)(3) = MySerialNo
+            frmMain.DataSet_string.Tables(0).Rows(11)(3) = PhoneNumber
             For index = 0 To 9
-                ' Second serial number, entries 275 to 284, with the same one-digit-per-entry
+                ' Second phone number, entries 275 to 284, with the same one-digit-per-entry
                 ' rule.
                 valuechar = CChar(Convert.ToString(Parameter_array_1_01(275 + index, 0)))
-                MySerialNo = MySerialNo.Remove(index, 1)
-                MySerialNo = MySerialNo.Insert(index, valuechar)
+                PhoneNumber = PhoneNumber.Remove(index, 1)
+                PhoneNumber = PhoneNumber.Insert(index, valuechar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(12)(3) = MySerialNo
+            frmMain.DataSet_string.Tables(0).Rows(12)(3) = PhoneNumber
             For index = 0 To 9
-                ' Third serial number, entries 285 to 294, with the same one-digit-per-entry rule.
+                ' Third phone number, entries 285 to 294, with the same one-digit-per-entry rule.
                 valuechar = CChar(Convert.ToString(Parameter_array_1_01(285 + index, 0)))
-                MySerialNo = MySerialNo.Remove(index, 1)
-                MySerialNo = MySerialNo.Insert(index, valuechar)
+                PhoneNumber = PhoneNumber.Remove(index, 1)
+                PhoneNumber = PhoneNumber.Insert(index, valuechar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(13)(3) = MySerialNo
-            ' From here on every row reads entry row - 4, because rows 11 to 13 take the serial
+            frmMain.DataSet_string.Tables(0).Rows(13)(3) = PhoneNumber
+            ' From here on every row reads entry row - 4, because rows 11 to 13 take the phone
             ' numbers from the far end of the array: row 14 reads entry 10 and row 257 reads entry
             ' 253. Inserting or removing a row here shifts every mapping after it.
             frmMain.DataSet_string.Tables(0).Rows(14)(3) = GetStringFromInteger(Parameter_array_1_01(10, 0), 23)

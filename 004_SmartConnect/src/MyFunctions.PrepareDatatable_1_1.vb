@@ -21,14 +21,14 @@ Partial Public Class MyFunctions
         Try
 
             ' Holds one character at a time for all four loops below.
-            Dim Key_Value As Char
+            Dim CurrentChar As Char
             ' The literal only fixes the length at 12. The loop overwrites every position before
             ' the string reaches row 8, so none of these characters is ever stored. The loop bound
             ' 11 must stay one less than this length, or Remove throws.
-            Dim Product_ID_Parameters As String : Product_ID_Parameters = "ABC123DE4567"
-            ' The same holds for the three date strings: length 10, every character replaced
+            Dim EngineId As String : EngineId = "ABC123DE4567"
+            ' The same holds for the three phone numbers: length 10, every character replaced
             ' before use, loop bound 9.
-            Dim Datecode_Parameters As String : Datecode_Parameters = "0000000000"
+            Dim PhoneNumber As String : PhoneNumber = "0000000000"
 
             ' Table 0 is the table this set fills; its name is set on every call, so it carries
             ' the name of the set that last filled it.
@@ -48,50 +48,50 @@ Partial Public Class MyFunctions
 
             'Product id is in not integer.
             For i As Integer = 0 To 11
-                ' Unlike the date loops below, Convert.ToChar takes the element's value as a
+                ' Unlike the phone number loops below, Convert.ToChar takes the element's value as a
                 ' character code rather than its digit text, so 65 becomes the character "A". A
                 ' value that cannot be converted to a Char throws and aborts the whole fill.
-                Key_Value = Convert.ToChar(Parameter_array_1_1(270 + i, 0))
-                Product_ID_Parameters = Product_ID_Parameters.Remove(i, 1)                      'Removes the charater that already exists in the location
-                Product_ID_Parameters = Product_ID_Parameters.Insert(i, Key_Value)              'Insert the character read from memory
+                CurrentChar = Convert.ToChar(Parameter_array_1_1(270 + i, 0))
+                EngineId = EngineId.Remove(i, 1)                                                'Removes the charater that already exists in the location
+                EngineId = EngineId.Insert(i, CurrentChar)                                      'Insert the character read from memory
             Next
 
             ' Row 8 gets the 12 characters taken from array indices 270 to 281.
-            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = Product_ID_Parameters
+            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = EngineId
 
             For i As Integer = 0 To 9
                 ' CChar keeps only the first character of the number's text, so each element is
                 ' expected to hold a single digit. A value of 7 gives "7", but 12 gives "1" and -3
                 ' gives "-".
-                Key_Value = CChar(Convert.ToString(Parameter_array_1_1(282 + i, 0)))
-                Datecode_Parameters = Datecode_Parameters.Remove(i, 1)                          'Removes the charater that already exists in the location
-                Datecode_Parameters = Datecode_Parameters.Insert(i, Key_Value)                  'Insert the character read from memory
+                CurrentChar = CChar(Convert.ToString(Parameter_array_1_1(282 + i, 0)))
+                PhoneNumber = PhoneNumber.Remove(i, 1)                                          'Removes the charater that already exists in the location
+                PhoneNumber = PhoneNumber.Insert(i, CurrentChar)                                'Insert the character read from memory
             Next
 
             ' Row 9 gets the 10 digits from indices 282 to 291; rows 10 and 11 take 292 to 301 and
             ' 302 to 311.
-            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = Datecode_Parameters
+            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = PhoneNumber
 
-            ' Datecode_Parameters still holds the date written to row 9. Reusing it is only
+            ' PhoneNumber still holds the number written to row 9. Reusing it is only
             ' correct because this loop rewrites all 10 positions; a shorter loop would leave the
-            ' tail of the previous date in this value. Row 9 itself is unaffected, since Remove
+            ' tail of the previous number in this value. Row 9 itself is unaffected, since Remove
             ' and Insert return new strings and the cell keeps the earlier one.
             For i As Integer = 0 To 9
-                Key_Value = CChar(Convert.ToString(Parameter_array_1_1(292 + i, 0)))
-                Datecode_Parameters = Datecode_Parameters.Remove(i, 1)                          'Removes the charater that already exists in the location
-                Datecode_Parameters = Datecode_Parameters.Insert(i, Key_Value)                  'Insert the character read from memory
+                CurrentChar = CChar(Convert.ToString(Parameter_array_1_1(292 + i, 0)))
+                PhoneNumber = PhoneNumber.Remove(i, 1)                                          'Removes the charater that already exists in the location
+                PhoneNumber = PhoneNumber.Insert(i, CurrentChar)                                'Insert the character read from memory
             Next
 
-            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = Datecode_Parameters
-            ' As with row 10, all 10 positions are rewritten, so nothing from row 10's date
+            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = PhoneNumber
+            ' As with row 10, all 10 positions are rewritten, so nothing from row 10's number
             ' carries over.
             For i As Integer = 0 To 9
-                Key_Value = CChar(Convert.ToString(Parameter_array_1_1(302 + i, 0)))
-                Datecode_Parameters = Datecode_Parameters.Remove(i, 1)                          'Removes the charater that already exists in the location
-                Datecode_Parameters = Datecode_Parameters.Insert(i, Key_Value)                  'Insert the character read from memory
+                CurrentChar = CChar(Convert.ToString(Parameter_array_1_1(302 + i, 0)))
+                PhoneNumber = PhoneNumber.Remove(i, 1)                                          'Removes the charater that already exists in the location
+                PhoneNumber = PhoneNumber.Insert(i, CurrentChar)                                'Insert the character read from memory
             Next
 
-            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = Datecode_Parameters
+            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = PhoneNumber
             ' Rows 12 and 13 take array indices 7 and 8 (communication mode, MODBUS slave ID). From
             ' here the row number is the array index plus 5.
             frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = GetStringFromInteger(Parameter_array_1_1(7, 0), 39)

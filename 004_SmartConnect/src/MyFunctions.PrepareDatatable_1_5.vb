@@ -19,7 +19,7 @@ Partial Public Class MyFunctions
             Dim AddChar As Char
             ' Only the length of this string matters. The loop below overwrites all twelve
             ' positions one at a time, so it must stay at least twelve characters long.
-            Dim PC_ApId As String = "ABC123DE4567"
+            Dim EngineId As String = "ABC123DE4567"
 
             frmMain.DataSet_string.Tables(0).TableName = "EG 1299"
 
@@ -45,10 +45,10 @@ Partial Public Class MyFunctions
                 AddChar = Convert.ToChar(Parameter_array_1_5(109 + i, 0))
                 ' Remove followed by Insert at the same index replaces exactly one character, so
                 ' the string stays twelve characters long.
-                PC_ApId = PC_ApId.Remove(i, 1)
-                PC_ApId = PC_ApId.Insert(i, AddChar)
+                EngineId = EngineId.Remove(i, 1)
+                EngineId = EngineId.Insert(i, AddChar)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = PC_ApId
+            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = EngineId
 
             ' - Measuring systems params
             frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = GetStringFromInteger(Parameter_array_1_5(7, 0), 5) ' LME_value_fromLastCal

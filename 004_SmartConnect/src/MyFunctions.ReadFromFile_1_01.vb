@@ -14,7 +14,7 @@ Partial Public Class MyFunctions
         Try
 
             Dim SerialNumber As String = "ABC123DE4567"
-            Dim Femalecode As String = "0000000000"
+            Dim PhoneNumber As String = "0000000000"
 
             For Each row As Object In frmMain.DataSet_string.Tables(0).Rows
                 If row(3).Equals("Energise to stop") Then
@@ -46,20 +46,20 @@ Partial Public Class MyFunctions
                 myDefinitions.Parameter_array_1_01(0 + 254 + p, 0) = AscW(SerialNumber.ElementAt(p))
             Next
 
-            Femalecode = frmMain.DataSet_string.Tables(0).Rows(11).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(11).Item(3).ToString
 
             For p As Integer = 0 To 9
-                myDefinitions.Parameter_array_1_01(0 + 254 + 11 + p, 0) = AscW(Femalecode.ElementAt(p))
+                myDefinitions.Parameter_array_1_01(0 + 254 + 11 + p, 0) = AscW(PhoneNumber.ElementAt(p))
             Next
 
-            Femalecode = frmMain.DataSet_string.Tables(0).Rows(12).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(12).Item(3).ToString
             For p As Integer = 0 To 9
-                myDefinitions.Parameter_array_1_01(0 + 254 + 21 + p, 0) = AscW(Femalecode.ElementAt(p)) - 48
+                myDefinitions.Parameter_array_1_01(0 + 254 + 21 + p, 0) = AscW(PhoneNumber.ElementAt(p)) - 48
             Next
 
-            Femalecode = frmMain.DataSet_string.Tables(0).Rows(13).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(13).Item(3).ToString
             For p As Integer = 0 To 9
-                myDefinitions.Parameter_array_1_01(0 + 254 + 31 + p, 0) = AscW(Femalecode.ElementAt(p)) - 48
+                myDefinitions.Parameter_array_1_01(0 + 254 + 31 + p, 0) = AscW(PhoneNumber.ElementAt(p)) - 48
             Next
 
             ReadFromFile_1_01 = True

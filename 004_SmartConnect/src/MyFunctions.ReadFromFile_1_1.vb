@@ -11,8 +11,8 @@ Partial Public Class MyFunctions
         ' differ, and each block below notes the offset.
         Try
 
-            Dim NS As String = "ABC123DE4567"
-            Dim SS As String = "0000000000"
+            Dim EngineId As String = "ABC123DE4567"
+            Dim PhoneNumber As String = "0000000000"
 
             'Rename "Energise to stop" ==> "Stop solenoid" -->modification to respect the specification
             For Each Row In frmMain.DataSet_string.Tables(0).Rows
@@ -290,30 +290,30 @@ Partial Public Class MyFunctions
 
             '---------------------------------------------------------------------------------
 
-            NS = frmMain.DataSet_string.Tables(0).Rows(8)(3).ToString
+            EngineId = frmMain.DataSet_string.Tables(0).Rows(8)(3).ToString
             ' Exactly the first 12 characters of row 8 are stored, one UTF-16 code per slot in 270
             ' to 281. A shorter text, or an empty cell, makes ElementAt throw, and the whole load
             ' ends in the corrupted-file message. Extra characters are ignored.
             For i = 0 To 11
-                myDefinitions.Parameter_array_1_1(270 + i, 0) = AscW(NS.ElementAt(i))
+                myDefinitions.Parameter_array_1_1(270 + i, 0) = AscW(EngineId.ElementAt(i))
             Next
 
-            SS = frmMain.DataSet_string.Tables(0).Rows(9)(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(9)(3).ToString
             For i = 0 To 9
                 ' Subtracting 48, the code of "0", turns a digit character into its value, so "7"
                 ' becomes 7. Non-digits are not checked, so "A" would give 17. Rows 9, 10 and 11
                 ' must each hold at least 10 characters.
-                myDefinitions.Parameter_array_1_1(282 + i, 0) = AscW(SS.ElementAt(i)) - 48
+                myDefinitions.Parameter_array_1_1(282 + i, 0) = AscW(PhoneNumber.ElementAt(i)) - 48
             Next
 
-            SS = frmMain.DataSet_string.Tables(0).Rows(10)(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(10)(3).ToString
             For i = 0 To 9
-                myDefinitions.Parameter_array_1_1(292 + i, 0) = AscW(SS.ElementAt(i)) - 48
+                myDefinitions.Parameter_array_1_1(292 + i, 0) = AscW(PhoneNumber.ElementAt(i)) - 48
             Next
 
-            SS = frmMain.DataSet_string.Tables(0).Rows(11)(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(11)(3).ToString
             For i = 0 To 9
-                myDefinitions.Parameter_array_1_1(302 + i, 0) = AscW(SS.ElementAt(i)) - 48
+                myDefinitions.Parameter_array_1_1(302 + i, 0) = AscW(PhoneNumber.ElementAt(i)) - 48
             Next
 
             '------------------------------------------------------------

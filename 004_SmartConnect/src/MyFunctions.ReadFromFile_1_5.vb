@@ -15,10 +15,10 @@ Partial Public Class MyFunctions
     Friend Shared Function ReadFromFile_1_5() As Boolean
         ' Any failure below shows the warning and leaves the entries already written in place.
         Try
-            Dim BatteryNumber As String = "ABC123DE4567"
+            Dim EngineId As String = "ABC123DE4567"
             
             Dim temp_String As String
-            Dim LenString As Integer
+            Dim start_index As Integer
 
             For aux = 0 To 5
                 ' Each label starts as 20 spaces, and the centring below relies on that width.
@@ -37,7 +37,7 @@ Partial Public Class MyFunctions
                 myDefinitions.Parameter_array_1_5(0 + aux, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(1 + aux).Item(3)) * myDefinitions.Parameter_array_1_5(0 + aux, 5))
             Next
 
-            ' Row 8 holds the battery name and row 10 a label, so the parameter rows skip them.
+            ' Row 8 holds the engine ID and row 10 a label, so the parameter rows skip them.
             ' Rows 16, 22, 28 and 34 are skipped the same way.
             myDefinitions.Parameter_array_1_5(7, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(9).Item(3)) * myDefinitions.Parameter_array_1_5(7, 5))
             For aux = 0 To 4
@@ -71,20 +71,20 @@ Partial Public Class MyFunctions
 
             '   Copy new values to old, to show the original value in frmMain, in case of changes.
             For aux = 0 To 120
-                ' This runs before the battery name is stored, so column 1 of entries 109 to 120
+                ' This runs before the engine ID is stored, so column 1 of entries 109 to 120
                 ' keeps its value from before this load.
                 myDefinitions.Parameter_array_1_5(aux, 1) = myDefinitions.Parameter_array_1_5(aux, 0)
             Next
 
 
-            '   Battery name.
-            '   -------------
-            BatteryNumber = frmMain.DataSet_string.Tables(0).Rows(8).Item(3).ToString
+            '   Engine ID.
+            '   ----------
+            EngineId = frmMain.DataSet_string.Tables(0).Rows(8).Item(3).ToString
 
             ' Exactly 12 characters are taken. A shorter name throws, and extra characters are
             ' dropped.
             For aux = 0 To 11
-                myDefinitions.Parameter_array_1_5(109 + aux, 0) = AscW(BatteryNumber.ElementAt(aux))
+                myDefinitions.Parameter_array_1_5(109 + aux, 0) = AscW(EngineId.ElementAt(aux))
             Next
 
             ' Center the input strings.
@@ -92,41 +92,41 @@ Partial Public Class MyFunctions
             ' Assigning the division to an Integer rounds half to even. A 7-character label gives
             ' 4, so it starts at 6 with 6 spaces before and 7 after. A label longer than 20
             ' characters throws.
-            LenString = temp_String.Length / 2
-            LenString = 10 - LenString
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(LenString, temp_String.Length)
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(LenString, temp_String)
+            start_index = temp_String.Length / 2
+            start_index = 10 - start_index
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(start_index, temp_String.Length)
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(start_index, temp_String)
 
             temp_String = frmMain.DataSet_string.Tables(0).Rows(16).Item(3).ToString
-            LenString = temp_String.Length / 2
-            LenString = 10 - LenString
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(LenString, temp_String.Length)
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(LenString, temp_String)
+            start_index = temp_String.Length / 2
+            start_index = 10 - start_index
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(start_index, temp_String.Length)
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(start_index, temp_String)
 
             temp_String = frmMain.DataSet_string.Tables(0).Rows(22).Item(3).ToString
-            LenString = temp_String.Length / 2
-            LenString = 10 - LenString
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(LenString, temp_String.Length)
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(LenString, temp_String)
+            start_index = temp_String.Length / 2
+            start_index = 10 - start_index
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(start_index, temp_String.Length)
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(start_index, temp_String)
 
             temp_String = frmMain.DataSet_string.Tables(0).Rows(28).Item(3).ToString
-            LenString = temp_String.Length / 2
-            LenString = 10 - LenString
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(LenString, temp_String.Length)
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(LenString, temp_String)
+            start_index = temp_String.Length / 2
+            start_index = 10 - start_index
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(start_index, temp_String.Length)
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(start_index, temp_String)
 
             temp_String = frmMain.DataSet_string.Tables(0).Rows(34).Item(3).ToString
-            LenString = temp_String.Length / 2
-            LenString = 10 - LenString
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(LenString, temp_String.Length)
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(LenString, temp_String)
+            start_index = temp_String.Length / 2
+            start_index = 10 - start_index
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(start_index, temp_String.Length)
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(start_index, temp_String)
 
             ' First row first column.
             temp_String = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            LenString = temp_String.Length / 2
-            LenString = 10 - LenString
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(LenString, temp_String.Length)
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(LenString, temp_String)
+            start_index = temp_String.Length / 2
+            start_index = 10 - start_index
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(start_index, temp_String.Length)
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(start_index, temp_String)
 
         Catch ex As Exception
             MsgBox("The configuration file is corrupted.", MsgBoxStyle.Exclamation)

@@ -19,7 +19,7 @@ Partial Public Class MyFunctions
         ' ----------------------------------------------------------------------------------------
 
         Dim SerialNumber As String = "ABC123DE4567"
-        Dim ProtectionNumber As String = "0000000000"
+        Dim PhoneNumber As String = "0000000000"
 
         ' Everything below runs inside this Try, so one bad cell stops all the writes that come
         ' after it.
@@ -37,7 +37,7 @@ Partial Public Class MyFunctions
             ' Second page
             myDefinitions.Parameter_array_1_6(0, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(0).Item(3), 21)
             ' Row index and array index match for slots 0..6. Rows 7..11 are read elsewhere (a
-            ' label, the serial number and three protection numbers), so slot 7 reads row 12.
+            ' label, the serial number and three phone numbers), so slot 7 reads row 12.
             myDefinitions.Parameter_array_1_6(1, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(1).Item(3), 33)
             myDefinitions.Parameter_array_1_6(2, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(2).Item(3), 22)
             myDefinitions.Parameter_array_1_6(3, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(3).Item(3), 22)
@@ -287,27 +287,27 @@ Partial Public Class MyFunctions
                 myDefinitions.Parameter_array_1_6(270 + loop_var, 0) = AscW(SerialNumber.ElementAt(loop_var))
             Next
 
-            'Protection Number
-            ProtectionNumber = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
+            'Phone Numbers
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
             For loop_var = 0 To 9
                 ' Subtracting 48, the code of "0", turns each digit character into its value, so
                 ' "7" is stored as 7. Exactly ten characters are read, into slots 282..291. The
-                ' next two protection numbers fill 292..301 and 302..311. A shorter string makes
+                ' next two phone numbers fill 292..301 and 302..311. A shorter string makes
                 ' ElementAt throw.
-                myDefinitions.Parameter_array_1_6(282 + loop_var, 0) = AscW(ProtectionNumber.ElementAt(loop_var)) - 48
+                myDefinitions.Parameter_array_1_6(282 + loop_var, 0) = AscW(PhoneNumber.ElementAt(loop_var)) - 48
 
             Next
-            ProtectionNumber = frmMain.DataSet_string.Tables(0).Rows(10).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(10).Item(3).ToString
             For loop_var = 0 To 9
-                ' The second protection number, from row 10, goes into slots 292..301.
-                myDefinitions.Parameter_array_1_6(292 + loop_var, 0) = AscW(ProtectionNumber.ElementAt(loop_var)) - 48
+                ' The second phone number, from row 10, goes into slots 292..301.
+                myDefinitions.Parameter_array_1_6(292 + loop_var, 0) = AscW(PhoneNumber.ElementAt(loop_var)) - 48
 
             Next
-            ProtectionNumber = frmMain.DataSet_string.Tables(0).Rows(11).Item(3).ToString
+            PhoneNumber = frmMain.DataSet_string.Tables(0).Rows(11).Item(3).ToString
             For loop_var = 0 To 9
-                ' The third protection number, from row 11, goes into slots 302..311. This ends
+                ' The third phone number, from row 11, goes into slots 302..311. This ends
                 ' just below slot 312, which holds the I2t value.
-                myDefinitions.Parameter_array_1_6(302 + loop_var, 0) = AscW(ProtectionNumber.ElementAt(loop_var)) - 48
+                myDefinitions.Parameter_array_1_6(302 + loop_var, 0) = AscW(PhoneNumber.ElementAt(loop_var)) - 48
 
             Next
 
@@ -411,7 +411,7 @@ Partial Public Class MyFunctions
         Catch ex As Exception
             ' Any exception in the block comes here and shows the same message. Causes include a
             ' missing row, non-numeric text in a numeric cell, a value outside 0..65535 in a
-            ' UInt16 conversion, a short serial or protection number, or an over-long label. Array
+            ' UInt16 conversion, a short serial or phone number, or an over-long label. Array
             ' slots written before the failing statement keep their new values. Later slots, the
             ' min copy and the labels are not updated.
             MsgBox("The configuration file is corrupted.", vbExclamation)
