@@ -530,22 +530,22 @@ Partial Module M_GC1211_R5_1212_R3vb
             '-----------------------------------------------
             '============ Strings========================
             '-----------------------------------------------
-            DigitalInputs.tbDIAName.Text = CType(Aux_Inputs_Strings(0), String)
+            DigitalInputs.tbDIAName.Text = Aux_Inputs_Strings(0)
             ' Aux_Inputs_Strings must hold at least ten entries: 0..4 for inputs A..E, 5..7 for
             ' inputs F..H, 8 for the profile id and 9 for the AID name.
-            DigitalInputs.tbDIBName.Text = CType(Aux_Inputs_Strings(1), String)
-            DigitalInputs.tbDICName.Text = CType(Aux_Inputs_Strings(2), String)
-            DigitalInputs.tbDIDName.Text = CType(Aux_Inputs_Strings(3), String)
-            DigitalInputs.tbDIEName.Text = CType(Aux_Inputs_Strings(4), String)
+            DigitalInputs.tbDIBName.Text = Aux_Inputs_Strings(1)
+            DigitalInputs.tbDICName.Text = Aux_Inputs_Strings(2)
+            DigitalInputs.tbDIDName.Text = Aux_Inputs_Strings(3)
+            DigitalInputs.tbDIEName.Text = Aux_Inputs_Strings(4)
             ' These three names replace the DataSet rows read in the sensor section because they
             ' are assigned last. Keep this block after that section.
-            InputSensorCalib.tbDIFName.Text = CType(Aux_Inputs_Strings(5), String)
-            InputSensorCalib.tbDIGName.Text = CType(Aux_Inputs_Strings(6), String)
-            InputSensorCalib.tbDIHName.Text = CType(Aux_Inputs_Strings(7), String)
+            InputSensorCalib.tbDIFName.Text = Aux_Inputs_Strings(5)
+            InputSensorCalib.tbDIGName.Text = Aux_Inputs_Strings(6)
+            InputSensorCalib.tbDIHName.Text = Aux_Inputs_Strings(7)
             ' The profile id shares the name array at index 8, between the input names and the AID
             ' name.
-            Module1.tbProfileId.Text = CType(Aux_Inputs_Strings(8), String)
-            InputSensorCalib.tbAIDName.Text = CType(Aux_Inputs_Strings(9), String)
+            Module1.tbProfileId.Text = Aux_Inputs_Strings(8)
+            InputSensorCalib.tbAIDName.Text = Aux_Inputs_Strings(9)
 
         Catch
             ' Every exception type lands here and is discarded without its message, so the caller

@@ -16,18 +16,18 @@ Partial Public Class MyFunctions
             Parameter_array(1, 1) = GetIntegerFromString(Module1.cbSMode.SelectedItem.ToString, 33) 'Scramble mode
             ' The CheckState enum is Unchecked = 0, Checked = 1 and Indeterminate = 2. A
             ' three-state box left indeterminate would store 2.
-            Parameter_array(2, 1) = Convert.ToUInt16(CType(Module1.chLTest.CheckState, CheckState)) 'Lamp test at start
+            Parameter_array(2, 1) = Convert.ToUInt16(Module1.chLTest.CheckState) 'Lamp test at start
             ' An exact, case-sensitive match. Any other item text stores 0.
             If Module1.cbCommMode.SelectedItem.ToString.Equals("GSM") Then 'Access GSM
                 Parameter_array(3, 1) = 1
             Else
                 Parameter_array(3, 1) = 0
             End If
-            Parameter_array(4, 1) = Convert.ToUInt16(CType(Module1.chExtEventLog.CheckState, CheckState)) 'External memory available
-            Parameter_array(5, 1) = Convert.ToUInt16(CType(Module1.chDeepSleepEn.CheckState, CheckState)) 'Deep sleep enabled
+            Parameter_array(4, 1) = Convert.ToUInt16(Module1.chExtEventLog.CheckState) 'External memory available
+            Parameter_array(5, 1) = Convert.ToUInt16(Module1.chDeepSleepEn.CheckState) 'Deep sleep enabled
             ' Signed and unscaled, unlike the other number rows. Column 5 of row 6 is not applied.
             Parameter_array(6, 1) = Convert.ToInt16(Module1.udContrast.Value)                                                 'Contrast
-            Parameter_array(7, 1) = Convert.ToUInt16(CType(Module1.chPSave.CheckState, CheckState))                           'Power save
+            Parameter_array(7, 1) = Convert.ToUInt16(Module1.chPSave.CheckState)                                              'Power save
             'GSM settings
             For i = 0 To 10
                 ' Convert.ToInt16 on a Char stores the character code, not the digit. For example,
@@ -57,16 +57,16 @@ Partial Public Class MyFunctions
             ' OverflowException below 0 or above 65535. For example, 2.35 with a factor of 10
             ' gives 23.5, stored as 24.
             Parameter_array(9, 1) = Convert.ToUInt16(InputSensorCalib.udLowThres.Value * Parameter_array(9, 5)) 'LOP threshold
-            Parameter_array(10, 1) = Convert.ToUInt16(CType(InputSensorCalib.chOilAlarm.CheckState, CheckState)) 'LOP alarm
+            Parameter_array(10, 1) = Convert.ToUInt16(InputSensorCalib.chOilAlarm.CheckState) 'LOP alarm
             Parameter_array(11, 1) = GetIntegerFromString(InputSensorCalib.cbTempAction.SelectedItem.ToString, 23)  'ET action
             Parameter_array(12, 1) = Convert.ToUInt16(InputSensorCalib.udTempThres.Value * Parameter_array(12, 5)) 'ET threshold
-            Parameter_array(13, 1) = Convert.ToUInt16(CType(InputSensorCalib.chTempAlarm.CheckState, CheckState))  'ET alarm
+            Parameter_array(13, 1) = Convert.ToUInt16(InputSensorCalib.chTempAlarm.CheckState)                     'ET alarm
             Parameter_array(14, 1) = GetIntegerFromString(InputSensorCalib.cbFuelAction.SelectedItem.ToString, 23)  'FLS action
             Parameter_array(15, 1) = Convert.ToUInt16(InputSensorCalib.udFuelTheftTh.Value * Parameter_array(15, 5)) 'Fuel theft threshold
             ' Scaled with row 15's factor, not row 16's, so a change to row 15's factor changes
             ' both the theft threshold and the capacity.
             Parameter_array(16, 1) = Convert.ToUInt16(InputSensorCalib.udFuelCap.Value * Parameter_array(15, 5)) 'Fuel capacity
-            Parameter_array(17, 1) = Convert.ToUInt16(CType(InputSensorCalib.chFuelAlarm.CheckState, CheckState))  'FLS alarm
+            Parameter_array(17, 1) = Convert.ToUInt16(InputSensorCalib.chFuelAlarm.CheckState)                     'FLS alarm
             Parameter_array(18, 1) = GetIntegerFromString(InputSensorCalib.cbRadAction.SelectedItem.ToString, 23)  'RAD action
             Parameter_array(19, 1) = GetIntegerFromString(DigitalInputs.cbDIASource.SelectedItem.ToString, 2)             'DI A source
             Parameter_array(20, 1) = GetIntegerFromString(DigitalInputs.cbDIAPolarity.SelectedItem.ToString, 29)      'DI A polarity
@@ -182,22 +182,22 @@ Partial Public Class MyFunctions
             Parameter_array(151, 1) = Convert.ToUInt16(frmGenerator1.udLoadVolt.Value * Parameter_array(151, 5)) 'Nominal load voltage
             Parameter_array(152, 1) = Convert.ToUInt16(frmGenerator1.udLoadFreq.Value * Parameter_array(152, 5)) 'Nominal load frequency
             Parameter_array(153, 1) = GetIntegerFromString(frmGenerator1.cbDGPhaseSeq.SelectedItem.ToString, 34) 'Designated phase sequence
-            Parameter_array(154, 1) = Convert.ToUInt16(CType(frmGenerator1.cbAltPhRevDetection.CheckState, CheckState)) 'Alternator reverse phase dtection
-            Parameter_array(155, 1) = Convert.ToUInt16(CType(frmGenerator1.chUVShut.CheckState, CheckState)) 'UV shutdown
+            Parameter_array(154, 1) = Convert.ToUInt16(frmGenerator1.cbAltPhRevDetection.CheckState) 'Alternator reverse phase dtection
+            Parameter_array(155, 1) = Convert.ToUInt16(frmGenerator1.chUVShut.CheckState) 'UV shutdown
             Parameter_array(156, 1) = Convert.ToUInt16(frmGenerator1.udUVShutTh.Value * Parameter_array(156, 5)) 'UV shutdown threshold
-            Parameter_array(157, 1) = Convert.ToUInt16(CType(frmGenerator1.chUVWar.CheckState, CheckState)) 'UV warning
+            Parameter_array(157, 1) = Convert.ToUInt16(frmGenerator1.chUVWar.CheckState) 'UV warning
             Parameter_array(158, 1) = Convert.ToUInt16(frmGenerator1.udUVWarTh.Value * Parameter_array(156, 5)) 'UV warning threshold
-            Parameter_array(159, 1) = Convert.ToUInt16(CType(frmGenerator1.chOVShut.CheckState, CheckState)) 'OV shutdown
+            Parameter_array(159, 1) = Convert.ToUInt16(frmGenerator1.chOVShut.CheckState) 'OV shutdown
             Parameter_array(160, 1) = Convert.ToUInt16(frmGenerator1.udOVShutTh.Value * Parameter_array(160, 5)) 'OV shutdown threshold
-            Parameter_array(161, 1) = Convert.ToUInt16(CType(frmGenerator1.chOVWar.CheckState, CheckState)) 'OV warning
+            Parameter_array(161, 1) = Convert.ToUInt16(frmGenerator1.chOVWar.CheckState) 'OV warning
             Parameter_array(162, 1) = Convert.ToUInt16(frmGenerator1.udOVWarTh.Value * Parameter_array(160, 5)) 'OV warning threshold
-            Parameter_array(163, 1) = Convert.ToUInt16(CType(frmGenerator1.chUFShut.CheckState, CheckState)) 'UF shutdown
+            Parameter_array(163, 1) = Convert.ToUInt16(frmGenerator1.chUFShut.CheckState) 'UF shutdown
             Parameter_array(164, 1) = Convert.ToUInt16(frmGenerator1.udUFShutTh.Value * Parameter_array(164, 5)) 'UF shutdown threshold
-            Parameter_array(165, 1) = Convert.ToUInt16(CType(frmGenerator1.chUFWar.CheckState, CheckState)) 'UF warning
+            Parameter_array(165, 1) = Convert.ToUInt16(frmGenerator1.chUFWar.CheckState) 'UF warning
             Parameter_array(166, 1) = Convert.ToUInt16(frmGenerator1.udUFWarTh.Value * Parameter_array(164, 5)) 'UF warning threshold
-            Parameter_array(167, 1) = Convert.ToUInt16(CType(frmGenerator1.chOFShut.CheckState, CheckState)) 'OF shutdown
+            Parameter_array(167, 1) = Convert.ToUInt16(frmGenerator1.chOFShut.CheckState) 'OF shutdown
             Parameter_array(168, 1) = Convert.ToUInt16(frmGenerator1.udOFShutTh.Value * Parameter_array(168, 5)) 'OF shutdown threshold
-            Parameter_array(169, 1) = Convert.ToUInt16(CType(frmGenerator1.chOFWar.CheckState, CheckState)) 'OF warning
+            Parameter_array(169, 1) = Convert.ToUInt16(frmGenerator1.chOFWar.CheckState) 'OF warning
             Parameter_array(170, 1) = Convert.ToUInt16(frmGenerator1.udOFWarTh.Value * Parameter_array(168, 5)) 'OF warning threshold
             Parameter_array(171, 1) = Convert.ToUInt16(frmGenerator1.udCTPri.Value * Parameter_array(171, 5)) 'CT primary
             Parameter_array(172, 1) = Convert.ToUInt16(frmGenerator1.udFLRate.Value * Parameter_array(172, 5)) 'Full load rating rate
@@ -211,7 +211,7 @@ Partial Public Class MyFunctions
             Parameter_array(180, 1) = GetIntegerFromString(frmGenerator1.cbOLAction.SelectedItem.ToString, 23) 'Overload action
 
             'Mains
-            Parameter_array(181, 1) = Convert.ToUInt16(CType(frmMains.chMainsEnable.CheckState, CheckState)) 'Mains enabled
+            Parameter_array(181, 1) = Convert.ToUInt16(frmMains.chMainsEnable.CheckState) 'Mains enabled
             Parameter_array(182, 1) = Convert.ToUInt16(frmMains.udMainsLow.Value * Parameter_array(182, 5)) 'Mains voltage low limit
             ' A count, yet still multiplied by its column 5 factor, like every other number row.
             Parameter_array(183, 1) = Convert.ToUInt16(frmMains.udMainsHigh.Value * Parameter_array(183, 5)) 'Mains voltage high limit
@@ -219,17 +219,17 @@ Partial Public Class MyFunctions
 
             'Engine
             Parameter_array(185, 1) = Convert.ToUInt16(frmEngine1.udStartAttempts.Value * Parameter_array(185, 5)) 'Start attempts
-            Parameter_array(186, 1) = Convert.ToUInt16(CType(frmEngine1.chDisOil.CheckState, CheckState)) 'Discharge oil
+            Parameter_array(186, 1) = Convert.ToUInt16(frmEngine1.chDisOil.CheckState) 'Discharge oil
             Parameter_array(187, 1) = Convert.ToUInt16(frmEngine1.udDisOilTh.Value * Parameter_array(187, 5)) 'Discharge oil threshold
-            Parameter_array(188, 1) = Convert.ToUInt16(CType(frmEngine1.chPresMonStart.CheckState, CheckState)) 'Pressure monitoring at start
-            Parameter_array(189, 1) = Convert.ToUInt16(CType(frmEngine1.chDisOilSwitch.CheckState, CheckState)) 'Discharge oil switch
+            Parameter_array(188, 1) = Convert.ToUInt16(frmEngine1.chPresMonStart.CheckState) 'Pressure monitoring at start
+            Parameter_array(189, 1) = Convert.ToUInt16(frmEngine1.chDisOilSwitch.CheckState) 'Discharge oil switch
             Parameter_array(190, 1) = Convert.ToUInt16(frmEngine1.udPresTranTime.Value * Parameter_array(190, 5)) 'Oil pressure on/off delay
             Parameter_array(191, 1) = Convert.ToUInt16(frmEngine1.udDisFreq.Value * Parameter_array(191, 5)) 'Discharge pressure on/off frequency
             Parameter_array(192, 1) = Convert.ToUInt16(frmEngine1.udDisSpeed.Value * Parameter_array(192, 5)) 'Discharge pressure on/off speed
             Parameter_array(193, 1) = GetIntegerFromString(frmEngine1.cbEngineSpeed.SelectedItem.ToString, 37) 'Speed sensor
             Parameter_array(194, 1) = Convert.ToUInt16(frmEngine1.udTeeth.Value * Parameter_array(194, 5)) 'Flywheel teeth
             Parameter_array(195, 1) = Convert.ToUInt16(frmEngine1.udWpointFreq.Value * Parameter_array(195, 5)) 'Wpoint frequency
-            Parameter_array(196, 1) = Convert.ToUInt16(CType(frmEngine1.chUSShut.CheckState, CheckState)) 'US shutdown
+            Parameter_array(196, 1) = Convert.ToUInt16(frmEngine1.chUSShut.CheckState) 'US shutdown
             Parameter_array(197, 1) = Convert.ToUInt16(frmEngine1.udUSShutTh.Value * Parameter_array(197, 5)) 'US shutdown threshold
             Parameter_array(198, 1) = Convert.ToUInt16(frmEngine1.udUSShutDelay.Value * Parameter_array(198, 5)) 'US shutdown delay
             Parameter_array(199, 1) = Convert.ToUInt16(frmEngine1.udOSShutTh.Value * Parameter_array(199, 5)) 'OS shutdown threshold
@@ -246,7 +246,7 @@ Partial Public Class MyFunctions
             ' No label comments exist for rows 220 to 222. Rows 210 to 219 lie between these and
             ' the rows above and are not written in this function.
             Parameter_array(220, 1) = Convert.ToUInt16(frmEngine1.udPHTime.Value * Parameter_array(220, 5))
-            Parameter_array(221, 1) = Convert.ToUInt16(CType(frmEngine1.chPHTempEn.CheckState, CheckState))
+            Parameter_array(221, 1) = Convert.ToUInt16(frmEngine1.chPHTempEn.CheckState)
             Parameter_array(222, 1) = Convert.ToUInt16(frmEngine1.udPHTemp.Value * Parameter_array(222, 5))
 
             'Maintenance

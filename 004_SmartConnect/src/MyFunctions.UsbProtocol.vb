@@ -194,18 +194,13 @@ Partial Public Class MyFunctions
 
                 frmMain.Firmware_version = a(25)
 
-                Dim res As String = frmMain.Product_ID
-
-                Dim full_Text As String = frmMain.Device_Parameter_set.ToString() + " - " + frmMain.lblProdDisp.Text
-
                 Dim HD As Byte = a(42)
 
                 ' Joins the decimal text of bytes 2 and 3, padding byte 3 to two digits. For
                 ' example 12 and 1 give "1201", and 12 and 11 give "1211".
                 Dim prod_id As String = (a(2).ToString + a(3).ToString)
                 If prod_id <> &HFF AndAlso a(3).ToString.Length < 2 Then
-                    Dim padChar As Char = Convert.ToChar("0")
-                    prod_id = (a(2).ToString + a(3).ToString.PadLeft(2, padChar))
+                    prod_id = (a(2).ToString + a(3).ToString.PadLeft(2, "0"c))
                 End If
 
                 ' A revision below the threshold, or 0xFF, selects the base set (10 or 11). The
