@@ -1190,9 +1190,8 @@ Public Class frmParaUpDnld
                         If crc = temp_crc Then
                             For i As Integer = 0 To 59
                                 ' Byte position maps to string counter \ 20 and character counter
-                                ' mod 20; counter 47 gives string 2, character 7. The literal 20
-                                ' must equal AUX_STRINGS_LENGTH.
-                                Aux_Str_Count = Math.Floor((counter / 20))
+                                ' mod 20 (AUX_STRINGS_LENGTH); counter 47 gives string 2, character 7.
+                                Aux_Str_Count = Math.Floor((counter / AUX_STRINGS_LENGTH))
                                 Aux_End_Address = counter - (Aux_Str_Count * AUX_STRINGS_LENGTH)
                                 ' Remove needs the position to exist, so every target string must
                                 ' already hold at least 20 characters.
