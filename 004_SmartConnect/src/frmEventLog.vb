@@ -52,7 +52,6 @@ Public Class frmEventLog
     End Sub
 
     Public Function Read_Event_Log_V1_1() As Boolean
-        Dim result As Boolean
         Dim command(9) As Byte
         Dim resp(7) As Byte
         Dim bufferarray(64) As Byte
@@ -69,8 +68,7 @@ Public Class frmEventLog
             frmMain.com1.DiscardInBuffer()
             frmMain.com1.Write(command, 0, 7)
         Catch ex As Exception
-            result = False
-            Return result
+            Return False
         End Try
 
         Try
@@ -81,19 +79,16 @@ Public Class frmEventLog
                 format_version = resp(2)
                 Latest_event_id = resp(3)
             Else
-                result = False
-                Return result
+                Return False
             End If
         Catch ex As Exception
-            result = False
-            Return result
+            Return False
         End Try
         ' FF in either the version or the id means nothing has been logged. This sets NoEventFound
         ' so the caller can show that message instead of the read error.
         If (format_version = 255) Or (Latest_event_id = 255) Then
             NoEventFound = True
-            result = False
-            Return result
+            Return False
         End If
         command(0) = &HF
         command(1) = &HF
@@ -112,8 +107,7 @@ Public Class frmEventLog
             frmMain.com1.DiscardInBuffer()
             frmMain.com1.Write(command, 0, 7)
         Catch ex As Exception
-            result = False
-            Return result
+            Return False
         End Try
 
         Dim retry_count As Integer
@@ -228,8 +222,7 @@ Public Class frmEventLog
                     ' A bad CRC sends 0F 00 and reads again. The fifth bad packet in a row makes
                     ' the whole read fail.
                     If retry_count = 4 Then
-                        result = False
-                        Return result
+                        Return False
                     End If
                     System.Array.Clear(command, 0, 7)
                     command(0) = &HF
@@ -250,8 +243,7 @@ Public Class frmEventLog
                 frmMain.com1.Write(command, 0, 7)
 
             Catch ex As Exception
-                result = False
-                Return result
+                Return False
             End Try
         End While
 
@@ -268,8 +260,7 @@ Public Class frmEventLog
         Catch ex As Exception
             MsgBox("Cannot communicate with GCU. Please try removing and insert again.", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "Upload parameters")
 
-            result = False
-            Return result
+            Return False
         End Try
 
 
@@ -279,8 +270,7 @@ Public Class frmEventLog
             frmMain.com1.Read(resp, 0, 2)
 
         Catch ex As Exception
-            result = False
-            Return result
+            Return False
         End Try
 
         event_table.Columns.Add("Sr. No.")
@@ -355,11 +345,9 @@ Public Class frmEventLog
             DataGridView1.Location = New Point(Me.Width / 2 - DataGridView1.Width / 2, DataGridView1.Location.Y)
 
         Catch ex As Exception
-            result = False
-            Return result
+            Return False
         End Try
-        result = True
-        Return result
+        Return True
     End Function
 
     Private Sub btnSaveLog_Click(sender As Object, e As EventArgs) Handles btnSaveLog.Click
