@@ -14,13 +14,13 @@ Partial Module M_GC1211_R5_1212_R3vb
     ''' </summary>
     Public Function ReadFromFile_GC1212_GC1211() As Boolean
         Try
-            ' myString2 receives the sender ID and myString3 is reused for each of the digit
+            ' EngineId receives the engine ID and myString3 is reused for each of the digit
             ' fields and each label, so each use overwrites the one before.
-            Dim myString2_1212_1211 As String
+            Dim EngineId As String
             Dim myString3_1212_1211 As String
-            Dim myLength_1212_1211 As Integer
+            Dim start_index As Integer
             'write to the configuration array the comments
-            myString2_1212_1211 = "ABC123DE4567"
+            EngineId = "ABC123DE4567"
             myString3_1212_1211 = "0000000000"
 
             ' The rows are addressed by fixed position throughout this function, so the table must
@@ -260,12 +260,12 @@ Partial Module M_GC1211_R5_1212_R3vb
             ParameterArray_GC1211_R5_GC1212_R3(269, 0) = Convert.ToUInt16(frmMain.DataSet_string.Tables(0).Rows(284)(3) * ParameterArray_GC1211_R5_GC1212_R3(269, 5)) 'CONVERT
             ParameterArray_GC1211_R5_GC1212_R3(270, 0) = Convert.ToUInt16(frmMain.DataSet_string.Tables(0).Rows(285)(3) * ParameterArray_GC1211_R5_GC1212_R3(270, 5))
             'SENDERID
-            myString2_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(8)(3).ToString
-            ' The first 12 characters of the sender ID are stored as their UTF-16 codes in
+            EngineId = frmMain.DataSet_string.Tables(0).Rows(8)(3).ToString
+            ' The first 12 characters of the engine ID are stored as their UTF-16 codes in
             ' parameters 271 to 282. A shorter text makes ElementAt throw, and characters past the
             ' twelfth are ignored.
             For Fileindex_1212_1211 = 0 To 11 Step 1
-                ParameterArray_GC1211_R5_GC1212_R3(271 + Fileindex_1212_1211, 0) = AscW(myString2_1212_1211.ElementAt(Fileindex_1212_1211))
+                ParameterArray_GC1211_R5_GC1212_R3(271 + Fileindex_1212_1211, 0) = AscW(EngineId.ElementAt(Fileindex_1212_1211))
 
             Next
 
@@ -321,68 +321,68 @@ Partial Module M_GC1211_R5_1212_R3vb
             ' starts at 6. An empty label leaves the field as spaces. A label of 21 characters
             ' starts at 0 and makes Remove throw, and one of 22 or more gives a negative start,
             ' which also throws.
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
             ' Removing exactly as many spaces as the label is long before inserting it keeps every
             ' label at 20 characters.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(start_index, myString3_1212_1211)
 
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(36)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(start_index, myString3_1212_1211)
 
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(42)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(start_index, myString3_1212_1211)
 
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(48)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(start_index, myString3_1212_1211)
 
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(54)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(start_index, myString3_1212_1211)
 
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(61)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(start_index, myString3_1212_1211)
 
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(68)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(start_index, myString3_1212_1211)
 
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(75)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(start_index, myString3_1212_1211)
 
             ' Label 8 comes from row 7, which the main block skips between parameters 6 and 7.
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(7)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(start_index, myString3_1212_1211)
 
             ' Label 9 comes from row 145, just before the first units row.
             myString3_1212_1211 = frmMain.DataSet_string.Tables(0).Rows(145)(3).ToString
-            myLength_1212_1211 = CInt(myString3_1212_1211.Length / 2)
-            myLength_1212_1211 = 20 \ 2 - myLength_1212_1211
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(myLength_1212_1211, myString3_1212_1211.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(myLength_1212_1211, myString3_1212_1211)
+            start_index = CInt(myString3_1212_1211.Length / 2)
+            start_index = 20 \ 2 - start_index
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(start_index, myString3_1212_1211.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(start_index, myString3_1212_1211)
 
         Catch ex As Exception
             ' Any exception ends the read at the step that threw. Parameters and labels written

@@ -15,20 +15,20 @@ Partial Public Class MyFunctions
     ''' </summary>
     Friend Shared Function PrepareDatatable_1_6() As Boolean
         Try
-            Dim FirstSN As String
+            Dim EngineId As String
             Dim Temp As Char
-            Dim string_temp As String
+            Dim PhoneNumber As String
             Dim temp_char As Char
 
             ' Only the length of this template matters. The loop below overwrites all twelve
             ' characters, so none of these appear in the result. Remove throws if the template is
             ' shorter than twelve.
-            FirstSN = "ABC123DE4567"
+            EngineId = "ABC123DE4567"
             ' Ten-character template shared by the three loops below. Each loop rewrites all ten
             ' positions, so the string needs no reset between loops. A row keeps the string it was
             ' given, because Remove and Insert return new strings rather than changing the one
             ' already stored.
-            string_temp = "0000000000"
+            PhoneNumber = "0000000000"
 
             ' The name is set before any row is filled, so it applies even if a later row fails.
             frmMain.DataSet_string.Tables(0).TableName = "GC 1121"
@@ -46,45 +46,45 @@ Partial Public Class MyFunctions
             frmMain.DataSet_string.Tables(0).Rows(5).Item(3) = Convert.ToDouble(Parameter_array_1_6(5, 0) / Parameter_array_1_6(5, 5))
             frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = GetStringFromInteger(Parameter_array_1_6(6, 0), 22)
 
-            ' Indices 270 to 281 hold the twelve characters of the first serial number, one per
+            ' Indices 270 to 281 hold the twelve characters of the engine ID, one per
             ' position, as character codes. Remove followed by Insert at the same index replaces
             ' exactly one character, so the length stays twelve throughout.
             For i = 0 To 11
                 Temp = Convert.ToChar(Parameter_array_1_6(270 + i, 0))
-                FirstSN = FirstSN.Remove(i, 1)
-                FirstSN = FirstSN.Insert(i, Temp)
+                EngineId = EngineId.Remove(i, 1)
+                EngineId = EngineId.Insert(i, Temp)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = FirstSN
+            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = EngineId
 
-            ' Indices 282 to 291, 292 to 301 and 302 to 311 supply three ten-character serial
+            ' Indices 282 to 291, 292 to 301 and 302 to 311 supply three ten-character phone
             ' numbers for rows 9, 10 and 11.
             For i = 0 To 9
                 ' Assigning the text of the value to a Char keeps only its first character. Each
                 ' of these entries therefore has to be a single digit for one position to get one
                 ' digit. For example, a stored 7 becomes '7'.
                 temp_char = Convert.ToString(Parameter_array_1_6(282 + i, 0))
-                string_temp = string_temp.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Remove(i, 1)
 
-                string_temp = string_temp.Insert(i, temp_char)
+                PhoneNumber = PhoneNumber.Insert(i, temp_char)
 
             Next
-            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = string_temp
+            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = PhoneNumber
 
             For i = 0 To 9
                 temp_char = Convert.ToString(Parameter_array_1_6(292 + i, 0))
-                string_temp = string_temp.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Remove(i, 1)
 
-                string_temp = string_temp.Insert(i, temp_char)
+                PhoneNumber = PhoneNumber.Insert(i, temp_char)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = string_temp
+            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = PhoneNumber
 
             For i = 0 To 9
                 temp_char = Convert.ToString(Parameter_array_1_6(302 + i, 0))
-                string_temp = string_temp.Remove(i, 1)
+                PhoneNumber = PhoneNumber.Remove(i, 1)
 
-                string_temp = string_temp.Insert(i, temp_char)
+                PhoneNumber = PhoneNumber.Insert(i, temp_char)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = string_temp
+            frmMain.DataSet_string.Tables(0).Rows(11).Item(3) = PhoneNumber
 
             ' From here on, row and index no longer match. Rows 7 to 11 are filled elsewhere, so
             ' row = index + 5 until the next row that is filled elsewhere. The offset grows by one
