@@ -47,7 +47,7 @@ Public Class DevInfo
                 Me.Icon = New Icon(Path.Combine(myDefinitions.Directory, "AppIcon.ico"))
                 Me.Show()
             Else
-                MsgBox("Error in reading device information.", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question)
+                MsgBox("Error in reading device information.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 Close()
             End If
         Catch ex As Exception
@@ -373,7 +373,7 @@ Public Class DevInfo
                 dtDeviceInfo.Rows.Add("Product Id", If(ProductId.ToString <> "NA", deviceInfo.ProductSeries + ProductId + " (R" + deviceInfo.ProductRevision + "." + deviceInfo.ProductVersion + ")", "NA"))
                 dtDeviceInfo.Rows.Add("Serial No.", deviceInfo.SerialNumberPartD + "-" + deviceInfo.SerialNumberPartC + "-" + deviceInfo.SerialNumberPartB + "-" + deviceInfo.SerialNumberPartA)
 
-                dtDeviceInfo.Rows.Add("Bootloader revision", If((deviceInfo.BootloaderPLMId) <> "NA", "SM " + deviceInfo.BootloaderPLMId + " R" + deviceInfo.BootloaderRevision + "." + If(deviceInfo.BootloaderVersion <> "NA", deviceInfo.BootloaderVersion, "0"), "Bootloader Info Not Found"))
+                dtDeviceInfo.Rows.Add("Bootloader revision", If((deviceInfo.BootloaderRevision) <> "NA", "SM " + deviceInfo.BootloaderPLMId + " R" + deviceInfo.BootloaderRevision + "." + If(deviceInfo.BootloaderVersion <> "NA", deviceInfo.BootloaderVersion, "0"), "Bootloader Info Not Found"))
                 dtDeviceInfo.Rows.Add("Firmware revision", If(deviceInfo.FirmwareRevision <> "NA", "SM " + deviceInfo.FirmwarePLMId + " R" + deviceInfo.FirmwareRevision + "." + If(deviceInfo.FirmwareVersion <> "NA", deviceInfo.FirmwareVersion, "0"), "Firmware Info Not Found"))
 
                 dtDeviceInfo.Rows.Add("Firmware checksum", deviceInfo.FirmwareChecksum)
