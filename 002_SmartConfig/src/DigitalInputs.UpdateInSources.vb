@@ -290,7 +290,8 @@ Partial Public Class DigitalInputs
                 ' selection.
                 For j = 0 To cbDIxSource.Length - 1
                     If j <> i Then
-                        If cbDIxSource(j) Is Nothing Or _
+                        If cbDIxSource(j) Is Nothing OrElse _
+                            cbDIxSource(j).SelectedItem Is Nothing OrElse _
                             cbDIxSource(j).SelectedItem.ToString = Nothing Then
                             ' A blank selection on another input is reset to the first entry in
                             ' its list.
