@@ -99,7 +99,7 @@ Partial Public Class DigitalInputs
             Next
             ' Setting Handled keeps Enter from being typed into the box.
             e.Handled = True
-        ElseIf (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> Keys.Control & Keys.C) Then
+        ElseIf (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 3) Then
             ' Codes outside the allowed ranges are rejected: below 32, 33-47, 58-64, 91-96 and
             ' above 122. For example, '-' (45) and '_' (95) are refused, while space (32) passes
             ' even though the message names only letters and digits.
@@ -314,7 +314,7 @@ Partial Public Class DigitalInputs
   Handles udDI2IDelay.KeyPress, udDI2HDelay.KeyPress, udDI2GDelay.KeyPress, udDI2FDelay.KeyPress, udDIEDelay.KeyPress, udDIDDelay.KeyPress, udDICDelay.KeyPress, udDIBDelay.KeyPress, udDIADelay.KeyPress
 
         ' Enter (13) and backspace (8) always pass.
-        If (Asc(e.KeyChar) <> 13) AndAlso ((Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> Keys.Control & Keys.C)) Then
+        If (Asc(e.KeyChar) <> 13) AndAlso ((Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 3)) Then
             ' Only digits 48-57 are kept, so a minus sign or decimal point cannot be typed.
             If (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
                 ' Other keys are dropped silently, unlike the name boxes, which show a message.
