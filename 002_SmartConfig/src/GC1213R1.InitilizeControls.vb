@@ -388,15 +388,15 @@ Partial Public Class GC1213R1
             M_Initilization_Controls.SetMinMaxValues(frmMains.trUVTrip, 0, 398)
 
             ' Mains return limits sit 2 above the undervoltage trip limits (0–398 against 2–400).
-            ' Overvoltage return limits sit 2 above the trip limits (100–798 against 102–800).
+            ' Overvoltage return limits sit 2 below the trip limits (100–798 against 102–800).
             M_Initilization_Controls.SetMinMaxValues(frmMains.udUVReturn, 2, 400)
             M_Initilization_Controls.SetMinMaxValues(frmMains.trUVReturn, 2, 400)
 
-            M_Initilization_Controls.SetMinMaxValues(frmMains.udOVReturn, 102, 800)
-            M_Initilization_Controls.SetMinMaxValues(frmMains.trOVReturn, 102, 800)
+            M_Initilization_Controls.SetMinMaxValues(frmMains.udOVReturn, 100, 798)
+            M_Initilization_Controls.SetMinMaxValues(frmMains.trOVReturn, 100, 798)
 
-            M_Initilization_Controls.SetMinMaxValues(frmMains.udOVTrip, 100, 798)
-            M_Initilization_Controls.SetMinMaxValues(frmMains.trOVTrip, 100, 798)
+            M_Initilization_Controls.SetMinMaxValues(frmMains.udOVTrip, 102, 800)
+            M_Initilization_Controls.SetMinMaxValues(frmMains.trOVTrip, 102, 800)
 
             M_Initilization_Controls.SetMainsFrequencyMonitoring()
             frmMains.mainsFrequencyScale = 1
