@@ -248,7 +248,7 @@ Partial Public Class InputSensorCalib
     ''' </summary>
     Private Sub ETx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbETx1.TextChanged, tbETx2.TextChanged, tbETx3.TextChanged, tbETx4.TextChanged, tbETx5.TextChanged, tbETx6.TextChanged, tbETx7.TextChanged, tbETx8.TextChanged, tbETx9.TextChanged, tbETx10.TextChanged
 
-        Dim Val_range As UInt16
+        Dim Val_range As Double
         Dim Index As UInt16
 
         ' Until f_InputSensorCalib_init_complete is True, text changes raise no range messages, so
