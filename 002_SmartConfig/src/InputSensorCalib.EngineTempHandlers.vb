@@ -60,7 +60,7 @@ Partial Public Class InputSensorCalib
                 ElseIf frmMain.Parameter_set = "GC1203_R3" Or frmMain.Parameter_set = "GC1204_R1" Then
                     If CType(sender, TextBox).TextLength > 0 AndAlso (temp < 25 Or temp > 300) Then
                         MsgBox("Value out of range." + vbNewLine + "Valid range : 25 to 300 °C.", MsgBoxStyle.Exclamation)
-                        tbETy(i).Text = 20
+                        tbETy(i).Text = 25
                         tbETy(i).Focus()
                     End If
                 Else
@@ -97,6 +97,7 @@ Partial Public Class InputSensorCalib
                                 Exit While
                             Case MsgBoxResult.No
                                 cal_name = InputBox("Please enter name for new calibration.", MsgBoxStyle.Information)
+                                If String.IsNullOrEmpty(cal_name) Then Exit Sub
                                 i = -1
                         End Select
                     End If
@@ -246,9 +247,9 @@ Partial Public Class InputSensorCalib
             Else
                 tbShlty1.Focus()
             End If
-            If frmMain.dsET.Tables.Item(cbETSensors.SelectedItem.ToString).Rows(0).Item(i).ToString.ToLower.Equals(tbShltx(i).Text) = False Then
-                btETSave.Enabled = True
-                cbETSensors.Text = "User Defined"
+            If cbShltSensors.SelectedItem IsNot Nothing AndAlso frmMain.dsShlt.Tables.Item(cbShltSensors.SelectedItem.ToString).Rows(0).Item(i).ToString.ToLower.Equals(tbShltx(i).Text) = False Then
+                btnShltSave.Enabled = True
+                cbShltSensors.Text = "User Defined"
             End If
             e.Handled = True
         Else
@@ -276,9 +277,9 @@ Partial Public Class InputSensorCalib
             If i < 9 Then
                 tbShlty(i + 1).Focus()
             End If
-            If frmMain.dsET.Tables.Item(cbETSensors.SelectedItem.ToString).Rows(1).Item(i).ToString.ToLower.Equals(tbShlty(i).Text) = False Then
-                btETSave.Enabled = True
-                cbETSensors.Text = "User Defined"
+            If cbShltSensors.SelectedItem IsNot Nothing AndAlso frmMain.dsShlt.Tables.Item(cbShltSensors.SelectedItem.ToString).Rows(1).Item(i).ToString.ToLower.Equals(tbShlty(i).Text) = False Then
+                btnShltSave.Enabled = True
+                cbShltSensors.Text = "User Defined"
             End If
             e.Handled = True
         Else
@@ -301,45 +302,45 @@ Partial Public Class InputSensorCalib
                 Exit For
             End If
         Next
-        ' An empty box parses as 0 and passes. CUShort rounds, so "1000.4" becomes 1000 and
+        ' An empty box parses as 0 and passes. The value is rounded, so "1000.4" becomes 1000 and
         ' passes.
-        If CUShort(Val(CType(sender, TextBox).Text)) > 1000 Then
+        If Math.Round(Val(CType(sender, TextBox).Text)) < 0 Or Math.Round(Val(CType(sender, TextBox).Text)) > 1000 Then
             MsgBox("Value out of range." + vbNewLine + "Valid range : 0 - 1000 ohm.", MsgBoxStyle.Exclamation)
             tbShltx(i).Text = String.Empty
             tbShltx(i).Focus()
         Else
             frmMain.f_save_changes = True
-            If frmMain.dsET.Tables.Item(cbETSensors.SelectedItem.ToString).Rows(0).Item(i).ToString.ToLower.Equals(tbShltx(i).Text) = False Then
-                btETSave.Enabled = True
-                cbETSensors.Text = "User Defined"
+            If cbShltSensors.SelectedItem IsNot Nothing AndAlso frmMain.dsShlt.Tables.Item(cbShltSensors.SelectedItem.ToString).Rows(0).Item(i).ToString.ToLower.Equals(tbShltx(i).Text) = False Then
+                btnShltSave.Enabled = True
+                cbShltSensors.Text = "User Defined"
             End If
         End If
     End Sub
 
     Private Sub Shelty_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles tbShlty9.Leave, tbShlty8.Leave, tbShlty7.Leave, tbShlty6.Leave, tbShlty5.Leave, tbShlty4.Leave, tbShlty3.Leave, tbShlty2.Leave, tbShlty10.Leave, tbShlty1.Leave
         Dim i As UInt16
-        Dim j As UInt16
+        Dim j As Double
         For k As Integer = 0 To tbShlty.GetUpperBound(0)
             If sender Is tbShlty(k) Then
                 i = CUShort(k)
                 Exit For
             End If
         Next
-        ' CUShort rounds half to even: 60.5 becomes 60 and passes, while 60.6 becomes 61 and
+        ' Math.Round rounds half to even: 60.5 becomes 60 and passes, while 60.6 becomes 61 and
         ' fails.
-        j = CUShort(Val(CType(sender, TextBox).Text))
+        j = Math.Round(Val(CType(sender, TextBox).Text))
         ' An empty box skips the check and leaves f_save_changes unchanged.
         If CType(sender, TextBox).TextLength > 0 Then
-            ' j is unsigned, so only the upper bound can fail here.
+            ' Both the lower and the upper bound are checked here.
             If j < 0 Or j > 60 Then
                 MsgBox("Value out of range." + vbNewLine + "Valid range : 0 - 60 deg. Cel.", MsgBoxStyle.Exclamation)
                 tbShlty(i).Text = String.Empty
                 tbShlty(i).Focus()
             Else
                 frmMain.f_save_changes = True
-                If frmMain.dsET.Tables.Item(cbETSensors.SelectedItem.ToString).Rows(1).Item(i).ToString.ToLower.Equals(tbShlty(i).Text) = False Then
-                    btETSave.Enabled = True
-                    cbETSensors.Text = "User Defined"
+                If cbShltSensors.SelectedItem IsNot Nothing AndAlso frmMain.dsShlt.Tables.Item(cbShltSensors.SelectedItem.ToString).Rows(1).Item(i).ToString.ToLower.Equals(tbShlty(i).Text) = False Then
+                    btnShltSave.Enabled = True
+                    cbShltSensors.Text = "User Defined"
                 End If
             End If
         End If
