@@ -255,7 +255,7 @@ Partial Public Class InputSensorCalib
                     Exit For
                 End If
             Next k
-            j = Val(DirectCast(sender, TextBox).Text)
+            j = Math.Min(Val(DirectCast(sender, TextBox).Text), UInt16.MaxValue)
             ' An empty cell is let through here so the user can clear and retype. FLSx_Leave
             ' rejects it when focus leaves.
             If tbFLSx(i).Text <> String.Empty Then
@@ -272,7 +272,7 @@ Partial Public Class InputSensorCalib
                         tbFLSx(i).Focus()
                     End If
                 ElseIf (cbAnalogFLSSource.SelectedItem.ToString.ToLower.Equals("Fuel Level Sensor".ToLower) And frmMain.Parameter_set = "GC1211_R7") Or (cbAnalogFLSSource.SelectedItem.ToString.ToLower.Equals("Fuel Level Sensor".ToLower) And frmMain.Parameter_set = "GC1211_R8") Then
-                    If (j < 10 Or j > 1000) Or tbFLSx(i).Text = String.Empty Then
+                    If (j > 1000) Or tbFLSx(i).Text = String.Empty Then
                         MsgBox("Value out of range." + vbNewLine & "Valid range : 10 - 1000 ohm", MsgBoxStyle.Exclamation, )
                         ' 10 is the lowest valid value here, so the TextChanged raised by this
                         ' reset passes quietly.
@@ -333,6 +333,7 @@ Partial Public Class InputSensorCalib
                             Exit While
                         ElseIf userChoice = MsgBoxResult.No Then
                             SensorName = InputBox("Please enter name for new calibration.", 48)
+                            If String.IsNullOrEmpty(SensorName) Then Exit Sub
                             ' After No, the scan restarts at table 0 (i becomes 0 after the
                             ' increment), so the new name is checked against every table.
                             i = -1
