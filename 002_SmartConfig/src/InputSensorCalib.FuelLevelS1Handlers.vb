@@ -174,10 +174,10 @@ Partial Public Class InputSensorCalib
             pShelterTemperatureConfig.BringToFront()
             pS1AuxiliarySensor.Visible = False
             lbltbS1yUnit.Text = "Temperature (°C)"
+            flagS1SheltUsed = True
         End If
         ' This runs for every selection, including text that matches no branch.
         InputSensorCalibSaveChanges()
-        flagS1SheltUsed = True
 
     End Sub
 
@@ -202,7 +202,7 @@ Partial Public Class InputSensorCalib
             Return
         End If
 
-        If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = (Keys.Control & Keys.C))) Then
+        If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = 3)) Then
             ' Escape or space empties the whole box instead of being typed.
             If Asc(e.KeyChar) = 27 Or Asc(e.KeyChar) = 32 Then
                 e.Handled = True
@@ -246,11 +246,11 @@ Partial Public Class InputSensorCalib
                 Return
             End If
             If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = 127)) Then
-                ' A minus sign gets past every check below in both cases, so it is accepted at any
-                ' position.
+                ' A minus sign gets past every check below, but it is accepted only as the first
+                ' character.
                 If (Asc(e.KeyChar) = 45) Then 'Check if negative, if so
                     If e.KeyChar = "-"c AndAlso TryCast(sender, TextBox).Text.Length > 0 Then
-                        e.Handled = False
+                        e.Handled = True
                         Return
                     End If
                 ElseIf ((frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3") And cbS1SensorSelection.SelectedItem.ToString().ToLower().Equals("S1 Sensor".ToLower())) Then
@@ -383,8 +383,8 @@ Partial Public Class InputSensorCalib
         End If
 
         If cbS1SensorSelection.SelectedItem.ToString().ToLower().Equals("S1 Sensor".ToLower()) Then
-            ' S1 Sensor values are checked only against the upper bound of 1000.
-            If value > 1000 Or tbS1y(x).Text = String.Empty Then
+            ' S1 Sensor values are checked against the range 0 to 1000.
+            If value < 0 Or value > 1000 Or tbS1y(x).Text = String.Empty Then
                 MsgBox("Value out of range." & vbNewLine & "Valid range : 0 - 1000", MsgBoxStyle.Exclamation)
                 tbS1y(x).Text = 0
                 tbS1y(x).Focus()
@@ -406,7 +406,7 @@ Partial Public Class InputSensorCalib
                     frmMain.f_save_changes = True
                 End If
             Else
-                If value < -25 Or value > 300 Then
+                If value < -25 Or value > 300 Or tbS1y(x).Text = String.Empty Then
                     MsgBox("Value out of range." & vbNewLine & "Valid range : -25 to 300 °C", MsgBoxStyle.Exclamation)
                     tbS1y(x).Text = 0
                     tbS1y(x).Focus()
