@@ -458,7 +458,7 @@ Partial Public Class InputSensorCalib
     Private Sub tbS2x_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbS2x1.TextChanged, tbS2x2.TextChanged, tbS2x3.TextChanged, tbS2x4.TextChanged, tbS2x5.TextChanged, tbS2x6.TextChanged, tbS2x7.TextChanged, tbS2x8.TextChanged, tbS2x9.TextChanged, tbS2x10.TextChanged
         Dim i As Integer
         Dim k As UShort 'index array tbCalSens
-        Dim value As UInt16
+        Dim value As Double
 
         If f_InputSensorCalib_init_complete = True Then
             'Find the array location of the sender 
@@ -468,7 +468,7 @@ Partial Public Class InputSensorCalib
 
             'Purpose :  1. Protect the program from the insertion of values lower than zero or higher than the defined value.
 
-            value = CUShort(Val(CType(sender, System.Windows.Forms.TextBox).Text))
+            value = Val(CType(sender, System.Windows.Forms.TextBox).Text)
             'just checking if the value is not empty else have error
             If Not tbS2x(k).Text = String.Empty Then
                 If (frmMain.Parameter_set = "GC2111_R5") Or (frmMain.Parameter_set = "GC2113_R1") Or (frmMain.Parameter_set = "GC2111_R6") Then
