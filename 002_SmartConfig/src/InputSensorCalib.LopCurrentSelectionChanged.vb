@@ -35,7 +35,7 @@ Partial Public Class InputSensorCalib
                 ' flag is then cleared. This keeps the list from holding duplicates. Added items
                 ' do not return to their old position, so fixed indexes into this list can shift.
                 flagLopAsCurrentUsed = False
-                If flagLopAsResistiveRemoved Then
+                If flagLopAsResistiveRemoved And Not (frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6") Then
                     cbAnalogLOPResSource.Items.Add("Lube Oil Pressure")
                     flagLopAsResistiveRemoved = False
                 End If
@@ -69,7 +69,7 @@ Partial Public Class InputSensorCalib
 
                 flagLopAsCurrentUsed = False
 
-                If flagLopAsResistiveRemoved Then
+                If flagLopAsResistiveRemoved And Not (frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6") Then
                     cbAnalogLOPResSource.Items.Add("Lube Oil Pressure")
                     flagLopAsResistiveRemoved = False
                 End If
