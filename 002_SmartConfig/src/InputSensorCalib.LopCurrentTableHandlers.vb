@@ -30,7 +30,7 @@ Partial Public Class InputSensorCalib
             End If
             e.Handled = True
         Else
-            If Not ((Asc(e.KeyChar) = 8S) Or (Asc(e.KeyChar) = (131072 & 67))) Then
+            If Not ((Asc(e.KeyChar) = 8S) Or (Asc(e.KeyChar) = 3S)) Then
                 If Asc(e.KeyChar) = 27S Or Asc(e.KeyChar) = 32S Then
                     e.Handled = True
                     CType(sender, System.Windows.Forms.TextBox).Clear()
@@ -164,8 +164,8 @@ Partial Public Class InputSensorCalib
         Else
             If number.Contains(",") Then
                 ' Val reads only a dot, for example Val("12,5") gives 12. So text with a comma is
-                ' parsed with the user's culture instead.
-                value = Double.Parse(CType(sender, System.Windows.Forms.TextBox).Text, frmMain.userCulture.NumberFormat)
+                ' parsed with the user's culture instead. Text that does not parse gives 0, as Val does.
+                Double.TryParse(CType(sender, System.Windows.Forms.TextBox).Text, System.Globalization.NumberStyles.Float Or System.Globalization.NumberStyles.AllowThousands, frmMain.userCulture.NumberFormat, value)
             Else
                 value = Val(CType(sender, System.Windows.Forms.TextBox).Text)
             End If
