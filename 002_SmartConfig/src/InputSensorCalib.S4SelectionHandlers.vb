@@ -251,7 +251,7 @@ Partial Public Class InputSensorCalib
 
 
         ElseIf Not (Asc(e.KeyChar) = Keys.Back Or _
-           Asc(e.KeyChar) = Keys.Control & Keys.C) Then
+           Asc(e.KeyChar) = 3) Then
             ' Escape or space discards the key and empties the whole cell.
             If (Asc(e.KeyChar) = Keys.Escape) Or (Asc(e.KeyChar) = 32) Then
                 e.Handled = True
