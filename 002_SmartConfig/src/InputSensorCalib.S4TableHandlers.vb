@@ -253,8 +253,8 @@ Partial Public Class InputSensorCalib
             If tbS4x(bb).Text = String.Empty Then
 
             Else
-                If cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("S3 Sensor".ToLower) Or cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("4-20mA Sensor".ToLower) _
-                    Or cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("S4 Sensor (4-20 mA LOP)".ToLower) Or cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("Lube Oil Pressure".ToLower) Then
+                If cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("S4 Sensor".ToLower) Or cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("4-20mA Sensor".ToLower) _
+                    Or cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("S4 Sensor (4-20 mA LOP)".ToLower) Or cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("LOP 4-20mA Sensor".ToLower) Then
 
                     If testval < 4 Or testval > 20 Or tbS4x(bb).Text = String.Empty Then
                         ' Only focus is kept here, with no message or reset. The Leave handler
