@@ -42,7 +42,7 @@ Partial Public Class InputSensorCalib
                    frmMain.Parameter_set = "GC1031_R6" Or frmMain.Parameter_set = "GC1200_R6" Or frmMain.Parameter_set = "GC500_R3" Or _
                    frmMain.Parameter_set = "GC1100_R6" Or frmMain.Parameter_set = "GC600_R1" Or frmMain.Parameter_set = "GC1031_R7" Or _
                     frmMain.Parameter_set = "SGC120_R2" Or frmMain.Parameter_set = "SGC110_R2" Or frmMain.Parameter_set = "SGC110_R3" Then
-                    If v > 10 Or tbS4y(index).Text = String.Empty Then
+                    If v < 0 Or v > 10 Or tbS4y(index).Text = String.Empty Then
                         MsgBox("Value out of range." & vbCrLf & "Valid range : 0 - 10.", MsgBoxStyle.Exclamation)
 
                         tbS4y(index).Text = ""
@@ -65,7 +65,7 @@ Partial Public Class InputSensorCalib
                     End If
 
                 ElseIf frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
-                    If v > 100 Or tbS4y(index).Text = String.Empty Then
+                    If v < 0 Or v > 100 Or tbS4y(index).Text = String.Empty Then
                         MsgBox("Value out of range." & vbCrLf & "Valid range : 0 - 100 %", MsgBoxStyle.Exclamation)
                         ' Unlike the 0 - 10 branch, a rejected entry here is reset to "0" rather
                         ' than cleared.
