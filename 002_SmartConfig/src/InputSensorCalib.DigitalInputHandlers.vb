@@ -141,7 +141,7 @@ Partial Public Class InputSensorCalib
         ' The Keys values are used as character codes: D0 to D9 are 48 to 57, A to Z are 65 to 90,
         ' and 97 to 122 are a to z. Besides backspace, only space, digits and letters get through;
         ' for example, '-' (45) is rejected.
-        If Not (Asc(e.KeyChar) = Keys.Back Or Asc(e.KeyChar) = Keys.Control & Keys.C) Then
+        If Not (Asc(e.KeyChar) = Keys.Back Or Asc(e.KeyChar) = 3) Then
             If (Asc(e.KeyChar) < Keys.Space) Or _
                 (Asc(e.KeyChar) > Keys.Space And Asc(e.KeyChar) < Keys.D0) Or _
                 (Asc(e.KeyChar) > Keys.D9 And Asc(e.KeyChar) < Keys.A) Or _
@@ -271,7 +271,7 @@ Partial Public Class InputSensorCalib
         ' Enter is let through so the NumericUpDown can commit the typed value.
         If Not Asc(e.KeyChar) = Keys.Enter Then
 
-            If Not (Asc(e.KeyChar) = Keys.Back Or Asc(e.KeyChar) = Keys.Control & Keys.C) Then
+            If Not (Asc(e.KeyChar) = Keys.Back Or Asc(e.KeyChar) = 3) Then
                 If (Asc(e.KeyChar) < Keys.D0) Or (Asc(e.KeyChar) > Keys.D9) Then
                     e.KeyChar = ChrW(0)
                     Exit Sub
