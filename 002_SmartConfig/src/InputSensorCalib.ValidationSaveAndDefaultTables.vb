@@ -26,7 +26,7 @@ Partial Public Class InputSensorCalib
 
         '-----------------THIS IS TO CHECK THE VALIDATION OF ET TABLE FOR X AXIS---------------------
         For i As Integer = 0 To tbETx.GetUpperBound(0)
-            tcx = Convert.ToInt16(tbETx(i).Text)
+            tcx = Val(tbETx(i).Text)
             If frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC120_R2" Or frmMain.Parameter_set = "SGC110_R2" Or frmMain.Parameter_set = "SGC110_R3" Or frmMain.Parameter_set = "SGC120_R3" Or frmMain.Parameter_set = "SGC421_R3" Then
                 If tcx < 0 Or tcx > 5000 Or tbETx(i).Text = String.Empty Then
                     MsgBox("Value out of range. Restore with default value 0." & Chr(13) & Chr(10) & "Valid range : 0 - 5000 ohm.", MsgBoxStyle.Exclamation)
@@ -115,7 +115,7 @@ Partial Public Class InputSensorCalib
                     tcx = Double.Parse(tbLOPCurrx(i).Text, frmMain.userCulture.NumberFormat)
                 Else
                     If cbLOPCurrSelectn.SelectedItem.ToString.ToLower.Equals("Lube Oil Pressure".ToLower) Or cbLOPCurrSelectn.SelectedItem.ToString.ToLower.Equals("4-20mA Sensor".ToLower) Then
-                        tcx = Convert.ToInt16(tbLOPCurrx(i).Text)
+                        tcx = Val(tbLOPCurrx(i).Text)
                     Else
                         tcx = Convert.ToDouble(tbLOPCurrx(i).Text)
                     End If
@@ -150,7 +150,7 @@ Partial Public Class InputSensorCalib
                 tbS4x(i).Text = 0
             ElseIf strg.Contains(",") Then
                 tcx = Double.Parse(tbS4x(i).Text, frmMain.userCulture.NumberFormat)
-            Else
+            ElseIf strg <> String.Empty Then
                 ' On SGC120 sets, S4 X values without "," are parsed as 16-bit integers.
                 If frmMain.Parameter_set = "SGC120_R2" Or frmMain.Parameter_set = "SGC120_R3" Then
                     tcx = Convert.ToInt16(tbS4x(i).Text)
@@ -166,7 +166,8 @@ Partial Public Class InputSensorCalib
                         tbS4x(i).Text = 4
                     End If
                 End If
-            ElseIf frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Then
+            End If
+            If frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Then
                 If cbS4SensorSelection.SelectedItem.ToString.ToLower.Equals("0-5V Sensor".ToLower) Then
                     If tcx < 0 Or tcx > 5 Or tbS4x(i).Text = String.Empty Then
                         MsgBox("Value out of range. Restore with default value 0." & Chr(13) & Chr(10) & "Valid range : 0 - 5 V.", MsgBoxStyle.Exclamation)
@@ -185,7 +186,7 @@ Partial Public Class InputSensorCalib
                     tbS4y(i).Text = 0
                 ElseIf strg.Contains(",") Then
                     tcx = Double.Parse(tbS4y(i).Text, frmMain.userCulture.NumberFormat)
-                Else
+                ElseIf strg <> String.Empty Then
                     tcx = Convert.ToDouble(tbS4y(i).Text)
                 End If
                 ' The 0 to 10 bar Y range is enforced only for SGC120_R3 with the 4-20 mA LOP
