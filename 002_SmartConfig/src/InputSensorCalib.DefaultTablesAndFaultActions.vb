@@ -359,13 +359,13 @@ Partial Public Class InputSensorCalib
 
         Dim i As Integer
 
-        Dim Cnt3 As Integer = 0
+        Dim Cnt3 As Double = 0
         Dim Cnt4 As Integer = 10
         For i = 0 To 9
             tbS4x(i).Text = Cnt3
             tbS4y(i).Text = Cnt4
 
-            Cnt3 = CInt(Cnt3 + 0.5)
+            Cnt3 += 0.5
             Cnt4 += 15
         Next
 
