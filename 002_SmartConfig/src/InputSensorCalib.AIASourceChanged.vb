@@ -132,6 +132,10 @@ Partial Public Class InputSensorCalib
                 frmEngine.chEngNewLOP.Checked = False
             End If
         ElseIf cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Lube Oil Pressure By J1939".ToLower) Then
+            pFuelPanel.Visible = False
+            pLOPDigInp.Visible = False
+            pLOPAna.Visible = False
+            cbLOPResistiveDISource.SelectedIndex = 0
             ' GC1111_R2 is not handled in the J1939 branch, so on that model its LOP entries stay
             ' in the list.
             If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
@@ -146,11 +150,31 @@ Partial Public Class InputSensorCalib
                 cbLOPCurrSelectn.Items.Remove("LOP 0-5V Sensor")
             End If
         ElseIf cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower) Then
-            ' The fuel level branch leaves pLOPDigInp and the LOP flags as they are. It only
-            ' changes the shared analog panel and its axis label.
+            ' The fuel level branch hides pLOPDigInp and adds back the LOP entries. It shows the
+            ' shared analog panel and changes its axis label.
             pLOPAna.Visible = True
             pFuelPanel.Visible = True
+            pLOPDigInp.Visible = False
+            cbLOPResistiveDISource.SelectedIndex = 0
             Label12.Text = "Fuel Level %"
+            If frmMain.Parameter_set = "20" Or frmMain.Parameter_set = "88" Or frmMain.Parameter_set = "GC2X_R1" Or frmMain.Parameter_set = "GC2X_R2" Or frmMain.Parameter_set = "GC711_R2" Or frmMain.Parameter_set = "GC2111_R3" Or frmMain.Parameter_set = "GC2X_R3" Or frmMain.Parameter_set = "GC2111_R4" Or frmMain.Parameter_set = "GC1211_R6" Or frmMain.Parameter_set = "GC611_R2" Or frmMain.Parameter_set = "GC1111_R1" Or frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "GC2112_R40" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Then
+                flagLopAsResistiveUsed = False
+                If flagLopAsCurrentRemoved = True Then
+                    cbLOPCurrSelectn.Items.Add("Lube Oil Pressure")
+                    flagLopAsCurrentRemoved = False
+                End If
+            End If
+            If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
+                flagLopAsResistiveUsed = False
+                If flagLopAsCurrentRemoved = True Then
+                    cbLOPCurrSelectn.Items.Add("LOP 4-20mA Sensor")
+                    flagLopAsCurrentRemoved = False
+                End If
+                If flagLopAsvoltRemoved = True Then
+                    cbLOPCurrSelectn.Items.Add("LOP 0-5V Sensor")
+                    flagLopAsvoltRemoved = False
+                End If
+            End If
             If frmMain.Parameter_set = "GC1211_R7" Or frmMain.Parameter_set = "GC1211_R8" Then
                 If cbAnalogFLSSource.SelectedIndex > 1 Then
                     cbAnalogFLSSource.SelectedIndex = 0
