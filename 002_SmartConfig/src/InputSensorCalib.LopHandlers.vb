@@ -135,7 +135,7 @@ Partial Public Class InputSensorCalib
             e.Handled = True
 
         ElseIf Not (Asc(e.KeyChar) = 8 _
-            Or Asc(e.KeyChar) = Keys.Control & Keys.C) Then
+            Or Asc(e.KeyChar) = 3) Then
 
             ' Escape or space clears the whole box instead of being typed.
             If Asc(e.KeyChar) = 27 Or Asc(e.KeyChar) = 32 Then
@@ -331,18 +331,22 @@ Partial Public Class InputSensorCalib
         End If
 
         ' The y limit depends on the source: 0 to 100 % for Fuel Level, otherwise 0 to 10 bar.
-        ' This handler never sets the save flag.
+        ' The save flag is set only when the value is accepted.
         If cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower) Then
             If value < 0 Or value > 100 Or tbLOPy(idx).Text = String.Empty Then
                 MsgBox("Value out of range." + Chr(13) + Chr(10) + "Valid range : 0 - 100 %.", MsgBoxStyle.Exclamation)
                 tbLOPy(idx).Text = 0
                 tbLOPy(idx).Focus()
+            Else
+                frmMain.f_save_changes = True
             End If
         Else
             If value < 0 Or value > 10 Or tbLOPy(idx).Text = String.Empty Then
                 MsgBox("Value out of range." + Chr(13) + Chr(10) + "Valid range : 0 - 10 bar.", MsgBoxStyle.Exclamation)
                 tbLOPy(idx).Text = 0
                 tbLOPy(idx).Focus()
+            Else
+                frmMain.f_save_changes = True
             End If
         End If
 
@@ -358,7 +362,7 @@ Partial Public Class InputSensorCalib
         ' not raise range messages.
         If f_InputSensorCalib_init_complete Then
             Dim idx As UInt16
-            Dim value As UInt16
+            Dim value As Double
 
             For i As Integer = 0 To tbLOPx.GetUpperBound(0)
                 If (sender Is tbLOPx(i)) Then
