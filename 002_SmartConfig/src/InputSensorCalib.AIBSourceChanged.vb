@@ -1,6 +1,8 @@
 Partial Public Class InputSensorCalib
     Inherits System.Windows.Forms.Form
 
+    Private mEngTempOrigLocation As Nullable(Of Drawing.Point)
+
     ''' <summary>
     ''' Shows the settings panel for the chosen analog temperature source and updates the dependent
     ''' controls on frmEngine for the current parameter set. It then saves, whichever branch ran.
@@ -140,6 +142,15 @@ Partial Public Class InputSensorCalib
                 frmEngine.chEngNewCoolTemp.Checked = False
             End If
             gbEngTemp.Visible = True
+            If mEngTempOrigLocation.HasValue Then
+                gbEngTemp.Location = mEngTempOrigLocation.Value
+                mEngTempOrigLocation = Nothing
+                lbTempAction.Visible = True
+                cbTempAction.Visible = True
+                udTempThres.Visible = True
+                lbTempThres.Visible = True
+                lblETThrUnit.Visible = True
+            End If
             gbSheltTmp.Visible = False
 
             ' Unlike the branches above, any preheat source here enables the temperature-based
@@ -199,9 +210,13 @@ Partial Public Class InputSensorCalib
             gbSheltTmp.Visible = True
         ElseIf cbAnalogHwtSource.SelectedItem.ToString.ToLower.Equals("Ambient Temperature Sensor".ToLower()) Then
             pETAna.Visible = True
+            pETDigIn.Visible = False
             gbEngTemp.Visible = True
             ' Only this branch moves gbEngTemp and hides its action and threshold controls. The
             ' ambient sensor reuses the group without an alarm action.
+            If Not mEngTempOrigLocation.HasValue Then
+                mEngTempOrigLocation = gbEngTemp.Location
+            End If
             gbEngTemp.Location = New Drawing.Point(0, 50)
             pHwtShtWar.Visible = False
             gbSheltTmp.Visible = False
