@@ -304,21 +304,21 @@ Partial Module M_1100_R4
             'Under voltage
             'shutdown
             frmGenerator.chUVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(186).Item(3)
-            ' Generator voltage rows are not in screen order. UV shutdown uses rows 186 and 187,
-            ' the UV warning enable comes from row 190 with its threshold from 189, and the OV
-            ' shutdown enable comes from row 188 with its threshold from 191. Check this mapping
+            ' Generator voltage rows follow screen order. UV shutdown uses rows 186 and 187,
+            ' the UV warning enable comes from row 188 with its threshold from 189, and the OV
+            ' shutdown enable comes from row 190 with its threshold from 191. Check this mapping
             ' against the saved layout before moving any row.
             frmGenerator.udUVShutTh.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(187).Item(3) / Parameter_array_1_84(187, 5))
             'warning 
-            frmGenerator.chUVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(190).Item(3)
+            frmGenerator.chUVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(188).Item(3)
             ' This threshold comes from row 189, while the enable on the line above comes from row
-            ' 190.
+            ' 188.
             frmGenerator.udUVWarTh.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(189).Item(3) / Parameter_array_1_84(189, 5))
             'Over voltage
             'shutdown
-            frmGenerator.chOVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(188).Item(3)
+            frmGenerator.chOVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(190).Item(3)
             ' This threshold comes from row 191, while the shutdown enable just above comes from
-            ' row 188.
+            ' row 190.
             frmGenerator.udOVShutTh.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(191).Item(3) / Parameter_array_1_84(191, 5))
             'warning 
             frmGenerator.chOVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(192).Item(3)
