@@ -295,7 +295,7 @@ Module M_EG1298_R1
             ' the other scaled reads.
             Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_ACT_SPEED, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(70).Item(3))
             Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_DIR, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(71).Item(3), 171)
-            Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_GOV_MODE, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(72).Item(3), 188)
+            Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_GOV_MODE, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(72).Item(3), 189)
             Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_SET_POINT_SELECTION, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(73).Item(3), 202)
             Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_CRANK_BOOST, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(74).Item(3) * Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_CRANK_BOOST, 5))
             Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_PERCENT_DROOP, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(75).Item(3) * Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_EGOV_PERCENT_DROOP, 5))
