@@ -48,7 +48,7 @@ Partial Module M_EG1299_R1
             Parameter_array_1_5(8 + 5 * i, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(11 + 6 * i)(3)), 166) 'protection
             Parameter_array_1_5(9 + 5 * i, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(12 + 6 * i)(3)), 153) 'protection
             Parameter_array_1_5(10 + 5 * i, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(13 + 6 * i)(3)), 55)  'protection
-            Parameter_array_1_5(11 + 5 * i, 0) = CInt(frmMain.DataSet_string.Tables(0).Rows(14 + 6 * i)(3) * Parameter_array_1_5(11 + 6 * i, 5))
+            Parameter_array_1_5(11 + 5 * i, 0) = CInt(frmMain.DataSet_string.Tables(0).Rows(14 + 6 * i)(3) * Parameter_array_1_5(11 + 5 * i, 5))
             'protection
         Next
 
