@@ -46,7 +46,7 @@ Partial Module M_EG1299__R2
             'Store the string into matrix now
             If (Inputs_String.Contains("#")) Then
 
-                frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = Inputs_String.Replace("#", " ")
+                Inputs_String = Inputs_String.Replace("#", " ")
 
             Else
 
@@ -247,9 +247,9 @@ Partial Module M_EG1299__R2
                 frmMain.DataSet_string.Tables(0).Rows(31 + b).Item(3) = Convert.ToDouble(Parameter_array_EG1299_R2(25 + b, 0) / Parameter_array_EG1299_R2(25 + b, 5))
             Next
 
-            ' Covers rows 37 to 129 with parameters 30 to 122. From row 37 onward the offset
+            ' Covers rows 37 to 130 with parameters 30 to 123. From row 37 onward the offset
             ' between row and parameter stays fixed at 7.
-            For b = 0 To 92
+            For b = 0 To 93
                 frmMain.DataSet_string.Tables(0).Rows(37 + b).Item(3) = Convert.ToDouble(Parameter_array_EG1299_R2(30 + b, 0) / Parameter_array_EG1299_R2(30 + b, 5))
             Next
         Catch ex As Exception
