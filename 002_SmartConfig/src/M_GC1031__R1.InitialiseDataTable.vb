@@ -328,7 +328,7 @@ Partial Module M_GC1031__R1
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Phase Reversal Action", "None")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Auto Load Transfer", "Disable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Voltage (volt)", "230")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "500")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "50")
             ' Each voltage and frequency warning shares its threshold with the matching shutdown:
             ' 180/260 volt and 45/55 Hz. Every warning is disabled and every shutdown enabled by
             ' default.
