@@ -212,7 +212,7 @@ Partial Module M_GC1031__R2
             ' text falls through to the branch below that writes fixed values.
             If InputSensorCalib.cbS4SensorSelection.SelectedItem = "S4 Sensor (4-20 mA LOP)" Then
                 For i = 0 To 9
-                    Parameter_array_GC1031_R2(155 + (2 * i), 0) = System.Convert.ToInt16(Double.Parse(InputSensorCalib.tbS4x(i).Text) * Parameter_array_GC1031_R2(156, 5))
+                    Parameter_array_GC1031_R2(155 + (2 * i), 0) = System.Convert.ToInt16(Double.Parse(InputSensorCalib.tbS4x(i).Text) * Parameter_array_GC1031_R2(155, 5))
                     Parameter_array_GC1031_R2(156 + (2 * i), 0) = System.Convert.ToInt16(Double.Parse(InputSensorCalib.tbS4y(i).Text) * Parameter_array_GC1031_R2(156, 5))
                 Next i
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "0-5V Sensor" Then
