@@ -395,7 +395,7 @@ Partial Module M_GC1031__R2
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Auto Load Transfer", "Disable")  ' 01    '10
 
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Voltage (volt)", "230") '01
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "500")  '02
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "50")  '02
 
             'Voltage'Table
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Voltage Monitoring", "UV Shutdown Enable", "Yes")    '9
