@@ -75,12 +75,12 @@ Partial Module M_GC1031__R3
             frmMain.DataSet_string.Tables(0).Rows(18).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R3(17, 0)) / 100 'Stop service 5                            
             frmMain.DataSet_string.Tables(0).Rows(19).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R3(18, 0), 151) 'System type
             frmMain.DataSet_string.Tables(0).Rows(20).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R3(19, 0), 151) 'Source start condition
-            frmMain.DataSet_string.Tables(0).Rows(21).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R3(19, 0), 209) 'Mains lost delay
+            frmMain.DataSet_string.Tables(0).Rows(21).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R3(20, 0), 209) 'Mains lost delay
             ' Stored unscaled. Column 5 is not applied, so the raw value is what the grid shows.
             frmMain.DataSet_string.Tables(0).Rows(22).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R3(21, 0)) 'Mains dead hysteresis
             ' The fixed divisor of 100 applies here too. For example, a raw 500 shows as 5.
             frmMain.DataSet_string.Tables(0).Rows(23).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R3(22, 0)) / 100 'Mains dead hysteresis percentage
-            frmMain.DataSet_string.Tables(0).Rows(24).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R3(19, 0), 210) 'Live bus voltage
+            frmMain.DataSet_string.Tables(0).Rows(24).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R3(23, 0), 210) 'Live bus voltage
             frmMain.DataSet_string.Tables(0).Rows(25).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R3(24, 0)) 'Live bus hysteresis
             ' Fixed divisor of 100. For example, a raw 75 shows as 0.75.
             frmMain.DataSet_string.Tables(0).Rows(26).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R3(25, 0)) / 100 'Live bus hysteresis percentage
