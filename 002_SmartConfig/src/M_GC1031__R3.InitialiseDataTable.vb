@@ -75,7 +75,7 @@ Partial Module M_GC1031__R3
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 1 Start Time", "1200")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Month", "January")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Day", "1")
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event  Start Time", "1200")
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Start Time", "1200")
             End If
             'Inputs
 
@@ -341,7 +341,7 @@ Partial Module M_GC1031__R3
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Auto Load Transfer", "Disable")
 
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Voltage (volt)", "230")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "500")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "50")
 
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Voltage Monitoring", "UV Shutdown Enable", "Yes")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "UV Shutdown Threshold (volt)", "180")
