@@ -326,7 +326,7 @@ Partial Module M_GC1031__R3
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Phase Reversal Action", "None")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Auto Load Transfer", "Disable")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Voltage (volt)", "230")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "500")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "50")
 
             ' Shutdown and warning thresholds share the same defaults: 180 V under and 260 V over.
             ' That is 50 V below and 30 V above the 230 V nominal. By default only the shutdowns
