@@ -47,12 +47,12 @@ Partial Module M_GC1031__R4
             ' 49.99.
             frmMain.DataSet_string.Tables(0).Rows(17).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R4(16, 0)) / 100 'Frequency setpoint 
             frmMain.DataSet_string.Tables(0).Rows(18).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R4(17, 0), 151) 'Power setpoint 1 units 
-            frmMain.DataSet_string.Tables(0).Rows(19).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R4(17, 0), 209) 'Power setpoint 1 hours 
+            frmMain.DataSet_string.Tables(0).Rows(19).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R4(18, 0), 209) 'Power setpoint 1 hours 
             ' The power setpoints show the raw value unscaled. The power-factor setpoints are
             ' divided by 100 after conversion, so raw 85 shows 0.85.
             frmMain.DataSet_string.Tables(0).Rows(20).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R4(19, 0)) 'Power setpoint 1 
             frmMain.DataSet_string.Tables(0).Rows(21).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R4(20, 0)) / 100 'Power factor setpoint 1 
-            frmMain.DataSet_string.Tables(0).Rows(22).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R4(17, 0), 210) 'Power setpoint 2 hours 
+            frmMain.DataSet_string.Tables(0).Rows(22).Item(3) = GetStringFromInteger(Parameter_array_GC1031_R4(21, 0), 210) 'Power setpoint 2 hours 
             frmMain.DataSet_string.Tables(0).Rows(23).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R4(22, 0)) 'Power setpoint 2 
             frmMain.DataSet_string.Tables(0).Rows(24).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R4(23, 0)) / 100 'Power factor setpoint 2 
             'Transformers
