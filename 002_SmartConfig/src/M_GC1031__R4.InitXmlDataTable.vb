@@ -58,7 +58,6 @@ Module M_GC1031__R4
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Weekly")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1200")
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Disable")
                 '========================================================================
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Auto Exercise", "Reserved", "Disable")
 
@@ -331,7 +330,7 @@ Module M_GC1031__R4
             ' The 230 V nominal lies between the 200 V minimum healthy voltage above and the 180 V
             ' and 260 V shutdown thresholds in Voltage Monitoring.
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Voltage (volt)", "230")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "500")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "50")
             '==============================================================================
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Voltage Monitoring", "UV Shutdown Enable", "Yes")
             ' The under-voltage shutdown at 180 V is 50 V below the 230 V nominal. The
