@@ -57,12 +57,12 @@ Partial Module M_GC1031__R5
             ' result is still a Double.
             frmMain.DataSet_string.Tables(0).Rows(17).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R5(16, 0)) / 100
             frmMain.DataSet_string.Tables(0).Rows(18).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC1031_R5(17, 0), 151)
-            frmMain.DataSet_string.Tables(0).Rows(19).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC1031_R5(17, 0), 209)
+            frmMain.DataSet_string.Tables(0).Rows(19).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC1031_R5(18, 0), 209)
             ' Rows 20 and 23 show the raw value as it is, while rows 21 and 24 divide by a fixed
             ' 100.
             frmMain.DataSet_string.Tables(0).Rows(20).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R5(19, 0))
             frmMain.DataSet_string.Tables(0).Rows(21).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R5(20, 0)) / 100
-            frmMain.DataSet_string.Tables(0).Rows(22).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC1031_R5(17, 0), 210)
+            frmMain.DataSet_string.Tables(0).Rows(22).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_GC1031_R5(21, 0), 210)
             frmMain.DataSet_string.Tables(0).Rows(23).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R5(22, 0))
             frmMain.DataSet_string.Tables(0).Rows(24).Item(3) = Convert.ToDouble(Parameter_array_GC1031_R5(23, 0)) / 100
 
