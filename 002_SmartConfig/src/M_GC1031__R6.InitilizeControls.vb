@@ -189,9 +189,8 @@ Partial Module M_GC1031__R6
             frmTimers.udDeepSleep.Maximum = 10
             frmTimers.trDeepSleep.Enabled = True
             frmTimers.trDeepSleep.Minimum = 1
-            ' The track bar's upper bound comes from NumberOfAuxiliaryStings1X, not from the 10
-            ' used for the up-down above.
-            frmTimers.trDeepSleep.Maximum = NumberOfAuxiliaryStings1X
+            ' The track bar's upper bound is the same 10 used for the up-down above.
+            frmTimers.trDeepSleep.Maximum = 10
             ' The default of 2 lies inside the 1 to 10 range.
             frmTimers.udDeepSleep.Text = "2"
 
@@ -227,7 +226,7 @@ Partial Module M_GC1031__R6
             frmGenerator.trLoadUnbalDelay.Enabled = True
 
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 
