@@ -341,7 +341,7 @@ Partial Module M_GC1031__R6
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Phase Reversal Action", "None")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Auto Load Transfer", "Disable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Voltage (volt)", "230")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "500")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "50")
 
             ' The shutdown thresholds bracket the 230 V nominal, 180 below and 260 above, and the
             ' 200 V healthy minimum lies between 180 and 230. Warning thresholds equal the
