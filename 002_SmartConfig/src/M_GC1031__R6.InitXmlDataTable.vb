@@ -324,7 +324,7 @@ Partial Module M_GC1031__R6
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Genset Phase Reversal Action", "None"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Auto Load Transfer", "Disable"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Genset Nominal Voltage (volt)", "230"})
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Genset Nominal Frequency (Hz)", "500"})
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Genset Nominal Frequency (Hz)", "50"})
             ' Around the 230 V nominal, the shutdown limits default to 180 V and 260 V. The
             ' warning rows reuse the same thresholds, with the warnings set to No.
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "Voltage Monitoring", "Under Voltage Shutdown Enable", "Yes"})
