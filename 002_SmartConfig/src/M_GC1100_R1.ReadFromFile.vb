@@ -96,7 +96,7 @@ Partial Module M_GC1100_R1
                 Parameter_array_1_8(24 + 5 * by, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(29 + 6 * by).Item(3), 166)
                 Parameter_array_1_8(25 + 5 * by, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(30 + 6 * by).Item(3), 157)
                 Parameter_array_1_8(26 + 5 * by, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(31 + 6 * by).Item(3), 55)
-                Parameter_array_1_8(27 + 5 * by, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(32 + 6 * by).Item(3) * Parameter_array_1_8(27 + 6 * by, 5)))
+                Parameter_array_1_8(27 + 5 * by, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(32 + 6 * by).Item(3) * Parameter_array_1_8(27 + 5 * by, 5)))
             Next
 
             '########### Alarm 2 ###########
