@@ -272,14 +272,14 @@ Partial Module M_GC1100_R1
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3 Phase")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Phase Reversal Detection ", "Disable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Phase Reversal Action", "None")
-            ' Each mains check has a trip value and a return value. In all four defaults the
-            ' return value is above the trip value: 150/180 V, 250/280 V, 20/30 Hz and 60/65 Hz.
+            ' Each mains check has a trip value and a return value. In three of the four defaults
+            ' the return value is above the trip value: 150/180 V, 20/30 Hz and 60/65 Hz; over-voltage trips at 280 V and returns at 250 V.
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Under Voltage Monitoring", "Monitoring Enable", "Enable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-voltage Trip (Volt)", "150")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-voltage Return (Volt)", "180")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Over-voltage Monitoring", "Monitoring Enable", "Enable")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "250")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "280")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "280")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "250")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Under Frequency Monitoring", "Monitoring Enable", "Enable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-frequency Trip (Hz)", "20")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-frequency Return (Hz)", "30")
