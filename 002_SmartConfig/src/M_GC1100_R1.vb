@@ -416,10 +416,11 @@ Partial Module M_GC1100_R1
         Catch ex As Exception
             ' Any exception from any step above shows this one message.
             MsgBox("Error in reading some files. Please reinstall the software.")
+            Return False
         End Try
 
-        ' Both the normal path and the Catch path reach this line, so the result is True either
-        ' way. A failure is signalled only by the message box.
+        ' Only the normal path reaches this line. The Catch path shows the message box and
+        ' returns False.
         Return True
     End Function
 End Module
