@@ -549,7 +549,7 @@ Partial Module M_GC1100_R6
             frmGenerator.udLoadUnbalDelay.Enabled = True
             frmGenerator.trLoadUnbalDelay.Enabled = True
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 
