@@ -98,7 +98,7 @@ Partial Module M_GC1200_R1
                 Parameter_array_1_2(24 + 5 * RelayIndex, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(29 + 6 * RelayIndex)(3), 166)      'event
                 Parameter_array_1_2(25 + 5 * RelayIndex, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(30 + 6 * RelayIndex)(3), 157)      'causes
                 Parameter_array_1_2(26 + 5 * RelayIndex, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(31 + 6 * RelayIndex)(3), 55)      'active 
-                Parameter_array_1_2(27 + 5 * RelayIndex, 0) = CDbl((frmMain.DataSet_string.Tables(0).Rows(32 + 6 * RelayIndex)(3)) * Parameter_array_1_2(27 + 6 * RelayIndex, 5))       'delay
+                Parameter_array_1_2(27 + 5 * RelayIndex, 0) = CDbl((frmMain.DataSet_string.Tables(0).Rows(32 + 6 * RelayIndex)(3)) * Parameter_array_1_2(27 + 5 * RelayIndex, 5))       'delay
 
             Next
 
