@@ -277,7 +277,7 @@ Partial Module M_GC1200_R3
                 'Engine Temperature Values
                 Parameter_array_1_23(63 + (2 * j), 1) = System.Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(j).Text))
                 'Engine Resistance Values
-                Parameter_array_1_23(64 + (2 * j), 1) = System.Convert.ToInt16(Double.Parse(InputSensorCalib.tbETy(j).Text) * Parameter_array_1_23(64, 5))
+                Parameter_array_1_23(64 + (2 * j), 1) = System.Convert.ToUInt16(Double.Parse(InputSensorCalib.tbETy(j).Text) * Parameter_array_1_23(64, 5))
                 'Fuel Level Values
                 Parameter_array_1_23(97 + (2 * j), 1) = System.Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx(j).Text))
                 'Fuel Resistance Values
