@@ -200,9 +200,9 @@ Partial Module M_GC1200_R6
                 ' fails the whole save.
                 frmMain.FileSavingDataSet.Tables(0).Rows(129 + 2 * j).Item(3) = CUShort(Integer.Parse(My.Forms.InputSensorCalib.tbLOPx(j).Text))
                 ' Commas are turned into dots before Double.Parse, so a value typed as "1,5" is
-                ' read with "." as the separator. Parsing still follows the current culture.
+                ' read with "." as the separator. Parsing uses the invariant culture.
                 frmMain.CommaConvDot = My.Forms.InputSensorCalib.tbLOPy(j).Text.Replace(",", ".")
-                frmMain.FileSavingDataSet.Tables(0).Rows(130 + 2 * j).Item(3) = CUShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1200_R6(130, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(130 + 2 * j).Item(3) = CUShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1200_R6(130, 5))
 
                 frmMain.FileSavingDataSet.Tables(0).Rows(63 + 2 * j).Item(3) = CUShort(Integer.Parse(My.Forms.InputSensorCalib.tbETx(j).Text))
                 ' The temperature y value is stored with 273 added, for example 25 becomes 298 and
@@ -216,10 +216,10 @@ Partial Module M_GC1200_R6
                 frmMain.CommaConvDot = My.Forms.InputSensorCalib.tbS4x(j).Text.Replace(",", ".")
                 ' Sensor 4 x and y points go through CShort, so they may be negative, unlike the
                 ' other curves.
-                frmMain.FileSavingDataSet.Tables(0).Rows(160 + 2 * j).Item(3) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1200_R6(160, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(160 + 2 * j).Item(3) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1200_R6(160, 5))
 
                 frmMain.CommaConvDot = My.Forms.InputSensorCalib.tbS4y(j).Text.Replace(",", ".")
-                frmMain.FileSavingDataSet.Tables(0).Rows(161 + 2 * j).Item(3) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1200_R6(161, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(161 + 2 * j).Item(3) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1200_R6(161, 5))
             Next
             'Outputs
             frmMain.FileSavingDataSet.Tables(0).Rows(180).Item(3) = MyFunctions.GetIntegerFromString(My.Forms.frmOutputs.cbDOASource.SelectedItem.ToString, 102)
