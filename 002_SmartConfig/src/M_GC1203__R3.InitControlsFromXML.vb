@@ -176,7 +176,7 @@ Partial Module M_GC1203__R3
             frmGenerator.chOFWar.CheckState = CType(frmMain.FileSavingDataSet.Tables(0).Rows(172).Item(3), CheckState)
             frmGenerator.udOFWarTh.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(173).Item(3) / ParameterArray_GC1203_R3(173, 5))
             frmGenerator.udCTPri.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(174).Item(3) / ParameterArray_GC1203_R3(174, 5))
-            frmGenerator.udFLRate.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(175).Item(3) / ParameterArray_GC1203_R3(177, 5))
+            frmGenerator.udFLRate.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(175).Item(3) / ParameterArray_GC1203_R3(175, 5))
             frmGenerator.cbOCAction.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(178).Item(3)
             frmGenerator.udOCTh.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(176).Item(3) / ParameterArray_GC1203_R3(176, 5))
             frmGenerator.udOCDelay.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(177).Item(3) / ParameterArray_GC1203_R3(177, 5))
