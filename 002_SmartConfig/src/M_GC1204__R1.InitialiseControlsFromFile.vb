@@ -129,7 +129,7 @@ Partial Module M_GC1204__R1
             '-------------------
 
             InputSensorCalib.cbLowAction.SelectedItem = GetStringFromInteger(ParameterArray_GC1204_R1(9, 0), 153)
-            InputSensorCalib.udLowThres.Value = CDec(ParameterArray_GC1204_R1(NumberOfAuxiliaryStings, 0) / ParameterArray_GC1204_R1(NumberOfAuxiliaryStings, 5))
+            InputSensorCalib.udLowThres.Value = CDec(ParameterArray_GC1204_R1(10, 0) / ParameterArray_GC1204_R1(10, 5))
             InputSensorCalib.chOilAlarm.CheckState = ParameterArray_GC1204_R1(11, 0)
             InputSensorCalib.cbTempAction.SelectedItem = GetStringFromInteger(ParameterArray_GC1204_R1(12, 0), 153)
             InputSensorCalib.udTempThres.Value = CDec(ParameterArray_GC1204_R1(13, 0) / ParameterArray_GC1204_R1(13, 5))
