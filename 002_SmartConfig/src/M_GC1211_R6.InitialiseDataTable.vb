@@ -73,7 +73,7 @@ Partial Module M_GC1211_R6
         ' At 2.0 bar this threshold falls on curve point 3 (48 ohm) of the resistive pressure
         ' curve below.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Threshold (bar)", "2.0") ' Numeric
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Open Circuit Alarm", "") ' List
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Low Oil Pressure Open Circuit Alarm", "Enable") ' List
         ' Ten resistance/pressure pairs, with resistance rising with pressure: 10 ohm reads 0 bar
         ' and 48 ohm reads 2 bar. Points 6 to 10 all repeat 96 ohm / 5 bar, so 5 bar is the top of
         ' the default curve.
