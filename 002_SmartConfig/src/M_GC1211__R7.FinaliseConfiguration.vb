@@ -206,9 +206,9 @@ Partial Module M_GC1211__R7
                 If (InputSensorCalib.cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower)) Then
                     ' With Fuel Level selected, the LOP text boxes become the fuel curve.
                     ParameterArray_GC1211_R7(123 + (2 * R), 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx(R).Text))
-                    ' This branch parses Y with Integer.Parse, so text with a decimal part throws
-                    ' and the function returns False.
-                    ParameterArray_GC1211_R7(124 + (2 * R), 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPy(R).Text) * ParameterArray_GC1211_R7(124, 5))
+                    ' This branch parses Y with Double.Parse, as the other branch does, so text
+                    ' with a decimal part is accepted.
+                    ParameterArray_GC1211_R7(124 + (2 * R), 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbLOPy(R).Text) * ParameterArray_GC1211_R7(124, 5))
                 Else
                     ParameterArray_GC1211_R7(123 + (2 * R), 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx(R).Text))
                     ParameterArray_GC1211_R7(124 + (2 * R), 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbFLSy(R).Text) * ParameterArray_GC1211_R7(124, 5))
