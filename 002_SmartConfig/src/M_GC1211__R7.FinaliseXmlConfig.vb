@@ -74,7 +74,7 @@ Partial Module M_GC1211__R7
 
             frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udTankWidth.Value * ParameterArray_GC1211_R7(26, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(27).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udTankLen1.Value * ParameterArray_GC1211_R7(27, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udTankHeight1.Value * ParameterArray_GC1211_R7(27, 5))
+            frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udTankHeight1.Value * ParameterArray_GC1211_R7(28, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udTankLen2.Value * ParameterArray_GC1211_R7(29, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(30).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udTankHeight2.Value * ParameterArray_GC1211_R7(30, 5))
             'S3 - LOP - ENGINE SWITCH 1
