@@ -71,12 +71,11 @@ Partial Module M_GC1211__R7
             '0851_AnalogAuxIn.AN2 Coolant Temp. Hard Failure Detection
             InputSensorCalib.chHwtCircuitFaultWarningAlarm.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3)
 
-            ' This test reads whatever cbAnalogLOPResSource shows before the load, because the
-            ' file's value for that combo (row 59) is only applied further down. When "Fuel Level"
-            ' is shown, rows 16 to 22 go to the AN3 fuel controls; otherwise they go to the fuel
-            ' sender controls. The set that is not chosen keeps its previous values. If the combo
-            ' has no selection, SelectedItem is Nothing, the ToString call throws and the whole
-            ' load returns False.
+            ' The file's value for cbAnalogLOPResSource (row 59) is applied here first, so this
+            ' test follows the file's source selection; it is applied again further down. When
+            ' "Fuel Level" is selected, rows 16 to 22 go to the AN3 fuel controls; otherwise they
+            ' go to the fuel sender controls. The set that is not chosen keeps its previous values.
+            InputSensorCalib.cbAnalogLOPResSource.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(59).Item(3)
             If InputSensorCalib.cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower) Then
                 '0852_AnalogAuxIn.AN2 Low Fuel Level Alarm
                 InputSensorCalib.chLFLAn3ShDn.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3)
