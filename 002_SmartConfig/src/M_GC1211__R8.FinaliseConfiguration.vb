@@ -187,7 +187,7 @@ Partial Module M_GC1211__R8
 
                 If InputSensorCalib.cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower) Then
                     ParameterArray_GC1211_R8(125 + 2 * pointNum, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx(pointNum).Text))
-                    ParameterArray_GC1211_R8(126 + 2 * pointNum, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPy(pointNum).Text) * ParameterArray_GC1211_R8(126, 5))
+                    ParameterArray_GC1211_R8(126 + 2 * pointNum, 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbLOPy(pointNum).Text) * ParameterArray_GC1211_R8(126, 5))
                 Else
                     ParameterArray_GC1211_R8(125 + 2 * pointNum, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx(pointNum).Text))
                     ParameterArray_GC1211_R8(126 + 2 * pointNum, 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbFLSy(pointNum).Text) * ParameterArray_GC1211_R8(126, 5))
