@@ -197,9 +197,9 @@ Partial Module M_GC1213_R1
             'ALARMS
             frmGenerator.chUVShut.CheckState = CType(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(166).Item(3)), System.Windows.Forms.CheckState)           'UV int shut alarm
             frmGenerator.udUVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(167).Item(3) / ParameterArrayGC1213_R1(167, 5)    'UV int shut th 
-            frmGenerator.chUVWar.CheckState = CType(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(170).Item(3)), System.Windows.Forms.CheckState)          'UV int War alarm
+            frmGenerator.chUVWar.CheckState = CType(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(168).Item(3)), System.Windows.Forms.CheckState)          'UV int War alarm
             frmGenerator.udUVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(169).Item(3) / ParameterArrayGC1213_R1(169, 5)      'UV int Warning th
-            frmGenerator.chOVShut.CheckState = CType(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(168).Item(3)), System.Windows.Forms.CheckState)         'OV int shut alarm
+            frmGenerator.chOVShut.CheckState = CType(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(170).Item(3)), System.Windows.Forms.CheckState)         'OV int shut alarm
             frmGenerator.udOVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(171).Item(3) / ParameterArrayGC1213_R1(171, 5)       'OV int shut th
             frmGenerator.chOVWar.CheckState = CType(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(172).Item(3)), System.Windows.Forms.CheckState)         'OV int War alarm
             frmGenerator.udOVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(173).Item(3) / ParameterArrayGC1213_R1(173, 5)      'OV int Warning th
