@@ -664,7 +664,7 @@ Partial Module M_GC2100_R1
 
             frmMain.DataSet_string.Tables(0).Rows(263).Item(3) = GetStringFromInteger(Parameter_array_2_0(245, 0), 55)
 
-            frmMain.DataSet_string.Tables(0).Rows(264).Item(3) = Convert.ToDouble(Parameter_array_2_0(246, 0) / Parameter_array_2_0(214, 5))
+            frmMain.DataSet_string.Tables(0).Rows(264).Item(3) = Convert.ToDouble(Parameter_array_2_0(246, 0) / Parameter_array_2_0(246, 5))
 
             frmMain.DataSet_string.Tables(0).Rows(265).Item(3) = GetStringFromInteger(Parameter_array_2_0(247, 0), 203)
 
@@ -833,11 +833,11 @@ Partial Module M_GC2100_R1
 
             frmMain.DataSet_string.Tables(0).Rows(300).Item(3) = GetStringFromInteger(Parameter_array_2_0(280, 0), 151)
 
-            frmMain.DataSet_string.Tables(0).Rows(301).Item(3) = Convert.ToDouble(Parameter_array_2_0(281, 0) / Parameter_array_2_0(249, 5))
+            frmMain.DataSet_string.Tables(0).Rows(301).Item(3) = Convert.ToDouble(Parameter_array_2_0(281, 0) / Parameter_array_2_0(281, 5))
 
             frmMain.DataSet_string.Tables(0).Rows(302).Item(3) = GetStringFromInteger(Parameter_array_2_0(282, 0), 151)
 
-            frmMain.DataSet_string.Tables(0).Rows(303).Item(3) = Convert.ToDouble(Parameter_array_2_0(283, 0) / Parameter_array_2_0(251, 5))
+            frmMain.DataSet_string.Tables(0).Rows(303).Item(3) = Convert.ToDouble(Parameter_array_2_0(283, 0) / Parameter_array_2_0(283, 5))
 
             frmMain.DataSet_string.Tables(0).Rows(304).Item(3) = GetStringFromInteger(Parameter_array_2_0(284, 0), 157)
 
