@@ -228,7 +228,7 @@ Partial Module M_GC2100_R1
             Parameter_array_2_0(216, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(232).Item(3), 151)
             Parameter_array_2_0(217, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(233).Item(3) * Parameter_array_2_0(217, 5)))
             Parameter_array_2_0(218, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(234).Item(3), 151)
-            Parameter_array_2_0(219, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(269).Item(3) * Parameter_array_2_0(251, 5)))
+            Parameter_array_2_0(219, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(235).Item(3) * Parameter_array_2_0(219, 5)))
             Parameter_array_2_0(220, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(236).Item(3), 157)
 
             '###############################################[11. Gen Volt]###############################################
@@ -252,12 +252,12 @@ Partial Module M_GC2100_R1
             '###############################################[12. Loss Excitation]###############################################
             'Texts
             Parameter_array_2_0(273, 1) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 74)
-            Parameter_array_2_0(274, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(259).Item(3), 51)
-            Parameter_array_2_0(275, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(261).Item(3), 166)
-            Parameter_array_2_0(276, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(262).Item(3), 157)
-            Parameter_array_2_0(277, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(263).Item(3), 55)
+            Parameter_array_2_0(274, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(293).Item(3), 51)
+            Parameter_array_2_0(275, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(295).Item(3), 166)
+            Parameter_array_2_0(276, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(296).Item(3), 157)
+            Parameter_array_2_0(277, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(297).Item(3), 55)
 
-            Parameter_array_2_0(278, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(264).Item(3) * Parameter_array_2_0(246, 5)))
+            Parameter_array_2_0(278, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(298).Item(3) * Parameter_array_2_0(278, 5)))
             Parameter_array_2_0(279, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(299).Item(3), 203)
             ' Column 0 of entry 273 is written only here. The zero sequence block below branches
             ' on it, so this line must stay above that block.
@@ -441,7 +441,7 @@ Partial Module M_GC2100_R1
             Parameter_array_2_0(334, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(355).Item(3) * Parameter_array_2_0(334, 5)))
             Parameter_array_2_0(335, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(356).Item(3) * Parameter_array_2_0(335, 5)))
             Parameter_array_2_0(336, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(357).Item(3) * Parameter_array_2_0(336, 5)))
-            Parameter_array_2_0(337, 1) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(358).Item(3) * Parameter_array_2_0(337, 5)))
+            Parameter_array_2_0(337, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(358).Item(3) * Parameter_array_2_0(337, 5)))
 
             '###############################################[Mains Decoupling ]###############################################
             'texts
