@@ -140,6 +140,7 @@ Partial Module M_GC2111_31__R1
 			frmMain.DataSet_string.Tables(0).Rows(115)(3) = MyFunctions.GetStringFromInteger(Parameter_array_2_1(103, 0), 151)
 			frmMain.DataSet_string.Tables(0).Rows(116)(3) = Convert.ToDouble(Parameter_array_2_1(104, 0) / Parameter_array_2_1(104, 5))
 			frmMain.DataSet_string.Tables(0).Rows(117)(3) = Convert.ToDouble(Parameter_array_2_1(105, 0) / Parameter_array_2_1(105, 5))
+			frmMain.DataSet_string.Tables(0).Rows(118)(3) = MyFunctions.GetStringFromInteger(Parameter_array_2_1(106, 0), 151)
 			' The same leading-text block again, with (68), its aux row at 141 and offset 12. Rows
 			' 119 to 138 in between are filled in the System Transformer part.
 			frmMain.DataSet_string.Tables(0).Rows(139)(3) = MyFunctions.GetStringFromInteger(Parameter_array_2_1(127, 0), 68)
