@@ -101,7 +101,7 @@ Partial Module M_GC2111_31__R1
             ' Selection. The same six digital-input rows follow, then its own monitoring rows.
             frmMain.DataSet_string.Tables(0).Rows.Add("Analog Inputs", "LOP / DIG J", "Sensor Selection", "Not Used")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Source", "Not Used")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary Input F")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary Input J")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
