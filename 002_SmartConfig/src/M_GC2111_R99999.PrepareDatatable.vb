@@ -348,7 +348,7 @@ Partial Module M_GC2111_R99999
             frmMain.DataSet_string.Tables(0).Rows(238).Item(3) = GetStringFromInteger(Parameter_array_2_299999(220, 0), 55)
             '--------- control behavior
             '--------- start limit
-            frmMain.DataSet_string.Tables(0).Rows(239).Item(3) = Convert.ToDouble(Parameter_array_2_299999(221, 0) / Parameter_array_2_299999(191, 5))
+            frmMain.DataSet_string.Tables(0).Rows(239).Item(3) = Convert.ToDouble(Parameter_array_2_299999(221, 0) / Parameter_array_2_299999(221, 5))
 
             '--------- VT Rated ***Primary (V)        '--------- VT Rated ***Secondary (V)
             frmMain.DataSet_string.Tables(0).Rows(149).Item(3) = Convert.ToDouble(Parameter_array_2_299999(136, 0) / Parameter_array_2_299999(136, 5))
