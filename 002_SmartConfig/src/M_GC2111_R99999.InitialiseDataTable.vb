@@ -116,7 +116,7 @@ Partial Module M_GC2111_R99999
             ' After Sensor Selection, the block repeats the same six rows a digital input block
             ' has, then adds the sensor-specific rows.
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Source", "Not Used")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary Input F")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Name", "Auxiliary Input J")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Polarity", "Close To Activate")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Action", "Shutdown")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Activation", "From Monitoring On")
