@@ -293,8 +293,8 @@ Partial Module M_GC2111__R2
             Dim Parameter As Integer
             ' The working copy in column 1 is refreshed only after every conversion above has
             ' succeeded. On failure, column 0 may already hold some new values while column 1
-            ' keeps the previous ones. This loop copies indices 0 to 360.
-            For Parameter = 0 To 360
+            ' keeps the previous ones. This loop copies indices 0 to 361.
+            For Parameter = 0 To 361
                 ParameterArray_GC2111_R2(Parameter, 1) = ParameterArray_GC2111_R2(Parameter, 0)
             Next
 
