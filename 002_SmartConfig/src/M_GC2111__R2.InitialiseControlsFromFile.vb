@@ -180,7 +180,7 @@ Partial Module M_GC2111__R2
             InputSensorCalib.cbS4SensorSelection.SelectedItem = GetStringFromInteger(ParameterArray_GC2111_R2(224, 0), 74) 'Analog S4 sensor selection
             InputSensorCalib.cbS4DigitalInputSource.SelectedItem = GetStringFromInteger(ParameterArray_GC2111_R2(225, 0), 26) 'S4analog sensor DI source
             InputSensorCalib.cbS4DigitalInputPolarity.SelectedItem = GetStringFromInteger(ParameterArray_GC2111_R2(226, 0), 166) 'S4 analog sensor DI polarity
-            InputSensorCalib.cbS4DigitalInputPolarity.SelectedItem = GetStringFromInteger(ParameterArray_GC2111_R2(227, 0), 159) 'S4 analog sensor DI action
+            InputSensorCalib.cbS4DigitalInputAction.SelectedItem = GetStringFromInteger(ParameterArray_GC2111_R2(227, 0), 159) 'S4 analog sensor DI action
             InputSensorCalib.cbS4DigitalInputActivation.SelectedItem = GetStringFromInteger(ParameterArray_GC2111_R2(228, 0), 55) 'S4 analog sensor DI activation
             InputSensorCalib.udS4DigitalInputDelay.Value = ParameterArray_GC2111_R2(229, 0) 'S4 analog sensor DI delay
 
