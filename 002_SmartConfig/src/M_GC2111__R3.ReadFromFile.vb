@@ -317,10 +317,10 @@ Partial Module M_GC2111__R3
             ParameterArray_GC2111_R3(390, 0) = Math.Round(frmMain.DataSet_string.Tables(0).Rows(408).Item(3) * ParameterArray_GC2111_R3(390, 5))
 
 
-            ' Column 1 becomes the reference copy of indices 0 to 389. It is taken only after
+            ' Column 1 becomes the reference copy of indices 0 to 390. It is taken only after
             ' every read above succeeded, so a failed read leaves the previous reference
             ' untouched.
-            For j = 0 To 389
+            For j = 0 To 390
                 ParameterArray_GC2111_R3(j, 1) = ParameterArray_GC2111_R3(j, 0) 'A copy of the parameters before opening the configurator initially
             Next
 
