@@ -305,8 +305,8 @@ Partial Module M_GC2111__R4
 
 
             'wrong par checking loop
-            For k = 0 To 390
-                ' Column 1 becomes a copy of column 0 for slots 0 through 390. It is taken only
+            For k = 0 To 391
+                ' Column 1 becomes a copy of column 0 for slots 0 through 391. It is taken only
                 ' after every read above succeeded, since any exception skips it. The copy also
                 ' covers slots this function does not write.
                 ParameterArray_GC2111_R4(k, 1) = ParameterArray_GC2111_R4(k, 0)
