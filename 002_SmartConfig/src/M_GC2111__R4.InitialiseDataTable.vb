@@ -534,8 +534,8 @@ Partial Module M_GC2111__R4
 
             ''+++++++++++++++++Over-voltage Monitoring++++++++++++++++++++++
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Over-voltage Monitoring", "Monitoring Enable", "Enable")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "250")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "280")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "280")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "250")
 
 
             ''+++++++++++++++++Under-frequency Monitoring++++++++++++++++++++++
