@@ -188,7 +188,7 @@ Partial Module M_GC2111__R4
             frmMain.FileSavingDataSet.Tables(0).Rows(193).Item(3) = Convert.ToUInt16(InputSensorCalib.cbDINPolarity.SelectedIndex)
             frmMain.FileSavingDataSet.Tables(0).Rows(194).Item(3) = Convert.ToUInt16(InputSensorCalib.cbDINAction.SelectedIndex)
             frmMain.FileSavingDataSet.Tables(0).Rows(195).Item(3) = Convert.ToUInt16(InputSensorCalib.cbDINActiv.SelectedIndex)
-            frmMain.FileSavingDataSet.Tables(0).Rows(196).Item(3) = Convert.ToUInt16(InputSensorCalib.udDINDelay.Value * ParameterArray_GC2111_R4(226, 5))
+            frmMain.FileSavingDataSet.Tables(0).Rows(196).Item(3) = Convert.ToUInt16(InputSensorCalib.udDINDelay.Value * ParameterArray_GC2111_R4(196, 5))
 
             frmMain.FileSavingDataSet.Tables(0).Rows(197).Item(3) = Convert.ToUInt16(InputSensorCalib.cbS2Action.SelectedIndex)
             frmMain.FileSavingDataSet.Tables(0).Rows(198).Item(3) = Convert.ToUInt16(InputSensorCalib.udS2Threshold.Value * ParameterArray_GC2111_R4(198, 5))
