@@ -42,7 +42,7 @@ Partial Module M_GC2111__R5
                 .Tables(0).Rows(11).Item(3) = GetStringFromInteger(ParameterArray_GC2111_R5(10, 0), 151) 'nominal active power parameter 3100
                 .Tables(0).Rows(12).Item(3) = GetStringFromInteger(ParameterArray_GC2111_R5(11, 0), 159) 'enable power/current
                 .Tables(0).Rows(13).Item(3) = GetStringFromInteger(ParameterArray_GC2111_R5(12, 0), 55) 'Net Power
-                .Tables(0).Rows(14).Item(3) = ParameterArray_GC2111_R5(13, 0) / ParameterArray_GC2111_R5(12, 5) 'power rating - parameter 3079, eth01
+                .Tables(0).Rows(14).Item(3) = ParameterArray_GC2111_R5(13, 0) / ParameterArray_GC2111_R5(13, 5) 'power rating - parameter 3079, eth01
                 .Tables(0).Rows(15).Item(3) = GetStringFromInteger(ParameterArray_GC2111_R5(14, 0), 159) 'enable current
                 .Tables(0).Rows(16).Item(3) = GetStringFromInteger(ParameterArray_GC2111_R5(15, 0), 55) 'Net Current
                 .Tables(0).Rows(17).Item(3) = ParameterArray_GC2111_R5(16, 0) / ParameterArray_GC2111_R5(16, 5) 'current rating - parameter 3086, eth01
