@@ -282,7 +282,7 @@ Partial Module M_GC2111__R5
             frmTimers.udTestMode.Value = ParameterArray_GC2111_R5(318, 0) / ParameterArray_GC2111_R5(318, 5)
 
             frmGenerator.rbAltFitYes.Checked = ParameterArray_GC2111_R5(319, 0)
-            frmGenerator.rbAltFitNo.Checked = Not ParameterArray_GC2111_R5(319, 0)
+            frmGenerator.rbAltFitNo.Checked = Not CBool(ParameterArray_GC2111_R5(319, 0))
             ' The raw value is used as a list position rather than looked up as text. The item
             ' order in cbPoles must therefore match the stored codes, and a value past the last
             ' item throws, which fails the load.
