@@ -35,7 +35,7 @@ Partial Module M_GC2111__R6
             frmMain.DataSet_string.tables(0).rows(11).item(3) = GetStringFromInteger(ParameterArray_GC2111_R6(10, 0), 151)
             frmMain.DataSet_string.tables(0).rows(12).item(3) = GetStringFromInteger(ParameterArray_GC2111_R6(11, 0), 159)
             frmMain.DataSet_string.tables(0).rows(13).item(3) = GetStringFromInteger(ParameterArray_GC2111_R6(12, 0), 55)
-            frmMain.DataSet_string.tables(0).rows(14).item(3) = Convert.ToDouble(ParameterArray_GC2111_R6(13, 0) / ParameterArray_GC2111_R6(12, 5))
+            frmMain.DataSet_string.tables(0).rows(14).item(3) = Convert.ToDouble(ParameterArray_GC2111_R6(13, 0) / ParameterArray_GC2111_R6(13, 5))
             frmMain.DataSet_string.tables(0).rows(15).item(3) = GetStringFromInteger(ParameterArray_GC2111_R6(14, 0), 159)
             frmMain.DataSet_string.tables(0).rows(16).item(3) = GetStringFromInteger(ParameterArray_GC2111_R6(15, 0), 55)
             frmMain.DataSet_string.tables(0).rows(17).item(3) = Convert.ToDouble(ParameterArray_GC2111_R6(16, 0) / ParameterArray_GC2111_R6(16, 5))
