@@ -125,6 +125,7 @@ Partial Module M_GC2112__R1
                 .DataSet_string.Tables(0).Rows(115).Item(3) = GetStringFromInteger(Parameter_array_2_3(103, 0), 151)
                 .DataSet_string.Tables(0).Rows(116).Item(3) = Convert.ToDouble(Parameter_array_2_3(104, 0) / Parameter_array_2_3(104, 5))
                 .DataSet_string.Tables(0).Rows(117).Item(3) = Convert.ToDouble(Parameter_array_2_3(105, 0) / Parameter_array_2_3(105, 5))
+                .DataSet_string.Tables(0).Rows(118).Item(3) = GetStringFromInteger(Parameter_array_2_3(106, 0), 151)
                 ' Row = parameter + 12 up to the name row at 141, then parameter + 13 through row
                 ' 148.
                 .DataSet_string.Tables(0).Rows(139).Item(3) = GetStringFromInteger(Parameter_array_2_3(127, 0), 68)
