@@ -452,7 +452,7 @@ Module M_GC2112__R1
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-current Delay (sec)", "10")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "CT Location", "On Alt Output Cable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Earth CT Ratio", "Earth CT Ratio", "40")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Action", "110")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Action", "Shutdown")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Threshold", "30")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Delay (sec)", "30")
 
@@ -478,15 +478,15 @@ Module M_GC2112__R1
             ' voltage climbs back past 180 V.
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-voltage Return (Volt)", "180")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Over-voltage Monitoring", "Monitoring Enable", "Enable")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "250")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "280")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "280")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "250")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Under-frequency Monitoring", "Monitoring Enable", "Enable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-frequency Trip (Hz)", "20")
             ' The same kind of gap applies here: it trips at 20 Hz and clears only at 30 Hz.
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-frequency Return (Hz)", "30")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Over-frequency Monitoring", "Monitoring Enable", "Enable")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Trip (Hz)", "60")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Return (Hz)", "65")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Trip (Hz)", "65")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Return (Hz)", "60")
 
             ' Engine-Crank Disconnect
             frmMain.DataSet_string.Tables(0).Rows.Add("Engine", "Crank Disconnect", "Start Attempts", "3")
