@@ -322,7 +322,7 @@ Partial Module M_GC2112__R40
             frmTimers.trPageDisplay.Minimum = 0
             frmTimers.trPageDisplay.Maximum = 60
             frmTimers.udPageDisplay.Value = 30
-            frmTimers.udPageDisplay.Value = 30
+            frmTimers.trPageDisplay.Value = 30
             frmTimers.udDeepSleep.Value = 10
             frmTimers.trDeepSleep.Value = 10
             frmTimers.udAudAlarm.Value = 60
