@@ -502,7 +502,7 @@ Partial Module M_GC2112__R40
             ParameterArray_GC2112_R40(388, 0) = CInt(frmMain.DataSet_string.Tables(0).Rows(406).Item(3) * ParameterArray_GC2112_R40(388, 5))
 
             'copy of parameter values
-            For i = 0 To 387
+            For i = 0 To 388
                 ' This must come after every read, so that column 1 holds the same values as
                 ' column 0 at the moment the file was loaded.
                 ParameterArray_GC2112_R40(i, 1) = ParameterArray_GC2112_R40(i, 0)
