@@ -56,7 +56,7 @@ Partial Module M_GC2112__R40
             ' The time is built on today's date, so only the time of day comes from the file.
             frmModule.dpNIghtModeStartTime.Value = Today.AddHours(NightModeStartHour).AddMinutes(NightModeStartMin)
             'Param 17
-            frmModule.udNIghtModeOffDuration.Value = frmMain.FileSavingDataSet.Tables(0).Rows(NumberOfAuxiliaryStings).Item(aux_XMLColumn)
+            frmModule.udNIghtModeOffDuration.Value = frmMain.FileSavingDataSet.Tables(0).Rows(aux_ArrayValue + 17).Item(aux_XMLColumn)
 
             'Param 18 - Inputs DIA
             DigitalInputs.cbDIASource.SelectedItem = GetStringFromInteger(frmMain.FileSavingDataSet.Tables(0).Rows(aux_ArrayValue + 18).Item(aux_XMLColumn), 31)
