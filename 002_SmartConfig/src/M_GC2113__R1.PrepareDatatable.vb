@@ -39,7 +39,7 @@ Partial Module M_GC2113__R1
             ' then a scaled value. Each set reads three consecutive array indices.
             frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = GetStringFromInteger(ParameterArray_GC2113_R1(11, 0), 159)
             frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = GetStringFromInteger(ParameterArray_GC2113_R1(12, 0), 55)
-            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = Convert.ToDouble(ParameterArray_GC2113_R1(13, 0) / ParameterArray_GC2113_R1(12, 5))
+            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = Convert.ToDouble(ParameterArray_GC2113_R1(13, 0) / ParameterArray_GC2113_R1(13, 5))
             frmMain.DataSet_string.Tables(0).Rows(15).Item(3) = GetStringFromInteger(ParameterArray_GC2113_R1(14, 0), 159)
             frmMain.DataSet_string.Tables(0).Rows(16).Item(3) = GetStringFromInteger(ParameterArray_GC2113_R1(15, 0), 55)
             frmMain.DataSet_string.Tables(0).Rows(17).Item(3) = Convert.ToDouble(ParameterArray_GC2113_R1(16, 0) / ParameterArray_GC2113_R1(16, 5))
