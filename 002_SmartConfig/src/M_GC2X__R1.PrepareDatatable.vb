@@ -345,7 +345,7 @@ Partial Module M_GC2X__R1
             frmMain.DataSet_string.Tables(0).Rows(261).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(243, 0), 166)
             frmMain.DataSet_string.Tables(0).Rows(262).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(244, 0), 157)
             frmMain.DataSet_string.Tables(0).Rows(263).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(245, 0), 55)
-            frmMain.DataSet_string.Tables(0).Rows(264).Item(3) = Parameter_array_GC2X_R1(246, 0) / Parameter_array_GC2X_R1(214, 5)
+            frmMain.DataSet_string.Tables(0).Rows(264).Item(3) = Parameter_array_GC2X_R1(246, 0) / Parameter_array_GC2X_R1(246, 5)
             frmMain.DataSet_string.Tables(0).Rows(265).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(247, 0), 203)
             frmMain.DataSet_string.Tables(0).Rows(266).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(248, 0), 151)
             frmMain.DataSet_string.Tables(0).Rows(267).Item(3) = Parameter_array_GC2X_R1(249, 0) / Parameter_array_GC2X_R1(249, 5)
@@ -435,9 +435,9 @@ Partial Module M_GC2X__R1
             frmMain.DataSet_string.Tables(0).Rows(298).Item(3) = Parameter_array_GC2X_R1(278, 0) / Parameter_array_GC2X_R1(278, 5)
             frmMain.DataSet_string.Tables(0).Rows(299).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(279, 0), 203)
             frmMain.DataSet_string.Tables(0).Rows(300).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(280, 0), 151)
-            frmMain.DataSet_string.Tables(0).Rows(301).Item(3) = Parameter_array_GC2X_R1(281, 0) / Parameter_array_GC2X_R1(249, 5)
+            frmMain.DataSet_string.Tables(0).Rows(301).Item(3) = Parameter_array_GC2X_R1(281, 0) / Parameter_array_GC2X_R1(281, 5)
             frmMain.DataSet_string.Tables(0).Rows(302).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(282, 0), 151)
-            frmMain.DataSet_string.Tables(0).Rows(303).Item(3) = Parameter_array_GC2X_R1(283, 0) / Parameter_array_GC2X_R1(251, 5)
+            frmMain.DataSet_string.Tables(0).Rows(303).Item(3) = Parameter_array_GC2X_R1(283, 0) / Parameter_array_GC2X_R1(283, 5)
             ' Row 305 is skipped. It receives Aux_Inputs_Strings(19) near the end, just before the
             ' curve rows that begin at 306.
             frmMain.DataSet_string.Tables(0).Rows(304).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R1(284, 0), 157)
