@@ -150,7 +150,7 @@ Partial Module M_GC2X__R1
             Parameter_array_GC2X_R1(216, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(232).Item(3), 151)
             Parameter_array_GC2X_R1(217, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(233).Item(3) * Parameter_array_GC2X_R1(217, 5))
             Parameter_array_GC2X_R1(218, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(234).Item(3), 151)
-            Parameter_array_GC2X_R1(219, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(269).Item(3) * Parameter_array_GC2X_R1(251, 5))
+            Parameter_array_GC2X_R1(219, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(235).Item(3) * Parameter_array_GC2X_R1(219, 5))
             Parameter_array_GC2X_R1(220, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(236).Item(3), 157)
 
             Parameter_array_GC2X_R1(241, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(258).Item(3), 73)
@@ -167,14 +167,14 @@ Partial Module M_GC2X__R1
             Parameter_array_GC2X_R1(252, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(270).Item(3), 157)
 
             ' Row 292 starts this group. Row 294 is the label row for Aux_Inputs_Strings(15).
-            Parameter_array_GC2X_R1(273, 1) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 74)
-            Parameter_array_GC2X_R1(274, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(259).Item(3), 11)
-            Parameter_array_GC2X_R1(275, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(261).Item(3), 166)
-            Parameter_array_GC2X_R1(276, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(262).Item(3), 157)
-            Parameter_array_GC2X_R1(277, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(263).Item(3), 55)
-            Parameter_array_GC2X_R1(278, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(264).Item(3) * Parameter_array_GC2X_R1(246, 5))
+            Parameter_array_GC2X_R1(273, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 74)
+            Parameter_array_GC2X_R1(274, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(293).Item(3), 11)
+            Parameter_array_GC2X_R1(275, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(295).Item(3), 166)
+            Parameter_array_GC2X_R1(276, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(296).Item(3), 157)
+            Parameter_array_GC2X_R1(277, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(297).Item(3), 55)
+            Parameter_array_GC2X_R1(278, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(298).Item(3) * Parameter_array_GC2X_R1(278, 5))
             Parameter_array_GC2X_R1(279, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(299).Item(3), 203)
-            Parameter_array_GC2X_R1(273, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 73)
+            Parameter_array_GC2X_R1(273, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 74)
             Parameter_array_GC2X_R1(280, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(300).Item(3), 151)
             Parameter_array_GC2X_R1(281, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(301).Item(3) * Parameter_array_GC2X_R1(281, 5))
             Parameter_array_GC2X_R1(282, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(302).Item(3), 151)
@@ -284,7 +284,7 @@ Partial Module M_GC2X__R1
             Parameter_array_GC2X_R1(339, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(360).Item(3) * Parameter_array_GC2X_R1(339, 5))
             Parameter_array_GC2X_R1(340, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(361).Item(3) * Parameter_array_GC2X_R1(340, 5))
 
-            Parameter_array_GC2X_R1(341, 1) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(362).Item(3) * Parameter_array_GC2X_R1(341, 5))
+            Parameter_array_GC2X_R1(341, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(362).Item(3) * Parameter_array_GC2X_R1(341, 5))
             ' Entries 342..438 are read one per row from rows 363..459, index + 21. Each entry is
             ' either an integer through GetIntegerFromString or a value scaled by its own column
             ' 5.
