@@ -354,7 +354,7 @@ Partial Module M_GC2X__R2
             frmMain.DataSet_string.Tables(0).Rows(264).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(246, 0), 166)
             frmMain.DataSet_string.Tables(0).Rows(265).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(247, 0), 157)
             frmMain.DataSet_string.Tables(0).Rows(266).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(248, 0), 55)
-            frmMain.DataSet_string.Tables(0).Rows(267).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(249, 0) / Parameter_array_GC2X_R2(217, 5))
+            frmMain.DataSet_string.Tables(0).Rows(267).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(249, 0) / Parameter_array_GC2X_R2(249, 5))
             frmMain.DataSet_string.Tables(0).Rows(268).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(250, 0), 203)
             frmMain.DataSet_string.Tables(0).Rows(269).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(251, 0), 151)
             frmMain.DataSet_string.Tables(0).Rows(270).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(252, 0) / Parameter_array_GC2X_R2(252, 5))
@@ -444,9 +444,9 @@ Partial Module M_GC2X__R2
             frmMain.DataSet_string.Tables(0).Rows(301).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(281, 0) / Parameter_array_GC2X_R2(281, 5))
             frmMain.DataSet_string.Tables(0).Rows(302).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(282, 0), 203)
             frmMain.DataSet_string.Tables(0).Rows(303).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(283, 0), 151)
-            frmMain.DataSet_string.Tables(0).Rows(304).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(284, 0) / Parameter_array_GC2X_R2(252, 5))
+            frmMain.DataSet_string.Tables(0).Rows(304).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(284, 0) / Parameter_array_GC2X_R2(284, 5))
             frmMain.DataSet_string.Tables(0).Rows(305).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(285, 0), 151)
-            frmMain.DataSet_string.Tables(0).Rows(306).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(286, 0) / Parameter_array_GC2X_R2(254, 5))
+            frmMain.DataSet_string.Tables(0).Rows(306).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R2(286, 0) / Parameter_array_GC2X_R2(286, 5))
             frmMain.DataSet_string.Tables(0).Rows(307).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R2(287, 0), 157)
             ' The "0-5V Sensor" text in the next branch is the same as for the block above. Lists
             ' 73 and 74 must both produce that exact entry for the tenths layout to apply.
