@@ -323,7 +323,7 @@ Partial Module M_GC2X__R3
             frmGenerator.trLoadUnbalDelay.Enabled = True
 
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 
