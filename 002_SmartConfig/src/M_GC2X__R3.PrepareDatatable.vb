@@ -361,7 +361,7 @@ Partial Module M_GC2X__R3
                 .Rows(264).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(246, 0), 166)
                 .Rows(265).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(247, 0), 157)
                 .Rows(266).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(248, 0), 55)
-                .Rows(267).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(249, 0) / Parameter_array_GC2X_R3(217, 5))
+                .Rows(267).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(249, 0) / Parameter_array_GC2X_R3(249, 5))
                 .Rows(268).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(250, 0), 203)
                 .Rows(269).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(251, 0), 151)
                 .Rows(270).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(252, 0) / Parameter_array_GC2X_R3(252, 5))
@@ -454,9 +454,9 @@ Partial Module M_GC2X__R3
                 .Rows(301).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(281, 0) / Parameter_array_GC2X_R3(281, 5))
                 .Rows(302).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(282, 0), 203)
                 .Rows(303).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(283, 0), 151)
-                .Rows(304).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(284, 0) / Parameter_array_GC2X_R3(252, 5))
+                .Rows(304).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(284, 0) / Parameter_array_GC2X_R3(284, 5))
                 .Rows(305).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(285, 0), 151)
-                .Rows(306).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(286, 0) / Parameter_array_GC2X_R3(254, 5))
+                .Rows(306).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R3(286, 0) / Parameter_array_GC2X_R3(286, 5))
                 .Rows(307).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R3(287, 0), 157)
 
                 ' Exact text match on row 295. Each branch writes rows 309 to 328 as ten pairs
