@@ -154,7 +154,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(219, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(235).Item(3), 151) 'Bit which starts - Ai1 , Ai2, ...,
             Parameter_array_GC2X_R3(220, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(236).Item(3) * Parameter_array_GC2X_R3(220, 5)) 'Plus 1 Bytes to see the float!
             Parameter_array_GC2X_R3(221, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(237).Item(3), 151)
-            Parameter_array_GC2X_R3(222, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(254 + 18).Item(3) * Parameter_array_GC2X_R3(254, 5))
+            Parameter_array_GC2X_R3(222, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(238).Item(3) * Parameter_array_GC2X_R3(222, 5))
             Parameter_array_GC2X_R3(223, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(239).Item(3), 157)
             Parameter_array_GC2X_R3(244, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(261).Item(3), 73)
             Parameter_array_GC2X_R3(245, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(262).Item(3), 12) 'In which Group the Parameters should come AI1,2,..
@@ -169,11 +169,11 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(254, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(272).Item(3) * Parameter_array_GC2X_R3(254, 5)) 'Plus 1 Bytes to see the float!
             Parameter_array_GC2X_R3(255, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(273).Item(3), 157)
             Parameter_array_GC2X_R3(276, 1) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(295).Item(3), 74)
-            Parameter_array_GC2X_R3(277, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(262).Item(3), 12) 'In which Group the Parameters should come AI1,2,..
-            Parameter_array_GC2X_R3(278, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(264).Item(3), 166) 'Bit which starts - Ai1 , Ai2, ...,
-            Parameter_array_GC2X_R3(279, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(265).Item(3), 157)
-            Parameter_array_GC2X_R3(280, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(266).Item(3), 55)
-            Parameter_array_GC2X_R3(281, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(267).Item(3) * Parameter_array_GC2X_R3(249, 5)) 'Plus 1 Bytes to see the float!
+            Parameter_array_GC2X_R3(277, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(296).Item(3), 12) 'In which Group the Parameters should come AI1,2,..
+            Parameter_array_GC2X_R3(278, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(298).Item(3), 166) 'Bit which starts - Ai1 , Ai2, ...,
+            Parameter_array_GC2X_R3(279, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(299).Item(3), 157)
+            Parameter_array_GC2X_R3(280, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(300).Item(3), 55)
+            Parameter_array_GC2X_R3(281, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(301).Item(3) * Parameter_array_GC2X_R3(281, 5)) 'Plus 1 Bytes to see the float!
             Parameter_array_GC2X_R3(282, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(302).Item(3), 203)
             Parameter_array_GC2X_R3(276, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(295).Item(3), 73)
             Parameter_array_GC2X_R3(283, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(303).Item(3), 151) 'Bit which starts - Ai1 , Ai2, ...,
