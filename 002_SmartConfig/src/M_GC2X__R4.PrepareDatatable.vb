@@ -329,7 +329,7 @@ Partial Module M_GC2X__R4
             frmMain.DataSet_string.Tables(0).Rows(264).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(246, 0), 166)
             frmMain.DataSet_string.Tables(0).Rows(265).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(247, 0), 157)
             frmMain.DataSet_string.Tables(0).Rows(266).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(248, 0), 55)
-            frmMain.DataSet_string.Tables(0).Rows(267).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(249, 0) / Parameter_array_GC2X_R4(217, 5))
+            frmMain.DataSet_string.Tables(0).Rows(267).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(249, 0) / Parameter_array_GC2X_R4(249, 5))
             frmMain.DataSet_string.Tables(0).Rows(268).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(250, 0), 203)
             frmMain.DataSet_string.Tables(0).Rows(269).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(251, 0), 151)
             frmMain.DataSet_string.Tables(0).Rows(270).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(252, 0) / Parameter_array_GC2X_R4(252, 5))
@@ -400,9 +400,9 @@ Partial Module M_GC2X__R4
             frmMain.DataSet_string.Tables(0).Rows(301).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(281, 0) / Parameter_array_GC2X_R4(281, 5))
             frmMain.DataSet_string.Tables(0).Rows(302).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(282, 0), 203)
             frmMain.DataSet_string.Tables(0).Rows(303).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(283, 0), 151)
-            frmMain.DataSet_string.Tables(0).Rows(304).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(284, 0) / Parameter_array_GC2X_R4(252, 5))
+            frmMain.DataSet_string.Tables(0).Rows(304).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(284, 0) / Parameter_array_GC2X_R4(284, 5))
             frmMain.DataSet_string.Tables(0).Rows(305).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(285, 0), 151)
-            frmMain.DataSet_string.Tables(0).Rows(306).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(286, 0) / Parameter_array_GC2X_R4(254, 5))
+            frmMain.DataSet_string.Tables(0).Rows(306).Item(3) = Convert.ToDouble(Parameter_array_GC2X_R4(286, 0) / Parameter_array_GC2X_R4(286, 5))
             ' Row 308 is skipped and filled by Aux_Inputs_Strings32(19).
             frmMain.DataSet_string.Tables(0).Rows(307).Item(3) = GetStringFromInteger(Parameter_array_GC2X_R4(287, 0), 157)
 
