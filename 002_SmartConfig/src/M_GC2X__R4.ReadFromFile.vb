@@ -2,7 +2,7 @@ Imports SmartConfig.myDefinitions
 Partial Module M_GC2X__R4
     ''' <summary>
     ''' Fills column 0 of Parameter_array_GC2X_R4 from column 3 of frmMain.DataSet_string.Tables(0);
-    ''' entries 276 and 344 also get a column 1 value. It then builds the 21 centred labels in
+    ''' entry 276 also gets a column 1 value. It then builds the 21 centred labels in
     ''' Aux_Inputs_Strings32. Column 5 of each scaled entry is read as its factor and never written
     ''' here, so it must already hold the right value. The table needs at least 524 rows, because
     ''' row 523 is the highest one read. The function returns True only when every row converts.
@@ -545,7 +545,7 @@ Partial Module M_GC2X__R4
             Parameter_array_GC2X_R4(343, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(364).Item(3) * Parameter_array_GC2X_R4(343, 5)))
 
             '***    SYNCHRONIZE CONFIG PARAMETERS           - 3124_R13 PF CONTROL insert down
-            Parameter_array_GC2X_R4(344, 1) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(365).Item(3) * Parameter_array_GC2X_R4(344, 5)))
+            Parameter_array_GC2X_R4(344, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(365).Item(3) * Parameter_array_GC2X_R4(344, 5)))
 
             '***    SYNCHRONIZE CONFIG PARAMETERS           - 3124_R14 PF CONTROL DELAY
             Parameter_array_GC2X_R4(345, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(366).Item(3), 168)
