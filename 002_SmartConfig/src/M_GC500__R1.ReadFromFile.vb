@@ -32,7 +32,7 @@ Partial Module M_GC500__R1
                 Parameter_array_0_5(8 + 5 * i, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(10 + 6 * i).Item(3), 166)
                 Parameter_array_0_5(9 + 5 * i, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(11 + 6 * i).Item(3), 157)
                 Parameter_array_0_5(10 + 5 * i, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(12 + 6 * i).Item(3), 55)
-                Parameter_array_0_5(11 + 5 * i, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(13 + 6 * i).Item(3) * Parameter_array_0_5(11 + 6 * i, 5))
+                Parameter_array_0_5(11 + 5 * i, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(13 + 6 * i).Item(3) * Parameter_array_0_5(11 + 5 * i, 5))
             Next
             ' Same five-entry shape as one loop group, with one extra entry in front. Row 107 is
             ' skipped for the label of Aux_Inputs_Strings(5). From parameter 99 to the end, row =
