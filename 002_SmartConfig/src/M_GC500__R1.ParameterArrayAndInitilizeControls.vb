@@ -230,7 +230,6 @@ Partial Module M_GC500__R1
         {0, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0} '210. ID_CALIB_PARAM_LAST
     }
     Public Function UpdateDataTablesForVals_0_5() As Boolean
-        frmMain.DataSet_string.Clear()
         frmMain.DataSet_string.Tables(0).TableName = "Parameter_set_v0_5"
 
         ' Label rows sit right after each parameter block (rows 9, 15, 21, 27, 33), so
@@ -278,8 +277,8 @@ Partial Module M_GC500__R1
         Next
 
         For i As Integer = 0 To 36
-            ' Rows 34 to 70 take parameters 28 to 64. Row 71 is not written by this function.
-            frmMain.DataSet_string.Tables(0).Rows(34 + i).Item(3) = CType(Parameter_array_0_5(28 + i, 0) / Parameter_array_0_5(28 + i, 5), Double)
+            ' Rows 34 to 39 take parameters 28 to 33 and rows 41 to 71 take 34 to 64, leaving row 40 for its label.
+            frmMain.DataSet_string.Tables(0).Rows(34 + i + If(i >= 6, 1, 0)).Item(3) = CType(Parameter_array_0_5(28 + i, 0) / Parameter_array_0_5(28 + i, 5), Double)
         Next
 
         For h As Integer = 0 To 33
