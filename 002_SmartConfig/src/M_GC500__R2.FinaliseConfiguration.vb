@@ -411,7 +411,7 @@ Partial Module M_GC500__R2
 
             ' Each field starts as exactly 20 spaces, and the Remove/Insert steps below depend on
             ' that fixed width.
-            For i = 0 To 8
+            For i = 0 To 9
                 Aux_Inputs_Strings(i) = "                    "
             Next i
 
