@@ -333,9 +333,8 @@ Partial Module M_GC500__R2
 
 
             ' Each slot starts as 20 spaces, so a label can be written over its centre while the
-            ' length stays 20. Only slots 0 to 8 are reset here. Slot 9, filled last, is worked on
-            ' from whatever string it already holds.
-            For n As Integer = 0 To 8
+            ' length stays 20. Slots 0 to 9 are all reset here.
+            For n As Integer = 0 To 9
                 Aux_Inputs_Strings(n) = "                    "
             Next
 
