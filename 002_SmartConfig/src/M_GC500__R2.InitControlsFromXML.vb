@@ -403,7 +403,7 @@ Partial Module M_GC500__R2
             '--------------------------------------------------------------------------------------------
             ' Page: Module Setup, Digital Inputs and Input and Sensors Calibration
             '--------------------------------------------------------------------------------------------
-            For i As Integer = 0 To 8 Step 1
+            For i As Integer = 0 To 9 Step 1
                 Aux_Inputs_Strings(i) = "                    "
             Next
             Dim Auxstring As String
