@@ -389,9 +389,9 @@ Partial Module M_GC500__R3
             Parameter_array_GC500_R3(329, 0) = Convert.ToUInt16(frmGovernor.udEngUnloadFact.Value * Parameter_array_GC500_R3(329, 5))
             Parameter_array_GC500_R3(330, 0) = Convert.ToUInt16(frmGovernor.udRunSteps.Value * Parameter_array_GC500_R3(330, 5))
 
-            ' Each of entries 0 to 8 starts as 32 spaces so every input name leaves a fixed-width
-            ' field padded with trailing blanks.
-            For uLoop = 0 To 8
+            ' Each of entries 0 to 9 starts as 32 spaces so every input name and the profile ID
+            ' leave a fixed-width field padded with trailing blanks.
+            For uLoop = 0 To 9
                 Aux_Inputs_Strings32(uLoop) = "                                "
             Next
 
