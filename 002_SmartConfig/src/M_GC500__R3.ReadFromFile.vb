@@ -393,11 +393,11 @@ Partial Module M_GC500__R3
             Next
 
 
-            ' Slots 0 to 8 are reset to exactly 32 spaces. The centring below relies on that
+            ' Slots 0 to 9 are reset to exactly 32 spaces. The centring below relies on that
             ' width: Remove followed by Insert of the same length keeps each string at 32
             ' characters.
             Dim m As Integer
-            For m = 0 To 8
+            For m = 0 To 9
                 Aux_Inputs_Strings32(m) = "                                "
             Next
             ' Each block centres one label row's text in a 32-character field. The label rows are
@@ -467,8 +467,8 @@ Partial Module M_GC500__R3
             Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(pos, text.Length)
             Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(pos, text)
 
-            ' Row 0, the first label row, goes to slot 9, which the blanking loop above does not
-            ' reset.
+            ' Row 0, the first label row, goes to slot 9, which the blanking loop above also
+            ' resets.
             text = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
             pos = text.Length / 2
             pos = 16 - pos
