@@ -463,9 +463,9 @@ Partial Module M_GC500__R3
             frmMain.FileSavingDataSet.Tables(0).Rows(330).Item(3) = Convert.ToUInt16(frmGovernor.udRunSteps.Value * Parameter_array_GC500_R3(330, 5))
 
 
-            ' Entries 0–8 are reset to 32 spaces, so each name is written into a fixed
+            ' Entries 0–9 are reset to 32 spaces, so each name is written into a fixed
             ' 32-character field.
-            For counter = 0 To 8
+            For counter = 0 To 9
                 Aux_Inputs_Strings32(counter) = "                                "
             Next
 
