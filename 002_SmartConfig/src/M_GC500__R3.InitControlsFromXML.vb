@@ -466,7 +466,7 @@ Partial Module M_GC500__R3
             frmGovernor.udEngUnloadFact.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(329).Item(3) / Parameter_array_GC500_R3(329, 5))
             frmGovernor.udRunSteps.Value = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(330).Item(3) / Parameter_array_GC500_R3(330, 5))
 
-            For index As Integer = 0 To 8  'Initialize item using loop
+            For index As Integer = 0 To 9  'Initialize item using loop
                 ' Each slot starts as 32 spaces so that a name can be written into its middle
                 ' without changing the slot length.
                 Aux_Inputs_Strings32(index) = "                                "   ' Size is 32 char
