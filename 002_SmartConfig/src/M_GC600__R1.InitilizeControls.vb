@@ -309,8 +309,8 @@ Partial Module M_GC600__R1
             SetEngChrgAlt(Warning5)
             SetEngPreheat()
             frmEngine.udPHTime.Value = 10
-            ' NumberOfAuxiliaryStings is 10, matching the 10 set on udPHTime just above.
-            frmEngine.trPHTime.Value = NumberOfAuxiliaryStings
+            ' The track bar gets the same 10 as udPHTime just above.
+            frmEngine.trPHTime.Value = 10
             'Maintenance
             SetMaintenance()
             ' This runs after SetMaintenance, so this action list replaces whatever list that
