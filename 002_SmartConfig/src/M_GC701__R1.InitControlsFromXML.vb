@@ -267,9 +267,9 @@ Partial Module M_GC701__R1
             SmartConfig.frmGenerator.cbLMAutoLoadTfr.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(521 - 304)(3)
             SmartConfig.frmGenerator.chUVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(522 - 304)(3) ' GEN UV Shutdown enable
             SmartConfig.frmGenerator.udUVShutTh.Value = (frmMain.FileSavingDataSet.Tables(0).Rows(523 - 304)(3) / Parameter_array_GC701_R1(523 - 304, 5)) ' GEN UV Shutdown threshold
-            SmartConfig.frmGenerator.chUVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(526 - 304)(3) ' GEN UV war enable
+            SmartConfig.frmGenerator.chUVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(524 - 304)(3) ' GEN UV war enable
             SmartConfig.frmGenerator.udUVWarTh.Value = (frmMain.FileSavingDataSet.Tables(0).Rows(525 - 304)(3) / Parameter_array_GC701_R1(525 - 304, 5)) ' GEN UV war threshold
-            SmartConfig.frmGenerator.chOVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(524 - 304)(3) ' GEN OV Shutdown enable
+            SmartConfig.frmGenerator.chOVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(526 - 304)(3) ' GEN OV Shutdown enable
             SmartConfig.frmGenerator.udOVShutTh.Value = (frmMain.FileSavingDataSet.Tables(0).Rows(527 - 304)(3) / Parameter_array_GC701_R1(527 - 304, 5)) ' GEN OV Shutdown threshold
             SmartConfig.frmGenerator.chOVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(528 - 304)(3) ' GEN OV war enable
             SmartConfig.frmGenerator.udOVWarTh.Value = (frmMain.FileSavingDataSet.Tables(0).Rows(529 - 304)(3) / Parameter_array_GC701_R1(529 - 304, 5)) ' GEN OV warning threshold
