@@ -273,9 +273,8 @@ Partial Module M_GC711_R2
             Next
 
             '''''''''''''''RUNNING ENGINE'S NAMES''''''''''''
-            temp_string_engine = frmMain.DataSet_string.Tables(0).Rows(5).Item(3).ToString
-            ' The engine name must have at least 12 characters. A shorter name makes the indexing
-            ' fail, the function returns False, and column 1 has already been overwritten.
+            temp_string_engine = frmMain.DataSet_string.Tables(0).Rows(5).Item(3).ToString.PadRight(12)
+            ' A name shorter than 12 characters is padded with spaces to 12.
             ' Characters after the twelfth are dropped.
             For k = 0 To 11 ', Engine Name
                 Parameter_array_GC711_R2(273 + k, 0) = AscW(temp_string_engine(k)) 'store the engine given name character by character
