@@ -477,13 +477,13 @@ Partial Public Class frmEngine
 
     End Sub
     ''' <summary>
-    ''' Only Enter (13), Backspace (8) and the digits 0-9 (48-57) pass. Setting KeyChar to Chr(0)
+    ''' Only Enter (13), Backspace (8), Ctrl+C (3) and the digits 0-9 (48-57) pass. Setting KeyChar to Chr(0)
     ''' cancels any other key, so these boxes accept whole numbers only when typed.
     ''' </summary>
     Private Sub udTimer_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles udCADelay.KeyPress, udHighBatDelay.KeyPress, udLowBatDelay.KeyPress, udOSShutTh.KeyPress, udPHTemp.KeyPress, udPHTime.KeyPress, udTeeth.KeyPress, udDisFreq.KeyPress, udDisSpeed.KeyPress, udStartAttempts.KeyPress, udOvrSpdLmit2.KeyPress, udUSShutTh.KeyPress, udUSShutDelay.KeyPress
 
         'if text typed is not numeric, do not accept
-        If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> (Keys.Control & 67) AndAlso _
+        If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 3 AndAlso _
         (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
             e.KeyChar = Chr(0)
         End If
@@ -497,12 +497,12 @@ Partial Public Class frmEngine
     Private Sub udOSShutDelay_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles udOSShutDelay.KeyPress
         If frmMain.Parameter_set = "GC1031_R4" Or frmMain.Parameter_set = "GC1031_R5" Or frmMain.Parameter_set = "GC1031_R6" Or frmMain.Parameter_set = "GC1031_R7" Then
 
-            If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> (Keys.Control & 67) AndAlso _
+            If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 3 AndAlso _
             (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) And Not (Asc(e.KeyChar) = 46) Then
                 e.KeyChar = Chr(0)
             End If
         Else
-            If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> (Keys.Control & 67) AndAlso _
+            If Asc(e.KeyChar) <> 13 AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 3 AndAlso _
                                 (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
                 e.KeyChar = Chr(0)
             End If

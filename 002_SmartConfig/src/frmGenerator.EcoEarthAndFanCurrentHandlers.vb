@@ -393,14 +393,14 @@ Partial Public Class frmGenerator
     End Sub
     ''' <summary>
     ''' One handler for all the listed number boxes. It lets only the digits 0 to 9 (character codes
-    ''' 48 to 57), Enter and Backspace through. Any other key, including a decimal point or a minus
+    ''' 48 to 57), Enter, Backspace and Ctrl+C through. Any other key, including a decimal point or a minus
     ''' sign, is cancelled by replacing it with a null character, so these boxes accept whole
     ''' numbers only.
     ''' </summary>
     Private Sub udTimer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles udLoadMonTh1.KeyPress, udLoadFreq.KeyPress, udLoadVolt.KeyPress, udOVWarTh.KeyPress, udOVShutTh.KeyPress, udUVWarTh.KeyPress, udUVShutTh.KeyPress, udOLDelay.KeyPress, udLoadMonTh.KeyPress, udCTPri.KeyPress, udEcoCTPrim.KeyPress, udExtOLTripThresh.KeyPress, udLoadUnbalDelay1.KeyPress, udLoadUnbalTh1.KeyPress, udECMCurrDelay.KeyPress, udEarthRatio.KeyPress, udOCTh.KeyPress, udOCDelay.KeyPress, udLoadUnbalDelay.KeyPress, udLoadUnbalTh.KeyPress, udLoadUnbalTh11.KeyPress, udNominalFreq.KeyPress, udNominalVoltage.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
         ElseIf Asc(e.KeyChar) = Keys.Back Or
-       Asc(e.KeyChar) = Keys.Control & Keys.C Then
+       Asc(e.KeyChar) = 3 Then
         ElseIf Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
             ' Setting KeyChar to the null character stops the key from reaching the edit text.
             e.KeyChar = ControlChars.NullChar

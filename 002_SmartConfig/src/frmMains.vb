@@ -599,7 +599,7 @@ Public Class frmMains
     Private Sub udTimer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles udMainsHigh.KeyPress, udMainsLow.KeyPress, udUVTrip.KeyPress, udUVReturn.KeyPress, udOVReturn.KeyPress, udOVTrip.KeyPress
         '----------------------------------------------------------
         'sub that checks the validity of the signal key inputs and
-        'rejects all keys other than digits, backspace and enter.
+        'rejects all keys other than digits, backspace, Ctrl+C and enter.
         'parameter(s):
         '   -sender  : name of the obect that calls this sub
         '   -e.KeyChar()   : key pressed by the user
@@ -610,7 +610,7 @@ Public Class frmMains
 
         If Asc(e.KeyChar) <> 13 Then
             If Not ((Asc(e.KeyChar) = 8) _
-                Or (Asc(e.KeyChar) = (Keys.Control & Keys.C))) _
+                Or (Asc(e.KeyChar) = 3)) _
                 AndAlso (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
                 e.KeyChar = Chr(0)
             End If

@@ -182,9 +182,9 @@ Public Class frmMaintenance
     End Sub
 
     Private Sub udTimer_KeyPress(sender As Object, e As KeyPressEventArgs) Handles udFuelFilter.KeyPress, udOilFilter.KeyPress, udMnanceHrsValue.KeyPress, udAirFilter.KeyPress
-        ' Only Enter, Backspace and digits get through, so minus signs and decimal separators
+        ' Only Enter, Backspace, Ctrl+C and digits get through, so minus signs and decimal separators
         ' cannot be typed. Setting KeyChar to ChrW(0) drops the key.
-        If Asc(e.KeyChar) <> 13 AndAlso Not (Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 131072 & 67) AndAlso (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
+        If Asc(e.KeyChar) <> 13 AndAlso Not (Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 3) AndAlso (Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57) Then
             e.KeyChar = ChrW(0)
         End If
     End Sub

@@ -570,7 +570,7 @@ Partial Public Class frmModule
     ''' </summary>
     Private Sub udTimer_KeyPress(sender As Object, e As KeyPressEventArgs) Handles udSchedDurationHrs1.KeyPress, udSchedDurationMins1.KeyPress, dtpSchedulerStartTime1.KeyPress, udSchedulerMonthDay1.KeyPress, udMBSlave.KeyPress, udSchedDurationMins2.KeyPress, udSchedDurationHrs2.KeyPress, dtpSchedulerStartTime2.KeyPress, udSchedulerMonthDay2.KeyPress, udContrast.KeyPress, udCyclicDGModeOn.KeyPress, udCyclicDGModeOff.KeyPress, udBtsDGDuratn.KeyPress, udBtsDelay.KeyPress
         If Not (Asc(e.KeyChar) = 13) Then
-            If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = Keys.Control & Keys.C)) Then
+            If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = 3)) Then
                 If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                     e.KeyChar = Chr(0)
                 End If
@@ -590,7 +590,7 @@ Partial Public Class frmModule
     ''' Backspace (8) is exempt.
     ''' </summary>
     Private Sub tbEngineSerNum_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tbEngineSerNum.KeyPress
-        If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = Keys.Control & Keys.C)) Then
+        If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = 3)) Then
             If ((Asc(e.KeyChar) < 46) Or Asc(e.KeyChar) > 57) And (Asc(e.KeyChar) < 65 Or Asc(e.KeyChar) > 90) And (Asc(e.KeyChar) < 97 Or Asc(e.KeyChar) > 122) Then
                 MsgBox("Please enter valid data. Only special characters(Only '.' ,'/') and alphanumeric characters are allowed.", MsgBoxStyle.Exclamation)
                 e.KeyChar = Chr(0)

@@ -142,11 +142,11 @@ Partial Public Class frmTimers
     Private Sub udTimer_KeyPress(sender As Object, e As KeyPressEventArgs) Handles udCrankRest.KeyPress, udCrankTime.KeyPress, udAviatnStart.KeyPress, udAviatnStop.KeyPress, udSheltTempTimer.KeyPress, udEcoChangeOver.KeyPress, udEcoPowerSave.KeyPress, udEcoStopFail.KeyPress, udEcoStopHold.KeyPress, udEcoDeepSleep.KeyPress, udEcoMonOn.KeyPress, _
         udStartDelay.KeyPress, udWarmUpDelay.KeyPress, udGenTrans.KeyPress, udReturnDelay.KeyPress, udMainsTrans.KeyPress, udMonOn.KeyPress, udPowerSave.KeyPress, udPageDisplay.KeyPress, udDeepSleep.KeyPress, udCoolTime.KeyPress, udStopSol.KeyPress, _
         udFailStop.KeyPress, udTransTime.KeyPress, udTestMode.KeyPress, udAudAlarm.KeyPress, udAutoStartDelay.KeyPress, udManStartDelay.KeyPress
-        ' Enter (13) and Backspace (8) pass through. Any other character outside '0' (48) to '9'
+        ' Enter (13), Backspace (8) and Ctrl+C (3) pass through. Any other character outside '0' (48) to '9'
         ' (57) is replaced by the null character, which drops the keypress. So '-' and '.' cannot
         ' be typed into any of these boxes.
         If Not (Asc(e.KeyChar) = 13) Then
-            If Not (Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = System.Windows.Forms.Keys.Control & System.Windows.Forms.Keys.C) Then
+            If Not (Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 3) Then
                 If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                     e.KeyChar = ChrW(0)
                 End If
