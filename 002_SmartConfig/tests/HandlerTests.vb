@@ -82,4 +82,14 @@ Public Class HandlerTests
         File.Delete(smc)
     End Sub
 
+    <Fact>
+    Public Sub S2TableCellResetsAPastedValueAboveItsRange()
+        Ui.Run(Sub()
+                   Ui.PickModel("GC2X_R3", "GC2599 (R3.0)")
+                   F.InputSensorCalib.tbS2x(0).Text = "70000"
+                   Assert.Equal("0", F.InputSensorCalib.tbS2x(0).Text)
+                   Assert.Contains(Ui.Closed, Function(t) t.StartsWith("Value out of range."))
+               End Sub)
+    End Sub
+
 End Class

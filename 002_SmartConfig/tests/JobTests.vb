@@ -86,6 +86,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SaveCheckRestoresAnEmptyEngineTemperatureCell()
+        Ui.Run(Sub()
+                   Ui.PickModel("SGC421_R3", "SGC421 (R3.0)")
+                   ' The check run before a save or a write puts 0 back into an emptied resistance cell.
+                   F.InputSensorCalib.tbETx(0).Text = ""
+                   F.InputSensorCalib.ValidationOfCalibrationTables()
+                   Assert.Equal("0", F.InputSensorCalib.tbETx(0).Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TableIdMapsEntriesToNumbersBothWays()
         ' Table 157 is the Warning5 action list; the stored number is the entry's position.
         Dim n = MyFunctions.GetIntegerFromString("shutdown", 157)

@@ -39,4 +39,13 @@ Public Class ModelScreensTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub GC811_R1FillsItsS4CoolantTemperatureTable()
+        Ui.Run(Sub()
+                   Ui.PickModel("GC811_R1", "GC811 (R1.0)")
+                   Assert.Equal({0.0, 0.5, 1.0, 1.5, 2.0, 2.5, 3.0, 3.5, 4.0, 4.5}, F.InputSensorCalib.tbS4x.Select(Function(t) CDbl(t.Text)))
+                   Assert.Equal({10.0, 25.0, 40.0, 55.0, 70.0, 85.0, 100.0, 115.0, 130.0, 145.0}, F.InputSensorCalib.tbS4y.Select(Function(t) CDbl(t.Text)))
+               End Sub)
+    End Sub
+
 End Class
