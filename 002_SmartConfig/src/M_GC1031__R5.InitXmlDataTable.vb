@@ -59,7 +59,6 @@ Partial Module M_GC1031__R5
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Weekly")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "1200")
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "Disable")
 
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Auto Exercise1", "Reserved", "Disable")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "January")
@@ -85,7 +84,7 @@ Partial Module M_GC1031__R5
 
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Month", "January")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Day", "1")
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event  Start Time", "1200")
+                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Start Time", "1200")
             End If
 
 
@@ -316,7 +315,7 @@ Partial Module M_GC1031__R5
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Phase Reversal Action", "None")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Auto Load Transfer", "Disable")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Voltage (volt)", "230")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "500")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Genset Nominal Frequency (Hz)", "50")
             ' Under-voltage 180 and over-voltage 260 lie 50 V below and 30 V above the 230 V
             ' nominal. Warnings default to No and share the shutdown thresholds.
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Voltage Monitoring", "UV Shutdown Enable", "Yes")
@@ -373,8 +372,7 @@ Partial Module M_GC1031__R5
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Ext Over-load Trip Threshold (%)", "10")
             End If
             ' Both branches write sixteen rows: four for configuration and three for each of the
-            ' four voltage and frequency blocks. Values are the same; only the names become
-            ' Reserved.
+            ' four voltage and frequency blocks; the first names them Reserved.
             If (frmMain.ProductProperties.MainsSensing.Equals(0)) Then
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("Mains", "Mains Config", "Reserved", "Disable")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Reserved", "3 Phase")
