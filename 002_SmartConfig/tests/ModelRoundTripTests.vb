@@ -58,4 +58,31 @@ Public Class ModelRoundTripTests
         SaveAndOpen("GC1031_R2", "GC1031 (R2.0)", True, Function() F.frmModule.udContrast, Function() F.frmEngine.udOSShutDelay)
     End Sub
 
+    ''' <summary>GC700 R1 saves each input name in the string row labelled with that input.</summary>
+    <Fact>
+    Public Sub GC700_R1FileLabelsEachInputName()
+        Dim file = Path.Combine(Path.GetTempPath(), "smartconfig-model-" & Guid.NewGuid().ToString("N") & ".smc")
+        Try
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel("GC700_R1", "GC700 (R1.0)")
+                       F.InputSensorCalib.tbDIFName.Text = "Input F"
+                       F.InputSensorCalib.tbEngTempDIName.Text = "Input G"
+                       F.InputSensorCalib.tbDIHName.Text = "Input H"
+                       main.filename = file
+                       main.f_new_file = False
+                       main.SaveFile()
+                       Assert.True(IO.File.Exists(file), "not saved: " & String.Join(vbLf, Ui.Closed))
+
+                       Dim saved As New Data.DataSet()
+                       saved.ReadXml(file)
+                       For Each letter In {"F", "G", "H"}
+                           Dim row = saved.Tables(0).Rows.Cast(Of Data.DataRow)().Single(Function(r) r("Parameter").ToString() = "Aux Input " & letter)
+                           Assert.Equal("Input " & letter, row("Value").ToString().Trim())
+                       Next
+                   End Sub)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
 End Class
