@@ -648,15 +648,14 @@ Partial Module M_GC1100_R6
             '1 - General
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"Strings", "General", "Aux Input A", "Auxiliary Input A"})
             ' The string rows come after the "|END|" delimiter row, which closes the parameter
-            ' rows. The Aux Input names run A to E, then G, H, F, I. That second part is the order
-            ' in which those inputs appear under Analog Inputs 1 to 4 above.
+            ' rows. The Aux Input names run A to I.
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input B", "Auxiliary Input B"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input C", "Auxiliary Input C"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input D", "Auxiliary Input D"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input E", "Auxiliary Input E"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input F", "Auxiliary Input F"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input G", "Auxiliary Input G"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input H", "Auxiliary Input H"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input F", "Auxiliary Input F"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Aux Input I", "Auxiliary Input I"})
             '36- Profile Name
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Profile Name", "Profile 1"})

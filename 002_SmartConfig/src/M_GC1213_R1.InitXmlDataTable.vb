@@ -782,11 +782,9 @@ Partial Module M_GC1213_R1
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Aux Input C", "Auxiliary Input C")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Aux Input D", "Auxiliary Input D")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Aux Input E", "Auxiliary Input E")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Aux Input F", "Auxiliary Input F")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Aux Input G", "Auxiliary Input G")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Aux Input H", "Auxiliary Input H")
-            ' Labels run A to E, then G, H and F, so the F label comes last of the eight. Each
-            ' label is placed by its row, not by its name.
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Aux Input F", "Auxiliary Input F")
 
             ' Profile Name and the generic Aux Input label are the last two rows in the table.
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Profile Name", "Profile 1")

@@ -618,17 +618,15 @@ Partial Module M_GC1X_R1
             ' label texts and profile name below. New parameter rows go above it.
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Delimiter", "|END|")
 
-            ' Default label texts, one row per auxiliary input letter. The rows stand in the order
-            ' A to E, then G, H, F, I, so a row's letter cannot be told from its position in this
-            ' block.
+            ' Default label texts, one row per auxiliary input letter, in the order A to I.
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("Strings", "General", "Aux Input A", "Auxiliary Input A")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input B", "Auxiliary Input B")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input C", "Auxiliary Input C")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input D", "Auxiliary Input D")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input E", "Auxiliary Input E")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input F", "Auxiliary Input F")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input G", "Auxiliary Input G")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input H", "Auxiliary Input H")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input F", "Auxiliary Input F")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Aux Input I", "Auxiliary Input I")
 
             '' Intialization of Profile name

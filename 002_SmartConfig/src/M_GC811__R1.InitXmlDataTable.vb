@@ -422,9 +422,9 @@ Partial Module M_GC811__R1
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input C", "Auxiliary Input C"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input D", "Auxiliary Input D"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input E", "Auxiliary Input E"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input F", "Auxiliary Input F"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input G", "Auxiliary Input G"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input H", "Auxiliary Input H"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input F", "Auxiliary Input F"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Aux Input I", "Auxiliary Input I"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Profile Name", "Profile 1"})
 
