@@ -1134,7 +1134,7 @@ Partial Module M_GC2100_R1
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Earth CT Ratio", "Earth CT Ratio", "40")
 
             'Row 368
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Leak Current Action", "110")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Leak Current Action", "Shutdown")
 
             'Row 369
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Leak Current Threshold", "30")
