@@ -475,8 +475,8 @@ Partial Module M_GC1100_R6
 
                 ' 22.2 - Mains Config - Over voltage Monitoring
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "Over voltage Monitoring", "Over Voltage Monitoring Enable", "Enable"})
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Voltage Trip (Volt)", "250"})
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Voltage Return (Volt)", "280"})
+                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Voltage Trip (Volt)", "280"})
+                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Voltage Return (Volt)", "250"})
 
                 ' 22.3 - Mains Config - Under Frequency Monitoring
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "Under Frequency Monitoring", "Under Frequency Monitoring Enable", "Enable"})
@@ -485,8 +485,8 @@ Partial Module M_GC1100_R6
 
                 ' 22.4 - Mains Config - Over Frequency Monitoring
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "Over Frequency Monitoring", "Over Frequency Monitoring Enable", "Enable"})
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Frequency Trip (Hz)", "60"})
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Frequency Return (Hz)", "65"})
+                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Frequency Trip (Hz)", "65"})
+                frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object(3) {"", "", "Over Frequency Return (Hz)", "60"})
             End If
 
             'Engine

@@ -339,8 +339,8 @@ Partial Module M_GC1111_R1
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Under Voltage Return (Volt)", "180"})
 
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "Over voltage Monitoring", "Monitoring Enable", "Enable"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "250"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "280"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "280"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "250"})
 
             ' Under frequency trips at 20 Hz and returns at 30 Hz, leaving a 10 Hz band between
             ' the two.
@@ -349,8 +349,8 @@ Partial Module M_GC1111_R1
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Under Frequency Return (Hz)", "30"})
 
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "Over Frequency Monitoring", "Monitoring Enable", "Enable"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "60"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "65"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "65"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "60"})
 
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"Engine", "Crank Disconnect", "Start attempts", "3"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Disconnect on oil pressure", "Enable"})

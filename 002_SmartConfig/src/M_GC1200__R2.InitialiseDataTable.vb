@@ -287,20 +287,20 @@ Partial Module M_GC1200__R2
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Phase Reversal Detection ", "Disable"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Phase Reversal Action", "None"})
             ' Each mains limit is a trip and return pair: under-voltage 150 V and 180 V,
-            ' over-voltage 250 V and 280 V, under-frequency 20 Hz and 30 Hz, over-frequency 60 Hz
-            ' and 65 Hz.
+            ' over-voltage 280 V and 250 V, under-frequency 20 Hz and 30 Hz, over-frequency 65 Hz
+            ' and 60 Hz.
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Under Voltage Monitoring", "Monitoring Enable", "Enable"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Under Voltage Trip (Volt)", "150"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Under Voltage Return (Volt)", "180"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Over voltage Monitoring", "Monitoring Enable", "Enable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "250"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "280"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "280"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "250"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Under Frequency Monitoring", "Monitoring Enable", "Enable"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Under Frequency Trip (Hz)", "20"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Under Frequency Return (Hz)", "30"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Over Frequency Monitoring", "Monitoring Enable", "Enable"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "60"})
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "65"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "65"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "60"})
 
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"Engine", "Crank Disconnect", "Start Attempts", "3"})
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Disconnect On LOP Sensor", "Enable"})

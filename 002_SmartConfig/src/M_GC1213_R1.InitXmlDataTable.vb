@@ -547,8 +547,8 @@ Partial Module M_GC1213_R1
             'Over voltage Monitoring
 
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, "Over voltage Monitoring", "Monitoring Enable", "Enable")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Voltage Trip (Volt)", "250")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Voltage Return (Volt)", "280")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Voltage Trip (Volt)", "280")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Voltage Return (Volt)", "250")
 
             ''-----------------------
             '****************************************************************************************
@@ -564,8 +564,8 @@ Partial Module M_GC1213_R1
             'Over Frequency Monitoring
 
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, "Over Frequency Monitoring", "Monitoring Enable", "Enable")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Frequency Trip (Hz)", "60")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Frequency Return (Hz)", "65")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Frequency Trip (Hz)", "65")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(System.String.Empty, System.String.Empty, "Over Frequency Return (Hz)", "60")
 
 
             ''-----------------------

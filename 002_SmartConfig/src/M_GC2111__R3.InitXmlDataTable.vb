@@ -459,14 +459,14 @@ Partial Module M_GC2111__R3
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Under-voltage Trip (Volt)", "150"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Under-voltage Return (Volt)", "180"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "Over-voltage Monitoring", "Monitoring Enable", "Enable"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Trip (Volt)", "250"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Return (Volt)", "280"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Trip (Volt)", "280"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Return (Volt)", "250"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "Under-frequency Monitoring", "Monitoring Enable", "Enable"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Under-frequency Trip (Hz)", "20"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Under-frequency Return (Hz)", "30"})
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "Over-frequency Monitoring", "Monitoring Enable", "Enable"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Trip (Hz)", "60"})
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Return (Hz)", "65"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Trip (Hz)", "65"})
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Return (Hz)", "60"})
 
             '============================="ENGINE"=============================
             frmMain.FileSavingDataSet.Tables(0).Rows.Add(New Object() {"Engine", "Crank Disconnect", "Start Attempts", "3"})

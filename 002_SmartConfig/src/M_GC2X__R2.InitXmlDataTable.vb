@@ -1262,11 +1262,11 @@ Partial Module M_GC2X__R2
             'Over-voltage Monitoring  Monitoring Enable  Enable  
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Over-voltage Monitoring", "Monitoring Enable", "Enable")
 
-            'Over-voltage Trip (Volt)  250 
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "250")
+            'Over-voltage Trip (Volt)  280 
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-voltage Trip (Volt)", "280")
 
-            'Over-voltage Return (Volt)  280 
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "280")
+            'Over-voltage Return (Volt)  250 
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-voltage Return (Volt)", "250")
 
             'Under-frequency Monitoring  Monitoring Enable  Enable  
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Under-frequency Monitoring", "Monitoring Enable", "Enable")
@@ -1280,11 +1280,11 @@ Partial Module M_GC2X__R2
             'Over-frequency Monitoring  Monitoring Enable  Enable  
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Over-frequency Monitoring", "Monitoring Enable", "Enable")
 
-            'Over-frequency Trip (Hz)  60 
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-frequency Trip (Hz)", "60")
+            'Over-frequency Trip (Hz)  65 
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-frequency Trip (Hz)", "65")
 
-            'Over-frequency Return (Hz)  65 
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-frequency Return (Hz)", "65")
+            'Over-frequency Return (Hz)  60 
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Over-frequency Return (Hz)", "60")
 
             'ENGINE    
             'Crank Disconnect  Start Attempts  3 

@@ -531,16 +531,16 @@ Partial Module M_GC2X__R2
                 .Rows.Add("", "", "Under-voltage Return (Volt)", "180")
 
                 .Rows.Add("", "Over-voltage Monitoring", "Monitoring Enable", "Enable")
-                .Rows.Add("", "", "Over-voltage Trip (Volt)", "250")
-                .Rows.Add("", "", "Over-voltage Return (Volt)", "280")
+                .Rows.Add("", "", "Over-voltage Trip (Volt)", "280")
+                .Rows.Add("", "", "Over-voltage Return (Volt)", "250")
 
                 .Rows.Add("", "Under-frequency Monitoring", "Monitoring Enable", "Enable")
                 .Rows.Add("", "", "Under-frequency Trip (Hz)", "20")
                 .Rows.Add("", "", "Under-frequency Return (Hz)", "30")
 
                 .Rows.Add("", "Over-frequency Monitoring", "Monitoring Enable", "Enable")
-                .Rows.Add("", "", "Over-frequency Trip (Hz)", "60")
-                .Rows.Add("", "", "Over-frequency Return (Hz)", "65")
+                .Rows.Add("", "", "Over-frequency Trip (Hz)", "65")
+                .Rows.Add("", "", "Over-frequency Return (Hz)", "60")
 
                 .Rows.Add("Engine", "Crank Disconnect", "Start Attempts", "3")
                 .Rows.Add("", "", "Disconnect On LOP Sensor", "Enable")

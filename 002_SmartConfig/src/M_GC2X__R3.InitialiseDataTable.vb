@@ -1403,10 +1403,10 @@ Partial Module M_GC2X__R3
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Over-voltage Monitoring", "Monitoring Enable", "Enable"})
 
             'Over-voltage Trip (Volt)
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Trip (Volt)", "250"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Trip (Volt)", "280"})
 
             'Over-voltage Return (Volt)
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Return (Volt)", "280"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-voltage Return (Volt)", "250"})
 
 
             'Under-frequency monitoring
@@ -1424,10 +1424,10 @@ Partial Module M_GC2X__R3
             frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Over-frequency Monitoring", "Monitoring Enable", "Enable"})
 
             'Over-frequency Trip (Hz)
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Trip (Hz)", "60"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Trip (Hz)", "65"})
 
             'Frequency Return (Hz)
-            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Return (Hz)", "65"})
+            frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over-frequency Return (Hz)", "60"})
 
 
             'ENGINE

@@ -454,8 +454,8 @@ Partial Module M_GC701__R1
                 frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Under Voltage Return (Volt)", "180"})
 
                 frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Over voltage Monitoring", "Monitoring Enable", "Enable"})
-                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "250"})
-                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "280"})
+                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "280"})
+                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "250"})
 
                 frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Under Frequency Monitoring", "Monitoring Enable", "Enable"})
                 ' The frequency return level is 10 Hz above the trip level: trip at 20, return at
@@ -464,8 +464,8 @@ Partial Module M_GC701__R1
                 frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Under Frequency Return (Hz)", "30"})
 
                 frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "Over Frequency Monitoring", "Monitoring Enable", "Enable"})
-                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "60"})
-                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "65"})
+                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "65"})
+                frmMain.DataSet_string.Tables(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "60"})
             End If
 
 
