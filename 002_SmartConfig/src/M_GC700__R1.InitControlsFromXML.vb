@@ -288,11 +288,11 @@ Partial Module M_GC700__R1
 
             frmGenerator.chUVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(218).Item(3)
             frmGenerator.udUVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(219).Item(3) / Parameter_array_GC700_R1(219, 5)
-            ' Rows here do not follow the control order. UV warning enable is row 222, UV warning
-            ' threshold is row 221, and OV shutdown enable is row 220.
-            frmGenerator.chUVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(222).Item(3)
+            ' UV warning enable is row 220, UV warning threshold is row 221, and OV shutdown
+            ' enable is row 222.
+            frmGenerator.chUVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(220).Item(3)
             frmGenerator.udUVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(221).Item(3) / Parameter_array_GC700_R1(221, 5)
-            frmGenerator.chOVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(220).Item(3)
+            frmGenerator.chOVShut.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(222).Item(3)
             frmGenerator.udOVShutTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(223).Item(3) / Parameter_array_GC700_R1(223, 5)
             frmGenerator.chOVWar.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(224).Item(3)
             frmGenerator.udOVWarTh.Value = frmMain.FileSavingDataSet.Tables(0).Rows(225).Item(3) / Parameter_array_GC700_R1(225, 5)

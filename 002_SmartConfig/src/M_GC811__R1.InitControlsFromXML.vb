@@ -218,13 +218,13 @@ Partial Module M_GC811__R1
             ' Voltage Protection
             frmGenerator.chUVShut.CheckState = CInt(frmMain.FileSavingDataSet.Tables(0).Rows(202).Item(3))
             frmGenerator.udUVShutTh.Value = Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(203).Item(3)) / ParameterArrayGC811_R1(203, 5))
-            ' The generator voltage rows are interleaved: 203 UV shutdown threshold, 204 OV
-            ' shutdown enable, 205 UV warning threshold, 206 UV warning enable, 207 OV shutdown
+            ' The generator voltage rows: 203 UV shutdown threshold, 204 UV warning enable,
+            ' 205 UV warning threshold, 206 OV shutdown enable, 207 OV shutdown
             ' threshold, then 208 and 209 for the OV warning.
-            frmGenerator.chUVWar.CheckState = CInt(frmMain.FileSavingDataSet.Tables(0).Rows(206).Item(3))
+            frmGenerator.chUVWar.CheckState = CInt(frmMain.FileSavingDataSet.Tables(0).Rows(204).Item(3))
             frmGenerator.udUVWarTh.Value = Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(205).Item(3)) / ParameterArrayGC811_R1(205, 5))
 
-            frmGenerator.chOVShut.CheckState = CInt(frmMain.FileSavingDataSet.Tables(0).Rows(204).Item(3))
+            frmGenerator.chOVShut.CheckState = CInt(frmMain.FileSavingDataSet.Tables(0).Rows(206).Item(3))
             frmGenerator.udOVShutTh.Value = Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(207).Item(3)) / ParameterArrayGC811_R1(207, 5))
             frmGenerator.chOVWar.CheckState = CInt(frmMain.FileSavingDataSet.Tables(0).Rows(208).Item(3))
             frmGenerator.udOVWarTh.Value = Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(209).Item(3)) / ParameterArrayGC811_R1(209, 5))
