@@ -85,4 +85,36 @@ Public Class ModelRoundTripTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The generator's under-voltage warning and over-voltage shutdown enables come back from the
+    ''' rows the save writes them to, not from each other's.
+    ''' </summary>
+    <Theory>
+    <InlineData("GC701_R1", "GC701 (R1.0)")>
+    <InlineData("GC1213_R1", "GC1213 (R1.0)")>
+    Public Sub GeneratorVoltageEnablesComeBackFromTheSavedFile(ByVal parameterSet As String, ByVal caption As String)
+        Dim file = Path.Combine(Path.GetTempPath(), "smartconfig-model-" & Guid.NewGuid().ToString("N") & ".smc")
+        Try
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel(parameterSet, caption)
+                       F.frmGenerator.chUVWar.Checked = True
+                       F.frmGenerator.chOVShut.Checked = False
+                       main.filename = file
+                       main.f_new_file = False
+                       main.SaveFile()
+                       Assert.True(IO.File.Exists(file), "not saved: " & String.Join(vbLf, Ui.Closed))
+
+                       main.CreateNewFile()
+                       F.frmGenerator.chUVWar.Checked = False
+                       F.frmGenerator.chOVShut.Checked = True
+                       Assert.True(ReadWriteConfiguration.ReadParameters(file))
+                       Assert.True(MyFunctions.InitialiseControlsFromXMLFile())
+                       Assert.True(F.frmGenerator.chUVWar.Checked)
+                       Assert.False(F.frmGenerator.chOVShut.Checked)
+                   End Sub)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
 End Class

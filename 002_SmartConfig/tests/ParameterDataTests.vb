@@ -114,6 +114,21 @@ Public Class ParameterDataTests
         FileRoundTrip("17", "EG1298 (R1.0)", Function() F.frmModule.udContrast, Function() F.frmGovernor.udGenGSTrigger)
     End Sub
 
+    ''' <summary>A stored "alternator fitted: yes" (1) comes back as Yes, not as No.</summary>
+    <Fact>
+    Public Sub GC2111_R5AlternatorFittedComesBackFromTheArray()
+        Ui.Run(Sub()
+                   Dim main = Ui.PickModel("GC2111_R5", "GC2111 (R5.0)")
+                   F.frmGenerator.rbAltFitYes.Checked = True
+                   Assert.True(MyFunctions.FinaliseConfiguration())
+
+                   F.frmGenerator.rbAltFitNo.Checked = True
+                   Assert.True(main.InitialiseControlsFromFile())
+                   Assert.True(F.frmGenerator.rbAltFitYes.Checked)
+                   Assert.False(F.frmGenerator.rbAltFitNo.Checked)
+               End Sub)
+    End Sub
+
     ''' <summary>
     ''' The test-mode exit time takes its limits from columns 2 and 3 of its row; a value past them
     ''' is refused by the control.
