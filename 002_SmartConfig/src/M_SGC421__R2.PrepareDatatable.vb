@@ -359,7 +359,7 @@ Partial Module M_SGC421__R2
             frmMain.DataSet_string.Tables(0).Rows(257).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(239, 0), 157) 'Enable shelter temperature alarm
             frmMain.DataSet_string.Tables(0).Rows(258).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(240, 0), 55) 'Enable shelter temp alarm
             ' This divides by column 5 of index 209, not of its own index 241.
-            frmMain.DataSet_string.Tables(0).Rows(259).Item(3) = Convert.ToDouble(Parameter_array_SGC421_R2(241, 0) / Parameter_array_SGC421_R2(209, 5))  'Hysteresis
+            frmMain.DataSet_string.Tables(0).Rows(259).Item(3) = Convert.ToDouble(Parameter_array_SGC421_R2(241, 0) / Parameter_array_SGC421_R2(241, 5))  'Hysteresis
             frmMain.DataSet_string.Tables(0).Rows(260).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(242, 0), 203) 'Enable High shutdown delay
             frmMain.DataSet_string.Tables(0).Rows(261).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(243, 0), 151) 'Enable high shutdown alarm
             frmMain.DataSet_string.Tables(0).Rows(262).Item(3) = Convert.ToDouble(Parameter_array_SGC421_R2(244, 0) / Parameter_array_SGC421_R2(244, 5))  'Hysteresis
@@ -432,10 +432,10 @@ Partial Module M_SGC421__R2
             frmMain.DataSet_string.Tables(0).Rows(294).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(274, 0), 203) 'Enable High shutdown delay
             frmMain.DataSet_string.Tables(0).Rows(295).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(275, 0), 151) 'Enable high shutdown alarm
             ' This divides by column 5 of index 244 rather than its own index 276.
-            frmMain.DataSet_string.Tables(0).Rows(296).Item(3) = Convert.ToDouble(Parameter_array_SGC421_R2(276, 0) / Parameter_array_SGC421_R2(244, 5))  'Hysteresis
+            frmMain.DataSet_string.Tables(0).Rows(296).Item(3) = Convert.ToDouble(Parameter_array_SGC421_R2(276, 0) / Parameter_array_SGC421_R2(276, 5))  'Hysteresis
             frmMain.DataSet_string.Tables(0).Rows(297).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(277, 0), 151) 'Enable high warning alarm
             ' This divides by column 5 of index 246 rather than its own index 278.
-            frmMain.DataSet_string.Tables(0).Rows(298).Item(3) = Convert.ToDouble(Parameter_array_SGC421_R2(278, 0) / Parameter_array_SGC421_R2(246, 5))  'Hysteresis
+            frmMain.DataSet_string.Tables(0).Rows(298).Item(3) = Convert.ToDouble(Parameter_array_SGC421_R2(278, 0) / Parameter_array_SGC421_R2(278, 5))  'Hysteresis
             frmMain.DataSet_string.Tables(0).Rows(299).Item(3) = GetStringFromInteger(Parameter_array_SGC421_R2(279, 0), 157) 'Enable low warning alarm
 
             ' Only two labels select the unscaled layout here, unlike the three checked for row

@@ -348,7 +348,7 @@ Partial Module M_SGC421__R3
             frmMain.DataSet_string.Tables(0).Rows(256).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(238, 0), 166) 'Aux input name
             frmMain.DataSet_string.Tables(0).Rows(257).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(239, 0), 157) 'Aux input Type
             frmMain.DataSet_string.Tables(0).Rows(258).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(240, 0), 55) 'Aux input mode
-            frmMain.DataSet_string.Tables(0).Rows(259).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(241, 0) / Parameter_array_SGC421_R3(209, 5))) 'filter time
+            frmMain.DataSet_string.Tables(0).Rows(259).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(241, 0) / Parameter_array_SGC421_R3(241, 5))) 'filter time
             frmMain.DataSet_string.Tables(0).Rows(260).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(242, 0), 203) 'AC Source
             frmMain.DataSet_string.Tables(0).Rows(261).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(243, 0), 151) 'AC Hz Detection
             frmMain.DataSet_string.Tables(0).Rows(262).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(244, 0) / Parameter_array_SGC421_R3(244, 5))) 'Parallel connection
@@ -424,9 +424,9 @@ Partial Module M_SGC421__R3
             frmMain.DataSet_string.Tables(0).Rows(293).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(273, 0) / Parameter_array_SGC421_R3(273, 5))) 'filter time
             frmMain.DataSet_string.Tables(0).Rows(294).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(274, 0), 203) 'AC Source
             frmMain.DataSet_string.Tables(0).Rows(295).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(275, 0), 151) 'AC Hz Detection
-            frmMain.DataSet_string.Tables(0).Rows(296).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(276, 0) / Parameter_array_SGC421_R3(244, 5))) 'Parallel connection
+            frmMain.DataSet_string.Tables(0).Rows(296).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(276, 0) / Parameter_array_SGC421_R3(276, 5))) 'Parallel connection
             frmMain.DataSet_string.Tables(0).Rows(297).Item(3) = MyFunctions.GetStringFromInteger(Parameter_array_SGC421_R3(277, 0), 151) 'sync offs
-            frmMain.DataSet_string.Tables(0).Rows(298).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(278, 0) / Parameter_array_SGC421_R3(246, 5))) 'Dead bus start
+            frmMain.DataSet_string.Tables(0).Rows(298).Item(3) = Convert.ToDouble((Parameter_array_SGC421_R3(278, 0) / Parameter_array_SGC421_R3(278, 5))) 'Dead bus start
             ' Only "4-20mA Sensor" selects list 163 for row 299. Unlike the check for row 265,
             ' "Lube Oil Pressure" is not tested here, so it would use list 157.
             If frmMain.DataSet_string.Tables(0).Rows(287).Item(3) = "4-20mA Sensor" Then
