@@ -156,7 +156,7 @@ Partial Module M_SGC421__R3
             Parameter_array_SGC421_R3(211, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(227).Item(3), 151)
             Parameter_array_SGC421_R3(212, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(228).Item(3) * Parameter_array_SGC421_R3(212, 5)))
             Parameter_array_SGC421_R3(213, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(229).Item(3), 151)
-            Parameter_array_SGC421_R3(214, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(264).Item(3) * Parameter_array_SGC421_R3(246, 5)))
+            Parameter_array_SGC421_R3(214, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(230).Item(3) * Parameter_array_SGC421_R3(214, 5)))
             Parameter_array_SGC421_R3(215, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(231).Item(3), 157)
 
             ' Row 255 is skipped here; it is the name centred into field 14. (236, 0) chooses both
@@ -182,11 +182,11 @@ Partial Module M_SGC421__R3
             End If
 
             Parameter_array_SGC421_R3(268, 1) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(287).Item(3), 86)
-            Parameter_array_SGC421_R3(269, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(254).Item(3), 48)
-            Parameter_array_SGC421_R3(270, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(256).Item(3), 166)
-            Parameter_array_SGC421_R3(271, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(257).Item(3), 157)
-            Parameter_array_SGC421_R3(272, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(258).Item(3), 55)
-            Parameter_array_SGC421_R3(273, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(259).Item(3) * Parameter_array_SGC421_R3(241, 5)))
+            Parameter_array_SGC421_R3(269, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(288).Item(3), 48)
+            Parameter_array_SGC421_R3(270, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(290).Item(3), 166)
+            Parameter_array_SGC421_R3(271, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(291).Item(3), 157)
+            Parameter_array_SGC421_R3(272, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 55)
+            Parameter_array_SGC421_R3(273, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(293).Item(3) * Parameter_array_SGC421_R3(273, 5)))
             Parameter_array_SGC421_R3(274, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(294).Item(3), 203)
             ' (268, 0) is assigned here, ahead of the tests below that read it: the branch on row
             ' 299 and the curve conversion for entries 280 to 299.
