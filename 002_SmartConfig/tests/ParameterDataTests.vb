@@ -130,6 +130,29 @@ Public Class ParameterDataTests
     End Sub
 
     ''' <summary>
+    ''' The S4 thresholds, set to whole values, appear in their review table rows divided by their
+    ''' own column 5, not by the divisor of the block before.
+    ''' </summary>
+    <Theory>
+    <InlineData("GC2X_R3", "GC2100 (R4.0)", 304, 306)>
+    <InlineData("SGC421_R2", "SGC410 (R1.0)", 296, 298)>
+    Public Sub S4ThresholdsAppearInTheirUnits(ByVal parameterSet As String, ByVal caption As String, ByVal rowA As Integer, ByVal rowB As Integer)
+        Ui.Run(Sub()
+                   Ui.PickModel(parameterSet, caption)
+                   Dim a = F.InputSensorCalib.udS4ShutdownThreshold, b = F.InputSensorCalib.udS4WarningThreshold
+                   Dim va = If(a.Value + 1 <= a.Maximum, Decimal.Floor(a.Value) + 1, Decimal.Floor(a.Value) - 1)
+                   Dim vb = If(b.Value + 1 <= b.Maximum, Decimal.Floor(b.Value) + 1, Decimal.Floor(b.Value) - 1)
+                   a.Value = va
+                   b.Value = vb
+                   Assert.True(MyFunctions.FinaliseConfiguration())
+                   Dim texts = Values(frmMain.DataSet_string.Tables(0))
+                   AssertInUnits(texts, va, vb)
+                   Assert.Equal(CDbl(va).ToString(), texts(rowA))
+                   Assert.Equal(CDbl(vb).ToString(), texts(rowB))
+               End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The test-mode exit time takes its limits from columns 2 and 3 of its row; a value past them
     ''' is refused by the control.
     ''' </summary>
