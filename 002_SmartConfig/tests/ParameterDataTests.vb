@@ -52,10 +52,11 @@ Public Class ParameterDataTests
     ''' <summary>
     ''' New configuration, a value changed on two screens, saved as the older sets are
     ''' (SaveDataToFile), opened as frmMain.OpenFile opens them (GenerateDataTable,
-    ''' InitialiseControlsFromFile).
+    ''' InitialiseControlsFromFile). A list given as c is set to its last item before the save.
     ''' </summary>
     Private Shared Sub FileRoundTrip(ByVal parameterSet As String, ByVal caption As String,
-                                     ByVal a As Func(Of NumericUpDown), ByVal b As Func(Of NumericUpDown))
+                                     ByVal a As Func(Of NumericUpDown), ByVal b As Func(Of NumericUpDown),
+                                     Optional ByVal c As Func(Of ComboBox) = Nothing)
         Dim file = Path.Combine(Path.GetTempPath(), "smartconfig-data-" & Guid.NewGuid().ToString("N") & ".smc")
         Try
             Ui.Run(Sub()
@@ -64,6 +65,8 @@ Public Class ParameterDataTests
                    Dim va = OneStepOff(a()), vb = OneStepOff(b())
                        a().Value = va
                        b().Value = vb
+                       Dim vc = If(c Is Nothing, Nothing, c().Items(c().Items.Count - 1))
+                       If c IsNot Nothing Then c().SelectedItem = vc
                        main.filename = file
                        main.f_new_file = False
                        Assert.True(SaveDataToFile())
@@ -73,11 +76,13 @@ Public Class ParameterDataTests
 
                        a().Value = oa
                        b().Value = ob
+                       If c IsNot Nothing Then c().SelectedIndex = 0
                        F.frmOpening.f_first_open = False
                        Assert.True(MyFunctions.GenerateDataTable(True, file))
                        Assert.True(main.InitialiseControlsFromFile())
                        Assert.Equal(va, a().Value)
                        Assert.Equal(vb, b().Value)
+                       If c IsNot Nothing Then Assert.Equal(vc, c().SelectedItem)
                    End Sub)
         Finally
             IO.File.Delete(file)
@@ -111,7 +116,8 @@ Public Class ParameterDataTests
 
     <Fact>
     Public Sub EG1298_R1ValuesComeBackFromTheSavedFile()
-        FileRoundTrip("17", "EG1298 (R1.0)", Function() F.frmModule.udContrast, Function() F.frmGovernor.udGenGSTrigger)
+        FileRoundTrip("17", "EG1298 (R1.0)", Function() F.frmModule.udContrast, Function() F.frmGovernor.udGenGSTrigger,
+                      Function() F.frmGovernor.cbGovMode)
     End Sub
 
     ''' <summary>A stored "alternator fitted: yes" (1) comes back as Yes, not as No.</summary>
