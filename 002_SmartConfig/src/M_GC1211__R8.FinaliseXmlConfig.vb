@@ -72,7 +72,7 @@ Partial Module M_GC1211__R8
             frmMain.FileSavingDataSet.Tables(0).Rows(27)(3) = Convert.ToUInt16(InputSensorCalib.chTankTyp.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(28)(3) = Convert.ToUInt16(InputSensorCalib.udTankWidth.Value * ParameterArray_GC1211_R8(28, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(29)(3) = Convert.ToUInt16(InputSensorCalib.udTankLen1.Value * ParameterArray_GC1211_R8(29, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(30)(3) = Convert.ToUInt16(InputSensorCalib.udTankHeight1.Value * ParameterArray_GC1211_R8(29, 5))
+            frmMain.FileSavingDataSet.Tables(0).Rows(30)(3) = Convert.ToUInt16(InputSensorCalib.udTankHeight1.Value * ParameterArray_GC1211_R8(30, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(31)(3) = Convert.ToUInt16(InputSensorCalib.udTankLen2.Value * ParameterArray_GC1211_R8(31, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(32)(3) = Convert.ToUInt16(InputSensorCalib.udTankHeight2.Value * ParameterArray_GC1211_R8(32, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(33)(3) = InputSensorCalib.cbS3LOPAction.SelectedIndex
