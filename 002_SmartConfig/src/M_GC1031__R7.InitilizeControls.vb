@@ -180,7 +180,7 @@ Partial Module M_GC1031__R7
             frmTimers.udDeepSleep.Maximum = 10
             frmTimers.trDeepSleep.Enabled = True
             frmTimers.trDeepSleep.Minimum = 1
-            frmTimers.trDeepSleep.Maximum = NumberOfAuxiliaryStings1X
+            frmTimers.trDeepSleep.Maximum = 10
             frmTimers.udDeepSleep.Text = "2"
             frmTimers.pMonitoring.Height = 507
             frmTimers.p2xCrank.Location = New System.Drawing.Point(0, 123)
