@@ -234,14 +234,14 @@ Partial Module M_GC1100_R6
                 ' negative x. Either way the run ends in the Catch.
                 Parameter_array_GC1100_R6(129 + (2 * i), 0) = CUShort(Int32.Parse(InputSensorCalib.tbLOPx(i).Text))                                      '  0x081 , 0x083 , ....0x093
                 ' Commas are replaced with dots before Double.Parse, which reads the text using
-                ' the current culture. frmMain.CommaConvDot is overwritten on each use and only
+                ' the invariant culture. frmMain.CommaConvDot is overwritten on each use and only
                 ' carries the most recent field.
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(i).Text.Replace(Chr(44), Chr(46))
                 ' All ten y points are scaled by the factor in row 130, the first y row, not by
                 ' their own row's factor. The same holds for row 64 on the temperature curve and
                 ' row 99 on the fuel curve. With a factor of 10, a typed 2,5 becomes 2.5 and then
                 ' 25.
-                Parameter_array_GC1100_R6(130 + (2 * i), 0) = CUShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1100_R6(130, 5))                   ' 0x082 , 0x084 , .....0x094
+                Parameter_array_GC1100_R6(130 + (2 * i), 0) = CUShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1100_R6(130, 5))                   ' 0x082 , 0x084 , .....0x094
                 Parameter_array_GC1100_R6(63 + (2 * i), 0) = CUShort(Int32.Parse(InputSensorCalib.tbETx(i).Text))                                      '0x03F , 0x041 , .....0x051
                 ' Temperature y values go through CShort so they can be negative. The x values go
                 ' through CUShort and cannot. Unlike the oil pressure curve, these fields are
@@ -282,9 +282,9 @@ Partial Module M_GC1100_R6
                     ' In this branch both x and y go through comma-to-dot replacement and CShort,
                     ' so negative values are kept. The scale factors come from rows 160 and 161
                     ' for every point.
-                    Parameter_array_GC1100_R6(160 + (2 * i), 0) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1100_R6(160, 5))              '  0x0A0,    0x0A2, ... 0x0B2
+                    Parameter_array_GC1100_R6(160 + (2 * i), 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1100_R6(160, 5))              '  0x0A0,    0x0A2, ... 0x0B2
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(Chr(44), Chr(46))
-                    Parameter_array_GC1100_R6(161 + (2 * i), 0) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1100_R6(161, 5))              '  0x0A1,   0x0A3,  .....0x0B3
+                    Parameter_array_GC1100_R6(161 + (2 * i), 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1100_R6(161, 5))              '  0x0A1,   0x0A3,  .....0x0B3
 
                 Next
 

@@ -252,9 +252,9 @@ Partial Module M_GC1100_R6
                     frmMain.CommaConvDot = InputSensorCalib.tbS4x(xInd_int).Text.Replace(",", ".")
                     ' Both coordinates of the 4-20 mA curve are stored as signed 16-bit values
                     ' after scaling.
-                    frmMain.FileSavingDataSet.Tables(0).Rows(160 + (2 * xInd_int)).Item(3) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1100_R6(160, 5))
+                    frmMain.FileSavingDataSet.Tables(0).Rows(160 + (2 * xInd_int)).Item(3) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1100_R6(160, 5))
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(xInd_int).Text.Replace(",", ".")
-                    frmMain.FileSavingDataSet.Tables(0).Rows(161 + (2 * xInd_int)).Item(3) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1100_R6(161, 5))
+                    frmMain.FileSavingDataSet.Tables(0).Rows(161 + (2 * xInd_int)).Item(3) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1100_R6(161, 5))
                 Next
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "LOP (0-5V) Sensor" Then
                 Dim xInd_int As Integer
@@ -280,7 +280,7 @@ Partial Module M_GC1100_R6
             For xInd = 0 To 9
                 frmMain.FileSavingDataSet.Tables(0).Rows(129 + (2 * xInd)).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx(xInd).Text))
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(xInd).Text.Replace(",", ".")
-                frmMain.FileSavingDataSet.Tables(0).Rows(130 + (2 * xInd)).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1100_R6(130, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(130 + (2 * xInd)).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1100_R6(130, 5))
                 frmMain.FileSavingDataSet.Tables(0).Rows(63 + (2 * xInd)).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(xInd).Text))
                 ' Engine temperature y values are converted to Int16, so they may be negative
                 ' within -32768 to 32767. The LOP and fuel y values go to UInt16 and must not be

@@ -210,7 +210,7 @@ Partial Module M_GC1200_R6
                 ' Every y value in this table uses the scale of row 130, the first y entry,
                 ' not the scale of its own row. A comma typed as the decimal mark is changed
                 ' to a dot before parsing.
-                Parameter_array_GC1200_R6(130 + 2 * i, 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1200_R6(130, 5))
+                Parameter_array_GC1200_R6(130 + 2 * i, 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1200_R6(130, 5))
 
                 ' Engine temperature points fill entries 63 to 82, fuel level points fill 98
                 ' to 117 and S4 points fill 160 to 179. All use the same two-entries-per-point
@@ -230,9 +230,9 @@ Partial Module M_GC1200_R6
                 frmMain.CommaConvDot = InputSensorCalib.tbS4x(i).Text.Replace(",", ".")
                 ' Row 160 supplies the scale for every S4 x value and row 161 for every S4 y
                 ' value. Both are stored as Int16, so negative points are accepted.
-                Parameter_array_GC1200_R6(160 + 2 * i, 0) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1200_R6(160, 5))
+                Parameter_array_GC1200_R6(160 + 2 * i, 0) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1200_R6(160, 5))
                 frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(",", ".")
-                Parameter_array_GC1200_R6(161 + 2 * i, 0) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC1200_R6(161, 5))
+                Parameter_array_GC1200_R6(161 + 2 * i, 0) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC1200_R6(161, 5))
 
             Next i
 

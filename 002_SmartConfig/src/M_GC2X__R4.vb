@@ -348,7 +348,7 @@ Partial Module M_GC2X__R4
                     ' factor, so 12.3 becomes 123. The signed conversion lets negative points
                     ' through.
                     Parameter_array_GC2X_R4(193 + 2 * i, 0) = _
-                                    Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                                    Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                 Next
 
             ElseIf InputSensorCalib.cbS1SensorSelection.SelectedItem = "Shelter Temperature Sensor" Then
@@ -458,13 +458,13 @@ Partial Module M_GC2X__R4
                 ' Likewise, (91, 5) scales every LOP y value. The line continues after "=" without
                 ' an underscore, which the language accepts after an operator.
                 Parameter_array_GC2X_R4(91 + 2 * i, 0) =
-                Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(91, 5))
+                Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC2X_R4(91, 5))
                 Parameter_array_GC2X_R4(224 + 2 * i, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS2x(i).Text))
                 frmMain.CommaConvDot = InputSensorCalib.tbS2y(i).Text.Replace(",", ".")
                 ' S2 y values use the signed conversion, so they may be negative, and every row
                 ' uses (225, 5) as its factor.
                 Parameter_array_GC2X_R4(225 + 2 * i, 0) =
-                     Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(225, 5))
+                     Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC2X_R4(225, 5))
             Next
 
             'setting-up LOP & S2 & Fuel Level Sensor calibration tables
@@ -479,7 +479,7 @@ Partial Module M_GC2X__R4
                                     Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPCurrx(i).Text))
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(257 + 2 * i, 0) = _
-                                    Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(257, 5))
+                                    Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC2X_R4(257, 5))
                 Next
 
                 'If "0-5V Sensor" was selected then condiguration is different y-value -> percent (0 - 100%)
@@ -491,11 +491,11 @@ Partial Module M_GC2X__R4
                     ' becomes 25. Any selection other than the four listed leaves 256 to 275
                     ' untouched.
                     Parameter_array_GC2X_R4(256 + 2 * i, 0) = _
-                                    Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                                    Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
 
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(257 + 2 * i, 0) = _
-                Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(257, 5))
+                Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC2X_R4(257, 5))
 
                 Next
 
@@ -515,7 +515,7 @@ Partial Module M_GC2X__R4
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(",", ".")
                     ' Every S4 y value uses (289, 5) as its factor and may be negative.
                     Parameter_array_GC2X_R4(289 + 2 * i, 0) = _
-                                 Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(289, 5))
+                                 Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC2X_R4(289, 5))
                 Next
 
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "0-5V Sensor" Then
@@ -524,11 +524,11 @@ Partial Module M_GC2X__R4
 
                     frmMain.CommaConvDot = InputSensorCalib.tbS4x(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(288 + 2 * i, 0) = _
-                                    Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                                    Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
 
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(",", ".")
                     Parameter_array_GC2X_R4(289 + 2 * i, 0) = _
-                                 Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC2X_R4(289, 5))
+                                 Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC2X_R4(289, 5))
 
                 Next
             End If

@@ -185,7 +185,7 @@ Partial Module M_SGC110__R2
                 ' Commas are turned into dots before Double.Parse, so a value typed with a comma
                 ' as the decimal mark reaches the parser with a dot. The converted text is kept in
                 ' the shared field frmMain.CommaConvDot and is replaced on every pass of the loop.
-                Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.LOPResistiveId + 1 + (2 * Occ), 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.LOPResistiveId + 1, 5))
+                Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.LOPResistiveId + 1 + (2 * Occ), 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.LOPResistiveId + 1, 5))
                 ' Engine temperature x
                 Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.EngineTempResistiveId + (2 * Occ), 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(Occ).Text))
                 ' Engine temperature y deg C convert to K

@@ -251,7 +251,7 @@ Partial Module M_SGC110__R2
                 ' Only the LOP y entry has commas turned into dots before parsing.
                 ' frmMain.CommaConvDot is overwritten on each pass of the loop.
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(x).Text.Replace(",", ".")
-                frmMain.FileSavingDataSet.Tables(0).Rows(118 + (2 * x)).Item(3) = CType((Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC110_R2(118, 5)), UInt16) ' Parameter #118 and on : LOP y Values
+                frmMain.FileSavingDataSet.Tables(0).Rows(118 + (2 * x)).Item(3) = CType((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC110_R2(118, 5)), UInt16) ' Parameter #118 and on : LOP y Values
 
                 ' Engine temperature points fill rows 55 to 74, with x in the odd row and y in the
                 ' next even row. LOP points fill rows 117 to 136 with the same pairing.

@@ -165,7 +165,7 @@ Partial Module M_SGC120_R2
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(index).Text.Replace(",", ".")
                 ' Every LOP y point is scaled by the multiplier of row 118, the first LOP y row,
                 ' not by its own row's.
-                Parameter_array_SGC120_R2(118 + index * 2, 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC120_R2(118, 5)) '//y axis
+                Parameter_array_SGC120_R2(118 + index * 2, 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC120_R2(118, 5)) '//y axis
 
 
                 '//UPDATE TEMPERATURE PARAMETERS
@@ -208,7 +208,7 @@ Partial Module M_SGC120_R2
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(index).Text.Replace(",", ".")
                     ' y goes through Convert.ToInt16, so it may be negative, down to -32768,
                     ' unlike the unsigned rows elsewhere.
-                    Parameter_array_SGC120_R2(149 + index * 2, 0) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC120_R2(149, 5)) 'y axis
+                    Parameter_array_SGC120_R2(149 + index * 2, 0) = Convert.ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC120_R2(149, 5)) 'y axis
                 Next
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "LOP (0-5V) Sensor" Then
                 For index = 0 To 9

@@ -274,7 +274,7 @@ Partial Module M_SGC120_R2
                     ' Every y point uses the scale from row 149, not its own row, and is stored
                     ' signed (Int16). A negative y is kept, but a scaled value outside -32768 to
                     ' 32767 throws.
-                    frmMain.FileSavingDataSet.Tables(0).Rows(149 + 2 * idx).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_SGC120_R2(149, 5))
+                    frmMain.FileSavingDataSet.Tables(0).Rows(149 + 2 * idx).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_SGC120_R2(149, 5))
                 Next
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "LOP (0-5V) Sensor" Then
                 For idx As Integer = 0 To 9
@@ -304,7 +304,7 @@ Partial Module M_SGC120_R2
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(idx).Text.Replace(",", ".")
                 ' All ten LOP y points use the scale from row 118. Fuel level y points likewise
                 ' all use row 91.
-                frmMain.FileSavingDataSet.Tables(0).Rows(118 + 2 * idx).Item(3) = Convert.ToUInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_SGC120_R2(118, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(118 + 2 * idx).Item(3) = Convert.ToUInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_SGC120_R2(118, 5))
 
                 frmMain.FileSavingDataSet.Tables(0).Rows(55 + 2 * idx).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(idx).Text))
                 ' Engine temperature y is stored with 273 added, so 25 becomes 298 and -10 becomes

@@ -231,7 +231,7 @@ Partial Module M_SGC421__R2
                     frmMain.CommaConvDot = InputSensorCalib.tbS1y(k).Text.Replace(",", ".")
                     ' This y is stored in tenths with a fixed factor of 10, not with column 5, so
                     ' 1.5 becomes 15. CShort allows negative y values down to -32768.
-                    Parameter_array_SGC421_R2(185 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot) * 10)
+                    Parameter_array_SGC421_R2(185 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                 Next
             ElseIf InputSensorCalib.cbS1SensorSelection.SelectedItem = "Shelter Temperature Sensor" Then
                 Parameter_array_SGC421_R2(179, 0) = CInt(InputSensorCalib.pS1ShelterCktFaultAction.SelectedIndex)
@@ -303,10 +303,10 @@ Partial Module M_SGC421__R2
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(k).Text.Replace(",", ".")
                 ' All LOP y values use row 87's factor, and all S2 y values below use row 217's.
                 ' In each case this is the factor of the curve's first y row.
-                Parameter_array_SGC421_R2(87 + 2 * k, 0) = CUShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(87, 5))
+                Parameter_array_SGC421_R2(87 + 2 * k, 0) = CUShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(87, 5))
                 Parameter_array_SGC421_R2(216 + 2 * k, 0) = CUShort(Integer.Parse(InputSensorCalib.tbS2x(k).Text))
                 frmMain.CommaConvDot = InputSensorCalib.tbS2y(k).Text.Replace(",", ".")
-                Parameter_array_SGC421_R2(217 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(217, 5))
+                Parameter_array_SGC421_R2(217 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(217, 5))
             Next
 
             ' Current-type selections parse x as a whole number. The 0-5V choice parses x as a
@@ -317,16 +317,16 @@ Partial Module M_SGC421__R2
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(k).Text.Replace(",", ".")
                     ' The S3 curve fills rows 248 to 267, and every y is scaled by row 249's
                     ' factor.
-                    Parameter_array_SGC421_R2(249 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(249, 5))
+                    Parameter_array_SGC421_R2(249 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(249, 5))
                 Next
             ElseIf InputSensorCalib.cbLOPCurrSelectn.SelectedItem = "0-5V Sensor" Then
                 For k = 0 To 9
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurrx(k).Text.Replace(",", ".")
                     ' Voltage x values are stored in tenths, so 2.5 V becomes 25 and 5 V becomes
                     ' 50.
-                    Parameter_array_SGC421_R2(248 + 2 * k, 0) = CUShort(Double.Parse(frmMain.CommaConvDot) * 10)
+                    Parameter_array_SGC421_R2(248 + 2 * k, 0) = CUShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(k).Text.Replace(",", ".")
-                    Parameter_array_SGC421_R2(249 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(249, 5))
+                    Parameter_array_SGC421_R2(249 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(249, 5))
                 Next
             End If
 
@@ -338,14 +338,14 @@ Partial Module M_SGC421__R2
                 For k = 0 To 9
                     Parameter_array_SGC421_R2(280 + 2 * k, 0) = CUShort(Integer.Parse(InputSensorCalib.tbS4x(k).Text))
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(k).Text.Replace(",", ".")
-                    Parameter_array_SGC421_R2(281 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(281, 5))
+                    Parameter_array_SGC421_R2(281 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(281, 5))
                 Next
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "0-5V Sensor" Then
                 For k = 0 To 9
                     frmMain.CommaConvDot = InputSensorCalib.tbS4x(k).Text.Replace(",", ".")
-                    Parameter_array_SGC421_R2(280 + 2 * k, 0) = CUShort(Double.Parse(frmMain.CommaConvDot) * 10)
+                    Parameter_array_SGC421_R2(280 + 2 * k, 0) = CUShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(k).Text.Replace(",", ".")
-                    Parameter_array_SGC421_R2(281 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(281, 5))
+                    Parameter_array_SGC421_R2(281 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(281, 5))
                 Next
             End If
 

@@ -515,7 +515,7 @@ Partial Module M_SGC421__R2
                     frmMain.CommaConvDot = InputSensorCalib.tbS1y(i).Text.Replace(",", ".")
                     frmMain.FileSavingDataSet.Tables(0).Rows(185 + 2 * i).
                     Item(3) =
-                        ToInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                        ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                 Next
             ElseIf InputSensorCalib.cbS1SensorSelection.SelectedItem = "Shelter Temperature Sensor" Then
 
@@ -623,7 +623,7 @@ Partial Module M_SGC421__R2
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(i).Text.Replace(",", ".")
                     frmMain.FileSavingDataSet.Tables(0).Rows(249 + 2 * i).
                     Item(3) =
-                        ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(249, 5))
+                        ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(249, 5))
                 Next
             ElseIf InputSensorCalib.cbLOPCurrSelectn.SelectedItem = "0-5V Sensor" Then
 
@@ -634,11 +634,11 @@ Partial Module M_SGC421__R2
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurrx(i).Text.Replace(",", ".")
                     frmMain.FileSavingDataSet.Tables(0).Rows(248 + 2 * i).
                     Item(3) =
-                        ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                        ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(i).Text.Replace(",", ".")
                     frmMain.FileSavingDataSet.Tables(0).Rows(249 + 2 * i).
                     Item(3) =
-                        ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(249, 5))
+                        ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(249, 5))
                 Next
             End If
             'Aux _ Inputs_ S4 Sensor(268,3)...(279,3),(280,3)...(299,3)
@@ -685,7 +685,7 @@ Partial Module M_SGC421__R2
                         ToUInt16(Int32.Parse(InputSensorCalib.tbS4x(i).Text))
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(",", ".")
                     frmMain.FileSavingDataSet.Tables(0).Rows(281 + 2 * i).
-                    Item(3) = ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(281, 5))
+                    Item(3) = ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(281, 5))
                 Next
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "0-5V Sensor" Then
 
@@ -695,11 +695,11 @@ Partial Module M_SGC421__R2
                     frmMain.CommaConvDot = InputSensorCalib.tbS4x(i).Text.Replace(",", ".")
                     frmMain.FileSavingDataSet.Tables(0).Rows(280 + 2 * i).
                     Item(3) =
-                        ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                        ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(i).Text.Replace(",", ".")
                     frmMain.FileSavingDataSet.Tables(0).Rows(281 + 2 * i).
                     Item(3) =
-                        ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(281, 5))
+                        ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(281, 5))
                 Next
             End If
 
@@ -735,7 +735,7 @@ Partial Module M_SGC421__R2
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(i).Text.Replace(",", ".")
                 frmMain.FileSavingDataSet.Tables(0).Rows(87 + 2 * i).
                  Item(3) =
-                     ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(87, 5))
+                     ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(87, 5))
 
                 'Aux _ Inputs_ S2 Sensor(216,3)...(235,3)
 
@@ -746,7 +746,7 @@ Partial Module M_SGC421__R2
                 frmMain.CommaConvDot = InputSensorCalib.tbS2y(i).Text.Replace(",", ".")
                 frmMain.FileSavingDataSet.Tables(0).Rows(217 + 2 * i).
                   Item(3) =
-                      ToInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_SGC421_R2(217, 5))
+                      ToInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC421_R2(217, 5))
 
             Next
             'digital outputs (definitions) DB tab
