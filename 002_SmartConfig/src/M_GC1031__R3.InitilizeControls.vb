@@ -207,7 +207,7 @@ Partial Module M_GC1031__R3
                 .trLoadUnbalDelay.Enabled = True
 
                 .udOCTh.Enabled = True
-                .udOCTh.Enabled = True
+                .udOCDelay.Enabled = True
                 .trOCTh.Enabled = True
                 .trOCDelay.Enabled = True
                 .udLoadUnbalTh.Enabled = True

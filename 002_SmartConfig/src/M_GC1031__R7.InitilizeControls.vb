@@ -219,7 +219,7 @@ Partial Module M_GC1031__R7
             frmGenerator.udLoadUnbalDelay.Enabled = True
             frmGenerator.trLoadUnbalDelay.Enabled = True
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 

@@ -266,7 +266,7 @@ Module M_GC2100_R1
             frmGenerator.trLoadUnbalDelay.Enabled = True
 
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 

@@ -234,7 +234,7 @@ Partial Module M_GC2111_31__R1
             frmGenerator.udOCDelay.Value = 5
             frmGenerator.cbOCAction.SelectedItem = "None"
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 

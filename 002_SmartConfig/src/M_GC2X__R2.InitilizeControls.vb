@@ -331,7 +331,7 @@ Partial Module M_GC2X__R2
             frmGenerator.trLoadUnbalDelay.Enabled = True
             'Di over current should be constant
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
             frmGenerator.udLoadUnbalTh.Enabled = True

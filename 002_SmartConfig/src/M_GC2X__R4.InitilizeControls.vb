@@ -306,7 +306,7 @@ Partial Module M_GC2X__R4
             frmGenerator.trLoadUnbalDelay.Enabled = True
 
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
             frmGenerator.udLoadUnbalTh.Enabled = True

@@ -183,7 +183,7 @@ Partial Module M_GC700__R1
                 .udLoadUnbalDelay.Enabled = True
                 .trLoadUnbalDelay.Enabled = True
                 .udOCTh.Enabled = True
-                .udOCTh.Enabled = True
+                .udOCDelay.Enabled = True
                 .trOCTh.Enabled = True
                 .trOCDelay.Enabled = True
                 .udLoadUnbalTh.Enabled = True

@@ -395,7 +395,7 @@ Partial Module M_GC_1141_R2
             frmGenerator.udOCDelay.Value = 5
             frmGenerator.cbOCAction.SelectedItem = "Shutdown"
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 

@@ -183,7 +183,7 @@ Partial Module M_Initilization_Controls
             frmGenerator.udOCDelay.Value = 5
             frmGenerator.cbOCAction.SelectedItem = "Shutdown"
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
             frmGenerator.cbCTLoc.SelectedItem = "Generator"

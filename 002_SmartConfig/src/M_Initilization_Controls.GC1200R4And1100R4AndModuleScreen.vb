@@ -168,7 +168,7 @@ Partial Module M_Initilization_Controls
             frmGenerator.trLoadUnbalDelay.Enabled = True
 
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 

@@ -162,7 +162,7 @@ Partial Module M_Initilization_Controls
             frmGenerator.cbOCAction.SelectedItem = "Shutdown"
             frmGenerator.udOCTh.Enabled = True
 
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
 

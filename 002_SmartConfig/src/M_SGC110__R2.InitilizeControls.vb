@@ -238,7 +238,7 @@ Partial Module M_SGC110__R2
             frmGenerator.udLoadUnbalDelay.Enabled = True
             frmGenerator.trLoadUnbalDelay.Enabled = True
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
             frmGenerator.udLoadUnbalTh.Enabled = True

@@ -211,7 +211,7 @@ Partial Module M_SGC110__R3
             frmGenerator.udLoadUnbalDelay.Enabled = True
             frmGenerator.trLoadUnbalDelay.Enabled = True
             frmGenerator.udOCTh.Enabled = True
-            frmGenerator.udOCTh.Enabled = True
+            frmGenerator.udOCDelay.Enabled = True
             frmGenerator.trOCTh.Enabled = True
             frmGenerator.trOCDelay.Enabled = True
             frmGenerator.udLoadUnbalTh.Enabled = True
