@@ -159,6 +159,27 @@ Public Class ParameterDataTests
     End Sub
 
     ''' <summary>
+    ''' The profile id goes into the array's name fields with the configuration; a shorter id given
+    ''' after a longer one comes back alone, with nothing left of the longer one.
+    ''' </summary>
+    <Theory>
+    <InlineData("GC500_R2", "GC500 (R2.0)")>
+    <InlineData("GC500_R3", "GC500 (R3.0)")>
+    Public Sub ShorterProfileIdComesBackAlone(ByVal parameterSet As String, ByVal caption As String)
+        Ui.Run(Sub()
+                   Dim main = Ui.PickModel(parameterSet, caption)
+                   F.frmModule.tbProfileId.Text = "SITE-NORTH-01"
+                   Assert.True(MyFunctions.FinaliseConfiguration())
+                   F.frmModule.tbProfileId.Text = "AB"
+                   Assert.True(MyFunctions.FinaliseConfiguration())
+
+                   F.frmModule.tbProfileId.Text = ""
+                   Assert.True(main.InitialiseControlsFromFile())
+                   Assert.Equal("AB", F.frmModule.tbProfileId.Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The test-mode exit time takes its limits from columns 2 and 3 of its row; a value past them
     ''' is refused by the control.
     ''' </summary>
