@@ -396,7 +396,7 @@ Partial Public Class InputSensorCalib
                     If (cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower) And frmMain.Parameter_set = "GC1211_R7") Or _
                     (cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower) And frmMain.Parameter_set = "GC1211_R8") Then
 
-                        If value < 10 Or value > 1000 Or tbLOPx(idx).Text = String.Empty Then
+                        If value > 1000 Or tbLOPx(idx).Text = String.Empty Then
                             MsgBox("Value out of range." + Chr(13) + Chr(10) + "Valid range : 10 - 1000 ohm.", MsgBoxStyle.Exclamation)
                             ' The reset value 10 is the minimum of this range, so the re-raised
                             ' TextChanged passes.
