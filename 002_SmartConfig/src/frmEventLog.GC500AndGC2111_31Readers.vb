@@ -202,7 +202,7 @@ Partial Public Class frmEventLog
                 frmMain.com1.DiscardInBuffer() 'Clear the input buffer
                 frmMain.com1.Write(command, 0, 2)
             Catch ex As Exception
-                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question)
+                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 Return False
             End Try
 
@@ -448,7 +448,7 @@ Partial Public Class frmEventLog
                 frmMain.com1.DiscardInBuffer() 'Clear the input buffer
                 frmMain.com1.Write(command, 0, 2)
             Catch ex As Exception
-                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question)
+                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 Return False
             End Try
 
