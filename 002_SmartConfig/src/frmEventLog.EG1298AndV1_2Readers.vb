@@ -258,7 +258,7 @@ Partial Public Class frmEventLog
                 frmMain.com1.DiscardInBuffer()
                 frmMain.com1.Write(send_bytes, 0, 2)
             Catch ex As Exception
-                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", CType(MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, MsgBoxStyle))
+                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle))
                 Return False
             End Try
 
@@ -540,7 +540,7 @@ Partial Public Class frmEventLog
                 frmMain.com1.DiscardInBuffer()
                 frmMain.com1.Write(send_bytes, 0, 2)
             Catch ex As Exception
-                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", CType(MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, MsgBoxStyle))
+                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle))
                 Return False
             End Try
 

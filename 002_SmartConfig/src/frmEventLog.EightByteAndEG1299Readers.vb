@@ -583,7 +583,7 @@ Partial Public Class frmEventLog
                 frmMain.com1.DiscardInBuffer()
                 frmMain.com1.Write(Request, 0, 2)
             Catch ex As Exception
-                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question)
+                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
                 ' Error
                 Return False
             End Try

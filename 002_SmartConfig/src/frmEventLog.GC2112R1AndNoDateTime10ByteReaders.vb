@@ -202,7 +202,7 @@ Partial Public Class frmEventLog
                 frmMain.com1.DiscardInBuffer()
                 frmMain.com1.Write(command, 0, 2)
             Catch e As Exception
-                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", vbOKCancel + vbCritical + vbQuestion)
+                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", vbOKOnly + vbCritical)
                 Return False
             End Try
 
@@ -420,7 +420,7 @@ Partial Public Class frmEventLog
                 frmMain.com1.DiscardInBuffer()
                 frmMain.com1.Write(command, 0, 2)
             Catch e As Exception
-                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", vbOKCancel + vbCritical + vbQuestion)
+                MsgBox("Cannot communicate with the device. Try re-inserting the USB.", vbOKOnly + vbCritical)
                 Return False
             End Try
             Try
