@@ -258,7 +258,7 @@ Module M_EG1298_R1
                 Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_DIG_IN_A_POLARITY + 5 * vcount, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(11 + 6 * vcount).Item(3), 166)
                 Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_DIG_IN_A_ACTION + 5 * vcount, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(12 + 6 * vcount).Item(3), 153)
                 Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_DIG_IN_A_ACTIVATION + 5 * vcount, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(13 + 6 * vcount).Item(3), 55)
-                Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_DIG_IN_A_DELAY + 5 * vcount, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(14 + 6 * vcount).Item(3) * Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_DIG_IN_A_DELAY + 6 * vcount, 5))
+                Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_DIG_IN_A_DELAY + 5 * vcount, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(14 + 6 * vcount).Item(3) * Parameter_array_1_7(ID_CALIB_DATA_1_7.ID_DIG_IN_A_DELAY + 5 * vcount, 5))
             Next
 
             For vcount As Integer = 0 To 5
