@@ -261,7 +261,7 @@ Partial Module M_GC2100_R1
             Parameter_array_2_0(279, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(299).Item(3), 203)
             ' Column 0 of entry 273 is written only here. The zero sequence block below branches
             ' on it, so this line must stay above that block.
-            Parameter_array_2_0(273, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 73)
+            Parameter_array_2_0(273, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(292).Item(3), 74)
             Parameter_array_2_0(280, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(300).Item(3), 151)
             Parameter_array_2_0(281, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(301).Item(3) * Parameter_array_2_0(281, 5)))
             Parameter_array_2_0(282, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(302).Item(3), 151)

@@ -175,7 +175,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(280, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(300).Item(3), 55)
             Parameter_array_GC2X_R3(281, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(301).Item(3) * Parameter_array_GC2X_R3(281, 5)) 'Plus 1 Bytes to see the float!
             Parameter_array_GC2X_R3(282, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(302).Item(3), 203)
-            Parameter_array_GC2X_R3(276, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(295).Item(3), 73)
+            Parameter_array_GC2X_R3(276, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(295).Item(3), 74)
             Parameter_array_GC2X_R3(283, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(303).Item(3), 151) 'Bit which starts - Ai1 , Ai2, ...,
             Parameter_array_GC2X_R3(284, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(304).Item(3) * Parameter_array_GC2X_R3(284, 5)) 'Plus 1 Bytes to see the float!
             Parameter_array_GC2X_R3(285, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(305).Item(3), 151)
