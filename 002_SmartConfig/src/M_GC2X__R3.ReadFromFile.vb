@@ -311,7 +311,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(341, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(362).Item(3) * Parameter_array_GC2X_R3(341, 5)) 'Plus 1 Bytes to see the float!
             Parameter_array_GC2X_R3(342, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(363).Item(3) * Parameter_array_GC2X_R3(342, 5)) 'Plus 1 Bytes to see the float!
             Parameter_array_GC2X_R3(343, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(364).Item(3) * Parameter_array_GC2X_R3(343, 5)) 'Plus 1 Bytes to see the float!
-            Parameter_array_GC2X_R3(344, 1) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(365).Item(3) * Parameter_array_GC2X_R3(344, 5)) 'Plus 0 Bytes because it Nagative!
+            Parameter_array_GC2X_R3(344, 0) = Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(365).Item(3) * Parameter_array_GC2X_R3(344, 5)) 'Plus 0 Bytes because it Nagative!
             Parameter_array_GC2X_R3(345, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(366).Item(3), 168)
             Parameter_array_GC2X_R3(346, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(367).Item(3), 172)
             Parameter_array_GC2X_R3(347, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(368).Item(3), 194)
