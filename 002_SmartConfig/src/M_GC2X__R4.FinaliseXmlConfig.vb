@@ -247,7 +247,7 @@ Partial Module M_GC2X__R4
                     frmMain.CommaConvDot = InputSensorCalib.tbS1y(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
                     ' Y is stored in tenths as a signed value: 12.5 becomes 125 and -12.5 becomes
                     ' -125.
-                    frmMain.FileSavingDataSet.Tables(0).Rows(193 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot)) * 10)
+                    frmMain.FileSavingDataSet.Tables(0).Rows(193 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * 10)
 
                 Next
             ElseIf InputSensorCalib.cbS1SensorSelection.SelectedItem = "Shelter Temperature Sensor" Then
@@ -303,7 +303,7 @@ Partial Module M_GC2X__R4
                     ' factor of its own row.
                     frmMain.FileSavingDataSet.Tables(0).Rows(256 + 2 * n).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPCurrx(n).Text))
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
-                    frmMain.FileSavingDataSet.Tables(0).Rows(257 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_GC2X_R4(257, 5))
+                    frmMain.FileSavingDataSet.Tables(0).Rows(257 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_GC2X_R4(257, 5))
 
                 Next
             ElseIf InputSensorCalib.cbLOPCurrSelectn.SelectedItem = "0-5V Sensor" Then
@@ -311,9 +311,9 @@ Partial Module M_GC2X__R4
                 ' The other types require whole-number x values.
                 For n = 0 To 9
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurrx(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
-                    frmMain.FileSavingDataSet.Tables(0).Rows(256 + 2 * n).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                    frmMain.FileSavingDataSet.Tables(0).Rows(256 + 2 * n).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                     frmMain.CommaConvDot = InputSensorCalib.tbLOPCurry(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
-                    frmMain.FileSavingDataSet.Tables(0).Rows(257 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_GC2X_R4(257, 5))
+                    frmMain.FileSavingDataSet.Tables(0).Rows(257 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_GC2X_R4(257, 5))
                 Next
             End If
 
@@ -338,16 +338,16 @@ Partial Module M_GC2X__R4
                     frmMain.FileSavingDataSet.Tables(0).Rows(288 + 2 * n).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS4x(n).Text))
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
                     ' All ten y points share the factor of row 289.
-                    frmMain.FileSavingDataSet.Tables(0).Rows(289 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_GC2X_R4(289, 5))
+                    frmMain.FileSavingDataSet.Tables(0).Rows(289 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_GC2X_R4(289, 5))
 
                 Next
             ElseIf InputSensorCalib.cbS4SensorSelection.SelectedItem = "0-5V Sensor" Then
                 For n = 0 To 9
                     frmMain.CommaConvDot = InputSensorCalib.tbS4x(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
                     ' Stored in tenths, as for S3: 4.5 becomes 45.
-                    frmMain.FileSavingDataSet.Tables(0).Rows(288 + 2 * n).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * 10)
+                    frmMain.FileSavingDataSet.Tables(0).Rows(288 + 2 * n).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                     frmMain.CommaConvDot = InputSensorCalib.tbS4y(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
-                    frmMain.FileSavingDataSet.Tables(0).Rows(289 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_GC2X_R4(289, 5))
+                    frmMain.FileSavingDataSet.Tables(0).Rows(289 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_GC2X_R4(289, 5))
                 Next
             End If
 
@@ -366,12 +366,12 @@ Partial Module M_GC2X__R4
                 'LOP
                 frmMain.FileSavingDataSet.Tables(0).Rows(90 + 2 * n).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx(n).Text))
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
-                frmMain.FileSavingDataSet.Tables(0).Rows(91 + 2 * n).Item(3) = Convert.ToUInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_GC2X_R4(91, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(91 + 2 * n).Item(3) = Convert.ToUInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_GC2X_R4(91, 5))
                 'S2
                 frmMain.FileSavingDataSet.Tables(0).Rows(224 + 2 * n).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbS2x(n).Text))
                 frmMain.CommaConvDot = InputSensorCalib.tbS2y(n).Text.Replace(",", ".") 'Reading value and converting it to string using value comma
                 ' Signed target, unlike the lube oil curve above: negative y values are accepted.
-                frmMain.FileSavingDataSet.Tables(0).Rows(225 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot)) * Parameter_array_GC2X_R4(225, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(225 + 2 * n).Item(3) = Convert.ToInt16((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture)) * Parameter_array_GC2X_R4(225, 5))
 
             Next
 

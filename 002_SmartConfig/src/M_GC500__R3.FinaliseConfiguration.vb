@@ -167,7 +167,7 @@ Partial Module M_GC500__R3
                 ' Commas in the LOP y text are turned into dots before parsing. The ET and FLS y
                 ' cells below are parsed exactly as typed.
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(iLoop).Text.Replace(",", ".")
-                Parameter_array_GC500_R3(130 + 2 * iLoop, 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC500_R3(130, 5))
+                Parameter_array_GC500_R3(130 + 2 * iLoop, 0) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC500_R3(130, 5))
                 ' parameter inputs for ET Sensor
                 Parameter_array_GC500_R3(63 + 2 * iLoop, 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(iLoop).Text))
                 ' The ET y value uses a signed conversion, so it may be negative. Its x and the

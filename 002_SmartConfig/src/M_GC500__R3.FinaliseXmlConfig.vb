@@ -259,7 +259,7 @@ Partial Module M_GC500__R3
                 ' LOP and FLS y values are UInt16, so a negative y throws, while ET y is Int16 and
                 ' keeps negatives. Each curve takes its y multiplier from its first y row: 130, 64
                 ' and 99.
-                frmMain.FileSavingDataSet.Tables(0).Rows(130 + (2 * offset)).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot) * Parameter_array_GC500_R3(130, 5))
+                frmMain.FileSavingDataSet.Tables(0).Rows(130 + (2 * offset)).Item(3) = Convert.ToUInt16(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_GC500_R3(130, 5))
                 frmMain.FileSavingDataSet.Tables(0).Rows(63 + (2 * offset)).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(offset).Text))
                 frmMain.FileSavingDataSet.Tables(0).Rows(64 + (2 * offset)).Item(3) = Convert.ToInt16(Double.Parse(InputSensorCalib.tbETy(offset).Text) * Parameter_array_GC500_R3(64, 5))
                 frmMain.FileSavingDataSet.Tables(0).Rows(98 + (2 * offset)).Item(3) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx(offset).Text))
