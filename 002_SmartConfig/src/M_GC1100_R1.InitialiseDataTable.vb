@@ -272,8 +272,8 @@ Partial Module M_GC1100_R1
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3 Phase")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Phase Reversal Detection ", "Disable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Phase Reversal Action", "None")
-            ' Each mains check has a trip value and a return value. In three of the four defaults
-            ' the return value is above the trip value: 150/180 V, 20/30 Hz and 60/65 Hz; over-voltage trips at 280 V and returns at 250 V.
+            ' Each mains check has a trip value and a return value: 150/180 V and 20/30 Hz under,
+            ' 280/250 V and 65/60 Hz over, so each over trip lies above its return.
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Under Voltage Monitoring", "Monitoring Enable", "Enable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-voltage Trip (Volt)", "150")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-voltage Return (Volt)", "180")
@@ -284,8 +284,8 @@ Partial Module M_GC1100_R1
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-frequency Trip (Hz)", "20")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under-frequency Return (Hz)", "30")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Over-frequency Monitoring", "Monitoring Enable", "Enable")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Trip (Hz)", "60")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Return (Hz)", "65")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Trip (Hz)", "65")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-frequency Return (Hz)", "60")
             'Engine
             frmMain.DataSet_string.Tables(0).Rows.Add("Engine", "Crank Disconnect", "Start Attempts", "3")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect On LOP Sensor", "Enable")
