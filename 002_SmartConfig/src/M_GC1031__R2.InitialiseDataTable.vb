@@ -497,7 +497,8 @@ Partial Module M_GC1031__R2
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "60")    '123
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "65")    '123
             Else
-                ' Same sixteen rows and defaults as the reserved branch, with real setting names.
+                ' Same sixteen rows as the reserved branch, with real setting names; the over
+                ' trips lie above their returns.
                 frmMain.DataSet_string.Tables(0).Rows.Add("Mains", "Mains Config", "Mains Monitoring", "Disable")    '9
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Mains AC system", "3 Phase")    '9
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Phase Reversal Detection ", "Disable")    '9
@@ -512,8 +513,8 @@ Partial Module M_GC1031__R2
 
                 'Over Volt
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "Over voltage Monitoring", "Monitoring Enable", "Enable")    '9
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Trip (Volt)", "250")    '123
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Return (Volt)", "280")    '123
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Trip (Volt)", "280")    '123
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Return (Volt)", "250")    '123
 
                 'Under Freq
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "Under Frequency Monitoring", "Monitoring Enable", "Enable")    '123
@@ -522,8 +523,8 @@ Partial Module M_GC1031__R2
 
                 'Over Freq
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "Over Frequency Monitoring", "Monitoring Enable", "Enable")    '123
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Trip (Hz)", "60")    '123
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Return (Hz)", "65")    '123
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Trip (Hz)", "65")    '123
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Return (Hz)", "60")    '123
             End If
 
             'Engine' Table

@@ -401,10 +401,10 @@ Partial Module M_GC1031__R3
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Extended Over-load Trip", "Enable")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Ext Over-load Trip Threshold (%)", "10")
             End If
-            ' Both branches add sixteen rows with the same defaults. The four Mains Config values
+            ' Both branches add sixteen rows. The four Mains Config values
             ' are Disable, 3 Phase, Disable, None on either side; the named branch only spaces
-            ' them as two pairs. The four trip/return groups follow with 150/180, 250/280, 20/30
-            ' and 60/65.
+            ' them as two pairs. The four trip/return groups follow with 150/180, 280/250, 20/30
+            ' and 65/60 (the Reserved rows keep 250/280 and 60/65).
             If frmMain.ProductProperties.MainsSensing.Equals(0) Then
                 frmMain.DataSet_string.Tables(0).Rows.Add("Mains", "Mains Config", "Reserved", "Disable")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "3 Phase")
@@ -436,16 +436,16 @@ Partial Module M_GC1031__R3
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Voltage Return (Volt)", "180")
 
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "Over voltage Monitoring", "Monitoring Enable", "Enable")
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Trip (Volt)", "250")
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Return (Volt)", "280")
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Trip (Volt)", "280")
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Return (Volt)", "250")
 
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "Under Frequency Monitoring", "Monitoring Enable", "Enable")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Frequency Trip (Hz)", "20")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Frequency Return (Hz)", "30")
 
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "Over Frequency Monitoring", "Monitoring Enable", "Enable")
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Trip (Hz)", "60")
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Return (Hz)", "65")
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Trip (Hz)", "65")
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Return (Hz)", "60")
             End If
 
 

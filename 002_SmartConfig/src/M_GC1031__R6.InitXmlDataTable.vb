@@ -408,14 +408,14 @@ Partial Module M_GC1031__R6
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Under Voltage Trip (Volt)", "150"})
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Under Voltage Return (Volt)", "180"})
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "Over voltage Monitoring", "Over Voltage Monitoring Enable", "Enable"})
-                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "250"})
-                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "280"})
+                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "280"})
+                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "250"})
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "Under Frequency Monitoring", "Under Frequency Monitoring Enable", "Enable"})
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Under Frequency Trip (Hz)", "20"})
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Under Frequency Return (Hz)", "30"})
                 frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "Over Frequency Monitoring", "Over Frequency Monitoring Enable", "Enable"})
-                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "60"})
-                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "65"})
+                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Frequency Trip (Hz)", "65"})
+                frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Over Frequency Return (Hz)", "60"})
             End If
             ' Engine GC1031_R6
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"Engine", "Crank Disconnect", "Start Attempts", "3"})
