@@ -94,7 +94,7 @@ Partial Module M_GC1031__R2
 
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Month", "January")    '2
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Day", "1")    '2
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event  Start Time", "1200") '01 Jan
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Start Time", "1200") '01 Jan
             End If
             'Digital Input' Table
             '-------------------

@@ -81,7 +81,7 @@ Partial Module M_GC1031__R3
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 1 Start Time", "1200")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Month", "January")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Day", "1")
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event  Start Time", "1200")
+                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Start Time", "1200")
             End If
 
             ' The Inputs group begins here. Each digital input, A to E, has the same five rows in

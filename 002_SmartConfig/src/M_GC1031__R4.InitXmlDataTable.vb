@@ -82,7 +82,7 @@ Module M_GC1031__R4
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 1 Start Time", "1200")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Month", "January")
                 frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Day", "1")
-                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event  Start Time", "1200")
+                frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Event 2 Start Time", "1200")
             End If
             '========================================
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("Inputs", "Digital Input A", "Source", "Not Used")

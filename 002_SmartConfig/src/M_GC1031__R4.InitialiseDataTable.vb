@@ -70,7 +70,7 @@ Partial Module M_GC1031__R4
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 1 Start Time", "1200")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Month", "January")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Day", "1")
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event  Start Time", "1200")
+                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Event 2 Start Time", "1200")
             End If
 
             ' Digital inputs A to E share one layout of six rows each. Every input starts with
