@@ -50,7 +50,6 @@ Partial Module M_GC1031__R4
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "Weekly")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "1")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "1200")
-                frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "Disable")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "Auto Exercise", "Reserved", "Disable")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "January")
                 frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Reserved", "1")
