@@ -535,9 +535,9 @@ Partial Module M_GC1031__R6
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input C", "Auxiliary Input C"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input D", "Auxiliary Input D"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input E", "Auxiliary Input E"})
+            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input F", "Auxiliary Input F"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input G", "Auxiliary Input G"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input H", "Auxiliary Input H"})
-            frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input F", "Auxiliary Input F"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Aux Input I", "Auxiliary Input I"})
             frmMain.FileSavingDataSet.Tables.Item(0).Rows.Add(New Object() {"", "", "Profile Name", "Profile 1"})
             Return True
