@@ -357,7 +357,7 @@ Partial Module M_GC2111_31__R1
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over-current Delay (sec)", "10")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "CT Location", "On Alt Output Cable")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Earth CT Ratio", "Earth CT Ratio", "40")
-            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Action", "110")
+            frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Action", "Shutdown")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Threshold", "30")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Leak Current Delay (sec)", "30")
             frmMain.DataSet_string.Tables(0).Rows.Add("", "Load Monitoring", "Generator Rating (kW)", "40")

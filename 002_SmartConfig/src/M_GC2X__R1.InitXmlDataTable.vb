@@ -459,7 +459,7 @@ Partial Module M_GC2X__R1
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "CT Location", "On Alt Output Cable")
 
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "Earth CT Ratio", "Earth CT Ratio", "40")
-            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Leak Current Action", "110")
+            frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Leak Current Action", "Shutdown")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Leak Current Threshold", "30")
             frmMain.FileSavingDataSet.Tables(0).Rows.Add("", "", "Leak Current Delay (sec)", "30")
 
