@@ -11,35 +11,7 @@ Partial Public Class InputSensorCalib
             ' Whenever the digital input panel is hidden, the DI source goes back to its first
             ' entry, so the list must never be empty.
             cbLOPResistiveDISource.SelectedIndex = 0
-            If frmMain.Parameter_set = "20" Or frmMain.Parameter_set = "88" Or frmMain.Parameter_set = "GC2X_R1" Or frmMain.Parameter_set = "GC2X_R2" Or frmMain.Parameter_set = "GC711_R2" Or frmMain.Parameter_set = "GC2111_R3" Or frmMain.Parameter_set = "GC2X_R3" Or frmMain.Parameter_set = "GC2111_R4" Or frmMain.Parameter_set = "GC1211_R6" Or frmMain.Parameter_set = "GC611_R2" Or frmMain.Parameter_set = "GC1111_R1" Or frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "GC2112_R40" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Then
-                flagLopAsResistiveUsed = False
-                ' The flag records that this entry was taken out of cbLOPCurrSelectn while LOP was
-                ' the resistive source, so it is added back once rather than every time the
-                ' selection changes. Add appends it, so it comes back at the end of the list, not
-                ' in its old position.
-                If flagLopAsCurrentRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("Lube Oil Pressure")
-                    flagLopAsCurrentRemoved = False
-                End If
-
-            End If
-            If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
-                flagLopAsResistiveUsed = False
-                If flagLopAsCurrentRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("LOP 4-20mA Sensor")
-                    flagLopAsCurrentRemoved = False
-                End If
-            End If
-            ' The 0-5V entry has its own flag, separate from the 4-20mA one. The J1939 branch
-            ' removes both entries, while the resistive LOP branch sets both flags too, so each
-            ' one is restored on its own.
-            If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
-                flagLopAsResistiveUsed = False
-                If flagLopAsvoltRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("LOP 0-5V Sensor")
-                    flagLopAsvoltRemoved = False
-                End If
-            End If
+            RestoreLopCurrentEntries()
             LoadDefaultTableCellValuesForLOP_FUELTable()
             ' VB And binds tighter than Or, so this reads as (SGC R2 models And oil pressure not
             ' from ECU) Or (SGC R3 models And new LOP not checked). Each model group is paired
@@ -52,27 +24,7 @@ Partial Public Class InputSensorCalib
             pLOPDigInp.Visible = True
             pLOPAna.Visible = False
 
-            If frmMain.Parameter_set = "20" Or frmMain.Parameter_set = "88" Or frmMain.Parameter_set = "GC2X_R1" Or frmMain.Parameter_set = "GC2X_R2" Or frmMain.Parameter_set = "GC711_R2" Or frmMain.Parameter_set = "GC611_R2" Or frmMain.Parameter_set = "GC2X_R3" Or frmMain.Parameter_set = "GC2111_R3" Or frmMain.Parameter_set = "GC2111_R4" Or frmMain.Parameter_set = "GC1211_R6" Or frmMain.Parameter_set = "GC1111_R1" Or frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "GC2112_R40" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Then
-                flagLopAsResistiveUsed = False
-                If flagLopAsCurrentRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("Lube Oil Pressure")
-                    flagLopAsCurrentRemoved = False
-                End If
-            End If
-            If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
-                flagLopAsResistiveUsed = False
-                If flagLopAsCurrentRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("LOP 4-20mA Sensor")
-                    flagLopAsCurrentRemoved = False
-                End If
-            End If
-            If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
-                flagLopAsResistiveUsed = False
-                If flagLopAsvoltRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("LOP 0-5V Sensor")
-                    flagLopAsvoltRemoved = False
-                End If
-            End If
+            RestoreLopCurrentEntries()
             If (frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC120_R2" Or frmMain.Parameter_set = "SGC110_R2") And frmEngine.chEngOilPressFrmECU.Checked = False Or (frmMain.Parameter_set = "SGC110_R3" Or frmMain.Parameter_set = "SGC120_R3" Or frmMain.Parameter_set = "SGC421_R3") And frmEngine.chEngNewLOP.Checked = False Then
                 frmEngine.tcEngine.TabPages.Remove(frmEngine.tpEngOilPressure)
             End If
@@ -157,24 +109,7 @@ Partial Public Class InputSensorCalib
             pLOPDigInp.Visible = False
             cbLOPResistiveDISource.SelectedIndex = 0
             Label12.Text = "Fuel Level %"
-            If frmMain.Parameter_set = "20" Or frmMain.Parameter_set = "88" Or frmMain.Parameter_set = "GC2X_R1" Or frmMain.Parameter_set = "GC2X_R2" Or frmMain.Parameter_set = "GC711_R2" Or frmMain.Parameter_set = "GC2111_R3" Or frmMain.Parameter_set = "GC2X_R3" Or frmMain.Parameter_set = "GC2111_R4" Or frmMain.Parameter_set = "GC1211_R6" Or frmMain.Parameter_set = "GC611_R2" Or frmMain.Parameter_set = "GC1111_R1" Or frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "GC2112_R40" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Then
-                flagLopAsResistiveUsed = False
-                If flagLopAsCurrentRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("Lube Oil Pressure")
-                    flagLopAsCurrentRemoved = False
-                End If
-            End If
-            If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
-                flagLopAsResistiveUsed = False
-                If flagLopAsCurrentRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("LOP 4-20mA Sensor")
-                    flagLopAsCurrentRemoved = False
-                End If
-                If flagLopAsvoltRemoved = True Then
-                    cbLOPCurrSelectn.Items.Add("LOP 0-5V Sensor")
-                    flagLopAsvoltRemoved = False
-                End If
-            End If
+            RestoreLopCurrentEntries()
             If frmMain.Parameter_set = "GC1211_R7" Or frmMain.Parameter_set = "GC1211_R8" Then
                 If cbAnalogFLSSource.SelectedIndex > 1 Then
                     cbAnalogFLSSource.SelectedIndex = 0
@@ -203,5 +138,41 @@ Partial Public Class InputSensorCalib
         ' Every selection change ends in a save, including changes made from code that fire this
         ' handler again.
         InputSensorCalibSaveChanges()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the current-input LOP entries that the resistive LOP source took out of
+    ''' cbLOPCurrSelectn back into it, once each, when another source is chosen.
+    ''' </summary>
+    Private Sub RestoreLopCurrentEntries()
+        If frmMain.Parameter_set = "20" Or frmMain.Parameter_set = "88" Or frmMain.Parameter_set = "GC2X_R1" Or frmMain.Parameter_set = "GC2X_R2" Or frmMain.Parameter_set = "GC711_R2" Or frmMain.Parameter_set = "GC2111_R3" Or frmMain.Parameter_set = "GC2X_R3" Or frmMain.Parameter_set = "GC2111_R4" Or frmMain.Parameter_set = "GC1211_R6" Or frmMain.Parameter_set = "GC611_R2" Or frmMain.Parameter_set = "GC1111_R1" Or frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "GC2112_R40" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Then
+            flagLopAsResistiveUsed = False
+            ' The flag records that this entry was taken out of cbLOPCurrSelectn while LOP was
+            ' the resistive source, so it is added back once rather than every time the
+            ' selection changes. Add appends it, so it comes back at the end of the list, not
+            ' in its old position.
+            If flagLopAsCurrentRemoved = True Then
+                cbLOPCurrSelectn.Items.Add("Lube Oil Pressure")
+                flagLopAsCurrentRemoved = False
+            End If
+
+        End If
+        If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
+            flagLopAsResistiveUsed = False
+            If flagLopAsCurrentRemoved = True Then
+                cbLOPCurrSelectn.Items.Add("LOP 4-20mA Sensor")
+                flagLopAsCurrentRemoved = False
+            End If
+        End If
+        ' The 0-5V entry has its own flag, separate from the 4-20mA one. The J1939 branch
+        ' removes both entries, while the resistive LOP branch sets both flags too, so each
+        ' one is restored on its own.
+        If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
+            flagLopAsResistiveUsed = False
+            If flagLopAsvoltRemoved = True Then
+                cbLOPCurrSelectn.Items.Add("LOP 0-5V Sensor")
+                flagLopAsvoltRemoved = False
+            End If
+        End If
     End Sub
 End Class
