@@ -189,11 +189,11 @@ Partial Module M_SGC110__R2
                 ' Engine temperature x
                 Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.EngineTempResistiveId + (2 * Occ), 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(Occ).Text))
                 ' Engine temperature y deg C convert to K
-                Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.EngineTempResistiveId + 1 + (2 * Occ), 0) = Convert.ToInt16(Double.Parse(InputSensorCalib.tbETy(Occ).Text) + 273)
+                Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.EngineTempResistiveId + 1 + (2 * Occ), 0) = Convert.ToInt16(Double.Parse(InputSensorCalib.tbETy(Occ).Text.Replace(",", "."), System.Globalization.CultureInfo.InvariantCulture) + 273)
                 ' Fuel level resistive x
                 Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.FuelLevelResistiveId + (2 * Occ), 0) = Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx(Occ).Text))
                 ' Fuel level resistive y
-                Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.FuelLevelResistiveId + 1 + (2 * Occ), 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbFLSy(Occ).Text) * Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.FuelLevelResistiveId + 1, 5))
+                Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.FuelLevelResistiveId + 1 + (2 * Occ), 0) = Convert.ToUInt16(Double.Parse(InputSensorCalib.tbFLSy(Occ).Text.Replace(",", "."), System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC110_R2(guide_SGC110_R2.g_SensorsId.FuelLevelResistiveId + 1, 5))
             Next
 
             'S4 Sensor Tab
