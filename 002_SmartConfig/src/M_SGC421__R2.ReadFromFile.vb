@@ -292,7 +292,7 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(333, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(354)(3) * Parameter_array_SGC421_R2(333, 5)))
             Parameter_array_SGC421_R2(334, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(355)(3) * Parameter_array_SGC421_R2(334, 5)))
             Parameter_array_SGC421_R2(335, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(356)(3) * Parameter_array_SGC421_R2(335, 5)))
-            Parameter_array_SGC421_R2(336, 1) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(357)(3) * Parameter_array_SGC421_R2(336, 5)))
+            Parameter_array_SGC421_R2(336, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(357)(3) * Parameter_array_SGC421_R2(336, 5)))
             Parameter_array_SGC421_R2(337, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(358)(3), 168)
             Parameter_array_SGC421_R2(338, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(359)(3), 172)
             Parameter_array_SGC421_R2(339, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(360)(3), 194)
