@@ -18,12 +18,16 @@ Partial Public Class MyFunctions
     Friend Shared Function GenerateDataTable(ByVal FromFile As Boolean, ByVal FileName As String) As Boolean
         If FromFile Then
             ' This runs outside the Try, so DataSet_string must already hold at least one table,
-            ' or RemoveAt throws before the file is touched. The removal is also not undone when
+            ' or RemoveAt throws before the file is touched. The removed table is put back when
             ' the read below fails.
+            Dim previousFirstTable = frmMain.DataSet_string.Tables(0)
             frmMain.DataSet_string.Tables.RemoveAt(0)
             Try
                 frmMain.DataSet_string.ReadXml(FileName)
             Catch ex As Exception
+                ' Reset drops whatever part of the file was read before the table is put back.
+                frmMain.DataSet_string.Reset()
+                frmMain.DataSet_string.Tables.Add(previousFirstTable)
                 ' The same message covers a missing file and a file that cannot be parsed as XML.
                 MsgBox("Requested configuration does not exist " & "or error in reading the configuration.", MsgBoxStyle.Exclamation)
                 Return False
