@@ -345,7 +345,7 @@ Public Class ReadProductProperties
             End If
 
             If Not resourceFileStream Is Nothing Then
-                Dim file_reader As System.IO.StreamReader = New System.IO.StreamReader(resourceFileStream)
+                Using file_reader As System.IO.StreamReader = New System.IO.StreamReader(resourceFileStream)
                 Dim strmXmlFile As String
 
                 Dim xmlDoc As New XmlDocument
@@ -420,7 +420,7 @@ Public Class ReadProductProperties
                     ParseControllerAppConfig(prodId, prodName)
                 End If
 
-                file_reader.Close()
+                End Using
             End If
         Catch ex As Exception
             Return False
@@ -450,6 +450,7 @@ Public Class ReadProductProperties
 
         Dim xmlDoc As New XmlDocument
         strmXmlFile = file_reader.ReadToEnd
+        file_reader.Close()
         xmlDoc.LoadXml(strmXmlFile)
 
         ' Splitting the id on "R" turns "R4" into {"", "4"}, so element 1 is the revision number.
