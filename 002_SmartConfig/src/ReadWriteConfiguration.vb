@@ -87,14 +87,13 @@ Public Class ReadWriteConfiguration
 
                 ' The integer write must run before the string write.
                 ' WriteStringParametersToDevice does not read the file itself; it uses the
-                ' stringParameters that ReadParameters filled during the integer write. Only the
-                ' string write's result is returned.
+                ' stringParameters that ReadParameters filled during the integer write. The flash
+                ' succeeds only when both writes succeed.
                 If frmMain.Parameter_set = "GC1031_R6" Or frmMain.Parameter_set = "GC500_R3" Or frmMain.Parameter_set = "GC1200_R6" Or frmMain.Parameter_set = "GC1100_R6" Or frmMain.Parameter_set = "GC600_R1" Or frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "GC1031_R7" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC120_R2" Or frmMain.Parameter_set = "SGC110_R2" Or frmMain.Parameter_set = "SGC110_R3" Or frmMain.Parameter_set = "SGC120_R3" Or frmMain.Parameter_set = "SGC421_R3" Then
 
                     ' This fills the shared configurationprofile array, which is passed on in the
-                    ' next line.
-                    ReadParameters(fileName)
-                    flash_status = UpdateConfigurationtodevice(configurationprofile, profileNumber)
+                    ' same line.
+                    flash_status = ReadParameters(fileName) AndAlso UpdateConfigurationtodevice(configurationprofile, profileNumber)
 
 
                 Else
@@ -102,13 +101,13 @@ Public Class ReadWriteConfiguration
                     flash_status = WriteIntegerParametersToDevice(fileName, profileNumber)
 
                     'Flash Auxiliary string parameters
-                    flash_status = WriteStringParametersToDevice(fileName, profileNumber)
+                    flash_status = flash_status AndAlso WriteStringParametersToDevice(fileName, profileNumber)
                 End If
                 Return flash_status
             End If
         Catch ex As Exception
-            ' An exception returns whatever status was set last.
-            Return flash_status
+            ' An exception reports the flash as failed.
+            Return False
         End Try
 
         ' This is reached when the product attribute file could not be read.
@@ -129,11 +128,11 @@ Public Class ReadWriteConfiguration
         Dim currentFlashAddress As Integer                                                          'Variable to hold the current flash address
         Dim blocknumberToSend As UInt16 = 0                                                         'Block number to send to the device
         If ReadParameters(FileName) Then
-            ' This rounds the profile's start address down to the start of its 1024-byte sector;
+            ' This rounds the profile's start address down to the start of its dFlashSectorSize sector;
             ' the result is used to detect sector ends. For example, 0x10000400 plus profile 1
             ' times 100 parameters times 2 bytes is 0x100004C8, which rounds down to 0x10000400.
-            IntegerParamsStartAddress = Math.Floor((parameterFlashStart + profilenumber * numericParameter.Length * 2) / 1024)
-            IntegerParamsStartAddress = IntegerParamsStartAddress * 1024
+            IntegerParamsStartAddress = Math.Floor((parameterFlashStart + profilenumber * numericParameter.Length * 2) / dFlashSectorSize)
+            IntegerParamsStartAddress = IntegerParamsStartAddress * dFlashSectorSize
             ' Command frame: byte 0 is 0, byte 1 is 4, and bytes 2-5 hold the profile's start
             ' address. Seven bytes are written.
             sendParameterBuffer(0) = 0
@@ -204,6 +203,9 @@ Public Class ReadWriteConfiguration
                                 Catch ex As Exception
                                     Return False
                                 End Try
+                                If retryCount = 4 Then
+                                    Return False
+                                End If
                             Next
                         ElseIf currentFlashAddress + ParametersSendDataOffset = IntegerParamsStartAddress + dFlashSectorSize Then
                             For retryCount = 0 To 4
@@ -330,6 +332,8 @@ Public Class ReadWriteConfiguration
                         End If
                     Next
 
+                Else
+                    Return False
                 End If
             Catch ex As Exception
                 Return False
@@ -804,6 +808,9 @@ Public Class ReadWriteConfiguration
                                 retrycount = 0
                                 Exit For
                             End If
+                            If retrycount = 4 Then
+                                Return False
+                            End If
                         Next
                     End If
                 Next
@@ -854,7 +861,7 @@ Public Class ReadWriteConfiguration
         Catch ex As Exception
             Return False
         End Try
-        Return True
+        Return False
     End Function
 
     'This function determines the relative parameter set in compliance with the file standards from battery charger, and returns the value to the function calling it
@@ -863,8 +870,9 @@ Public Class ReadWriteConfiguration
             Dim xmldoc As New XmlDocument()
             xmldoc.XmlResolver = Nothing
             xmldoc.Load(FileName)
-            ' The first tag found in this order sets the value. If no tag matches, the value left
-            ' by the previous call is returned, because the shared field is not reset.
+            dummyParameterSet = 0
+            ' The first tag found in this order sets the value. If no tag matches, 0 is
+            ' returned, because the shared field is reset first.
             If xmldoc.GetElementsByTagName("EG 1298").Count > 0 Then
                 dummyParameterSet = &H11
             ElseIf xmldoc.GetElementsByTagName("EG 1299").Count > 0 Then
@@ -943,6 +951,8 @@ Public Class ReadWriteConfiguration
                 Else
                     Return False
                 End If
+            Else
+                Return False
             End If
         Catch ex As Exception
             Return False
