@@ -3,7 +3,7 @@ Public Class UpdateFirmware
     Public FirmwareFile As String
 
     ''' <summary>
-    ''' Returns False for an unrecognised parameter set or when flashing reports failure; otherwise
+    ''' Returns False for an unrecognised parameter set, when flashing reports failure or on an error; otherwise
     ''' True, including when no image is needed.
     ''' </summary>
     Public Function updateProductFirmware() As Boolean
@@ -45,11 +45,11 @@ Public Class UpdateFirmware
             ' told.
             If FirmwareFile <> "NA" Then
                 If frmMain.Parameter_set <> "21" Then
-                    If frmUpdFw.Update_Firmware(My.Application.Info.DirectoryPath + FirmwareFile) = False Then
+                    If frmUpdFw.Update_Firmware(IO.Path.Combine(My.Application.Info.DirectoryPath, FirmwareFile)) = False Then
                         Return False
                     End If
                 Else
-                    If frmUpdFw.Update_Firmware(My.Application.Info.DirectoryPath + FirmwareFile) = False Then
+                    If frmUpdFw.Update_Firmware(IO.Path.Combine(My.Application.Info.DirectoryPath, FirmwareFile)) = False Then
                         Return False
                     End If
                 End If
@@ -59,6 +59,7 @@ Public Class UpdateFirmware
 
         Catch ex As Exception
             MsgBox("Something seems to have gone wrong, try re-inserting the device and try again.", MsgBoxStyle.YesNoCancel)
+            Return False
         End Try
         Return True
     End Function
