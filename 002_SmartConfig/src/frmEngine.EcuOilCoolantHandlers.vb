@@ -83,7 +83,8 @@ Partial Public Class frmEngine
                 ' selection its list no longer holds.
                 If (InputSensorCalib.cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Lube Oil Pressure".ToLower)) Then
                     InputSensorCalib.cbAnalogLOPResSource.SelectedItem = "Not used"
-                ElseIf (frmMain.Parameter_set = "SGC120_R3") Then
+                End If
+                If (frmMain.Parameter_set = "SGC120_R3") Then
                     If InputSensorCalib.cbS4SensorSelection.SelectedItem = "S4 Sensor (4-20 mA LOP)" Then
                         InputSensorCalib.cbS4SensorSelection.SelectedItem = "Not used"
                     End If
