@@ -14,7 +14,7 @@ Partial Public Class frmEventLog
 #Region "Variables2"
     ''' <summary>
     ''' Reads packets of 60 bytes each into CompleteBytesArray from startIndex, between an opening
-    ''' 00 0C request and a closing 00 00 request. Returns False on a port error.
+    ''' 00 0C request and a closing 00 00 request. Returns False on a port error or a bad packet.
     ''' </summary>
     Public Function ReadPacketData(ByVal startAddress As Integer, ByVal numberOfPackets As Integer, ByVal startIndex As Integer, ByRef CompleteBytesArray As Byte()) As Boolean
         Dim ReadPacketRequest As Byte() = New Byte(9) {}
@@ -60,10 +60,16 @@ Partial Public Class frmEventLog
         Catch ex As Exception
             Return False
         End Try
+        ' numberOfPackets is the last packet index: callers size their buffers for numberOfPackets + 1
+        ' packets, and 26 gives the 1620 bytes that hold 100 16-byte records.
         For i = 0 To numberOfPackets
-            frmMain.com1.DiscardOutBuffer()
-            Thread.Sleep(50)
-            frmMain.com1.Read(TempByte, 0, 62)
+            Try
+                frmMain.com1.DiscardOutBuffer()
+                Thread.Sleep(50)
+                frmMain.com1.Read(TempByte, 0, 62)
+            Catch ex As Exception
+                Return False
+            End Try
 
             ' Each packet is 62 bytes: 60 data bytes followed by a 2-byte CRC over them, low byte
             ' first.
@@ -110,6 +116,9 @@ Partial Public Class frmEventLog
         Catch ex As Exception
             Return False
         End Try
+        If startIndex <> dataStartIndex + (numberOfPackets + 1) * 60 Then
+            Return False
+        End If
         Return True
     End Function
     ''' <summary>
@@ -221,7 +230,7 @@ Partial Public Class frmEventLog
     ''' <summary>
     ''' Reads five packets of 10-byte event records and fills DataGridView1 newest first, naming
     ''' each event from eventArraypassed. Returns -1 when rows are shown, 2 when there are none, and
-    ''' 0 on a port error or any exception.
+    ''' 0 on a port error, an unread packet or any exception.
     ''' </summary>
     Public Function ReadEventLogInternalEE10Byte_GC1KNewBTL(ByVal eventLogStartAddressPassed, ByVal eventArraypassed) As Integer
 
@@ -320,11 +329,14 @@ Partial Public Class frmEventLog
                     dataIndex = dataIndex + 60
                     ' The address only moves on after a good packet, so a bad one is requested
                     ' again. The loop count is fixed, so trailing packets may then go unread and
-                    ' their bytes stay zero.
+                    ' the read then fails.
                     eventLogStartAddressPassed += 60
                 End If
 
             Next
+            If dataIndex < numberOfPackets * 60 Then
+                Return 0
+            End If
             currentEvent = 0
 
 
