@@ -115,25 +115,27 @@ Partial Public Class frmEventLog
                         If DaysBeforeMonth = 59 Then
                             Date_1 = 29
                             Months = 2
-                        ElseIf DaysBeforeMonth > 59 Then
-                            DaysBeforeMonth -= 1
-                        End If
-                        Temp = DaysBeforeMonth \ 365
-                        Years += Temp
-                        DaysBeforeMonth -= (Temp * 365)
-
-                        Temp = 1
-                        Do
-                            ' ULY is read at indexes 1 to 12 as month lengths. It needs at least
-                            ' 13 elements, or the outer Catch returns False.
-                            If DaysBeforeMonth < ULY(Temp) Then
-                                Months = Temp
-                                Exit Do
+                        Else
+                            If DaysBeforeMonth > 59 Then
+                                DaysBeforeMonth -= 1
                             End If
-                            DaysBeforeMonth -= ULY(Temp)
-                            Temp += 1
-                        Loop While (Temp <= &HC)
-                        Date_1 = DaysBeforeMonth + 1
+                            Temp = DaysBeforeMonth \ 365
+                            Years += Temp
+                            DaysBeforeMonth -= (Temp * 365)
+
+                            Temp = 1
+                            Do
+                                ' ULY is read at indexes 1 to 12 as month lengths. It needs at least
+                                ' 13 elements, or the outer Catch returns False.
+                                If DaysBeforeMonth < ULY(Temp) Then
+                                    Months = Temp
+                                    Exit Do
+                                End If
+                                DaysBeforeMonth -= ULY(Temp)
+                                Temp += 1
+                            Loop While (Temp <= &HC)
+                            Date_1 = DaysBeforeMonth + 1
+                        End If
                         Event_array(currentEvent).Event_time = New System.DateTime(Years, Months, Date_1, Hours, Minutes, Seconds)
                         Event_array(currentEvent).Engine_Hours = BitConverter.ToUInt32(temp_buff2, 6)
                         Event_array(currentEvent).Engine_Speed = BitConverter.ToUInt32(temp_buff2, 10)
@@ -219,7 +221,7 @@ Partial Public Class frmEventLog
                     Dim speedOfEvent As UInt32 = Event_array(currentEvent).Engine_Speed
                     Dim kwOfEvent As Integer = CInt(Event_array(currentEvent).Total_KW)
                     Dim oilOfEvent As Integer = CInt(Event_array(currentEvent).LOP_units)
-                    dt.Rows.Add((j + 1).ToString(), eventArraypassed(Event_array(currentEvent).Event_id), myDefinitions.Event_Type(Event_array(currentEvent).Event_Type), (Event_array(currentEvent).Event_time.ToString(CStr(hoursOfEvent)).ToString() + "  hrs " + minutesOfEvent.ToString() + "  min"), (Event_array(currentEvent).Engine_Speed.ToString() + " RPM"), (Event_array(currentEvent).Total_KW.ToString() + " kW"), (Event_array(currentEvent).LOP_units.ToString() + " bar"))
+                    dt.Rows.Add((j + 1).ToString(), eventArraypassed(Event_array(currentEvent).Event_id), myDefinitions.Event_Type(Event_array(currentEvent).Event_Type), Event_array(currentEvent).Event_time.ToString(), (hoursOfEvent.ToString() + "  hrs " + minutesOfEvent.ToString() + "  min"), (Event_array(currentEvent).Engine_Speed.ToString() + " RPM"), (Event_array(currentEvent).Total_KW.ToString() + " kW"), (Event_array(currentEvent).LOP_units.ToString() + " bar"))
                 End If
                 If currentEvent = 0 Then
                     currentEvent = totalEvents - 1
