@@ -123,29 +123,31 @@ Partial Public Class frmEventLog
                             If (temp_year = 59) Then
                                 temp_date = 29
                                 temp_month = 2
-                            ElseIf (temp_year > 59) Then
-                                temp_year = temp_year - 1
-                            End If
-
-                            ' Example: cycle day 425 becomes 424, which gives 1 whole year and day
-                            ' 59, that is 1 March of the cycle's second year.
-                            temp_index = temp_year \ 365
-                            temp_fullYear = temp_fullYear + temp_index
-                            temp_year = temp_year - temp_index * 365
-
-                            'Now calculate the month and date from the day number of the year
-                            For temp_index = 1 To 12
-                                ' ULY is read at indexes 1 to 12, so it must hold at least 13
-                                ' entries. Each entry is subtracted until the remainder is smaller
-                                ' than the next one, and the remainder plus one is the day of the
-                                ' month.
-                                If (temp_year < ULY(temp_index)) Then
-                                    temp_month = temp_index
-                                    Exit For
+                            Else
+                                If (temp_year > 59) Then
+                                    temp_year = temp_year - 1
                                 End If
-                                temp_year = temp_year - ULY(temp_index)
-                            Next
-                            temp_date = temp_year + 1
+
+                                ' Example: cycle day 425 becomes 424, which gives 1 whole year and day
+                                ' 59, that is 1 March of the cycle's second year.
+                                temp_index = temp_year \ 365
+                                temp_fullYear = temp_fullYear + temp_index
+                                temp_year = temp_year - temp_index * 365
+
+                                'Now calculate the month and date from the day number of the year
+                                For temp_index = 1 To 12
+                                    ' ULY is read at indexes 1 to 12, so it must hold at least 13
+                                    ' entries. Each entry is subtracted until the remainder is smaller
+                                    ' than the next one, and the remainder plus one is the day of the
+                                    ' month.
+                                    If (temp_year < ULY(temp_index)) Then
+                                        temp_month = temp_index
+                                        Exit For
+                                    End If
+                                    temp_year = temp_year - ULY(temp_index)
+                                Next
+                                temp_date = temp_year + 1
+                            End If
 
                             'Return the date and time 
                             Dim oneDate As New DateTime(temp_fullYear, temp_month, temp_date, temp_hour, temp_min, temp_sec)
@@ -378,23 +380,25 @@ Partial Public Class frmEventLog
                             If (temp_year = 59) Then
                                 temp_date = 29
                                 temp_month = 2
-                            ElseIf (temp_year > 59) Then
-                                temp_year = temp_year - 1
-                            End If
-
-                            temp_index = temp_year \ 365
-                            temp_fullYear = temp_fullYear + temp_index
-                            temp_year = temp_year - temp_index * 365
-
-                            'Now calculate the month and date from the day number of the year
-                            For temp_index = 1 To 12
-                                If (temp_year < ULY(temp_index)) Then
-                                    temp_month = temp_index
-                                    Exit For
+                            Else
+                                If (temp_year > 59) Then
+                                    temp_year = temp_year - 1
                                 End If
-                                temp_year = temp_year - ULY(temp_index)
-                            Next
-                            temp_date = temp_year + 1
+
+                                temp_index = temp_year \ 365
+                                temp_fullYear = temp_fullYear + temp_index
+                                temp_year = temp_year - temp_index * 365
+
+                                'Now calculate the month and date from the day number of the year
+                                For temp_index = 1 To 12
+                                    If (temp_year < ULY(temp_index)) Then
+                                        temp_month = temp_index
+                                        Exit For
+                                    End If
+                                    temp_year = temp_year - ULY(temp_index)
+                                Next
+                                temp_date = temp_year + 1
+                            End If
 
                             'Return the date and time 
                             Dim oneDate As New DateTime(temp_fullYear, temp_month, temp_date, temp_hour, temp_min, temp_sec)
