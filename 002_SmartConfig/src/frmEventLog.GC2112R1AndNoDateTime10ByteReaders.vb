@@ -136,25 +136,27 @@ Partial Public Class frmEventLog
                             If currentEventDateTime = 59 Then
                                 EventMonthDay = 29
                                 EventMonth = 2
-                            ElseIf currentEventDateTime > 59 Then
-                                currentEventDateTime -= 1
-                            End If
-
-                            nos = currentEventDateTime \ 365
-                            EventYear += nos
-                            currentEventDateTime -= nos * 365
-
-                            ' ULY(1..12) is used as each month's day count. The remainder left
-                            ' below an entry is the zero-based day within that month.
-                            For ij As UInt32 = 1 To 12
-                                If currentEventDateTime < ULY(ij) Then
-                                    EventMonth = ij
-                                    Exit For
-                                Else
-                                    currentEventDateTime -= ULY(ij)
+                            Else
+                                If currentEventDateTime > 59 Then
+                                    currentEventDateTime -= 1
                                 End If
-                            Next
-                            EventMonthDay = currentEventDateTime + 1
+
+                                nos = currentEventDateTime \ 365
+                                EventYear += nos
+                                currentEventDateTime -= nos * 365
+
+                                ' ULY(1..12) is used as each month's day count. The remainder left
+                                ' below an entry is the zero-based day within that month.
+                                For ij As UInt32 = 1 To 12
+                                    If currentEventDateTime < ULY(ij) Then
+                                        EventMonth = ij
+                                        Exit For
+                                    Else
+                                        currentEventDateTime -= ULY(ij)
+                                    End If
+                                Next
+                                EventMonthDay = currentEventDateTime + 1
+                            End If
 
                             Event_array(currentEvent).Event_time = New DateTime(EventYear, EventMonth, EventMonthDay, hour, minute, seconds)
                             ' Engine hours are held in minutes and are split for display, so 125
@@ -364,23 +366,25 @@ Partial Public Class frmEventLog
                             If currentEventDateTime = 59 Then
                                 EventMonthDay = 29
                                 EventMonth = 2
-                            ElseIf currentEventDateTime > 59 Then
-                                currentEventDateTime -= 1
-                            End If
-
-                            nos = currentEventDateTime \ 365
-                            EventYear += nos
-                            currentEventDateTime -= nos * 365
-
-                            For ij As UInt32 = 1 To 12
-                                If currentEventDateTime < ULY(ij) Then
-                                    EventMonth = ij
-                                    Exit For
-                                Else
-                                    currentEventDateTime -= ULY(ij)
+                            Else
+                                If currentEventDateTime > 59 Then
+                                    currentEventDateTime -= 1
                                 End If
-                            Next
-                            EventMonthDay = currentEventDateTime + 1
+
+                                nos = currentEventDateTime \ 365
+                                EventYear += nos
+                                currentEventDateTime -= nos * 365
+
+                                For ij As UInt32 = 1 To 12
+                                    If currentEventDateTime < ULY(ij) Then
+                                        EventMonth = ij
+                                        Exit For
+                                    Else
+                                        currentEventDateTime -= ULY(ij)
+                                    End If
+                                Next
+                                EventMonthDay = currentEventDateTime + 1
+                            End If
 
                             Event_array(currentEvent).Event_time = New DateTime(EventYear, EventMonth, EventMonthDay, hour, minute, seconds)
                             Event_array(currentEvent).Engine_Hours = BitConverter.ToUInt32(datachunkBuffer, 10 * a + 6)
