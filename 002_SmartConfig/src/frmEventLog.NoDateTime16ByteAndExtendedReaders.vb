@@ -79,28 +79,30 @@ Partial Public Class frmEventLog
                         'handle non-leap year Feb-29
                         date1 = CUInt(29)
                         mon = CUInt(2)
-                    ElseIf days > 59 Then
-                        ' Within each 1461-day block, day 59 is 29 February of the leap year.
-                        ' Dropping one day after it lets every year in the block count as 365
-                        ' days. For example, day 366 becomes 365, which gives year + 1 and 1
-                        ' January.
-                        days = days - CUInt(1)
-                    End If
-
-                    year = year + (days \ 365)  'found the exact year
-                    days = days Mod 365
-                    ' Subtracts whole months until the remainder falls inside one. For example,
-                    ' day 40 passes January (31) and stops in February with 9 left, so date1
-                    ' becomes 10.
-                    For j As UInt32 = 1 To 12
-                        If (days < month(j)) Then
-                            mon = CUInt(j)
-                            Exit For
+                    Else
+                        If days > 59 Then
+                            ' Within each 1461-day block, day 59 is 29 February of the leap year.
+                            ' Dropping one day after it lets every year in the block count as 365
+                            ' days. For example, day 366 becomes 365, which gives year + 1 and 1
+                            ' January.
+                            days = days - CUInt(1)
                         End If
-                        days = days - CUInt(month(j))
-                    Next
-                    'entire date found at this point
-                    date1 = days + 1
+
+                        year = year + (days \ 365)  'found the exact year
+                        days = days Mod 365
+                        ' Subtracts whole months until the remainder falls inside one. For example,
+                        ' day 40 passes January (31) and stops in February with 9 left, so date1
+                        ' becomes 10.
+                        For j As UInt32 = 1 To 12
+                            If (days < month(j)) Then
+                                mon = CUInt(j)
+                                Exit For
+                            End If
+                            days = days - CUInt(month(j))
+                        Next
+                        'entire date found at this point
+                        date1 = days + 1
+                    End If
                     ' CStr formats with the current culture, and CDate below parses back with it.
                     ' ToString(InvariantCulture) on a String returns the same string, so both
                     ' steps follow the machine's culture. A month or day the constructor rejects
@@ -321,7 +323,7 @@ Partial Public Class frmEventLog
                         eventTotal = Event_array(currentEvent).LOP_units / CDbl(1000.0)
                         ' For example, 1234 becomes 1.234 and truncates, without rounding, to 1.23
                         ' bar. ToString uses the current culture's decimal separator.
-                        eventTotal = Math.Truncate(eventTotal * CDbl(100.0)) / CDbl(100.0)
+                        eventTotal = (Event_array(currentEvent).LOP_units \ 10) / CDbl(100.0)
                         ' Oil pressure 65500 shows "NA" and 65501 shows "Open Circuit". Any other
                         ' value is shown in bar.
                         eventlogDatatable.Rows.Add(sr_num.ToString(), _
@@ -447,21 +449,23 @@ Partial Public Class frmEventLog
                         'handle non-leap year Feb-29
                         date1 = CUInt(29)
                         mon = CUInt(2)
-                    ElseIf days > 59 Then
-                        days = days - CUInt(1)
-                    End If
-
-                    year = year + (days \ 365)  'found the exact year
-                    days = days Mod 365
-                    For j As UInt32 = 1 To 12
-                        If (days < month(j)) Then
-                            mon = CUInt(j)
-                            Exit For
+                    Else
+                        If days > 59 Then
+                            days = days - CUInt(1)
                         End If
-                        days = days - CUInt(month(j))
-                    Next
-                    'entire date found at this point
-                    date1 = days + 1
+
+                        year = year + (days \ 365)  'found the exact year
+                        days = days Mod 365
+                        For j As UInt32 = 1 To 12
+                            If (days < month(j)) Then
+                                mon = CUInt(j)
+                                Exit For
+                            End If
+                            days = days - CUInt(month(j))
+                        Next
+                        'entire date found at this point
+                        date1 = days + 1
+                    End If
                     currentTime = CStr(New DateTime(year, mon, date1, hh, mm, ss)).ToString(CultureInfo.InvariantCulture)
                     Event_array(currentEvent).Event_id = d_data_out(loopCounter)
                     Event_array(currentEvent).Event_Type = d_data_out(loopCounter + 1)
@@ -511,13 +515,11 @@ Partial Public Class frmEventLog
                         Dim eventhours As String = e_hours.ToString() & "  hrs " & e_minutes.ToString() & "  min"
                         Dim speed As String = Event_array(currentEvent).Engine_Speed
 
-                        ' For example, 455 gives 45.5 kW. Truncation keeps one decimal without
-                        ' rounding.
-                        eventGenerated = Event_array(currentEvent).Total_KW / CSng(10.0)
-                        eventGenerated = Math.Truncate(eventGenerated * CDbl(10.0)) / CDbl(10.0)
+                        ' For example, 455 gives 45.5 kW.
+                        eventGenerated = Event_array(currentEvent).Total_KW / CDbl(10.0)
 
                         eventTotal = Event_array(currentEvent).LOP_units / CDbl(1000.0)
-                        eventTotal = Math.Truncate(eventTotal * CDbl(100.0)) / CDbl(100.0)
+                        eventTotal = (Event_array(currentEvent).LOP_units \ 10) / CDbl(100.0)
                         eventlogDatatable.Rows.Add(sr_num.ToString(), _
                                                         eventArraypassed(Event_array(currentEvent).Event_id),
                                                         myDefinitions.Event_Type(Event_array(currentEvent).Event_Type),
