@@ -7,7 +7,7 @@ Partial Public Class frmEventLog
     '**************************************************************** 32 BYTE READING
     Public Function ReadEventLogExtendedParams32Byte(ByVal eventLogStartAddressPassed, ByVal eventArraypassed) As Integer
         ' Reads the 32-byte event records into Event_array, then fills the grid newest first.
-        ' Returns 1 when the grid is filled, 0 on any exception, and 2 when no rows were made,
+        ' Returns 1 when the grid is filled, 0 on a failed read or any exception, and 2 when no rows were made,
         ' which happens only with totalEvents 0.
         Try
             Dim eventLogDataList_Extended_ As New List(Of Event_Log)(EXT_NO_OF_EVENTS)
@@ -51,7 +51,9 @@ Partial Public Class frmEventLog
             ' EXT_NO_OF_EVENTS must fit in UInt16. It also sets how many rows the grid gets.
             totalEvents = CUShort(EXT_NO_OF_EVENTS)
 
-            ReadPacketData(eventLogStartAddressPassed, 133, 0, sampleComm)
+            If ReadPacketData(eventLogStartAddressPassed, 133, 0, sampleComm) = False Then
+                Return 0
+            End If
 
             currentEvent = 0    'events will be shown from first location to last
             i = 0
@@ -81,28 +83,30 @@ Partial Public Class frmEventLog
                 If year_ = 59 Then   ' Feb 29 of leap year 
                     dayOfMonth = 29
                     month_ = 2
-                ElseIf year_ > 59 Then
-                    ' Past day 59 the leap day is dropped, so every year in the cycle counts 365
-                    ' days for the division below.
-                    year_ -= 1
-                End If
-                ' year_ \ 365 is the year within the cycle, 0 to 3, and the remainder is the day
-                ' of that year. Day 400 becomes 399, giving year 1 (2001) and day 34, which the
-                ' month walk turns into 4 February.
-                month_end = year_ \ 365
-                year_end += month_end
-                year_ = year_ - month_end * 365
-
-                ' Calculate the month and day of month.
-                For month_end = 1 To 12
-                    If year_ < DaysPerMonth(month_end) Then
-                        month_ = month_end
-                        Exit For
-                    Else
-                        year_ = year_ - DaysPerMonth(month_end)
+                Else
+                    If year_ > 59 Then
+                        ' Past day 59 the leap day is dropped, so every year in the cycle counts 365
+                        ' days for the division below.
+                        year_ -= 1
                     End If
-                Next
-                dayOfMonth = year_ + 1
+                    ' year_ \ 365 is the year within the cycle, 0 to 3, and the remainder is the day
+                    ' of that year. Day 400 becomes 399, giving year 1 (2001) and day 34, which the
+                    ' month walk turns into 4 February.
+                    month_end = year_ \ 365
+                    year_end += month_end
+                    year_ = year_ - month_end * 365
+
+                    ' Calculate the month and day of month.
+                    For month_end = 1 To 12
+                        If year_ < DaysPerMonth(month_end) Then
+                            month_ = month_end
+                            Exit For
+                        Else
+                            year_ = year_ - DaysPerMonth(month_end)
+                        End If
+                    Next
+                    dayOfMonth = year_ + 1
+                End If
 
                 Dim dateString As String = CStr(New DateTime(year_end, month_, dayOfMonth, hour_, min_, sec_)).ToString(CultureInfo.InvariantCulture)
 
@@ -487,23 +491,25 @@ Partial Public Class frmEventLog
                     If year_ = 59 Then   ' Feb 29 of leap year
                         dayOfMonth = 29
                         month__ = 2
-                    ElseIf year_ > 59 Then
-                        year_ -= 1
-                    End If
-                    month_end = year_ \ 365
-                    year_end += month_end
-                    year_ = year_ - month_end * 365
-
-                    ' Calculate the month and day of month.
-                    For month_end = 1 To 12
-                        If year_ < DaysPerMonth(month_end) Then
-                            month__ = month_end
-                            Exit For
-                        Else
-                            year_ = year_ - DaysPerMonth(month_end)
+                    Else
+                        If year_ > 59 Then
+                            year_ -= 1
                         End If
-                    Next
-                    dayOfMonth = year_ + 1
+                        month_end = year_ \ 365
+                        year_end += month_end
+                        year_ = year_ - month_end * 365
+
+                        ' Calculate the month and day of month.
+                        For month_end = 1 To 12
+                            If year_ < DaysPerMonth(month_end) Then
+                                month__ = month_end
+                                Exit For
+                            Else
+                                year_ = year_ - DaysPerMonth(month_end)
+                            End If
+                        Next
+                        dayOfMonth = year_ + 1
+                    End If
 
                     ' 16-byte record: byte 0 id, 1 type, 2-5 seconds since 2000, 6-9 engine
                     ' minutes, 10-11 speed, 12-13 kW, 14-15 oil pressure.
@@ -529,20 +535,28 @@ Partial Public Class frmEventLog
             dt.Columns.Add("Event Total kW")
             dt.Columns.Add("Event Oil Pressure")
 
-            currentEvent = latestEventId - 2     'Last known event id - 1 for max scrolling
+            If (latestEventId = 1) Then
+                currentEvent = eventLogDataList.Count - 1
+            Else
+                currentEvent = latestEventId - 2     'Last known event id - 1 for max scrolling
+            End If
             ' The start index has to land in 0 to 99, the entries read above, so latestEventId
-            ' must be 2 to 101. Unlike the 32-byte readers, there is no case for 1 here.
+            ' must be 1 to 101. As in the 32-byte readers, 1 starts at the last entry.
             For indexloop = 0 To eventLogDataList.Count - 1
 
-                ' Integer division comes before the "n1" format, so kW and oil pressure show whole
-                ' units with one zero decimal: raw oil pressure 2500 shows "2.0 bar".
-                dt.Rows.Add(New Object() {(indexloop + 1).ToString(), eventArraypassed(eventLogDataList.Item(currentEvent).Event_id), Event_Type(eventLogDataList(currentEvent).Event_Type).ToString,
-                            eventLogDataList(currentEvent).Event_time.ToString,
-                            (eventLogDataList(currentEvent).Engine_Hours \ 60).ToString & "  hrs " & (eventLogDataList(currentEvent).Engine_Hours Mod 60).ToString & " min",
-                            eventLogDataList(currentEvent).Engine_Speed.ToString & " RPM",
-                            (eventLogDataList(currentEvent).Total_KW \ 1000).ToString("n1") & " kW",
-                           If(((eventLogDataList(currentEvent).LOP_units.ToString <> "65500") And (eventLogDataList(currentEvent).LOP_units.ToString <> "65501")),
-                           (eventLogDataList(currentEvent).LOP_units \ 1000).ToString("n1") & " bar", If((eventLogDataList(currentEvent).LOP_units.ToString = "65500"), "NA", "Open Circuit"))})
+                ' Integer division comes before the "n1" format, so kW shows whole units with one
+                ' zero decimal. Oil pressure keeps its fraction: raw 2500 shows "2.5 bar".
+                If eventLogDataList(currentEvent).Event_id <= eventArraypassed.Length - 1 Then
+                    dt.Rows.Add(New Object() {(indexloop + 1).ToString(), eventArraypassed(eventLogDataList.Item(currentEvent).Event_id), Event_Type(eventLogDataList(currentEvent).Event_Type).ToString,
+                                eventLogDataList(currentEvent).Event_time.ToString,
+                                (eventLogDataList(currentEvent).Engine_Hours \ 60).ToString & "  hrs " & (eventLogDataList(currentEvent).Engine_Hours Mod 60).ToString & " min",
+                                eventLogDataList(currentEvent).Engine_Speed.ToString & " RPM",
+                                (eventLogDataList(currentEvent).Total_KW \ 1000).ToString("n1") & " kW",
+                               If(((eventLogDataList(currentEvent).LOP_units.ToString <> "65500") And (eventLogDataList(currentEvent).LOP_units.ToString <> "65501")),
+                               (eventLogDataList(currentEvent).LOP_units / 1000).ToString("n1") & " bar", If((eventLogDataList(currentEvent).LOP_units.ToString = "65500"), "NA", "Open Circuit"))})
+                Else
+                    dt.Rows.Add(New Object() {(indexloop + 1).ToString(), eventArraypassed(0), "NA", "NA", "NA", "NA", "NA", "NA"})
+                End If
 
                 ' Wrapping from 0 to the last entry keeps the listing newest first across the end
                 ' of the buffer.
