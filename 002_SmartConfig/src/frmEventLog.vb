@@ -235,11 +235,11 @@ Partial Public Class frmEventLog
     Private Sub frmEventLog_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
             ' The icon is read from a file in the application directory. If the file is missing or
-            ' unreadable, the exception closes the form.
+            ' unreadable, the form stays open with its default icon.
             Me.Icon = New Icon(Path.Combine(myDefinitions.Directory, "AppIcon.ico"))
             MyBase.Show()
         Catch ex As Exception
-            Me.Close()
+            MyBase.Show()
         End Try
     End Sub
 
