@@ -51,7 +51,7 @@ Partial Public Class frmGenerator
     , udOLDelay.Leave, udLoadMonTh1.Leave, udOLDelay1.Leave, udLoadUnbalTh11.Leave, udLoadUnbalDelay11.Leave _
     , udDGIdleRunDelay.Leave, udDGIdleRunThresh.Leave
 
-        Dim i As Integer
+        Dim i As Integer = -1
         ' Finds which box lost focus. Its index also selects the matching slider in Gentr.
         For j As Integer = 0 To Genud.GetUpperBound(0)
             If sender Is Genud(j) Then
@@ -59,6 +59,12 @@ Partial Public Class frmGenerator
                 Exit For
             End If
         Next
+        ' udNominalFreq and udNominalVoltage are not in Genud; their own value is written back when cleared.
+        If i < 0 Then
+            Dim ud As System.Windows.Forms.NumericUpDown = CType(sender, System.Windows.Forms.NumericUpDown)
+            If ud.Controls(1).Text = "" Then ud.Controls(1).Text = ud.Value.ToString()
+            Exit Sub
+        End If
         ' Controls(1) is the box's text part. When the user clears it, the slider's current value
         ' is written back so the field does not stay blank.
         If Genud(i).Controls(1).Text = "" Then
