@@ -127,8 +127,8 @@ Partial Public Class frmGenerator
 
         Catch ex As Exception
             ' A push past a neighbour's Minimum or Maximum throws from NumericUpDown.Value.
-            ' Returning here skips the slider sync and the change flag for this step.
-            Return
+            ' The message is shown, and the slider sync and change flag below still run.
+            MessageBox.Show(ex.ToString())
         End Try
 
         trUFWarTh.Value = udUFWarTh.Value * Me.generatorFrequencyScale
@@ -144,9 +144,13 @@ Partial Public Class frmGenerator
 
         ' The same ordering applies from the top. Lowering the OF shutdown to or below the warning
         ' drags the warning down, which may in turn pull the UF warning and UF shutdown down.
-        If udOFShutTh.Value <= udOFWarTh.Value Then
-            udOFWarTh.Value = udOFShutTh.Value - 1
-        End If
+        Try
+            If udOFShutTh.Value <= udOFWarTh.Value Then
+                udOFWarTh.Value = udOFShutTh.Value - 1
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString())
+        End Try
         trOFShutTh.Value = udOFShutTh.Value * Me.generatorFrequencyScale
         'update settings in Controler Parameters
         If f_frmGenerator1_init_complete Then
@@ -158,14 +162,18 @@ Partial Public Class frmGenerator
     Private Sub udOFWarTh_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles udOFWarTh.ValueChanged
 
-        If udOFWarTh.Value >= udOFShutTh.Value Then
-            udOFShutTh.Value = udOFWarTh.Value + 1
-        End If
+        Try
+            If udOFWarTh.Value >= udOFShutTh.Value Then
+                udOFShutTh.Value = udOFWarTh.Value + 1
+            End If
 
-        ' This keeps the OF warning strictly above the UF warning, the middle link of the chain.
-        If udOFWarTh.Value <= udUFWarTh.Value Then
-            udUFWarTh.Value = udOFWarTh.Value - 1
-        End If
+            ' This keeps the OF warning strictly above the UF warning, the middle link of the chain.
+            If udOFWarTh.Value <= udUFWarTh.Value Then
+                udUFWarTh.Value = udOFWarTh.Value - 1
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString())
+        End Try
 
         trOFWarTh.Value = udOFWarTh.Value * Me.generatorFrequencyScale
         'update settings in Controler Parameters
