@@ -291,9 +291,9 @@ Partial Public Class frmGenerator
 
 
                 Me.cbLoadUnbalAction.Enabled = False
-                Me.cbLoadUnbalAction.SelectedText = "None"
+                Me.cbLoadUnbalAction.SelectedItem = "None"
                 Me.cbLoadUnbalAction11.Enabled = False
-                Me.cbLoadUnbalAction11.SelectedText = "None"
+                Me.cbLoadUnbalAction11.SelectedItem = "None"
 
                 Me.udLoadUnbalTh.Enabled = False
                 Me.trLoadUnbalTh.Enabled = False
