@@ -42,7 +42,7 @@ Partial Public Class frmMain
                         deviceNameString = deviceNameString.Substring(0, index) ' keep the portion of the string up to the first NUL 
                         ' in this case, it would contain something like this: 
                         ' "\\?\usb#vid_xxxx&pid_xxxx... 
-                        If (deviceNameString.Contains("VID_15A2") And deviceNameString.Contains("PID_0500")) Or (deviceNameString.Contains("Vid_15a2") And deviceNameString.Contains("Pid_0500")) Then
+                        If (deviceNameString.ToUpperInvariant().Contains("VID_15A2") And deviceNameString.ToUpperInvariant().Contains("PID_0500")) Then
 
                             ' Arrival only raises f_detect_device. No port is looked up or opened
                             ' here.
@@ -179,18 +179,6 @@ Partial Public Class frmMain
             ElseIf Counter_response = vbCancel Then
                 'Cancel
                 e.Cancel = True
-                If (com1.IsOpen = True) Then
-                    Try
-                        com1.Close()
-                    Catch ex As Exception
-
-                    Finally
-                        com1.Dispose()
-
-                    End Try
-
-
-                End If
             End If
         Else
             ' With no unsaved changes, closing still asks for confirmation. OK closes and disposes
@@ -251,7 +239,8 @@ Partial Public Class frmMain
 
             NewToolStripButton.Enabled = True
         Catch ex As Exception
-
+            NewToolStripButton.Enabled = True
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -291,8 +280,9 @@ Partial Public Class frmMain
             End If
             OpenToolStripButton.Enabled = True
         Catch ex As Exception
-            ' Any failure while opening a file ends the application's message loop.
-            Application.ExitThread()
+            ' Any failure while opening a file is reported and the button is enabled again.
+            OpenToolStripButton.Enabled = True
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 
@@ -455,7 +445,7 @@ Partial Public Class frmMain
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -490,7 +480,8 @@ Partial Public Class frmMain
 
             PrintToolStripButton.Enabled = True
         Catch ex As Exception
-
+            PrintToolStripButton.Enabled = True
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
