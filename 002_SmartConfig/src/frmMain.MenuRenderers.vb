@@ -40,7 +40,7 @@ Partial Public Class frmMain
             End Using
 
             Dim b1 As ToolStripButton = TryCast(e.Item, ToolStripButton)
-            Dim brush As New SolidBrush(Color.LightSteelBlue)
+            Dim brush As Brush = Brushes.LightSteelBlue
             ' Only toggle buttons that are currently checked get the solid steel-blue fill; all
             ' other buttons use the default professional rendering.
             If b1 IsNot Nothing AndAlso b1.CheckOnClick AndAlso b1.Checked Then
