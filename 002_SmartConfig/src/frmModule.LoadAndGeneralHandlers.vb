@@ -141,6 +141,16 @@ Partial Public Class frmModule
                     Me.lblParityBit.Enabled = True
                     Me.cbParityBit.Visible = True
                     Me.cbParityBit.Enabled = True
+                    Me.lblMBBaudrateUnit.Visible = True
+                    Me.lbSeverPh.Visible = False
+                    Me.mtServerPh.Visible = False
+                    Me.lbDealerPh.Visible = False
+                    Me.mtDealerPh.Visible = False
+                    Me.lbOwnerPh.Visible = False
+                    Me.mtOwnerPh.Visible = False
+                    mtDealerPhInt.Visible = False
+                    mtServerPhInt.Visible = False
+                    mtOwnerPhInt.Visible = False
 
                 Else
                     Me.lbMBSlave.Visible = True
@@ -220,6 +230,16 @@ Partial Public Class frmModule
                     Me.lblParityBit.Enabled = False
                     Me.cbParityBit.Visible = True
                     Me.cbParityBit.Enabled = False
+                    Me.lblMBBaudrateUnit.Visible = True
+                    Me.lbSeverPh.Visible = False
+                    Me.mtServerPh.Visible = False
+                    Me.lbDealerPh.Visible = False
+                    Me.mtDealerPh.Visible = False
+                    Me.lbOwnerPh.Visible = False
+                    Me.mtOwnerPh.Visible = False
+                    mtDealerPhInt.Visible = False
+                    mtServerPhInt.Visible = False
+                    mtOwnerPhInt.Visible = False
 
                 Else
                     Me.lbMBSlave.Visible = False
