@@ -161,6 +161,9 @@ Partial Public Class frmModule
             ndEvDay1.Enabled = True
             dpEvStart1.Enabled = True
         End If
+        If (f_frmModule1_init_complete = True) Then
+            frmMain.f_save_changes = True
+        End If
 
     End Sub
 
@@ -172,6 +175,9 @@ Partial Public Class frmModule
         Else
             ndEvDay2.Enabled = True
             dpEvStart2.Enabled = True
+        End If
+        If (f_frmModule1_init_complete = True) Then
+            frmMain.f_save_changes = True
         End If
     End Sub
 
