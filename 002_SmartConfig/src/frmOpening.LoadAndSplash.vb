@@ -158,10 +158,13 @@ Partial Public Class frmOpening
 
     Private Sub lbNewProdSelect_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
         Dim myList As ListBox = (TryCast(sender, ListBox))
+        If e.Index < 0 Then Return
         Dim item As String = (TryCast(sender, ListBox)).Items(e.Index).ToString()
         Dim font As Font = (TryCast(sender, ListBox)).Font
-        e.Graphics.FillRectangle(New SolidBrush(myList.BackColor), e.Bounds)
-        e.Graphics.DrawString(myList.Items(e.Index).ToString(), e.Font, New SolidBrush(Color.Black), New Point(e.Bounds.X, e.Bounds.Y))
+        Using backBrush As New SolidBrush(myList.BackColor), textBrush As New SolidBrush(Color.Black)
+            e.Graphics.FillRectangle(backBrush, e.Bounds)
+            e.Graphics.DrawString(myList.Items(e.Index).ToString(), e.Font, textBrush, New Point(e.Bounds.X, e.Bounds.Y))
+        End Using
         ' A selected item is drawn a second time over the plain rendering, with a grey background
         ' and dark text.
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
