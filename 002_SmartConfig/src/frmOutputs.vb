@@ -271,6 +271,7 @@ Public Class frmOutputs
                         frmEngine.udPHTime.Enabled = True
                         frmEngine.trPHTime.Enabled = True
                         frmEngine.chPHTempEn.Enabled = False
+                        frmEngine.chPHTempEn.Checked = False
                     End If
                 Else
                     ' Other parameter sets always offer the preheat temperature option and the
@@ -300,6 +301,7 @@ Public Class frmOutputs
             ' they got.
             Return True
         Catch ex As Exception
+            f_change_source = True
             Return False
         End Try
 

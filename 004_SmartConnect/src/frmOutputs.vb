@@ -129,7 +129,7 @@ Public Class frmOutputs
             ' their selection can be read here.
             For n2 = 0 To cbDOXSource.Length - 1
                 If n2 <> n Then
-                    If Not cbDOXSource(n2).SelectedItem.ToString.Equals("Disable") Then
+                    If cbDOXSource(n2).SelectedItem IsNot Nothing AndAlso Not cbDOXSource(n2).SelectedItem.ToString.Equals("Disable") Then
                         cbDOXSource(n).Items.Remove(cbDOXSource(n2).SelectedItem.ToString)  'remove sources selected on other combo boxes
                     End If
                 End If
