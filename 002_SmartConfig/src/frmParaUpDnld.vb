@@ -261,7 +261,7 @@ Public Class frmParaUpDnld
             frmMain.com1.Read(receivePacket, 0, 62)
 
             ' Check to see if the device sends back aknowledgement.
-            If receiveBuffer(0) = &HF And receiveBuffer(1) = &HF Then
+            If receivePacket(0) = &HF And receivePacket(1) = &HF Then
                 MsgBox("packet recieved")
             End If
 
@@ -326,6 +326,10 @@ Public Class frmParaUpDnld
                         End If
                     End If
 
+                Else
+                    ' The version message is shown and the form closed already; nothing was sent.
+                    frmMain.f_do_polling = True
+                    Return False
                 End If
             End If
 
@@ -347,6 +351,10 @@ Public Class frmParaUpDnld
             Return flagSuccessWrite
 
         Catch ex As Exception
+            frmMain.f_do_polling = True
+            Me.Cursor = Cursors.Default
+            MsgBox("Unable to write the configuration on the device. Please try again.", MsgBoxStyle.Exclamation)
+            Me.Close()
             Return flagSuccessWrite
         End Try
     End Function
@@ -504,6 +512,9 @@ Public Class frmParaUpDnld
 
                                 ' Increment the start address and start to fill the packet array again.
                                 startAddress = startAddress + 56
+                                If startAddress = startAddressCalculatedAsPerProfile + dFlashSectorSize Then
+                                    startAddressCalculatedAsPerProfile += dFlashSectorSize
+                                End If
                                 flashAddressBuffer = BitConverter.GetBytes(startAddress)
                                 sendPacket(0) = flashAddressBuffer(0)
                                 sendPacket(1) = flashAddressBuffer(1)
@@ -1135,6 +1146,8 @@ Public Class frmParaUpDnld
                                 packetCnt = 4
                                 i = 0
                                 Exit For
+                            ElseIf i = 4 Then
+                                Return False
                             End If
                         Next
 
@@ -1392,6 +1405,7 @@ Public Class frmParaUpDnld
             Case Else
                 MsgBox("Software version of configuration file and device does not match." & vbNewLine & "Please select correct configuration file version.")
                 Me.Close()
+                Return False
         End Select
         Return True
     End Function
