@@ -14,7 +14,7 @@ Public Class frmStart
     End Sub
 
     Private Sub lblStart_MouseLeave(sender As Object, e As EventArgs) Handles lblStart.MouseLeave
-        Me.lblStart.ForeColor = Color.Blue
+        Me.lblStart.ForeColor = Color.FromArgb(255, 150, 50)
     End Sub
 
 End Class
