@@ -182,13 +182,13 @@ Partial Public Class frmTimers
 
     Private Sub udStartDelay_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udStartDelay.ValueChanged
 
-        trWarmUpDelay.Value = udWarmUpDelay.Value
+        trStartDelay.Value = udStartDelay.Value
         Me.frmTimersSaveChanges()
 
     End Sub
     Private Sub trStartDelay_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trStartDelay.Scroll
 
-        udWarmUpDelay.Value = trWarmUpDelay.Value
+        udStartDelay.Value = trStartDelay.Value
 
     End Sub
 
