@@ -132,10 +132,8 @@ Public Class DigitalInputs
                 cbDIAActiv.Enabled = False
                 udDIADelay.Enabled = False
             End If
-            ' Skipped for User configured, which Update_In_Sources never removes from other lists.
-            If Not cbDIASource.SelectedItem.ToString.Equals("User configured") Then
-                Update_In_Sources()
-            End If
+            ' Also run for User configured, so that a source released by this input returns to the other lists.
+            Update_In_Sources()
         End If
         ' This check sits outside the f_change_in_source test. Selection changes made while
         ' Update_In_Sources refills the lists therefore also mark the settings unsaved.
@@ -399,7 +397,7 @@ Public Class DigitalInputs
             Exit Sub
         End If
 
-        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> Keys.Control & Keys.C Then
+        If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 3 Then
             ' Apart from the keys let through by the test above, only space (32), 0 to 9 (48 to
             ' 57), A to Z (65 to 90) and a to z (97 to 122) are accepted. For example, "-" (45)
             ' falls in 33 to 47 and is rejected with the message. The space is accepted even
