@@ -8,9 +8,8 @@ Partial Module M_GC1211_R5_1212_R3vb
 
     ''' <summary>
     ''' Fills column 0 of the parameter array from column 3 of the first table, copies it into
-    ''' column 1, then builds the ten auxiliary input labels. The result is True on every path,
-    ''' including after the corruption warning, so a caller learns of a failure only through the
-    ''' message box.
+    ''' column 1, then builds the ten auxiliary input labels. The result is True when the read
+    ''' completes and False after the corruption warning.
     ''' </summary>
     Public Function ReadFromFile_GC1212_GC1211() As Boolean
         Try
@@ -390,6 +389,7 @@ Partial Module M_GC1211_R5_1212_R3vb
             ' before. The copy into column 1 is skipped too, so after a failure columns 0 and 1
             ' can differ.
             MsgBox("The configuration file is corrupted.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
         Return True
     End Function
