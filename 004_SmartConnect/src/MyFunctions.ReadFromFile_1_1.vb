@@ -416,7 +416,7 @@ Partial Public Class MyFunctions
 
         End Try
 
-        Return True
+        Return False
 
     End Function
 
