@@ -348,9 +348,9 @@ Partial Public Class MyFunctions
             ' table row, an index past the end of Parameter_array, or a conversion overflow. The
             ' exception itself is neither shown nor kept.
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
-        ' True is returned whether or not the Catch ran, so a caller cannot tell from the result
-        ' whether the table was filled.
+        ' True is returned only when the table was filled and bound; the Catch returns False.
         Return True
     End Function
 End Class
