@@ -7,8 +7,8 @@ Partial Public Class MyFunctions
     ''' Copies the parameter set read from the controller into column 3 of the first table in
     ''' DataSet_string, one row per setting, then binds that table to the review grid. The table
     ''' must already hold at least 258 rows, and the parameter array at least 295 entries with 6
-    ''' columns; rows are overwritten, never added. The result is always True, even after the Catch
-    ''' branch ran, so a caller cannot tell from it whether the table was filled.
+    ''' columns; rows are overwritten, never added. The result is False when the Catch branch ran,
+    ''' so a caller can tell from it whether the table was filled.
     ''' </summary>
     Friend Shared Function PrepareDatatable_1_01() As Boolean
         Try
@@ -369,8 +369,9 @@ Partial Public Class MyFunctions
             ' of them give this same message. Rows written before the failure keep their new
             ' values and later rows keep their old ones. The grid binding at the end is skipped.
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
-        ' Reached after both the normal path and the Catch branch.
+        ' Reached only after the normal path.
         Return True
     End Function
 #End Region
