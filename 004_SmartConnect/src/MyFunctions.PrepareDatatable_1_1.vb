@@ -420,10 +420,11 @@ Partial Public Class MyFunctions
             ' conversion. Rows written before the failing statement keep their new values; rows
             ' after it keep their old ones.
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
 
-        ' Returns True whether or not the Try block completed, so a caller cannot tell from the
-        ' result that the table was only partly filled or never bound to the grid.
+        ' Returns True only when the Try block completed; if the table was only partly filled
+        ' or never bound to the grid, False is returned from the Catch block instead.
         Return True
 
     End Function
