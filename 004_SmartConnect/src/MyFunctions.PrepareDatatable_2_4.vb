@@ -372,9 +372,9 @@ Partial Public Class MyFunctions
             ' index out of range, or a failed conversion. The exception itself is neither shown
             ' nor kept, so only this fixed text reaches the user.
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
-        ' This line is reached on both paths, so the result is True whether or not every row was
-        ' written. A caller cannot tell from the return value that the message box was shown.
+        ' This line is reached only when every row was written and the grid was bound.
         Return True
 
     End Function
