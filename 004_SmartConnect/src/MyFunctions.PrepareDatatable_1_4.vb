@@ -340,9 +340,10 @@ Partial Public Class MyFunctions
             ' Any failure, including an out-of-range row or parameter index, ends up here with the
             ' same reinstall message.
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
-        ' Returns True even when the Catch has run. Callers cannot detect failure from the result,
-        ' only through the message box the user sees.
+        ' Returns True only when every step has completed. The Catch returns False, so callers
+        ' can detect failure from the result.
         Return True
     End Function
 
