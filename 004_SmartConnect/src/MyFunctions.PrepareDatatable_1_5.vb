@@ -195,9 +195,10 @@ Partial Public Class MyFunctions
             ' Every exception lands here with the same text, including index errors from a short
             ' table or array and conversion errors from bad raw values.
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
-        ' This is reached after both success and the catch, so the result is always True. A
-        ' failure shows only as the message box. Rows written before the failure keep their new
+        ' This is reached only after success. A failure shows the message box and returns
+        ' False. Rows written before the failure keep their new
         ' values.
         Return True
 
