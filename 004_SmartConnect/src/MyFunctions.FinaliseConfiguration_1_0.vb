@@ -4,7 +4,7 @@ Partial Public Class MyFunctions
     ''' <summary>
     ''' Fills column 1 of Parameter_array (the values to write) from every setup screen, then copies
     ''' rows 0 to 289 into column 0 as the starting values. Each number row keeps its scale factor
-    ''' in column 5. The result is True even when an exception was caught.
+    ''' in column 5. The result is False when an exception was caught.
     ''' </summary>
     Friend Shared Function FinaliseConfiguration_1_0() As Boolean
         Try
@@ -297,7 +297,8 @@ Partial Public Class MyFunctions
             ' selected in a combo (SelectedItem is Nothing), unparsable text, too-short text and a
             ' value out of UInt16 range. Rows assigned before the failure keep their new column 1
             ' values, later rows keep their old ones, and column 0 is not updated.
-            MsgBox("Error in reading some files. Please reinstall the software.", MsgBoxStyle.Exclamation)
+            MsgBox("Some settings could not be read: " & ex.Message & " Please check every setup screen.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
         Return True
     End Function
