@@ -429,9 +429,9 @@ Partial Public Class MyFunctions
             ' A missing row, a missing array entry or a failed conversion ends filling at the row
             ' where it happened, and lands here.
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
-        ' True is returned after the message as well, so the message box is the only sign that
-        ' filling stopped early.
+        ' True is returned only when every row was written and the table was bound to the grid.
         Return True
     End Function
 
