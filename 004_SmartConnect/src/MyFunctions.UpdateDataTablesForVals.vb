@@ -90,8 +90,8 @@ Partial Public Class MyFunctions
     End Function
 
     ''' <summary>
-    ''' Same idea as the 1.2 version, for set 1.4. It always returns True, even after an exception,
-    ''' so the message box is the only sign of failure. Rows already written keep their values.
+    ''' Same idea as the 1.2 version, for set 1.4. After an exception it shows a message box and
+    ''' returns False. Rows already written keep their values.
     ''' </summary>
     Friend Shared Function UpdateDataTablesForVals14() As Boolean
         'Here, manipulate the Parameter_array_1_4() variable to put in the proper format to the second dataset.
@@ -144,6 +144,7 @@ Partial Public Class MyFunctions
 
         Catch ex As Exception
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
 
         Return True
@@ -151,7 +152,7 @@ Partial Public Class MyFunctions
 
     ''' <summary>
     ''' Set 1.5 uses only six label strings, and index 5 goes to row 0. Like the 1.4 version, it
-    ''' returns True after a failure.
+    ''' returns False after a failure.
     ''' </summary>
     Friend Shared Function UpdateDataTablesForVals15() As Boolean
         'Here, manipulate the Parameter_array_1_5() variable to put in the proper format to the second dataset.
@@ -190,6 +191,7 @@ Partial Public Class MyFunctions
             Next
         Catch ex As Exception
             MsgBox("Some files are corrupted. Please reinstall the software.")
+            Return False
         End Try
 
         Return True
