@@ -296,8 +296,8 @@ Partial Public Class MyFunctions
                 .Tables(0).Rows.Add(New Object() {"", "", "Under Voltage Trip (Volt)", "150"})
                 .Tables(0).Rows.Add(New Object() {"", "", "Under Voltage Return (Volt)", "180"})
                 .Tables(0).Rows.Add(New Object() {"", "Over voltage Monitoring", "Monitoring Enable", "Enable"})
-                .Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "250"})
-                .Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "280"})
+                .Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Trip (Volt)", "280"})
+                .Tables(0).Rows.Add(New Object() {"", "", "Over Voltage Return (Volt)", "250"})
                 .Tables(0).Rows.Add(New Object() {"", "Under Frequency Monitoring", "Monitoring Enable", "Enable"})
                 ' Trip at 20 Hz and return at 30 Hz give 10 Hz of hysteresis.
                 .Tables(0).Rows.Add(New Object() {"", "", "Under Frequency Trip (Hz)", "20"})
