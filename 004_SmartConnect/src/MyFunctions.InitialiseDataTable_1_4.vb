@@ -277,15 +277,15 @@ Partial Public Class MyFunctions
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Voltage Trip (Volt)", "150") 'General.Protection.MainsUV.Trip
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Voltage Return (Volt)", "180") 'General.Protection.MainsUV.Return
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Over voltage Monitoring", "Monitoring Enable", "Enable") 'General.Protection.MainsOV.Enabled
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Trip (Volt)", "250") 'General.Protection.MainsOV.Trip
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Return (Volt)", "280") 'General.Protection.MainsOV.Return
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Trip (Volt)", "280") 'General.Protection.MainsOV.Trip
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Voltage Return (Volt)", "250") 'General.Protection.MainsOV.Return
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Under Frequency Monitoring", "Monitoring Enable", "Enable") 'General.Protection.MainsUF.Enabled
         ' Return lies 10 Hz above trip, with a 20 Hz trip and a 30 Hz return.
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Frequency Trip (Hz)", "20") 'General.Protection.MainsUF.Trip
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Under Frequency Return (Hz)", "30") 'General.Protection.MainsUF.Return
         frmMain.DataSet_string.Tables(0).Rows.Add("", "Over Frequency Monitoring", "Monitoring Enable", "Enable") 'General.Protection.MainsOF.Enabled
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Trip (Hz)", "60") 'General.Protection.MainsOF.Trip
-        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Return (Hz)", "65") 'General.Protection.MainsOF.Return
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Trip (Hz)", "65") 'General.Protection.MainsOF.Trip
+        frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Over Frequency Return (Hz)", "60") 'General.Protection.MainsOF.Return
 
         frmMain.DataSet_string.Tables(0).Rows.Add("Engine", "Crank Disconnect", "Start Attempts", "3") 'General.SetUp.StartRetries
         frmMain.DataSet_string.Tables(0).Rows.Add("", "", "Disconnect On Oil Oressure", "Enable") 'General.Crank.CrankDisc.OilPressureEnable
