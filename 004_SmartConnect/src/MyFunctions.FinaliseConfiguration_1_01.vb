@@ -389,10 +389,11 @@ Partial Public Class MyFunctions
             ' ElementAt, non-numeric curve text, or a scaled value outside 0 to 65535. Slots
             ' written before the failing line keep their new values, later slots keep their old
             ' ones, and column 0 is not refreshed.
-            MsgBox("Error in reading some files. Please reinstall the software.", MsgBoxStyle.Exclamation)
+            MsgBox("Some settings could not be read: " & ex.Message & " Please check every setup screen.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
-        ' True is returned on every path, even after the error message, so the result does not
-        ' tell the caller whether the table was filled.
+        ' True is returned only when every line above succeeded, so the result tells the caller
+        ' whether the table was filled.
         Return True
     End Function
 
