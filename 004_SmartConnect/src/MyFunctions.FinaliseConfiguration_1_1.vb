@@ -344,11 +344,12 @@ Partial Public Class MyFunctions
 
 
         Catch ex As Exception
-            MsgBox("Error in reading some files. Please reinstall the software.", MsgBoxStyle.Exclamation)
+            MsgBox("Some settings could not be read: " & ex.Message & " Please check every setup screen.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
-        ' Returns True on both paths. The message box is the only sign that a step failed. Rows
-        ' written before the failing line keep their new values, and rows after it keep their old
-        ' ones.
+        ' Returns True only when every step succeeded. A failed step shows a message and returns
+        ' False. Rows written before the failing line keep their new values, and rows after it keep
+        ' their old ones.
         Return True
     End Function
 
