@@ -4,8 +4,8 @@ Imports System.IO.Ports
 Partial Public Class MyFunctions
     ''' <summary>
     ''' Reads every screen into column 1 of Parameter_array_1_5, then copies rows 0 to 120 into
-    ''' column 0. It always returns True. An exception only shows the message box, and column 1
-    ''' keeps whatever rows were filled before it.
+    ''' column 0. It returns True when every read succeeds. An exception shows the message box and
+    ''' returns False, and column 1 keeps whatever rows were filled before it.
     ''' </summary>
     Friend Shared Function FinaliseConfiguration_1_5() As Boolean
         'THis function updates the main data array to be sent to the load point from all the form data.
@@ -198,6 +198,7 @@ Partial Public Class MyFunctions
             ' The same message is shown for every kind of exception, including bad form input and
             ' overflow.
             MsgBox("Error in reading some files. Please reinstall the software.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
 
         Return True
