@@ -4,8 +4,8 @@ Partial Public Class MyFunctions
     ''' column 1 into column 0 and builds the ten 20-character entries of Aux_Inputs_Strings. Scaled
     ''' values use the factor held in column 5 of a row. Any exception stops the copying at the
     ''' failing line and shows a message box. Rows before that line keep their new values, while
-    ''' later rows and all of column 0 keep their old ones. The function returns True in every case,
-    ''' so a caller cannot tell from the result that something failed.
+    ''' later rows and all of column 0 keep their old ones. The function returns False when an
+    ''' exception occurs and True otherwise.
     ''' </summary>
     Friend Shared Function FinaliseConfiguration_1_6() As Boolean
         Try
@@ -358,9 +358,9 @@ Partial Public Class MyFunctions
             Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(start_index, InputSensorCalib.tbAIDName.Text)
 
         Catch ex As Exception
-            ' The same message appears whatever failed, and the exception itself is neither shown
-            ' nor kept.
-            MsgBox("Error in reading some files. Please reinstall the software.", MsgBoxStyle.Exclamation)
+            ' The same message appears whatever failed, with the exception's own message in it.
+            MsgBox("Some settings could not be read: " & ex.Message & " Please check every setup screen.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
         Return True
     End Function
