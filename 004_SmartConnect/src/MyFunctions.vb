@@ -513,6 +513,8 @@ Partial Public Class MyFunctions
             ' The first table is removed before ReadXml so the table read from the file becomes
             ' Tables(0), which the rest of this function and the grid use. This throws if the data
             ' set holds no table.
+            Dim old_tables(frmMain.DataSet_string.Tables.Count - 1) As DataTable
+            frmMain.DataSet_string.Tables.CopyTo(old_tables, 0)
             frmMain.DataSet_string.Tables.RemoveAt(0)
 
             'Try to read table
@@ -522,7 +524,8 @@ Partial Public Class MyFunctions
                 frmMain.DataSet_string.ReadXml(FileName)
             Catch ex As Exception
                 MsgBox("Requested configuration does not exist or error in reading the configuration.", vbExclamation)
-                ' Returning False here leaves the first table already removed from the data set.
+                ' The tables held before the read are put back before returning False.
+                RestoreTables(old_tables)
                 Return False
             End Try
             'Check version
@@ -532,7 +535,7 @@ Partial Public Class MyFunctions
 
 #Region "Legacy GC1201"
             'New root node for 1_1
-            If ds_name.Contains("v1_1") And frmMain.Parameter_set = 11 Then
+            If ds_name.Contains("v1_1") And Not ds_name.Contains("v1_12") And frmMain.Parameter_set = 11 Then
                 ReadFromFile_1_1()
                 frmMain.Parameter_set = 11
                 frmMain.cbProdSelect.SelectedItem = "PRIRIDOR"
@@ -565,7 +568,7 @@ Partial Public Class MyFunctions
             ElseIf ds_name.Contains("GC 1202") Then
                 ReadFromFile_1_01()
                 frmMain.Parameter_set = 10
-                frmMain.tsslVersion.Text = "GC 1201"
+                frmMain.tsslVersion.Text = "GC 1202"
                 GoTo Exit_function
             ElseIf ds_name.Contains("GC 1203") Then
                 ReadFromFile_1_01()
@@ -587,6 +590,7 @@ Partial Public Class MyFunctions
                 MessageBox.Show("Incompatible configuration file selected", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 frmMain.SaveToolStripButton.Enabled = True
                 frmMain.OpenToolStripButton.Enabled = True
+                RestoreTables(old_tables)
                 Return False
             End If
         End If
@@ -609,6 +613,13 @@ Exit_function:
         Return True
 
     End Function
+
+    Private Shared Sub RestoreTables(ByVal old_tables As DataTable())
+        ' Reset, not Tables.Clear, so that the relations and keys ReadXml infers for nested
+        ' elements do not block removing the tables read.
+        frmMain.DataSet_string.Reset()
+        frmMain.DataSet_string.Tables.AddRange(old_tables)
+    End Sub
 
 #End Region
 
