@@ -364,9 +364,9 @@ Partial Public Class frmEngine1
     Private Sub frmEngine1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The order here defines the pairing with Engtr below. A new setting needs its box and its
         ' slider at the same position in both arrays.
-        Engud = {udDisOilTh, udDisFreq, udDisSpeed, udTeeth, udWpointFreq, udUSShutTh, udUSShutDelay, udOSShutTh, udOSShutDelay, udLowBatTh, udLowBatDelay, udHighBatTh, udHighBatDelay, udCADelay, udPHTime, udPHTemp}
+        Engud = {udDisOilTh, udDisFreq, udDisSpeed, udTeeth, udWpointFreq, udUSShutTh, udUSShutDelay, udOSShutTh, udOSShutDelay, udLowBatTh, udLowBatDelay, udHighBatTh, udHighBatDelay, udCADelay, udPHTime, udPHTemp, udCAFailTh, udPosHeatTimer}
         EngMinud = {udStartAttempts}
-        Engtr = {trDisOilTh, trDisFreq, trDisSpeed, trTeeth, trWpointFreq, trUSShutTh, trUSShutDelay, trOSShutTh, trOSShutDelay, trLowBatTh, trLowBatDelay, trHighBatTh, trHighBatDelay, trCADelay, trPHTime, trPHTemp}
+        Engtr = {trDisOilTh, trDisFreq, trDisSpeed, trTeeth, trWpointFreq, trUSShutTh, trUSShutDelay, trOSShutTh, trOSShutDelay, trLowBatTh, trLowBatDelay, trHighBatTh, trHighBatDelay, trCADelay, trPHTime, trPHTemp, trCAFailTh, trPosHeatTimer}
     End Sub
 
     Private Sub EngMinud_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udStartAttempts.Leave
@@ -395,10 +395,10 @@ Partial Public Class frmEngine1
             End If
         Next
 
-        ' A blank box is refilled from the slider at the same index, which still holds the last
+        ' A blank box is refilled from its own Value, which still holds the last
         ' accepted value.
         If Engud(ii).Controls(1).Text = "" Then
-            Engud(ii).Controls(1).Text = Engtr(ii).Value
+            Engud(ii).Controls(1).Text = Engud(ii).Value
         End If
     End Sub
 
@@ -473,6 +473,9 @@ Partial Public Class frmEngine1
             udChrgAltVoltThresh.Enabled = False
             trChrgAltVoltThresh.Enabled = False
         End If
+        If f_frmEngine1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     ''' <summary>
@@ -480,6 +483,9 @@ Partial Public Class frmEngine1
     ''' </summary>
     Private Sub udChrgAltVoltThresh_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udChrgAltVoltThresh.ValueChanged
         trChrgAltVoltThresh.Value = Convert.ToInt32(udChrgAltVoltThresh.Value)
+        If f_frmEngine1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub trChrgAltVoltThresh_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trChrgAltVoltThresh.Scroll
@@ -487,9 +493,10 @@ Partial Public Class frmEngine1
     End Sub
 
     Private Sub udChrgAltVoltThresh_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udChrgAltVoltThresh.Leave
-        ' Restores a cleared box from the slider, which holds the last accepted value.
+        ' Restores a cleared box from its own Value, which holds the last accepted value (the
+        ' slider holds it rounded to whole volts).
         If udChrgAltVoltThresh.Controls(1).Text = "" Then
-            udChrgAltVoltThresh.Value = trChrgAltVoltThresh.Value
+            udChrgAltVoltThresh.Controls(1).Text = udChrgAltVoltThresh.Value
         End If
     End Sub
 
