@@ -66,9 +66,9 @@ Partial Class frmEventLog
         '
         'LogFileDialog
         '
-        Me.LogFileDialog.CheckFileExists = True
+        Me.LogFileDialog.CheckFileExists = False
         Me.LogFileDialog.DefaultExt = "xml"
-        Me.LogFileDialog.Filter = "*.xml|XML|*.*|All files"
+        Me.LogFileDialog.Filter = "XML|*.xml|All files|*.*"
         Me.LogFileDialog.RestoreDirectory = True
         Me.LogFileDialog.Title = "Save file"
         '
