@@ -70,6 +70,7 @@ Partial Public Class frmGenerator1
         ' The reverse of the slider scaling: 0.987 becomes 987. The product is converted to
         ' Integer and must lie within the slider's range.
         trCTCalibFac.Value = udCTCalibFac.Value * 1000
+        If f_frmGenerator1_init_complete = True Then frmMain.f_save_changes = True
     End Sub
 
     Private Sub udCTCalibFac_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udCTCalibFac.Leave
