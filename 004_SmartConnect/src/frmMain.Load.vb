@@ -107,6 +107,10 @@ Partial Public Class frmMain
                 ' A failed read leaves f_OpenScreenCmd unset, so nothing is opened.
                 Exit Sub
             End Try
+            If DataSet_string.Tables.Count = 0 Then
+                MsgBox("Requested file does not exist or error in reading the file.", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             'get the table name for identifying parameter set of entered model
             Dim tbl_name As String = DataSet_string.Tables.Item(0).TableName
             ' The first table's name identifies the saved parameter set; a name not matched below
@@ -164,6 +168,7 @@ Partial Public Class frmMain
                 Application.ExitThread()
             ElseIf Counter_response = 2 Then
                 e.Cancel = True
+                Exit Sub
             End If
         Else
             ' With only OkCancel the answer is 1 for OK and 2 for Cancel.
@@ -173,6 +178,7 @@ Partial Public Class frmMain
                 Application.ExitThread()
             ElseIf Counter_response = 2 Then
                 e.Cancel = True
+                Exit Sub
             End If
         End If
         If com1.IsOpen = True Then
