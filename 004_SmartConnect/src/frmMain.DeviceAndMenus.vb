@@ -418,7 +418,8 @@ Partial Public Class frmMain
 				frmParaUpDnld.ShowDialog()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error",
+                    MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
