@@ -21,6 +21,8 @@ Partial Public Class frmMain
         ' leaves the parameter set, status text and file unchanged.
         Select Case cbProdSelect.SelectedItem
             Case Is = "GC 1200"
+                Dim previous_set As Integer = Parameter_set
+                Dim previous_text As String = tsslVersion.Text
 
 
                 ' Parameter_set is Shared, so every frmMain instance sees the same value. It and
@@ -30,15 +32,20 @@ Partial Public Class frmMain
                 tsslVersion.Text = "GC 1200"
 
                 If f_save_changes Then
-                    ' This model is the only one asked with Yes/No/Cancel. Every answer other than
-                    ' Yes takes the Else branch.
-                    If MsgBox("Configuration file has been modified." & ControlChars.NewLine & "Would you like to save it?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "Save File") = MsgBoxResult.Yes Then
+                    ' This model is the only one asked with Yes/No/Cancel. Cancel keeps the
+                    ' current file and its pending changes.
+                    Dim answer As MsgBoxResult = MsgBox("Configuration file has been modified." & ControlChars.NewLine & "Would you like to save it?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "Save File")
+                    If answer = MsgBoxResult.Yes Then
                         SaveFile()
                         CreateNewFile()
 
-                    Else
+                    ElseIf answer = MsgBoxResult.No Then
                         f_save_changes = False
                         CreateNewFile()
+                    Else
+                        ' The current file stays, so its parameter set and status text come back.
+                        Parameter_set = previous_set
+                        tsslVersion.Text = previous_text
                     End If
 
                 Else
@@ -57,12 +64,8 @@ Partial Public Class frmMain
                     If MsgBox("Configuration file has been modified." & ControlChars.NewLine & "Would you like to save it?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Save File") = MsgBoxResult.Yes Then
                         SaveFile()
                     Else
-                        ' Counter_response is only assigned by the Exit menu prompt. 7 is
-                        ' MsgBoxResult.No, so the flag is cleared only if the last exit prompt was
-                        ' answered No.
-                        If Counter_response = 7 Then
-                            f_save_changes = False
-                        End If
+                        ' Answering No discards the pending changes.
+                        f_save_changes = False
 
                     End If
                     CreateNewFile()
@@ -281,6 +284,7 @@ Partial Public Class frmMain
                 MyBase.OnRenderButtonBackground(e)
 
             End If
+            b2.Dispose()
         End Sub
     End Class
     ''' <summary>
@@ -323,7 +327,7 @@ Partial Public Class frmMain
         If f_save_changes Then
             Counter_response = MsgBox(" Save Configuration file ", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation)
             ' These numbers are MsgBoxResult values: 6 is Yes, 7 is No, 2 is Cancel. The answer is
-            ' stored in Counter_response, which the EG 1299 selection later reads.
+            ' stored in Counter_response.
             If Counter_response = 6 Then
                 ' The file is saved before the form is disposed, so SaveFile still has the form's
                 ' state to read.
