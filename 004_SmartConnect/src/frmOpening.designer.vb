@@ -104,7 +104,7 @@ Partial Class frmOpening
         Me.btMRU4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btMRU4.Font = New System.Drawing.Font("Trebuchet MS", 12.0!, System.Drawing.FontStyle.Bold)
         Me.btMRU4.ForeColor = System.Drawing.Color.Black
-        Me.btMRU4.Location = New System.Drawing.Point(6, 139)
+        Me.btMRU4.Location = New System.Drawing.Point(6, 175)
         Me.btMRU4.Name = "btMRU4"
         Me.btMRU4.Size = New System.Drawing.Size(255, 30)
         Me.btMRU4.TabIndex = 5
@@ -118,7 +118,7 @@ Partial Class frmOpening
         Me.btMRU3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btMRU3.Font = New System.Drawing.Font("Trebuchet MS", 12.0!, System.Drawing.FontStyle.Bold)
         Me.btMRU3.ForeColor = System.Drawing.Color.Black
-        Me.btMRU3.Location = New System.Drawing.Point(6, 175)
+        Me.btMRU3.Location = New System.Drawing.Point(6, 139)
         Me.btMRU3.Name = "btMRU3"
         Me.btMRU3.Size = New System.Drawing.Size(255, 30)
         Me.btMRU3.TabIndex = 4
