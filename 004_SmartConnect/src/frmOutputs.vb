@@ -111,7 +111,7 @@ Public Class frmOutputs
         f_change_source = False
 
         For n = 0 To cbDOXSource.Length - 1
-            If cbDOXSource(n).SelectedItem.ToString.Equals("") Then
+            If cbDOXSource(n).SelectedItem IsNot Nothing AndAlso cbDOXSource(n).SelectedItem.ToString.Equals("") Then
                 cbDOXSource(n).SelectedItem = "Disable"
             End If
             ' If nothing is selected, the first entry is used, so that the text read next exists.
