@@ -109,6 +109,8 @@ Public Class frmParaUpDnld
                 Parameter_array_temp = Parameter_array_103.Clone
             ElseIf frmMain.Parameter_set = 113 Then
                 Parameter_array_temp = ParameterArray_GC1211_R5_GC1212_R3.Clone
+            ElseIf frmMain.Parameter_set = 101 Then
+                Parameter_array_temp = Parameter_array_1_01.Clone
             End If
         End If
     End Sub
@@ -263,7 +265,7 @@ Public Class frmParaUpDnld
                     send_address = Param_address + 9420
                 End If
             ElseIf frmMain.Parameter_set = 101 Then
-                send_address = PARAMETER_FLASH_START
+                send_address = PARAMETER_FLASH_START + (frmMain.active_profile - 1) * (295) * 2
             ElseIf frmMain.Parameter_set = 10 Then
                 If frmMain.IsNewBootLoader = 2 Then
                     send_address = Param_address + (frmMain.active_profile - 1) * 290 * 2
@@ -860,7 +862,7 @@ Public Class frmParaUpDnld
 
         ' AUX_STRINGS_PER_PROFILE is reassigned on each call: 9 for sets 12 and 14, 6 for 15, 10
         ' otherwise.
-        If frmMain.Parameter_set = 12 Or frmMain.Parameter_set = 14 Then
+        If frmMain.Parameter_set = 12 Then
             AUX_STRINGS_PER_PROFILE = 9
             flash_start_addr = Math.Floor((AUX_STRING_FLASH_START_12 + (0) * AUX_STRINGS_PER_PROFILE * AUX_STRINGS_LENGTH) / 1024)
             flash_start_addr = flash_start_addr * 1024
@@ -869,8 +871,8 @@ Public Class frmParaUpDnld
             dummy_packet = BitConverter.GetBytes(AUX_STRING_FLASH_START_12 + (0) * AUX_STRINGS_PER_PROFILE * AUX_STRINGS_LENGTH)
             Array.Copy(dummy_packet, 0, send_buffer, 2, 4)
 
-        ElseIf frmMain.Parameter_set = 15 Then
-            AUX_STRINGS_PER_PROFILE = 6
+        ElseIf frmMain.Parameter_set = 14 Or frmMain.Parameter_set = 15 Then
+            AUX_STRINGS_PER_PROFILE = If(frmMain.Parameter_set = 14, 9, 6)
             flash_start_addr = Math.Floor((AUX_STRING_FLASH_START + (0) * AUX_STRINGS_PER_PROFILE * AUX_STRINGS_LENGTH) / 1024)
             flash_start_addr = flash_start_addr * 1024
             send_buffer(0) = 0
