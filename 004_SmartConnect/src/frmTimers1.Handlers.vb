@@ -68,6 +68,14 @@ Partial Public Class frmTimers1
                                             udTestMode.Leave, _
                                             udWarmupDelay.Leave
 
+        ' The warmup box has no entry in Timerud, so it is refilled from its own slider here.
+        If sender Is udWarmupDelay Then
+            If udWarmupDelay.Controls.Item(1).Text = "" Then
+                udWarmupDelay.Controls.Item(1).Text = trWarmupDelay.Value
+            End If
+            Exit Sub
+        End If
+
         'need to find out which timer it is
         Dim N As Integer
         ' Walk the array to find which box raised the event. If nothing matches, N keeps its
@@ -256,7 +264,9 @@ Partial Public Class frmTimers1
     End Sub
     Private Sub udReturnDelay_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udReturnDelay.ValueChanged
         trReturnDelay.Value = udReturnDelay.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
     Private Sub trReturnDelay_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trReturnDelay.Scroll
         udReturnDelay.Value = trReturnDelay.Value
@@ -264,7 +274,9 @@ Partial Public Class frmTimers1
     End Sub
     Private Sub udCoolTime_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udCoolTime.ValueChanged
         trCoolTime.Value = udCoolTime.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
     Private Sub trCoolTime_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trCoolTime.Scroll
         udCoolTime.Value = trCoolTime.Value
@@ -273,7 +285,9 @@ Partial Public Class frmTimers1
 
     Private Sub udStopSol_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udStopSol.ValueChanged
         trStopSol.Value = udStopSol.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub trStopSol_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trStopSol.Scroll
@@ -283,7 +297,9 @@ Partial Public Class frmTimers1
 
     Private Sub udFailStop_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udFailStop.ValueChanged
         trFailStop.Value = udFailStop.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub trFailStop_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trFailStop.Scroll
@@ -293,7 +309,9 @@ Partial Public Class frmTimers1
 
     Private Sub udTransTime_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udTransTime.ValueChanged
         trTransTime.Value = udTransTime.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub trTransTime_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trTransTime.Scroll
@@ -303,7 +321,9 @@ Partial Public Class frmTimers1
 
     Private Sub udPowerSave_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udPowerSave.ValueChanged
         trPowerSave.Value = udPowerSave.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub trPowerSave_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trPowerSave.Scroll
@@ -313,7 +333,9 @@ Partial Public Class frmTimers1
 
     Private Sub udPageDisplay_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udPageDisplay.ValueChanged
         trPageDisplay.Value = udPageDisplay.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub trPageDisplay_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trPageDisplay.Scroll
@@ -323,7 +345,9 @@ Partial Public Class frmTimers1
 
     Private Sub udDeepSleep_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udDeepSleep.ValueChanged
         trDeepSleep.Value = udDeepSleep.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub trDeepSleep_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trDeepSleep.Scroll
@@ -484,7 +508,9 @@ Partial Public Class frmTimers1
 
     Private Sub udWarmupDelay_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles udWarmupDelay.ValueChanged
         trWarmupDelay.Value = udWarmupDelay.Value
-        frmMain.f_save_changes = True
+        If f_frmTimers1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub tbWarmupDelay_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trWarmupDelay.Scroll
