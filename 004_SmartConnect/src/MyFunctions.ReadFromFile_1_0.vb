@@ -442,11 +442,12 @@ Partial Public Class MyFunctions
             ' copy into column 1 further down is skipped, so the two columns can disagree
             ' afterwards.
             MsgBox("The configuration file is corrupted.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
 
 
-        ' True is returned whether or not the Try block finished, so the result does not tell the
-        ' caller that loading failed; the message box is the only sign of a failure.
+        ' True is returned only when the Try block finished; a failure returns False from the
+        ' Catch after the message box.
         ReadFromFile_1_0 = True
     End Function
 End Class
