@@ -287,7 +287,7 @@ Partial Module M_SGC421__R3
             Parameter_array_SGC421_R3(333, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(354).Item(3) * Parameter_array_SGC421_R3(333, 5)))
             Parameter_array_SGC421_R3(334, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(355).Item(3) * Parameter_array_SGC421_R3(334, 5)))
             Parameter_array_SGC421_R3(335, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(356).Item(3) * Parameter_array_SGC421_R3(335, 5)))
-            Parameter_array_SGC421_R3(336, 1) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(357).Item(3) * Parameter_array_SGC421_R3(336, 5)))
+            Parameter_array_SGC421_R3(336, 0) = CInt(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(357).Item(3) * Parameter_array_SGC421_R3(336, 5)))
 
             '-----------------Under Excitation -----------------------
             Parameter_array_SGC421_R3(337, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(358).Item(3), 168)
