@@ -248,7 +248,7 @@ Partial Module M_SGC110__R2
                 ' so the function returns False. The x values of the LOP, ET and FLS curves must
                 ' be whole numbers from 0 to 65535.
                 frmMain.FileSavingDataSet.Tables(0).Rows(117 + (2 * x)).Item(3) = CType(Integer.Parse(InputSensorCalib.tbLOPx(x).Text), UInt16) ' Parameter #117 and on : LOP x Values
-                ' Only the LOP y entry has commas turned into dots before parsing.
+                ' Commas in the LOP, ET and FLS y entries are turned into dots before parsing.
                 ' frmMain.CommaConvDot is overwritten on each pass of the loop.
                 frmMain.CommaConvDot = InputSensorCalib.tbLOPy(x).Text.Replace(",", ".")
                 frmMain.FileSavingDataSet.Tables(0).Rows(118 + (2 * x)).Item(3) = CType((Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC110_R2(118, 5)), UInt16) ' Parameter #118 and on : LOP y Values
@@ -258,12 +258,12 @@ Partial Module M_SGC110__R2
                 frmMain.FileSavingDataSet.Tables(0).Rows(55 + (2 * x)).Item(3) = CType(Integer.Parse(InputSensorCalib.tbETx(x).Text), UInt16)                        ' Parameter #55 and on : ET x Values
                 ' 273 is added to each engine temperature y value before storing. For example, 25
                 ' becomes 298 and -40 becomes 233. The sum is rounded into a signed Int16.
-                frmMain.FileSavingDataSet.Tables(0).Rows(56 + (2 * x)).Item(3) = CType((Double.Parse(InputSensorCalib.tbETy(x).Text) + 273), Int16)           ' Parameter #56 and on : ET y Values
+                frmMain.FileSavingDataSet.Tables(0).Rows(56 + (2 * x)).Item(3) = CType((Double.Parse(InputSensorCalib.tbETy(x).Text.Replace(",", "."), System.Globalization.CultureInfo.InvariantCulture) + 273), Int16)           ' Parameter #56 and on : ET y Values
 
                 ' Fuel level points fill rows 90 to 109, with x in the even row and y in the next
                 ' odd row. The y values are scaled by the row 91 multiplier.
                 frmMain.FileSavingDataSet.Tables(0).Rows(90 + (2 * x)).Item(3) = CType(Integer.Parse(InputSensorCalib.tbFLSx(x).Text), UInt16)               ' Parameter #90 and on : FLS x Values
-                frmMain.FileSavingDataSet.Tables(0).Rows(91 + (2 * x)).Item(3) = CType((Double.Parse(InputSensorCalib.tbFLSy(x).Text) * Parameter_array_SGC110_R2(91, 5)), UInt16) ' Parameter #91 and on : FLS y Values
+                frmMain.FileSavingDataSet.Tables(0).Rows(91 + (2 * x)).Item(3) = CType((Double.Parse(InputSensorCalib.tbFLSy(x).Text.Replace(",", "."), System.Globalization.CultureInfo.InvariantCulture) * Parameter_array_SGC110_R2(91, 5)), UInt16) ' Parameter #91 and on : FLS y Values
             Next
 
             ' Relays-Outputs Settings
