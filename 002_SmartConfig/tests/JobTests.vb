@@ -86,6 +86,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub MissingFileLeavesTheOpenConfigurationInPlace()
+        Ui.Run(Sub()
+                   Ui.PickModel("17", "EG1298 (R1.0)")
+                   Dim table = frmMain.DataSet_string.Tables(0)
+                   F.frmOpening.f_first_open = False
+                   Assert.False(MyFunctions.GenerateDataTable(True, TempFile()))
+                   Assert.Same(table, frmMain.DataSet_string.Tables(0))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCheckRestoresAnEmptyEngineTemperatureCell()
         Ui.Run(Sub()
                    Ui.PickModel("SGC421_R3", "SGC421 (R3.0)")

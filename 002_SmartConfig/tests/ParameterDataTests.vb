@@ -179,6 +179,17 @@ Public Class ParameterDataTests
                End Sub)
     End Sub
 
+    ''' <summary>An engine temperature typed with a comma as the decimal mark reaches the array as that decimal, in kelvin.</summary>
+    <Fact>
+    Public Sub SGC110_R2TemperatureTypedWithACommaIsStoredInKelvin()
+        Ui.Run(Sub()
+                   Ui.PickModel("SGC110_R2", "SGC110 (R2.0)")
+                   F.InputSensorCalib.tbETy(1).Text = "85,4"
+                   Assert.True(M_SGC110__R2.FinaliseConfiguration_SGC110_R2())
+                   Assert.Equal(358, M_SGC110__R2.Parameter_array_SGC110_R2(58, 0))
+               End Sub)
+    End Sub
+
     ''' <summary>
     ''' The test-mode exit time takes its limits from columns 2 and 3 of its row; a value past them
     ''' is refused by the control.
