@@ -189,7 +189,7 @@ Partial Public Class frmEventLog
                     ' Oil pressure comes in thousandths and is cut to two decimals: raw 3456 shows
                     ' 3.45. Raw 65500 shows NA and 65501 Open Circuit instead.
                     LOP_ = Event_array(currentEvent).LOP_units / 1000
-                    LOP_ = Truncate(LOP_ * 100) / 100
+                    LOP_ = (Event_array(currentEvent).LOP_units \ 10) / 100
 
                     SBV_ = Event_array(currentEvent).Sit_Batt_Volt / 1000
                     SBV_ = Truncate(SBV_ * 100) / 10
@@ -402,7 +402,7 @@ Partial Public Class frmEventLog
                     KW_ = Truncate(KW_ * 10) / 10
 
                     LOP_ = Event_array(currentEvent).LOP_units / 1000
-                    LOP_ = Truncate(LOP_ * 100) / 100
+                    LOP_ = (Event_array(currentEvent).LOP_units \ 10) / 100
 
 
                     dtEvents.Rows.Add(New Object() {serialNumber.ToString, eventArraypassed(Event_array(currentEvent).Event_id), Event_Type(CInt(Event_array(currentEvent).Event_Type)), Event_array(currentEvent).Event_time.ToString,
