@@ -290,7 +290,9 @@ Partial Public Class frmEventLog
             Dim inx As Integer = currentEvent     'Localy storing current event id
             totalEvents = CUShort(EXT_NO_OF_EVENTS)
 
-            ReadPacketData_GC1031R6(eventLogStartAddressPassed, 56, 0, sampleComm)
+            If ReadPacketData_GC1031R6(eventLogStartAddressPassed, 56, 0, sampleComm) = False Then
+                Return 0
+            End If
 
             currentEvent = 0    'events will be shown from first location to last
             i = 0
