@@ -149,23 +149,25 @@ Partial Public Class frmEventLog
                             If EventMonth = 59 Then
                                 EventDate = 29
                                 Leap_Year_Bit = 2
-                            ElseIf EventMonth > 59 Then
-                                EventMonth = EventMonth - 1
-                            End If
-                            EventYear += EventMonth \ 365
-                            EventMonth = EventMonth - (EventMonth \ 365) * 365
-
-                            ' Calculate month
-                            For i = 1 To 12
-                                If EventMonth < ULY(i) Then
-                                    Leap_Year_Bit = i
-                                    Exit For
+                            Else
+                                If EventMonth > 59 Then
+                                    EventMonth = EventMonth - 1
                                 End If
+                                EventYear += EventMonth \ 365
+                                EventMonth = EventMonth - (EventMonth \ 365) * 365
 
-                                EventMonth = EventMonth - ULY(i)
-                            Next
+                                ' Calculate month
+                                For i = 1 To 12
+                                    If EventMonth < ULY(i) Then
+                                        Leap_Year_Bit = i
+                                        Exit For
+                                    End If
 
-                            EventDate = (EventMonth + 1)
+                                    EventMonth = EventMonth - ULY(i)
+                                Next
+
+                                EventDate = (EventMonth + 1)
+                            End If
 
                             'Assigning event time to 'Event_array' array.
                             Event_array(currentEvent).Event_time = New DateTime(EventYear, Leap_Year_Bit, EventDate, EventHour, EventMinute, EventSecond)
@@ -421,23 +423,25 @@ Partial Public Class frmEventLog
                             If Month = 59 Then
                                 Date_of_Month = 29
                                 Leap_Year_Bit = 2
-                            ElseIf Month > 59 Then
-                                Month = Month - 1
-                            End If
-
-                            Year += Month \ 365
-                            Month = Month - (Month \ 365) * 365
-
-                            ' Calculate month
-                            For i = 1 To 12
-                                If Month < ULY(i) Then
-                                    Leap_Year_Bit = i
-                                    Exit For
+                            Else
+                                If Month > 59 Then
+                                    Month = Month - 1
                                 End If
-                                Month = Month - ULY(i)
-                            Next
 
-                            Date_of_Month = (Month + 1)
+                                Year += Month \ 365
+                                Month = Month - (Month \ 365) * 365
+
+                                ' Calculate month
+                                For i = 1 To 12
+                                    If Month < ULY(i) Then
+                                        Leap_Year_Bit = i
+                                        Exit For
+                                    End If
+                                    Month = Month - ULY(i)
+                                Next
+
+                                Date_of_Month = (Month + 1)
+                            End If
 
                             'Assigning event time to 'Event_array' array.
                             Event_array(currentEvent).Event_time = New DateTime(Year, Leap_Year_Bit, Date_of_Month, Hour, Minute, Second)
@@ -491,23 +495,25 @@ Partial Public Class frmEventLog
                                 If Month = 59 Then
                                     Date_of_Month = 29
                                     Leap_Year_Bit = 2
-                                ElseIf Month > 59 Then
-                                    Month = Month - 1
-                                End If
-
-                                Year += Month \ 365
-                                Month = Month - (Month \ 365) * 365
-
-                                ' Calculate month
-                                For i = 1 To 12
-                                    If Month < ULY(i) Then
-                                        Leap_Year_Bit = i
-                                        Exit For
+                                Else
+                                    If Month > 59 Then
+                                        Month = Month - 1
                                     End If
-                                    Month = Month - ULY(i)
-                                Next
 
-                                Date_of_Month = (Month + 1)
+                                    Year += Month \ 365
+                                    Month = Month - (Month \ 365) * 365
+
+                                    ' Calculate month
+                                    For i = 1 To 12
+                                        If Month < ULY(i) Then
+                                            Leap_Year_Bit = i
+                                            Exit For
+                                        End If
+                                        Month = Month - ULY(i)
+                                    Next
+
+                                    Date_of_Month = (Month + 1)
+                                End If
 
                                 'Assigning event time to 'Event_array' array.
                                 Event_array(currentEvent).Event_time = New DateTime(Year, Leap_Year_Bit, Date_of_Month, Hour, Minute, Second)
