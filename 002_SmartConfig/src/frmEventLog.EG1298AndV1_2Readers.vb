@@ -69,12 +69,15 @@ Partial Public Class frmEventLog
                 For events_per_page = 0 To 27
                     frmMain.com1.DiscardOutBuffer()
                     System.Threading.Thread.Sleep(50)
-                    ' SerialPort.Read can return fewer than 62 bytes, and a short page then fails
-                    ' the CRC check. The 50 ms pause gives the device time to send the page.
-                    frmMain.com1.Read(rcv_bytes1, 0, 62)
+                    ' SerialPort.Read can return fewer than 62 bytes, so it is called until the
+                    ' whole page is in. The 50 ms pause gives the device time to send the page.
+                    Dim page_bytes As Integer = 0
+                    While page_bytes < 62
+                        page_bytes += frmMain.com1.Read(rcv_bytes1, page_bytes, 62 - page_bytes)
+                    End While
                     ' read_crc16 is computed here over bytes 0 to 59, and calculated_CRC16 is the
                     ' little-endian value sent in bytes 60 and 61. A page that fails the check is
-                    ' skipped without moving the offset, yet it is still acknowledged below.
+                    ' skipped, though the slot offset still moves on, and it is still acknowledged below.
                     read_crc16 = MyFunctions.GetCRC(rcv_bytes1, 60)
 
                     calculated_CRC16 = BitConverter.ToUInt16(rcv_bytes1, 60)
@@ -85,53 +88,58 @@ Partial Public Class frmEventLog
                             For c = 0 To (residual_date - 1)
                                 residue_byte_array(10 - residual_date + c) = rcv_bytes1(c)
                             Next
-                            Event_array(currentEvent).Event_id = residue_byte_array(0)
-                            Event_array(currentEvent).Event_Type = residue_byte_array(1)
-                            seconds = BitConverter.ToUInt32(residue_byte_array, 2)
+                            ' As for a whole slot, a first byte of 0xFF is an empty slot and takes no entry.
+                            If (residue_byte_array(0) <> &HFF) Then
+                                Event_array(currentEvent).Event_id = residue_byte_array(0)
+                                Event_array(currentEvent).Event_Type = residue_byte_array(1)
+                                seconds = BitConverter.ToUInt32(residue_byte_array, 2)
 
-                            ' seconds counts from midnight at the start of 2000. For 3,725 seconds
-                            ' this gives day 0 and 1 h 2 min 5 s.
-                            day = seconds \ 86400
-                            Dim day_seconds As UInt32 = seconds Mod 86400
-                            hrs16 = day_seconds \ 3600
-                            Dim hour_seconds As UInt32 = day_seconds Mod 3600
-                            minutes16 = hour_seconds \ 60
-                            seconds16 = hour_seconds Mod 60
-                            ' Days are split into 1,461-day four-year cycles whose first year is a
-                            ' leap year. Day 1,500 gives 2004 and day 39 of that cycle.
-                            year16 = ((day \ 1461) * 4) + 2000
-                            day = day Mod 1461
-                            ' Day 59 of the cycle is 29 February. After it, one day is dropped so
-                            ' the rest of the cycle fits plain 365-day years: day 400 becomes 399,
-                            ' which is year 1, day 34.
-                            If day = 59 Then
-                                day16 = 29
-                                month16 = 2
-                            ElseIf day > 59 Then
-                                day = day - 1
-                            End If
-                            year = day \ 365
-                            year16 = year16 + year
-                            day = day - (year * 365)
-                            ' ULY is read at indexes 1 to 12. Each entry is subtracted until the
-                            ' remaining day falls inside one, and that index becomes the month.
-                            For month = 1 To 12
-                                If (day < ULY(month)) Then
-                                    month16 = month
-                                    Exit For
+                                ' seconds counts from midnight at the start of 2000. For 3,725 seconds
+                                ' this gives day 0 and 1 h 2 min 5 s.
+                                day = seconds \ 86400
+                                Dim day_seconds As UInt32 = seconds Mod 86400
+                                hrs16 = day_seconds \ 3600
+                                Dim hour_seconds As UInt32 = day_seconds Mod 3600
+                                minutes16 = hour_seconds \ 60
+                                seconds16 = hour_seconds Mod 60
+                                ' Days are split into 1,461-day four-year cycles whose first year is a
+                                ' leap year. Day 1,500 gives 2004 and day 39 of that cycle.
+                                year16 = ((day \ 1461) * 4) + 2000
+                                day = day Mod 1461
+                                ' Day 59 of the cycle is 29 February. After it, one day is dropped so
+                                ' the rest of the cycle fits plain 365-day years: day 400 becomes 399,
+                                ' which is year 1, day 34.
+                                If day = 59 Then
+                                    day16 = 29
+                                    month16 = 2
                                 Else
-                                    day = day - (ULY(month))
+                                    If day > 59 Then
+                                        day = day - 1
+                                    End If
+                                    year = day \ 365
+                                    year16 = year16 + year
+                                    day = day - (year * 365)
+                                    ' ULY is read at indexes 1 to 12. Each entry is subtracted until the
+                                    ' remaining day falls inside one, and that index becomes the month.
+                                    For month = 1 To 12
+                                        If (day < ULY(month)) Then
+                                            month16 = month
+                                            Exit For
+                                        Else
+                                            day = day - (ULY(month))
+                                        End If
+                                    Next
+                                    day16 = day + 1
                                 End If
-                            Next
-                            day16 = day + 1
-                            Event_array(currentEvent).Event_time = New DateTime(year16, month16, day16, hrs16, minutes16, seconds16)
-                            Event_array(currentEvent).Engine_Hours = CSng(BitConverter.ToUInt32(residue_byte_array, 6))
-                            ' currentEvent stops at 100, the count set in totalEvents.
-                            If currentEvent <= 99 Then
-                                currentEvent += 1
-                            End If
-                            If currentEvent > totalEvents Then
-                                Exit While
+                                Event_array(currentEvent).Event_time = New DateTime(year16, month16, day16, hrs16, minutes16, seconds16)
+                                Event_array(currentEvent).Engine_Hours = CSng(BitConverter.ToUInt32(residue_byte_array, 6))
+                                ' currentEvent stops at 100, the count set in totalEvents.
+                                If currentEvent <= 99 Then
+                                    currentEvent += 1
+                                End If
+                                If currentEvent > totalEvents Then
+                                    Exit While
+                                End If
                             End If
                             ' The next whole slot starts after the bytes just taken plus the 6
                             ' padding bytes, so with 2 bytes taken, decoding resumes at offset 8.
@@ -173,21 +181,23 @@ Partial Public Class frmEventLog
                                 If day = 59 Then
                                     day16 = 29
                                     month16 = 2
-                                ElseIf day > 59 Then
-                                    day = day - 1
-                                End If
-                                year = day \ 365
-                                year16 = year16 + year
-                                day = day - (year * 365)
-                                For month = 1 To 12
-                                    If (day < ULY(month)) Then
-                                        month16 = month
-                                        Exit For
-                                    Else
-                                        day = day - (ULY(month))
+                                Else
+                                    If day > 59 Then
+                                        day = day - 1
                                     End If
-                                Next
-                                day16 = day + 1
+                                    year = day \ 365
+                                    year16 = year16 + year
+                                    day = day - (year * 365)
+                                    For month = 1 To 12
+                                        If (day < ULY(month)) Then
+                                            month16 = month
+                                            Exit For
+                                        Else
+                                            day = day - (ULY(month))
+                                        End If
+                                    Next
+                                    day16 = day + 1
+                                End If
                                 Event_array(currentEvent).Event_time = New DateTime(year16, month16, day16, hrs16, minutes16, seconds16)
                                 Event_array(currentEvent).Engine_Hours = CSng(BitConverter.ToUInt32(rcv_bytes1, (16 * a + 6 + remaining_position)))
                                 If currentEvent <= 99 Then
@@ -228,6 +238,14 @@ Partial Public Class frmEventLog
                         End If
 
 
+                    Else
+                        ' The page's records are lost, but the slot offset moves on as if it had
+                        ' been decoded, so the next page is read from the right place.
+                        If (residual_date > 0) Then
+                            remaining_position = 6 + residual_date
+                            residual_date = 0
+                        End If
+                        remaining_position = (16 - (60 - remaining_position) Mod 16) Mod 16
                     End If
 
                     send_bytes(0) = &HF
@@ -249,6 +267,8 @@ Partial Public Class frmEventLog
                     Return False
 
                 End Try
+                ' One block covers every slot, even when empty slots leave currentEvent below 100.
+                Exit While
             End While
             ' 0x00 0x00 ends the session; the 2-byte reply is read but not checked.
             send_bytes(0) = &H0
@@ -276,9 +296,13 @@ Partial Public Class frmEventLog
             DataTable1.Columns.Add("Event Engine Hours")
             Dim Event_array_size As Integer = M_EG1298_R1.Event_descrition_1_7.Length - 1
             ' Display starts at latestEventId - 2 and walks backwards, wrapping from 0 to
-            ' totalEvents - 1, so the 100 rows run newest first. A reported id below 2 makes the
-            ' UInt16 subtraction overflow, and the outer Catch returns False.
-            currentEvent = latestEventId - 2
+            ' totalEvents - 1, so the 100 rows run newest first. A reported id below 2 wraps to
+            ' the end of the ring in the same way.
+            If latestEventId < 2 Then
+                currentEvent = latestEventId + totalEvents - 2
+            Else
+                currentEvent = latestEventId - 2
+            End If
             For i = 0 To totalEvents - 1
                 ' An id of 0, or one past the end of the description table, gives a row with the
                 ' first description and NA in the other columns. The id is reset to 0 first so
@@ -383,7 +407,10 @@ Partial Public Class frmEventLog
                 For events_per_page = 0 To 27
                     frmMain.com1.DiscardOutBuffer()
                     System.Threading.Thread.Sleep(50)
-                    frmMain.com1.Read(rcv_bytes1, 0, 62)
+                    Dim page_bytes As Integer = 0
+                    While page_bytes < 62
+                        page_bytes += frmMain.com1.Read(rcv_bytes1, page_bytes, 62 - page_bytes)
+                    End While
                     ' read_crc16 is the computed value, and calculated_CRC16 is the one received
                     ' in bytes 60 and 61.
                     read_crc16 = MyFunctions.GetCRC(rcv_bytes1, 60)
@@ -394,43 +421,48 @@ Partial Public Class frmEventLog
                             For c = 0 To (residual_date - 1)
                                 residue_byte_array(10 - residual_date + c) = rcv_bytes1(c)
                             Next
-                            Event_array(currentEvent).Event_id = residue_byte_array(0)
-                            Event_array(currentEvent).Event_Type = residue_byte_array(1)
-                            seconds = BitConverter.ToUInt32(residue_byte_array, 2)
+                            ' As for a whole slot, a first byte of 0xFF is an empty slot and takes no entry.
+                            If (residue_byte_array(0) <> &HFF) Then
+                                Event_array(currentEvent).Event_id = residue_byte_array(0)
+                                Event_array(currentEvent).Event_Type = residue_byte_array(1)
+                                seconds = BitConverter.ToUInt32(residue_byte_array, 2)
 
-                            day = seconds \ 86400
-                            Dim day_seconds As UInt32 = seconds Mod 86400
-                            hrs16 = day_seconds \ 3600
-                            Dim hour_seconds As UInt32 = day_seconds Mod 3600
-                            minutes16 = hour_seconds \ 60
-                            seconds16 = hour_seconds Mod 60
-                            year16 = ((day \ 1461) * 4) + 2000
-                            day = day Mod 1461
-                            If day = 59 Then
-                                day16 = 29
-                                month16 = 2
-                            ElseIf day > 59 Then
-                                day = day - 1
-                            End If
-                            year = day \ 365
-                            year16 = year16 + year
-                            day = day - (year * 365)
-                            For month = 1 To 12
-                                If (day < ULY(month)) Then
-                                    month16 = month
-                                    Exit For
+                                day = seconds \ 86400
+                                Dim day_seconds As UInt32 = seconds Mod 86400
+                                hrs16 = day_seconds \ 3600
+                                Dim hour_seconds As UInt32 = day_seconds Mod 3600
+                                minutes16 = hour_seconds \ 60
+                                seconds16 = hour_seconds Mod 60
+                                year16 = ((day \ 1461) * 4) + 2000
+                                day = day Mod 1461
+                                If day = 59 Then
+                                    day16 = 29
+                                    month16 = 2
                                 Else
-                                    day = day - (ULY(month))
+                                    If day > 59 Then
+                                        day = day - 1
+                                    End If
+                                    year = day \ 365
+                                    year16 = year16 + year
+                                    day = day - (year * 365)
+                                    For month = 1 To 12
+                                        If (day < ULY(month)) Then
+                                            month16 = month
+                                            Exit For
+                                        Else
+                                            day = day - (ULY(month))
+                                        End If
+                                    Next
+                                    day16 = day + 1
                                 End If
-                            Next
-                            day16 = day + 1
-                            Event_array(currentEvent).Event_time = New DateTime(year16, month16, day16, hrs16, minutes16, seconds16)
-                            Event_array(currentEvent).Engine_Hours = CSng(BitConverter.ToUInt32(residue_byte_array, 6))
-                            If currentEvent <= 99 Then
-                                currentEvent += 1
-                            End If
-                            If currentEvent > totalEvents Then
-                                Exit While
+                                Event_array(currentEvent).Event_time = New DateTime(year16, month16, day16, hrs16, minutes16, seconds16)
+                                Event_array(currentEvent).Engine_Hours = CSng(BitConverter.ToUInt32(residue_byte_array, 6))
+                                If currentEvent <= 99 Then
+                                    currentEvent += 1
+                                End If
+                                If currentEvent > totalEvents Then
+                                    Exit While
+                                End If
                             End If
                             remaining_position = 6 + residual_date
                             residual_date = 0
@@ -462,21 +494,23 @@ Partial Public Class frmEventLog
                                 If day = 59 Then
                                     day16 = 29
                                     month16 = 2
-                                ElseIf day > 59 Then
-                                    day = day - 1
-                                End If
-                                year = day \ 365
-                                year16 = year16 + year
-                                day = day - (year * 365)
-                                For month = 1 To 12
-                                    If (day < ULY(month)) Then
-                                        month16 = month
-                                        Exit For
-                                    Else
-                                        day = day - (ULY(month))
+                                Else
+                                    If day > 59 Then
+                                        day = day - 1
                                     End If
-                                Next
-                                day16 = day + 1
+                                    year = day \ 365
+                                    year16 = year16 + year
+                                    day = day - (year * 365)
+                                    For month = 1 To 12
+                                        If (day < ULY(month)) Then
+                                            month16 = month
+                                            Exit For
+                                        Else
+                                            day = day - (ULY(month))
+                                        End If
+                                    Next
+                                    day16 = day + 1
+                                End If
                                 Event_array(currentEvent).Event_time = New DateTime(year16, month16, day16, hrs16, minutes16, seconds16)
                                 Event_array(currentEvent).Engine_Hours = CSng(BitConverter.ToUInt32(rcv_bytes1, (16 * a + 6 + remaining_position)))
                                 If currentEvent <= 99 Then
@@ -512,6 +546,14 @@ Partial Public Class frmEventLog
                         End If
 
 
+                    Else
+                        ' The page's records are lost, but the slot offset moves on as if it had
+                        ' been decoded, so the next page is read from the right place.
+                        If (residual_date > 0) Then
+                            remaining_position = 6 + residual_date
+                            residual_date = 0
+                        End If
+                        remaining_position = (16 - (60 - remaining_position) Mod 16) Mod 16
                     End If
 
                     send_bytes(0) = &HF
@@ -532,6 +574,8 @@ Partial Public Class frmEventLog
                     Return False
 
                 End Try
+                ' One block covers every slot, even when empty slots leave currentEvent below 100.
+                Exit While
             End While
             send_bytes(0) = &H0
             send_bytes(1) = &H0
@@ -558,8 +602,12 @@ Partial Public Class frmEventLog
             DataTable1.Columns.Add("Event Engine Hours")
             Dim Event_array_size As Integer = myDefinitions.Event_descrition_1_2.Length - 1
             ' Rows run newest first from latestEventId - 2, wrapping at totalEvents. An id below 2
-            ' overflows, and the method returns False.
-            currentEvent = latestEventId - 2
+            ' wraps to the end of the ring as well.
+            If latestEventId < 2 Then
+                currentEvent = latestEventId + totalEvents - 2
+            Else
+                currentEvent = latestEventId - 2
+            End If
             For i = 0 To totalEvents - 1
                 If Event_array(currentEvent).Event_id = 0 Or Event_array(currentEvent).Event_id > Event_array_size Then
 
