@@ -80,7 +80,10 @@ Partial Public Class frmEventLog
                 Do
                     frmMain.com1.DiscardOutBuffer()
                     Thread.Sleep(50)
-                    frmMain.com1.Read(buff1, 0, 62)
+                    Dim bytesRead As Integer = 0
+                    While bytesRead < 62
+                        bytesRead += frmMain.com1.Read(buff1, bytesRead, 62 - bytesRead)
+                    End While
 
                     Dim CRC1 As UInt16 = MyFunctions.GetCRC(buff1, 60)
 

@@ -108,7 +108,10 @@ Partial Public Class frmEventLog
                     Threading.Thread.Sleep(50)
 
                     ' Read 62 bytes and check CRC
-                    frmMain.com1.Read(Recieve_data, 0, 62)
+                    Dim bytesRead As Integer = 0
+                    While bytesRead < 62
+                        bytesRead += frmMain.com1.Read(Recieve_data, bytesRead, 62 - bytesRead)
+                    End While
 
                     ' Calculate CRC for recieved data
                     Dim calCrc As UInt16 = GetCRC(Recieve_data, 62 - 2)
@@ -392,7 +395,10 @@ Partial Public Class frmEventLog
 
                     Threading.Thread.Sleep(50)
 
-                    frmMain.com1.Read(Recieve_data, 0, 62)
+                    Dim bytesRead As Integer = 0
+                    While bytesRead < 62
+                        bytesRead += frmMain.com1.Read(Recieve_data, bytesRead, 62 - bytesRead)
+                    End While
                     ' Calculate CRC for recieved data
                     Dim calCrc As UInt16 = GetCRC(Recieve_data, 62 - 2)
 

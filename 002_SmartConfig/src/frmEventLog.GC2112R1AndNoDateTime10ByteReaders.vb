@@ -99,10 +99,13 @@ Partial Public Class frmEventLog
                 loopCount = 0
                 Do
                     frmMain.com1.DiscardOutBuffer()
-                    ' The pause gives the controller time to send a chunk before the fixed 62-byte
-                    ' read.
+                    ' The pause gives the controller time to send a chunk, and Read is called until
+                    ' all 62 bytes are in.
                     Thread.Sleep(50)
-                    frmMain.com1.Read(datachunkBuffer, 0, 62)
+                    Dim bytesRead As Integer = 0
+                    While bytesRead < 62
+                        bytesRead += frmMain.com1.Read(datachunkBuffer, bytesRead, 62 - bytesRead)
+                    End While
 
                     ' A chunk is 62 bytes: six 10-byte records, then a 2-byte checksum over the
                     ' first 60 bytes, stored low byte first.
@@ -342,7 +345,10 @@ Partial Public Class frmEventLog
                 Do
                     frmMain.com1.DiscardOutBuffer()
                     Thread.Sleep(60)
-                    frmMain.com1.Read(datachunkBuffer, 0, 62)
+                    Dim bytesRead As Integer = 0
+                    While bytesRead < 62
+                        bytesRead += frmMain.com1.Read(datachunkBuffer, bytesRead, 62 - bytesRead)
+                    End While
 
                     calculatedCRC = MyFunctions.GetCRC(datachunkBuffer, 62 - 2)
                     responseCRC = System.BitConverter.ToUInt16(datachunkBuffer, 62 - 2)

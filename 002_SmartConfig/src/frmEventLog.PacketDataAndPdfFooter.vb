@@ -66,7 +66,10 @@ Partial Public Class frmEventLog
             Try
                 frmMain.com1.DiscardOutBuffer()
                 Thread.Sleep(50)
-                frmMain.com1.Read(TempByte, 0, 62)
+                Dim bytesRead As Integer = 0
+                While bytesRead < 62
+                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
+                End While
             Catch ex As Exception
                 Return False
             End Try
@@ -154,7 +157,10 @@ Partial Public Class frmEventLog
         Try
             Thread.Sleep(60)
             frmMain.com1.DiscardOutBuffer()
-            frmMain.com1.Read(TempByte, 0, 62)
+            Dim bytesRead As Integer = 0
+            While bytesRead < 62
+                bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
+            End While
             latestEventId = TempByte(0)
         Catch ex As Exception
             Return False
@@ -191,7 +197,10 @@ Partial Public Class frmEventLog
             Try
                 frmMain.com1.DiscardOutBuffer()
                 Thread.Sleep(50)
-                frmMain.com1.Read(TempByte, 0, 62)
+                Dim bytesRead As Integer = 0
+                While bytesRead < 62
+                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
+                End While
 
             Catch ex As Exception
                 Return False
@@ -283,7 +292,10 @@ Partial Public Class frmEventLog
             Try
                 Thread.Sleep(60)
                 frmMain.com1.DiscardOutBuffer()
-                frmMain.com1.Read(TempByte, 0, 62)
+                Dim bytesRead As Integer = 0
+                While bytesRead < 62
+                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
+                End While
                 latestEventId = TempByte(0)
             Catch ex As Exception
                 Return 0
@@ -319,7 +331,10 @@ Partial Public Class frmEventLog
 
                 frmMain.com1.DiscardOutBuffer()
                 Thread.Sleep(60)
-                frmMain.com1.Read(TempByte, 0, 62)
+                Dim bytesRead As Integer = 0
+                While bytesRead < 62
+                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
+                End While
 
 
                 Dim crcReceievedbyControl = GetCRC(TempByte, 60)
