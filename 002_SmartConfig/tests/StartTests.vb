@@ -104,4 +104,63 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub EventOn29FebruaryKeepsItsDate()
+        Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim before = Environment.GetEnvironmentVariable("CONTROLLER_STANDIN_DIR")
+        Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir)
+        ' A GC2100 (R3.0) holding 100 16-byte records, read by the 16-byte extended-parameter reader.
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 --product 21:0 --revision 3 --param-revision 3 --events 100 --event-address 3EC00 --event-layout gc16",
+            Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
+        Dim standIn = Process.Start(start)
+        standIn.BeginOutputReadLine()
+        Try
+            For i = 1 To 100
+                If IO.Directory.GetFiles(dir, "*.device").Length > 0 Then Exit For
+                Thread.Sleep(100)
+            Next
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel("GC2X_R2", "GC2100 (R3.0)")
+                       Dim tick = GetType(frmMain).GetMethod("PollingTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                       main.f_detect_device = True
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       Assert.True(main.f_gcu_connected)
+
+                       ' The oldest record, in slot 0, is rewritten to 29 February 2028 10:30 through a write session.
+                       Dim frame(21) As Byte
+                       Array.Copy(BitConverter.GetBytes(&H3EC00), frame, 4)
+                       frame(4) = 1
+                       Array.Copy(BitConverter.GetBytes(CUInt((New DateTime(2028, 2, 29, 10, 30, 0) - New DateTime(2000, 1, 1)).TotalSeconds)), 0, frame, 6, 4)
+                       Array.Copy(BitConverter.GetBytes(MyFunctions.GetCRC(frame, 20)), 0, frame, 20, 2)
+                       For Each message In {New Byte() {0, 4, frame(0), frame(1), frame(2), frame(3), 0}, frame, New Byte() {0, 0}}
+                           frmMain.com1.Write(message, 0, message.Length)
+                           Thread.Sleep(100)
+                       Next
+                       frmMain.com1.DiscardInBuffer()
+
+                       main.ReadEventLogToolStripMenuItem.PerformClick()
+                       Dim rows = frmEventLog.data.Tables(0).Rows
+                       Assert.Equal(100, rows.Count)
+                       ' Newest first: slot 99 (the last bytes read) leads, slot 0 ends the list.
+                       Assert.Equal(New DateTime(2026, 1, 1, 8, 0, 0).AddHours(99 * 7).AddMinutes(99 * 13).ToString(), rows(0)(3))
+                       Assert.Equal(New DateTime(2028, 2, 29, 10, 30, 0).ToString(), rows(99)(3))
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       frmMain.com1.Close()
+                       F.frmMain.f_detect_device = False
+                       F.frmMain.f_gcu_present = False
+                       F.frmMain.f_gcu_connected = False
+                   End Sub)
+            standIn.Kill()
+            standIn.WaitForExit()
+            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", before)
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
 End Class
