@@ -147,7 +147,7 @@ Partial Public Class frmEngine
     ''' </summary>
     Private Sub frmEngine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ReDim Engud(16)
+        ReDim Engud(17)
 
         Engud(0) = udDisOilTh
         Engud(1) = udDisFreq
@@ -166,12 +166,13 @@ Partial Public Class frmEngine
         Engud(14) = udPHTime
         Engud(15) = udPHTemp
         Engud(16) = udCAFailTh
+        Engud(17) = udPosHeatTimer
 
         ReDim EngMinud(0)
 
         EngMinud(0) = udStartAttempts
 
-        ReDim Engtr(16)
+        ReDim Engtr(17)
 
         Engtr(0) = trDisOilTh
         Engtr(1) = trDisFreq
@@ -190,6 +191,7 @@ Partial Public Class frmEngine
         Engtr(14) = trPHTime
         Engtr(15) = trPHTemp
         Engtr(16) = trCAFailTh
+        Engtr(17) = trPosHeatTimer
     End Sub
 
     ''' <summary>
@@ -469,12 +471,6 @@ Partial Public Class frmEngine
             udOvrSpdLmit2.Controls(1).Text = trOvrSpdLmit2.Value
         End If
 
-        If (f_frmEngine1_init_complete) Then
-
-            frmMain.f_save_changes = True
-
-        End If
-
     End Sub
     ''' <summary>
     ''' Only Enter (13), Backspace (8), Ctrl+C (3) and the digits 0-9 (48-57) pass. Setting KeyChar to Chr(0)
@@ -665,19 +661,19 @@ Partial Public Class frmEngine
                 udEngCommActivDelay.Enabled = True
                 udEngCommActivDelay.Value = 1
                 cbEngAmberAction.Enabled = True
-                ' The amber, red, malfunction and protection activation fields start disabled.
-                ' Their own action handlers enable them when the action changes from "None".
-                cbEngAmberActiv.Enabled = False
-                udEngAmberActivDelay.Enabled = False
+                ' The amber, red, malfunction and protection activation fields are enabled only
+                ' when their action is not "None", as their own action handlers do.
+                cbEngAmberActiv.Enabled = (cbEngAmberAction.SelectedItem <> "None")
+                udEngAmberActivDelay.Enabled = (cbEngAmberAction.SelectedItem <> "None")
                 cbEngRedAction.Enabled = True
-                cbEngRedActiv.Enabled = False
-                udEngRedActivDelay.Enabled = False
+                cbEngRedActiv.Enabled = (cbEngRedAction.SelectedItem <> "None")
+                udEngRedActivDelay.Enabled = (cbEngRedAction.SelectedItem <> "None")
                 cbEngMalfunAction.Enabled = True
-                cbEngMalfunActiv.Enabled = False
-                udEngMalfunActivDelay.Enabled = False
+                cbEngMalfunActiv.Enabled = (cbEngMalfunAction.SelectedItem <> "None")
+                udEngMalfunActivDelay.Enabled = (cbEngMalfunAction.SelectedItem <> "None")
                 cbEngProAction.Enabled = True
-                cbEngProActiv.Enabled = False
-                udEngProActivDelay.Enabled = False
+                cbEngProActiv.Enabled = (cbEngProAction.SelectedItem <> "None")
+                udEngProActivDelay.Enabled = (cbEngProAction.SelectedItem <> "None")
                 udEngSourceAddress.Enabled = True
                 udEngTargetSpeed.Enabled = True
 
