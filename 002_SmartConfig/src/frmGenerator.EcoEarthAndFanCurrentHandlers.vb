@@ -393,14 +393,15 @@ Partial Public Class frmGenerator
     End Sub
     ''' <summary>
     ''' One handler for all the listed number boxes. It lets only the digits 0 to 9 (character codes
-    ''' 48 to 57), Enter, Backspace and Ctrl+C through. Any other key, including a decimal point or a minus
-    ''' sign, is cancelled by replacing it with a null character, so these boxes accept whole
-    ''' numbers only.
+    ''' 48 to 57), Enter, Backspace and Ctrl+C through, plus the decimal point (46) in the nominal
+    ''' frequency box, which holds tenths. Any other key, including a minus sign, is cancelled by
+    ''' replacing it with a null character, so the other boxes accept whole numbers only.
     ''' </summary>
     Private Sub udTimer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles udLoadMonTh1.KeyPress, udLoadFreq.KeyPress, udLoadVolt.KeyPress, udOVWarTh.KeyPress, udOVShutTh.KeyPress, udUVWarTh.KeyPress, udUVShutTh.KeyPress, udOLDelay.KeyPress, udLoadMonTh.KeyPress, udCTPri.KeyPress, udEcoCTPrim.KeyPress, udExtOLTripThresh.KeyPress, udLoadUnbalDelay1.KeyPress, udLoadUnbalTh1.KeyPress, udECMCurrDelay.KeyPress, udEarthRatio.KeyPress, udOCTh.KeyPress, udOCDelay.KeyPress, udLoadUnbalDelay.KeyPress, udLoadUnbalTh.KeyPress, udLoadUnbalTh11.KeyPress, udNominalFreq.KeyPress, udNominalVoltage.KeyPress
         If Asc(e.KeyChar) = Keys.Enter Then
         ElseIf Asc(e.KeyChar) = Keys.Back Or
        Asc(e.KeyChar) = 3 Then
+        ElseIf sender Is udNominalFreq AndAlso Asc(e.KeyChar) = 46 Then
         ElseIf Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
             ' Setting KeyChar to the null character stops the key from reaching the edit text.
             e.KeyChar = ControlChars.NullChar
@@ -410,14 +411,14 @@ Partial Public Class frmGenerator
     Private Sub chFanCurrMonEnable_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chFanCurrMonEnable.CheckedChanged
         'Control for enabling and disabling the majority of the choices available under fan current monitoring section.
         If chFanCurrMonEnable.Checked = True Then
-            ' Checking the box re-enables the delay and both action combos, but not the
-            ' thresholds. Those follow their action's SelectedIndexChanged.
+            ' Checking the box re-enables both action combos, and the delay unless both actions
+            ' are "None", but not the thresholds. Those follow their action's SelectedIndexChanged.
             udFanCtRatio.Enabled = True
             trFanCtRatio.Enabled = True
             cbFanHighAction.Enabled = True
             cbFanLowAction.Enabled = True
-            udFanCurrDelay.Enabled = True
-            trFanCurrDelay.Enabled = True
+            udFanCurrDelay.Enabled = Not (cbFanHighAction.SelectedItem = "None" AndAlso cbFanLowAction.SelectedItem = "None")
+            trFanCurrDelay.Enabled = udFanCurrDelay.Enabled
         ElseIf chFanCurrMonEnable.Checked = False Then
             udFanCtRatio.Enabled = False
             trFanCtRatio.Enabled = False
