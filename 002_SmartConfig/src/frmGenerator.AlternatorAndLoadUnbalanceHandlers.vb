@@ -352,7 +352,7 @@ Partial Public Class frmGenerator
                 Me.trCTCalibFac.Enabled = False
 
                 Me.cbLoadUnbalAction1.Enabled = False
-                Me.cbLoadUnbalAction1.SelectedText = "None"
+                Me.cbLoadUnbalAction1.SelectedItem = "None"
 
                 ' External overload trip is cleared as well as disabled, matching the "fitted"
                 ' path when RTC is absent.
@@ -383,10 +383,10 @@ Partial Public Class frmGenerator
                 Me.cbFanEarthCurrentMonitoring.Enabled = False
 
                 Me.cbFanHighAction.Enabled = False
-                Me.cbFanHighAction.SelectedText = "None"
+                Me.cbFanHighAction.SelectedItem = "None"
 
                 Me.cbFanLowAction.Enabled = False
-                Me.cbFanLowAction.SelectedText = "None"
+                Me.cbFanLowAction.SelectedItem = "None"
 
                 Me.chAltWaveDetection.Enabled = False
 
