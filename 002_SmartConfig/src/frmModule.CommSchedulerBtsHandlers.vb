@@ -216,12 +216,9 @@ Partial Public Class frmModule
                 Else
                     udSchedDurationMins1.Minimum = 0
                 End If
-            Else
-                ' For other parameter sets, an hours edit marks the page changed. For the four
-                ' above, the mark comes only from the minutes handler, and only when raising
-                ' Minimum actually changes the minutes value.
-                frmMain.f_save_changes = True
             End If
+            ' An hours edit marks the page changed for every parameter set.
+            frmMain.f_save_changes = True
         End If
     End Sub
 
@@ -352,9 +349,8 @@ Partial Public Class frmModule
                 Else
                     udSchedDurationMins2.Minimum = 0
                 End If
-            Else
-                frmMain.f_save_changes = True
             End If
+            frmMain.f_save_changes = True
         End If
     End Sub
 
@@ -565,7 +561,7 @@ Partial Public Class frmModule
 
     ''' <summary>
     ''' Characters outside '0'..'9' (codes 48–57) are swallowed by setting KeyChar to Chr(0). Enter
-    ''' (13) and Backspace (8) pass through untouched, so a sign or decimal point can't be typed
+    ''' (13), Backspace (8) and Ctrl+C (3) pass through untouched, so a sign or decimal point can't be typed
     ''' into these fields.
     ''' </summary>
     Private Sub udTimer_KeyPress(sender As Object, e As KeyPressEventArgs) Handles udSchedDurationHrs1.KeyPress, udSchedDurationMins1.KeyPress, dtpSchedulerStartTime1.KeyPress, udSchedulerMonthDay1.KeyPress, udMBSlave.KeyPress, udSchedDurationMins2.KeyPress, udSchedDurationHrs2.KeyPress, dtpSchedulerStartTime2.KeyPress, udSchedulerMonthDay2.KeyPress, udContrast.KeyPress, udCyclicDGModeOn.KeyPress, udCyclicDGModeOff.KeyPress, udBtsDGDuratn.KeyPress, udBtsDelay.KeyPress
@@ -587,7 +583,7 @@ Partial Public Class frmModule
     ''' <summary>
     ''' The accepted ranges are 46–57 for '.', '/' and the digits, 65–90 for 'A'–'Z' and 97–122 for
     ''' 'a'–'z'. Anything else, including space and '-', shows a warning and the key is dropped.
-    ''' Backspace (8) is exempt.
+    ''' Backspace (8) and Ctrl+C (3) are exempt.
     ''' </summary>
     Private Sub tbEngineSerNum_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tbEngineSerNum.KeyPress
         If Not ((Asc(e.KeyChar) = 8) Or (Asc(e.KeyChar) = 3)) Then
