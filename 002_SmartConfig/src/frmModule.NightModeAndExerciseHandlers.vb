@@ -181,6 +181,12 @@ Partial Public Class frmModule
         End If
     End Sub
 
+    Private Sub EvDayAndStart_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ndEvDay.ValueChanged, dpStart.ValueChanged, ndEvDay1.ValueChanged, dpEvStart1.ValueChanged, ndEvDay2.ValueChanged, dpEvStart2.ValueChanged, dpNIghtModeStartTime.ValueChanged
+        If (f_frmModule1_init_complete = True) Then
+            frmMain.f_save_changes = True
+        End If
+    End Sub
+
     Private Sub chCANJ1939_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chCANJ1939.CheckedChanged
         ' Checking J1939 enables the four ECU alarm groups and their controls, and offers J1939
         ' sources on the sensor and engine screens.
