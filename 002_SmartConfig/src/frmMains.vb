@@ -72,8 +72,8 @@ Public Class frmMains
 
     Private Sub udMainsHigh_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udMainsHigh.ValueChanged
         If udMainsHigh.Value < udMainsLow.Value Then
-            trMainsLow.Value = trMainsHigh.Value - 5
-            udMainsLow.Value = trMainsHigh.Value - 5
+            trMainsLow.Value = udMainsHigh.Value - 5
+            udMainsLow.Value = udMainsHigh.Value - 5
         End If
         trMainsHigh.Value = udMainsHigh.Value
         If f_frmMains_init_complete Then
@@ -444,9 +444,8 @@ Public Class frmMains
             AndAlso cbMainsSys11.SelectedItem = "Three Phase 4 Wire" Then
                 cbMainsPhRevDetection.Enabled = True
             End If
-            If ((frmMain.Parameter_set.Equals("GC1211_R6") Or frmMain.Parameter_set.Equals("GC1111_R1") Or _
-                frmMain.Parameter_set.Equals("GC1211_R7") Or frmMain.Parameter_set.Equals("GC1111_R2") Or _
-                frmMain.Parameter_set.Equals("GC1211_R8")) Or cbMainsSys11.SelectedItem = "3 Ph 4 Wire") Then
+            ' Only a three-phase system offers phase reversal detection, as in cbMainsSys11's handler.
+            If cbMainsSys11.SelectedItem = "3 Ph 4 Wire" Then
                 cbMainsPhRevDetection.Enabled = True
             End If
 
@@ -633,7 +632,7 @@ Public Class frmMains
 
     Private Sub chMainsPartialHealthyDetect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chMainsPartialHealthyDetect.CheckedChanged
         ' For these parameter sets, partial healthy detection on forces phase reversal detection
-        ' off and locks it. This branch does not set f_save_changes.
+        ' off and locks it.
         If (frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC120_R2" Or frmMain.Parameter_set = "SGC110_R2" Or frmMain.Parameter_set = "SGC110_R3" Or _
                                                 frmMain.Parameter_set = "SGC120_R3" Or frmMain.Parameter_set = "SGC421_R3") Then
             If chMainsPartialHealthyDetect.Checked = True Then
@@ -642,10 +641,9 @@ Public Class frmMains
             Else
                 cbMainsPhRevDetection.Enabled = True
             End If
-        Else
-            If f_frmMains_init_complete Then
-                frmMain.f_save_changes = True
-            End If
+        End If
+        If f_frmMains_init_complete Then
+            frmMain.f_save_changes = True
         End If
     End Sub
 
