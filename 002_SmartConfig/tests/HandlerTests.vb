@@ -83,6 +83,29 @@ Public Class HandlerTests
     End Sub
 
     <Fact>
+    Public Sub MainsHighLimitTypedBelowTheLowOneKeepsTheEntry()
+        Ui.Run(Sub()
+                   PickModelWithLoadedScreens("GC1100_R6", "GC1100 (R6.0)")
+                   F.frmMains.udMainsLow.Value = 200
+                   F.frmMains.udMainsHigh.Value = 250
+                   F.frmMains.udMainsHigh.Value = 190
+                   Assert.Equal(190D, F.frmMains.udMainsHigh.Value)
+                   Assert.Equal(185D, F.frmMains.udMainsLow.Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlternatorNotFittedResetsTheLoadUnbalanceAction()
+        Ui.Run(Sub()
+                   PickModelWithLoadedScreens("GC1111_R1", "GC1111 (R1.0)")
+                   F.frmGenerator.rbAltFitYes.Checked = True
+                   F.frmGenerator.cbLoadUnbalAction.SelectedItem = "Warning"
+                   F.frmGenerator.rbAltFitNo.Checked = True
+                   Assert.Equal("None", F.frmGenerator.cbLoadUnbalAction.SelectedItem)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub S2TableCellResetsAPastedValueAboveItsRange()
         Ui.Run(Sub()
                    Ui.PickModel("GC2X_R3", "GC2599 (R3.0)")
