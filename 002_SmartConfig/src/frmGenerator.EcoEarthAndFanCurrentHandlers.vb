@@ -261,17 +261,11 @@ Partial Public Class frmGenerator
         If udLoadUnbalTh1.Controls(1).Text = "" Then
             udLoadUnbalTh1.Controls(1).Text = trLoadUnbalTh1.Value
         End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
     Private Sub udLoadUnbalTh11_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udLoadUnbalTh11.Leave
         udLoadUnbalTh11.Value = trLoadUnbalTh11.Value
         If udLoadUnbalTh11.Controls(1).Text = "" Then
             udLoadUnbalTh11.Controls(1).Text = trLoadUnbalTh11.Value
-        End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
         End If
     End Sub
     Private Sub udLoadUnbalDelay1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udLoadUnbalDelay1.Leave
@@ -279,17 +273,11 @@ Partial Public Class frmGenerator
         If udLoadUnbalDelay1.Controls(1).Text = "" Then
             udLoadUnbalDelay1.Controls(1).Text = trLoadUnbalDelay1.Value
         End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
     Private Sub udUnbalLoadActThresh_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udUnbalLoadActThresh.Leave
         udUnbalLoadActThresh.Value = trUnbalLoadActThresh.Value
         If udUnbalLoadActThresh.Controls(1).Text = "" Then
             udUnbalLoadActThresh.Controls(1).Text = trUnbalLoadActThresh.Value
-        End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
         End If
     End Sub
     Private Sub udExtOLTripThresh_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udExtOLTripThresh.Leave
@@ -297,10 +285,6 @@ Partial Public Class frmGenerator
         udExtOLTripThresh.Value = trExtOLTripThresh.Value
         If udExtOLTripThresh.Controls(1).Text = "" Then
             udExtOLTripThresh.Controls(1).Text = trExtOLTripThresh.Value
-        End If
-
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
         End If
     End Sub
     Private Sub udEcoOCRating_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udEcoOCRating.ValueChanged
@@ -370,25 +354,16 @@ Partial Public Class frmGenerator
         If udEarthRatio.Controls(1).Text = "" Then
             udEarthRatio.Controls(1).Text = trEarthRatio.Value
         End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
     Private Sub udECMCurrThresh_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udECMCurrThresh.Leave
         If udECMCurrThresh.Controls(1).Text = "" Then
             ' The blank box gets the track bar position converted back from tenths.
             udECMCurrThresh.Controls(1).Text = trECMCurrThresh.Value / 10
         End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
     Private Sub udECMCurrDelay_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udECMCurrDelay.Leave
         If udECMCurrDelay.Controls(1).Text = "" Then
             udECMCurrDelay.Controls(1).Text = trECMCurrDelay.Value
-        End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
         End If
     End Sub
     ''' <summary>
@@ -459,9 +434,6 @@ Partial Public Class frmGenerator
         If udFanCtRatio.Controls(1).Text = "" Then
             udFanCtRatio.Controls(1).Text = trFanCtRatio.Value
         End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
 
     Private Sub udFanHighThreshold_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udFanHighThreshold.ValueChanged
@@ -491,9 +463,6 @@ Partial Public Class frmGenerator
             ' Converts the track bar's tenths back for a blank box, so position 40 gives 4.
             udFanHighThreshold.Controls(1).Text = trFanHighThreshold.Value / 10
         End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
 
     Private Sub udFanLowThreshold_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udFanLowThreshold.ValueChanged
@@ -517,9 +486,6 @@ Partial Public Class frmGenerator
         If udFanLowThreshold.Controls(1).Text = "" Then
             udFanLowThreshold.Controls(1).Text = trFanLowThreshold.Value / 10
         End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
 
     Private Sub udFanCurrDelay_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udFanCurrDelay.ValueChanged
@@ -536,9 +502,6 @@ Partial Public Class frmGenerator
     Private Sub udFanCurrDelay_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles udFanCurrDelay.Leave
         If udFanCurrDelay.Controls(1).Text = "" Then
             udFanCurrDelay.Controls(1).Text = trFanCurrDelay.Value
-        End If
-        If f_frmGenerator1_init_complete = True Then
-            frmMain.f_save_changes = True
         End If
     End Sub
 
