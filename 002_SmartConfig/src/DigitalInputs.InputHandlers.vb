@@ -119,57 +119,46 @@ Partial Public Class DigitalInputs
         If tbDIAName.Text = "" Then
             tbDIAName.Text = "Auxiliary Input A"
         End If
-        ' Set on every exit from the box, even when nothing was edited and before initialisation
-        ' is complete.
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDIBName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDIBName.Leave
         If tbDIBName.Text = "" Then
             tbDIBName.Text = "Auxiliary Input B"
         End If
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDICName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDICName.Leave
         If tbDICName.Text = "" Then
             tbDICName.Text = "Auxiliary Input C"
         End If
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDIDName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDIDName.Leave
         If tbDIDName.Text = "" Then
             tbDIDName.Text = "Auxiliary Input D"
         End If
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDIEName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDIEName.Leave
         If tbDIEName.Text = "" Then
             tbDIEName.Text = "Auxiliary Input E"
         End If
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDI2FName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDI2FName.Leave
         If tbDI2FName.Text = "" Then
             tbDI2FName.Text = "Auxiliary Input F"
         End If
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDI2GName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDI2GName.Leave
         If tbDI2GName.Text = "" Then
             tbDI2GName.Text = "Auxiliary Input G"
         End If
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDI2HName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDI2HName.Leave
         If tbDI2HName.Text = "" Then
             tbDI2HName.Text = "Auxiliary Input H"
         End If
-        frmMain.f_save_changes = True
     End Sub
     Private Sub tbDI2IName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDI2IName.Leave
         If tbDI2IName.Text = "" Then
             tbDI2IName.Text = "Auxiliary Input I"
         End If
-        frmMain.f_save_changes = True
     End Sub
     ''' <summary>
     ''' Shared Leave handler for all nine delay boxes.

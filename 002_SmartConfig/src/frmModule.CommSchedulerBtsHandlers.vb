@@ -34,9 +34,6 @@ Partial Public Class frmModule
             mtServerPh.Text = "0000000000"
             mtServerPh.Focus()
         End If
-        ' This marks the page changed on every leave, even if the text was not edited, and without
-        ' the init-complete check used elsewhere.
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub mtDealerPh_Leave_1(sender As Object, e As EventArgs) Handles mtDealerPh.Leave
@@ -47,7 +44,6 @@ Partial Public Class frmModule
             mtDealerPh.Text = "0000000000"
             mtDealerPh.Focus()
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub mtOwnerPh_Leave_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mtOwnerPh.Leave
@@ -58,7 +54,6 @@ Partial Public Class frmModule
             mtOwnerPh.Text = "0000000000"
             mtOwnerPh.Focus()
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub mtServerPh_Leave(sender As Object, e As EventArgs)
@@ -95,7 +90,6 @@ Partial Public Class frmModule
             mtServerPhInt.Text = "0000000000000"
             mtServerPhInt.Focus()
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub mtDealerPhInt_Leave(sender As Object, e As EventArgs) Handles mtDealerPhInt.Leave
@@ -106,7 +100,6 @@ Partial Public Class frmModule
             mtDealerPhInt.Text = "0000000000000"
             mtDealerPhInt.Focus()
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub mtOwnerPhInt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mtOwnerPhInt.Leave
@@ -117,7 +110,6 @@ Partial Public Class frmModule
             mtOwnerPhInt.Text = "0000000000000"
             mtOwnerPhInt.Focus()
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub cbShedOccur_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbShedOccur1.SelectedIndexChanged
@@ -260,10 +252,10 @@ Partial Public Class frmModule
     End Sub
 
     ''' <summary>
-    ''' This is a shared change marker for the owner and server international numbers and the dealer
-    ''' local number.
+    ''' This is a shared change marker for the owner and server international numbers and the
+    ''' owner, dealer and server local numbers.
     ''' </summary>
-    Private Sub mtOwnerPhInt_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mtOwnerPhInt.TextChanged, mtDealerPh.TextChanged, mtServerPhInt.TextChanged
+    Private Sub mtOwnerPhInt_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mtOwnerPhInt.TextChanged, mtDealerPh.TextChanged, mtServerPhInt.TextChanged, mtOwnerPh.TextChanged, mtServerPh.TextChanged
         If f_frmModule1_init_complete Then
             frmMain.f_save_changes = True
         End If

@@ -101,14 +101,11 @@ Partial Public Class frmModule
     End Sub
     Private Sub mtEngNo_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles mtEngNo.Leave
         ' An underscore left in the text counts as an unfilled position. Focus goes back to the
-        ' field, but the change is still marked below.
+        ' field.
         If (mtEngNo.Text.Contains("_")) Then
             MsgBox("Engine number must be 11 characters long.", MsgBoxStyle.OkOnly, "Engine number")
             mtEngNo.Focus()
 
-        End If
-        If (f_frmModule1_init_complete = True) Then
-            frmMain.f_save_changes = True
         End If
     End Sub
 
@@ -344,9 +341,6 @@ Partial Public Class frmModule
         Next
         ' An emptied hours or minutes field falls back to 1 rather than keeping the old value.
         If (udVal(idx).Controls.Item(1).Text = "") Then udVal(idx).Value = 1
-        If (f_frmModule1_init_complete = True) Then
-            frmMain.f_save_changes = True
-        End If
     End Sub
 
 
