@@ -196,8 +196,8 @@ Partial Public Class MyFunctions
 
         Catch ex As Exception
             ' The same message is shown for every kind of exception, including bad form input and
-            ' overflow.
-            MsgBox("Error in reading some files. Please reinstall the software.", MsgBoxStyle.Exclamation)
+            ' overflow, with the exception's own message in it.
+            MsgBox("Some settings could not be read: " & ex.Message & " Please check every setup screen.", MsgBoxStyle.Exclamation)
             Return False
         End Try
 
