@@ -66,7 +66,7 @@ Partial Public Class MyFunctions
         Catch ex As Exception
             ' Any conversion, overflow or short-string exception above ends up here.
             MsgBox("The configuration file is corrupted.", MsgBoxStyle.Exclamation)
-            ReadFromFile_1_01 = True
+            ReadFromFile_1_01 = False
         End Try
     End Function
 

@@ -130,6 +130,7 @@ Partial Public Class MyFunctions
 
         Catch ex As Exception
             MsgBox("The configuration file is corrupted.", MsgBoxStyle.Exclamation)
+            Return False
         End Try
 
         Return True

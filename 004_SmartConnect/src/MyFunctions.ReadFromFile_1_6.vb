@@ -415,10 +415,11 @@ Partial Public Class MyFunctions
             ' slots written before the failing statement keep their new values. Later slots, the
             ' min copy and the labels are not updated.
             MsgBox("The configuration file is corrupted.", vbExclamation)
+            Return False
         End Try
 
-        ' Returns True in every case, even after the Catch ran. The only sign of failure is the
-        ' message box.
+        ' Returns True only when the Try block finished; a failure returns False from the Catch
+        ' after the message box.
         Return True
 
     End Function
