@@ -221,14 +221,14 @@ Partial Module M_GC1211_R5_1212_R3vb
         {150, 150, 0, 398, 1, 1, 2, 5, 1, 1, 0},           ' 197 ID_MAINS_UV_TRIP_THRESH
         {180, 180, 2, 400, 1, 1, 2, 5, 1, 2, 0},           ' 198 ID_MAINS_UV_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 2, 0, 0},                 ' 199 ID_MAINS_OV_EN
-        {250, 250, 102, 800, 1, 1, 2, 5, 2, 1, 0},         ' 200 ID_MAINS_OV_TRIP_THRESH
-        {280, 280, 100, 798, 1, 1, 2, 5, 2, 2, 0},         ' 201 ID_MAINS_OV_RETURN_THRESH
+        {280, 280, 102, 800, 1, 1, 2, 5, 2, 1, 0},         ' 200 ID_MAINS_OV_TRIP_THRESH
+        {250, 250, 100, 798, 1, 1, 2, 5, 2, 2, 0},         ' 201 ID_MAINS_OV_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 3, 0, 0},                 ' 202 ID_MAINS_UF_EN
         {20, 20, 0, 67, 1, 1, 8, 5, 3, 1, 0},              ' 203 ID_MAINS_UF_TRIP_THRESH
         {30, 30, 1, 68, 1, 1, 8, 5, 3, 2, 0},              ' 204 ID_MAINS_UF_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 4, 0, 0},                 ' 205 ID_MAINS_OF_EN
-        {60, 60, 3, 70, 1, 1, 8, 5, 4, 1, 0},              ' 206 ID_MAINS_OF_TRIP_THRESH
-        {65, 65, 2, 69, 1, 1, 8, 5, 4, 2, 0},              ' 207 ID_MAINS_OF_RETURN_THRESH
+        {65, 65, 3, 70, 1, 1, 8, 5, 4, 1, 0},              ' 206 ID_MAINS_OF_TRIP_THRESH
+        {60, 60, 2, 69, 1, 1, 8, 5, 4, 2, 0},              ' 207 ID_MAINS_OF_RETURN_THRESH
         {3, 3, 1, 9, 1, 1, 0, 6, 0, 0, 0},                 ' 208 ID_START_ATTEMPTS
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 1, 0},                 ' 209 ID_START_USE_LOP
         {40, 40, 5, 50, 1, 10, 4, 6, 0, 2, 0},             ' 210 ID_START_LOP_THRESHOLD

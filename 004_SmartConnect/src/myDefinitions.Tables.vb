@@ -1010,14 +1010,14 @@ Partial Public Class myDefinitions
         {150, 150, 0, 398, 1, 1, 2, 5, 0, 1, 0},           ' 193 ID_MAINS_UV_TRIP_THRESH
         {180, 180, 2, 400, 1, 1, 2, 5, 0, 2, 0},           ' 194 ID_MAINS_UV_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 1, 0, 0},                 ' 195 ID_MAINS_OV_EN
-        {250, 250, 102, 800, 1, 1, 2, 5, 1, 1, 0},         ' 196 ID_MAINS_OV_TRIP_THRESH
-        {280, 280, 100, 798, 1, 1, 2, 5, 1, 2, 0},         ' 197 ID_MAINS_OV_RETURN_THRESH
+        {280, 280, 102, 800, 1, 1, 2, 5, 1, 1, 0},         ' 196 ID_MAINS_OV_TRIP_THRESH
+        {250, 250, 100, 798, 1, 1, 2, 5, 1, 2, 0},         ' 197 ID_MAINS_OV_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 2, 0, 0},                 ' 198 ID_MAINS_UF_EN
         {20, 20, 0, 67, 1, 1, 8, 5, 2, 1, 0},              ' 199 ID_MAINS_UF_TRIP_THRESH
         {30, 30, 1, 68, 1, 1, 8, 5, 2, 2, 0},              ' 200 ID_MAINS_UF_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 3, 0, 0},                 ' 201 ID_MAINS_OF_EN
-        {60, 60, 3, 70, 1, 1, 8, 5, 3, 1, 0},              ' 202 ID_MAINS_OF_TRIP_THRESH
-        {65, 65, 2, 69, 1, 1, 8, 5, 3, 2, 0},              ' 203 ID_MAINS_OF_RETURN_THRESH
+        {65, 65, 3, 70, 1, 1, 8, 5, 3, 1, 0},              ' 202 ID_MAINS_OF_TRIP_THRESH
+        {60, 60, 2, 69, 1, 1, 8, 5, 3, 2, 0},              ' 203 ID_MAINS_OF_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 3, 3, 0},                 ' 204 ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 5, 3, 4, 0},                 ' 205 ID_MAINS_PHASE_SEQUENCE
         {0, 0, 0, 2, 1, 1, 0, 5, 3, 5, 0},                 ' 206 ID_MAINS_PHASE_ROT_ACTION
@@ -1347,14 +1347,14 @@ Partial Public Class myDefinitions
         {150, 150, 0, 0, 0, 1, 2, 5, 1, 1, 0},             ' 207 ID_MAINS_UV_TRIP_THRESH
         {180, 180, 0, 0, 0, 1, 2, 5, 1, 2, 0},             ' 208 ID_MAINS_UV_RETURN_THRESH
         {0, 0, 0, 0, 0, 1, 0, 5, 2, 0, 0},                 ' 209 ID_MAINS_OV_EN
-        {250, 250, 0, 0, 0, 1, 2, 5, 2, 1, 0},             ' 210 ID_MAINS_OV_TRIP_THRESH
-        {280, 280, 0, 0, 0, 1, 2, 5, 2, 2, 0},             ' 211 ID_MAINS_OV_RETURN_THRESH
+        {280, 280, 0, 0, 0, 1, 2, 5, 2, 1, 0},             ' 210 ID_MAINS_OV_TRIP_THRESH
+        {250, 250, 0, 0, 0, 1, 2, 5, 2, 2, 0},             ' 211 ID_MAINS_OV_RETURN_THRESH
         {0, 0, 0, 0, 0, 1, 0, 5, 3, 0, 0},                 ' 212 ID_MAINS_UF_EN
         {20, 20, 0, 0, 0, 1, 8, 5, 3, 1, 0},               ' 213 ID_MAINS_UF_TRIP_THRESH
         {30, 30, 0, 0, 0, 1, 8, 5, 3, 2, 0},               ' 214 ID_MAINS_UF_RETURN_THRESH
         {0, 0, 0, 0, 0, 1, 0, 5, 4, 0, 0},                 ' 215 ID_MAINS_OF_EN
-        {60, 60, 0, 0, 0, 1, 8, 5, 4, 1, 0},               ' 216 ID_MAINS_OF_TRIP_THRESH
-        {65, 65, 0, 0, 0, 1, 8, 5, 4, 2, 0},               ' 217 ID_MAINS_OF_RETURN_THRESH
+        {65, 65, 0, 0, 0, 1, 8, 5, 4, 1, 0},               ' 216 ID_MAINS_OF_TRIP_THRESH
+        {60, 60, 0, 0, 0, 1, 8, 5, 4, 2, 0},               ' 217 ID_MAINS_OF_RETURN_THRESH
         {3, 3, 1, 9, 1, 1, 0, 6, 0, 0, 0},                 ' 218 ID_START_ATTEMPTS
         {1, 1, 0, 1, 1, 1, 0, 6, 0, 1, 0},                 ' 219 ID_START_USE_LOP
         {40, 40, 5, 50, 1, 10, 4, 6, 0, 2, 0},             ' 220 ID_START_LOP_THRESHOLD
@@ -2069,14 +2069,14 @@ Partial Public Class myDefinitions
         {150, 150, 0, 398, 1, 1, 2, 5, 0, 1, 0},           ' 193 ID_MAINS_UV_TRIP_THRESH
         {180, 180, 2, 400, 1, 1, 2, 5, 0, 2, 0},           ' 194 ID_MAINS_UV_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 1, 0, 0},                 ' 195 ID_MAINS_OV_EN
-        {250, 250, 102, 800, 1, 1, 2, 5, 1, 1, 0},         ' 196 ID_MAINS_OV_TRIP_THRESH
-        {280, 280, 100, 798, 1, 1, 2, 5, 1, 2, 0},         ' 197 ID_MAINS_OV_RETURN_THRESH
+        {280, 280, 102, 800, 1, 1, 2, 5, 1, 1, 0},         ' 196 ID_MAINS_OV_TRIP_THRESH
+        {250, 250, 100, 798, 1, 1, 2, 5, 1, 2, 0},         ' 197 ID_MAINS_OV_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 2, 0, 0},                 ' 198 ID_MAINS_UF_EN
         {20, 20, 0, 67, 1, 1, 8, 5, 2, 1, 0},              ' 199 ID_MAINS_UF_TRIP_THRESH
         {30, 30, 1, 68, 1, 1, 8, 5, 2, 2, 0},              ' 200 ID_MAINS_UF_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 3, 0, 0},                 ' 201 ID_MAINS_OF_EN
-        {60, 60, 3, 70, 1, 1, 8, 5, 3, 1, 0},              ' 202 ID_MAINS_OF_TRIP_THRESH
-        {65, 65, 2, 69, 1, 1, 8, 5, 3, 2, 0},              ' 203 ID_MAINS_OF_RETURN_THRESH
+        {65, 65, 3, 70, 1, 1, 8, 5, 3, 1, 0},              ' 202 ID_MAINS_OF_TRIP_THRESH
+        {60, 60, 2, 69, 1, 1, 8, 5, 3, 2, 0},              ' 203 ID_MAINS_OF_RETURN_THRESH
         {1, 1, 0, 1, 1, 1, 0, 5, 3, 3, 0},                 ' 204 ID_MAINS_SYSTEM
         {0, 0, 0, 1, 1, 1, 0, 5, 3, 4, 0},                 ' 205 ID_MAINS_PHASE_SEQUENCE
         {0, 0, 0, 2, 1, 1, 0, 5, 3, 5, 0},                 ' 206 ID_MAINS_PHASE_ROT_ACTION
