@@ -52,6 +52,35 @@ Public Class JobTests
                End Sub)
     End Sub
 
+    <Theory>
+    <InlineData("GC1211/12")>
+    <InlineData("GC1211 (R5.0)")>
+    Public Sub NewConfigurationTripsMainsAboveTheReturn(ByVal key As String)
+        Ui.Run(Sub()
+                   Ui.Handover(key)
+                   Dim mains = F.frmMains
+                   Assert.Equal({280D, 250D, 65D, 60D}, {mains.udOVTrip.Value, mains.udOVReturn.Value, mains.udOFTrip.Value, mains.udOFReturn.Value})
+                   Ui.NoMessages()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpeningAMissingFileKeepsTheConfiguration()
+        Dim file = Path.Combine(Path.GetTempPath(), "smartconnect-test-" & Guid.NewGuid().ToString("N") & ".smc")
+        Ui.Run(Sub()
+                   Dim main = Ui.Handover("GC1211/12")
+                   main.OpenFile(file & ".missing")
+                   Assert.Equal({"Requested configuration does not exist or error in reading the configuration."}, Ui.Closed)
+                   Ui.Closed.Clear()
+                   Assert.Equal("Parameter_set_v1_1", frmMain.DataSet_string.Tables(0).TableName)
+                   main.filename = file
+                   main.f_new_file = False
+                   Assert.True(main.SaveDataToFile(False))
+                   Ui.NoMessages()
+               End Sub)
+        IO.File.Delete(file)
+    End Sub
+
     <Fact>
     Public Sub EditOfAHandedOverConfigurationIsAChange()
         Ui.Run(Sub()
