@@ -185,9 +185,7 @@ Public Class DigitalInputs
                 cbDIBActiv.Enabled = False
                 udDIBDelay.Enabled = False
             End If
-            If Not cbDIBSource.SelectedItem.ToString.Equals("User configured") Then
-                Update_In_Sources()
-            End If
+            Update_In_Sources()
         End If
         If (f_DigitalInputs_init_complete) Then
             frmMain.f_save_changes = True
@@ -236,9 +234,7 @@ Public Class DigitalInputs
                 cbDICActiv.Enabled = False
                 udDICDelay.Enabled = False
             End If
-            If Not cbDICSource.SelectedItem.ToString.Equals("User configured") Then
-                Update_In_Sources()
-            End If
+            Update_In_Sources()
         End If
         If (f_DigitalInputs_init_complete) Then
             frmMain.f_save_changes = True
@@ -287,9 +283,7 @@ Public Class DigitalInputs
                 cbDIDActiv.Enabled = False
                 udDIDDelay.Enabled = False
             End If
-            If Not cbDIDSource.SelectedItem.ToString.Equals("User configured") Then
-                Update_In_Sources()
-            End If
+            Update_In_Sources()
         End If
         If (f_DigitalInputs_init_complete) Then
             frmMain.f_save_changes = True
@@ -338,9 +332,7 @@ Public Class DigitalInputs
                 cbDIEActiv.Enabled = False
                 udDIEDelay.Enabled = False
             End If
-            If Not cbDIESource.SelectedItem.ToString.Equals("User configured") Then
-                Update_In_Sources()
-            End If
+            Update_In_Sources()
         End If
         If (f_DigitalInputs_init_complete) Then
             frmMain.f_save_changes = True
