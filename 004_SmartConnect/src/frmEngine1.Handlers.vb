@@ -358,7 +358,9 @@ Partial Public Class frmEngine1
     End Sub
 
     Private Sub chPHTempEn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chPHTempEn.CheckedChanged
-
+        If f_frmEngine1_init_complete Then
+            frmMain.f_save_changes = True
+        End If
     End Sub
 
     Private Sub frmEngine1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
