@@ -17,36 +17,36 @@ Public Class frmOutputs
     Private Sub cbDOBSource_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDOBSource.SelectedIndexChanged
         If f_frmOutputs_init_complete And f_change_source Then
             Update_Source_Lists()
+            frmMain.f_save_changes = True
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub cbDOCSource_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDOCSource.SelectedIndexChanged
         If f_frmOutputs_init_complete And f_change_source Then
             Update_Source_Lists()
+            frmMain.f_save_changes = True
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub cbDODSource_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDODSource.SelectedIndexChanged
         If f_frmOutputs_init_complete And f_change_source Then
             Update_Source_Lists()
+            frmMain.f_save_changes = True
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub cbDOESource_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDOESource.SelectedIndexChanged
         If f_frmOutputs_init_complete And f_change_source Then
             Update_Source_Lists()
+            frmMain.f_save_changes = True
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub cbDOFSource_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDOFSource.SelectedIndexChanged
         If f_frmOutputs_init_complete And f_change_source Then
             Update_Source_Lists()
+            frmMain.f_save_changes = True
         End If
-        frmMain.f_save_changes = True
     End Sub
 
     Private Sub cbDOGSource_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDOGSource.SelectedIndexChanged
