@@ -214,6 +214,7 @@ Partial Public Class frmMain
             Me.Cursor = Cursors.Default
             SaveToolStripButton.Enabled = f_save_changes
         Catch ex As Exception
+            MsgBox("Error in saving the configuration file.", MsgBoxStyle.Exclamation, "")
         End Try
     End Sub
 
