@@ -333,8 +333,10 @@ Public Class frmOpening
 
         ' The whole item is painted with the list's own BackColor first, so the system selection
         ' highlight never shows through.
-        e.Graphics.FillRectangle(New SolidBrush(e_control.BackColor), e.Bounds)
-        e.Graphics.DrawString(e_control.Items(e.Index).ToString(), e.Font, New SolidBrush(Color.Black), New Point(e.Bounds.X, e.Bounds.Y))
+        Using back As New SolidBrush(e_control.BackColor)
+            e.Graphics.FillRectangle(back, e.Bounds)
+        End Using
+        e.Graphics.DrawString(e_control.Items(e.Index).ToString(), e.Font, Brushes.Black, New Point(e.Bounds.X, e.Bounds.Y))
         ' State is a flags value, for example Selected combined with Focus, so it is masked rather
         ' than compared for equality.
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
