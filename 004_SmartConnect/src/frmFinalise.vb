@@ -80,11 +80,13 @@ Public Class frmFinalise
             Next
         Next
 
-        ' If the dialog is cancelled, the PDF is still written under the default name.
+        ' If the dialog is cancelled, no PDF is written.
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             d = SaveFileDialog1.FileName
 
+        Else
+            Exit Sub
         End If
 
 
