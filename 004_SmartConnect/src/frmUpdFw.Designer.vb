@@ -76,7 +76,7 @@ Partial Class frmUpdFw
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        Me.OpenFileDialog1.Filter = "*.hex files|*.hex|*.S19 files|.s19"
+        Me.OpenFileDialog1.Filter = "*.hex files|*.hex|*.S19 files|*.s19"
         '
         'btDownloadFw
         '
