@@ -20,6 +20,7 @@ Public Class frmOpening
 
             Try
                 frmMain.DataSet_string.ReadXml(frmMain.filename)           '(5) Read  the Data From the Loaded Setting File 
+                ver_str = frmMain.DataSet_string.Tables(0).TableName
                 frmStart.lblStart.Focus()
             Catch ex As Exception
                 ' By this point frmMain.filename already holds the failed path and the data has
@@ -28,9 +29,8 @@ Public Class frmOpening
                 Exit Sub
             End Try
 
-            ' This assumes ReadXml left at least one table. The product and version tag is taken
-            ' from the first table's name, not from the data.
-            ver_str = frmMain.DataSet_string.Tables(0).TableName
+            ' A file that leaves no table fails in the Try above. The product and version tag is
+            ' taken from the first table's name, not from the data.
 
             ' The order of these tests matters because Contains matches substrings. A name
             ' containing "v1_12" also contains "v1_1", and one containing "v1_02" also contains
@@ -92,6 +92,7 @@ Public Class frmOpening
 
         Try
             frmMain.DataSet_string.ReadXml(frmMain.filename)           '(5) Read  the Data From the Loaded Setting File 
+            ver_str = frmMain.DataSet_string.Tables(0).TableName
 
         Catch ex As Exception
             MsgBox("Requested file does not exist or error in reading the file.", MsgBoxStyle.Exclamation)
@@ -100,7 +101,6 @@ Public Class frmOpening
 
         ' This handler tests only three tags. Any other table name, including v1_5 or v1_02,
         ' leaves Parameter_set and tsslVersion unchanged.
-        ver_str = frmMain.DataSet_string.Tables(0).TableName
         ' As above, "v1_12" has to be tested before "v1_1".
         If (ver_str.Contains("v1_12") = True) Then
             frmMain.Parameter_set = 112                               'GC1211/12 Version 1.12
@@ -130,13 +130,13 @@ Public Class frmOpening
 
         Try
             frmMain.DataSet_string.ReadXml(frmMain.filename)           '(5) Read  the Data From the Loaded Setting File 
+            ver_str = frmMain.DataSet_string.Tables(0).TableName
 
         Catch ex As Exception
             MsgBox("Requested file does not exist or error in reading the file.", MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
 
-        ver_str = frmMain.DataSet_string.Tables(0).TableName
         ' As above, "v1_12" has to be tested before "v1_1".
         If (ver_str.Contains("v1_12") = True) Then
             frmMain.Parameter_set = 112                               'GC1211/12 Version 1.12
@@ -177,13 +177,13 @@ Public Class frmOpening
 
         Try
             frmMain.DataSet_string.ReadXml(frmMain.filename)           '(5) Read  the Data From the Loaded Setting File 
+            ver_str = frmMain.DataSet_string.Tables(0).TableName
 
         Catch ex As Exception
             MsgBox("Requested file does not exist or error in reading the file.", MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
 
-        ver_str = frmMain.DataSet_string.Tables(0).TableName
 
         ' As above, "v1_12" has to be tested before "v1_1".
         If (ver_str.Contains("v1_12") = True) Then
@@ -225,13 +225,13 @@ Public Class frmOpening
 
         Try
             frmMain.DataSet_string.ReadXml(frmMain.filename)           '(5) Read  the Data From the Loaded Setting File 
+            ver_str = frmMain.DataSet_string.Tables(0).TableName
 
         Catch ex As Exception
             MsgBox("Requested file does not exist or error in reading the file.", MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
 
-        ver_str = frmMain.DataSet_string.Tables(0).TableName
 
         ' As above, "v1_12" has to be tested before "v1_1".
         If (ver_str.Contains("v1_12") = True) Then
