@@ -46,6 +46,34 @@ Public Class DeviceJobTests
     End Sub
 
     <Fact>
+    Public Sub Gc901ConfigurationWrittenToProfileTwoReadsBack()
+        ' A controller on profile 2 that names no product, so the GC901 chosen (set 101) is used.
+        Dim finalise As EventHandler = Sub(s, e) F.frmFinalise.BeginInvoke(New Action(AddressOf F.frmFinalise.btWrite.PerformClick))
+        Dim transfer As EventHandler = Sub(s, e) F.frmParaUpDnld.BeginInvoke(New Action(AddressOf F.frmParaUpDnld.btDnUpld.PerformClick))
+        WithStandIn("--product 255:0 --profile 2", "GC901",
+                    Sub(dir)
+                        Dim main = F.frmMain
+                        AddHandler F.frmFinalise.Shown, finalise
+                        AddHandler F.frmParaUpDnld.Shown, transfer
+                        Try
+                            F.Module1.udContrast.Value = 70
+                            main.tsbtWriteGCU.PerformClick()
+                            Assert.Contains("Successfully written the configuration to the device.", Ui.Closed)
+                            main.f_save_changes = False
+                            main.CreateNewFile()
+                            Ui.Closed.Clear()
+                            main.tsbtReadGCU.PerformClick()
+                            Assert.Contains("Successfully read the configuration from the device.", Ui.Closed)
+                            Assert.Equal(70D, F.Module1.udContrast.Value)
+                        Finally
+                            RemoveHandler F.frmFinalise.Shown, finalise
+                            RemoveHandler F.frmParaUpDnld.Shown, transfer
+                            F.frmFinalise.f_finalised = False
+                        End Try
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EventLogOfThreeRecordsReadsThreeRows()
         ' A GC1202 (R8.0) holding three 10-byte records at the external log address SmartConnect reads.
         WithStandIn("--product 12:1 --param-revision 4 --events 3 --event-address 3EC00", "GC1201 (R4.0)/GC1202 (R8.0)/GC1203 (R2.0)",

@@ -108,6 +108,20 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub ClearedTenthsBoxIsRefilledWithItsValue()
+        Ui.Run(Sub()
+                   Dim main = Ui.Handover("GC1211/12")
+                   main.tsEngine.PerformClick()
+                   Dim eng = F.frmEngine1
+                   eng.udDisOilTh.Value = 2.5D
+                   eng.udDisOilTh.Controls(1).Text = ""
+                   Raise(eng.udDisOilTh, "OnLeave", EventArgs.Empty)
+                   Assert.Equal("2.5", eng.udDisOilTh.Controls(1).Text)
+                   Assert.Equal(2.5D, eng.udDisOilTh.Value)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnderVoltageTrackBarHoldsTenths()
         Ui.Run(Sub()
                    Ui.Handover("GC1211/12")
