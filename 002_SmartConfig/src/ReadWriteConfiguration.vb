@@ -359,8 +359,8 @@ Public Class ReadWriteConfiguration
         Dim tempArrayString() As Byte = New Byte(2) {}
         ' The string area is sector-aligned in the same way. For example, profile 1 with 9 strings
         ' of 20 bytes gives 0x10003800 + 180, which rounds down to 0x10003800.
-        StringParamsStartAddress = Math.Floor((AUX_STRING_FLASH_START + profilenumber * AUX_STRINGS_PER_PROFILE * AUX_STRINGS_LENGTH) / 1024)
-        StringParamsStartAddress = StringParamsStartAddress * 1024
+        StringParamsStartAddress = Math.Floor((AUX_STRING_FLASH_START + profilenumber * AUX_STRINGS_PER_PROFILE * AUX_STRINGS_LENGTH) / dFlashSectorSize)
+        StringParamsStartAddress = StringParamsStartAddress * dFlashSectorSize
         sendParameterBuffer(0) = 0
         sendParameterBuffer(1) = 4
         tempAddress = BitConverter.GetBytes(AUX_STRING_FLASH_START + profilenumber * AUX_STRINGS_PER_PROFILE * AUX_STRINGS_LENGTH)

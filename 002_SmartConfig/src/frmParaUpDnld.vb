@@ -384,8 +384,8 @@ Public Class frmParaUpDnld
                 ' GC1203_R3 and GC1204_R1 write into the active profile's own block. With 300
                 ' parameters, profile 2 starts 300*2 = 600 bytes past
                 ' integerParametersStartAddress.
-                startAddressCalculatedAsPerProfile = Math.Floor((integerParametersStartAddress + (frmMain.active_profile - 1) * guiIntegerParamsPerProfile * 2) / 1024)
-                startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * 1024
+                startAddressCalculatedAsPerProfile = Math.Floor((integerParametersStartAddress + (frmMain.active_profile - 1) * guiIntegerParamsPerProfile * 2) / dFlashSectorSize)
+                startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * dFlashSectorSize
 
                 startAddress = integerParametersStartAddress + (frmMain.active_profile - 1) * guiIntegerParamsPerProfile * 2
                 flashAddressBuffer = BitConverter.GetBytes(startAddress)
@@ -393,8 +393,8 @@ Public Class frmParaUpDnld
                 ' Other multi-profile sets write the block that follows numberOfProfilesPerProduct
                 ' profile blocks. Example: base 0x1000 with 3 profiles of 300 words gives 0x1000 +
                 ' 1800 = 0x1708, with a sector base of floor(0x1708 / 1024) * 1024 = 0x1400.
-                startAddressCalculatedAsPerProfile = Math.Floor((integerParametersStartAddress + numberOfProfilesPerProduct * guiIntegerParamsPerProfile * 2) / 1024)
-                startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * 1024
+                startAddressCalculatedAsPerProfile = Math.Floor((integerParametersStartAddress + numberOfProfilesPerProduct * guiIntegerParamsPerProfile * 2) / dFlashSectorSize)
+                startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * dFlashSectorSize
 
                 startAddress = integerParametersStartAddress + numberOfProfilesPerProduct * guiIntegerParamsPerProfile * 2
                 flashAddressBuffer = BitConverter.GetBytes(startAddress)
@@ -403,8 +403,8 @@ Public Class frmParaUpDnld
         Else
             ' With a single profile, (numberOfProfilesPerProduct - 1) is 0, so the block starts at
             ' integerParametersStartAddress itself.
-            startAddressCalculatedAsPerProfile = Math.Floor((integerParametersStartAddress + (numberOfProfilesPerProduct - 1) * guiIntegerParamsPerProfile * 2) / 1024)
-            startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * 1024
+            startAddressCalculatedAsPerProfile = Math.Floor((integerParametersStartAddress + (numberOfProfilesPerProduct - 1) * guiIntegerParamsPerProfile * 2) / dFlashSectorSize)
+            startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * dFlashSectorSize
 
             startAddress = integerParametersStartAddress + (numberOfProfilesPerProduct - 1) * guiIntegerParamsPerProfile * 2
             flashAddressBuffer = BitConverter.GetBytes(startAddress)
@@ -545,7 +545,7 @@ Public Class frmParaUpDnld
                 ElseIf startAddress + packetByteCounter = startAddressCalculatedAsPerProfile + dFlashSectorSize Then
                     ' This branch fires when the bytes gathered so far reach the end of the
                     ' current sector before 56 are collected. The sector base is the start address
-                    ' rounded down to a multiple of 1024, and dFlashSectorSize is added to it.
+                    ' rounded down to a multiple of dFlashSectorSize, which is added to it.
                     ' Example with a 1024-byte sector based at 0 and a start at 1000: 1000 + 24 =
                     ' 1024 is met after 12 parameters. That short packet still goes out as a
                     ' 62-byte frame with the CRC over 60 bytes, and writing resumes at 1024.
@@ -748,14 +748,14 @@ Public Class frmParaUpDnld
             ' Multi-profile products write the string block that follows
             ' numberOfProfilesPerProduct profiles. Example: 3 profiles of 10 strings of 20 bytes
             ' put it 600 bytes past stringParametersStartAddress.
-            startAddressCalculatedAsPerProfile = Math.Floor((stringParametersStartAddress + (numberOfProfilesPerProduct) * auxStringsPerProfile * auxStringParamLengthPerString) / 1024)
-            startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * 1024
+            startAddressCalculatedAsPerProfile = Math.Floor((stringParametersStartAddress + (numberOfProfilesPerProduct) * auxStringsPerProfile * auxStringParamLengthPerString) / dFlashSectorSize)
+            startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * dFlashSectorSize
 
             startAddress = stringParametersStartAddress + (numberOfProfilesPerProduct) * auxStringsPerProfile * auxStringParamLengthPerString
             flashAddressBuffer = BitConverter.GetBytes(startAddress)
         Else
-            startAddressCalculatedAsPerProfile = Math.Floor((stringParametersStartAddress + (numberOfProfilesPerProduct - 1) * auxStringsPerProfile * auxStringParamLengthPerString) / 1024)
-            startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * 1024
+            startAddressCalculatedAsPerProfile = Math.Floor((stringParametersStartAddress + (numberOfProfilesPerProduct - 1) * auxStringsPerProfile * auxStringParamLengthPerString) / dFlashSectorSize)
+            startAddressCalculatedAsPerProfile = startAddressCalculatedAsPerProfile * dFlashSectorSize
 
             startAddress = stringParametersStartAddress + (numberOfProfilesPerProduct - 1) * auxStringsPerProfile * auxStringParamLengthPerString
             flashAddressBuffer = BitConverter.GetBytes(startAddress)
