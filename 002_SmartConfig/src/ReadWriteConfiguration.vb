@@ -184,6 +184,9 @@ Public Class ReadWriteConfiguration
                                         ' The next block's address moves on by the 56 payload
                                         ' bytes just accepted.
                                         currentFlashAddress = currentFlashAddress + 56
+                                        If currentFlashAddress = IntegerParamsStartAddress + dFlashSectorSize Then
+                                            IntegerParamsStartAddress = IntegerParamsStartAddress + dFlashSectorSize
+                                        End If
                                         tempAddress = BitConverter.GetBytes(currentFlashAddress)
                                         sendDataPacket(0) = tempAddress(0)                         'currentBlockNumber
                                         sendDataPacket(1) = tempAddress(1)                         'currentBlockNumber
@@ -410,6 +413,9 @@ Public Class ReadWriteConfiguration
                                     frmMain.com1.Read(receiveParameterBuffer, 0, 2)
                                     If receiveParameterBuffer(0) = 15 And receiveParameterBuffer(1) = 15 Then
                                         currentFlashAddress = currentFlashAddress + 56
+                                        If currentFlashAddress = StringParamsStartAddress + dFlashSectorSize Then
+                                            StringParamsStartAddress = StringParamsStartAddress + dFlashSectorSize
+                                        End If
                                         tempAddress = BitConverter.GetBytes(currentFlashAddress)
                                         sendDataPacket(0) = tempAddress(0)                         'currentBlockNumber
                                         sendDataPacket(1) = tempAddress(1)                         'currentBlockNumber

@@ -837,6 +837,9 @@ Public Class frmParaUpDnld
                                 If receiveBuffer(0) = &HF And receiveBuffer(1) = &HF Then
                                     ' Increment the start address and start to fill the packet array again.
                                     startAddress += 56
+                                    If startAddress = startAddressCalculatedAsPerProfile + dFlashSectorSize Then
+                                        startAddressCalculatedAsPerProfile += dFlashSectorSize
+                                    End If
                                     flashAddressBuffer = BitConverter.GetBytes(startAddress)
                                     sendPacket(0) = flashAddressBuffer(0)
                                     sendPacket(1) = flashAddressBuffer(1)
