@@ -68,7 +68,9 @@ Partial Public Class frmMain
             e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
             e.Graphics.DrawString(itemText, e.Font, Brushes.DarkSlateGray, New Point(e.Bounds.X, e.Bounds.Y))
         Else
-            e.Graphics.FillRectangle(New SolidBrush(cbProdSelect.BackColor), e.Bounds)
+            Using backBrush As New SolidBrush(cbProdSelect.BackColor)
+                e.Graphics.FillRectangle(backBrush, e.Bounds)
+            End Using
             e.Graphics.DrawString(itemText, e.Font, Brushes.Black, New Point(e.Bounds.X, e.Bounds.Y))
         End If
     End Sub
