@@ -71,4 +71,65 @@ Public Class DeviceJobTests
             System.IO.Directory.Delete(dir, True)
         End Try
     End Sub
+
+    ''' <summary>Runs body with frmMain.com1 open on a stand-in (GC1200 R1.0) in a folder of its own.</summary>
+    Private Shared Sub WithStandIn(ByVal body As Action(Of String))
+        Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
+        System.IO.Directory.CreateDirectory(dir)
+        Dim port = Path.Combine(dir, "ttyGC0")
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), port)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
+        Dim standIn = Process.Start(start)
+        standIn.BeginOutputReadLine()
+        Try
+            For i = 1 To 100
+                If File.Exists(port) Then Exit For
+                Thread.Sleep(100)
+            Next
+            Ui.Run(Sub()
+                       Ui.PickModel("GC1031_R7", "GC1031 (R7.0)").PollingTimer.Stop()
+                       frmMain.com1 = New IO.Ports.SerialPort(port, 9600) With {.ReadTimeout = 4000, .WriteTimeout = 4000}
+                       frmMain.com1.Open()
+                       Try
+                           body(dir)
+                       Finally
+                           frmMain.com1.Close()
+                       End Try
+                   End Sub)
+        Finally
+            standIn.Kill()
+            standIn.WaitForExit()
+            System.IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AProfileFileThatDoesNotReadIsNotWritten()
+        WithStandIn(Sub(dir)
+                        F.frmMain.filename = Path.Combine(dir, "good.smc")
+                        F.frmMain.f_new_file = False
+                        Assert.True(SaveDatatoNumericFile())
+                        Assert.True(ReadWriteConfiguration.FlashDataToDevice(F.frmMain.filename, 0))
+                        ' The same file without its end marker: the profile of the file before must not go out.
+                        Dim bad = Path.Combine(dir, "bad.smc")
+                        File.WriteAllText(bad, File.ReadAllText(F.frmMain.filename).Replace("|END|", "END"))
+                        Assert.False(ReadWriteConfiguration.FlashDataToDevice(bad, 0))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelAtTheSavePromptKeepsTheControllerConnected()
+        WithStandIn(Sub(dir)
+                        F.frmMain.f_gcu_connected = True
+                        F.frmMain.f_save_changes = True
+                        Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
+                        ' The save prompt is answered Cancel (its window is closed).
+                        GetType(Form).GetMethod("OnFormClosing", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.frmMain, {closing})
+                        Assert.True(closing.Cancel)
+                        Assert.True(frmMain.com1.IsOpen, "the port was closed")
+                        F.frmMain.f_gcu_connected = False
+                        F.frmMain.f_save_changes = False
+                    End Sub)
+    End Sub
 End Class
