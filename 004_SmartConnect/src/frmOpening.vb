@@ -327,7 +327,8 @@ Public Class frmOpening
     Private Sub lbNewProdSelect_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles lbNewProdSelect.DrawItem
         'Make Selection Invisible
         Dim e_control As ListBox = TryCast(sender, ListBox)
-        ' Items(e.Index) needs a valid index. DrawItem passes -1 when there is no item to draw.
+        ' DrawItem passes -1 when there is no item to draw.
+        If e.Index < 0 Then Return
         Dim e_itemText As String = TryCast(sender, ListBox).Items(e.Index).ToString()
         Dim e_font As Font = TryCast(sender, ListBox).Font
 
