@@ -198,11 +198,9 @@ Partial Public Class frmMain
                     ' one, the event is ignored.
                     If (pos <> -1) Then
                         strName = strName.Substring(0, pos)
-                        ' And binds tighter than Or here, so this reads (VID_15A2 and PID_0500) or
-                        ' (Vid_15a2 and Pid_0500). Both letter cases are tested because Contains
-                        ' is case-sensitive, and mixed-case forms such as "VID_15a2" match neither
-                        ' pair.
-                        If (strName.Contains("VID_15A2") And strName.Contains("PID_0500") Or strName.Contains("Vid_15a2") And strName.Contains("Pid_0500")) Then
+                        ' The ids are matched in any letter case, because the path can arrive in
+                        ' upper, mixed or lower case.
+                        If (strName.ToUpperInvariant().Contains("VID_15A2") And strName.ToUpperInvariant().Contains("PID_0500")) Then
 
                             If (m.WParam.ToInt32 = DBT_DEVICEARRIVAL) Then
                                 f_detect_device = True

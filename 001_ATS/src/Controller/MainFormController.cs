@@ -657,11 +657,10 @@ namespace ATS.Controller
                             {
                                 strDevicePath = strDevicePath.Substring(0, nNullPos);
 
-                                // The vendor and product ids are matched in both upper and mixed
-                                // case because device paths arrive in either form; any other
-                                // casing is not matched.
-                                if ((strDevicePath.Contains("VID_15A2") && strDevicePath.Contains("PID_0500")) ||
-                                    (strDevicePath.Contains("Vid_15a2") && strDevicePath.Contains("Pid_0500")))
+                                // The vendor and product ids are matched in any letter case,
+                                // because device paths arrive in upper, mixed or lower case.
+                                string strUpperPath = strDevicePath.ToUpperInvariant();
+                                if (strUpperPath.Contains("VID_15A2") && strUpperPath.Contains("PID_0500"))
                                 {
                                     if (devType == DBT_DEVICEARRIVAL)
                                     {

@@ -476,10 +476,9 @@ namespace Cyberex.Controller
                             {
                                 strName = strName.Substring(0, idx);
 
-                                // The vendor and product IDs are matched in either letter case,
-                                // since the device path can report either form. Mixed case is not
-                                // matched.
-                                if (strName.Contains("VID_15A2") & strName.Contains("PID_0500") | strName.Contains("Vid_15a2") & strName.Contains("Pid_0500"))
+                                // The vendor and product IDs are matched in any letter case,
+                                // since the device path can report upper, mixed or lower case.
+                                if (strName.ToUpperInvariant().Contains("VID_15A2") & strName.ToUpperInvariant().Contains("PID_0500"))
                                 {
                                     if (wparam == DBT_DEVICEARRIVAL)
                                     {
