@@ -328,6 +328,9 @@ Public Class frmParaUpDnld
                             If (recv_buffer(0) = &HF And recv_buffer(1) = &HF) Then
                                 ' The next packet follows on directly, 56 bytes further on.
                                 send_address = send_address + 56
+                                If send_address = flash_start_addr + &H400 Then
+                                    flash_start_addr += &H400
+                                End If
                                 dummy_packet = BitConverter.GetBytes(send_address)
                                 send_packet(0) = dummy_packet(0)
                                 send_packet(1) = dummy_packet(1)
@@ -954,6 +957,9 @@ Public Class frmParaUpDnld
                                 If (recv_buffer(0) = &HF And recv_buffer(1) = &HF) Then
 
                                     send_address = send_address + 56
+                                    If send_address = flash_start_addr + &H400 Then
+                                        flash_start_addr += &H400
+                                    End If
 
                                     dummy_packet = BitConverter.GetBytes(send_address)
                                     send_packet(0) = dummy_packet(0)
