@@ -204,9 +204,9 @@ Partial Public Class MyFunctions
                         Return False
                     End If
                 Else
-                    ' This needs at least two tables in DataSet_string, or RemoveAt throws. The
-                    ' exception comes out of this function instead of a False result.
-                    frmMain.DataSet_string.Tables.RemoveAt(1)
+                    ' The file's tables are dropped and the configuration open before it is put back.
+                    frmMain.DataSet_string.Reset()
+                    frmMain.DataSet_string.Tables.Add(previousFirstTable)
                     MsgBox("Unable to open the file. Restart the application and select " & "a suitable product configuration.", MsgBoxStyle.Information)
                     Return False
                 End If
