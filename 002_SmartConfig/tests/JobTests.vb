@@ -93,6 +93,11 @@ Public Class JobTests
                    F.frmOpening.f_first_open = False
                    Assert.False(MyFunctions.GenerateDataTable(True, TempFile()))
                    Assert.Same(table, frmMain.DataSet_string.Tables(0))
+                   ' A file of another model is refused the same way.
+                   Dim other = TempFile()
+                   File.WriteAllText(other, "<NewDataSet><Other><Value>1</Value></Other></NewDataSet>")
+                   Assert.False(MyFunctions.GenerateDataTable(True, other))
+                   Assert.Same(table, frmMain.DataSet_string.Tables(0))
                End Sub)
     End Sub
 
