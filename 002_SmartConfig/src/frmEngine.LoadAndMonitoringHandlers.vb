@@ -234,9 +234,9 @@ Partial Public Class frmEngine
         Next
 
         If (Engud(index).Controls(1).Text = "") Then
-            ' Engud(16) is udCAFailTh, whose slider holds tenths. For example, slider 125 becomes
-            ' text 12.5. If Engud is reordered, this index must follow it.
-            If index = 16 Then
+            ' A box with one decimal place (udCAFailTh, and udOSShutDelay where a model sets tenths)
+            ' has a slider in tenths. For example, slider 125 becomes text 12.5.
+            If Engud(index).DecimalPlaces = 1 Then
                 Engud(index).Controls(1).Text = Engtr(index).Value / 10
             Else
                 Engud(index).Controls(1).Text = Engtr(index).Value
