@@ -80,10 +80,7 @@ Partial Public Class frmEventLog
                 Do
                     frmMain.com1.DiscardOutBuffer()
                     Thread.Sleep(50)
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(buff1, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(buff1)
 
                     Dim CRC1 As UInt16 = MyFunctions.GetCRC(buff1, 60)
 

@@ -107,10 +107,7 @@ Partial Public Class frmEventLog
                     System.Threading.Thread.Sleep(40)
                     ' Page layout: six records at offsets 0, 10, ..., 50, then a little-endian CRC
                     ' at bytes 60-61.
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(largeReceiveBuffer, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(largeReceiveBuffer)
 
                     Dim checksum As UInt16 = GetCRC(largeReceiveBuffer, 60)
                     Dim sizecheck As UInt16 = BitConverter.ToUInt16(largeReceiveBuffer, 60)

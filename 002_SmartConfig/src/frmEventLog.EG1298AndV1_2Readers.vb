@@ -71,10 +71,7 @@ Partial Public Class frmEventLog
                     System.Threading.Thread.Sleep(50)
                     ' SerialPort.Read can return fewer than 62 bytes, so it is called until the
                     ' whole page is in. The 50 ms pause gives the device time to send the page.
-                    Dim page_bytes As Integer = 0
-                    While page_bytes < 62
-                        page_bytes += frmMain.com1.Read(rcv_bytes1, page_bytes, 62 - page_bytes)
-                    End While
+                    ReadWholePage(rcv_bytes1)
                     ' read_crc16 is computed here over bytes 0 to 59, and calculated_CRC16 is the
                     ' little-endian value sent in bytes 60 and 61. A page that fails the check is
                     ' skipped, though the slot offset still moves on, and it is still acknowledged below.
@@ -407,10 +404,7 @@ Partial Public Class frmEventLog
                 For events_per_page = 0 To 27
                     frmMain.com1.DiscardOutBuffer()
                     System.Threading.Thread.Sleep(50)
-                    Dim page_bytes As Integer = 0
-                    While page_bytes < 62
-                        page_bytes += frmMain.com1.Read(rcv_bytes1, page_bytes, 62 - page_bytes)
-                    End While
+                    ReadWholePage(rcv_bytes1)
                     ' read_crc16 is the computed value, and calculated_CRC16 is the one received
                     ' in bytes 60 and 61.
                     read_crc16 = MyFunctions.GetCRC(rcv_bytes1, 60)

@@ -108,10 +108,7 @@ Partial Public Class frmEventLog
                     Threading.Thread.Sleep(50)
 
                     ' Read 62 bytes and check CRC
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(Recieve_data, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(Recieve_data)
 
                     ' Calculate CRC for recieved data
                     Dim calCrc As UInt16 = GetCRC(Recieve_data, 62 - 2)
@@ -395,10 +392,7 @@ Partial Public Class frmEventLog
 
                     Threading.Thread.Sleep(50)
 
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(Recieve_data, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(Recieve_data)
                     ' Calculate CRC for recieved data
                     Dim calCrc As UInt16 = GetCRC(Recieve_data, 62 - 2)
 

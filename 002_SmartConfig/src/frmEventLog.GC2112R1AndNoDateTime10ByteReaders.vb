@@ -102,10 +102,7 @@ Partial Public Class frmEventLog
                     ' The pause gives the controller time to send a chunk, and Read is called until
                     ' all 62 bytes are in.
                     Thread.Sleep(50)
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(datachunkBuffer, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(datachunkBuffer)
 
                     ' A chunk is 62 bytes: six 10-byte records, then a 2-byte checksum over the
                     ' first 60 bytes, stored low byte first.
@@ -345,10 +342,7 @@ Partial Public Class frmEventLog
                 Do
                     frmMain.com1.DiscardOutBuffer()
                     Thread.Sleep(60)
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(datachunkBuffer, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(datachunkBuffer)
 
                     calculatedCRC = MyFunctions.GetCRC(datachunkBuffer, 62 - 2)
                     responseCRC = System.BitConverter.ToUInt16(datachunkBuffer, 62 - 2)

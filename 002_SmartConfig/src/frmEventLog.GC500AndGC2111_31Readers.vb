@@ -81,10 +81,7 @@ Partial Public Class frmEventLog
                 Do
                     frmMain.com1.DiscardOutBuffer() 'Clear the out buffer to write the data
                     Thread.Sleep(50)
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(eventData, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(eventData)
                     eventCRC = MyFunctions.GetCRC(eventData, 60)
                     returnCRC = BitConverter.ToUInt16(eventData, 60)
                     ' Bytes 0-59 are checked against the little-endian CRC in bytes 60-61. This is
@@ -352,10 +349,7 @@ Partial Public Class frmEventLog
                 Do
                     frmMain.com1.DiscardOutBuffer() 'Clear the out buffer to write the data
                     Thread.Sleep(50)
-                    Dim bytesRead As Integer = 0
-                    While bytesRead < 62
-                        bytesRead += frmMain.com1.Read(eventData, bytesRead, 62 - bytesRead)
-                    End While
+                    ReadWholePage(eventData)
                     eventCRC = MyFunctions.GetCRC(eventData, 60)
                     returnCRC = BitConverter.ToUInt16(eventData, 60)
                     If (eventCRC = returnCRC) Then

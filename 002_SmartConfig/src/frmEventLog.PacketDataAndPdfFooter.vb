@@ -13,6 +13,17 @@ Partial Public Class frmEventLog
 
 #Region "Variables2"
     ''' <summary>
+    ''' Reads one 62-byte page into buffer. SerialPort.Read returns only what has arrived, so it is
+    ''' called until the whole page is in; a silent port still ends in the read timeout.
+    ''' </summary>
+    Private Shared Sub ReadWholePage(ByVal buffer As Byte())
+        Dim bytesRead As Integer = 0
+        While bytesRead < 62
+            bytesRead += frmMain.com1.Read(buffer, bytesRead, 62 - bytesRead)
+        End While
+    End Sub
+
+    ''' <summary>
     ''' Reads packets of 60 bytes each into CompleteBytesArray from startIndex, between an opening
     ''' 00 0C request and a closing 00 00 request. Returns False on a port error or a bad packet.
     ''' </summary>
@@ -66,10 +77,7 @@ Partial Public Class frmEventLog
             Try
                 frmMain.com1.DiscardOutBuffer()
                 Thread.Sleep(50)
-                Dim bytesRead As Integer = 0
-                While bytesRead < 62
-                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
-                End While
+                ReadWholePage(TempByte)
             Catch ex As Exception
                 Return False
             End Try
@@ -157,10 +165,7 @@ Partial Public Class frmEventLog
         Try
             Thread.Sleep(60)
             frmMain.com1.DiscardOutBuffer()
-            Dim bytesRead As Integer = 0
-            While bytesRead < 62
-                bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
-            End While
+            ReadWholePage(TempByte)
             latestEventId = TempByte(0)
         Catch ex As Exception
             Return False
@@ -197,10 +202,7 @@ Partial Public Class frmEventLog
             Try
                 frmMain.com1.DiscardOutBuffer()
                 Thread.Sleep(50)
-                Dim bytesRead As Integer = 0
-                While bytesRead < 62
-                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
-                End While
+                ReadWholePage(TempByte)
 
             Catch ex As Exception
                 Return False
@@ -292,10 +294,7 @@ Partial Public Class frmEventLog
             Try
                 Thread.Sleep(60)
                 frmMain.com1.DiscardOutBuffer()
-                Dim bytesRead As Integer = 0
-                While bytesRead < 62
-                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
-                End While
+                ReadWholePage(TempByte)
                 latestEventId = TempByte(0)
             Catch ex As Exception
                 Return 0
@@ -331,10 +330,7 @@ Partial Public Class frmEventLog
 
                 frmMain.com1.DiscardOutBuffer()
                 Thread.Sleep(60)
-                Dim bytesRead As Integer = 0
-                While bytesRead < 62
-                    bytesRead += frmMain.com1.Read(TempByte, bytesRead, 62 - bytesRead)
-                End While
+                ReadWholePage(TempByte)
 
 
                 Dim crcReceievedbyControl = GetCRC(TempByte, 60)
