@@ -18,7 +18,7 @@ Partial Public Class frmTimers1
                                        udSheltTempTimer, udEcoMonOn, udEcoStopHold, _
                                        udEcoStopFail, udEcoPowerSave, udEcoChangeOver, _
                                        udEcoDeepSleep, udAudAlarm, _
-                                       udTestMode}
+                                       udTestMode, udWarmupDelay}
 
         ' Same order as Timerud. For example, index 1 is udCrankRest in one array and trCrankRest
         ' in the other.
@@ -31,7 +31,7 @@ Partial Public Class frmTimers1
                                   trSheltTempTimer, trEcoMonOn, trEcoStopHold, _
                                   trEcoStopFail, trEcoPowerSave, trEcoChangeOver, _
                                   trEcoDeepSleep, trAudAlarm, _
-                                  trTestMode}
+                                  trTestMode, trWarmupDelay}
 
     End Sub
 
@@ -67,14 +67,6 @@ Partial Public Class frmTimers1
                                             udAudAlarm.Leave, _
                                             udTestMode.Leave, _
                                             udWarmupDelay.Leave
-
-        ' The warmup box has no entry in Timerud, so it is refilled from its own slider here.
-        If sender Is udWarmupDelay Then
-            If udWarmupDelay.Controls.Item(1).Text = "" Then
-                udWarmupDelay.Controls.Item(1).Text = trWarmupDelay.Value
-            End If
-            Exit Sub
-        End If
 
         'need to find out which timer it is
         Dim N As Integer
