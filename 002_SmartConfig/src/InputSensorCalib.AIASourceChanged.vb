@@ -163,12 +163,9 @@ Partial Public Class InputSensorCalib
                 cbLOPCurrSelectn.Items.Add("LOP 4-20mA Sensor")
                 flagLopAsCurrentRemoved = False
             End If
-        End If
-        ' The 0-5V entry has its own flag, separate from the 4-20mA one. The J1939 branch
-        ' removes both entries, while the resistive LOP branch sets both flags too, so each
-        ' one is restored on its own.
-        If frmMain.Parameter_set = "GC2111_R5" Or frmMain.Parameter_set = "GC1111_R2" Or frmMain.Parameter_set = "GC2113_R1" Or frmMain.Parameter_set = "GC2111_R6" Then
-            flagLopAsResistiveUsed = False
+            ' The 0-5V entry has its own flag, separate from the 4-20mA one. The J1939 branch
+            ' removes both entries, while the resistive LOP branch sets both flags too, so each
+            ' one is restored on its own.
             If flagLopAsvoltRemoved = True Then
                 cbLOPCurrSelectn.Items.Add("LOP 0-5V Sensor")
                 flagLopAsvoltRemoved = False
