@@ -64,7 +64,7 @@ namespace Cyberex.Model
                 connectionmode.PropertyValue            =   value.PropertyValue;
                 // connectionmode and connectionfailureaction must be valid indexes into their
                 // MasterData lists.
-                connectionmode.PropertyDisplayValue     =   MasterData.ConnectionMode.ElementAt(value.PropertyValue).ToString();
+                connectionmode.PropertyDisplayValue     =   MasterData.ConnectionMode.ElementAt(value.PropertyValue);
             }
         }
 
@@ -76,7 +76,7 @@ namespace Cyberex.Model
                 connectionfailureaction.PropertyCategory        =   "Server Communication";
                 connectionfailureaction.PropertyDisplayName     =   "Connection Failure Action";
                 connectionfailureaction.PropertyValue           =   value.PropertyValue;
-                connectionfailureaction.PropertyDisplayValue    =   MasterData.ConnectionFailureAction.ElementAt(value.PropertyValue).ToString();
+                connectionfailureaction.PropertyDisplayValue    =   MasterData.ConnectionFailureAction.ElementAt(value.PropertyValue);
             }
         }
     }

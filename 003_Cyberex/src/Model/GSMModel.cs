@@ -30,7 +30,7 @@ namespace Cyberex.Model
         {
             this.enableGSMCommunication     = new PropertyModel("enableGSMCommunication", "Enable GSM Communication", enableGSMCommunication, (enableGSMCommunication == 0) ? "Disable" : "Enable");
             this.mobileNumber               = new PropertyModel("mobileNumber", "Mobile Number", mobileNumber, mobileNumber.ToString());
-            this.accessLevel                = new PropertyModel("accessLevel", "Access Level", accessLevel, MasterData.AccessLevel.ElementAt(accessLevel).ToString());
+            this.accessLevel                = new PropertyModel("accessLevel", "Access Level", accessLevel, MasterData.AccessLevel.ElementAt(accessLevel));
             this.enableSMSAlarm             = new PropertyModel("enableSMSAlarm", "Enable SMS Alarm", enableSMSAlarm, (enableSMSAlarm == 0) ? "Disable" : "Enable");
             this.messageCentreNumber        = new PropertyModel("messageCentreNumber", "Message Centre Number", messageCentreNumber, messageCentreNumber.ToString());
             this.simPin                     = new PropertyModel("simPin", "Sim Pin", simPin, simPin.ToString());
@@ -89,7 +89,7 @@ namespace Cyberex.Model
                 accessLevel.PropertyValue                       =   value.PropertyValue;
                 // Same index rule as the constructor: the value must be a valid position in
                 // MasterData.AccessLevel.
-                accessLevel.PropertyDisplayValue                =   MasterData.AccessLevel.ElementAt(value.PropertyValue).ToString();
+                accessLevel.PropertyDisplayValue                =   MasterData.AccessLevel.ElementAt(value.PropertyValue);
             }
         }
         public PropertyModel EnableSMSAlarm

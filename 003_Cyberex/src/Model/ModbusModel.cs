@@ -81,7 +81,7 @@ namespace Cyberex.Model
                 modbusType.PropertyValue                                =   value.PropertyValue;
                 // modbusType, gcuPollingRate and modbusMapSource are indexes into their MasterData
                 // lists. An out-of-range value throws from ElementAt.
-                modbusType.PropertyDisplayValue                         =   MasterData.ModbusType.ElementAt(value.PropertyValue).ToString();
+                modbusType.PropertyDisplayValue                         =   MasterData.ModbusType.ElementAt(value.PropertyValue);
             }
         }
         public PropertyModel SlaveId
@@ -128,7 +128,7 @@ namespace Cyberex.Model
                 gcuPollingRate.PropertyCategory                         =   "GCU Communication";
                 gcuPollingRate.PropertyDisplayName                      =   "GCU Polling Rate";
                 gcuPollingRate.PropertyValue                            =   value.PropertyValue;
-                gcuPollingRate.PropertyDisplayValue                     =   MasterData.PollingRate.ElementAt(value.PropertyValue).ToString();
+                gcuPollingRate.PropertyDisplayValue                     =   MasterData.PollingRate.ElementAt(value.PropertyValue);
             }
         }
         public PropertyModel ModbusMapSource
@@ -139,7 +139,7 @@ namespace Cyberex.Model
                 modbusMapSource.PropertyCategory                        =   "GCU Communication";
                 modbusMapSource.PropertyDisplayName                     =   "Modbus Map Source"; 
                 modbusMapSource.PropertyValue                           =   value.PropertyValue;
-                modbusMapSource.PropertyDisplayValue                    =   MasterData.ModbusMapSource.ElementAt(value.PropertyValue).ToString();
+                modbusMapSource.PropertyDisplayValue                    =   MasterData.ModbusMapSource.ElementAt(value.PropertyValue);
             }
         }
         public PropertyModel ParameterComparision
