@@ -59,10 +59,10 @@ namespace Cyberex.Controller
             // Each save replaces the whole PropertyModel with empty names and IsString false, so
             // category and display names are lost. These properties then show blank text in the
             // summary table.
-            MainFormController.lt500Device.DigitalInput1.Alarm = new PropertyModel("", "",Convert.ToInt32(view.DigitalInput1EnableAlarm), "",false);
-            MainFormController.lt500Device.DigitalInput1.Status = new PropertyModel("", "", Convert.ToInt32(view.DigitalInput1EnableStatus), "", false);
-            MainFormController.lt500Device.DigitalInput2.Alarm = new PropertyModel("", "", Convert.ToInt32(view.DigitalInput2EnableAlarm),"",false);
-            MainFormController.lt500Device.DigitalInput2.Status = new PropertyModel("", "", Convert.ToInt32(view.DigitalInput2EnableStatus),"",false);
+            MainFormController.lt500Device.DigitalInput1.Alarm = new PropertyModel("", "",view.DigitalInput1EnableAlarm, "",false);
+            MainFormController.lt500Device.DigitalInput1.Status = new PropertyModel("", "", view.DigitalInput1EnableStatus, "", false);
+            MainFormController.lt500Device.DigitalInput2.Alarm = new PropertyModel("", "", view.DigitalInput2EnableAlarm,"",false);
+            MainFormController.lt500Device.DigitalInput2.Status = new PropertyModel("", "", view.DigitalInput2EnableStatus,"",false);
         }
 
         public void SetForeColor()

@@ -62,10 +62,10 @@ namespace Cyberex.Controller
         /// <param name="e">event arguments</param>
         public void SaveData(object sender, EventArgs e)
         {
-            MainFormController.lt500Device.GPRS.GPRSCommunication = new PropertyModel(string.Empty, string.Empty, Convert.ToInt32(view.GPRSCommunication), string.Empty, false);
+            MainFormController.lt500Device.GPRS.GPRSCommunication = new PropertyModel(string.Empty, string.Empty, view.GPRSCommunication, string.Empty, false);
             // The APN is stored with value 0 and IsString false, so the device import after a save
             // treats it as numeric and shifts the string and number sequences.
-            MainFormController.lt500Device.GPRS.APN = new PropertyModel(string.Empty, string.Empty, 0, view.APN.ToString(), false);
+            MainFormController.lt500Device.GPRS.APN = new PropertyModel(string.Empty, string.Empty, 0, view.APN, false);
             MainFormController.lt500Device.GPRS.ConnectionMode = new PropertyModel(string.Empty, string.Empty, view.ConnectionMode, string.Empty, false);
             MainFormController.lt500Device.GPRS.ConnectionFailureAction = new PropertyModel(string.Empty, string.Empty, view.ConnectionFailureAction, string.Empty, false);
         }

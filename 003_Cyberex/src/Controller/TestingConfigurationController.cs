@@ -37,9 +37,9 @@ namespace Cyberex.Controller
         {
             // Each save replaces the whole PropertyModel. Only the text value is taken from the
             // view, and the other fields are rebuilt as empty or zero.
-            MainFormController.lt500Device.TestingParameters.ServerIP = new PropertyModel("", "", 0, view.ServerIP.ToString(), false);
-            MainFormController.lt500Device.TestingParameters.ServerPort = new PropertyModel("", "", 0, view.ServerPort.ToString(), false);
-            MainFormController.lt500Device.TestingParameters.LTUniqueId = new PropertyModel("", "", 0, view.LTUniqueId.ToString(), false);            
+            MainFormController.lt500Device.TestingParameters.ServerIP = new PropertyModel("", "", 0, view.ServerIP, false);
+            MainFormController.lt500Device.TestingParameters.ServerPort = new PropertyModel("", "", 0, view.ServerPort, false);
+            MainFormController.lt500Device.TestingParameters.LTUniqueId = new PropertyModel("", "", 0, view.LTUniqueId, false);            
         }       
     }
 }
