@@ -190,7 +190,7 @@ namespace Cyberex.Controller
                                     {
                                         if (pm.IsString)
                                         {                                            
-                                            dtStr.Rows.Add(pm.PropertyCategory, pInfo.Name, pm.PropertyDisplayName, pm.PropertyDisplayValue.ToString()); 
+                                            dtStr.Rows.Add(pm.PropertyCategory, pInfo.Name, pm.PropertyDisplayName, pm.PropertyDisplayValue); 
                                             // Text values shorter than 20 characters are padded to
                                             // 20, so each string takes a fixed slot; longer values
                                             // are kept whole and take more bytes.

@@ -301,7 +301,7 @@ namespace Cyberex.Controller
                                 return false;
                             }
                         }
-                        else if ((currentAddress + dataPacketCounter) == ((int)(flashStartAddress + 1024)))
+                        else if ((currentAddress + dataPacketCounter) == (flashStartAddress + 1024))
                         {
                             for (int l = 0; l <= 4; l++)
                             {

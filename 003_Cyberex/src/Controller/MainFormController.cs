@@ -267,9 +267,9 @@ namespace Cyberex.Controller
                         // Frame format: a length byte N, then N+1 bytes. The first byte is printed
                         // in hex and the rest in decimal, e.g. N=2 gives "0x1A : 3 4 ".
                         MainForm.serialPort.Read(totalLength, 0, 1);
-                        if (Convert.ToInt32(totalLength[0]) > 0)
+                        if (totalLength[0] > 0)
                         {
-                            int readLength = Convert.ToInt32(totalLength[0]) + 1;
+                            int readLength = totalLength[0] + 1;
                             byte[] snifferData = new byte[readLength];
                             MainForm.serialPort.Read(snifferData, 0, readLength);
 
@@ -407,13 +407,13 @@ namespace Cyberex.Controller
                                     // Values are assigned in reflection declaration order. The
                                     // device lists must match that order and be long enough, or
                                     // ElementAt throws and the rest is left unchanged.
-                                    propModel.PropertyValue = Convert.ToInt32(deviceParameters.ElementAt(readNumericLevel2ID));
+                                    propModel.PropertyValue = deviceParameters.ElementAt(readNumericLevel2ID);
                                     lvl2Prop.SetValue(level2Device, propModel, null);
                                     readNumericLevel2ID++;
                                 }
                                 else
                                 {
-                                    propModel.PropertyDisplayValue = stringParameters.ElementAt(readNonNumericLevel2ID).ToString();
+                                    propModel.PropertyDisplayValue = stringParameters.ElementAt(readNonNumericLevel2ID);
                                     lvl2Prop.SetValue(level2Device, propModel, null);
                                     readNonNumericLevel2ID++;
                                 }
@@ -585,7 +585,7 @@ namespace Cyberex.Controller
                                     // read. The partial list is left in the out parameter.
                                     if (deviceParameter != 65535)
                                     {
-                                        deviceParameters.Add((int)deviceParameter);
+                                        deviceParameters.Add(deviceParameter);
                                         device_TotalParameters++;
                                         if (device_TotalParameters >= totalNumberOfIntParameters)
                                         {
@@ -786,12 +786,12 @@ namespace Cyberex.Controller
                 if (seriesConfigurationPropertiesCount < seriesConfigurationList.Item(0).ChildNodes.Count)
                 {
                     // A static property is set, so the target argument is ignored.
-                    prop.SetValue(typeof(DeviceMapModel), seriesConfigurationList.Item(0).ChildNodes[seriesConfigurationPropertiesCount].InnerText.ToString(), null);
+                    prop.SetValue(typeof(DeviceMapModel), seriesConfigurationList.Item(0).ChildNodes[seriesConfigurationPropertiesCount].InnerText, null);
                     seriesConfigurationPropertiesCount++;
                 }
                 else if (productConfigurationPropertiesCount < productConfigurationList.Item(0).ChildNodes.Count)
                 {
-                    prop.SetValue(typeof(DeviceMapModel), productConfigurationList.Item(0).ChildNodes[productConfigurationPropertiesCount].InnerText.ToString(), null);
+                    prop.SetValue(typeof(DeviceMapModel), productConfigurationList.Item(0).ChildNodes[productConfigurationPropertiesCount].InnerText, null);
                     productConfigurationPropertiesCount++;
                 }
             }
