@@ -767,7 +767,6 @@ namespace Cyberex.Controller
         private void SetDeviceMapConfiguration(string deviceName, string revision)
         {
             XmlDocument xDoc = new XmlDocument();
-            Assembly.GetExecutingAssembly().GetManifestResourceNames();
 
             // The map is an embedded resource named after the device, e.g.
             // "Cyberex.DeviceMap.DeviceMap_LT500.xml".
