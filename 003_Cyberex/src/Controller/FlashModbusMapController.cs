@@ -20,7 +20,7 @@ namespace Cyberex.Controller
         IFlashModbusMapView view;
         int flashStartAddress = Convert.ToInt32(DeviceMapModel.ModbusMapParamsStartAddress, 16);
         int totalPacketByteCounter = 0;
-        byte[] bytesCount = new byte[3];
+        byte[] numberBytes = new byte[3];
         /// <summary>
         /// Payload bytes start at index 4, so the image holds at most 996 bytes. A larger map
         /// throws IndexOutOfRange, and GetOneByte or GetTwoByte logs it and rethrows it.
@@ -94,7 +94,7 @@ namespace Cyberex.Controller
             int otherOneByte, twoByte;
             int[] OneByteArray = new int[3];
             totalPacketByteCounter = 0;
-            bytesCount = new byte[3];
+            numberBytes = new byte[3];
             totalDataPacket = new byte[1000];
             try
             {
@@ -174,8 +174,8 @@ namespace Cyberex.Controller
             {
                 // Only the low byte is kept. For example, 300 becomes 0x2C, and negative values
                 // wrap the same way.
-                bytesCount = BitConverter.GetBytes(num);
-                totalDataPacket[totalPacketByteCounter + 4] = bytesCount[0];
+                numberBytes = BitConverter.GetBytes(num);
+                totalDataPacket[totalPacketByteCounter + 4] = numberBytes[0];
                 totalPacketByteCounter++;
             }
             catch (Exception ex)
@@ -191,9 +191,9 @@ namespace Cyberex.Controller
             {
                 // The low two bytes are written in little-endian order. For example, 0x1234 is
                 // written as 34 12.
-                bytesCount = BitConverter.GetBytes(num);
-                totalDataPacket[totalPacketByteCounter + 4] = bytesCount[0];
-                totalDataPacket[totalPacketByteCounter + 5] = bytesCount[1];
+                numberBytes = BitConverter.GetBytes(num);
+                totalDataPacket[totalPacketByteCounter + 4] = numberBytes[0];
+                totalDataPacket[totalPacketByteCounter + 5] = numberBytes[1];
                 totalPacketByteCounter += 2;
             }
             catch (Exception ex)
