@@ -127,7 +127,7 @@ namespace Cyberex.Controller
                 #region variable
                 DateTime currentTime;
                 byte[] packetAddress = new byte[5];
-                byte[] expectedResult = new byte[5];
+                byte[] invalidAddressBytes = new byte[5];
                 StreamReader firmwareFileReader = new StreamReader(fileName);
                 string hexFileAllLines = string.Empty;
                 List<string> hexFileLinesArray = new List<string>();
@@ -298,15 +298,15 @@ namespace Cyberex.Controller
                         #region Select firmware address to be executed
                         Thread.Sleep(100);
 
-                        expectedResult = BitConverter.GetBytes(invalidFlashAddress);
+                        invalidAddressBytes = BitConverter.GetBytes(invalidFlashAddress);
                         // This final packet is sent to the invalid flash address and carries the
                         // CRC of the whole image plus the time of the update.
                         Array.Clear(sendBlock, 0, 62);
 
-                        sendBlock[0] = expectedResult[0];
-                        sendBlock[1] = expectedResult[1];
-                        sendBlock[2] = expectedResult[2];
-                        sendBlock[3] = expectedResult[3];
+                        sendBlock[0] = invalidAddressBytes[0];
+                        sendBlock[1] = invalidAddressBytes[1];
+                        sendBlock[2] = invalidAddressBytes[2];
+                        sendBlock[3] = invalidAddressBytes[3];
 
                         // The CRC covers totalAvailableSize bytes of the mirror, which are the
                         // bytes written plus the 0xFF fill.
