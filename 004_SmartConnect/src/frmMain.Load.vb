@@ -159,24 +159,24 @@ Partial Public Class frmMain
             ' so the answer is 6 for Yes, 7 for No and 2 for Cancel.
             Counter_response = MsgBox("Configuration file has been modified." & vbCrLf & "Would you like to save it?", _
                                           MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore)
-            If Counter_response = 6 Then
+            If Counter_response = MsgBoxResult.Yes Then
                 SaveFile()
                 ' ExitThread ends the message loop once the file is saved.
                 Application.ExitThread()
-            ElseIf Counter_response = 7 Then
+            ElseIf Counter_response = MsgBoxResult.No Then
                 Me.Dispose()
                 Application.ExitThread()
-            ElseIf Counter_response = 2 Then
+            ElseIf Counter_response = MsgBoxResult.Cancel Then
                 e.Cancel = True
                 Exit Sub
             End If
         Else
             ' With only OkCancel the answer is 1 for OK and 2 for Cancel.
             Counter_response = MsgBox("Do you want to exit?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel)
-            If Counter_response = 1 Then
+            If Counter_response = MsgBoxResult.Ok Then
                 Me.Dispose()
                 Application.ExitThread()
-            ElseIf Counter_response = 2 Then
+            ElseIf Counter_response = MsgBoxResult.Cancel Then
                 e.Cancel = True
                 Exit Sub
             End If

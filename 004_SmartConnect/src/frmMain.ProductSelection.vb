@@ -326,17 +326,15 @@ Partial Public Class frmMain
         ' message loop is ended without asking.
         If f_save_changes Then
             Counter_response = MsgBox(" Save Configuration file ", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Exclamation)
-            ' These numbers are MsgBoxResult values: 6 is Yes, 7 is No, 2 is Cancel. The answer is
-            ' stored in Counter_response.
-            If Counter_response = 6 Then
+            If Counter_response = MsgBoxResult.Yes Then
                 ' The file is saved before the form is disposed, so SaveFile still has the form's
                 ' state to read.
                 SaveFile()
                 MyBase.Dispose()
-            ElseIf Counter_response = 7 Then
+            ElseIf Counter_response = MsgBoxResult.No Then
                 MyBase.Dispose()
 
-            ElseIf Counter_response = 2 Then
+            ElseIf Counter_response = MsgBoxResult.Cancel Then
 
 
             End If
