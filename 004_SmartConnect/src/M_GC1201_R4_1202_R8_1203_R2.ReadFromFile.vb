@@ -128,7 +128,6 @@ Partial Module M_GC1201_R4_1202_R8_1203_R2
             Parameter_array_103(136, 0) = (frmMain.DataSet_string.Tables(0).Rows(140).Item(3) * Parameter_array_103(136, 5))
             Parameter_array_103(137, 0) = (frmMain.DataSet_string.Tables(0).Rows(141).Item(3) * Parameter_array_103(137, 5))
             Parameter_array_103(138, 0) = (frmMain.DataSet_string.Tables(0).Rows(142).Item(3) * Parameter_array_103(138, 5))
-            Dim temp_sgl_11 As Double = ((frmMain.DataSet_string.Tables(0).Rows(143).Item(3)) * Parameter_array_103(139, 5))
             Parameter_array_103(139, 0) = ((frmMain.DataSet_string.Tables(0).Rows(143).Item(3)) * Parameter_array_103(139, 5))
             Parameter_array_103(140, 0) = (frmMain.DataSet_string.Tables(0).Rows(144).Item(3) * Parameter_array_103(140, 5))
             Parameter_array_103(141, 0) = (frmMain.DataSet_string.Tables(0).Rows(145).Item(3) * Parameter_array_103(141, 5))
