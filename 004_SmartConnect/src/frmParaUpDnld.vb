@@ -559,8 +559,7 @@ Public Class frmParaUpDnld
             Dim no_of_Profile_params As Integer = (293)
             If frmMain.IsNewBootLoader = 2 Then
                 Dim FlashAddr_PARAMETER_FLASH_START As Integer = &H10000800
-                Dim Param_address As Integer = FlashAddr_PARAMETER_FLASH_START
-                temp_buf = BitConverter.GetBytes(Param_address + (frmMain.active_profile - 1) * (no_of_Profile_params) * 2)
+                temp_buf = BitConverter.GetBytes(FlashAddr_PARAMETER_FLASH_START + (frmMain.active_profile - 1) * (no_of_Profile_params) * 2)
             Else
                 temp_buf = BitConverter.GetBytes(PARAMETER_FLASH_START + (frmMain.active_profile - 1) * (no_of_Profile_params) * 2)
             End If
