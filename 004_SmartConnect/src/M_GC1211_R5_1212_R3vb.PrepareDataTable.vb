@@ -480,7 +480,6 @@ Partial Module M_GC1211_R5_1212_R3vb
             ' row 207
             frmMain.DataSet_string.Tables(0).Rows(207).Item(3) = GetStringFromInteger(ParameterArray_GC1211_R5_GC1212_R3(192, 0), 23)
             ' row 208
-            Dim l As Integer = ParameterArray_GC1211_R5_GC1212_R3(193, 0)
             frmMain.DataSet_string.Tables(0).Rows(208).Item(3) = GetStringFromInteger(ParameterArray_GC1211_R5_GC1212_R3(193, 0), 19)
             ' row 209
             frmMain.DataSet_string.Tables(0).Rows(209).Item(3) = GetStringFromInteger(ParameterArray_GC1211_R5_GC1212_R3(194, 0), 22)
