@@ -30,15 +30,15 @@ Partial Public Class frmTimers
 
         ' If the sender is in no entry, iIndex keeps its default of 0 and the first pair is used.
         For i As Integer = 0 To Timerud.GetUpperBound(0)
-            If sender Is CType(Timerud(i), System.Windows.Forms.NumericUpDown) Then
+            If sender Is Timerud(i) Then
                 iIndex = i : Exit For
             End If
         Next
 
         ' Controls(1) is the text-entry child of the NumericUpDown. An empty Text is the only case
         ' handled here; any other text is left for the control to parse.
-        If CType(Timerud(iIndex), System.Windows.Forms.NumericUpDown).Controls(1).Text = "" Then
-            CType(Timerud(iIndex), System.Windows.Forms.NumericUpDown).Controls(1).Text = CType(Timertr(iIndex), System.Windows.Forms.TrackBar).Value
+        If Timerud(iIndex).Controls(1).Text = "" Then
+            Timerud(iIndex).Controls(1).Text = Timertr(iIndex).Value
             ' The form is marked unsaved only when the text is refilled. Leaving a box that
             ' already has text marks nothing.
             Me.frmTimersSaveChanges()
@@ -51,14 +51,14 @@ Partial Public Class frmTimers
         Dim iIndex As Integer
 
         For i As Integer = 0 To Timerud.GetUpperBound(0)
-            If sender Is CType(pModuleTimersUd(i), System.Windows.Forms.NumericUpDown) Then
+            If sender Is pModuleTimersUd(i) Then
                 iIndex = i : Exit For
             End If
         Next
 
         ' Same empty-text restore as Timerud_Leave, applied to the six module-timer pairs.
-        If CType(pModuleTimersUd(iIndex), System.Windows.Forms.NumericUpDown).Controls(1).Text = "" Then
-            CType(pModuleTimersUd(iIndex), System.Windows.Forms.NumericUpDown).Controls(1).Text = CType(pModuleTimersTr(iIndex), System.Windows.Forms.TrackBar).Value
+        If pModuleTimersUd(iIndex).Controls(1).Text = "" Then
+            pModuleTimersUd(iIndex).Controls(1).Text = pModuleTimersTr(iIndex).Value
             Me.frmTimersSaveChanges()
         End If
 
@@ -72,7 +72,7 @@ Partial Public Class frmTimers
             Dim iIndex As Integer = 0
 
             For i As Integer = 0 To pModuleTimersUd.GetUpperBound(0)
-                If sender Is CType(pModuleTimersUd(i), System.Windows.Forms.NumericUpDown) Then
+                If sender Is pModuleTimersUd(i) Then
                     iIndex = i : Exit For
                 End If
             Next
@@ -80,7 +80,7 @@ Partial Public Class frmTimers
             ' TrackBar.Value throws if the value lies outside Minimum..Maximum, so each slider's
             ' range must cover its box's range. Convert.ToInt32 rounds a Decimal to the nearest
             ' even integer. For example, 2.5 becomes 2 and 3.5 becomes 4.
-            CType(pModuleTimersTr(iIndex), System.Windows.Forms.TrackBar).Value = Convert.ToInt32(CType(pModuleTimersUd(iIndex), System.Windows.Forms.NumericUpDown).Value)
+            pModuleTimersTr(iIndex).Value = Convert.ToInt32(pModuleTimersUd(iIndex).Value)
             Me.frmTimersSaveChanges()
         End If
 
@@ -94,7 +94,7 @@ Partial Public Class frmTimers
             ' A matching sender is always found in the six-entry list, because only these six
             ' sliders are wired here.
             For i As Integer = 0 To pModuleTimersTr.GetUpperBound(0)
-                If sender Is CType(pModuleTimersTr(i), System.Windows.Forms.TrackBar) Then
+                If sender Is pModuleTimersTr(i) Then
                     iIndex = i : Exit For
                 End If
             Next
@@ -103,7 +103,7 @@ Partial Public Class frmTimers
             ' slider back and marks unsaved, so slider moves reach frmTimersSaveChanges through
             ' it. The round trip stops because neither control raises ValueChanged when set to the
             ' value it already holds.
-            CType(pModuleTimersUd(iIndex), System.Windows.Forms.NumericUpDown).Value = CType(pModuleTimersTr(iIndex), System.Windows.Forms.TrackBar).Value
+            pModuleTimersUd(iIndex).Value = pModuleTimersTr(iIndex).Value
         End If
 
     End Sub
