@@ -400,10 +400,10 @@ Partial Public Class frmEventLog
 
                     ' The date makes a round trip through text in the current culture. Only whole
                     ' seconds are lost, and none exist.
-                    stringvalue = CStr(utc_time).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                    stringvalue = CStr(utc_time)
                     Event_array(currentEvent).Event_id = receive_array(index)
                     Event_array(currentEvent).Event_Type = receive_array(index + 1)
-                    Event_array(currentEvent).Event_time = CDate(stringvalue.ToString)
+                    Event_array(currentEvent).Event_time = CDate(stringvalue)
                     Event_array(currentEvent).Engine_Hours = BitConverter.ToUInt32(receive_array, index + 6)
 
                     If currentEvent <= 99 Then

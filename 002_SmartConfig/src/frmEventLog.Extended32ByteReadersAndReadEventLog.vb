@@ -1,4 +1,3 @@
-Imports System.Globalization
 Imports System.Math
 
 Partial Public Class frmEventLog
@@ -108,14 +107,14 @@ Partial Public Class frmEventLog
                     dayOfMonth = year_ + 1
                 End If
 
-                Dim dateString As String = CStr(New DateTime(year_end, month_, dayOfMonth, hour_, min_, sec_)).ToString(CultureInfo.InvariantCulture)
+                Dim dateString As String = CStr(New DateTime(year_end, month_, dayOfMonth, hour_, min_, sec_))
 
                 ' 32-byte record: byte 0 id, 1 type, 4-5 speed, 6-7 kW, 8-9 oil pressure, 10-11
                 ' battery volts, 12-15 engine minutes, 16-19 mains minutes, 20-23 site battery
                 ' minutes, 24-27 time.
                 Event_array(currentEvent).Event_id = sampleComm(i)
                 Event_array(currentEvent).Event_Type = sampleComm(i + 1)
-                Event_array(currentEvent).Event_time = CDate(dateString.ToString)
+                Event_array(currentEvent).Event_time = CDate(dateString)
                 Event_array(currentEvent).Engine_Hours = CSng(BitConverter.ToUInt32(sampleComm, i + 12))
                 Event_array(currentEvent).Engine_Speed = BitConverter.ToUInt16(sampleComm, i + 4)
                 Event_array(currentEvent).Total_KW = BitConverter.ToUInt16(sampleComm, i + 6)
@@ -336,13 +335,13 @@ Partial Public Class frmEventLog
                 ' variable names say, bytes 8-9 give the year, byte 6 the month, byte 5 the day,
                 ' byte 4 the hour, byte 3 the minute and byte 2 the second. Any out-of-range part,
                 ' such as month 13, throws, and the whole read returns 0 from the Catch.
-                Dim dateString As String = CStr(New DateTime(CInt(ESeconds_byte1), CInt(EHour_byte1), CInt(EDate_byte1), CInt(Event_EMonth_byte1), CInt(EType_byte1), CInt(EID_byte1))).ToString(CultureInfo.InvariantCulture)
+                Dim dateString As String = CStr(New DateTime(CInt(ESeconds_byte1), CInt(EHour_byte1), CInt(EDate_byte1), CInt(Event_EMonth_byte1), CInt(EType_byte1), CInt(EID_byte1)))
 
                 ' Bytes 0-1 hold id and type, 2-9 time, 10-11 speed, 12-13 kW, 14-15 oil pressure
                 ' and 16-19 engine minutes. Bytes 20-31 are not read.
                 Event_array(currentEvent).Event_id = sampleComm(i)
                 Event_array(currentEvent).Event_Type = sampleComm(i + 1)
-                Event_array(currentEvent).Event_time = CDate(dateString.ToString)
+                Event_array(currentEvent).Event_time = CDate(dateString)
                 Event_array(currentEvent).Engine_Speed = BitConverter.ToUInt16(sampleComm, i + 10)
                 Event_array(currentEvent).Total_KW = BitConverter.ToUInt16(sampleComm, i + 12)
                 Event_array(currentEvent).LOP_units = BitConverter.ToUInt16(sampleComm, i + 14)

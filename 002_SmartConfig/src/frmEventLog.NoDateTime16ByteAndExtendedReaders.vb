@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 Partial Public Class frmEventLog
     Inherits System.Windows.Forms.Form
 
@@ -61,7 +59,7 @@ Partial Public Class frmEventLog
                     ' Record layout: byte 0 event id, byte 1 type, bytes 2-5 time stamp in
                     ' seconds, bytes 6-9 engine hours in minutes. BitConverter reads in the host
                     ' byte order.
-                    year = BitConverter.ToUInt32(d_data_out, CInt(loopCounter + 2))
+                    year = BitConverter.ToUInt32(d_data_out, loopCounter + 2)
                     ' The time stamp counts seconds from 2000-01-01 00:00. For example, 90061
                     ' gives days 1 with 3661 seconds left, which is 01:01:01 on 2 January 2000.
                     days = year \ CUInt(86400) '86400 is number of seconds in one day
@@ -103,15 +101,14 @@ Partial Public Class frmEventLog
                         'entire date found at this point
                         date1 = days + 1
                     End If
-                    ' CStr formats with the current culture, and CDate below parses back with it.
-                    ' ToString(InvariantCulture) on a String returns the same string, so both
-                    ' steps follow the machine's culture. A month or day the constructor rejects
-                    ' throws and ends in the catch.
-                    currentTime = CStr(New DateTime(year, mon, date1, hh, mm, ss)).ToString(CultureInfo.InvariantCulture)
+                    ' CStr formats with the current culture, and CDate below parses back with it,
+                    ' so both steps follow the machine's culture. A month or day the constructor
+                    ' rejects throws and ends in the catch.
+                    currentTime = CStr(New DateTime(year, mon, date1, hh, mm, ss))
                     ' Record k, at bytes 16k to 16k + 15, lands in Event_array(k).
                     Event_array(currentEvent).Event_id = d_data_out(loopCounter)
                     Event_array(currentEvent).Event_Type = d_data_out(loopCounter + 1)
-                    Event_array(currentEvent).Event_time = CDate(currentTime.ToString)
+                    Event_array(currentEvent).Event_time = CDate(currentTime)
                     Event_array(currentEvent).Engine_Hours = BitConverter.ToUInt32(d_data_out, loopCounter + 6)
 
                     If (currentEvent <= 99) Then
@@ -320,10 +317,10 @@ Partial Public Class frmEventLog
                         Dim speed As String = Event_array(currentEvent).Engine_Speed
 
                         'formatting to 2 decimal places 
-                        eventTotal = Event_array(currentEvent).LOP_units / CDbl(1000.0)
+                        eventTotal = Event_array(currentEvent).LOP_units / 1000.0
                         ' For example, 1234 becomes 1.234 and truncates, without rounding, to 1.23
                         ' bar. ToString uses the current culture's decimal separator.
-                        eventTotal = (Event_array(currentEvent).LOP_units \ 10) / CDbl(100.0)
+                        eventTotal = (Event_array(currentEvent).LOP_units \ 10) / 100.0
                         ' Oil pressure 65500 shows "NA" and 65501 shows "Open Circuit". Any other
                         ' value is shown in bar.
                         eventlogDatatable.Rows.Add(sr_num.ToString(), _
@@ -435,7 +432,7 @@ Partial Public Class frmEventLog
                 currentEvent = 0
                 Dim loopCounter As Integer = 0
                 Do
-                    year = BitConverter.ToUInt32(d_data_out, CInt(loopCounter + 2))
+                    year = BitConverter.ToUInt32(d_data_out, loopCounter + 2)
                     days = year \ CUInt(86400) '86400 is number of seconds in one day
                     year = year Mod CUInt(86400)
 
@@ -466,10 +463,10 @@ Partial Public Class frmEventLog
                         'entire date found at this point
                         date1 = days + 1
                     End If
-                    currentTime = CStr(New DateTime(year, mon, date1, hh, mm, ss)).ToString(CultureInfo.InvariantCulture)
+                    currentTime = CStr(New DateTime(year, mon, date1, hh, mm, ss))
                     Event_array(currentEvent).Event_id = d_data_out(loopCounter)
                     Event_array(currentEvent).Event_Type = d_data_out(loopCounter + 1)
-                    Event_array(currentEvent).Event_time = CDate(currentTime.ToString)
+                    Event_array(currentEvent).Event_time = CDate(currentTime)
                     Event_array(currentEvent).Engine_Hours = BitConverter.ToUInt32(d_data_out, loopCounter + 6)
                     ' After the fields of the 16-byte layout, speed sits at bytes 10-11, total kW
                     ' at 12-13 and oil pressure at 14-15.
@@ -516,10 +513,10 @@ Partial Public Class frmEventLog
                         Dim speed As String = Event_array(currentEvent).Engine_Speed
 
                         ' For example, 455 gives 45.5 kW.
-                        eventGenerated = Event_array(currentEvent).Total_KW / CDbl(10.0)
+                        eventGenerated = Event_array(currentEvent).Total_KW / 10.0
 
-                        eventTotal = Event_array(currentEvent).LOP_units / CDbl(1000.0)
-                        eventTotal = (Event_array(currentEvent).LOP_units \ 10) / CDbl(100.0)
+                        eventTotal = Event_array(currentEvent).LOP_units / 1000.0
+                        eventTotal = (Event_array(currentEvent).LOP_units \ 10) / 100.0
                         eventlogDatatable.Rows.Add(sr_num.ToString(), _
                                                         eventArraypassed(Event_array(currentEvent).Event_id),
                                                         myDefinitions.Event_Type(Event_array(currentEvent).Event_Type),
