@@ -263,12 +263,12 @@ Partial Public Class frmEventLog
             Dim sampleComm(3248) As Byte
 
 
-            Dim EID_byte1 As UInt16
-            Dim EType_byte1 As UInt16
-            Dim Event_EMonth_byte1 As UInt16
-            Dim EDate_byte1 As UInt16
-            Dim EHour_byte1 As UInt16
-            Dim ESeconds_byte1 As UInt16
+            Dim eventSecond As UInt16
+            Dim eventMinute As UInt16
+            Dim eventHour As UInt16
+            Dim eventDay As UInt16
+            Dim eventMonth As UInt16
+            Dim eventYear As UInt16
             Dim KW_ As Double = 0
             Dim LOP_ As Double = 0
             Dim engineHrs_ As Integer = 0
@@ -297,45 +297,45 @@ Partial Public Class frmEventLog
             i = 0
 
             Do
-                EID_byte1 = sampleComm(i + 2)
-                EType_byte1 = sampleComm(i + 3)
-                Event_EMonth_byte1 = sampleComm(i + 4)
-                EDate_byte1 = sampleComm(i + 5)
-                EHour_byte1 = sampleComm(i + 6)
-                ESeconds_byte1 = BitConverter.ToUInt16(sampleComm, i + 8)
+                eventSecond = sampleComm(i + 2)
+                eventMinute = sampleComm(i + 3)
+                eventHour = sampleComm(i + 4)
+                eventDay = sampleComm(i + 5)
+                eventMonth = sampleComm(i + 6)
+                eventYear = BitConverter.ToUInt16(sampleComm, i + 8)
 
                 ' Erased 0xFF bytes become values that form a valid date. The fields feeding
                 ' second, minute and hour become 0, the day field 6, the month field 2 and the
                 ' year 2000, so an all-0xFF slot decodes to 6 Feb 2000 00:00:00 instead of
                 ' throwing.
-                If EID_byte1 = 255 Then
-                    EID_byte1 = 0
+                If eventSecond = 255 Then
+                    eventSecond = 0
                 End If
-                If EType_byte1 = 255 Then
-                    EType_byte1 = 0
+                If eventMinute = 255 Then
+                    eventMinute = 0
                 End If
 
-                If Event_EMonth_byte1 = 255 Then
-                    Event_EMonth_byte1 = 0
+                If eventHour = 255 Then
+                    eventHour = 0
                 End If
                 '-------------------------------------------------
-                If EDate_byte1 = 255 Then
-                    EDate_byte1 = 6
+                If eventDay = 255 Then
+                    eventDay = 6
                 End If
-                If EHour_byte1 = 255 Then
-                    EHour_byte1 = 2
+                If eventMonth = 255 Then
+                    eventMonth = 2
                 End If
                 '------------------------------------------------------------
 
-                If ESeconds_byte1 = 65535 Then
-                    ESeconds_byte1 = 2000
+                If eventYear = 65535 Then
+                    eventYear = 2000
                 End If
 
-                ' The DateTime arguments are year, month, day, hour, minute, second. Whatever the
-                ' variable names say, bytes 8-9 give the year, byte 6 the month, byte 5 the day,
-                ' byte 4 the hour, byte 3 the minute and byte 2 the second. Any out-of-range part,
-                ' such as month 13, throws, and the whole read returns 0 from the Catch.
-                Dim dateString As String = CStr(New DateTime(CInt(ESeconds_byte1), CInt(EHour_byte1), CInt(EDate_byte1), CInt(Event_EMonth_byte1), CInt(EType_byte1), CInt(EID_byte1)))
+                ' The DateTime arguments are year, month, day, hour, minute, second: bytes 8-9
+                ' give the year, byte 6 the month, byte 5 the day, byte 4 the hour, byte 3 the
+                ' minute and byte 2 the second. Any out-of-range part, such as month 13, throws,
+                ' and the whole read returns 0 from the Catch.
+                Dim dateString As String = CStr(New DateTime(CInt(eventYear), CInt(eventMonth), CInt(eventDay), CInt(eventHour), CInt(eventMinute), CInt(eventSecond)))
 
                 ' Bytes 0-1 hold id and type, 2-9 time, 10-11 speed, 12-13 kW, 14-15 oil pressure
                 ' and 16-19 engine minutes. Bytes 20-31 are not read.
