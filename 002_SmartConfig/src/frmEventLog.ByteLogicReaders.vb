@@ -110,9 +110,9 @@ Partial Public Class frmEventLog
                     ReadWholePage(largeReceiveBuffer)
 
                     Dim checksum As UInt16 = GetCRC(largeReceiveBuffer, 60)
-                    Dim sizecheck As UInt16 = BitConverter.ToUInt16(largeReceiveBuffer, 60)
+                    Dim sentChecksum As UInt16 = BitConverter.ToUInt16(largeReceiveBuffer, 60)
 
-                    If checksum = sizecheck Then
+                    If checksum = sentChecksum Then
                         For j As Integer = 0 To 5
 
                             ' A record whose first byte is 255 is an empty slot. Exit While ends
