@@ -1043,9 +1043,9 @@ Public Class frmParaUpDnld
         Dim packetCnt As Integer = 0
         Dim crcTempBuffer(3) As Byte
         Dim nextCrcVal As UInt16 = 0
-        ' packetIntense holds 2570 bytes (indexes 0-2569). GUIMaxIntegerParamsPerProfile*2 +
+        ' profileBytes holds 2570 bytes (indexes 0-2569). GUIMaxIntegerParamsPerProfile*2 +
         ' auxStringsPerProfile*32 must not exceed that, or the fill loops index past its end.
-        Dim packetIntense(2569) As Byte ' packet of size 1 row
+        Dim profileBytes(2569) As Byte ' packet of size 1 row
         Dim sendPacketL(64) As Byte
         Dim sendPacketH(9) As Byte
         Dim profileStartAddrBuff(4) As Byte
@@ -1069,8 +1069,8 @@ Public Class frmParaUpDnld
 
         For paramIdx = 0 To temporaryParameterArray.GetUpperBound(0) Step 1
             convertNumcal = BitConverter.GetBytes(temporaryParameterArray(paramIdx, 0))
-            packetIntense(crcIdx) = convertNumcal(0)
-            packetIntense(crcIdx + 1) = convertNumcal(1)
+            profileBytes(crcIdx) = convertNumcal(0)
+            profileBytes(crcIdx + 1) = convertNumcal(1)
             crcIdx += 2
         Next
 
@@ -1079,7 +1079,7 @@ Public Class frmParaUpDnld
         ' crcIdx ends at GUIMaxIntegerParamsPerProfile*2. Example: 300 parameters with a maximum
         ' of 400 give 600 data bytes, then 200 zero bytes, with strings from offset 800.
         For crcIdx = crcIdx To (ReadProductProperties.GUIMaxIntegerParamsPerProfile * 2 - 1) Step 1
-            packetIntense(crcIdx) = 0
+            profileBytes(crcIdx) = 0
         Next
 
         For idx = 0 To auxStringsPerProfile - 1
@@ -1087,7 +1087,7 @@ Public Class frmParaUpDnld
                 ' Each string contributes exactly 32 characters as ANSI codes from Asc. Every
                 ' Aux_Inputs_Strings32 entry must therefore hold at least 32 characters, or
                 ' ElementAt throws and the write ends with False.
-                packetIntense(crcIdx) = Asc(Aux_Inputs_Strings32(idx).ToString.ElementAt(idy))
+                profileBytes(crcIdx) = Asc(Aux_Inputs_Strings32(idx).ToString.ElementAt(idy))
                 crcIdx += 1
             Next
         Next
@@ -1110,7 +1110,7 @@ Public Class frmParaUpDnld
                 ' the last data byte, crcIdx - 1. Example: a 1120-byte block is sent as exactly 20
                 ' frames.
                 For cnt = 0 To crcIdx Step 1
-                    sendPacketL(packetCnt) = packetIntense(cnt)
+                    sendPacketL(packetCnt) = profileBytes(cnt)
                     packetCnt += 1
 
                     ' Checking whether complete 64 bytes filled, Crc genaration, then write the packet to device
