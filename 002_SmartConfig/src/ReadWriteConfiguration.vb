@@ -731,7 +731,7 @@ Public Class ReadWriteConfiguration
     End Function
 
     Public Shared Function UpdateConfigurationtodevice(ByVal numericParameter As Object, ByVal profileNumber As Object) As Boolean
-        Dim iflag As Integer = Convert.ToInt32(&HF)
+        Dim iflag As Integer = &HF
         Dim tempArray() As Byte = New Byte(2) {}                                                    'Another temporary byte array
         Dim sendDataIndex As Integer = 0                                                            'Index variable used to send the data 4 bytes at a time
         Dim intArray() As Byte = New Byte(3) {}                                                     'Byte array to hold the integer 32 section number in terms of 4 bytes

@@ -1036,7 +1036,7 @@ Public Class frmParaUpDnld
 #Region "Write Configuration to Device"
 
     Public Function WriteConfigurationtodevice(numericParameter, profileNumber) As Boolean
-        Dim flagSendSuccess As Integer = Convert.ToInt32(&HF)
+        Dim flagSendSuccess As Integer = &HF
 
 
         Dim convertNumcal(3) As Byte
