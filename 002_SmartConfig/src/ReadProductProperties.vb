@@ -376,18 +376,18 @@ Public Class ReadProductProperties
                 ' function returns False.
                 device_nodearray = xmlDoc.SelectSingleNode(revisionString).ChildNodes
 
-                parameterSet = device_nodearray.Item(0).InnerText.ToString
-                numberOfProfiles = device_nodearray.Item(1).InnerText.ToString
+                parameterSet = device_nodearray.Item(0).InnerText
+                numberOfProfiles = device_nodearray.Item(1).InnerText
                 integerParamsStartAddress = "&" + device_nodearray.Item(2).InnerText
-                guiIntegerParamsPerProfile = device_nodearray.Item(3).InnerText.ToString
+                guiIntegerParamsPerProfile = device_nodearray.Item(3).InnerText
 
                 ' Only these parameter sets carry items 12 and 13. For any other set, the two
                 ' Shared maximums keep whatever an earlier device left in them. The test reads
                 ' frmMain.Parameter_set, so the form must hold the current set name before this
                 ' call.
                 If frmMain.Parameter_set = "GC1031_R6" Or frmMain.Parameter_set = "GC500_R3" Or frmMain.Parameter_set = "GC1200_R6" Or frmMain.Parameter_set = "GC1100_R6" Or frmMain.Parameter_set = "GC2X_R4" Or frmMain.Parameter_set = "GC600_R1" Or frmMain.Parameter_set = "GC1031_R7" Or frmMain.Parameter_set = "SGC421_R2" Or frmMain.Parameter_set = "SGC421_R3" Or frmMain.Parameter_set = "SGC120_R2" Or frmMain.Parameter_set = "SGC110_R2" Or frmMain.Parameter_set = "SGC110_R3" Or frmMain.Parameter_set = "SGC120_R3" Then
-                    GUIMaxIntegerParamsPerProfile = device_nodearray.Item(12).InnerText.ToString
-                    MaxAuxStringsPerProfile = device_nodearray.Item(13).InnerText.ToString
+                    GUIMaxIntegerParamsPerProfile = device_nodearray.Item(12).InnerText
+                    MaxAuxStringsPerProfile = device_nodearray.Item(13).InnerText
                 End If
 
                 ' A non-numeric item 4 or 6 is swallowed here and the old value is kept. When item
@@ -395,16 +395,16 @@ Public Class ReadProductProperties
                 ' there fails the whole read.
                 Try
                     auxStringParamsStartAddress = "&" + device_nodearray.Item(4).InnerText
-                    auxStringParamLengthPerString = device_nodearray.Item(6).InnerText.ToString
+                    auxStringParamLengthPerString = device_nodearray.Item(6).InnerText
                 Catch ex As Exception
                     Console.WriteLine("Not an integer")
                 End Try
 
-                auxStringsPerProfile = device_nodearray.Item(5).InnerText.ToString
+                auxStringsPerProfile = device_nodearray.Item(5).InnerText
 
                 eventLogStartAddress = "&" + device_nodearray.Item(7).InnerText
-                eventLogNumberOfEvents = device_nodearray.Item(8).InnerText.ToString
-                eventLogLengthPerEvent = device_nodearray.Item(9).InnerText.ToString
+                eventLogNumberOfEvents = device_nodearray.Item(8).InnerText
+                eventLogLengthPerEvent = device_nodearray.Item(9).InnerText
 
                 flashSupportParams = device_nodearray.Item(10).InnerText
 
