@@ -91,7 +91,7 @@ Public Class DevInfo
                     ' swap makes byte 2 the high byte. For example, bytes 0x04, 0x7F give 0x7F04,
                     ' which swaps to 0x047F = 1151 and splits into "11" and "51". Unlike the other
                     ' branch, 0xFF bytes never become "NA" here.
-                    Dim actualValue As Integer = CInt(BitConverter.ToUInt16(recv_block, 2).ToString())
+                    Dim actualValue As Integer = CInt(BitConverter.ToUInt16(recv_block, 2))
                     swappedValue = (((actualValue And &HFF00) >> 8) Or ((actualValue And &HFF) << 8))
 
                     deviceInfo.ProductIdMSB = (swappedValue \ 100).ToString()
