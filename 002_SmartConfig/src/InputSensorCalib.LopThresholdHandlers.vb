@@ -16,7 +16,7 @@ Partial Public Class InputSensorCalib
                 ' Keeps the warning limit 0.2 above the shutdown limit, e.g. shutdown 1.5 against
                 ' warning 1.4 gives warning 1.7. The warning handler then sees warning above
                 ' shutdown and does not adjust back.
-                Me.udLOPWarningThreshold.Value = CType(CDbl(Me.udLOPShutDownThreshold.Value) + 0.2, System.Decimal)
+                Me.udLOPWarningThreshold.Value = CType(Me.udLOPShutDownThreshold.Value + 0.2, System.Decimal)
             End If
             frmMain.f_save_changes = True
         End If
@@ -26,7 +26,7 @@ Partial Public Class InputSensorCalib
         If f_InputSensorCalib_init_complete = True Then
             If Me.udLOPWarningThreshold.Value <= Me.udLOPShutDownThreshold.Value Then
                 ' Mirror rule: warning 1.0 with shutdown 1.2 moves shutdown down to 0.8.
-                Me.udLOPShutDownThreshold.Value = CType(CDbl(Me.udLOPWarningThreshold.Value) - 0.2, System.Decimal)
+                Me.udLOPShutDownThreshold.Value = CType(Me.udLOPWarningThreshold.Value - 0.2, System.Decimal)
             End If
             frmMain.f_save_changes = True
         End If

@@ -25,7 +25,7 @@ Partial Public Class InputSensorCalib
                     ' NumericUpDown.Value throws ArgumentOutOfRangeException outside
                     ' Minimum..Maximum. Shutdown must therefore stay at least 0.2 below the
                     ' warning control's Maximum.
-                    udS4WarningThreshold.Value = CDec(udS4ShutdownThreshold.Value) + 0.2
+                    udS4WarningThreshold.Value = udS4ShutdownThreshold.Value + 0.2
                 End If
                 InputSensorCalibSaveChanges()
             End If
@@ -43,7 +43,7 @@ Partial Public Class InputSensorCalib
                 ' shutdown to 1.8. Warning must stay at least 0.2 above the shutdown control's
                 ' Minimum.
                 If udS4WarningThreshold.Value <= udS4ShutdownThreshold.Value Then
-                    udS4ShutdownThreshold.Value = CDec(udS4WarningThreshold.Value) - 0.2
+                    udS4ShutdownThreshold.Value = udS4WarningThreshold.Value - 0.2
                 End If
                 InputSensorCalibSaveChanges()
             End If
