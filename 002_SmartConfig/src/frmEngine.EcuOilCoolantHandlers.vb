@@ -369,7 +369,7 @@ Partial Public Class frmEngine
                 If (Me.udEngHighLvlShutThresh.Value <= Me.udEngHighLvlWarThresh.Value) Then
                     ' For the high level, shutdown is kept 2 above warning. Example: lowering
                     ' shutdown to 80 with warning at 85 sets warning to 78.
-                    Me.udEngHighLvlWarThresh.Value = CDec(Me.udEngHighLvlShutThresh.Value - 2)
+                    Me.udEngHighLvlWarThresh.Value = Me.udEngHighLvlShutThresh.Value - 2
 
                 End If
 
@@ -407,7 +407,7 @@ Partial Public Class frmEngine
             If (Me.udEngHighLvlWarThresh.Value >= Me.udEngHighLvlShutThresh.Value) Then
                 ' Example: raising warning to 90 with shutdown at 90 sets shutdown to 92. The
                 ' shutdown handler then sees 92 > 90 and leaves warning alone.
-                Me.udEngHighLvlShutThresh.Value = CDec(Me.udEngHighLvlWarThresh.Value + 2)
+                Me.udEngHighLvlShutThresh.Value = Me.udEngHighLvlWarThresh.Value + 2
             End If
             frmMain.f_save_changes = True
         End If
