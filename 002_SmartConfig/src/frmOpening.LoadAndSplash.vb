@@ -66,14 +66,14 @@ Partial Public Class frmOpening
             Else
                 If Not ListIfDevices.Contains(_item.ToString) Then
                     Try
-                        menuItem.DropDownItems.Remove(DirectCast(_item, ToolStripItem))
+                        menuItem.DropDownItems.Remove(_item)
                     Catch ex As Exception
                     End Try
                 End If
             End If
         Next
         If menuItem.DropDownItems Is Nothing Or menuItem.DropDownItems.Count = 0 Then
-            parentMenuItem.DropDownItems.Remove(DirectCast(menuItem, ToolStripItem))
+            parentMenuItem.DropDownItems.Remove(menuItem)
         End If
 
     End Sub
@@ -157,10 +157,10 @@ Partial Public Class frmOpening
     End Function
 
     Private Sub lbNewProdSelect_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
-        Dim myList As ListBox = (TryCast(sender, ListBox))
+        Dim myList As ListBox = TryCast(sender, ListBox)
         If e.Index < 0 Then Return
-        Dim item As String = (TryCast(sender, ListBox)).Items(e.Index).ToString()
-        Dim font As Font = (TryCast(sender, ListBox)).Font
+        Dim item As String = myList.Items(e.Index).ToString()
+        Dim font As Font = myList.Font
         Using backBrush As New SolidBrush(myList.BackColor), textBrush As New SolidBrush(Color.Black)
             e.Graphics.FillRectangle(backBrush, e.Bounds)
             e.Graphics.DrawString(myList.Items(e.Index).ToString(), e.Font, textBrush, New Point(e.Bounds.X, e.Bounds.Y))
