@@ -75,8 +75,7 @@ Public Class ReadWriteConfiguration
         Try
             ' The product attribute file must be read first, because the addresses, counts and
             ' sector size below replace the class defaults.
-            Dim result As Boolean = ReadProductProperties.ReadProductAttributeFile()
-            If result = True Then
+            If ReadProductProperties.ReadProductAttributeFile() = True Then
                 flash_status = True
                 numberOfProfiles = ReadProductProperties.numberOfProfiles
                 parameterFlashStart = ReadProductProperties.integerParamsStartAddress 'PRODUCT_ATTRIBUTE_FILE

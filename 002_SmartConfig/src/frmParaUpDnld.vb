@@ -1756,8 +1756,7 @@ Public Class frmParaUpDnld
 
                 ' Each result is stored before the results are combined, so all four steps run
                 ' even if an earlier one fails.
-                Dim flagCopied As Boolean = AssignReadParametersToParameterArray()
-                flagPass = flagCopied
+                flagPass = AssignReadParametersToParameterArray()
                 Dim flagInitializeDataTable As Boolean = InitialiseDataTable()
                 Dim flagGenerateDataTable As Boolean = GenerateDataTable(False, "")
 
