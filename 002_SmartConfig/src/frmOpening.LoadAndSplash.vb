@@ -130,8 +130,7 @@ Partial Public Class frmOpening
         Me.Show()
 
 
-        Dim prodInfo1 As String = Assembly.GetExecutingAssembly().GetName().Version.ToString()
-        lblVersionInfo.Text = "Version:" & prodInfo1
+        lblVersionInfo.Text = "Version:" & Assembly.GetExecutingAssembly().GetName().Version.ToString()
         Me.Cursor = Cursors.Default
     End Sub
 
