@@ -100,11 +100,9 @@ Public Class frmUpdFw
     ''' </summary>
     Public Function updateProductFirmware() As Boolean
         Try
-            Dim frmMainParameterSet As String = frmMain.Parameter_set
-
             ' Each listed parameter set maps to one file under the application directory; any
             ' other value falls through to "NA".
-            Select Case frmMainParameterSet
+            Select Case frmMain.Parameter_set
                 Case "15"
                     FirmwareFile = "\Application Data\Firmware Data\EG1299R1_SM0001627_R2V2.hex"
                 Case "5"
