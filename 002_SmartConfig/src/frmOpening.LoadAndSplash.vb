@@ -126,7 +126,6 @@ Partial Public Class frmOpening
         Splash.ShowDialog()
         btExistingConfig.Enabled = True
 
-        btExistingConfig.Enabled = True
         Me.Show()
 
 
