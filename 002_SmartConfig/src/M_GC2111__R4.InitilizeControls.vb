@@ -252,11 +252,11 @@ Partial Module M_GC2111__R4
             frmGenerator.udGenRate.Value = New Decimal(10)
             ' The up-down and the track bar share the same 800 ceiling so the two controls cannot
             ' disagree.
-            frmGenerator.udGenRate.Maximum = New Decimal(800) '800 acc to smart config issue #5
-            frmGenerator.trGenRate.Maximum = 800 '800 acc to smart config issue #5
+            frmGenerator.udGenRate.Maximum = New Decimal(800)
+            frmGenerator.trGenRate.Maximum = 800
 
             frmGenerator.udLoadMonTh.Value = New Decimal(110)
-            frmGenerator.udOLDelay.Value = New Decimal(30) '30  acc to smart config issue #5
+            frmGenerator.udOLDelay.Value = New Decimal(30)
             SetDropDownProperties(frmGenerator.cbOLAction, Warning2)
 
             SetDropDownProperties(frmGenerator.cbLoadUnbalAction1, Warning2)
@@ -298,7 +298,7 @@ Partial Module M_GC2111__R4
             frmEngine.udWpointFreq.Minimum = 0
             frmEngine.udWpointFreq.Maximum = 500
             frmEngine.trWpointFreq.Minimum = 0
-            frmEngine.trWpointFreq.Maximum = 500 'Acc to smart config issue #5
+            frmEngine.trWpointFreq.Maximum = 500
             ' pPreheat.Height is assigned again to 192 further down, and that later value is the
             ' one that holds.
             frmEngine.pPreheat.Height = 232

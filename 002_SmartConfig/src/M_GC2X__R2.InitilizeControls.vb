@@ -27,9 +27,9 @@ Partial Module M_GC2X__R2
 
             ' Remove Tab Pages 
 
-            '< Deleting Eco Mode for gc2x R2 - BugNo 6134 >
+            '< Deleting Eco Mode for gc2x R2 >
             frmModule.tcMod.TabPages.Remove(frmModule.tpSchedulerMode)
-            '< Added for adding schedular mode at the end  - BugNo 6065 >
+            '< Added for adding schedular mode at the end >
             frmModule.tcMod.TabPages.Add(frmModule.tpSchedulerMode)
             'Remove auto exercise for R2
             frmModule.tcMod.TabPages.Remove(frmModule.AutoExercise1031_R2)
@@ -44,7 +44,7 @@ Partial Module M_GC2X__R2
             frmModule.pModGen.Height = 191
             frmModule.pModGenlampnDeep.Height = 153
 
-            'Lamp test Label - ModGen Lamp And Deep SleepEn for R2 - BugNo 6124
+            'Lamp test Label - ModGen Lamp And Deep SleepEn for R2
             frmModule.lbDeepSleepEn.Visible = True
             frmModule.chDeepSleepEn.Visible = True
             frmModule.lbDeepSleepEn.Enabled = True
@@ -67,7 +67,7 @@ Partial Module M_GC2X__R2
             ' Both scheduler durations cannot be set below 2 minutes.
             frmModule.udSchedDurationMins2.Minimum = 2
 
-            'Restriction in Night mode - BugNo 6137 
+            'Restriction in Night mode
             frmModule.tcMod.TabPages.Add(frmModule.tpNightModeRestrict)
 
             ' Function Called to set Input Digital Source 
@@ -76,7 +76,7 @@ Partial Module M_GC2X__R2
             SetDigitalInputAction(Warning5)
             SetDigitalInputActivation()
 
-            'Rename DI sources for GC2x R2 (Bug no 6176) 
+            'Rename DI sources for GC2x R2
             DigitalInputs.tbDIAName.Text = "Auxiliary Input A"
             DigitalInputs.tbDIBName.Text = "Auxiliary Input B"
             DigitalInputs.tbDICName.Text = "Auxiliary Input C"
@@ -88,7 +88,7 @@ Partial Module M_GC2X__R2
             DigitalInputs.tbDI2IName.Text = "Auxiliary Input I"
 
 
-            'To fix Bug no 6000 for Max Value for Delays
+            'Max Value for Delays
             DigitalInputs.udDIADelay.Maximum = 180
             ' All nine digital input delays share the 180 limit. The analog inputs used as digital
             ' inputs below get the same limit.
@@ -107,7 +107,7 @@ Partial Module M_GC2X__R2
             SetAnalogInputAsDigitalAction(Warning5)
             SetAnalogInputAsDigitalActivation()
 
-            'Rename DI sources for GC2x R2 (26039 Change is done)
+            'Rename DI sources for GC2x R2
             InputSensorCalib.tbDIFName.Text = "Auxiliary Input J"
             ' The letters follow the labels, not the field names: the engine temperature input is
             ' L and DIH is K.
@@ -118,8 +118,8 @@ Partial Module M_GC2X__R2
             InputSensorCalib.tbDIOName.Text = "Auxiliary Input O"
             InputSensorCalib.tbS4DigitalInputName.Text = "Auxiliary Input P"
 
-            'To fix Bug no 6000 for Max Value for Delays
-            InputSensorCalib.udLOPResistiveDIDelay.Maximum = 180 '6095
+            'Max Value for Delays
+            InputSensorCalib.udLOPResistiveDIDelay.Maximum = 180
             ' Same 180 limit as the digital input delays above.
             InputSensorCalib.udEngineTempDIDelay.Maximum = 180
             InputSensorCalib.udDIHDelay.Maximum = 180
@@ -215,9 +215,9 @@ Partial Module M_GC2X__R2
             InputSensorCalib.chS1AuxWarningEnable.Checked = False
             SetDropDownProperties(InputSensorCalib.cbS1AuxThresholdType, Threshold_Type)
             SetDropDownProperties(InputSensorCalib.cbS1AuxCircuitFaultAction, Warning5)
-            'Bug No 6383 - S1 Shelter Hysteresis value
+            'S1 Shelter Hysteresis value
             InputSensorCalib.lblS1SheltThresh2.Text = "Shelter temp hysteresis"
-            'Bug No 6383 - Notification for S1 shelter Temp 
+            'Notification for S1 shelter Temp
             InputSensorCalib.pS1ShelterCktFaultNot.Visible = True
             InputSensorCalib.pS1ShelterCktFaultAction.Visible = True
             InputSensorCalib.pS1ShelterCktFaultAction.Enabled = False
@@ -409,7 +409,7 @@ Partial Module M_GC2X__R2
 
 
             'Function Called to set Engine 
-            'remove battery charging alarm for R2 Bug ID 6907
+            'remove battery charging alarm for R2
             frmEngine.cbBattCharg.Checked = False
             frmEngine.pEgOvrSpeed.Location = New Point(3, 105)
             frmEngine.lbUSShut.Visible = True

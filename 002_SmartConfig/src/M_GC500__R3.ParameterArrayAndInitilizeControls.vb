@@ -644,7 +644,7 @@ Partial Module M_GC500__R3
             ' Maintenance actions use the GC1X list rather than a model-specific one.
             M_Initilization_Controls.SetDropDownProperties(frmMaintenance.cbMnanceAction, MaintenanceActionGC1X)
 
-            ''#2168 GC500 R3s controller can be booted with missing Fuel Amplifier 4-20mA input"
+            ''GC500 R3s controller can be booted with missing Fuel Amplifier 4-20mA input"
             frmGovernor.tcGovernor.TabPages.Remove(frmGovernor.tpGovEngPID)
             frmGovernor.tcGovernor.TabPages.Remove(frmGovernor.tpGovGenPID)
             'End

@@ -368,7 +368,7 @@ Partial Module M_GC701__R1
             frmModule.chDeepSleepEn.Enabled = True
             frmModule.lblPowerOnMode.Visible = True
             frmModule.cbPowerOnMode.Visible = True
-            M_Initilization_Controls.SetModuleGeneral(myDefinitions.Power_On_Modes_1_2)  '[07Aug12] Defect_ID:0004957
+            M_Initilization_Controls.SetModuleGeneral(myDefinitions.Power_On_Modes_1_2)
             M_Initilization_Controls.SetModuleDisp()
             M_Initilization_Controls.SetModuleComm(myDefinitions.Communication_Mode)
             M_Initilization_Controls.SetModuleSheduler()
@@ -544,7 +544,7 @@ Partial Module M_GC701__R1
             frmGenerator.trLoadUnbalTh.Visible = True
             frmGenerator.udLoadUnbalDelay.Visible = True
             frmGenerator.trLoadUnbalDelay.Visible = True
-            M_Initilization_Controls.SetGeneratorAlternatorConfig(myDefinitions.No_Of_Poles, myDefinitions.AC_System_1_2, myDefinitions.Warning5)  '[07Aug12] Defect_ID:0004956
+            M_Initilization_Controls.SetGeneratorAlternatorConfig(myDefinitions.No_Of_Poles, myDefinitions.AC_System_1_2, myDefinitions.Warning5)
             ' Both buttons are set explicitly so the default is "not fitted" whatever the previous
             ' model left.
             frmGenerator.rbAltFitYes.Checked = False
@@ -570,7 +570,7 @@ Partial Module M_GC701__R1
             frmMains.pMainsMon11.Height = 249      '18 Apr 08
             ' The mains alarm list is Warning4, while every other action list in this setup uses
             ' Warning5.
-            M_Initilization_Controls.SetMainsConfig11Config(myDefinitions.AC_System_1_2, myDefinitions.Warning4)  '[07Aug12] Defect_ID:0004956
+            M_Initilization_Controls.SetMainsConfig11Config(myDefinitions.AC_System_1_2, myDefinitions.Warning4)
             M_Initilization_Controls.SetMainsVoltageMonitoring()
             M_Initilization_Controls.SetMainsFrequencyMonitoring()
             M_Initilization_Controls.SetMainsApplicationSettings()
@@ -579,7 +579,7 @@ Partial Module M_GC701__R1
             frmMains.lbUVReturnUnit.Text = "Volt Ph-N"
             frmMains.lbOVReturnUnit.Text = "Volt Ph-N"
             frmMains.lbOVTripUnit.Text = "Volt Ph-N"
-            frmMains.chMainsMonEn.Checked = False 'Indicator project CR changes
+            frmMains.chMainsMonEn.Checked = False
 
             '-------------------------ObjectModify_Engine---------------------
             '[01Feb12][ObjectModify_Engine]
@@ -672,7 +672,7 @@ Partial Module M_GC701__R1
 
             'Disabling Supervision & showing Only Isoch and Droop
             frmGovernor.cbGovMode.Items.Clear()      '[01Feb11]
-            frmGovernor.cbGovMode.Items.AddRange(myDefinitions.Gov_Modes_1_2)    '[01Feb11] [07Aug12] Defect_ID:0004956
+            frmGovernor.cbGovMode.Items.AddRange(myDefinitions.Gov_Modes_1_2)    '[01Feb11]
             ' Selects the first mode. An empty Gov_Modes_1_2 makes Items(0) throw, and setup
             ' returns False.
             frmGovernor.cbGovMode.SelectedItem = frmGovernor.cbGovMode.Items(0)  '[01Feb11] 

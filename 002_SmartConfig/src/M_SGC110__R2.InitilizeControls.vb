@@ -35,7 +35,6 @@ Partial Module M_SGC110__R2
             ' gives the panel.
             frmModule.pModGen.Location = New Point(0, 83)
 
-            'changes for the issue id.0002879 on 23-aug-2018
             frmModule.lblPowerOnMode.Visible = True
             frmModule.cbPowerOnMode.Visible = True
 
