@@ -367,7 +367,7 @@ Partial Module M_GC2112__R1
                 ' posit 8, since 2.5 rounds to 2: 8 spaces, the name, then 7 spaces. A name longer
                 ' than 20 characters makes Remove run past the end and throw, so the whole load
                 ' returns False.
-                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Remove(posit, CInt(tmpstr.Length))
+                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Remove(posit, tmpstr.Length)
                 Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Insert(posit, tmpstr)
             Next
             ' Only trailing spaces are trimmed, so the leading padding from the centring stays in

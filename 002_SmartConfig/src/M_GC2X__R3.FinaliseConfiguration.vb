@@ -168,7 +168,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(86, 0) = CType((InputSensorCalib.udLOPShutDownThreshold.Value * Parameter_array_GC2X_R3(86, 5)), UInt16)
             Parameter_array_GC2X_R3(87, 0) = CType((InputSensorCalib.chLOPLevelWarningEnable.CheckState), Integer)
             Parameter_array_GC2X_R3(88, 0) = CType((InputSensorCalib.udLOPWarningThreshold.Value * Parameter_array_GC2X_R3(88, 5)), UInt16)
-            Parameter_array_GC2X_R3(89, 0) = CType(InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(89, 0) = InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex
 
 
             ' Fuel level block: rows 110 to 124. Its ten-point curve goes into rows 125 to 144.
@@ -185,7 +185,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(120, 0) = CType((InputSensorCalib.udFuelCap.Value * Parameter_array_GC2X_R3(120, 5)), UInt16)
             Parameter_array_GC2X_R3(121, 0) = CType((InputSensorCalib.chFuelTheftAlarm.CheckState), Integer)
             Parameter_array_GC2X_R3(122, 0) = CType((InputSensorCalib.udFuelTheftTh.Value * Parameter_array_GC2X_R3(122, 5)), UInt16)
-            Parameter_array_GC2X_R3(123, 0) = CType(InputSensorCalib.cbFuelAction.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(123, 0) = InputSensorCalib.cbFuelAction.SelectedIndex
             Parameter_array_GC2X_R3(124, 0) = InputSensorCalib.cbFlsReference.SelectedIndex
 
             ' Engine temperature block: rows 145 to 155. Its ten-point curve goes into rows 156 to
@@ -200,7 +200,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(152, 0) = CType((InputSensorCalib.udEngineTempShutdownThreshold.Value * Parameter_array_GC2X_R3(152, 5)), UInt16)
             Parameter_array_GC2X_R3(153, 0) = CType((InputSensorCalib.chEngineTempWarningEnable.CheckState), Integer)
             Parameter_array_GC2X_R3(154, 0) = CType((InputSensorCalib.udEngineTempWarningThreshold.Value * Parameter_array_GC2X_R3(154, 5)), UInt16)
-            Parameter_array_GC2X_R3(155, 0) = CType(InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(155, 0) = InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex
 
             ' The index is stored here, but the curve branch below selects on the item text. List
             ' text and list order must both stay stable.
@@ -290,7 +290,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(252, 0) = CType((InputSensorCalib.udLOPCurShtThresh.Value * Parameter_array_GC2X_R3(252, 5)), UInt16)
             Parameter_array_GC2X_R3(253, 0) = CType((InputSensorCalib.chLOPCurWarnEn.CheckState), Integer)
             Parameter_array_GC2X_R3(254, 0) = CType((InputSensorCalib.udLOPCurWarnThresh.Value * Parameter_array_GC2X_R3(254, 5)), UInt16)
-            Parameter_array_GC2X_R3(255, 0) = CType(InputSensorCalib.cbS3CircuitFaultAction.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(255, 0) = InputSensorCalib.cbS3CircuitFaultAction.SelectedIndex
 
             ' S4 block: rows 276 to 287. Its curve goes into rows 288 to 307.
             Parameter_array_GC2X_R3(276, 0) = InputSensorCalib.cbS4SensorSelection.SelectedIndex
@@ -305,7 +305,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(284, 0) = CType((InputSensorCalib.udS4ShutdownThreshold.Value * Parameter_array_GC2X_R3(284, 5)), UInt16)
             Parameter_array_GC2X_R3(285, 0) = CType((InputSensorCalib.chS4WarningEnable.CheckState), Integer)
             Parameter_array_GC2X_R3(286, 0) = CType((InputSensorCalib.udS4WarningThreshold.Value * Parameter_array_GC2X_R3(286, 5)), UInt16)
-            Parameter_array_GC2X_R3(287, 0) = CType(InputSensorCalib.cbS4CircuitFaultAction.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(287, 0) = InputSensorCalib.cbS4CircuitFaultAction.SelectedIndex
 
 
 
@@ -436,7 +436,7 @@ Partial Module M_GC2X__R3
             ' A SelectedIndex of -1 (no selection) cannot convert to UInt16 and throws
             ' OverflowException, which makes the function return False.
             Parameter_array_GC2X_R3(346, 0) = CType(frmGenerator.cbPoles.SelectedIndex, UInt16)
-            Parameter_array_GC2X_R3(347, 0) = CType(frmGenerator.cbACSys.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(347, 0) = frmGenerator.cbACSys.SelectedIndex
             Parameter_array_GC2X_R3(348, 0) = CType((frmGenerator.udLoadVolt.Value * Parameter_array_GC2X_R3(348, 5)), UInt16)
             Parameter_array_GC2X_R3(349, 0) = CType((frmGenerator.udLoadFreq.Value * Parameter_array_GC2X_R3(349, 5)), UInt16)
             Parameter_array_GC2X_R3(350, 0) = CType((frmGenerator.chAltPhRevDetection.CheckState), Integer)
@@ -542,7 +542,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(438, 0) = CType((frmEngine.udPHTemp.Value * Parameter_array_GC2X_R3(438, 5)), UInt16)
 
             '-------------------------------Maintenance------------------------------------
-            Parameter_array_GC2X_R3(439, 0) = CType(frmMaintenance.cbMnanceAction.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(439, 0) = frmMaintenance.cbMnanceAction.SelectedIndex
             Parameter_array_GC2X_R3(440, 0) = CType((frmMaintenance.udMnanceHrsValue.Value * Parameter_array_GC2X_R3(440, 5)), UInt16)
             ' The service due date is split into day, month and year rows, each scaled by its own
             ' factor. The year is stored as the full four-digit number, so 2030 with a factor of 1
@@ -551,7 +551,7 @@ Partial Module M_GC2X__R3
             Parameter_array_GC2X_R3(442, 0) = CType(frmMaintenance.dpMnanceSerDueDate.Value.Month * Parameter_array_GC2X_R3(442, 5), UInt16)
             Parameter_array_GC2X_R3(443, 0) = CType(frmMaintenance.dpMnanceSerDueDate.Value.Year * Parameter_array_GC2X_R3(443, 5), UInt16)
             '-------------------------------Governor------------------------------------
-            Parameter_array_GC2X_R3(444, 0) = CType(frmGovernor.cbGovActApp.SelectedIndex, Integer)
+            Parameter_array_GC2X_R3(444, 0) = frmGovernor.cbGovActApp.SelectedIndex
             Parameter_array_GC2X_R3(445, 0) = CType((frmGovernor.udActSpeed1.Value * Parameter_array_GC2X_R3(445, 5)), UInt16)
             Parameter_array_GC2X_R3(446, 0) = CType((frmGovernor.cbActDir1.SelectedIndex), Integer)
             Parameter_array_GC2X_R3(447, 0) = CType((frmGovernor.cbGoverningModepGen1.SelectedIndex), Integer)

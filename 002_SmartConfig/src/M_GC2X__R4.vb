@@ -756,10 +756,10 @@ Partial Module M_GC2X__R4
 
             ' CInt on SelectedIndex leaves the value unchanged, so -1 is stored when nothing is
             ' selected.
-            Parameter_array_GC2X_R4(392, 0) = CInt(frmMains.cbMainsSys11.SelectedIndex)
+            Parameter_array_GC2X_R4(392, 0) = frmMains.cbMainsSys11.SelectedIndex
             Parameter_array_GC2X_R4(393, 0) = Convert.ToUInt16(frmMains.cbMainsPhRevDetection.CheckState)
 
-            Parameter_array_GC2X_R4(394, 0) = CInt(frmMains.cbMainsPhaseRotAct.SelectedIndex)
+            Parameter_array_GC2X_R4(394, 0) = frmMains.cbMainsPhaseRotAct.SelectedIndex
             Parameter_array_GC2X_R4(395, 0) = Convert.ToUInt16(frmMains.chMainsPartialHealthyDetect.CheckState)
             Parameter_array_GC2X_R4(396, 0) = Convert.ToUInt16(frmMains.chUVEnable.CheckState)
             Parameter_array_GC2X_R4(397, 0) = Convert.ToUInt16(frmMains.udUVTrip.Value * _
@@ -818,7 +818,7 @@ Partial Module M_GC2X__R4
                                                     Parameter_array_GC2X_R4(418, 5))
 
 
-            Parameter_array_GC2X_R4(419, 0) = CInt(frmEngine.cbEngineSpeed.SelectedIndex)
+            Parameter_array_GC2X_R4(419, 0) = frmEngine.cbEngineSpeed.SelectedIndex
             Parameter_array_GC2X_R4(420, 0) = Convert.ToUInt16(frmEngine.udTeeth.Value * _
                                                     Parameter_array_GC2X_R4(420, 5))
 

@@ -33,7 +33,7 @@ Partial Module M_GC711_R1
             'Defined in frmModule
 
             'SYS1
-            Parameter_array_GC711_R1(IdxPowerOnState, 0) = CInt(frmModule.cbPowerOnMode.SelectedIndex)
+            Parameter_array_GC711_R1(IdxPowerOnState, 0) = frmModule.cbPowerOnMode.SelectedIndex
             ' CheckState converts to 0 for Unchecked, 1 for Checked and 2 for Indeterminate, so a
             ' three-state box can write 2.
             Parameter_array_GC711_R1(IdxPowerOnLampTesEn, 0) = CUShort(frmModule.chPowerOnLampTest.CheckState)
@@ -57,9 +57,9 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxDIAmode, 0) = CInt(GetIntegerFromString(DigitalInputs.cbDIASource.SelectedItem.ToString, Digital_Input_1_2))
             ' Polarity, action and activation are stored as the list position, so reordering the
             ' combo box items changes the codes written. With no selection, SelectedIndex is -1.
-            Parameter_array_GC711_R1(IdxDIApole, 0) = CInt(DigitalInputs.cbDIAPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIAfunc, 0) = CInt(DigitalInputs.cbDIAAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIAnc, 0) = CInt(DigitalInputs.cbDIAActiv.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDIApole, 0) = DigitalInputs.cbDIAPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIAfunc, 0) = DigitalInputs.cbDIAAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIAnc, 0) = DigitalInputs.cbDIAActiv.SelectedIndex
             ' The stored delay is the entered value times the row's factor, rounded by CUShort to
             ' the nearest integer with ties to even. With a factor of 10, 1.25 becomes 12 and 1.75
             ' becomes 18. A negative result or one above 65535 throws.
@@ -69,39 +69,39 @@ Partial Module M_GC711_R1
             ' position. With nothing selected, SelectedItem is Nothing, ToString throws, and the
             ' function returns False.
             Parameter_array_GC711_R1(IdxDIBmode, 0) = CInt(GetIntegerFromString(DigitalInputs.cbDIBSource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(IdxDIBpole, 0) = CInt(DigitalInputs.cbDIBPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIBfunc, 0) = CInt(DigitalInputs.cbDIBAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIBnc, 0) = CInt(DigitalInputs.cbDIBActiv.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDIBpole, 0) = DigitalInputs.cbDIBPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIBfunc, 0) = DigitalInputs.cbDIBAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIBnc, 0) = DigitalInputs.cbDIBActiv.SelectedIndex
             Parameter_array_GC711_R1(IdxDIBdel, 0) = CUShort(DigitalInputs.udDIBDelay.Value * Parameter_array_GC711_R1(IdxDIBdel, ScaleIndex))
 
             Parameter_array_GC711_R1(IdxDICmode, 0) = CInt(GetIntegerFromString(DigitalInputs.cbDICSource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(IdxDICpole, 0) = CInt(DigitalInputs.cbDICPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDICfunc, 0) = CInt(DigitalInputs.cbDICAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDICnc, 0) = CInt(DigitalInputs.cbDICActiv.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDICpole, 0) = DigitalInputs.cbDICPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDICfunc, 0) = DigitalInputs.cbDICAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDICnc, 0) = DigitalInputs.cbDICActiv.SelectedIndex
             Parameter_array_GC711_R1(IdxDICdel, 0) = CUShort(DigitalInputs.udDICDelay.Value * Parameter_array_GC711_R1(IdxDICdel, ScaleIndex))
 
             Parameter_array_GC711_R1(IdxDIDmode, 0) = CInt(GetIntegerFromString(DigitalInputs.cbDIDSource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(IdxDIDpole, 0) = CInt(DigitalInputs.cbDIDPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIDfunc, 0) = CInt(DigitalInputs.cbDIDAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIDnc, 0) = CInt(DigitalInputs.cbDIDActiv.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDIDpole, 0) = DigitalInputs.cbDIDPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIDfunc, 0) = DigitalInputs.cbDIDAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIDnc, 0) = DigitalInputs.cbDIDActiv.SelectedIndex
             Parameter_array_GC711_R1(IdxDIDdel, 0) = CUShort(DigitalInputs.udDIDDelay.Value * Parameter_array_GC711_R1(IdxDIDdel, ScaleIndex))
 
             ' DIE has no named indices. Slots 26 to 30 take mode, polarity, action, activation and
             ' delay in that order, and the delay's factor is read from row 30.
             Parameter_array_GC711_R1(26, 0) = CInt(GetIntegerFromString(DigitalInputs.cbDIESource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(27, 0) = CInt(DigitalInputs.cbDIEPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(28, 0) = CInt(DigitalInputs.cbDIEAction.SelectedIndex)
-            Parameter_array_GC711_R1(29, 0) = CInt(DigitalInputs.cbDIEActiv.SelectedIndex)
+            Parameter_array_GC711_R1(27, 0) = DigitalInputs.cbDIEPolarity.SelectedIndex
+            Parameter_array_GC711_R1(28, 0) = DigitalInputs.cbDIEAction.SelectedIndex
+            Parameter_array_GC711_R1(29, 0) = DigitalInputs.cbDIEActiv.SelectedIndex
             Parameter_array_GC711_R1(30, 0) = CUShort(DigitalInputs.udDIEDelay.Value * Parameter_array_GC711_R1(30, ScaleIndex))
 
             'Defined in frmInputSensorCalibration
             ' ET Source
-            Parameter_array_GC711_R1(IdxAInEngTempSource, 0) = CInt(InputSensorCalib.cbAnalogHwtSource.SelectedIndex)
+            Parameter_array_GC711_R1(IdxAInEngTempSource, 0) = InputSensorCalib.cbAnalogHwtSource.SelectedIndex
             '------------- DI mode, Polarity, Func,  nc,   delay
             Parameter_array_GC711_R1(IdxDIGTempMode, 0) = CInt(GetIntegerFromString(InputSensorCalib.cbEngineTempDISource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(IdxDIGTemppol, 0) = CInt(InputSensorCalib.cbEngineTempDIPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIGTempfunc, 0) = CInt(InputSensorCalib.cbEngineTempDIAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIGTempnc, 0) = CInt(InputSensorCalib.cbEngineTempDIActivation.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDIGTemppol, 0) = InputSensorCalib.cbEngineTempDIPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIGTempfunc, 0) = InputSensorCalib.cbEngineTempDIAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIGTempnc, 0) = InputSensorCalib.cbEngineTempDIActivation.SelectedIndex
             ' The engine temperature digital input uses the same five-field layout as DIA to DIE,
             ' with its delay scaled by its own row's factor.
             Parameter_array_GC711_R1(IdxDIGTempdel, 0) = CUShort(InputSensorCalib.udEngineTempDIDelay.Value * Parameter_array_GC711_R1(IdxDIGTempdel, ScaleIndex))
@@ -110,17 +110,17 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxETGenShutTr, 0) = CUShort(InputSensorCalib.udEngineTempShutdownThreshold.Value * Parameter_array_GC711_R1(IdxETGenShutTr, ScaleIndex))
             Parameter_array_GC711_R1(IdxETGenWarnEn, 0) = CUShort(InputSensorCalib.chEngineTempWarningEnable.CheckState)
             Parameter_array_GC711_R1(IdxETGenWarnTr, 0) = CUShort(InputSensorCalib.udEngineTempWarningThreshold.Value * Parameter_array_GC711_R1(IdxETGenWarnTr, ScaleIndex))
-            Parameter_array_GC711_R1(IdxTempFailAct, 0) = CInt(InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex)
+            Parameter_array_GC711_R1(IdxTempFailAct, 0) = InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex
 
             'Defined in frmInputSensorCalibration
             'Fuel source
-            Parameter_array_GC711_R1(IdxFuelSource, 0) = CInt(InputSensorCalib.cbAnalogFLSSource.SelectedIndex)
+            Parameter_array_GC711_R1(IdxFuelSource, 0) = InputSensorCalib.cbAnalogFLSSource.SelectedIndex
 
             '------------- DI mode, Polarity, Func,  nc,   delay
             Parameter_array_GC711_R1(IdxDIFLSmode, 0) = CInt(GetIntegerFromString(InputSensorCalib.cbDIHSource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(IdxDIFLSpol, 0) = CInt(InputSensorCalib.cbDIHPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIFLSfunc, 0) = CInt(InputSensorCalib.cbDIHAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIFLSnc, 0) = CInt(InputSensorCalib.cbDIHActiv.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDIFLSpol, 0) = InputSensorCalib.cbDIHPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIFLSfunc, 0) = InputSensorCalib.cbDIHAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIFLSnc, 0) = InputSensorCalib.cbDIHActiv.SelectedIndex
             Parameter_array_GC711_R1(IdxDIFLSdel, 0) = CUShort(InputSensorCalib.udDIHDelay.Value * Parameter_array_GC711_R1(IdxDIFLSdel, ScaleIndex))
 
             Parameter_array_GC711_R1(IdxFLSshutEn, 0) = CUShort(InputSensorCalib.chFlsShutdownEnable.CheckState)
@@ -133,15 +133,15 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxFuelTheftEn, 0) = CUShort(InputSensorCalib.chFuelTheftAlarm.CheckState)
             Parameter_array_GC711_R1(IdxFuelTheftThresh, 0) = CUShort(InputSensorCalib.udFuelTheftTh.Value * Parameter_array_GC711_R1(IdxFuelTheftThresh, ScaleIndex))
             Parameter_array_GC711_R1(IdxFuelReaction, 0) = InputSensorCalib.cbFuelAction.SelectedIndex
-            Parameter_array_GC711_R1(IdxFuelReference, 0) = CInt(InputSensorCalib.cbFlsReference.SelectedIndex)
+            Parameter_array_GC711_R1(IdxFuelReference, 0) = InputSensorCalib.cbFlsReference.SelectedIndex
 
-            Parameter_array_GC711_R1(IdxLOPInputSource, 0) = CInt(InputSensorCalib.cbAnalogLOPResSource.SelectedIndex)
+            Parameter_array_GC711_R1(IdxLOPInputSource, 0) = InputSensorCalib.cbAnalogLOPResSource.SelectedIndex
 
             '------------- DI mode, Polarity, Func,  nc,   delay
             Parameter_array_GC711_R1(IdxDILOPResMode, 0) = CInt(GetIntegerFromString(InputSensorCalib.cbLOPResistiveDISource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(IdxDILOPResPol, 0) = CInt(InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDILOPResFunc, 0) = CInt(InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDILOPResnc, 0) = CInt(InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDILOPResPol, 0) = InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDILOPResFunc, 0) = InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDILOPResnc, 0) = InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex
             Parameter_array_GC711_R1(IdxDILOPResDel, 0) = CUShort(InputSensorCalib.udLOPResistiveDIDelay.Value * Parameter_array_GC711_R1(IdxDILOPResDel, ScaleIndex))
 
             Parameter_array_GC711_R1(IdxLOPShdnEn, 0) = CUShort(InputSensorCalib.chLOPShutDownEnable.CheckState)
@@ -150,16 +150,16 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxLOPWarnEn, 0) = CUShort(InputSensorCalib.chLOPLevelWarningEnable.CheckState)
             Parameter_array_GC711_R1(IdxLOPWarnTr, 0) = CUShort(InputSensorCalib.udLOPWarningThreshold.Value * Parameter_array_GC711_R1(IdxLOPWarnTr, ScaleIndex))
 
-            Parameter_array_GC711_R1(IdxLOPResCktFaultCn, 0) = CInt(InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex)
+            Parameter_array_GC711_R1(IdxLOPResCktFaultCn, 0) = InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex
 
             'Defined in frmInputSensorCalibration
-            Parameter_array_GC711_R1(IdxLOPCurrInputSource, 0) = CInt(InputSensorCalib.cbLOPCurrSelectn.SelectedIndex)
+            Parameter_array_GC711_R1(IdxLOPCurrInputSource, 0) = InputSensorCalib.cbLOPCurrSelectn.SelectedIndex
 
             '------------- DI mode, Polarity, Func,  nc,   delay
             Parameter_array_GC711_R1(IdxDIOMode, 0) = CInt(GetIntegerFromString(InputSensorCalib.cbDIOSource.SelectedItem.ToString, Digital_Input_1_2))
-            Parameter_array_GC711_R1(IdxDIOPol, 0) = CInt(InputSensorCalib.cbDIOPolarity.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIOFunc, 0) = CInt(InputSensorCalib.cbDIOAction.SelectedIndex)
-            Parameter_array_GC711_R1(IdxDIONc, 0) = CInt(InputSensorCalib.cbDIOActivation.SelectedIndex)
+            Parameter_array_GC711_R1(IdxDIOPol, 0) = InputSensorCalib.cbDIOPolarity.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIOFunc, 0) = InputSensorCalib.cbDIOAction.SelectedIndex
+            Parameter_array_GC711_R1(IdxDIONc, 0) = InputSensorCalib.cbDIOActivation.SelectedIndex
             Parameter_array_GC711_R1(IdxDIODel, 0) = CUShort(InputSensorCalib.udDIODelay.Value * Parameter_array_GC711_R1(IdxDIODel, ScaleIndex))
 
             Parameter_array_GC711_R1(IdxLOPCurrShdnEn, 0) = CUShort(InputSensorCalib.chLOPCurShtEn.CheckState)
@@ -168,7 +168,7 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxLOPCurrWarnEn, 0) = CUShort(InputSensorCalib.chLOPCurWarnEn.CheckState)
             Parameter_array_GC711_R1(IdxLOPCurrWarnTh, 0) = CUShort(InputSensorCalib.udLOPCurWarnThresh.Value * Parameter_array_GC711_R1(IdxLOPCurrWarnTh, ScaleIndex))
 
-            Parameter_array_GC711_R1(IdxS3CircFltRes, 0) = CInt(InputSensorCalib.cbS3CircuitFaultAction.SelectedIndex)
+            Parameter_array_GC711_R1(IdxS3CircFltRes, 0) = InputSensorCalib.cbS3CircuitFaultAction.SelectedIndex
 
             'Next 20 key point arrays()
             For Ii As Integer = 0 To 9
@@ -269,13 +269,13 @@ Partial Module M_GC711_R1
             ElseIf frmGenerator.rbAltFitNo.Checked And Not frmGenerator.rbAltFitYes.Checked Then
                 Parameter_array_GC711_R1(185, 0) = 0
             End If
-            Parameter_array_GC711_R1(IdxNoOfPoles, 0) = CInt(frmGenerator.cbPoles.SelectedIndex)
-            Parameter_array_GC711_R1(IdxACsystem, 0) = CInt(frmGenerator.cbACSys.SelectedIndex)
+            Parameter_array_GC711_R1(IdxNoOfPoles, 0) = frmGenerator.cbPoles.SelectedIndex
+            Parameter_array_GC711_R1(IdxACsystem, 0) = frmGenerator.cbACSys.SelectedIndex
             Parameter_array_GC711_R1(IdxDGII, 0) = CUShort(frmGenerator.udLoadVolt.Value * Parameter_array_GC711_R1(IdxDGII, ScaleIndex))
             Parameter_array_GC711_R1(IdxDGIInom, 0) = CUShort(frmGenerator.udLoadFreq.Value * Parameter_array_GC711_R1(IdxDGIInom, ScaleIndex))
 
             Parameter_array_GC711_R1(IdxPhRotDetec, 0) = CUShort(frmGenerator.chAltPhRevDetection.CheckState)
-            Parameter_array_GC711_R1(IdxPhRotAct, 0) = CInt(frmGenerator.cbDGPhaseRotAct.SelectedIndex)
+            Parameter_array_GC711_R1(IdxPhRotAct, 0) = frmGenerator.cbDGPhaseRotAct.SelectedIndex
             Parameter_array_GC711_R1(IdxDGUVShutdn, 0) = CUShort(frmGenerator.chUVShut.CheckState)
             Parameter_array_GC711_R1(IdxDGUVShutdnThrshld, 0) = CUShort(frmGenerator.udUVShutTh.Value * Parameter_array_GC711_R1(IdxDGUVShutdnThrshld, ScaleIndex))
             Parameter_array_GC711_R1(IdxDGUVWarn, 0) = CUShort(frmGenerator.chUVWar.CheckState)
@@ -312,7 +312,7 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxALTVolt, 0) = CUShort(frmEngine.cbChrgAltVolten.CheckState)
             Parameter_array_GC711_R1(IdxValALTVolt, 0) = CUShort(frmEngine.udChrgAltVoltThresh.Value * Parameter_array_GC711_R1(IdxValALTVolt, ScaleIndex))
 
-            Parameter_array_GC711_R1(IdxGenFormula, 0) = CInt(frmEngine.cbEngineSpeed.SelectedIndex)
+            Parameter_array_GC711_R1(IdxGenFormula, 0) = frmEngine.cbEngineSpeed.SelectedIndex
 
             Parameter_array_GC711_R1(IdxNumTeeth, 0) = CUShort(frmEngine.udTeeth.Value * Parameter_array_GC711_R1(IdxNumTeeth, ScaleIndex))
             Parameter_array_GC711_R1(IdxWInputFreq, 0) = CUShort(frmEngine.udWpointFreq.Value * Parameter_array_GC711_R1(IdxWInputFreq, ScaleIndex))
@@ -322,13 +322,13 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxOSTh, 0) = CUShort(frmEngine.udOSShutTh.Value * Parameter_array_GC711_R1(IdxOSTh, ScaleIndex))
             Parameter_array_GC711_R1(IdxOSdeltime, 0) = CUShort(frmEngine.udOSShutDelay.Value * Parameter_array_GC711_R1(IdxOSdeltime, ScaleIndex))
             Parameter_array_GC711_R1(IdxOVS_Low2, 0) = CUShort(frmEngine.udOvrSpdLmit2.Value * Parameter_array_GC711_R1(IdxOVS_Low2, ScaleIndex))
-            Parameter_array_GC711_R1(IdxLowBatAct, 0) = CInt(frmEngine.cbLowBatAction.SelectedIndex)
+            Parameter_array_GC711_R1(IdxLowBatAct, 0) = frmEngine.cbLowBatAction.SelectedIndex
             Parameter_array_GC711_R1(IdxLowBatTh, 0) = CUShort(frmEngine.udLowBatTh.Value * Parameter_array_GC711_R1(IdxLowBatTh, ScaleIndex))
             Parameter_array_GC711_R1(IdxLowBatTime, 0) = CUShort(frmEngine.udLowBatDelay.Value * Parameter_array_GC711_R1(IdxLowBatTime, ScaleIndex))
-            Parameter_array_GC711_R1(IdxHighBatAct, 0) = CInt(frmEngine.cbHighBatAction.SelectedIndex)
+            Parameter_array_GC711_R1(IdxHighBatAct, 0) = frmEngine.cbHighBatAction.SelectedIndex
             Parameter_array_GC711_R1(IdxHighBatTh, 0) = CUShort(frmEngine.udHighBatTh.Value * Parameter_array_GC711_R1(IdxHighBatTh, ScaleIndex))
             Parameter_array_GC711_R1(IdxHighBatTime, 0) = CUShort(frmEngine.udHighBatDelay.Value * Parameter_array_GC711_R1(IdxHighBatTime, ScaleIndex))
-            Parameter_array_GC711_R1(IdxCAAct, 0) = CInt(frmEngine.cbCAAction.SelectedIndex)
+            Parameter_array_GC711_R1(IdxCAAct, 0) = frmEngine.cbCAAction.SelectedIndex
             Parameter_array_GC711_R1(IdxCAFailTh, 0) = CUShort(frmEngine.udCAFailTh.Value * Parameter_array_GC711_R1(IdxCAFailTh, ScaleIndex))
             Parameter_array_GC711_R1(IdxCADelay, 0) = CUShort(frmEngine.udCADelay.Value * Parameter_array_GC711_R1(IdxCADelay, ScaleIndex))
             Parameter_array_GC711_R1(IdxPHtimeTime, 0) = CUShort(frmEngine.udPHTime.Value * Parameter_array_GC711_R1(IdxPHtimeTime, ScaleIndex))
@@ -336,21 +336,21 @@ Partial Module M_GC711_R1
             Parameter_array_GC711_R1(IdxPHTemp, 0) = CUShort(frmEngine.udPHTemp.Value * Parameter_array_GC711_R1(IdxPHTemp, ScaleIndex))
 
             'Defined in frmMaint
-            Parameter_array_GC711_R1(IdxMainReaction, 0) = CInt(frmMaintenance.cbMnanceAction.SelectedIndex)
+            Parameter_array_GC711_R1(IdxMainReaction, 0) = frmMaintenance.cbMnanceAction.SelectedIndex
             Parameter_array_GC711_R1(IdxMainTh, 0) = CUShort(frmMaintenance.udMnanceHrsValue.Value * Parameter_array_GC711_R1(IdxMainTh, ScaleIndex))
 
             'Defined in Frmgovernor
             ' loaded to engine before gen
-            Parameter_array_GC711_R1(IdxGovActApp, 0) = CInt(frmGovernor.cbGovActApp.SelectedIndex)
+            Parameter_array_GC711_R1(IdxGovActApp, 0) = frmGovernor.cbGovActApp.SelectedIndex
             Parameter_array_GC711_R1(IdxStartSpeedBias, 0) = CUShort(frmGovernor.udActSpeed1.Value * Parameter_array_GC711_R1(IdxStartSpeedBias, ScaleIndex))
-            Parameter_array_GC711_R1(IdxStartSpeedDirection, 0) = CInt(frmGovernor.cbActDir1.SelectedIndex)
+            Parameter_array_GC711_R1(IdxStartSpeedDirection, 0) = frmGovernor.cbActDir1.SelectedIndex
             Parameter_array_GC711_R1(IdxPowerReduc, 0) = CUShort(frmGovernor.udCrankBoost1.Value * Parameter_array_GC711_R1(IdxPowerReduc, ScaleIndex))
             Parameter_array_GC711_R1(IdxInitialLowSpeedDelay, 0) = CUShort(frmGovernor.udInitLowSpdDelay.Value * Parameter_array_GC711_R1(IdxInitialLowSpeedDelay, ScaleIndex))
             Parameter_array_GC711_R1(IdxInitialLowSpeed, 0) = CUShort(frmGovernor.udInitLowSpd.Value * Parameter_array_GC711_R1(IdxInitialLowSpeed, ScaleIndex))
             Parameter_array_GC711_R1(IdxSpdSettleGov, 0) = CUShort(frmGovernor.udPidTrigSpd.Value * Parameter_array_GC711_R1(IdxSpdSettleGov, ScaleIndex))
             Parameter_array_GC711_R1(IdxRampUp, 0) = CUShort(frmGovernor.udRampUpTime.Value * Parameter_array_GC711_R1(IdxRampUp, ScaleIndex))
             Parameter_array_GC711_R1(IdxPidTurnOn, 0) = CUShort(frmGovernor.udPIDOnTime.Value * Parameter_array_GC711_R1(IdxPidTurnOn, ScaleIndex))
-            Parameter_array_GC711_R1(IdxSetSpeedSelect, 0) = CInt(frmGovernor.cbSetSpeedSel1.SelectedIndex)
+            Parameter_array_GC711_R1(IdxSetSpeedSelect, 0) = frmGovernor.cbSetSpeedSel1.SelectedIndex
             Parameter_array_GC711_R1(IdxSetSpeed, 0) = CUShort(frmGovernor.udGenSetSpeed.Value * Parameter_array_GC711_R1(IdxSetSpeed, ScaleIndex))
             ' The gains keep their fractions only through the row's factor. A factor of 100 turns
             ' 0.35 into 35, while a factor of 1 would round it to 0.

@@ -57,10 +57,10 @@ Partial Module M_SGC110__R3
                 frmMain.FileSavingDataSet.Tables(0).Rows(13).Item(3) = CUShort(frmModule.udSchedulerMonthDay1.Value)  '' for month
             End If
             ' The start time is packed as hour*100 + minute, so 14:35 is stored as 1435.
-            tempInt = CInt((frmModule.dtpSchedulerStartTime1.Value.Hour) * 100)
+            tempInt = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
             ' tempIntB must be taken here, before tempInt is reused for the duration on the next
             ' line.
-            tempIntB = tempInt + CInt(frmModule.dtpSchedulerStartTime1.Value.Minute)
+            tempIntB = tempInt + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration is packed the same way, so 2 h 30 min is stored as 230.
             tempInt = CInt((frmModule.udSchedDurationHrs1.Value * 100) + (frmModule.udSchedDurationMins1.Value))
             ' CUShort throws OverflowException for values outside 0..65535. That ends the save and
@@ -82,8 +82,8 @@ Partial Module M_SGC110__R3
             End If
             ' temp16 holds the packed HHMM start time for schedule 2, and tempInt is reused for
             ' the duration.
-            tempInt = CInt((frmModule.dtpSchedulerStartTime2.Value.Hour) * 100)
-            temp16 = tempInt + CInt(frmModule.dtpSchedulerStartTime2.Value.Minute)
+            tempInt = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
+            temp16 = tempInt + frmModule.dtpSchedulerStartTime2.Value.Minute
             tempInt = CInt((frmModule.udSchedDurationHrs2.Value * 100) + (frmModule.udSchedDurationMins2.Value))
             frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = CUShort(temp16)
             frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = CUShort(tempInt)
@@ -405,25 +405,25 @@ Partial Module M_SGC110__R3
             frmMain.FileSavingDataSet.Tables(0).Rows(293).Item(3) = CUShort(frmEngine.chEngNewPreheat.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(294).Item(3) = CUShort(frmEngine.udEngNewEngSGCAddress.Value * Parameter_array_SGC110_R3(294, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(295).Item(3) = CUShort(frmEngine.udEngNewEngECUAddress.Value * Parameter_array_SGC110_R3(295, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(296).Item(3) = CInt(frmEngine.cbEngNewComFailAct.SelectedIndex)
+            frmMain.FileSavingDataSet.Tables(0).Rows(296).Item(3) = frmEngine.cbEngNewComFailAct.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(297).Item(3) = frmEngine.cbEngNewComFailActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(298).Item(3) = CUShort(frmEngine.udEngNewComFailActivDelay.Value * Parameter_array_SGC110_R3(298, 5))
 
             'Warning lamps code            
-            frmMain.FileSavingDataSet.Tables(0).Rows(299).Item(3) = CInt(frmEngine.cbEngNewAmberAct.SelectedIndex)
-            frmMain.FileSavingDataSet.Tables(0).Rows(300).Item(3) = CInt(frmEngine.cbEngNewAmberActiv.SelectedIndex)
+            frmMain.FileSavingDataSet.Tables(0).Rows(299).Item(3) = frmEngine.cbEngNewAmberAct.SelectedIndex
+            frmMain.FileSavingDataSet.Tables(0).Rows(300).Item(3) = frmEngine.cbEngNewAmberActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(301).Item(3) = CUShort(frmEngine.udEngNewAmberDelay.Value * Parameter_array_SGC110_R3(301, 5))
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3) = CInt(frmEngine.cbEngNewRedAct.SelectedIndex)
-            frmMain.FileSavingDataSet.Tables(0).Rows(303).Item(3) = CInt(frmEngine.cbEngNewRedActiv.SelectedIndex)
+            frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3) = frmEngine.cbEngNewRedAct.SelectedIndex
+            frmMain.FileSavingDataSet.Tables(0).Rows(303).Item(3) = frmEngine.cbEngNewRedActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(304).Item(3) = CUShort(frmEngine.udEngNewRedDelay.Value * Parameter_array_SGC110_R3(304, 5))
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(305).Item(3) = CInt(frmEngine.cbEngNewMalfunAct.SelectedIndex)
-            frmMain.FileSavingDataSet.Tables(0).Rows(306).Item(3) = CInt(frmEngine.cbEngNewMalfunActiv.SelectedIndex)
+            frmMain.FileSavingDataSet.Tables(0).Rows(305).Item(3) = frmEngine.cbEngNewMalfunAct.SelectedIndex
+            frmMain.FileSavingDataSet.Tables(0).Rows(306).Item(3) = frmEngine.cbEngNewMalfunActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(307).Item(3) = CUShort(frmEngine.udEngNewMalfunDelay.Value * Parameter_array_SGC110_R3(307, 5))
 
-            frmMain.FileSavingDataSet.Tables(0).Rows(308).Item(3) = CInt(frmEngine.cbEngNewProtectAct.SelectedIndex)
-            frmMain.FileSavingDataSet.Tables(0).Rows(309).Item(3) = CInt(frmEngine.cbEngNewProtectActiv.SelectedIndex)
+            frmMain.FileSavingDataSet.Tables(0).Rows(308).Item(3) = frmEngine.cbEngNewProtectAct.SelectedIndex
+            frmMain.FileSavingDataSet.Tables(0).Rows(309).Item(3) = frmEngine.cbEngNewProtectActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(310).Item(3) = CUShort(frmEngine.udEngNewProtectDelay.Value * Parameter_array_SGC110_R3(310, 5))
 
             'fuel level settings code starts here
@@ -437,7 +437,7 @@ Partial Module M_SGC110__R3
             frmMain.FileSavingDataSet.Tables(0).Rows(318).Item(3) = CUShort(frmEngine.udEngHighLvlWarThresh.Value * Parameter_array_SGC110_R3(318, 5))
 
             ''''''''''''''''''''''''Maintainance Parameters''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            frmMain.FileSavingDataSet.Tables(0).Rows(319).Item(3) = CInt(frmMaintenance.cbMnanceAction.SelectedIndex)
+            frmMain.FileSavingDataSet.Tables(0).Rows(319).Item(3) = frmMaintenance.cbMnanceAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(320).Item(3) = CUShort(frmMaintenance.udMnanceHrsValue.Value * Parameter_array_SGC110_R3(320, 5))
             ' The due date is split into day, month and full four-digit year, each scaled by its
             ' own row's factor. The year times its factor must stay within 0..65535.
@@ -455,7 +455,7 @@ Partial Module M_SGC110__R3
             frmMain.FileSavingDataSet.Tables(0).Rows(330).Item(3) = CUShort(frmGovernor.udPidTrigSpd.Value * Parameter_array_SGC110_R3(330, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(331).Item(3) = CUShort(frmGovernor.udRampUpTime.Value * Parameter_array_SGC110_R3(331, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(332).Item(3) = CUShort(frmGovernor.udPIDOnTime.Value * Parameter_array_SGC110_R3(332, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(333).Item(3) = CInt(frmGovernor.cbSetSpeedSel1.SelectedIndex)
+            frmMain.FileSavingDataSet.Tables(0).Rows(333).Item(3) = frmGovernor.cbSetSpeedSel1.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(334).Item(3) = CUShort(frmGovernor.udDroop1.Value * Parameter_array_SGC110_R3(334, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(335).Item(3) = CUShort(frmGovernor.udGenSetSpeed.Value * Parameter_array_SGC110_R3(335, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(336).Item(3) = CUShort(frmGovernor.udGenPIDKp.Value * Parameter_array_SGC110_R3(336, 5))

@@ -61,8 +61,8 @@ Partial Module M_SGC421__R2
 
             ' A start time is packed as hour * 100 + minute, so 14:35 becomes 1435. The largest
             ' value, 23:59, gives 2359, well inside UShort range.
-            LastHr = (CInt(frmModule.dtpSchedulerStartTime1.Value.Hour)) * 100
-            LastMin = CInt(frmModule.dtpSchedulerStartTime1.Value.Minute)
+            LastHr = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
+            LastMin = frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing, so 2 hours 30 minutes becomes 230 and 0 hours 45
             ' minutes becomes 45.
             dur = CInt(((frmModule.udSchedDurationHrs1.Value) * 100) + frmModule.udSchedDurationMins1.Value)
@@ -87,8 +87,8 @@ Partial Module M_SGC421__R2
 
             ' LastHr, LastMin and dur are reused here. They are recomputed from the second
             ' schedule's controls before anything is stored.
-            LastHr = (CInt(frmModule.dtpSchedulerStartTime2.Value.Hour)) * 100
-            LastMin = CInt(frmModule.dtpSchedulerStartTime2.Value.Minute)
+            LastHr = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
+            LastMin = frmModule.dtpSchedulerStartTime2.Value.Minute
             dur = CInt(((frmModule.udSchedDurationHrs2.Value) * 100) + frmModule.udSchedDurationMins2.Value)
 
 
@@ -97,8 +97,8 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(30, 0) = CUShort(frmModule.chSchdLoadEn2.CheckState)
 
             'temp variable
-            LastHr = (CInt(frmModule.dpNIghtModeStartTime.Value.Hour)) * 100
-            LastMin = CInt(frmModule.dpNIghtModeStartTime.Value.Minute)
+            LastHr = frmModule.dpNIghtModeStartTime.Value.Hour * 100
+            LastMin = frmModule.dpNIghtModeStartTime.Value.Minute
             ' Night mode start uses the same hour * 100 + minute packing, so 22:00 becomes 2200.
             ' The value is kept in NightModeStartTime, which is not local to this function, as
             ' well as in row 32.
@@ -116,29 +116,29 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(34, 0) = GetIntegerFromString(DigitalInputs.cbDIASource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(35, 0) = DigitalInputs.cbDIAPolarity.SelectedIndex
             Parameter_array_SGC421_R2(36, 0) = (DigitalInputs.cbDIAAction.SelectedIndex)
-            Parameter_array_SGC421_R2(37, 0) = CInt(DigitalInputs.cbDIAActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(37, 0) = DigitalInputs.cbDIAActiv.SelectedIndex
             ' The delay is the only scaled row of each input group and uses the factor in its own
             ' row's column 5.
             Parameter_array_SGC421_R2(38, 0) = CUShort(DigitalInputs.udDIADelay.Value * Parameter_array_SGC421_R2(38, 5))
             Parameter_array_SGC421_R2(39, 0) = GetIntegerFromString(DigitalInputs.cbDIBSource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(40, 0) = DigitalInputs.cbDIBPolarity.SelectedIndex
             Parameter_array_SGC421_R2(41, 0) = DigitalInputs.cbDIBAction.SelectedIndex
-            Parameter_array_SGC421_R2(42, 0) = CInt(DigitalInputs.cbDIBActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(42, 0) = DigitalInputs.cbDIBActiv.SelectedIndex
             Parameter_array_SGC421_R2(43, 0) = CUShort(DigitalInputs.udDIBDelay.Value * Parameter_array_SGC421_R2(43, 5))
             Parameter_array_SGC421_R2(44, 0) = GetIntegerFromString(DigitalInputs.cbDICSource.SelectedItem.ToString, 47)
-            Parameter_array_SGC421_R2(45, 0) = CInt(DigitalInputs.cbDICPolarity.SelectedIndex)
-            Parameter_array_SGC421_R2(46, 0) = CInt(DigitalInputs.cbDICAction.SelectedIndex)
-            Parameter_array_SGC421_R2(47, 0) = CInt(DigitalInputs.cbDICActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(45, 0) = DigitalInputs.cbDICPolarity.SelectedIndex
+            Parameter_array_SGC421_R2(46, 0) = DigitalInputs.cbDICAction.SelectedIndex
+            Parameter_array_SGC421_R2(47, 0) = DigitalInputs.cbDICActiv.SelectedIndex
             Parameter_array_SGC421_R2(48, 0) = CUShort(DigitalInputs.udDICDelay.Value * Parameter_array_SGC421_R2(48, 5))
             Parameter_array_SGC421_R2(49, 0) = GetIntegerFromString(DigitalInputs.cbDIDSource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(50, 0) = DigitalInputs.cbDIDPolarity.SelectedIndex
             Parameter_array_SGC421_R2(51, 0) = DigitalInputs.cbDIDAction.SelectedIndex
-            Parameter_array_SGC421_R2(52, 0) = CInt(DigitalInputs.cbDIDActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(52, 0) = DigitalInputs.cbDIDActiv.SelectedIndex
             Parameter_array_SGC421_R2(53, 0) = CUShort(DigitalInputs.udDIDDelay.Value * Parameter_array_SGC421_R2(53, 5))
             Parameter_array_SGC421_R2(54, 0) = GetIntegerFromString(DigitalInputs.cbDIESource.SelectedItem.ToString, 47)
-            Parameter_array_SGC421_R2(55, 0) = CInt(DigitalInputs.cbDIEPolarity.SelectedIndex)
-            Parameter_array_SGC421_R2(56, 0) = CInt(DigitalInputs.cbDIEAction.SelectedIndex)
-            Parameter_array_SGC421_R2(57, 0) = CInt(DigitalInputs.cbDIEActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(55, 0) = DigitalInputs.cbDIEPolarity.SelectedIndex
+            Parameter_array_SGC421_R2(56, 0) = DigitalInputs.cbDIEAction.SelectedIndex
+            Parameter_array_SGC421_R2(57, 0) = DigitalInputs.cbDIEActiv.SelectedIndex
             Parameter_array_SGC421_R2(58, 0) = CUShort(DigitalInputs.udDIEDelay.Value * Parameter_array_SGC421_R2(58, 5))
             Parameter_array_SGC421_R2(59, 0) = GetIntegerFromString(DigitalInputs.cbDI2FSource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(60, 0) = DigitalInputs.cbDI2FPolarity.SelectedIndex
@@ -152,7 +152,7 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(68, 0) = CUShort(DigitalInputs.udDI2GDelay.Value * Parameter_array_SGC421_R2(68, 5))
             Parameter_array_SGC421_R2(69, 0) = GetIntegerFromString(DigitalInputs.cbDI2HSource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(70, 0) = DigitalInputs.cbDI2HPolarity.SelectedIndex
-            Parameter_array_SGC421_R2(71, 0) = CInt(DigitalInputs.cbDI2HAction.SelectedIndex)
+            Parameter_array_SGC421_R2(71, 0) = DigitalInputs.cbDI2HAction.SelectedIndex
             Parameter_array_SGC421_R2(72, 0) = DigitalInputs.cbDI2HActiv.SelectedIndex
             Parameter_array_SGC421_R2(73, 0) = CUShort(DigitalInputs.udDI2HDelay.Value * Parameter_array_SGC421_R2(73, 5))
             Parameter_array_SGC421_R2(74, 0) = GetIntegerFromString(DigitalInputs.cbDI2ISource.SelectedItem.ToString, 47)
@@ -163,21 +163,21 @@ Partial Module M_SGC421__R2
 
             ' The sensor-backed inputs keep the same five-row pattern. Their rows sit beside each
             ' sensor's curve and threshold rows, not after the plain digital inputs.
-            Parameter_array_SGC421_R2(79, 0) = CInt(InputSensorCalib.cbAnalogLOPResSource.SelectedIndex)
+            Parameter_array_SGC421_R2(79, 0) = InputSensorCalib.cbAnalogLOPResSource.SelectedIndex
             Parameter_array_SGC421_R2(80, 0) = GetIntegerFromString(InputSensorCalib.cbLOPResistiveDISource.SelectedItem.ToString, 47)
-            Parameter_array_SGC421_R2(81, 0) = CInt(InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex)
-            Parameter_array_SGC421_R2(82, 0) = CInt(InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex)
-            Parameter_array_SGC421_R2(83, 0) = CInt(InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex)
+            Parameter_array_SGC421_R2(81, 0) = InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex
+            Parameter_array_SGC421_R2(82, 0) = InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex
+            Parameter_array_SGC421_R2(83, 0) = InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex
             Parameter_array_SGC421_R2(84, 0) = CUShort(InputSensorCalib.udLOPResistiveDIDelay.Value * Parameter_array_SGC421_R2(146, 5))
-            Parameter_array_SGC421_R2(106, 0) = CInt(InputSensorCalib.cbAnalogFLSSource.SelectedIndex)
+            Parameter_array_SGC421_R2(106, 0) = InputSensorCalib.cbAnalogFLSSource.SelectedIndex
             Parameter_array_SGC421_R2(107, 0) = GetIntegerFromString(InputSensorCalib.cbDIHSource.SelectedItem.ToString, 47)
-            Parameter_array_SGC421_R2(108, 0) = CInt(InputSensorCalib.cbDIHPolarity.SelectedIndex)
-            Parameter_array_SGC421_R2(109, 0) = CInt(InputSensorCalib.cbDIHAction.SelectedIndex)
-            Parameter_array_SGC421_R2(110, 0) = CInt(InputSensorCalib.cbDIHActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(108, 0) = InputSensorCalib.cbDIHPolarity.SelectedIndex
+            Parameter_array_SGC421_R2(109, 0) = InputSensorCalib.cbDIHAction.SelectedIndex
+            Parameter_array_SGC421_R2(110, 0) = InputSensorCalib.cbDIHActiv.SelectedIndex
             Parameter_array_SGC421_R2(111, 0) = CUShort(InputSensorCalib.udDIHDelay.Value * Parameter_array_SGC421_R2(111, 5))
 
 
-            Parameter_array_SGC421_R2(85, 0) = CInt(InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex)
+            Parameter_array_SGC421_R2(85, 0) = InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex
             Parameter_array_SGC421_R2(112, 0) = CUShort(InputSensorCalib.chFlsShutdownEnable.CheckState)
             Parameter_array_SGC421_R2(113, 0) = CUShort(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_SGC421_R2(113, 5))
             Parameter_array_SGC421_R2(114, 0) = CUShort(InputSensorCalib.chFlsWarningEnable.CheckState)
@@ -185,19 +185,19 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(116, 0) = CUShort(InputSensorCalib.udFuelCap.Value * Parameter_array_SGC421_R2(116, 5))
             Parameter_array_SGC421_R2(117, 0) = CUShort(InputSensorCalib.chFuelTheftAlarm.CheckState)
             Parameter_array_SGC421_R2(118, 0) = CUShort(InputSensorCalib.udFuelTheftTh.Value * Parameter_array_SGC421_R2(118, 5))
-            Parameter_array_SGC421_R2(119, 0) = CInt(InputSensorCalib.cbFuelAction.SelectedIndex)
-            Parameter_array_SGC421_R2(120, 0) = CInt(InputSensorCalib.cbFlsReference.SelectedIndex)
+            Parameter_array_SGC421_R2(119, 0) = InputSensorCalib.cbFuelAction.SelectedIndex
+            Parameter_array_SGC421_R2(120, 0) = InputSensorCalib.cbFlsReference.SelectedIndex
 
-            Parameter_array_SGC421_R2(147, 0) = CInt(InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex)
+            Parameter_array_SGC421_R2(147, 0) = InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex
             Parameter_array_SGC421_R2(141, 0) = InputSensorCalib.cbAnalogHwtSource.SelectedIndex
             Parameter_array_SGC421_R2(142, 0) = GetIntegerFromString(InputSensorCalib.cbEngineTempDISource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(143, 0) = InputSensorCalib.cbEngineTempDIPolarity.SelectedIndex
             Parameter_array_SGC421_R2(144, 0) = (InputSensorCalib.cbEngineTempDIAction.SelectedIndex)
-            Parameter_array_SGC421_R2(145, 0) = CInt(InputSensorCalib.cbEngineTempDIActivation.SelectedIndex)
+            Parameter_array_SGC421_R2(145, 0) = InputSensorCalib.cbEngineTempDIActivation.SelectedIndex
             Parameter_array_SGC421_R2(146, 0) = CUShort(InputSensorCalib.udEngineTempDIDelay.Value * Parameter_array_SGC421_R2(84, 5))
 
 
-            Parameter_array_SGC421_R2(168, 0) = CInt(InputSensorCalib.cbS1SensorSelection.SelectedIndex)
+            Parameter_array_SGC421_R2(168, 0) = InputSensorCalib.cbS1SensorSelection.SelectedIndex
             Parameter_array_SGC421_R2(169, 0) = GetIntegerFromString(InputSensorCalib.cbDIMSource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(170, 0) = InputSensorCalib.cbDIMPolarity.SelectedIndex
             Parameter_array_SGC421_R2(171, 0) = InputSensorCalib.cbDIMAction.SelectedIndex
@@ -218,7 +218,7 @@ Partial Module M_SGC421__R2
             ' which branch runs. Any other text writes only row 179 and leaves rows 184 to 203 as
             ' they were.
             If InputSensorCalib.cbS1SensorSelection.SelectedItem = "S1 Sensor" Then
-                Parameter_array_SGC421_R2(179, 0) = CInt(InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex)
+                Parameter_array_SGC421_R2(179, 0) = InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex
                 ' Ten calibration points fill rows 184 to 203 as x, y pairs. Even offsets hold x
                 ' and the following odd offsets hold y, so point k = 3 lands in rows 190 and 191.
                 For k = 0 To 9
@@ -234,7 +234,7 @@ Partial Module M_SGC421__R2
                     Parameter_array_SGC421_R2(185 + 2 * k, 0) = CShort(Double.Parse(frmMain.CommaConvDot, System.Globalization.CultureInfo.InvariantCulture) * 10)
                 Next
             ElseIf InputSensorCalib.cbS1SensorSelection.SelectedItem = "Shelter Temperature Sensor" Then
-                Parameter_array_SGC421_R2(179, 0) = CInt(InputSensorCalib.pS1ShelterCktFaultAction.SelectedIndex)
+                Parameter_array_SGC421_R2(179, 0) = InputSensorCalib.pS1ShelterCktFaultAction.SelectedIndex
                 For k = 0 To 9
                     Parameter_array_SGC421_R2(184 + 2 * k, 0) = CUShort(Integer.Parse(InputSensorCalib.tbS1x(k).Text))
                     ' Temperatures are stored as the entered value plus 273, so 25 becomes 298 and
@@ -242,11 +242,11 @@ Partial Module M_SGC421__R2
                     Parameter_array_SGC421_R2(185 + 2 * k, 0) = CShort(Double.Parse(InputSensorCalib.tbS1y(k).Text) + 273) 'convert read value to Kelvin scale
                 Next
             Else
-                Parameter_array_SGC421_R2(179, 0) = CInt(InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex)
+                Parameter_array_SGC421_R2(179, 0) = InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex
             End If
 
             ' for S2 sensor
-            Parameter_array_SGC421_R2(204, 0) = CInt(InputSensorCalib.cbS2SensorSelection.SelectedIndex)
+            Parameter_array_SGC421_R2(204, 0) = InputSensorCalib.cbS2SensorSelection.SelectedIndex
             Parameter_array_SGC421_R2(205, 0) = GetIntegerFromString(InputSensorCalib.cbDINSource.SelectedItem.ToString, 47)
             Parameter_array_SGC421_R2(206, 0) = InputSensorCalib.cbDINPolarity.SelectedIndex
             Parameter_array_SGC421_R2(207, 0) = InputSensorCalib.cbDINAction.SelectedIndex
@@ -409,7 +409,7 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(340, 0) = CUShort(frmGenerator.udLoadVolt.Value * Parameter_array_SGC421_R2(340, 5))
             Parameter_array_SGC421_R2(341, 0) = CUShort(frmGenerator.udLoadFreq.Value * Parameter_array_SGC421_R2(341, 5))
             Parameter_array_SGC421_R2(342, 0) = CUShort(frmGenerator.chAltPhRevDetection.CheckState)
-            Parameter_array_SGC421_R2(343, 0) = CInt(frmGenerator.cbDGPhaseRotAct.SelectedIndex)
+            Parameter_array_SGC421_R2(343, 0) = frmGenerator.cbDGPhaseRotAct.SelectedIndex
             Parameter_array_SGC421_R2(344, 0) = CUShort(frmGenerator.cbLMAutoLoadTfr.CheckState)
             Parameter_array_SGC421_R2(345, 0) = CUShort(frmGenerator.chAltWaveDetection.CheckState)
             Parameter_array_SGC421_R2(346, 0) = CUShort(frmGenerator.chUVShut.CheckState)
@@ -507,7 +507,7 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(428, 0) = CUShort(frmEngine.udPHTime.Value * Parameter_array_SGC421_R2(428, 5))
             Parameter_array_SGC421_R2(429, 0) = CUShort(frmEngine.chPHTempEn.CheckState)
             Parameter_array_SGC421_R2(430, 0) = CUShort(frmEngine.udPHTemp.Value * Parameter_array_SGC421_R2(430, 5))
-            Parameter_array_SGC421_R2(431, 0) = CInt(frmEngine.cbEngType.SelectedIndex)
+            Parameter_array_SGC421_R2(431, 0) = frmEngine.cbEngType.SelectedIndex
             Parameter_array_SGC421_R2(432, 0) = CUShort(frmEngine.udEngSourceAddress.Value * Parameter_array_SGC421_R2(432, 5))
             Parameter_array_SGC421_R2(433, 0) = CUShort(frmEngine.udEngTargetSpeed.Value * Parameter_array_SGC421_R2(433, 5))
             Parameter_array_SGC421_R2(434, 0) = CUShort(frmEngine.chEngOilPressFrmECU.CheckState)
@@ -522,11 +522,11 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(442, 0) = frmEngine.cbEngCommAct.SelectedIndex
             Parameter_array_SGC421_R2(443, 0) = frmEngine.cbEngCommActiv.SelectedIndex
             Parameter_array_SGC421_R2(444, 0) = CUShort(frmEngine.udEngCommActivDelay.Value * Parameter_array_SGC421_R2(444, 5))
-            Parameter_array_SGC421_R2(445, 0) = CInt(frmEngine.cbEngAmberAction.SelectedIndex)
-            Parameter_array_SGC421_R2(446, 0) = CInt(frmEngine.cbEngAmberActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(445, 0) = frmEngine.cbEngAmberAction.SelectedIndex
+            Parameter_array_SGC421_R2(446, 0) = frmEngine.cbEngAmberActiv.SelectedIndex
             Parameter_array_SGC421_R2(447, 0) = CUShort(frmEngine.udEngAmberActivDelay.Value * Parameter_array_SGC421_R2(447, 5))
             Parameter_array_SGC421_R2(448, 0) = frmEngine.cbEngRedAction.SelectedIndex
-            Parameter_array_SGC421_R2(449, 0) = CInt(frmEngine.cbEngRedActiv.SelectedIndex)
+            Parameter_array_SGC421_R2(449, 0) = frmEngine.cbEngRedActiv.SelectedIndex
             Parameter_array_SGC421_R2(450, 0) = CUShort(frmEngine.udEngRedActivDelay.Value * Parameter_array_SGC421_R2(450, 5))
             Parameter_array_SGC421_R2(451, 0) = frmEngine.cbEngMalfunAction.SelectedIndex
             Parameter_array_SGC421_R2(452, 0) = frmEngine.cbEngMalfunActiv.SelectedIndex
@@ -543,7 +543,7 @@ Partial Module M_SGC421__R2
             Parameter_array_SGC421_R2(463, 0) = CUShort(frmEngine.chEngHighLvlWar.CheckState)
             Parameter_array_SGC421_R2(464, 0) = CUShort(frmEngine.udEngHighLvlWarThresh.Value * Parameter_array_SGC421_R2(464, 5))
 
-            Parameter_array_SGC421_R2(465, 0) = CInt(frmMaintenance.cbMnanceAction.SelectedIndex) 'Maintainence action
+            Parameter_array_SGC421_R2(465, 0) = frmMaintenance.cbMnanceAction.SelectedIndex 'Maintainence action
             Parameter_array_SGC421_R2(466, 0) = CUShort(frmMaintenance.udMnanceHrsValue.Value * Parameter_array_SGC421_R2(466, 5)) 'Maintainence Hours value
 
             'Service due date

@@ -57,7 +57,7 @@ Partial Module M_SGC421__R2
             '(1,3)..(4,3) 4 digital value general
             'write the Data of DB tab in defined 4 
             frmMain.FileSavingDataSet.Tables(0).Rows(0).Item(3) = 
-                CType(frmModule.cbPowerOnMode.SelectedIndex, Integer)
+                frmModule.cbPowerOnMode.SelectedIndex
             ' A CheckState converts to its enum value, so checkbox rows hold 0 when unchecked, 1
             ' when checked and 2 when indeterminate. Every CheckState row in this function follows
             ' this rule.
@@ -74,7 +74,7 @@ Partial Module M_SGC421__R2
             'GUI (5,3).....(7,3) 3 value _ Languages
             'write the Data of GUI tab
             frmMain.FileSavingDataSet.Tables(0).Rows(5).Item(3) = 
-                CType(frmModule.cbLanguage.SelectedIndex, Integer)
+                frmModule.cbLanguage.SelectedIndex
             ' Contrast is stored signed. A fractional value is rounded to the nearest whole
             ' number, with halves going to the even neighbour.
             frmMain.FileSavingDataSet.Tables(0).Rows(6).Item(3) = 
@@ -85,15 +85,15 @@ Partial Module M_SGC421__R2
             'Comm (8,3)..(11,3) 4 value _ commmunication
             'write the comm tab
             frmMain.FileSavingDataSet.Tables(0).Rows(8).Item(3) = 
-                CType(frmModule.cbCommMode.SelectedIndex, Integer)
+                frmModule.cbCommMode.SelectedIndex
             ' Val reads the leading number from the text and never throws. Text that does not
             ' start with a number stores 0. The row receives a Double, not an integer.
             frmMain.FileSavingDataSet.Tables(0).Rows(9).Item(3) = 
                 Val(frmModule.udMBSlave.Text)
             frmMain.FileSavingDataSet.Tables(0).Rows(10).Item(3) = 
-                CType(frmModule.cbMBBaudrate.SelectedIndex, Integer)
+                frmModule.cbMBBaudrate.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(11).Item(3) = 
-                CType(frmModule.cbParityBit.SelectedIndex, Integer)
+                frmModule.cbParityBit.SelectedIndex
 
             'genset functions (12,3)...(24,3) _ generator
             frmMain.FileSavingDataSet.Tables(0).Rows(12).Item(3) = 
@@ -123,7 +123,7 @@ Partial Module M_SGC421__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) = 
                 ToUInt16(frmModule.cbSchedEnable1.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = 
-                CType(frmModule.cbShedOccur1.SelectedIndex, Integer)
+                frmModule.cbShedOccur1.SelectedIndex
 
             ' The day row depends on the occurrence just written to row 20, so row 20 must be
             ' filled before this test. The value is read back from the dataset, not from the combo
@@ -140,7 +140,7 @@ Partial Module M_SGC421__R2
             1 Then
 
                 frmMain.FileSavingDataSet.Tables(0).Rows(NumberOfAuxiliaryStings).Item(3) = 
-                     CType(frmModule.cbSchedulerWeekDay1.SelectedIndex, Integer)
+                     frmModule.cbSchedulerWeekDay1.SelectedIndex
             Else
 
                 frmMain.FileSavingDataSet.Tables(0).Rows(NumberOfAuxiliaryStings).Item(3) = 
@@ -169,7 +169,7 @@ Partial Module M_SGC421__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3) = 
                 ToUInt16(frmModule.cbSchedEnable2.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(26).Item(3) = 
-                CType(frmModule.cbShedOccur2.SelectedIndex, Integer)
+                frmModule.cbShedOccur2.SelectedIndex
 
             ' This follows the same rule as schedule 1. Row 26 is read back: 0 writes day 0 to row
             ' 27, 1 writes the weekday index, and anything else, including an empty selection,
@@ -185,7 +185,7 @@ Partial Module M_SGC421__R2
             1 Then
 
                 frmMain.FileSavingDataSet.Tables(0).Rows(27).Item(3) = 
-                    CType(frmModule.cbSchedulerWeekDay2.SelectedIndex, Integer)
+                    frmModule.cbSchedulerWeekDay2.SelectedIndex
             Else
 
                 frmMain.FileSavingDataSet.Tables(0).Rows(27).Item(3) = 
@@ -234,13 +234,13 @@ Partial Module M_SGC421__R2
             ' Rows 34 to 38 follow the order of the controls: Source, Polarity, Action, Activ,
             ' Delay. Each group below repeats this five-row pattern up to row 78.
             frmMain.FileSavingDataSet.Tables(0).Rows(35).Item(3) = 
-                CType(DigitalInputs.cbDIAPolarity.SelectedIndex, Integer)
+                DigitalInputs.cbDIAPolarity.SelectedIndex
             ' SelectedIndex is -1 when nothing is chosen. CType keeps that value, so -1 is stored
             ' and no error is raised.
             frmMain.FileSavingDataSet.Tables(0).Rows(36).Item(3) = 
-                CType(DigitalInputs.cbDIAAction.SelectedIndex, Integer)
+                DigitalInputs.cbDIAAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(37).Item(3) = 
-                CType(DigitalInputs.cbDIAActiv.SelectedIndex, Integer)
+                DigitalInputs.cbDIAActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(38).Item(3) = 
                 ToUInt16(DigitalInputs.udDIADelay.Value *
                     Parameter_array_SGC421_R2(31, 5))
@@ -249,11 +249,11 @@ Partial Module M_SGC421__R2
                 GetIntegerFromString(DigitalInputs.cbDIBSource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(40).Item(3) = 
-                CType(DigitalInputs.cbDIBPolarity.SelectedIndex, Integer)
+                DigitalInputs.cbDIBPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(41).Item(3) = 
-                CType(DigitalInputs.cbDIBAction.SelectedIndex, Integer)
+                DigitalInputs.cbDIBAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(42).Item(3) = 
-                CType(DigitalInputs.cbDIBActiv.SelectedIndex, Integer)
+                DigitalInputs.cbDIBActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(43).Item(3) = 
                 ToUInt16(DigitalInputs.udDIBDelay.Value *
                     Parameter_array_SGC421_R2(36, 5))
@@ -263,11 +263,11 @@ Partial Module M_SGC421__R2
                 GetIntegerFromString(DigitalInputs.cbDICSource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(45).Item(3) = 
-                CType(DigitalInputs.cbDICPolarity.SelectedIndex, Integer)
+                DigitalInputs.cbDICPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(46).Item(3) = 
-                CType(DigitalInputs.cbDICAction.SelectedIndex, Integer)
+                DigitalInputs.cbDICAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(47).Item(3) = 
-                CType(DigitalInputs.cbDICActiv.SelectedIndex, Integer)
+                DigitalInputs.cbDICActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(48).Item(3) = 
                 ToUInt16(DigitalInputs.udDICDelay.Value *
                     Parameter_array_SGC421_R2(41, 5))
@@ -277,11 +277,11 @@ Partial Module M_SGC421__R2
                 GetIntegerFromString(DigitalInputs.cbDIDSource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(50).Item(3) = 
-                CType(DigitalInputs.cbDIDPolarity.SelectedIndex, Integer)
+                DigitalInputs.cbDIDPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(51).Item(3) = 
-                CType(DigitalInputs.cbDIDAction.SelectedIndex, Integer)
+                DigitalInputs.cbDIDAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(52).Item(3) = 
-                CType(DigitalInputs.cbDIDActiv.SelectedIndex, Integer)
+                DigitalInputs.cbDIDActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(53).Item(3) = 
                 ToUInt16(DigitalInputs.udDIDDelay.Value *
                     Parameter_array_SGC421_R2(46, 5))
@@ -291,11 +291,11 @@ Partial Module M_SGC421__R2
                 GetIntegerFromString(DigitalInputs.cbDIESource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(55).Item(3) = 
-                CType(DigitalInputs.cbDIEPolarity.SelectedIndex, Integer)
+                DigitalInputs.cbDIEPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(56).Item(3) = 
-                CType(DigitalInputs.cbDIEAction.SelectedIndex, Integer)
+                DigitalInputs.cbDIEAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(57).Item(3) = 
-                CType(DigitalInputs.cbDIEActiv.SelectedIndex, Integer)
+                DigitalInputs.cbDIEActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(58).Item(3) = 
                 ToUInt16(DigitalInputs.udDIEDelay.Value *
                     Parameter_array_SGC421_R2(51, 5))
@@ -359,7 +359,7 @@ Partial Module M_SGC421__R2
                     Parameter_array_SGC421_R2(78, 5))
             'Aux _ Inputs_LOP (Lube Oil Pressure Sendor) Digital Input (79,3)...(85,3) 
             frmMain.FileSavingDataSet.Tables(0).Rows(79).Item(3) = 
-                CType(InputSensorCalib.cbAnalogLOPResSource.SelectedIndex, Integer)
+                InputSensorCalib.cbAnalogLOPResSource.SelectedIndex
             ' SelectedItem.ToString needs an item to be chosen. An empty combo box throws
             ' NullReferenceException here and the whole copy returns False. This applies to every
             ' source, polarity and selection passed through GetIntegerFromString in this function.
@@ -367,32 +367,32 @@ Partial Module M_SGC421__R2
                 GetIntegerFromString(InputSensorCalib.cbLOPResistiveDISource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(81).Item(3) = 
-                CType(InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex, Integer)
+                InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(82).Item(3) = 
-                CType(InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex, Integer)
+                InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(83).Item(3) = 
-                CType(InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex, Integer)
+                InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(84).Item(3) = 
                 ToUInt16(InputSensorCalib.udLOPResistiveDIDelay.Value *
                     Parameter_array_SGC421_R2(84, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(85).Item(3) = 
-                CType(InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex, Integer)
+                InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex
 
             
             'Aux _ Inputs_FLS (Fuel Level Sendor) Digital Input (106,3)...(120,3) 
             frmMain.FileSavingDataSet.Tables(0).Rows(106).Item(3) = 
-                CType(InputSensorCalib.cbAnalogFLSSource.SelectedIndex, Integer)
+                InputSensorCalib.cbAnalogFLSSource.SelectedIndex
             ' Rows 106 to 120 hold the FLS selection, its digital input group, thresholds,
             ' capacity and theft settings. The FLS curve is written later in the shared loop.
             frmMain.FileSavingDataSet.Tables(0).Rows(107).Item(3) = 
                 GetIntegerFromString(InputSensorCalib.cbDIHSource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(108).Item(3) = 
-                CType(InputSensorCalib.cbDIHPolarity.SelectedIndex, Integer)
+                InputSensorCalib.cbDIHPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(109).Item(3) = 
-                CType(InputSensorCalib.cbDIHAction.SelectedIndex, Integer)
+                InputSensorCalib.cbDIHAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(110).Item(3) = 
-                CType(InputSensorCalib.cbDIHActiv.SelectedIndex, Integer)
+                InputSensorCalib.cbDIHActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(111).Item(3) = 
                 ToUInt16(InputSensorCalib.udDIHDelay.Value *
                     Parameter_array_SGC421_R2(111, 5))
@@ -415,54 +415,54 @@ Partial Module M_SGC421__R2
                 ToUInt16(InputSensorCalib.udFuelTheftTh.Value *
                     Parameter_array_SGC421_R2(118, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(119).Item(3) = 
-                CType(InputSensorCalib.cbFuelAction.SelectedIndex, Integer)
+                InputSensorCalib.cbFuelAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(120).Item(3) = 
-                CType(InputSensorCalib.cbFlsReference.SelectedIndex, Integer)
+                InputSensorCalib.cbFlsReference.SelectedIndex
 
             
             'Aux _ Inputs_ HWT (High Water Temperature) Digital Input (141,3)...(147,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(141).Item(3) = 
-                CType(InputSensorCalib.cbAnalogHwtSource.SelectedIndex, Integer)
+                InputSensorCalib.cbAnalogHwtSource.SelectedIndex
             ' Rows 141 to 147 follow the same layout as rows 79 to 85: selection, source,
             ' polarity, action, activation, delay, then circuit fault action.
             frmMain.FileSavingDataSet.Tables(0).Rows(142).Item(3) = 
                 GetIntegerFromString(InputSensorCalib.cbEngineTempDISource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(143).Item(3) = 
-                CType(InputSensorCalib.cbEngineTempDIPolarity.SelectedIndex, Integer)
+                InputSensorCalib.cbEngineTempDIPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(144).Item(3) = 
-                CType(InputSensorCalib.cbEngineTempDIAction.SelectedIndex, Integer)
+                InputSensorCalib.cbEngineTempDIAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(145).Item(3) = 
-                CType(InputSensorCalib.cbEngineTempDIActivation.SelectedIndex, Integer)
+                InputSensorCalib.cbEngineTempDIActivation.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(146).Item(3) = 
                 ToUInt16(InputSensorCalib.udEngineTempDIDelay.Value *
                     Parameter_array_SGC421_R2(146, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(147).Item(3) = 
-                CType(InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex, Integer)
+                InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex
 
 
             'Aux _ Inputs_ S1 Sensor Input (Configurable analog input as resistive, temperature, voltage, mA, or digital input) 
             '(168,3)...(183,3)        (184,3)...(203,3)
             'Sensor Selection
             frmMain.FileSavingDataSet.Tables(0).Rows(168).Item(3) = 
-                CType(InputSensorCalib.cbS1SensorSelection.SelectedIndex, Integer)
+                InputSensorCalib.cbS1SensorSelection.SelectedIndex
             'S1 Sensor - Aux _ Inputs_ S1 Sensor(169,3)...(183,3), (184,3)...(203,3)
             'Shelter Temperature Sensor - Aux _ Inputs_ S1 Sensor(169,3)...(183,3), (184,3)...(203,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(169).Item(3) = 
                 GetIntegerFromString(InputSensorCalib.cbDIMSource.SelectedItem.ToString, 
                     47)
             frmMain.FileSavingDataSet.Tables(0).Rows(170).Item(3) = 
-                CType(InputSensorCalib.cbDIMPolarity.SelectedIndex, Integer)
+                InputSensorCalib.cbDIMPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(171).Item(3) = 
-                CType(InputSensorCalib.cbDIMAction.SelectedIndex, Integer)
+                InputSensorCalib.cbDIMAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(172).Item(3) = 
-                CType(InputSensorCalib.cbDIMActiv.SelectedIndex, Integer)
+                InputSensorCalib.cbDIMActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(173).Item(3) = 
                 ToUInt16(InputSensorCalib.udDIMDelay.Value *
                     Parameter_array_SGC421_R2(173, 5))
             'S1 Sensor - Aux _ Inputs_ S1 Sensor(174,3)...(183,3), (184,3)...(203,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(174).Item(3) = 
-                CType(InputSensorCalib.cbS1AuxThresholdType.SelectedIndex, Integer)
+                InputSensorCalib.cbS1AuxThresholdType.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(175).Item(3) = 
                 ToUInt16(InputSensorCalib.chS1AuxShutdownEnable.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(176).Item(3) = 
@@ -497,7 +497,7 @@ Partial Module M_SGC421__R2
                 ' selection. SelectedItem is compared as text. With nothing selected it matches
                 ' neither name, so the Else branch runs.
                 frmMain.FileSavingDataSet.Tables(0).Rows(179).Item(3) = 
-                    CType(InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex, Integer)
+                    InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex
 
                 ' Curve points are interleaved. Point i puts x in row 184 + 2i and y in row 185 +
                 ' 2i, so the ten points fill rows 184 to 203, with point 9 in rows 202 and 203. x
@@ -520,7 +520,7 @@ Partial Module M_SGC421__R2
             ElseIf InputSensorCalib.cbS1SensorSelection.SelectedItem = "Shelter Temperature Sensor" Then
 
                 frmMain.FileSavingDataSet.Tables(0).Rows(179).Item(3) = 
-                    CType(InputSensorCalib.pS1ShelterCktFaultAction.SelectedIndex, Integer)
+                    InputSensorCalib.pS1ShelterCktFaultAction.SelectedIndex
 
                 For i As Integer = 0 To 9
 
@@ -537,27 +537,27 @@ Partial Module M_SGC421__R2
                 ' Any other selection writes only row 179. Rows 184 to 203 keep whatever they held
                 ' before.
                 frmMain.FileSavingDataSet.Tables(0).Rows(179).Item(3) = 
-                    CType(InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex, Integer)
+                    InputSensorCalib.cbS1AuxCircuitFaultAction.SelectedIndex
             End If
             'Aux _ Inputs_ S2 Sensor(204,3)...(215,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(204).Item(3) = 
-                CType(InputSensorCalib.cbS2SensorSelection.SelectedIndex, Integer)
+                InputSensorCalib.cbS2SensorSelection.SelectedIndex
             '(205,3)...(209,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(205).Item(3) = 
                 GetIntegerFromString(InputSensorCalib.cbDINSource.SelectedItem.ToString, 
                      47)
             frmMain.FileSavingDataSet.Tables(0).Rows(206).Item(3) = 
-                CType(InputSensorCalib.cbDINPolarity.SelectedIndex, Integer)
+                InputSensorCalib.cbDINPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(207).Item(3) = 
-                CType(InputSensorCalib.cbDINAction.SelectedIndex, Integer)
+                InputSensorCalib.cbDINAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(208).Item(3) = 
-                CType(InputSensorCalib.cbDINActiv.SelectedIndex, Integer)
+                InputSensorCalib.cbDINActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(209).Item(3) = 
                 ToUInt16(InputSensorCalib.udDINDelay.Value *
                     Parameter_array_SGC421_R2(209, 5))
             '(210,3)...(215,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(210).Item(3) = 
-                CType(InputSensorCalib.cbS2ThresholdType.SelectedIndex, Integer)
+                InputSensorCalib.cbS2ThresholdType.SelectedIndex
             ' Rows 204 to 215 are written for every S2 selection. The S2 curve is written later in
             ' the shared loop, not here.
             frmMain.FileSavingDataSet.Tables(0).Rows(211).Item(3) = 
@@ -571,7 +571,7 @@ Partial Module M_SGC421__R2
                 ToUInt16(InputSensorCalib.udS2WarningThreshold.Value *
                     Parameter_array_SGC421_R2(214, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(215).Item(3) = 
-                CType(InputSensorCalib.cbS2CircuitFaultAction.SelectedIndex, Integer)
+                InputSensorCalib.cbS2CircuitFaultAction.SelectedIndex
 
             
             'Aux _ Inputs_ LOP(Lube Oil Pressure ) (Current Input) (236,3)...(267,3)
@@ -579,23 +579,23 @@ Partial Module M_SGC421__R2
             'Aux _ Inputs_ S3 Sensor(236,3)...(247,3),(248,3)...(267,3)
             'LOP Parameters
             frmMain.FileSavingDataSet.Tables(0).Rows(236).Item(3) = 
-                CType(InputSensorCalib.cbLOPCurrSelectn.SelectedIndex, Integer)
+                InputSensorCalib.cbLOPCurrSelectn.SelectedIndex
             'Dig Input
             frmMain.FileSavingDataSet.Tables(0).Rows(237).Item(3) = 
                 GetIntegerFromString(InputSensorCalib.cbDIOSource.SelectedItem.ToString, 
                      47)
             frmMain.FileSavingDataSet.Tables(0).Rows(238).Item(3) = 
-                CType(InputSensorCalib.cbDIOPolarity.SelectedIndex, Integer)
+                InputSensorCalib.cbDIOPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(239).Item(3) = 
-                CType(InputSensorCalib.cbDIOAction.SelectedIndex, Integer)
+                InputSensorCalib.cbDIOAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(240).Item(3) = 
-                CType(InputSensorCalib.cbDIOActivation.SelectedIndex, Integer)
+                InputSensorCalib.cbDIOActivation.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(241).Item(3) = 
                 ToUInt16(InputSensorCalib.udDIODelay.Value *
                     Parameter_array_SGC421_R2(241, 5))
             '(242,3)...(247,3),(248,3)...(267,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(242).Item(3) = 
-                CType(InputSensorCalib.cbS3ThresholdType.SelectedIndex, Integer)
+                InputSensorCalib.cbS3ThresholdType.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(243).Item(3) = 
                 ToUInt16(InputSensorCalib.chLOPCurShtEn.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(244).Item(3) = 
@@ -607,7 +607,7 @@ Partial Module M_SGC421__R2
                 ToUInt16(InputSensorCalib.udLOPCurWarnThresh.Value *
                     Parameter_array_SGC421_R2(246, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(247).Item(3) = 
-                CType(InputSensorCalib.cbS3CircuitFaultAction.SelectedIndex, Integer)
+                InputSensorCalib.cbS3CircuitFaultAction.SelectedIndex
             'Aux _ Inputs_ S3 Sensor(248,3)...(267,3)
             If (InputSensorCalib.cbLOPCurrSelectn.SelectedItem = "S3 Sensor" Or _
                      InputSensorCalib.cbLOPCurrSelectn.SelectedItem = "4-20mA Sensor" Or _
@@ -643,23 +643,23 @@ Partial Module M_SGC421__R2
             End If
             'Aux _ Inputs_ S4 Sensor(268,3)...(279,3),(280,3)...(299,3)
             frmMain.FileSavingDataSet.Tables(0).Rows(268).Item(3) = 
-                CType(InputSensorCalib.cbS4SensorSelection.SelectedIndex, Integer)
+                InputSensorCalib.cbS4SensorSelection.SelectedIndex
 
             frmMain.FileSavingDataSet.Tables(0).Rows(269).Item(3) = 
                 GetIntegerFromString(InputSensorCalib.cbS4DigitalInputSource.SelectedItem.ToString, 
                      47)
             frmMain.FileSavingDataSet.Tables(0).Rows(270).Item(3) = 
-                CType(InputSensorCalib.cbS4DigitalInputPolarity.SelectedIndex, Integer)
+                InputSensorCalib.cbS4DigitalInputPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(271).Item(3) = 
-                CType(InputSensorCalib.cbS4DigitalInputAction.SelectedIndex, Integer)
+                InputSensorCalib.cbS4DigitalInputAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(272).Item(3) = 
-                CType(InputSensorCalib.cbS4DigitalInputActivation.SelectedIndex, Integer)
+                InputSensorCalib.cbS4DigitalInputActivation.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(273).Item(3) = 
                 ToUInt16(InputSensorCalib.udS4DigitalInputDelay.Value *
                     Parameter_array_SGC421_R2(241, 5))
 
             frmMain.FileSavingDataSet.Tables(0).Rows(274).Item(3) = 
-                CType(InputSensorCalib.cbS4ThresholdType.SelectedIndex, Integer)
+                InputSensorCalib.cbS4ThresholdType.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(275).Item(3) = 
                 ToUInt16(InputSensorCalib.chS4ShutdownEnable.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(276).Item(3) = 
@@ -671,7 +671,7 @@ Partial Module M_SGC421__R2
                 ToUInt16(InputSensorCalib.udS4WarningThreshold.Value *
                     Parameter_array_SGC421_R2(278, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(279).Item(3) = 
-                CType(InputSensorCalib.cbS4CircuitFaultAction.SelectedIndex, Integer)
+                InputSensorCalib.cbS4CircuitFaultAction.SelectedIndex
             If (InputSensorCalib.cbS4SensorSelection.SelectedItem = "S4 Sensor" Or _
                  InputSensorCalib.cbS4SensorSelection.SelectedItem = "4-20mA Sensor") Then
 
@@ -883,7 +883,7 @@ Partial Module M_SGC421__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(342).Item(3) = 
                 ToUInt16(frmGenerator.chAltPhRevDetection.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(343).Item(3) = 
-                CType(frmGenerator.cbDGPhaseRotAct.SelectedIndex, Integer)
+                frmGenerator.cbDGPhaseRotAct.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(344).Item(3) = 
                 ToUInt16(frmGenerator.cbLMAutoLoadTfr.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(345).Item(3) = 
@@ -923,13 +923,13 @@ Partial Module M_SGC421__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(362).Item(3) = 
                 ToUInt16(frmGenerator.udCTPri.Value * Parameter_array_SGC421_R2(362, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(363).Item(3) = 
-                CType(frmGenerator.cbOCAction.SelectedIndex, Integer)
+                frmGenerator.cbOCAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(364).Item(3) = 
                 ToUInt16(frmGenerator.udOCTh.Value * Parameter_array_SGC421_R2(364, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(365).Item(3) = 
                 ToUInt16(frmGenerator.udOCDelay.Value * Parameter_array_SGC421_R2(365, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(366).Item(3) = 
-                CType(frmGenerator.cbCTLocation.SelectedIndex, Integer)
+                frmGenerator.cbCTLocation.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(367).Item(3) = 
                 ToUInt16(frmGenerator.cbFanEarthCurrentMonitoring.SelectedIndex)
             frmMain.FileSavingDataSet.Tables(0).Rows(368).Item(3) = 
@@ -949,13 +949,13 @@ Partial Module M_SGC421__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(374).Item(3) = 
                 ToUInt16(frmGenerator.udGenRate.Value * Parameter_array_SGC421_R2(374, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(375).Item(3) = 
-                CType(frmGenerator.cbOLAction.SelectedIndex, Integer)
+                frmGenerator.cbOLAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(376).Item(3) = 
                 ToUInt16(frmGenerator.udLoadMonTh.Value * Parameter_array_SGC421_R2(376, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(377).Item(3) = 
                 ToUInt16(frmGenerator.udOLDelay.Value * Parameter_array_SGC421_R2(377, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(378).Item(3) = 
-                CType(frmGenerator.cbLoadUnbalAction1.SelectedIndex, Integer)
+                frmGenerator.cbLoadUnbalAction1.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(379).Item(3) = 
                 ToUInt16(frmGenerator.udLoadUnbalTh1.Value * Parameter_array_SGC421_R2(379, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(380).Item(3) = 
@@ -969,11 +969,11 @@ Partial Module M_SGC421__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(383).Item(3) = 
                 ToUInt16(frmMains.chMainsMonEn.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(384).Item(3) = 
-                CType(frmMains.cbMainsSys11.SelectedIndex, Integer)
+                frmMains.cbMainsSys11.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(385).Item(3) = 
                  ToUInt16(frmMains.cbMainsPhRevDetection.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(386).Item(3) = 
-                CType(frmMains.cbMainsPhaseRotAct.SelectedIndex, Integer)
+                frmMains.cbMainsPhaseRotAct.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(387).Item(3) = 
                 ToUInt16(frmMains.chMainsPartialHealthyDetect.CheckState)
 
@@ -1028,7 +1028,7 @@ Partial Module M_SGC421__R2
             frmMain.FileSavingDataSet.Tables(0).Rows(410).Item(3) = 
                 ToUInt16(frmEngine.udChrgAltVoltThresh.Value * Parameter_array_SGC421_R2(410, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(411).Item(3) = 
-                CType(frmEngine.cbEngineSpeed.SelectedIndex, Integer)
+                frmEngine.cbEngineSpeed.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(412).Item(3) = 
                 ToUInt16(frmEngine.udTeeth.Value * Parameter_array_SGC421_R2(412, 5))
 
@@ -1048,19 +1048,19 @@ Partial Module M_SGC421__R2
 
 
             frmMain.FileSavingDataSet.Tables(0).Rows(419).Item(3) = 
-                CType(frmEngine.cbLowBatAction.SelectedIndex, Integer)
+                frmEngine.cbLowBatAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(420).Item(3) = 
                 ToUInt16(frmEngine.udLowBatTh.Value * Parameter_array_SGC421_R2(420, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(421).Item(3) = 
                 ToUInt16(frmEngine.udLowBatDelay.Value * Parameter_array_SGC421_R2(421, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(422).Item(3) = 
-                CType(frmEngine.cbHighBatAction.SelectedIndex, Integer)
+                frmEngine.cbHighBatAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(423).Item(3) = 
                 ToUInt16(frmEngine.udHighBatTh.Value * Parameter_array_SGC421_R2(423, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(424).Item(3) = 
                 ToUInt16(frmEngine.udHighBatDelay.Value * Parameter_array_SGC421_R2(424, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(425).Item(3) = 
-                CType(frmEngine.cbCAAction.SelectedIndex, Integer)
+                frmEngine.cbCAAction.SelectedIndex
 
             frmMain.FileSavingDataSet.Tables(0).Rows(426).Item(3) = 
                 ToUInt16(frmEngine.udCAFailTh.Value * Parameter_array_SGC421_R2(426, 5))
@@ -1075,7 +1075,7 @@ Partial Module M_SGC421__R2
 
             '(431,3)...(433,3) 3 value Engine Type 
             frmMain.FileSavingDataSet.Tables(0).Rows(431).Item(3) = 
-                CType(frmEngine.cbEngType.SelectedIndex, Integer)
+                frmEngine.cbEngType.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(432).Item(3) = 
                 ToUInt16(frmEngine.udEngSourceAddress.Value * Parameter_array_SGC421_R2(432, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(433).Item(3) = 
@@ -1100,39 +1100,39 @@ Partial Module M_SGC421__R2
                 ToUInt16(frmEngine.chEngStopCmdToECU.CheckState)
 
             frmMain.FileSavingDataSet.Tables(0).Rows(442).Item(3) = 
-                CType(frmEngine.cbEngCommAct.SelectedIndex, Integer)
+                frmEngine.cbEngCommAct.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(443).Item(3) = 
-                CType(frmEngine.cbEngCommActiv.SelectedIndex, Integer)
+                frmEngine.cbEngCommActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(444).Item(3) = 
                 ToUInt16(frmEngine.udEngCommActivDelay.Value * Parameter_array_SGC421_R2(444, 5))
 
             '(445,3)...(453,3) 9 value Engine J1939_1
             frmMain.FileSavingDataSet.Tables(0).Rows(445).Item(3) = 
-                CType(frmEngine.cbEngAmberAction.SelectedIndex, Integer)
+                frmEngine.cbEngAmberAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(446).Item(3) = 
-                CType(frmEngine.cbEngAmberActiv.SelectedIndex, Integer)
+                frmEngine.cbEngAmberActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(447).Item(3) = 
                 ToUInt16(frmEngine.udEngAmberActivDelay.Value * Parameter_array_SGC421_R2(447, 5))
 
             frmMain.FileSavingDataSet.Tables(0).Rows(448).Item(3) = 
-                CType(frmEngine.cbEngRedAction.SelectedIndex, Integer)
+                frmEngine.cbEngRedAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(449).Item(3) = 
-                CType(frmEngine.cbEngRedActiv.SelectedIndex, Integer)
+                frmEngine.cbEngRedActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(450).Item(3) = 
                 ToUInt16(frmEngine.udEngRedActivDelay.Value * Parameter_array_SGC421_R2(450, 5))
 
             frmMain.FileSavingDataSet.Tables(0).Rows(451).Item(3) = 
-                CType(frmEngine.cbEngMalfunAction.SelectedIndex, Integer)
+                frmEngine.cbEngMalfunAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(452).Item(3) = 
-                CType(frmEngine.cbEngMalfunActiv.SelectedIndex, Integer)
+                frmEngine.cbEngMalfunActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(453).Item(3) = 
                 ToUInt16(frmEngine.udEngMalfunActivDelay.Value * Parameter_array_SGC421_R2(453, 5))
 
             '(454,3)...(464,3) 11 value Engine J1939_2
             frmMain.FileSavingDataSet.Tables(0).Rows(454).Item(3) = 
-                CType(frmEngine.cbEngProAction.SelectedIndex, Integer)
+                frmEngine.cbEngProAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(455).Item(3) = 
-                CType(frmEngine.cbEngProActiv.SelectedIndex, Integer)
+                frmEngine.cbEngProActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(456).Item(3) = 
                 ToUInt16(frmEngine.udEngProActivDelay.Value * Parameter_array_SGC421_R2(456, 5))
 
@@ -1155,7 +1155,7 @@ Partial Module M_SGC421__R2
 
 
             frmMain.FileSavingDataSet.Tables(0).Rows(465).Item(3) = 
-                CType(frmMaintenance.cbMnanceAction.SelectedIndex, Integer)
+                frmMaintenance.cbMnanceAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(466).Item(3) = 
                 ToUInt16(frmMaintenance.udMnanceHrsValue.Value * Parameter_array_SGC421_R2(466, 5))
             ' The service due date is split into day, month and year rows, each multiplied by its
@@ -1170,11 +1170,11 @@ Partial Module M_SGC421__R2
 
             '(470,3)...(528,3) governor
             frmMain.FileSavingDataSet.Tables(0).Rows(470).Item(3) = 
-                CType(frmGovernor.cbGovActApp.SelectedIndex, Integer)
+                frmGovernor.cbGovActApp.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(471).Item(3) = 
                 ToUInt16(frmGovernor.udActSpeed1.Value * Parameter_array_SGC421_R2(471, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(472).Item(3) = 
-                CType(frmGovernor.cbActDir1.SelectedIndex, Integer)
+                frmGovernor.cbActDir1.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(473).Item(3) = 
                 GetIntegerFromString(frmGovernor.cbGoverningModepGen1.SelectedItem.ToString, 
                     187)
