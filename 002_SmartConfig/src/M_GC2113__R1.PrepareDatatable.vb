@@ -28,7 +28,7 @@ Partial Module M_GC2113__R1
             ' raw value has. The other scaled rows rely on the / operator, which does not truncate
             ' either. Example: raw 2305 with divisor 100 gives 23.05, not 23. Every scaled entry
             ' expects a non-zero divisor in column 5.
-            frmMain.DataSet_string.Tables(0).Rows(5).Item(3) = Convert.ToDouble(Convert.ToDouble(ParameterArray_GC2113_R1(4, 0)) / ParameterArray_GC2113_R1(4, 5))
+            frmMain.DataSet_string.Tables(0).Rows(5).Item(3) = Convert.ToDouble(ParameterArray_GC2113_R1(4, 0)) / ParameterArray_GC2113_R1(4, 5)
             frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = GetStringFromInteger(ParameterArray_GC2113_R1(5, 0), 151)
             frmMain.DataSet_string.Tables(0).Rows(7).Item(3) = GetStringFromInteger(ParameterArray_GC2113_R1(6, 0), 182)
             frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = Convert.ToDouble(ParameterArray_GC2113_R1(7, 0) / ParameterArray_GC2113_R1(7, 5))

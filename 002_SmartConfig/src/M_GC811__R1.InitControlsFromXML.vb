@@ -143,11 +143,11 @@ Partial Module M_GC811__R1
                 InputSensorCalib.tbLOPx(s).Text = Convert.ToUInt16(Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(46 + 2 * s).Item(3))))
                 ' The scaled y value becomes text through the current culture, so the decimal
                 ' separator follows the PC's regional settings.
-                InputSensorCalib.tbLOPy(s).Text = CDbl(Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(47 + 2 * s).Item(3))) / ParameterArrayGC811_R1(47 + 2 * s, 5))
+                InputSensorCalib.tbLOPy(s).Text = Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(47 + 2 * s).Item(3))) / ParameterArrayGC811_R1(47 + 2 * s, 5)
                 InputSensorCalib.tbETx(s).Text = Convert.ToUInt16(Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(77 + 2 * s).Item(3))))
-                InputSensorCalib.tbETy(s).Text = CDbl(Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(78 + 2 * s).Item(3))) / ParameterArrayGC811_R1(78 + 2 * s, 5))
+                InputSensorCalib.tbETy(s).Text = Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(78 + 2 * s).Item(3))) / ParameterArrayGC811_R1(78 + 2 * s, 5)
                 InputSensorCalib.tbFLSx(s).Text = Convert.ToUInt16(Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(112 + 2 * s).Item(3))))
-                InputSensorCalib.tbFLSy(s).Text = CDbl(Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(113 + 2 * s).Item(3))) / ParameterArrayGC811_R1(113 + 2 * s, 5))
+                InputSensorCalib.tbFLSy(s).Text = Convert.ToDouble((frmMain.FileSavingDataSet.Tables(0).Rows(113 + 2 * s).Item(3))) / ParameterArrayGC811_R1(113 + 2 * s, 5)
                 ' S4 x values, unlike the other curves' x values, are divided by their row's scale
                 ' and are not rounded.
                 InputSensorCalib.tbS4x(s).Text = ((frmMain.FileSavingDataSet.Tables(0).Rows(143 + 2 * s).Item(3)) / ParameterArrayGC811_R1(143 + 2 * s, 5)).ToString

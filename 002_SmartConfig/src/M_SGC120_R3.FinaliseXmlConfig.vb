@@ -75,7 +75,7 @@ Partial Module M_SGC120_R3
             ' Duration uses the same packing, so 2 hours 30 minutes becomes 230. The sum is a
             ' Decimal assigned to an Int32, so any fraction is rounded on assignment. A result
             ' above 65535 makes the conversion below throw.
-            SchedDuration1 = Convert.ToDecimal(frmModule.udSchedDurationHrs1.Value * 100) + Convert.ToDecimal(frmModule.udSchedDurationMins1.Value)
+            SchedDuration1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value
             frmMain.FileSavingDataSet.Tables(0).Rows(14)(3) = Convert.ToUInt16(SchedStartTime1)
             frmMain.FileSavingDataSet.Tables(0).Rows(15)(3) = Convert.ToUInt16(SchedDuration1)
             frmMain.FileSavingDataSet.Tables(0).Rows(16)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
@@ -99,7 +99,7 @@ Partial Module M_SGC120_R3
 
             ' Same packing as schedule 1: 06:05 becomes 605, and 1 hour 15 minutes becomes 115.
             SchedStartTime2 = ((frmModule.dtpSchedulerStartTime2.Value.Hour) * 100) + (frmModule.dtpSchedulerStartTime2.Value.Minute)
-            SchedDuration2 = Convert.ToDecimal(frmModule.udSchedDurationHrs2.Value * 100) + Convert.ToDecimal(frmModule.udSchedDurationMins2.Value)
+            SchedDuration2 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value
             frmMain.FileSavingDataSet.Tables(0).Rows(20)(3) = Convert.ToUInt16(SchedStartTime2)
             frmMain.FileSavingDataSet.Tables(0).Rows(21)(3) = Convert.ToUInt16(SchedDuration2)
             frmMain.FileSavingDataSet.Tables(0).Rows(22)(3) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
