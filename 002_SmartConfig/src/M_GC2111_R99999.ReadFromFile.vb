@@ -286,124 +286,124 @@ Partial Module M_GC2111_R99999
                 Aux_Inputs_Strings(i) = "                    "
             Next
 
-            Dim string_value As String, string_value2 As Integer
+            Dim string_value As String, StartPosition As Integer
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(18).Item(3).ToString
             ' Assigning a Double to an Integer rounds halves to even. A length of 3 gives 1.5,
             ' rounded to 2, so the start is 8. A length of 7 gives 3.5, rounded to 4, so the start
             ' is 6. Empty text gives a start of 10 and leaves the 20 spaces untouched.
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
             ' Removing as many spaces as are inserted keeps the label at exactly 20 characters.
             ' Text up to 20 characters fits. With 21 characters the start is 0, and Remove on the
             ' 20-character string throws, so the load returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(string_value2, string_value)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(24).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(30).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(36).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(42).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(48).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(54).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(66).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(73).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(105).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(141).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(171).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(203).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(235).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, string_value)
 
             ' Labels 15 and 16 come from rows 180 and 212, which fall between the rows of labels
             ' 12 to 14. The slot is set by the label index, not by row order.
             string_value = frmMain.DataSet_string.Tables(0).Rows(180).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, string_value)
 
             string_value = frmMain.DataSet_string.Tables(0).Rows(212).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, string_value)
 
             ' Label 17 is the model name from row 1, centred the same way as the input labels.
             string_value = frmMain.DataSet_string.Tables(0).Rows(1).Item(3).ToString
-            string_value2 = string_value.Length / 2
-            string_value2 = 10 - string_value2
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(string_value2, string_value.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(string_value2, string_value)
+            StartPosition = string_value.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, string_value.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, string_value)
 
         Catch ex As Exception
             ' Every failure lands here: a missing row, an empty or unparsable cell, a ToUInt16

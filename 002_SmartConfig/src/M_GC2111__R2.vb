@@ -286,7 +286,7 @@ Partial Module M_GC2111__R2
             Dim IPAuxStr As UInt16
             ' Start column for each name inside its 20-character slot. Integer division is not
             ' used, so the Double from "/" is converted on assignment.
-            Dim StrIP As Integer
+            Dim StartPosition As Integer
             'Sensor tables: LOP fields 73 - 92, FLS fields 108 - 127, HWT fields 137 - 156, Shelter fields 168 - 187, S2 fields 198 - 217 ----------
             For SensorPoint As Integer = 0 To 9
                 ' Each sensor table stores ten x/y pairs interleaved. x sits at base + 2*point and
@@ -607,114 +607,114 @@ Partial Module M_GC2111__R2
             ' With a 20-space slot, 20 / 2 gives 10 and the next line gives 10 - 10 = 0. The name
             ' is therefore written from column 0, and every later slot repeats the same
             ' arithmetic.
-            StrIP = Aux_Inputs_Strings(0).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings(0).ToString.Length / 2
             ' The start column depends only on the slot length, not on the name length. Changing
             ' the width set in the clearing loop changes this result for all 18 slots.
-            StrIP = 10 - StrIP
+            StartPosition = 10 - StartPosition
             ' Removing as many spaces as the name is long, then inserting the name, keeps the slot
             ' at 20 characters. A 4-character name removes 4 spaces and adds 4 characters. A name
             ' longer than 20 makes Remove throw, and the function returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StrIP, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
             ' An empty name removes nothing and inserts nothing, so the slot stays 20 spaces.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StrIP, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
             ' Slot 1 takes the DIB name. Slot order follows the DigitalInputs fields DIA to DI2I
             ' for indexes 0 to 8.
-            StrIP = Aux_Inputs_Strings(1).ToString.Length / 2
-            StrIP = 10 - StrIP
+            StartPosition = Aux_Inputs_Strings(1).ToString.Length / 2
+            StartPosition = 10 - StartPosition
             ' The name length is read from the text box itself, so the number of spaces removed
             ' always matches what the next line inserts.
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StrIP, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StrIP, DigitalInputs.tbDIBName.Text)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
             ' Slot 2 is the DIC name.
-            StrIP = Aux_Inputs_Strings(2).ToString.Length / 2
-            StrIP = 10 - StrIP
+            StartPosition = Aux_Inputs_Strings(2).ToString.Length / 2
+            StartPosition = 10 - StartPosition
             ' Remove must run before Insert. Inserting first would make the slot longer than 20
             ' and push the trailing spaces out of place.
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StrIP, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StrIP, DigitalInputs.tbDICName.Text)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
             ' Slot 3 is the DID name.
-            StrIP = Aux_Inputs_Strings(3).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StrIP, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StrIP, DigitalInputs.tbDIDName.Text)
+            StartPosition = Aux_Inputs_Strings(3).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
             ' Slot 4 is the DIE name.
-            StrIP = Aux_Inputs_Strings(4).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StrIP, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StrIP, DigitalInputs.tbDIEName.Text)
+            StartPosition = Aux_Inputs_Strings(4).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
             ' Slot 5 is the DI2F name, the first of the inputs whose controls carry the "2"
             ' prefix.
-            StrIP = Aux_Inputs_Strings(5).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StrIP, DigitalInputs.tbDI2FName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StrIP, DigitalInputs.tbDI2FName.Text)
+            StartPosition = Aux_Inputs_Strings(5).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, DigitalInputs.tbDI2FName.Text)
             ' Slot 6 is the DI2G name.
-            StrIP = Aux_Inputs_Strings(6).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StrIP, DigitalInputs.tbDI2GName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StrIP, DigitalInputs.tbDI2GName.Text)
+            StartPosition = Aux_Inputs_Strings(6).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, DigitalInputs.tbDI2GName.Text)
             ' Slot 7 is the DI2H name.
-            StrIP = Aux_Inputs_Strings(7).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StrIP, DigitalInputs.tbDI2HName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StrIP, DigitalInputs.tbDI2HName.Text)
+            StartPosition = Aux_Inputs_Strings(7).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, DigitalInputs.tbDI2HName.Text)
             ' Slot 8 is the DI2I name, the last one taken from the DigitalInputs form.
-            StrIP = Aux_Inputs_Strings(8).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StrIP, DigitalInputs.tbDI2IName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StrIP, DigitalInputs.tbDI2IName.Text)
+            StartPosition = Aux_Inputs_Strings(8).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, DigitalInputs.tbDI2IName.Text)
 
             ' Slots 9 to 16 take their names from the InputSensorCalib form, starting here with
             ' tbDIFName. The slot index, not the field number, decides where each name lands, so
             ' reordering these blocks changes which name appears in which slot.
-            StrIP = Aux_Inputs_Strings(9).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StrIP, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StrIP, InputSensorCalib.tbDIFName.Text)
+            StartPosition = Aux_Inputs_Strings(9).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
             ' Slot 10 is tbDIHName, the name paired with the battery digital-input fields 94 to
             ' 98.
-            StrIP = Aux_Inputs_Strings(10).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StrIP, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StrIP, InputSensorCalib.tbDIHName.Text)
+            StartPosition = Aux_Inputs_Strings(10).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
             ' Slot 11 is the engine temperature digital-input name, paired with HWT fields 129 to
             ' 133.
-            StrIP = Aux_Inputs_Strings(11).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StrIP, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StrIP, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = Aux_Inputs_Strings(11).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
             ' Slot 12 is tbDIMName, paired with the shelter digital-input fields 158 to 162.
-            StrIP = Aux_Inputs_Strings(12).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StrIP, InputSensorCalib.tbDIMName.Text.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StrIP, InputSensorCalib.tbDIMName.Text)
+            StartPosition = Aux_Inputs_Strings(12).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, InputSensorCalib.tbDIMName.Text)
             ' Slot 13 is tbDINName, paired with the S2 digital-input fields 189 to 193.
-            StrIP = Aux_Inputs_Strings(13).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StrIP, InputSensorCalib.tbDINName.Text.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StrIP, InputSensorCalib.tbDINName.Text)
+            StartPosition = Aux_Inputs_Strings(13).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, InputSensorCalib.tbDINName.Text)
             ' Slot 14 is tbDIOName, paired with fields 219 to 223.
-            StrIP = Aux_Inputs_Strings(14).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StrIP, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StrIP, InputSensorCalib.tbDIOName.Text)
+            StartPosition = Aux_Inputs_Strings(14).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, InputSensorCalib.tbDIOName.Text)
             ' Slot 15 is the S4 digital-input name, paired with the reset-input fields 224 to 229.
-            StrIP = Aux_Inputs_Strings(15).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StrIP, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StrIP, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = Aux_Inputs_Strings(15).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
             ' Slot 16 is the S2 aux name. It comes after the S4 name even though the S2 fields
             ' come earlier in the table.
-            StrIP = Aux_Inputs_Strings(16).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StrIP, InputSensorCalib.tbS2AuxName.Text.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StrIP, InputSensorCalib.tbS2AuxName.Text)
+            StartPosition = Aux_Inputs_Strings(16).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text)
             ' Slot 17 holds the profile ID from frmModule rather than an input name. The same
             ' 20-character limit applies, and a longer ID also makes the function return False.
-            StrIP = Aux_Inputs_Strings(17).ToString.Length / 2
-            StrIP = 10 - StrIP
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StrIP, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StrIP, frmModule.tbProfileId.Text)
+            StartPosition = Aux_Inputs_Strings(17).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
             ' Reached only after all table fields and all 18 names have been written without an
             ' exception.
             Return True

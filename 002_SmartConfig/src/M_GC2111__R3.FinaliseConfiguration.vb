@@ -905,108 +905,108 @@ Partial Module M_GC2111__R3
 
             ' Every slot below is built the same way: the name is written over the start of a
             ' fixed 20-character field of spaces.
-            Dim counter As Integer
+            Dim StartPosition As Integer
             ' The slot is 20 characters long at this point, so this gives Round(20 / 2) = 10.
-            counter = System.Math.Round(Aux_Inputs_Strings(0).ToString().Length / 2)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(0).ToString().Length / 2)
             ' 10 - 10 = 0, so the name always starts at the first character of the slot.
-            counter = 10 - counter
+            StartPosition = 10 - StartPosition
             ' Exactly as many spaces are removed as the name has characters, so the slot keeps its
             ' length of 20. A 4-character name leaves 16 trailing spaces. A name longer than 20
             ' characters makes Remove throw, and the function then returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Remove(counter, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
             ' The name goes in where the spaces were removed, giving it left-aligned, padded to 20
             ' characters.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Insert(counter, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(1).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Remove(counter, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Insert(counter, DigitalInputs.tbDIBName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(1).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(2).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Remove(counter, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Insert(counter, DigitalInputs.tbDICName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(2).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(3).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Remove(counter, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Insert(counter, DigitalInputs.tbDIDName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(3).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(4).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Remove(counter, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Insert(counter, DigitalInputs.tbDIEName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(4).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(5).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Remove(counter, DigitalInputs.tbDI2FName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Insert(counter, DigitalInputs.tbDI2FName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(5).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Insert(StartPosition, DigitalInputs.tbDI2FName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(6).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Remove(counter, DigitalInputs.tbDI2GName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Insert(counter, DigitalInputs.tbDI2GName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(6).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Insert(StartPosition, DigitalInputs.tbDI2GName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(7).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Remove(counter, DigitalInputs.tbDI2HName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Insert(counter, DigitalInputs.tbDI2HName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(7).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Insert(StartPosition, DigitalInputs.tbDI2HName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(8).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Remove(counter, DigitalInputs.tbDI2IName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Insert(counter, DigitalInputs.tbDI2IName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(8).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Insert(StartPosition, DigitalInputs.tbDI2IName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(9).ToString().Length / 2)
-            counter = 10 - counter
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(9).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
             ' From slot 9 onward the names come from the InputSensorCalib form.
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString().Remove(counter, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString().Insert(counter, InputSensorCalib.tbDIFName.Text)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString().Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString().Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(10).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString().Remove(counter, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString().Insert(counter, InputSensorCalib.tbDIHName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(10).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString().Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString().Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(11).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString().Remove(counter, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString().Insert(counter, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(11).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString().Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString().Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(12).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString().Remove(counter, InputSensorCalib.tbDIMName.Text.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString().Insert(counter, InputSensorCalib.tbDIMName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(12).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString().Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString().Insert(StartPosition, InputSensorCalib.tbDIMName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(13).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString().Remove(counter, InputSensorCalib.tbDINName.Text.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString().Insert(counter, InputSensorCalib.tbDINName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(13).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString().Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString().Insert(StartPosition, InputSensorCalib.tbDINName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(14).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString().Remove(counter, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString().Insert(counter, InputSensorCalib.tbDIOName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(14).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString().Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString().Insert(StartPosition, InputSensorCalib.tbDIOName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(15).ToString().Length / 2)
-            counter = 10 - counter
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(15).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
             ' Slot 15 holds the S4 digital input name and slot 16 below holds the S2 auxiliary
             ' name.
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString().Remove(counter, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString().Insert(counter, InputSensorCalib.tbS4DigitalInputName.Text)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString().Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString().Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(16).ToString().Length / 2)
-            counter = 10 - counter
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString().Remove(counter, InputSensorCalib.tbS2AuxName.Text.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString().Insert(counter, InputSensorCalib.tbS2AuxName.Text)
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(16).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString().Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString().Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text)
 
-            counter = System.Math.Round(Aux_Inputs_Strings(17).ToString().Length / 2)
-            counter = 10 - counter
+            StartPosition = System.Math.Round(Aux_Inputs_Strings(17).ToString().Length / 2)
+            StartPosition = 10 - StartPosition
             ' Slot 17 holds the profile label rather than an input name. It is subject to the same
             ' 20-character limit.
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString().Remove(counter, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString().Insert(counter, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString().Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString().Insert(StartPosition, frmModule.tbProfileId.Text)
 
         Catch
 

@@ -434,126 +434,126 @@ Partial Module M_GC2111__R6
             Next
 
             ' Setting Digital Input name on the basis of Character limit.
-            Dim counter As Integer
+            Dim StartPosition As Integer
 
-            ' The slot was just reset to 20 characters, so Math.Round(20 / 2) is 10 and counter
+            ' The slot was just reset to 20 characters, so Math.Round(20 / 2) is 10 and StartPosition
             ' becomes 10 - 10 = 0. The name is therefore placed at the first character, and the
             ' remaining characters of the 20 stay as spaces.
-            counter = Math.Round(((Aux_Inputs_Strings(0)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(0)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
             ' Removing as many spaces as the name has characters, then inserting the name, keeps
             ' the slot at 20 characters. An empty name leaves 20 spaces. A name longer than 20
             ' makes Remove throw ArgumentOutOfRangeException, and the method returns False.
-            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0)).ToString.Remove(counter, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0)).ToString.Insert(counter, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0)).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0)).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(1)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(1)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1)).ToString.Remove(counter, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1)).ToString.Insert(counter, DigitalInputs.tbDIBName.Text)
+            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1)).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1)).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(2)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(2)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2)).ToString.Remove(counter, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2)).ToString.Insert(counter, DigitalInputs.tbDICName.Text)
+            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2)).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2)).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(3)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(3)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3)).ToString.Remove(counter, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3)).ToString.Insert(counter, DigitalInputs.tbDIDName.Text)
+            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3)).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3)).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(4)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(4)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4)).ToString.Remove(counter, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4)).ToString.Insert(counter, DigitalInputs.tbDIEName.Text)
+            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4)).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4)).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(5)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(5)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5)).ToString.Remove(counter, DigitalInputs.tbDI2FName.Text.Length)
-            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5)).ToString.Insert(counter, DigitalInputs.tbDI2FName.Text)
+            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5)).ToString.Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length)
+            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5)).ToString.Insert(StartPosition, DigitalInputs.tbDI2FName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(6)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(6)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6)).ToString.Remove(counter, DigitalInputs.tbDI2GName.Text.Length)
-            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6)).ToString.Insert(counter, DigitalInputs.tbDI2GName.Text)
+            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6)).ToString.Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length)
+            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6)).ToString.Insert(StartPosition, DigitalInputs.tbDI2GName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(7)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(7)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7)).ToString.Remove(counter, DigitalInputs.tbDI2HName.Text.Length)
-            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7)).ToString.Insert(counter, DigitalInputs.tbDI2HName.Text)
+            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7)).ToString.Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length)
+            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7)).ToString.Insert(StartPosition, DigitalInputs.tbDI2HName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(8)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(8)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8)).ToString.Remove(counter, DigitalInputs.tbDI2IName.Text.Length)
-            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8)).ToString.Insert(counter, DigitalInputs.tbDI2IName.Text)
+            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8)).ToString.Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length)
+            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8)).ToString.Insert(StartPosition, DigitalInputs.tbDI2IName.Text)
 
             ' Setting Analogue inputs name on the basis of Character limit.
-            counter = Math.Round(((Aux_Inputs_Strings(9)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(9)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
             ' Slots 9 to 16 hold the sensor-tab names, built the same way as the digital input
             ' names in slots 0 to 8, with the same 20-character limit.
-            Aux_Inputs_Strings(9) = (Aux_Inputs_Strings(9)).ToString.Remove(counter, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(9) = (Aux_Inputs_Strings(9)).ToString.Insert(counter, InputSensorCalib.tbDIFName.Text)
+            Aux_Inputs_Strings(9) = (Aux_Inputs_Strings(9)).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(9) = (Aux_Inputs_Strings(9)).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(10)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(10)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(10) = (Aux_Inputs_Strings(10)).ToString.Remove(counter, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(10) = (Aux_Inputs_Strings(10)).ToString.Insert(counter, InputSensorCalib.tbDIHName.Text)
+            Aux_Inputs_Strings(10) = (Aux_Inputs_Strings(10)).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(10) = (Aux_Inputs_Strings(10)).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(11)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(11)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(11) = (Aux_Inputs_Strings(11)).ToString.Remove(counter, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(11) = (Aux_Inputs_Strings(11)).ToString.Insert(counter, InputSensorCalib.tbEngTempDIName.Text)
+            Aux_Inputs_Strings(11) = (Aux_Inputs_Strings(11)).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(11) = (Aux_Inputs_Strings(11)).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(12)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(12)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(12) = (Aux_Inputs_Strings(12)).ToString.Remove(counter, InputSensorCalib.tbDIMName.Text.Length)
-            Aux_Inputs_Strings(12) = (Aux_Inputs_Strings(12)).ToString.Insert(counter, InputSensorCalib.tbDIMName.Text)
+            Aux_Inputs_Strings(12) = (Aux_Inputs_Strings(12)).ToString.Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length)
+            Aux_Inputs_Strings(12) = (Aux_Inputs_Strings(12)).ToString.Insert(StartPosition, InputSensorCalib.tbDIMName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(13)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(13)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(13) = (Aux_Inputs_Strings(13)).ToString.Remove(counter, InputSensorCalib.tbDINName.Text.Length)
-            Aux_Inputs_Strings(13) = (Aux_Inputs_Strings(13)).ToString.Insert(counter, InputSensorCalib.tbDINName.Text)
+            Aux_Inputs_Strings(13) = (Aux_Inputs_Strings(13)).ToString.Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length)
+            Aux_Inputs_Strings(13) = (Aux_Inputs_Strings(13)).ToString.Insert(StartPosition, InputSensorCalib.tbDINName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(14)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(14)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(14) = (Aux_Inputs_Strings(14)).ToString.Remove(counter, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(14) = (Aux_Inputs_Strings(14)).ToString.Insert(counter, InputSensorCalib.tbDIOName.Text)
+            Aux_Inputs_Strings(14) = (Aux_Inputs_Strings(14)).ToString.Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(14) = (Aux_Inputs_Strings(14)).ToString.Insert(StartPosition, InputSensorCalib.tbDIOName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(15)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(15)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(15) = (Aux_Inputs_Strings(15)).ToString.Remove(counter, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(15) = (Aux_Inputs_Strings(15)).ToString.Insert(counter, InputSensorCalib.tbS4DigitalInputName.Text)
+            Aux_Inputs_Strings(15) = (Aux_Inputs_Strings(15)).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(15) = (Aux_Inputs_Strings(15)).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(16)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(16)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(16) = (Aux_Inputs_Strings(16)).ToString.Remove(counter, InputSensorCalib.tbS2AuxName.Text.Length)
-            Aux_Inputs_Strings(16) = (Aux_Inputs_Strings(16)).ToString.Insert(counter, InputSensorCalib.tbS2AuxName.Text)
+            Aux_Inputs_Strings(16) = (Aux_Inputs_Strings(16)).ToString.Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length)
+            Aux_Inputs_Strings(16) = (Aux_Inputs_Strings(16)).ToString.Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text)
 
-            counter = Math.Round(((Aux_Inputs_Strings(17)).ToString.Length) / 2)
-            counter = 10 - counter
+            StartPosition = Math.Round(((Aux_Inputs_Strings(17)).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
 
             ' The profile id uses the last slot, 17, with the same 20-character rule as the input
             ' names.
-            Aux_Inputs_Strings(17) = (Aux_Inputs_Strings(17)).ToString.Remove(counter, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(17) = (Aux_Inputs_Strings(17)).ToString.Insert(counter, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(17) = (Aux_Inputs_Strings(17)).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(17) = (Aux_Inputs_Strings(17)).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
             ' Reaching this line means every row and every name slot was written.
             Return True
         Catch ex As Exception

@@ -428,87 +428,87 @@ Partial Module M_GC2112__R40
             Next
 
 
-            Dim jjj As Integer
-            ' Every slot was just reset to 20 spaces, so Length / 2 is 10 and jjj = 10 - 10 is
+            Dim StartPosition As Integer
+            ' Every slot was just reset to 20 spaces, so Length / 2 is 10 and StartPosition = 10 - 10 is
             ' always 0. The name is therefore placed at the first character and padded with
             ' trailing spaces. For example, "FUEL" becomes "FUEL" followed by 16 spaces, and every
             ' slot stays exactly 20 characters long.
-            jjj = Aux_Inputs_Strings(0).ToString.Length / 2
-            jjj = 10 - jjj
+            StartPosition = Aux_Inputs_Strings(0).ToString.Length / 2
+            StartPosition = 10 - StartPosition
             ' Remove takes out as many spaces as the name has characters, then Insert puts the
             ' name in their place, so the slot length stays 20. A name longer than 20 characters
             ' makes Remove throw ArgumentOutOfRangeException, and the whole save returns False. An
             ' empty name removes and inserts nothing, so the slot stays all spaces.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(jjj, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(jjj, DigitalInputs.tbDIAName.Text)
-            jjj = Aux_Inputs_Strings(1).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(jjj, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(jjj, DigitalInputs.tbDIBName.Text)
-            jjj = Aux_Inputs_Strings(2).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(jjj, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(jjj, DigitalInputs.tbDICName.Text)
-            jjj = Aux_Inputs_Strings(3).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(jjj, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(jjj, DigitalInputs.tbDIDName.Text)
-            jjj = Aux_Inputs_Strings(4).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(jjj, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(jjj, DigitalInputs.tbDIEName.Text)
-            jjj = Aux_Inputs_Strings(5).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(jjj, DigitalInputs.tbDI2FName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(jjj, DigitalInputs.tbDI2FName.Text)
-            jjj = Aux_Inputs_Strings(6).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(jjj, DigitalInputs.tbDI2GName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(jjj, DigitalInputs.tbDI2GName.Text)
-            jjj = Aux_Inputs_Strings(7).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(jjj, DigitalInputs.tbDI2HName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(jjj, DigitalInputs.tbDI2HName.Text)
-            jjj = Aux_Inputs_Strings(8).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(jjj, DigitalInputs.tbDI2IName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(jjj, DigitalInputs.tbDI2IName.Text)
-            jjj = Aux_Inputs_Strings(9).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(jjj, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(jjj, InputSensorCalib.tbDIFName.Text)
-            jjj = Aux_Inputs_Strings(10).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(jjj, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(jjj, InputSensorCalib.tbDIHName.Text)
-            jjj = Aux_Inputs_Strings(11).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(jjj, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(jjj, InputSensorCalib.tbEngTempDIName.Text)
-            jjj = Aux_Inputs_Strings(12).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(jjj, InputSensorCalib.tbDIMName.Text.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(jjj, InputSensorCalib.tbDIMName.Text)
-            jjj = Aux_Inputs_Strings(13).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(jjj, InputSensorCalib.tbDINName.Text.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(jjj, InputSensorCalib.tbDINName.Text)
-            jjj = Aux_Inputs_Strings(14).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(jjj, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(jjj, InputSensorCalib.tbDIOName.Text)
-            jjj = Aux_Inputs_Strings(15).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(jjj, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(jjj, InputSensorCalib.tbS4DigitalInputName.Text)
-            jjj = Aux_Inputs_Strings(16).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(jjj, InputSensorCalib.tbS2AuxName.Text.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(jjj, InputSensorCalib.tbS2AuxName.Text)
-            jjj = Aux_Inputs_Strings(17).ToString.Length / 2
-            jjj = 10 - jjj
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(jjj, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(jjj, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
+            StartPosition = Aux_Inputs_Strings(1).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
+            StartPosition = Aux_Inputs_Strings(2).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
+            StartPosition = Aux_Inputs_Strings(3).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
+            StartPosition = Aux_Inputs_Strings(4).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
+            StartPosition = Aux_Inputs_Strings(5).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, DigitalInputs.tbDI2FName.Text)
+            StartPosition = Aux_Inputs_Strings(6).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, DigitalInputs.tbDI2GName.Text)
+            StartPosition = Aux_Inputs_Strings(7).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, DigitalInputs.tbDI2HName.Text)
+            StartPosition = Aux_Inputs_Strings(8).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, DigitalInputs.tbDI2IName.Text)
+            StartPosition = Aux_Inputs_Strings(9).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
+            StartPosition = Aux_Inputs_Strings(10).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
+            StartPosition = Aux_Inputs_Strings(11).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = Aux_Inputs_Strings(12).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, InputSensorCalib.tbDIMName.Text)
+            StartPosition = Aux_Inputs_Strings(13).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, InputSensorCalib.tbDINName.Text)
+            StartPosition = Aux_Inputs_Strings(14).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, InputSensorCalib.tbDIOName.Text)
+            StartPosition = Aux_Inputs_Strings(15).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = Aux_Inputs_Strings(16).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text)
+            StartPosition = Aux_Inputs_Strings(17).ToString.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
             ' ii is a UShort, so the row arithmetic here stays small and positive. The highest row
             ' reached is 407, and the table must have at least 408 rows or Rows throws and the
