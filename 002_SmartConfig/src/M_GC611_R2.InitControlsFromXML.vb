@@ -274,7 +274,7 @@ Partial Module M_GC611_R2
             Next
             ' Each '#' becomes a space, so a run of '#' at the end is also removed by TrimEnd.
             If temp_string_engine.Contains("#") Then
-                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").ToString.TrimEnd
+                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").TrimEnd
             Else
                 frmModule.tbEngineSerNum.Text = temp_string_engine.ToString.TrimEnd
             End If

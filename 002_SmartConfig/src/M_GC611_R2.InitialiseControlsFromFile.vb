@@ -305,7 +305,7 @@ Partial Module M_GC611_R2
             ' Padding '#' characters become spaces and are then trimmed from the end, so
             ' "AB1234######" shows as "AB1234". A '#' inside the number stays as a space.
             If temp_string_engine.Contains("#") Then
-                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").ToString.TrimEnd
+                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").TrimEnd
             Else
                 frmModule.tbEngineSerNum.Text = temp_string_engine.ToString.TrimEnd
             End If

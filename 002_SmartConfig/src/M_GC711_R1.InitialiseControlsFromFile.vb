@@ -320,7 +320,7 @@ Partial Module M_GC711_R1
             ' '#' marks unused positions. It is turned into a space and trailing spaces are
             ' trimmed, so "AB12########" shows as "AB12".
             If temp_string_engine.Contains("#") Then
-                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").ToString.TrimEnd()
+                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").TrimEnd()
             Else
                 frmModule.tbEngineSerNum.Text = temp_string_engine.ToString.TrimEnd
             End If

@@ -331,7 +331,7 @@ Partial Module M_GC711_R2
             ' Every '#' becomes a space and trailing spaces are then trimmed, so "AB12####" shows
             ' as "AB12" and "AB#12" shows as "AB 12".
             If temp_string_engine.Contains("#") Then
-                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").ToString.TrimEnd() 'Engine Alphabetic characters
+                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").TrimEnd() 'Engine Alphabetic characters
             Else
                 frmModule.tbEngineSerNum.Text = temp_string_engine.ToString.TrimEnd() 'Engine Alphabetic characters
             End If

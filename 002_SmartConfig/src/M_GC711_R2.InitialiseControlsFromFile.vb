@@ -773,7 +773,7 @@ Partial Module M_GC711_R2
             ' A '#' marks padding. Every '#' becomes a space, and TrimEnd then drops the trailing
             ' ones, so "AB12########" shows as "AB12". A '#' inside the number stays as a space.
             If temp_string_engine.Contains("#") Then
-                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").ToString.TrimEnd()
+                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").TrimEnd()
             Else
                 ' Only trailing white space is removed; leading spaces are kept.
                 frmModule.tbEngineSerNum.Text = temp_string_engine.ToString.TrimEnd()

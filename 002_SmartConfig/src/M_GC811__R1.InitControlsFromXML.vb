@@ -376,7 +376,7 @@ Partial Module M_GC811__R1
             Next s3
             'End items menu controls
             If temp_string_engine.Contains("#") Then
-                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").ToString.TrimEnd()
+                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").TrimEnd()
             Else
                 frmModule.tbEngineSerNum.Text = temp_string_engine.ToString.TrimEnd()
             End If

@@ -368,7 +368,7 @@ Partial Module M_GC811__R1
             ' trimmed. For example, "AB12########" becomes "AB12". A '#' in the middle stays as an
             ' inner space.
             If temp_string_engine.Contains("#") Then
-                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").ToString.TrimEnd
+                frmModule.tbEngineSerNum.Text = temp_string_engine.Replace("#", " ").TrimEnd
             Else
                 frmModule.tbEngineSerNum.Text = temp_string_engine.ToString.TrimEnd
             End If
