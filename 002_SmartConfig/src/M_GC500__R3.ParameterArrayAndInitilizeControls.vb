@@ -617,7 +617,7 @@ Partial Module M_GC500__R3
             frmEngine.pEgOvrSpeed.Location = New System.Drawing.Point(3, 105)
             frmEngine.pUnderOverSpeed.Location = New System.Drawing.Point(3, 148)
             frmEngine.pSpeedMon.Height = 361
-            'added 1118 GC500 R3s code version 8 October 2022
+            'added GC500 R3s code version 8 October 2022
             frmEngine.lbUSShut.Visible = True
             frmEngine.chUSShut.Visible = True
             ' The under-speed action is fixed at Shutdown and its drop-down hidden. The selection
@@ -679,7 +679,7 @@ Partial Module M_GC500__R3
 
             frmGovernor.pGen1.Visible = True
             frmGovernor.pGeneral.Visible = False
-            'added 1118 GC500 R3s code version 8 October 2022 changes
+            'added GC500 R3s code version 8 October 2022 changes
             frmGovernor.cbActDir1.SelectedItem = "Anti clockwise"
             ' The list is cleared first so only Gov_Modes_1_2 remains. Item(0) throws if that
             ' array is empty.

@@ -468,7 +468,7 @@ Partial Module M_GC701__R1
             M_Initilization_Controls.SetOutputs(DigitalOutputSources_GC701_R1)
             M_Initilization_Controls.SetOutputPFCApplicationSettings()
             frmTimers.tcTimer.TabPages.Remove(frmTimers.tpPIUTimers)
-            frmTimers.tcTimer.TabPages.Remove(frmTimers.tpEcoGenTimers) '[Timers sprint2]
+            frmTimers.tcTimer.TabPages.Remove(frmTimers.tpEcoGenTimers)
 
             'Timers Code
             frmTimers.udTransTime.Enabled = False
