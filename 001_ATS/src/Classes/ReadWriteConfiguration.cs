@@ -55,7 +55,7 @@ namespace ATS.Classes
             // Floors the profile's start address to a 1024-byte boundary, so this holds the start
             // of the flash sector being filled. Example: a start of 0x2000 with profile 3 and 100
             // parameters gives 0x2000 + 600 = 8792, and floor(8792 / 1024) * 1024 = 8192.
-            lastWriteAddress = Convert.ToInt32((Math.Floor(Convert.ToDecimal((numericParameterStartAddress + (profileNumber) * parameterPerProfile * 2) / 1024))));
+            lastWriteAddress = (numericParameterStartAddress + (profileNumber) * parameterPerProfile * 2) / 1024;
             lastWriteAddress = lastWriteAddress * 1024;
 
             headerPacket[0] = 0x00; //Packet Type = 0
@@ -344,7 +344,7 @@ namespace ATS.Classes
 
             // The string area is sized as strings per profile times the fixed length per string,
             // and the sector start is rounded down to 1024 bytes as in the numeric write.
-            lastWriteAddress = Convert.ToInt32((Math.Floor(Convert.ToDecimal((stringParameterStartAddress + (profileNumber) * parameterPerProfile * stringParameterLengthPerString) / 1024))));
+            lastWriteAddress = (stringParameterStartAddress + (profileNumber) * parameterPerProfile * stringParameterLengthPerString) / 1024;
             lastWriteAddress = lastWriteAddress * 1024;
 
             headerPacket[0] = 0x00; //Packet Type = 0
@@ -633,7 +633,7 @@ namespace ATS.Classes
                     for (int i = 0; i < eventList.Count; i++)
                     {
                         // Run hours are stored in minutes. Example: 135 gives "2  hrs 15 min".
-                        eventLogTable.Rows.Add((i + 1).ToString(), MasterData.EventDescription.ElementAt(eventList[counter].EventId), MasterData.EventLogActions.ElementAt(eventList[counter].EventType).ToString(), eventList[counter].EventTime.ToString(), ((eventList[counter].EngineRunHours) / 60).ToString() + "  hrs " + ((eventList[counter].EngineRunHours) % 60).ToString() + " min");
+                        eventLogTable.Rows.Add((i + 1).ToString(), MasterData.EventDescription.ElementAt(eventList[counter].EventId), MasterData.EventLogActions.ElementAt(eventList[counter].EventType), eventList[counter].EventTime.ToString(), ((eventList[counter].EngineRunHours) / 60).ToString() + "  hrs " + ((eventList[counter].EngineRunHours) % 60).ToString() + " min");
 
                         if (counter == 0)
                         {
@@ -1157,7 +1157,6 @@ namespace ATS.Classes
         {
             ushort crc = 0;
             int i = 0;
-            crc = 0;
 
             // CRC-16 with reflected polynomial 0xA001 and initial value 0, covering the first lbuf
             // bytes of buf.
@@ -1250,7 +1249,7 @@ namespace ATS.Classes
                 {
                     if (propModelValue.IsString)
                     {
-                        stringTable.Rows.Add(new object[] { propModelValue.PropertyType, propModelValue.PropertyCategory, propModelValue.PropertyDisplayName, propModelValue.PropertyDisplayValue.ToString() });
+                        stringTable.Rows.Add(new object[] { propModelValue.PropertyType, propModelValue.PropertyCategory, propModelValue.PropertyDisplayName, propModelValue.PropertyDisplayValue });
                         // Strings are padded to 20 characters so that they pack at fixed
                         // positions. Longer strings are left unchanged and would shift every later
                         // string.
