@@ -597,7 +597,7 @@ namespace ATS.Classes
                 int eventLength = Convert.ToInt32(DeviceMapModel.EventLogLengthPerEvent);
                 // This is the offset of the last event's first byte, and the parse loop runs up to
                 // and including it.
-                int noOfBytes = eventLength * (numberOfEvents - 1);
+                int lastEventOffset = eventLength * (numberOfEvents - 1);
 
                 // Reads whole 60-byte payloads. Example: 100 events of 16 bytes make 1600 bytes,
                 // which rounds up to 27 packets and 1620 bytes.
@@ -613,7 +613,7 @@ namespace ATS.Classes
 
                 if (ReadPacketData(startAddress, noOfPackets, 0, ref bytesArray, ref latestEventId))
                 {
-                    ParseEventLogData(ref bytesArray, ref eventList, noOfBytes);
+                    ParseEventLogData(ref bytesArray, ref eventList, lastEventOffset);
 
                     int counter = 0;
                     // latestEventId is the 1-based slot after the newest event, so the newest
@@ -750,8 +750,8 @@ namespace ATS.Classes
         /// </summary>
         /// <param name="CompleteBytesArray">A byte array containing event log data.</param>
         /// <param name="eventList">Return parameter held the event log details parsed.</param>
-        /// <param name="loopCounter">Count variable to indicate no of events present.</param>
-        private static void ParseEventLogData(ref byte[] CompleteBytesArray, ref List<EventLogDetails> eventList, int loopCounter)
+        /// <param name="lastEventOffset">Offset of the first byte of the last event to parse.</param>
+        private static void ParseEventLogData(ref byte[] CompleteBytesArray, ref List<EventLogDetails> eventList, int lastEventOffset)
         {
             int iDay = 0; int iYear = 0; int iHour = 0; int iMins = 0; int iSecs = 0; int iDate = 0; int iMonth = 0;
             int yearCounter = 0;
@@ -760,7 +760,7 @@ namespace ATS.Classes
 
             // Each event record takes 16 bytes, because the step adds 15 and then 1. The layout is
             // id at 0, type at 1, load at 2, run minutes at 4 and a seconds count at 8.
-            for (int i = 0; i <= loopCounter; i = i + 15, i++)
+            for (int i = 0; i <= lastEventOffset; i = i + 15, i++)
             {
                 int totalSeconds = BitConverter.ToInt32(CompleteBytesArray, i + 8);
 
@@ -835,8 +835,8 @@ namespace ATS.Classes
             byte[] readpacket = new byte[64];
 
             int integerParameterStartAddress = Convert.ToInt32(DeviceMapModel.IntegerParamsStartAddress, 16);
-            ushort deviceCRC = 0x0000;
-            ushort temp = 0x0000;
+            ushort parameterValue = 0x0000;
+            ushort expectedCrc = 0x0000;
             int numericParameterPerProfile = Convert.ToInt32(DeviceMapModel.GUIIntegerParamsPerProfile);
             int parameterOperationConfirmation = 0x0F;
 
@@ -885,22 +885,22 @@ namespace ATS.Classes
                             System.Threading.Thread.Sleep(60);
                             MainForm.serialPort.Read(readpacket, 0, 62);
                             ushort crc1 = GetCRC(readpacket, 60);
-                            temp = BitConverter.ToUInt16(readpacket, 60);
+                            expectedCrc = BitConverter.ToUInt16(readpacket, 60);
 
-                            if (crc1 == temp) //The CRC of the packet received is equal to the one calculated by the software.
+                            if (crc1 == expectedCrc) //The CRC of the packet received is equal to the one calculated by the software.
                             {
                                 for (int aPayLoadByteCounter = 0; aPayLoadByteCounter <= 58; aPayLoadByteCounter += 2)
                                 {
-                                    deviceCRC = BitConverter.ToUInt16(readpacket, aPayLoadByteCounter);
+                                    parameterValue = BitConverter.ToUInt16(readpacket, aPayLoadByteCounter);
 
                                     // The value 0xFFFF is taken as erased flash and ends this
                                     // packet early.
-                                    if (loopCounter >= numericParameterPerProfile || deviceCRC == 0xFFFF)
+                                    if (loopCounter >= numericParameterPerProfile || parameterValue == 0xFFFF)
                                     {
                                         break;
                                     }
 
-                                    deviceParameters.Add(deviceCRC);
+                                    deviceParameters.Add(parameterValue);
 
                                     loopCounter++;
                                     if (loopCounter > numericParameterPerProfile)
