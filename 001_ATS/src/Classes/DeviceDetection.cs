@@ -319,10 +319,10 @@ namespace ATS.Classes
 
                     // Serial number as four little-endian 32-bit words at offsets 4, 8, 12 and 16.
                     // Each is shown as 8 hex digits, for example 0x00A1B2C3 shows as "00A1B2C3".
-                    deviceInfo.SerialNumberPartA = BitConverter.ToInt32(response, 4).ToString("X").ToString().PadLeft(8, '0');
-                    deviceInfo.SerialNumberPartB = BitConverter.ToInt32(response, 8).ToString("X").ToString().PadLeft(8, '0');
-                    deviceInfo.SerialNumberPartC = BitConverter.ToInt32(response, 12).ToString("X").ToString().PadLeft(8, '0');
-                    deviceInfo.SerialNumberPartD = BitConverter.ToInt32(response, 16).ToString("X").ToString().PadLeft(8, '0');
+                    deviceInfo.SerialNumberPartA = BitConverter.ToInt32(response, 4).ToString("X").PadLeft(8, '0');
+                    deviceInfo.SerialNumberPartB = BitConverter.ToInt32(response, 8).ToString("X").PadLeft(8, '0');
+                    deviceInfo.SerialNumberPartC = BitConverter.ToInt32(response, 12).ToString("X").PadLeft(8, '0');
+                    deviceInfo.SerialNumberPartD = BitConverter.ToInt32(response, 16).ToString("X").PadLeft(8, '0');
 
                     deviceInfo.BootloaderRevision = GetValue(response[20].ToString());
                     deviceInfo.BootloaderVersion = GetValue(response[21].ToString());
@@ -333,7 +333,7 @@ namespace ATS.Classes
                     // A checksum shows as "NA" when both bytes are 0xFF or both are 0. Otherwise
                     // the value is the little-endian 16-bit word in hex.
                     deviceInfo.FirmwareChecksum = (response[26].ToString() != "255" || response[27].ToString() != "255") && (response[26].ToString() != "0" || response[27].ToString() != "0") ?
-                                                BitConverter.ToInt16(response, 26).ToString("X").ToString() : "NA";
+                                                BitConverter.ToInt16(response, 26).ToString("X") : "NA";
                     DateTime updatedDate;
                     // Date layout: seconds at 28, minutes at 29, hours at 30, day at 32, month at
                     // 33, year as a 16-bit word at 34..35. The text is parsed with the current
@@ -341,7 +341,7 @@ namespace ATS.Classes
                     deviceInfo.FirmwareUpdatedDate = ((response[28].ToString() != "255" && response[34].ToString() != "255") && 
                         DateTime.TryParse(BitConverter.ToUInt16(response, 34).ToString() + '-' + response[33].ToString() + '-' + response[32].ToString() + ' ' + response[30].ToString() + ':' + response[29].ToString() + ':' + response[28].ToString(),out updatedDate)) ? updatedDate.ToString() : "NA";
                     deviceInfo.CfgzChecksum = (response[36].ToString() != "255" || response[37].ToString() != "255") && (response[36].ToString() != "0" || response[37].ToString() != "0") ?
-                                              BitConverter.ToInt16(response, 36).ToString("X").ToString() : "NA";
+                                              BitConverter.ToInt16(response, 36).ToString("X") : "NA";
                     deviceInfo.LanguageWritingStatus = GetValue(response[38].ToString());
                     deviceInfo.IconAndStringsWritingStatus = GetValue(response[39].ToString());
 
@@ -390,7 +390,7 @@ namespace ATS.Classes
                     {
                         deviceInfo.FirmwarePLMId = GetValue(response[2].ToString()) != "NA" ? BitConverter.ToUInt16(response, 2).ToString() : "NA";
                         deviceInfo.BootloaderPLMId = GetValue(response[6].ToString()) != "NA" ? BitConverter.ToUInt16(response, 6).ToString() : "NA";
-                        deviceInfo.CfgcChecksum = (response[10].ToString() != "255" || response[11].ToString() != "255") && (response[10].ToString() != "0" || response[11].ToString() != "0") ? BitConverter.ToInt16(response, 10).ToString("X").ToString() : "NA";
+                        deviceInfo.CfgcChecksum = (response[10].ToString() != "255" || response[11].ToString() != "255") && (response[10].ToString() != "0" || response[11].ToString() != "0") ? BitConverter.ToInt16(response, 10).ToString("X") : "NA";
                         deviceInfo.CfgcUpdatedDate = ((response[12].ToString() != "255" && response[18].ToString() != "255") &&
                             DateTime.TryParse(BitConverter.ToUInt16(response, 18).ToString() + '-' + response[17].ToString() + '-' + response[16].ToString() + ' ' + response[14].ToString() + ':' + response[13].ToString() + ':' + response[12].ToString(), out updatedDate)) ? updatedDate.ToString() : "NA";
                     }

@@ -57,7 +57,7 @@ namespace ATS.Classes
                     outputFile.Write(Class_Name.PadRight(60, seperator));
                     outputFile.Write(Function_Name.PadRight(50, seperator));
                     outputFile.Write(LineNoInFile.PadRight(10, seperator));
-                    outputFile.WriteLine(exception.Message.ToString());
+                    outputFile.WriteLine(exception.Message);
                 }
             }
             catch (Exception)

@@ -51,8 +51,8 @@ namespace ATS.Controller
                 {
                     productId = "NA";
                 }
-                dtDeviceInfo.Rows.Add(new object[] { "Product Id",productId.ToString()!="NA"?(DeviceDetection.deviceInfo.ProductSeries + productId + " (R" + DeviceDetection.deviceInfo.ProductRevision + "." + DeviceDetection.deviceInfo.ProductVersion + ")") : "NA" });
-                dtDeviceInfo.Rows.Add(new object[] { "Serial No.",(DeviceDetection.deviceInfo.SerialNumberPartD + "-" + DeviceDetection.deviceInfo.SerialNumberPartC + "-" + DeviceDetection.deviceInfo.SerialNumberPartB + "-" + DeviceDetection.deviceInfo.SerialNumberPartA).ToString()});
+                dtDeviceInfo.Rows.Add(new object[] { "Product Id",productId!="NA"?(DeviceDetection.deviceInfo.ProductSeries + productId + " (R" + DeviceDetection.deviceInfo.ProductRevision + "." + DeviceDetection.deviceInfo.ProductVersion + ")") : "NA" });
+                dtDeviceInfo.Rows.Add(new object[] { "Serial No.",DeviceDetection.deviceInfo.SerialNumberPartD + "-" + DeviceDetection.deviceInfo.SerialNumberPartC + "-" + DeviceDetection.deviceInfo.SerialNumberPartB + "-" + DeviceDetection.deviceInfo.SerialNumberPartA});
                 // A missing version shows as 0, but a missing revision hides the whole ID.
                 dtDeviceInfo.Rows.Add(new object[] { "Bootloader PLM id",DeviceDetection.deviceInfo.BootloaderRevision!="NA" ?("SM" + DeviceDetection.deviceInfo.BootloaderPLMId + " (R" + DeviceDetection.deviceInfo.BootloaderRevision + "." + (DeviceDetection.deviceInfo.BootloaderVersion != "NA" ? DeviceDetection.deviceInfo.BootloaderVersion : "0") + ")") : "Bootloader Id Not Found" });
                 dtDeviceInfo.Rows.Add(new object[] {"Firmware PLM id",DeviceDetection.deviceInfo.FirmwareRevision!="NA"? ("SM" + DeviceDetection.deviceInfo.FirmwarePLMId + " (R" + DeviceDetection.deviceInfo.FirmwareRevision + "." + (DeviceDetection.deviceInfo.FirmwareVersion != "NA" ? DeviceDetection.deviceInfo.FirmwareVersion : "0") + ")"):"No Firmware Found" });
