@@ -170,7 +170,7 @@ namespace ATS.Controller
             // The stored text is taken from the full type list, even if the view showed a
             // shortened one. view.InputTypeSelection has to be a valid index into
             // MasterData.InputFTypeSelection.
-            MainFormController.at1000Device.AnalogInputF.InputTypeSelection = new PropertyModel("", "", "", "", view.InputTypeSelection, MasterData.InputFTypeSelection.ElementAt(view.InputTypeSelection).ToString(), false, 1);
+            MainFormController.at1000Device.AnalogInputF.InputTypeSelection = new PropertyModel("", "", "", "", view.InputTypeSelection, MasterData.InputFTypeSelection.ElementAt(view.InputTypeSelection), false, 1);
 
             // This is the full list, in the same order as the indices the device stores. It is not
             // the filtered list shown in the view.
@@ -186,18 +186,18 @@ namespace ATS.Controller
                 // shows.
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Source =
                     new PropertyModel("Analog Input", "Digital Input F", "inputSource", "Input Source", 0,
-                    source.ElementAt(0).ToString(), false, 1);
+                    source.ElementAt(0), false, 1);
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Polarity =
                     new PropertyModel("Analog Input", "Digital Input F", "polarity", "Polarity", 0,
-                    MasterData.Polarity.ElementAt(0).ToString(), false, 1);
+                    MasterData.Polarity.ElementAt(0), false, 1);
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Action =
                     new PropertyModel("Analog Input", "Digital Input F", "action", "Action", 0,
-                    MasterData.Actions.ElementAt(0).ToString(), false, 1);
+                    MasterData.Actions.ElementAt(0), false, 1);
                 // Activation goes back to list position 3, not 0. So MasterData.Activation must
                 // have at least four entries, or ElementAt throws.
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Activation =
                     new PropertyModel("Analog Input", "Digital Input F", "activation", "Activation", 3,
-                    MasterData.Activation.ElementAt(3).ToString(), false, 1);
+                    MasterData.Activation.ElementAt(3), false, 1);
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.ActivationDelay =
                     new PropertyModel("Analog Input", "Digital Input F", "activationDelay", "Activation Delay", 1, "1", false, 1);
                 // The name is kept from the view even when the input is unused. It is the only
@@ -270,16 +270,16 @@ namespace ATS.Controller
                 // for how the offered list differs from it.
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Source =
                     new PropertyModel("Analog Input", "Digital Input F", "inputSource", "Input Source", view.DigitalInputFSource,
-                    source.ElementAt(view.DigitalInputFSource).ToString(), false, 1);
+                    source.ElementAt(view.DigitalInputFSource), false, 1);
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Polarity =
                     new PropertyModel("Analog Input", "Digital Input F", "polarity", "Polarity", view.DigitalInputFPolarity,
-                    MasterData.Polarity.ElementAt(view.DigitalInputFPolarity).ToString(), false, 1);
+                    MasterData.Polarity.ElementAt(view.DigitalInputFPolarity), false, 1);
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Action =
                     new PropertyModel("Analog Input", "Digital Input F", "action", "Action", view.DigitalInputFAction,
-                    MasterData.Actions.ElementAt(view.DigitalInputFAction).ToString(), false, 1);
+                    MasterData.Actions.ElementAt(view.DigitalInputFAction), false, 1);
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Activation =
                     new PropertyModel("Analog Input", "Digital Input F", "activation", "Activation", view.DigitalInputFActivation,
-                    MasterData.Activation.ElementAt(view.DigitalInputFActivation).ToString(), false, 1);
+                    MasterData.Activation.ElementAt(view.DigitalInputFActivation), false, 1);
                 // The activation delay is stored as its own number and also as its text form.
                 // There is no lookup list for it.
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.ActivationDelay =
@@ -370,12 +370,12 @@ namespace ATS.Controller
 
             foreach (int source in otherInputSources)
             {
-                if (allInputs.ElementAt(source).ToString().ToUpper() != "NOT USED" && allInputs.ElementAt(source).ToString().ToUpper() != "USER CONFIGURED")
+                if (allInputs.ElementAt(source).ToUpper() != "NOT USED" && allInputs.ElementAt(source).ToUpper() != "USER CONFIGURED")
                 {
                     // Remove drops only the first matching entry and does nothing if that name was
                     // already removed. So when two inputs hold the same source, the list stays
                     // correct.
-                    availableInputs.Remove(allInputs.ElementAt(source).ToString());
+                    availableInputs.Remove(allInputs.ElementAt(source));
                 }
             }
 

@@ -562,7 +562,7 @@ namespace ATS.Controller
                     // string text, so a scaled field such as a 0.1 step receives the raw integer
                     // from the device and the scale is applied by whoever reads it.
                     property.SetValue(at1000Obj
-                            , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyName, m_PropertyModel.PropertyDisplayName, Convert.ToInt32(deviceParameters.ElementAt(i)), "", false, m_PropertyModel.PropertyScale)
+                            , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyName, m_PropertyModel.PropertyDisplayName, deviceParameters.ElementAt(i), "", false, m_PropertyModel.PropertyScale)
                             , null);
                     // Advanced only after a numeric property is set; if the device list is shorter
                     // than the number of numeric properties, ElementAt throws
@@ -574,7 +574,7 @@ namespace ATS.Controller
                 else
                 {
                     property.SetValue(at1000Obj
-                            , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyName, m_PropertyModel.PropertyDisplayName, 0, stringParameters.ElementAt(j).ToString(), true, m_PropertyModel.PropertyScale)
+                            , new PropertyModel(m_PropertyModel.PropertyType, m_PropertyModel.PropertyCategory, m_PropertyModel.PropertyName, m_PropertyModel.PropertyDisplayName, 0, stringParameters.ElementAt(j), true, m_PropertyModel.PropertyScale)
                             , null);
                     j++;
                 }
@@ -721,12 +721,12 @@ namespace ATS.Controller
                 if (i < seriesNode.Item(0).ChildNodes.Count)
                 {
 
-                    deviceMapProperty.SetValue(typeof(DeviceMapModel), seriesNode.Item(0).ChildNodes[i].InnerText.ToString(), null);
+                    deviceMapProperty.SetValue(typeof(DeviceMapModel), seriesNode.Item(0).ChildNodes[i].InnerText, null);
                     i++;
                 }
                 else if (j < selectedProductNode.Item(0).ChildNodes.Count)
                 {
-                    deviceMapProperty.SetValue(typeof(DeviceMapModel), selectedProductNode.Item(0).ChildNodes[j].InnerText.ToString(), null);
+                    deviceMapProperty.SetValue(typeof(DeviceMapModel), selectedProductNode.Item(0).ChildNodes[j].InnerText, null);
                     j++;
                 }
             }
