@@ -36,7 +36,7 @@ namespace ATS.Model
                 // PropertyValue is used as a position in MasterData.InputFTypeSelection, so it
                 // must lie between zero and the list's count minus one, or ElementAt throws
                 // ArgumentOutOfRangeException.
-                inputTypeSelection.PropertyDisplayValue = MasterData.InputFTypeSelection.ElementAt(value.PropertyValue).ToString();
+                inputTypeSelection.PropertyDisplayValue = MasterData.InputFTypeSelection.ElementAt(value.PropertyValue);
                 // The default mirrors the current display text, so it changes whenever a new value
                 // is assigned.
                 inputTypeSelection.DefaultValue = inputTypeSelection.PropertyDisplayValue;

@@ -70,7 +70,7 @@ namespace ATS.Model
                 autoExercise.PropertyValue = value.PropertyValue;
                 // PropertyValue is used as an index into MasterData.Switch. A value outside that
                 // list makes ElementAt throw ArgumentOutOfRangeException.
-                autoExercise.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                autoExercise.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 // DefaultValue follows the current display text, so every set overwrites it.
                 autoExercise.DefaultValue = autoExercise.PropertyDisplayValue;
             }
@@ -95,7 +95,7 @@ namespace ATS.Model
                 eventOccurance.PropertyValue = value.PropertyValue;
                 // The occurrence value indexes MasterData.EventOccurance. Out-of-range values
                 // throw ArgumentOutOfRangeException from ElementAt.
-                eventOccurance.PropertyDisplayValue = MasterData.EventOccurance.ElementAt(value.PropertyValue).ToString();
+                eventOccurance.PropertyDisplayValue = MasterData.EventOccurance.ElementAt(value.PropertyValue);
                 eventOccurance.DefaultValue = eventOccurance.PropertyDisplayValue;
             }
         }
@@ -227,7 +227,7 @@ namespace ATS.Model
                 loadTransfer.PropertyValue = value.PropertyValue;
                 // This uses the same Switch list as AutoExercise, so both values share one index
                 // range. An out-of-range value throws from ElementAt.
-                loadTransfer.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                loadTransfer.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 loadTransfer.DefaultValue = loadTransfer.PropertyDisplayValue;
             }
         }

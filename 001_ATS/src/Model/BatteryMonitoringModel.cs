@@ -71,7 +71,7 @@ namespace ATS.Model
                lowVoltageAction.PropertyName = "lowVoltageAction";
                lowVoltageAction.PropertyDisplayName = "Low Voltage Action";
                lowVoltageAction.PropertyValue = value.PropertyValue;
-               lowVoltageAction.PropertyDisplayValue =MasterData.Actions.ElementAt(value.PropertyValue).ToString();
+               lowVoltageAction.PropertyDisplayValue =MasterData.Actions.ElementAt(value.PropertyValue);
                // DefaultValue is read from the incoming value before this object's display value
                // is used, so at construction it takes the display value as it stood before this
                // setter ran.
@@ -131,7 +131,7 @@ namespace ATS.Model
                highVoltageAction.PropertyName = "highVoltageAction";
                highVoltageAction.PropertyDisplayName = "High Voltage Action";
                highVoltageAction.PropertyValue = value.PropertyValue;
-               highVoltageAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue).ToString();
+               highVoltageAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue);
                highVoltageAction.DefaultValue = value.PropertyDisplayValue;
            }
        }

@@ -54,7 +54,7 @@ namespace ATS.Model
                 var inputSources = MasterData.InputSources.ToList();
                 // The source is an index into MasterData.InputSources; an index outside that list
                 // throws in ElementAt.
-                source.PropertyDisplayValue = inputSources.ElementAt(value.PropertyValue).ToString();
+                source.PropertyDisplayValue = inputSources.ElementAt(value.PropertyValue);
                 source.DefaultValue = value.PropertyDisplayValue; }
         }
         public PropertyModel Name
@@ -78,7 +78,7 @@ namespace ATS.Model
             polarity.PropertyValue = value.PropertyValue; 
             // Polarity, action and activation each index their own MasterData list, so a raw value
             // must be a valid position in the matching list.
-            polarity.PropertyDisplayValue = MasterData.Polarity.ElementAt(value.PropertyValue).ToString();
+            polarity.PropertyDisplayValue = MasterData.Polarity.ElementAt(value.PropertyValue);
             polarity.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -91,7 +91,7 @@ namespace ATS.Model
             action.PropertyName = "action";
             action.PropertyDisplayName = "Action";
             action.PropertyValue = value.PropertyValue;
-            action.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue).ToString();
+            action.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue);
             action.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -103,7 +103,7 @@ namespace ATS.Model
             activation.PropertyName = "activation";
             activation.PropertyDisplayName = "Activation";
             activation.PropertyValue = value.PropertyValue;
-            activation.PropertyDisplayValue = MasterData.Activation.ElementAt(value.PropertyValue).ToString();
+            activation.PropertyDisplayValue = MasterData.Activation.ElementAt(value.PropertyValue);
             activation.DefaultValue = value.PropertyDisplayValue;
                 }
         }

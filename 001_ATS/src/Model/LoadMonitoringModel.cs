@@ -147,7 +147,7 @@ namespace ATS.Model
                     // The display value must be written before the next line. When value is this
                     // same object, DefaultValue then picks up the looked-up text instead of the
                     // raw index.
-                    ctLocation.PropertyDisplayValue = MasterData.CTLocation.ElementAt(value.PropertyValue).ToString();
+                    ctLocation.PropertyDisplayValue = MasterData.CTLocation.ElementAt(value.PropertyValue);
                     // This takes the display text of the incoming object. In the constructor's
                     // self-assignment that is the text just set above. When a different object is
                     // assigned, it is whatever that object carried.
@@ -183,7 +183,7 @@ namespace ATS.Model
                 overCurrentTrip.PropertyName = "overCurrentTrip";
                 overCurrentTrip.PropertyDisplayName = "Over Current Trip";
                 overCurrentTrip.PropertyValue = value.PropertyValue;
-                overCurrentTrip.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                overCurrentTrip.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 // DefaultValue follows the incoming object's display text. On the constructor's
                 // self-assignment that is the Switch entry just looked up.
                 overCurrentTrip.DefaultValue = value.PropertyDisplayValue;
@@ -232,7 +232,7 @@ namespace ATS.Model
                  overLoadTrip.PropertyName = "overLoadTrip";
                  overLoadTrip.PropertyDisplayName = "Over Load Trip";
                  overLoadTrip.PropertyValue = value.PropertyValue;
-                 overLoadTrip.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                 overLoadTrip.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                  overLoadTrip.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -278,7 +278,7 @@ namespace ATS.Model
                  unbalancedLoadTrip.PropertyName = "unbalancedLoadTrip";
                  unbalancedLoadTrip.PropertyDisplayName = "Unbalanced Load Trip";
                  unbalancedLoadTrip.PropertyValue = value.PropertyValue;
-                 unbalancedLoadTrip.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                 unbalancedLoadTrip.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                  unbalancedLoadTrip.DefaultValue = value.PropertyDisplayValue;
             }
         }

@@ -136,7 +136,7 @@ namespace ATS.Model
                   powerOnMode.PropertyValue = value.PropertyValue;
                   // PropertyValue indexes MasterData.PowerOnMode. An index outside the list throws
                   // ArgumentOutOfRangeException.
-                  powerOnMode.PropertyDisplayValue = MasterData.PowerOnMode.ElementAt(value.PropertyValue).ToString();
+                  powerOnMode.PropertyDisplayValue = MasterData.PowerOnMode.ElementAt(value.PropertyValue);
                   powerOnMode.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -149,7 +149,7 @@ namespace ATS.Model
                   testModeConfig.PropertyName = "testModeConfig";
                   testModeConfig.PropertyDisplayName = "Test Mode Config";
                   testModeConfig.PropertyValue = value.PropertyValue;
-                  testModeConfig.PropertyDisplayValue = MasterData.TestMode.ElementAt(value.PropertyValue).ToString();
+                  testModeConfig.PropertyDisplayValue = MasterData.TestMode.ElementAt(value.PropertyValue);
                   // This setter alone reads the display text just computed on this object, not the
                   // incoming object's. It gives the same result on the constructor's
                   // self-assignment but differs when another object is assigned.
@@ -165,7 +165,7 @@ namespace ATS.Model
                   powerOnLampTest.PropertyDisplayName = "Power On Lamp Test";
                   powerOnLampTest.PropertyValue = value.PropertyValue;
                   // The index must lie inside MasterData.Switch.
-                  powerOnLampTest.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                  powerOnLampTest.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                   powerOnLampTest.DefaultValue = value.PropertyDisplayValue; }
         }
 
@@ -192,7 +192,7 @@ namespace ATS.Model
                   powerSaveMode.PropertyName = "powerSaveMode";
                   powerSaveMode.PropertyDisplayName = "Power Save Mode";
                   powerSaveMode.PropertyValue = value.PropertyValue;
-                  powerSaveMode.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                  powerSaveMode.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                   powerSaveMode.DefaultValue = value.PropertyDisplayValue; }
         }
 
@@ -205,7 +205,7 @@ namespace ATS.Model
                   communicationMode.PropertyDisplayName = "Communication Mode";
                   communicationMode.PropertyValue = value.PropertyValue;
                   // PropertyValue indexes MasterData.CommunicationMode.
-                  communicationMode.PropertyDisplayValue = MasterData.CommunicationMode.ElementAt(value.PropertyValue).ToString();
+                  communicationMode.PropertyDisplayValue = MasterData.CommunicationMode.ElementAt(value.PropertyValue);
                   communicationMode.DefaultValue = value.PropertyDisplayValue; }
         }
 
@@ -232,7 +232,7 @@ namespace ATS.Model
                   baudRate.PropertyDisplayName = "Baud Rate";
                   baudRate.PropertyValue = value.PropertyValue;
                   // The stored value is an index into MasterData.BaudRate, not the rate itself.
-                  baudRate.PropertyDisplayValue = MasterData.BaudRate.ElementAt(value.PropertyValue).ToString();
+                  baudRate.PropertyDisplayValue = MasterData.BaudRate.ElementAt(value.PropertyValue);
                   baudRate.DefaultValue = value.PropertyDisplayValue; }
         }
 
@@ -245,7 +245,7 @@ namespace ATS.Model
                   parityBit.PropertyDisplayName = "Parity Bit";
                   parityBit.PropertyValue = value.PropertyValue;
                   // The stored value is an index into MasterData.ParityBit.
-                  parityBit.PropertyDisplayValue = MasterData.ParityBit.ElementAt(value.PropertyValue).ToString();
+                  parityBit.PropertyDisplayValue = MasterData.ParityBit.ElementAt(value.PropertyValue);
                   parityBit.DefaultValue = value.PropertyDisplayValue; }
         }
 
@@ -257,7 +257,7 @@ namespace ATS.Model
                   batteryMonitoring.PropertyName = "batteryMonitoring";
                   batteryMonitoring.PropertyDisplayName = "Battery Monitoring";
                   batteryMonitoring.PropertyValue = value.PropertyValue;
-                  batteryMonitoring.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                  batteryMonitoring.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                   batteryMonitoring.DefaultValue = value.PropertyDisplayValue; }
         }
 

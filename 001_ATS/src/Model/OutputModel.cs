@@ -45,7 +45,7 @@ namespace ATS.Model
                  // OutputSources is copied into a List before indexing. The index must still lie
                  // inside it, or ElementAt throws ArgumentOutOfRangeException.
                  List<string> source = MasterData.OutputSources.ToList<string>();
-                 outputSource.PropertyDisplayValue = source.ElementAt(value.PropertyValue).ToString();
+                 outputSource.PropertyDisplayValue = source.ElementAt(value.PropertyValue);
                  // The default becomes the incoming object's display text, which is the looked-up
                  // source text on self-assignment.
                  outputSource.DefaultValue = value.PropertyDisplayValue;
@@ -61,7 +61,7 @@ namespace ATS.Model
                  outputActivation.PropertyDisplayName = "Output Activation";
                  outputActivation.PropertyValue = value.PropertyValue;
                  // PropertyValue indexes MasterData.OutputActivation.
-                 outputActivation.PropertyDisplayValue = MasterData.OutputActivation.ElementAt(value.PropertyValue).ToString();
+                 outputActivation.PropertyDisplayValue = MasterData.OutputActivation.ElementAt(value.PropertyValue);
                  outputActivation.DefaultValue = value.PropertyDisplayValue;}
         }
         #endregion

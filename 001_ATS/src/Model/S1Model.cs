@@ -146,7 +146,7 @@ namespace ATS.Model
                 // throws ArgumentOutOfRangeException if the value is negative or not below the
                 // count of that list.
                 s1ACSystem.PropertyDisplayValue =
-                    MasterData.NumberOfPhase.ElementAt(value.PropertyValue).ToString();
+                    MasterData.NumberOfPhase.ElementAt(value.PropertyValue);
                 // This reads value.PropertyDisplayValue after the line above has run. When value
                 // is the stored object, as in the constructor, DefaultValue receives the text just
                 // built. When value is a different object, DefaultValue receives that object's own
@@ -172,7 +172,7 @@ namespace ATS.Model
                 // ArgumentOutOfRangeException. The same rule applies to every Detection and
                 // monitoring setter below.
                 immediateDropout.PropertyDisplayValue =
-                    MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                    MasterData.Switch.ElementAt(value.PropertyValue);
                 immediateDropout.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -191,7 +191,7 @@ namespace ATS.Model
                 phaseReversalDetection.PropertyDisplayName = "Phase Reversal Detection";
                 phaseReversalDetection.PropertyValue = value.PropertyValue;
                 phaseReversalDetection.PropertyDisplayValue =
-                    MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                    MasterData.Switch.ElementAt(value.PropertyValue);
                 phaseReversalDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -210,7 +210,7 @@ namespace ATS.Model
                 partialHealthyMonitoring.PropertyDisplayName = "Partial Healthy Monitoring";
                 partialHealthyMonitoring.PropertyValue = value.PropertyValue;
                 partialHealthyMonitoring.PropertyDisplayValue =
-                    MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                    MasterData.Switch.ElementAt(value.PropertyValue);
                 partialHealthyMonitoring.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -230,7 +230,7 @@ namespace ATS.Model
                 underVoltageDetection.PropertyDisplayName = "Under Voltage Detection";
                 underVoltageDetection.PropertyValue = value.PropertyValue;
                 underVoltageDetection.PropertyDisplayValue =
-                    MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                    MasterData.Switch.ElementAt(value.PropertyValue);
                 underVoltageDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -288,7 +288,7 @@ namespace ATS.Model
                 overVoltageDetection.PropertyDisplayName = "Over Voltage Detection";
                 overVoltageDetection.PropertyValue = value.PropertyValue;
                 overVoltageDetection.PropertyDisplayValue =
-                    MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                    MasterData.Switch.ElementAt(value.PropertyValue);
                 overVoltageDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -343,7 +343,7 @@ namespace ATS.Model
                 underFrequencyDetection.PropertyDisplayName = "Under Frequency Detection";
                 underFrequencyDetection.PropertyValue = value.PropertyValue;
                 underFrequencyDetection.PropertyDisplayValue =
-                    MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                    MasterData.Switch.ElementAt(value.PropertyValue);
                 underFrequencyDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -404,7 +404,7 @@ namespace ATS.Model
                 overFrequencyDetection.PropertyDisplayName = "Over Frequency Detection";
                 overFrequencyDetection.PropertyValue = value.PropertyValue;
                 overFrequencyDetection.PropertyDisplayValue =
-                    MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                    MasterData.Switch.ElementAt(value.PropertyValue);
                 overFrequencyDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }

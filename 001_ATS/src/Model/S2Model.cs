@@ -170,7 +170,7 @@ namespace ATS.Model
                 s2ACSystem.PropertyName = "s2ACSystem";
                 s2ACSystem.PropertyDisplayName = "S2 AC System";
                 s2ACSystem.PropertyValue = value.PropertyValue;
-                s2ACSystem.PropertyDisplayValue = MasterData.NumberOfPhase.ElementAt(value.PropertyValue).ToString();
+                s2ACSystem.PropertyDisplayValue = MasterData.NumberOfPhase.ElementAt(value.PropertyValue);
                 // This reads the incoming object, not the field. When the constructor passes the
                 // field itself, it picks up the text set on the line above. Any other object
                 // passes on its own display text as the default.
@@ -196,7 +196,7 @@ namespace ATS.Model
                 immediateDropout.PropertyValue = value.PropertyValue;
                 // An index outside MasterData.Switch throws here, leaving PropertyValue already
                 // updated and the display text unchanged.
-                immediateDropout.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                immediateDropout.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 immediateDropout.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -261,7 +261,7 @@ namespace ATS.Model
                 phaseReversalDetection.PropertyName = "phaseReversalDetection";
                 phaseReversalDetection.PropertyDisplayName = "Phase Reversal Detection";
                 phaseReversalDetection.PropertyValue = value.PropertyValue;
-                phaseReversalDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                phaseReversalDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 phaseReversalDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -284,7 +284,7 @@ namespace ATS.Model
                 phaseReversalAction.PropertyName = "phaseReversalAction";
                 phaseReversalAction.PropertyDisplayName = "Phase Reversal Action";
                 phaseReversalAction.PropertyValue = value.PropertyValue;
-                phaseReversalAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue).ToString();
+                phaseReversalAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue);
                 phaseReversalAction.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -305,7 +305,7 @@ namespace ATS.Model
                 contactorFailAction.PropertyName = "contactorFailAction";
                 contactorFailAction.PropertyDisplayName = "Contactor Fail Action";
                 contactorFailAction.PropertyValue = value.PropertyValue;
-                contactorFailAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue).ToString();
+                contactorFailAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue);
                 contactorFailAction.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -327,7 +327,7 @@ namespace ATS.Model
                 underVoltageTripDetection.PropertyName = "underVoltageTripDetection";
                 underVoltageTripDetection.PropertyDisplayName = "Under Voltage Trip Detection";
                 underVoltageTripDetection.PropertyValue = value.PropertyValue;
-                underVoltageTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                underVoltageTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 underVoltageTripDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -370,7 +370,7 @@ namespace ATS.Model
                 underVoltageWarningDetection.PropertyName = "underVoltageWarningDetection";
                 underVoltageWarningDetection.PropertyDisplayName = "Under Voltage Warning Detection";
                 underVoltageWarningDetection.PropertyValue = value.PropertyValue;
-                underVoltageWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                underVoltageWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 // This goes through the property getter, which returns the same
                 // underVoltageWarningDetection instance the lines above wrote to.
                 UnderVoltageWarningDetection.DefaultValue = value.PropertyDisplayValue;
@@ -414,7 +414,7 @@ namespace ATS.Model
                 overVoltageTripDetection.PropertyName = "overVoltageTripDetection";
                 overVoltageTripDetection.PropertyDisplayName = "Over Voltage Trip Detection";
                 overVoltageTripDetection.PropertyValue = value.PropertyValue;
-                overVoltageTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                overVoltageTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 overVoltageTripDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -456,7 +456,7 @@ namespace ATS.Model
                 overVoltageWarningDetection.PropertyName = "overVoltageWarningDetection";
                 overVoltageWarningDetection.PropertyDisplayName = "Over Voltage Warning Detection";
                 overVoltageWarningDetection.PropertyValue = value.PropertyValue;
-                overVoltageWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                overVoltageWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 overVoltageWarningDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -498,7 +498,7 @@ namespace ATS.Model
                 underFrequencyTripDetection.PropertyName = "underFrequencyTripDetection";
                 underFrequencyTripDetection.PropertyDisplayName = "Under Frequency Trip Detection";
                 underFrequencyTripDetection.PropertyValue = value.PropertyValue;
-                underFrequencyTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                underFrequencyTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 underFrequencyTripDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -547,7 +547,7 @@ namespace ATS.Model
                 underFrequencyWarningDetection.PropertyName = "underFrequencyWarningDetection";
                 underFrequencyWarningDetection.PropertyDisplayName = "Under Frequency Warning Detection";
                 underFrequencyWarningDetection.PropertyValue = value.PropertyValue;
-                underFrequencyWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                underFrequencyWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 underFrequencyWarningDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -592,7 +592,7 @@ namespace ATS.Model
                 overFrequencyTripDetection.PropertyName = "overFrequencyTripDetection";
                 overFrequencyTripDetection.PropertyDisplayName = "Over Frequency Trip Detection";
                 overFrequencyTripDetection.PropertyValue = value.PropertyValue;
-                overFrequencyTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                overFrequencyTripDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 overFrequencyTripDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }
@@ -636,7 +636,7 @@ namespace ATS.Model
                 overFrequencyWarningDetection.PropertyName = "overFrequencyWarningDetection";
                 overFrequencyWarningDetection.PropertyDisplayName = "Over Frequency Warning Detection";
                 overFrequencyWarningDetection.PropertyValue = value.PropertyValue;
-                overFrequencyWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue).ToString();
+                overFrequencyWarningDetection.PropertyDisplayValue = MasterData.Switch.ElementAt(value.PropertyValue);
                 overFrequencyWarningDetection.DefaultValue = value.PropertyDisplayValue;
             }
         }

@@ -374,7 +374,7 @@ namespace ATS.Model
                 // ElementAt is zero-based. It throws ArgumentOutOfRangeException when
                 // PropertyValue is negative or not less than the number of actions, and by then
                 // PropertyValue has already been stored.
-                circuitFaultAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue).ToString();
+                circuitFaultAction.PropertyDisplayValue = MasterData.Actions.ElementAt(value.PropertyValue);
             }
         }
 
