@@ -166,7 +166,7 @@ namespace ATS.Model
                 loadCTRatio.PropertyName = "loadCTRatio";
                 loadCTRatio.PropertyDisplayName = "Load CT Ratio";
                 loadCTRatio.PropertyValue = value.PropertyValue;
-                loadCTRatio.PropertyDisplayValue = value.PropertyValue.ToString();;
+                loadCTRatio.PropertyDisplayValue = value.PropertyValue.ToString();
             }
         }
 
@@ -202,7 +202,7 @@ namespace ATS.Model
                  overCurrentThreshold.PropertyName = "overCurrentThreshold";
                  overCurrentThreshold.PropertyDisplayName = "Over Current Threshold";
                  overCurrentThreshold.PropertyValue = value.PropertyValue;
-                 overCurrentThreshold.PropertyDisplayValue = value.PropertyValue.ToString();;
+                 overCurrentThreshold.PropertyDisplayValue = value.PropertyValue.ToString();
             }
         }
 
@@ -217,7 +217,7 @@ namespace ATS.Model
                  overCurrentDelay.PropertyName = "overCurrentDelay";
                  overCurrentDelay.PropertyDisplayName = "Over Current Delay";
                  overCurrentDelay.PropertyValue = value.PropertyValue;
-                 overCurrentDelay.PropertyDisplayValue = value.PropertyValue.ToString();;
+                 overCurrentDelay.PropertyDisplayValue = value.PropertyValue.ToString();
             }
         }
 
@@ -248,7 +248,7 @@ namespace ATS.Model
                  overLoadThreshold.PropertyName = "overLoadThreshold";
                  overLoadThreshold.PropertyDisplayName = "Over Load Threshold";
                  overLoadThreshold.PropertyValue = value.PropertyValue;
-                 overLoadThreshold.PropertyDisplayValue = value.PropertyValue.ToString();;
+                 overLoadThreshold.PropertyDisplayValue = value.PropertyValue.ToString();
             }
         }
 
@@ -263,7 +263,7 @@ namespace ATS.Model
                  overLoadDelay.PropertyName = "overLoadDelay";
                  overLoadDelay.PropertyDisplayName = "Over Load Delay";
                  overLoadDelay.PropertyValue = value.PropertyValue;
-                 overLoadDelay.PropertyDisplayValue = value.PropertyValue.ToString();;
+                 overLoadDelay.PropertyDisplayValue = value.PropertyValue.ToString();
             }
         }
 
@@ -294,7 +294,7 @@ namespace ATS.Model
                  unbalancedLoadThreshold.PropertyName = "unbalancedLoadThreshold";
                  unbalancedLoadThreshold.PropertyDisplayName = "Unbalanced Load Threshold";
                  unbalancedLoadThreshold.PropertyValue = value.PropertyValue;
-                 unbalancedLoadThreshold.PropertyDisplayValue = value.PropertyValue.ToString();;
+                 unbalancedLoadThreshold.PropertyDisplayValue = value.PropertyValue.ToString();
             }
         }
 
@@ -309,7 +309,7 @@ namespace ATS.Model
                  unbalancedLoadDelay.PropertyName = "unbalancedLoadDelay";
                  unbalancedLoadDelay.PropertyDisplayName = "Unbalanced Load Delay";
                  unbalancedLoadDelay.PropertyValue = value.PropertyValue;
-                 unbalancedLoadDelay.PropertyDisplayValue = value.PropertyValue.ToString();;
+                 unbalancedLoadDelay.PropertyDisplayValue = value.PropertyValue.ToString();
             }
         }
 

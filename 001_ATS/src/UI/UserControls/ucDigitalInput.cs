@@ -182,7 +182,7 @@ namespace ATS.UI.UserControls
         {
             get
             {
-                return cmbDigitalInputPolarity.SelectedIndex;;
+                return cmbDigitalInputPolarity.SelectedIndex;
             }
             set
             {
