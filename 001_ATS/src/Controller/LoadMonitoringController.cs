@@ -52,8 +52,7 @@ namespace ATS.Controller {
             view.S2SupplyRating = MainFormController.at1000Device.LoadMonitoring.S2SupplyRating.PropertyValue;
             view.CTLocation = MainFormController.at1000Device.LoadMonitoring.CTLocation.PropertyValue;
             view.LoadCTRatio = MainFormController.at1000Device.LoadMonitoring.LoadCTRatio.PropertyValue;
-            // The trip action is shown as a selection from MasterData.Switch; SaveData converts it
-            // back to an integer.
+            // The trip action is shown as a selection from MasterData.Switch.
             view.OverCurrentAction = MainFormController.at1000Device.LoadMonitoring.OverCurrentTrip.PropertyValue;
             view.OverCurrentDelay = MainFormController.at1000Device.LoadMonitoring.OverCurrentDelay.PropertyValue;
             view.OverCurrentThreshold = MainFormController.at1000Device.LoadMonitoring.OverCurrentThreshold.PropertyValue;
@@ -83,22 +82,18 @@ namespace ATS.Controller {
         public void SaveData(object sender, EventArgs e) {
            // Each setting is replaced with a new PropertyModel rather than updated, so only the
            // value field is kept; the other fields are reset to these fixed arguments.
-           MainFormController.at1000Device.LoadMonitoring.S2SupplyRating = new PropertyModel("", "", "", "", view.S2SupplyRating, "", false, 1); ;
+           MainFormController.at1000Device.LoadMonitoring.S2SupplyRating = new PropertyModel("", "", "", "", view.S2SupplyRating, "", false, 1);
            MainFormController.at1000Device.LoadMonitoring.CTLocation = new PropertyModel("", "", "", "", view.CTLocation, "", false, 1);
-           // Convert.ToInt32 throws on a non-numeric view value, leaving the settings before it
-           // already overwritten and the ones after it unchanged.
-           MainFormController.at1000Device.LoadMonitoring.LoadCTRatio = new PropertyModel("", "", "", "", Convert.ToInt32(view.LoadCTRatio), "", false, 1);
-           // The action must be numeric text or a number here; a label from MasterData.Switch that
-           // is not numeric makes Convert.ToInt32 throw.
-           MainFormController.at1000Device.LoadMonitoring.OverCurrentTrip = new PropertyModel("", " ", "", "", Convert.ToInt32(view.OverCurrentAction), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.OverCurrentDelay = new PropertyModel("", "", "", "", Convert.ToInt32(view.OverCurrentDelay), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.OverCurrentThreshold = new PropertyModel("", "", "", "", Convert.ToInt32(view.OverCurrentThreshold), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.OverLoadTrip = new PropertyModel("", " ", "", "", Convert.ToInt32(view.OverLoadAction), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.OverLoadDelay = new PropertyModel("", "", "", "", Convert.ToInt32(view.OverLoadDelay), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.OverLoadThreshold = new PropertyModel("", "", "", "", Convert.ToInt32(view.OverLoadThreshold), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.UnbalancedLoadTrip = new PropertyModel("", " ", "", "", Convert.ToInt32(view.UnbalancedLoadAction), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.UnbalancedLoadDelay = new PropertyModel("", "", "", "", Convert.ToInt32(view.UnbalancedLoadDelay), "", false, 1);
-           MainFormController.at1000Device.LoadMonitoring.UnbalancedLoadThreshold = new PropertyModel("", "", "", "", Convert.ToInt32(view.UnbalancedLoadThreshold), "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.LoadCTRatio = new PropertyModel("", "", "", "", view.LoadCTRatio, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.OverCurrentTrip = new PropertyModel("", " ", "", "", view.OverCurrentAction, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.OverCurrentDelay = new PropertyModel("", "", "", "", view.OverCurrentDelay, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.OverCurrentThreshold = new PropertyModel("", "", "", "", view.OverCurrentThreshold, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.OverLoadTrip = new PropertyModel("", " ", "", "", view.OverLoadAction, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.OverLoadDelay = new PropertyModel("", "", "", "", view.OverLoadDelay, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.OverLoadThreshold = new PropertyModel("", "", "", "", view.OverLoadThreshold, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.UnbalancedLoadTrip = new PropertyModel("", " ", "", "", view.UnbalancedLoadAction, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.UnbalancedLoadDelay = new PropertyModel("", "", "", "", view.UnbalancedLoadDelay, "", false, 1);
+           MainFormController.at1000Device.LoadMonitoring.UnbalancedLoadThreshold = new PropertyModel("", "", "", "", view.UnbalancedLoadThreshold, "", false, 1);
         }
         #endregion
     }
