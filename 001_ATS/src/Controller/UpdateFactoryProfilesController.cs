@@ -73,7 +73,7 @@ namespace ATS.Controller
                         // unchanged.
                         if (Convert.ToString(dataTable.Rows[startIndex]["Value"]).Length < 20)
                         {
-                            stringValues.Add(Convert.ToString(dataTable.Rows[startIndex]["Value"]).PadRight(20, Convert.ToChar(" ")));
+                            stringValues.Add(Convert.ToString(dataTable.Rows[startIndex]["Value"]).PadRight(20, ' '));
                         }
                         else
                             stringValues.Add(Convert.ToString(dataTable.Rows[startIndex]["Value"]));

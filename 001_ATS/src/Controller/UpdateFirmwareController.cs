@@ -139,7 +139,7 @@ namespace ATS.Controller
                 bool isResponseReceived = false;
                 // 15 is the acknowledgement value. The device must return it in both of the first
                 // two response bytes.
-                int expectedResponse = Convert.ToInt32("15");
+                int expectedResponse = 15;
                 int invalidFlashAddress = Convert.ToInt32(DeviceMapModel.InvalidFlashAddress, 16);
                 #endregion
                 // Initializations
@@ -580,7 +580,7 @@ namespace ATS.Controller
         private bool WriteDataPacket(byte[] sentBlock, int packetBytesCounter)
         {
             #region variables
-            int expectedResponse = Convert.ToInt32("15");
+            int expectedResponse = 15;
 
             MainForm.serialPort.DiscardInBuffer();
             // The CRC is computed over the first 60 bytes and stored at offsets 60 and 61, before
