@@ -127,12 +127,12 @@ namespace ATS.Controller
                 #region variable
                 DateTime currentTime;
                 byte[] packetAddress = new byte[5];
-                byte[] expectedResult = new byte[5];
+                byte[] invalidFlashAddressBytes = new byte[5];
                 StreamReader firmwareFileReader = new StreamReader(fileName);
                 string hexFileAllLines = string.Empty;
                 List<string> hexFileLinesArray = new List<string>();
                 int index = 0;
-                int addressLength = 0;
+                int lineLength = 0;
                 int i;
                 int addressBytesCount = 0, counter = 0;
                 char checkRecord;
@@ -181,13 +181,13 @@ namespace ATS.Controller
                         // CR is dropped.
                         if (hexFileAllLines[index] == Convert.ToChar(13))
                         {
-                            hexFileLinesArray.Add(hexFileAllLines.Substring(index - addressLength, addressLength));
-                            addressLength = 0;
+                            hexFileLinesArray.Add(hexFileAllLines.Substring(index - lineLength, lineLength));
+                            lineLength = 0;
                             index++;
                         }
                         else
                         {
-                            addressLength++;
+                            lineLength++;
                         }
                     }
                     #endregion
@@ -298,15 +298,15 @@ namespace ATS.Controller
                         #region Select firmware address to be executed
                         Thread.Sleep(100);
 
-                        expectedResult = BitConverter.GetBytes(invalidFlashAddress);
+                        invalidFlashAddressBytes = BitConverter.GetBytes(invalidFlashAddress);
                         // This final packet is sent to the invalid flash address and carries the
                         // CRC of the whole image plus the time of the update.
                         Array.Clear(sendBlock, 0, 62);
 
-                        sendBlock[0] = expectedResult[0];
-                        sendBlock[1] = expectedResult[1];
-                        sendBlock[2] = expectedResult[2];
-                        sendBlock[3] = expectedResult[3];
+                        sendBlock[0] = invalidFlashAddressBytes[0];
+                        sendBlock[1] = invalidFlashAddressBytes[1];
+                        sendBlock[2] = invalidFlashAddressBytes[2];
+                        sendBlock[3] = invalidFlashAddressBytes[3];
 
                         // The CRC covers totalAvailableSize bytes of the mirror, which are the
                         // bytes written plus the 0xFF fill.
