@@ -292,7 +292,7 @@ namespace ATS.UI
 		{
 			get
 			{
-                return new decimal[] {Convert.ToDecimal(nudS2SupplyRating.Increment), Convert.ToInt32(nudS2SupplyRating.Minimum), Convert.ToInt32(nudS2SupplyRating.Maximum) };
+                return new decimal[] {nudS2SupplyRating.Increment, Convert.ToInt32(nudS2SupplyRating.Minimum), Convert.ToInt32(nudS2SupplyRating.Maximum) };
 			}
 			set
 			{
@@ -306,7 +306,7 @@ namespace ATS.UI
 		{
 			get
 			{
-				return new decimal[] {Convert.ToDecimal(nudLoadCTRatio.Increment), Convert.ToInt32(nudLoadCTRatio.Minimum), Convert.ToInt32(nudLoadCTRatio.Maximum) };
+				return new decimal[] {nudLoadCTRatio.Increment, Convert.ToInt32(nudLoadCTRatio.Minimum), Convert.ToInt32(nudLoadCTRatio.Maximum) };
 			}
 			set
 			{

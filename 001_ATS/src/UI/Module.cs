@@ -171,7 +171,7 @@ namespace ATS.UI
             // The order is [increment, minimum, maximum]. Minimum and Maximum go through
             // Convert.ToInt32, so a bound of 10.6 is reported as 11, while the increment keeps its
             // fraction.
-            get { return new decimal[] { Convert.ToDecimal(this.nudContrast.Increment), Convert.ToInt32(this.nudContrast.Minimum), Convert.ToInt32(this.nudContrast.Maximum) }; }
+            get { return new decimal[] { this.nudContrast.Increment, Convert.ToInt32(this.nudContrast.Minimum), Convert.ToInt32(this.nudContrast.Maximum) }; }
             // The array must hold at least three entries: [increment, minimum, maximum].
             // NumericUpDown pulls Value into the new range, so a value written before the range
             // may shift.
@@ -185,7 +185,7 @@ namespace ATS.UI
 
         public decimal[] SetRangeSlaveId
         {
-            get { return new decimal[] { Convert.ToDecimal(this.nudSlaveId.Increment), Convert.ToInt32(this.nudSlaveId.Minimum), Convert.ToInt32(this.nudSlaveId.Maximum) }; }
+            get { return new decimal[] { this.nudSlaveId.Increment, Convert.ToInt32(this.nudSlaveId.Minimum), Convert.ToInt32(this.nudSlaveId.Maximum) }; }
             set
             {
                 this.nudSlaveId.Increment = value[0];
@@ -196,7 +196,7 @@ namespace ATS.UI
 
         public decimal[] SetRangeLowBatteryThreshold
         {
-            get { return new decimal[] { Convert.ToDecimal(this.nudLowBatteryThreshold.Increment), Convert.ToInt32(this.nudLowBatteryThreshold.Minimum), Convert.ToInt32(this.nudLowBatteryThreshold.Maximum) }; }
+            get { return new decimal[] { this.nudLowBatteryThreshold.Increment, Convert.ToInt32(this.nudLowBatteryThreshold.Minimum), Convert.ToInt32(this.nudLowBatteryThreshold.Maximum) }; }
             set
             {
                 this.nudLowBatteryThreshold.Increment = value[0];
@@ -207,7 +207,7 @@ namespace ATS.UI
 
         public decimal[] SetRangeLowBatteryMonitoringDelay
         {
-            get { return new decimal[] { Convert.ToDecimal(this.nudLowBatteryMonitoringDelay.Increment), Convert.ToInt32(this.nudLowBatteryMonitoringDelay.Minimum), Convert.ToInt32(this.nudLowBatteryMonitoringDelay.Maximum) }; }
+            get { return new decimal[] { this.nudLowBatteryMonitoringDelay.Increment, Convert.ToInt32(this.nudLowBatteryMonitoringDelay.Minimum), Convert.ToInt32(this.nudLowBatteryMonitoringDelay.Maximum) }; }
             set
             {
                 this.nudLowBatteryMonitoringDelay.Increment = value[0];
@@ -218,7 +218,7 @@ namespace ATS.UI
 
         public decimal[] SetRangeS2RunDuration
         {
-            get { return new decimal[] { Convert.ToDecimal(this.nudS2RunDuration.Increment), Convert.ToInt32(this.nudS2RunDuration.Minimum), Convert.ToInt32(this.nudS2RunDuration.Maximum) }; }
+            get { return new decimal[] { this.nudS2RunDuration.Increment, Convert.ToInt32(this.nudS2RunDuration.Minimum), Convert.ToInt32(this.nudS2RunDuration.Maximum) }; }
             set
             {
                 this.nudS2RunDuration.Increment = value[0];

@@ -309,7 +309,7 @@ namespace ATS.UI.UserControls
                 // The order is increment, minimum, maximum. With the designer values this gives {
                 // 1, 0, 50 }. Minimum and maximum pass through Convert.ToInt32, so fractional
                 // bounds come back rounded.
-                return new decimal[] { Convert.ToDecimal(nudActivationDelay.Increment), 
+                return new decimal[] { nudActivationDelay.Increment, 
                                         Convert.ToInt32(nudActivationDelay.Minimum), 
                                         Convert.ToInt32(nudActivationDelay.Maximum) };
             }

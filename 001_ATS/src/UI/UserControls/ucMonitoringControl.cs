@@ -103,7 +103,7 @@ namespace ATS.UI.UserControls
                 // as 10 and 11.5 as 12.
                 return new decimal[]
                 {
-                    Convert.ToDecimal(nudTrip.Increment),
+                    nudTrip.Increment,
                     Convert.ToInt32(nudTrip.Minimum),
                     Convert.ToInt32(nudTrip.Maximum)
                 };
@@ -127,7 +127,7 @@ namespace ATS.UI.UserControls
             {
                 return new decimal[]
                 {
-                    Convert.ToDecimal(nudReturn.Increment),
+                    nudReturn.Increment,
                     Convert.ToInt32(nudReturn.Minimum),
                     Convert.ToInt32(nudReturn.Maximum)
                 };
@@ -167,20 +167,20 @@ namespace ATS.UI.UserControls
                 // Setting nudReturn raises nudReturn_ValueChanged. Its matching check writes back
                 // the trip value that is already there, and NumericUpDown raises no event for an
                 // unchanged value, so the two boxes settle.
-                nudReturn.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value + 2);
+                nudReturn.Value = (sender as System.Windows.Forms.NumericUpDown).Value + 2;
             }
             if ((sender as System.Windows.Forms.NumericUpDown).Value >= this.ReturnValue - 1 && this.TypeName.Equals("Under Frequency"))
             {
-                nudReturn.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value + 1);
+                nudReturn.Value = (sender as System.Windows.Forms.NumericUpDown).Value + 1;
             }
 
             if ((sender as System.Windows.Forms.NumericUpDown).Value <= this.ReturnValue + 2 && this.TypeName.Equals("Over Voltage"))
             {
-                nudReturn.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value - 2);
+                nudReturn.Value = (sender as System.Windows.Forms.NumericUpDown).Value - 2;
             }
             if ((sender as System.Windows.Forms.NumericUpDown).Value <= this.ReturnValue + 1 && this.TypeName.Equals("Over Frequency"))
             {
-                nudReturn.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value - 1);
+                nudReturn.Value = (sender as System.Windows.Forms.NumericUpDown).Value - 1;
             }
             // ParentForm must be set whenever a value changes, because GetType is called on it.
             if (this.ParentForm.GetType() == typeof(BatteryMonitoring))
@@ -191,11 +191,11 @@ namespace ATS.UI.UserControls
                 // high of 12.0 and a low of 11.5, the low becomes 11.0.
                 if ((sender as System.Windows.Forms.NumericUpDown).Value <= batteryMonitoring.LowVoltageThreshold + 1 && this.TripName.Equals("High Voltage Threshold"))
                 {
-                    batteryMonitoring.LowVoltageThreshold = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value - 1);
+                    batteryMonitoring.LowVoltageThreshold = (sender as System.Windows.Forms.NumericUpDown).Value - 1;
                 }
                 if ((sender as System.Windows.Forms.NumericUpDown).Value >= batteryMonitoring.HighVoltageThreshold - 1 && this.TripName.Equals("Low Voltage Threshold"))
                 {
-                    batteryMonitoring.HighVoltageThreshold = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value + 1);
+                    batteryMonitoring.HighVoltageThreshold = (sender as System.Windows.Forms.NumericUpDown).Value + 1;
                 }
             }
             if (this.ParentForm.GetType() == typeof(S1))
@@ -203,8 +203,8 @@ namespace ATS.UI.UserControls
                 S1 s1 = (S1)this.ParentForm;
                 if ((sender as System.Windows.Forms.NumericUpDown).Value <= s1.UnderVoltageTrip + 2 && this.TripName.Equals("Over Voltage Trip"))
                 {
-                    // The voltage limits on S1 are integers and the frequency limits are decimals,
-                    // hence the different conversions.
+                    // The voltage limits on S1 are integers, hence the conversion, and the frequency
+                    // limits are decimals.
                     s1.UnderVoltageTrip = Convert.ToInt32((sender as System.Windows.Forms.NumericUpDown).Value - 2);
                 }
                 if ((sender as System.Windows.Forms.NumericUpDown).Value >= s1.OverVoltageTrip - 2 && this.TripName.Equals("Under Voltage Trip"))
@@ -213,11 +213,11 @@ namespace ATS.UI.UserControls
                 }
                 if ((sender as System.Windows.Forms.NumericUpDown).Value <= s1.UnderFrequencyTrip + 1 && this.TripName.Equals("Over Frequency Trip"))
                 {
-                    s1.UnderFrequencyTrip = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value - 1);
+                    s1.UnderFrequencyTrip = (sender as System.Windows.Forms.NumericUpDown).Value - 1;
                 }
                 if ((sender as System.Windows.Forms.NumericUpDown).Value >= s1.OverFrequencyTrip - 1 && this.TripName.Equals("Under Frequency Trip"))
                 {
-                    s1.OverFrequencyTrip = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value + 1);
+                    s1.OverFrequencyTrip = (sender as System.Windows.Forms.NumericUpDown).Value + 1;
                 }
             }
         }
@@ -235,20 +235,20 @@ namespace ATS.UI.UserControls
             // pushed to keep the same gap.
             if ((sender as System.Windows.Forms.NumericUpDown).Value <= this.TripValue + 2 && this.TypeName.Equals("Under Voltage"))
             {
-                nudTrip.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value - 2);
+                nudTrip.Value = (sender as System.Windows.Forms.NumericUpDown).Value - 2;
             }
             if ((sender as System.Windows.Forms.NumericUpDown).Value <= this.TripValue + 1 && this.TypeName.Equals("Under Frequency"))
             {
-                nudTrip.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value - 1);
+                nudTrip.Value = (sender as System.Windows.Forms.NumericUpDown).Value - 1;
             }
 
             if ((sender as System.Windows.Forms.NumericUpDown).Value >= this.TripValue - 2 && this.TypeName.Equals("Over Voltage"))
             {
-                nudTrip.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value + 2);
+                nudTrip.Value = (sender as System.Windows.Forms.NumericUpDown).Value + 2;
             }
             if ((sender as System.Windows.Forms.NumericUpDown).Value >= this.TripValue - 1 && this.TypeName.Equals("Over Frequency"))
             {
-                nudTrip.Value = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value + 1);
+                nudTrip.Value = (sender as System.Windows.Forms.NumericUpDown).Value + 1;
             }
             if (this.ParentForm.GetType() == typeof(S1))
             {
@@ -263,11 +263,11 @@ namespace ATS.UI.UserControls
                 }
                 if ((sender as System.Windows.Forms.NumericUpDown).Value <= s1.UnderFrequencyReturn + 1 && this.ReturnName.Equals("Over Frequency Return"))
                 {
-                    s1.UnderFrequencyReturn = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value - 1);
+                    s1.UnderFrequencyReturn = (sender as System.Windows.Forms.NumericUpDown).Value - 1;
                 }
                 if ((sender as System.Windows.Forms.NumericUpDown).Value >= s1.OverFrequencyReturn - 1 && this.ReturnName.Equals("Under Frequency Return"))
                 {
-                    s1.OverFrequencyReturn = Convert.ToDecimal((sender as System.Windows.Forms.NumericUpDown).Value + 1);
+                    s1.OverFrequencyReturn = (sender as System.Windows.Forms.NumericUpDown).Value + 1;
                 }
             }
         }

@@ -67,7 +67,7 @@ namespace ATS.UI.UserControls
         {
             get
             {
-                return new decimal[] { Convert.ToDecimal(nudThreshold.Increment), Convert.ToInt32(nudThreshold.Minimum), Convert.ToInt32(nudThreshold.Maximum) };
+                return new decimal[] { nudThreshold.Increment, Convert.ToInt32(nudThreshold.Minimum), Convert.ToInt32(nudThreshold.Maximum) };
             }
             set
             {

@@ -75,7 +75,7 @@ namespace ATS.UI.UserControls
 		public int CircuitFaultAction 
 		{
 			// Returns -1 when nothing is selected, including before any list is bound.
-			get { return Convert.ToInt32(cmbCircuitFaultAction .SelectedIndex); }
+			get { return cmbCircuitFaultAction .SelectedIndex; }
 			// Accepts -1 through the item count minus one; any other value throws
 			// ArgumentOutOfRangeException.
 			set { cmbCircuitFaultAction.SelectedIndex = value; }
@@ -190,7 +190,7 @@ namespace ATS.UI.UserControls
 			// The array layout is [Increment, Minimum, Maximum]. Minimum and Maximum pass through
 			// Convert.ToInt32, which rounds half to even. A fractional bound is therefore reported
 			// rounded: a Minimum of 10.6 comes back as 11, and 2.5 comes back as 2.
-			get { return new decimal[] { Convert.ToDecimal(nudHighTemperatureTripThreshold.Increment), Convert.ToInt32(nudHighTemperatureTripThreshold.Minimum), Convert.ToInt32(nudHighTemperatureTripThreshold.Maximum) }; }
+			get { return new decimal[] { nudHighTemperatureTripThreshold.Increment, Convert.ToInt32(nudHighTemperatureTripThreshold.Minimum), Convert.ToInt32(nudHighTemperatureTripThreshold.Maximum) }; }
 			set
 			{
 				// The array must hold at least three entries, and Increment must not be negative.
@@ -206,7 +206,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeHighTemperatureReturnThreshold
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudHighTemperatureReturnThreshold.Increment), Convert.ToInt32(nudHighTemperatureReturnThreshold.Minimum), Convert.ToInt32(nudHighTemperatureReturnThreshold.Maximum) }; }
+			get { return new decimal[] { nudHighTemperatureReturnThreshold.Increment, Convert.ToInt32(nudHighTemperatureReturnThreshold.Minimum), Convert.ToInt32(nudHighTemperatureReturnThreshold.Maximum) }; }
 			set
 			{
 				nudHighTemperatureReturnThreshold.Increment = value[0];
@@ -216,7 +216,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeHighTemperatureMonitoringDelay
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudHighTemperatureMonitoringDelay.Increment), Convert.ToInt32(nudHighTemperatureMonitoringDelay.Minimum), Convert.ToInt32(nudHighTemperatureMonitoringDelay.Maximum) }; }
+			get { return new decimal[] { nudHighTemperatureMonitoringDelay.Increment, Convert.ToInt32(nudHighTemperatureMonitoringDelay.Minimum), Convert.ToInt32(nudHighTemperatureMonitoringDelay.Maximum) }; }
 			set
 			{
 				nudHighTemperatureMonitoringDelay.Increment = value[0];
@@ -226,7 +226,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeS2RunDuration
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudS2RunDuration.Increment), Convert.ToInt32(nudS2RunDuration.Minimum), Convert.ToInt32(nudS2RunDuration.Maximum) }; }
+			get { return new decimal[] { nudS2RunDuration.Increment, Convert.ToInt32(nudS2RunDuration.Minimum), Convert.ToInt32(nudS2RunDuration.Maximum) }; }
 			set
 			{
 				nudS2RunDuration.Increment = value[0];
@@ -240,7 +240,7 @@ namespace ATS.UI.UserControls
 		/// </summary>
 		public decimal[] RangeResistancePoint1
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint1.Increment), Convert.ToInt32(nudResistancePoint1.Minimum), Convert.ToInt32(nudResistancePoint1.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint1.Increment, Convert.ToInt32(nudResistancePoint1.Minimum), Convert.ToInt32(nudResistancePoint1.Maximum) }; }
 			set
 			{
 				nudResistancePoint1.Increment = value[0];
@@ -250,7 +250,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint2 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint2.Increment), Convert.ToInt32(nudResistancePoint2.Minimum), Convert.ToInt32(nudResistancePoint2.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint2.Increment, Convert.ToInt32(nudResistancePoint2.Minimum), Convert.ToInt32(nudResistancePoint2.Maximum) }; }
 			set
 			{
 				nudResistancePoint2.Increment = value[0];
@@ -261,7 +261,7 @@ namespace ATS.UI.UserControls
 		
 		public decimal[] RangeResistancePoint3 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint3.Increment), Convert.ToInt32(nudResistancePoint3.Minimum), Convert.ToInt32(nudResistancePoint3.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint3.Increment, Convert.ToInt32(nudResistancePoint3.Minimum), Convert.ToInt32(nudResistancePoint3.Maximum) }; }
 			set
 			{
 				nudResistancePoint3.Increment = value[0];
@@ -271,7 +271,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint4 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint4.Increment), Convert.ToInt32(nudResistancePoint4.Minimum), Convert.ToInt32(nudResistancePoint4.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint4.Increment, Convert.ToInt32(nudResistancePoint4.Minimum), Convert.ToInt32(nudResistancePoint4.Maximum) }; }
 			set
 			{
 				nudResistancePoint4.Increment = value[0];
@@ -281,7 +281,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint5 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint5.Increment), Convert.ToInt32(nudResistancePoint5.Minimum), Convert.ToInt32(nudResistancePoint5.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint5.Increment, Convert.ToInt32(nudResistancePoint5.Minimum), Convert.ToInt32(nudResistancePoint5.Maximum) }; }
 			set
 			{
 				nudResistancePoint5.Increment = value[0];
@@ -291,7 +291,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint6 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint6.Increment), Convert.ToInt32(nudResistancePoint6.Minimum), Convert.ToInt32(nudResistancePoint6.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint6.Increment, Convert.ToInt32(nudResistancePoint6.Minimum), Convert.ToInt32(nudResistancePoint6.Maximum) }; }
 			set
 			{
 				nudResistancePoint6.Increment = value[0];
@@ -301,7 +301,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint7 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint7.Increment), Convert.ToInt32(nudResistancePoint7.Minimum), Convert.ToInt32(nudResistancePoint7.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint7.Increment, Convert.ToInt32(nudResistancePoint7.Minimum), Convert.ToInt32(nudResistancePoint7.Maximum) }; }
 			set
 			{
 				nudResistancePoint7.Increment = value[0];
@@ -311,7 +311,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint8 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint8.Increment), Convert.ToInt32(nudResistancePoint8.Minimum), Convert.ToInt32(nudResistancePoint8.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint8.Increment, Convert.ToInt32(nudResistancePoint8.Minimum), Convert.ToInt32(nudResistancePoint8.Maximum) }; }
 			set
 			{
 				nudResistancePoint8.Increment = value[0];
@@ -321,7 +321,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint9 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint9.Increment), Convert.ToInt32(nudResistancePoint9.Minimum), Convert.ToInt32(nudResistancePoint9.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint9.Increment, Convert.ToInt32(nudResistancePoint9.Minimum), Convert.ToInt32(nudResistancePoint9.Maximum) }; }
 			set
 			{
 				nudResistancePoint9.Increment = value[0];
@@ -331,7 +331,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeResistancePoint10 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudResistancePoint10.Increment), Convert.ToInt32(nudResistancePoint10.Minimum), Convert.ToInt32(nudResistancePoint10.Maximum) }; }
+			get { return new decimal[] { nudResistancePoint10.Increment, Convert.ToInt32(nudResistancePoint10.Minimum), Convert.ToInt32(nudResistancePoint10.Maximum) }; }
 			set
 			{
 				nudResistancePoint10.Increment = value[0];
@@ -342,7 +342,7 @@ namespace ATS.UI.UserControls
 		
 		public decimal[] RangeTemperaturePoint1 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint1.Increment), Convert.ToInt32(nudTemperaturePoint1.Minimum), Convert.ToInt32(nudTemperaturePoint1.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint1.Increment, Convert.ToInt32(nudTemperaturePoint1.Minimum), Convert.ToInt32(nudTemperaturePoint1.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint1.Increment = value[0];
@@ -352,7 +352,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint2 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint2.Increment), Convert.ToInt32(nudTemperaturePoint2.Minimum), Convert.ToInt32(nudTemperaturePoint2.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint2.Increment, Convert.ToInt32(nudTemperaturePoint2.Minimum), Convert.ToInt32(nudTemperaturePoint2.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint2.Increment = value[0];
@@ -362,7 +362,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint3 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint3.Increment), Convert.ToInt32(nudTemperaturePoint3.Minimum), Convert.ToInt32(nudTemperaturePoint3.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint3.Increment, Convert.ToInt32(nudTemperaturePoint3.Minimum), Convert.ToInt32(nudTemperaturePoint3.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint3.Increment = value[0];
@@ -372,7 +372,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint4 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint4.Increment), Convert.ToInt32(nudTemperaturePoint4.Minimum), Convert.ToInt32(nudTemperaturePoint4.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint4.Increment, Convert.ToInt32(nudTemperaturePoint4.Minimum), Convert.ToInt32(nudTemperaturePoint4.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint4.Increment = value[0];
@@ -382,7 +382,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint5 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint5.Increment), Convert.ToInt32(nudTemperaturePoint5.Minimum), Convert.ToInt32(nudTemperaturePoint5.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint5.Increment, Convert.ToInt32(nudTemperaturePoint5.Minimum), Convert.ToInt32(nudTemperaturePoint5.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint5.Increment = value[0];
@@ -392,7 +392,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint6 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint6.Increment), Convert.ToInt32(nudTemperaturePoint6.Minimum), Convert.ToInt32(nudTemperaturePoint6.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint6.Increment, Convert.ToInt32(nudTemperaturePoint6.Minimum), Convert.ToInt32(nudTemperaturePoint6.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint6.Increment = value[0];
@@ -402,7 +402,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint7 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint7.Increment), Convert.ToInt32(nudTemperaturePoint7.Minimum), Convert.ToInt32(nudTemperaturePoint7.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint7.Increment, Convert.ToInt32(nudTemperaturePoint7.Minimum), Convert.ToInt32(nudTemperaturePoint7.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint7.Increment = value[0];
@@ -412,7 +412,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint8 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint8.Increment), Convert.ToInt32(nudTemperaturePoint8.Minimum), Convert.ToInt32(nudTemperaturePoint8.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint8.Increment, Convert.ToInt32(nudTemperaturePoint8.Minimum), Convert.ToInt32(nudTemperaturePoint8.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint8.Increment = value[0];
@@ -422,7 +422,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint9 
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint9.Increment), Convert.ToInt32(nudTemperaturePoint9.Minimum), Convert.ToInt32(nudTemperaturePoint9.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint9.Increment, Convert.ToInt32(nudTemperaturePoint9.Minimum), Convert.ToInt32(nudTemperaturePoint9.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint9.Increment = value[0];
@@ -432,7 +432,7 @@ namespace ATS.UI.UserControls
 		}
 		public decimal[] RangeTemperaturePoint10
 		{
-			get { return new decimal[] { Convert.ToDecimal(nudTemperaturePoint10.Increment), Convert.ToInt32(nudTemperaturePoint10.Minimum), Convert.ToInt32(nudTemperaturePoint10.Maximum) }; }
+			get { return new decimal[] { nudTemperaturePoint10.Increment, Convert.ToInt32(nudTemperaturePoint10.Minimum), Convert.ToInt32(nudTemperaturePoint10.Maximum) }; }
 			set
 			{
 				nudTemperaturePoint10.Increment = value[0];

@@ -45,7 +45,7 @@ namespace ATS.UI.UserControls
             get
             {
                 // Order is increment, minimum, maximum; the info panel reads indexes 1, 2, 0.
-                return new[] {Convert.ToDecimal(nudTimerValue.Increment), Convert.ToInt32(nudTimerValue.Minimum), Convert.ToInt32(nudTimerValue.Maximum)};
+                return new[] {nudTimerValue.Increment, Convert.ToInt32(nudTimerValue.Minimum), Convert.ToInt32(nudTimerValue.Maximum)};
             }
             set
             {
