@@ -130,7 +130,7 @@ namespace ATS.UI.UserControls
                 // -1 if the text is not in the master list or nothing is selected.
                 if (cmbDigitalInputSource.SelectedItem == null)
                     return -1;
-                return MasterData.InputSources.ToList().FindIndex(a => a.ToString() == cmbDigitalInputSource.SelectedItem.ToString());
+                return MasterData.InputSources.ToList().FindIndex(a => a == cmbDigitalInputSource.SelectedItem.ToString());
             }
             set
             {

@@ -43,7 +43,7 @@ namespace ATS.UI.UserControls
             {
                 if (cmbOutputSource.SelectedItem == null)
                     return -1;
-                return MasterData.OutputSources.ToList<string>().FindIndex(a => a.ToString() == cmbOutputSource.SelectedItem.ToString());
+                return MasterData.OutputSources.ToList<string>().FindIndex(a => a == cmbOutputSource.SelectedItem.ToString());
             }
             set
             {
