@@ -27,8 +27,7 @@ namespace ATS.UI
             // The version is read from the entry assembly each time the dialog is shown. It
             // replaces the fixed text set in InitializeComponent and reports the running
             // executable rather than this class's assembly.
-            string ver = System.Reflection.Assembly.GetEntryAssembly().GetName().Version.ToString();
-            lblVer.Text = "Version:"+ver;
+            lblVer.Text = "Version:"+System.Reflection.Assembly.GetEntryAssembly().GetName().Version.ToString();
         }
 
         protected override void Dispose(bool disposing)

@@ -49,8 +49,7 @@ namespace ATS.UI.UserControls
             {
                 if (value != -1)
                 {
-                    var l = MasterData.OutputSources.ToList();
-                    cmbOutputSource.SelectedItem = l.ElementAt(value);
+                    cmbOutputSource.SelectedItem = MasterData.OutputSources.ToList().ElementAt(value);
                 }
                 else
                 {
