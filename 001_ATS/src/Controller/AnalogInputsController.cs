@@ -203,7 +203,7 @@ namespace ATS.Controller
                 // The name is kept from the view even when the input is unused. It is the only
                 // field saved with the flag set to true.
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Name =
-                    new PropertyModel("Analog Input", "Digital Input F", "name", "Name", 0, view.DigitalInputFName.ToString(), true, 1);
+                    new PropertyModel("Analog Input", "Digital Input F", "name", "Name", 0, view.DigitalInputFName, true, 1);
                 // Default trip is 35 and return is 30, so the return threshold sits 5 below the
                 // trip threshold.
                 MainFormController.at1000Device.AnalogInputF.ShelterTemperature.HighTemperatureTripThreshold =
@@ -286,7 +286,7 @@ namespace ATS.Controller
                     new PropertyModel("Analog Input", "Digital Input F", "activationDelay", "Activation Delay",
                     view.DigitalInputFActivationDelay, view.DigitalInputFActivationDelay.ToString(), false, 1);
                 MainFormController.at1000Device.AnalogInputF.DigitalInputF.Name =
-                    new PropertyModel("Analog Input", "Digital Input F", "name", "Name", 0, view.DigitalInputFName.ToString(), true, 1);
+                    new PropertyModel("Analog Input", "Digital Input F", "name", "Name", 0, view.DigitalInputFName, true, 1);
             }
 
             // In shelter temperature mode the digital input F fields in the model are left as they

@@ -214,14 +214,14 @@ namespace ATS.Controller
 
             // Names are stored as text only, with 0 as the value and true in the flag that the
             // other fields leave false; a null name would throw on ToString.
-            MainFormController.at1000Device.DigitalInputA.Name = new PropertyModel("Digital Input", "Digital Input A", "name", "Name", 0, view.DigitalInputAName.ToString(), true, 1);
-            MainFormController.at1000Device.DigitalInputB.Name = new PropertyModel("Digital Input", "Digital Input B", "name", "Name", 0, view.DigitalInputBName.ToString(), true, 1);
-            MainFormController.at1000Device.DigitalInputC.Name = new PropertyModel("Digital Input", "Digital Input C", "name", "Name", 0, view.DigitalInputCName.ToString(), true, 1);
-            MainFormController.at1000Device.DigitalInputD.Name = new PropertyModel("Digital Input", "Digital Input D", "name", "Name", 0, view.DigitalInputDName.ToString(), true, 1);
-            MainFormController.at1000Device.DigitalInputE.Name = new PropertyModel("Digital Input", "Digital Input E", "name", "Name", 0, view.DigitalInputEName.ToString(), true, 1);            
-            MainFormController.at1000Device.DigitalInputG.Name = new PropertyModel("Digital Input", "Digital Input G", "name", "Name", 0, view.DigitalInputGName.ToString(), true, 1);
-            MainFormController.at1000Device.DigitalInputH.Name = new PropertyModel("Digital Input", "Digital Input H", "name", "Name", 0, view.DigitalInputHName.ToString(), true, 1);
-            MainFormController.at1000Device.DigitalInputI.Name = new PropertyModel("Digital Input", "Digital Input I", "name", "Name", 0, view.DigitalInputIName.ToString(), true, 1);            
+            MainFormController.at1000Device.DigitalInputA.Name = new PropertyModel("Digital Input", "Digital Input A", "name", "Name", 0, view.DigitalInputAName, true, 1);
+            MainFormController.at1000Device.DigitalInputB.Name = new PropertyModel("Digital Input", "Digital Input B", "name", "Name", 0, view.DigitalInputBName, true, 1);
+            MainFormController.at1000Device.DigitalInputC.Name = new PropertyModel("Digital Input", "Digital Input C", "name", "Name", 0, view.DigitalInputCName, true, 1);
+            MainFormController.at1000Device.DigitalInputD.Name = new PropertyModel("Digital Input", "Digital Input D", "name", "Name", 0, view.DigitalInputDName, true, 1);
+            MainFormController.at1000Device.DigitalInputE.Name = new PropertyModel("Digital Input", "Digital Input E", "name", "Name", 0, view.DigitalInputEName, true, 1);            
+            MainFormController.at1000Device.DigitalInputG.Name = new PropertyModel("Digital Input", "Digital Input G", "name", "Name", 0, view.DigitalInputGName, true, 1);
+            MainFormController.at1000Device.DigitalInputH.Name = new PropertyModel("Digital Input", "Digital Input H", "name", "Name", 0, view.DigitalInputHName, true, 1);
+            MainFormController.at1000Device.DigitalInputI.Name = new PropertyModel("Digital Input", "Digital Input I", "name", "Name", 0, view.DigitalInputIName, true, 1);            
         }
 
         public void SetInputSource(List<ComboBox> inputSourceFields)
