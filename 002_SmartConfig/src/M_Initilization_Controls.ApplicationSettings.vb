@@ -2,7 +2,7 @@ Partial Module M_Initilization_Controls
 #Region "GC1031 R5"
 
     ''' <summary>
-    ''' [DF95] - Application Setting form Initialiaztion due to UI change
+    ''' Application Setting form Initialiaztion due to UI change
     ''' </summary>
     ''' <remarks></remarks>
 
@@ -128,15 +128,12 @@ Partial Module M_Initilization_Controls
 #End Region
 
     Public Function ApplicationSettings_GC1203R3_GC1204R1()
-        'DF64
         frmModule.chAutoClearWarningEnable.Visible = False
         frmModule.lblAutoClrWarEn.Visible = False
         ' The auto clear warning row is hidden, so the general panel is moved up to y = 50 to
         ' close the gap.
         frmModule.pModGen.Location = New Point(0, 50)
-        'DF61
         frmModule.tbEngineSerNum.MaxLength = 11 'Upto 10 Characters
-        'DF62,DF66
         InputSensorCalib.lbFuelWarning.Visible = False
         InputSensorCalib.chFlsWarningEnable.Visible = False
         InputSensorCalib.lbFuelWarThresh.Visible = False
@@ -170,7 +167,6 @@ Partial Module M_Initilization_Controls
             InputSensorCalib.tbETy(i).Text = ParameterArray_GC1203_R3(83 + (2 * i), 1).ToString()
         Next
 
-        ''''''DF65''''''
         frmTimers.pCranking.Height = 124
         frmTimers.tpEcoGenTimers.Text = "Engine Start"
         frmTimers.Label34.Text = "Engine Start"
@@ -210,7 +206,6 @@ Partial Module M_Initilization_Controls
         frmTimers.trAudAlarm.Minimum = 0 : frmTimers.trAudAlarm.Maximum = 30
         frmTimers.ttTimer.SetToolTip(frmTimers.lblAudAlarm, "Gets executed only when no output is configured for the engine preheat function.")
 
-        'DF67
         'Generator Configuration Form
         frmGenerator.pAltConfig.Height = 231
         frmGenerator.lbLoadUnbalTh.Enabled = False
@@ -248,13 +243,11 @@ Partial Module M_Initilization_Controls
         frmEngine.ttEngine.SetToolTip(frmEngine.lblHealthySpdThresh, "The minimum speed that the engine must achieve to set the Speed Up Signal output.")
         frmEngine.lblOvrSpdLmit2.Text = "Reserved" : frmEngine.lblOvrSpdLmit2.Enabled = False
         frmEngine.udOvrSpdLmit2.Enabled = False : frmEngine.trOvrSpdLmit2.Enabled = False
-        'DF70
         frmEngine.udHighBatDelay.Minimum = 0
         frmEngine.trHighBatDelay.Minimum = 0
         frmEngine.udLowBatDelay.Minimum = 0
         frmEngine.trLowBatDelay.Minimum = 0
 
-        'DF72
         'Governor Parallel Config Currently not supported
         frmGovernor.cpGovParalleling.Enabled = False
         frmGovernor.lbl0Volt.Text = "Reserved"

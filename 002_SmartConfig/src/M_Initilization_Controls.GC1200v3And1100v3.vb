@@ -25,7 +25,7 @@ Partial Module M_Initilization_Controls
             frmModule.cbFuelSaverMode.Visible = False
 
             'Writing static data
-            frmModule.tbProfileId.Text = "profile 1" 'LEA-2040 Changing Module page profile ID value to profile 1
+            frmModule.tbProfileId.Text = "profile 1" 'Changing Module page profile ID value to profile 1
             frmModule.chDeepSleepEn.Checked = False
             frmModule.chPowerSaveMode.Checked = True
 
@@ -34,7 +34,7 @@ Partial Module M_Initilization_Controls
             Call SetModuleComm(myDefinitions.Communication_Mode)
 
 
-            'Analog label GB205
+            'Analog label
 
             frmModule.pModGen.Location = New Point(0, 83)
             frmModule.pGeneral.Height = 244
@@ -72,7 +72,7 @@ Partial Module M_Initilization_Controls
             DigitalInputs.tcInputDigi.TabPages.Remove(DigitalInputs.tpDigH)
             DigitalInputs.tcInputDigi.TabPages.Remove(DigitalInputs.tpDigI)
 
-            'HWT + ANALOG label GB205 LEA-2216
+            'HWT + ANALOG label
             InputSensorCalib.cbAnalogHwtSource.Items.Clear()
             ' The HWT source list must be filled here, because SelectedIndex = 0 further down
             ' throws if Sensor_Selection5 is empty.
@@ -104,12 +104,12 @@ Partial Module M_Initilization_Controls
             InputSensorCalib.lblLOPCktFaultAlarm.Text = "Circuit Fault Warning"
             InputSensorCalib.lbFuelTheftThUnit.Text = "% / hour"
 
-            'RadMon ANALOG label GB205 LEA-2216
+            'RadMon ANALOG label
 
             InputSensorCalib.cbRadAction.SelectedItem = "Shutdown"
 
             ' Index 0 needs at least one entry in the reference list already on the form.
-            InputSensorCalib.cbFlsReference.SelectedIndex = 0  'LEA-2546
+            InputSensorCalib.cbFlsReference.SelectedIndex = 0
             InputSensorCalib.pFuelSenRef.Visible = True
 
             'Disabling PIU timers in GC1000v2or
@@ -125,13 +125,13 @@ Partial Module M_Initilization_Controls
             ' The spin box and the track bar get the same limits so each can mirror the other. Any
             ' default set later, such as the mains transfer value of 2, must lie inside these
             ' limits, or setting Value throws.
-            frmTimers.udMainsTrans.Maximum = 300    ' replaced 239 to 300 in GC200v3 lea-1674
-            frmTimers.trMainsTrans.Maximum = 300    ' replaced 239 to 300 in GC200v3 lea-1674
+            frmTimers.udMainsTrans.Maximum = 300    ' replaced 239 to 300 in GC200v3
+            frmTimers.trMainsTrans.Maximum = 300    ' replaced 239 to 300 in GC200v3
             ' Lowering the maximum to 30 pulls down a current value above 30 to the new maximum.
-            frmTimers.udManStartDelay.Maximum = 30  ' replaced 120 to 30 in GC200v3 lea-1674
-            frmTimers.trManStartDelay.Maximum = 30  ' replaced 120 to 30 in GC200v3 lea-1674
-            frmTimers.udAutoStartDelay.Maximum = 43200    ' replaced 99 to 43200 in GC200v3 lea-1674
-            frmTimers.trAutoStartDelay.Maximum = 43200    ' replaced 99 to 43200 in GC200v3 lea-1674
+            frmTimers.udManStartDelay.Maximum = 30  ' replaced 120 to 30 in GC200v3
+            frmTimers.trManStartDelay.Maximum = 30  ' replaced 120 to 30 in GC200v3
+            frmTimers.udAutoStartDelay.Maximum = 43200    ' replaced 99 to 43200 in GC200v3
+            frmTimers.trAutoStartDelay.Maximum = 43200    ' replaced 99 to 43200 in GC200v3
 
             'Generator page setting
             'Earth CC to false( for 1200 analog user input F and H)
@@ -145,13 +145,12 @@ Partial Module M_Initilization_Controls
             frmGenerator.cbPoles.SelectedItem = "4"
             frmGenerator.cbEcoPoles.SelectedItem = "4"
 
-            'GB161
             frmGenerator.cbACSys.SelectedItem = "1 Ph 2 Wire"
 
 
-            'GB144 - CT PRIMARY CHANGED
+            'CT PRIMARY CHANGED
             frmGenerator.pEngCTcorrectn.Visible = False
-            'GB144 - CT PRIMARY CHANGED
+            'CT PRIMARY CHANGED
 
 
             frmGenerator.cbDGPhaseSeq.SelectedItem = "Clockwise"
@@ -215,8 +214,7 @@ Partial Module M_Initilization_Controls
 
             frmMains.cbLoadSensingEn.Enabled = False
             ' 134 + 81 = 215 pixels.
-            frmMains.pMainsMon11.Height = 134 + 81 'LEA-2502 adding 81 for mains failure immediate delay field
-            'LEA-2697 revert back the changes
+            frmMains.pMainsMon11.Height = 134 + 81 'adding 81 for mains failure immediate delay field
 
             frmEngine.pSpeedMon.Height = 350
             frmEngine.lblWpointFreq.Enabled = True
@@ -241,7 +239,7 @@ Partial Module M_Initilization_Controls
             frmEngine.trWpointFreq.Minimum = 0
             frmEngine.trWpointFreq.Maximum = 500
 
-            'Remove Unused params in Preheat form  'LEA-2212
+            'Remove Unused params in Preheat form
             frmEngine.pPreheat.Height = 232
 
             ' The maintenance panel visibility is set further down, after this call, so that
@@ -265,27 +263,27 @@ Partial Module M_Initilization_Controls
             frmGovernor.lblStepUpRateUnit.Visible = False
             frmGovernor.trStepUpRate.Visible = False
 
-            'LEA-1876: Start- Adding rampdown rate field and its ts value in eco timer page
+            'Start- Adding rampdown rate field and its ts value in eco timer page
             frmGovernor.udStepDownRate.Visible = False
             frmGovernor.lblStepDownRate.Visible = False
             frmGovernor.lblStepDownRateUnit.Visible = False
             frmGovernor.trStepDownRate.Visible = False
-            'LEA-1876: End- Adding rampdown rate field and its ts value in eco timer page
+            'End- Adding rampdown rate field and its ts value in eco timer page
 
             frmGovernor.lblEcoSetSpeed.Visible = False
             frmGovernor.udEcoSetSpeed.Visible = False
             frmGovernor.lblEcoSetSpeedUnit.Visible = False
             frmGovernor.trEcoSetSpeed.Visible = False
 
-            'not displaying SetSpeed Selection Radio buttons for GB242
-            'disabling the image(set speed refrence) GB256
+            'not displaying SetSpeed Selection Radio buttons
+            'disabling the image(set speed refrence)
             frmGovernor.lbSetSpeedSel.Visible = False
             frmGovernor.cbSetSpeedSel.Visible = False
 
             frmGovernor.udDroop.Enabled = False
 
-            '' GB205 - Sensor Naming for 1200 R2
-            '' GB411 - Digital Input A
+            '' Sensor Naming for 1200 R2
+            '' Digital Input A
             DigitalInputs.cbDIASource.Items.Clear()
             ' Input A shares one pattern with B to E: load the source list, select "Not used", set
             ' the polarity, load the action list from Warning5, select "None", and set the
@@ -301,7 +299,7 @@ Partial Module M_Initilization_Controls
             DigitalInputs.cbDIAAction.SelectedItem = "None"
             DigitalInputs.cbDIAActiv.SelectedItem = "From Monitoring On"
 
-            '' GB412 - Digital Input B
+            '' Digital Input B
             DigitalInputs.cbDIBSource.Items.Clear()
             DigitalInputs.cbDIBSource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDIBSource.SelectedItem = "Not used"
@@ -311,7 +309,7 @@ Partial Module M_Initilization_Controls
             DigitalInputs.cbDIBAction.SelectedItem = "None"
             DigitalInputs.cbDIBActiv.SelectedItem = "From Monitoring On"
 
-            '' GB413 - Digital Input C
+            '' Digital Input C
             DigitalInputs.cbDICSource.Items.Clear()
             DigitalInputs.cbDICSource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDICSource.SelectedItem = "Not used"
@@ -321,7 +319,7 @@ Partial Module M_Initilization_Controls
             DigitalInputs.cbDICAction.SelectedItem = "None"
             DigitalInputs.cbDICActiv.SelectedItem = "From Monitoring On"
 
-            '' GB414 - Digital Input D
+            '' Digital Input D
             DigitalInputs.cbDIDSource.Items.Clear()
             DigitalInputs.cbDIDSource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDIDSource.SelectedItem = "Not used"
@@ -331,7 +329,7 @@ Partial Module M_Initilization_Controls
             DigitalInputs.cbDIDAction.SelectedItem = "None"
             DigitalInputs.cbDIDActiv.SelectedItem = "From Monitoring On"
 
-            '' GB415 - Digital Input E
+            '' Digital Input E
             DigitalInputs.cbDIESource.Items.Clear()
             DigitalInputs.cbDIESource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDIESource.SelectedItem = "Not used"
@@ -341,27 +339,27 @@ Partial Module M_Initilization_Controls
             DigitalInputs.cbDIEAction.SelectedItem = "None"
             DigitalInputs.cbDIEActiv.SelectedItem = "From Monitoring On"
 
-            '' GB418 - Digital Input F, Temperature
+            '' Digital Input F, Temperature
             DigitalInputs.cbDI2FSource.Items.Clear()
             DigitalInputs.cbDI2FSource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDI2FSource.SelectedItem = "Not used"
 
-            '' GB419 - Digital Input G, Level
+            '' Digital Input G, Level
             DigitalInputs.cbDI2GSource.Items.Clear()
             DigitalInputs.cbDI2GSource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDI2GSource.SelectedItem = "Not used"
 
-            '' GB420 - Digital Input H, Pressure
+            '' Digital Input H, Pressure
             DigitalInputs.cbDI2HSource.Items.Clear()
             DigitalInputs.cbDI2HSource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDI2HSource.SelectedItem = "Not used"
 
-            '' GB421 - Digital Input I, LOP
+            '' Digital Input I, LOP
             DigitalInputs.cbDI2ISource.Items.Clear()
             DigitalInputs.cbDI2ISource.Items.AddRange(myDefinitions.Source1_2)
             DigitalInputs.cbDI2ISource.SelectedItem = "Not used"
 
-            '' GB417 - LOP resistive
+            '' LOP resistive
             InputSensorCalib.cbLOPResistiveDISource.Items.Clear()
             InputSensorCalib.cbLOPResistiveDISource.Items.AddRange(myDefinitions.Source1_2)
             InputSensorCalib.cbLOPResistiveDISource.SelectedItem = "Not used"
@@ -381,7 +379,7 @@ Partial Module M_Initilization_Controls
             InputSensorCalib.cbEngineTempDIAction.SelectedItem = "None"
             InputSensorCalib.cbEngineTempDIActivation.SelectedItem = "From Monitoring On"
 
-            '' GB418 - Digital Input F, Temperature
+            '' Digital Input F, Temperature
             InputSensorCalib.cbDIHSource.Items.Clear()
             InputSensorCalib.cbDIHSource.Items.AddRange(myDefinitions.Source1_2)
             InputSensorCalib.cbDIHSource.SelectedItem = "Not used"
@@ -391,17 +389,17 @@ Partial Module M_Initilization_Controls
             InputSensorCalib.cbDIHAction.SelectedItem = "None"
             InputSensorCalib.cbDIHActiv.SelectedItem = "From Monitoring On"
 
-            '' GB419 - Digital Input G, Level
+            '' Digital Input G, Level
             InputSensorCalib.cbDIMSource.Items.Clear()
             InputSensorCalib.cbDIMSource.Items.AddRange(myDefinitions.Source1_2)
             InputSensorCalib.cbDIMSource.SelectedItem = "Not used"
 
-            '' GB420 - Digital Input H, Pressure
+            '' Digital Input H, Pressure
             InputSensorCalib.cbDINSource.Items.Clear()
             InputSensorCalib.cbDINSource.Items.AddRange(myDefinitions.Source1_2)
             InputSensorCalib.cbDINSource.SelectedItem = "Not used"
 
-            '' GB400 - Temp Sensor & LOP sensor
+            '' Temp Sensor & LOP sensor
             InputSensorCalib.cbTempAction.Items.Clear()
             InputSensorCalib.cbTempAction.Items.AddRange(myDefinitions.Warning5)
             InputSensorCalib.cbTempAction.SelectedIndex = 0
@@ -430,7 +428,7 @@ Partial Module M_Initilization_Controls
 
             frmGenerator.cbLoadUnbalAction1.SelectedIndex = 0
 
-            '''LEA-2720: OL delay min value 
+            '''OL delay min value 
             frmGenerator.udOLDelay.Minimum = 1
 
             'LOADUNBALANCE Readded
@@ -454,7 +452,7 @@ Partial Module M_Initilization_Controls
 
             'Enable Add Tabs
             '' Re-Add 3 Tabs in mains setting
-            frmMains.tcMains.TabPages.Add(frmMains.tppMainsMon11) 'LEA-2246: Tab name changes in GCMains 
+            frmMains.tcMains.TabPages.Add(frmMains.tppMainsMon11) 'Tab name changes in GCMains 
             frmMains.tcMains.TabPages.Add(frmMains.tpVoltMon)
             frmMains.tcMains.TabPages.Add(frmMains.tpFreqMon)
 
@@ -465,34 +463,30 @@ Partial Module M_Initilization_Controls
             frmMains.cbMainsSys11.Items.AddRange(myDefinitions.AC_System_1_2)
             frmMains.cbMainsSys11.SelectedItem = frmMains.cbMainsSys11.Items(0)
 
-            'LEA-2270 Begin
             frmMains.lbMainsMonEn.Visible = True
             frmMains.chMainsMonEn.Visible = True
             frmMains.chUVEnable.Checked = True
             frmMains.chOVEnable.Checked = True
             frmMains.chUFEnable.Checked = True
             frmMains.chOFEnable.Checked = True
-            'LEA-2270 End
 
             frmMaintenance.pMaintenance12.Visible = True
             ' Of the two maintenance panels, only pMaintenance12 is shown for this model.
-            frmMaintenance.pMaintenance.Visible = False 'lea-1326
+            frmMaintenance.pMaintenance.Visible = False
             frmMaintenance.cbMnanceAction.SelectedIndex = 0
-            'Start LEA-1768
             frmEngine.cbLowBatAction.Items.Clear()
             frmEngine.cbLowBatAction.Items.AddRange(myDefinitions.Warning5)
             frmEngine.cbLowBatAction.SelectedIndex = 0
             frmEngine.cbHighBatAction.Items.Clear()
             frmEngine.cbHighBatAction.Items.AddRange(myDefinitions.Warning5)
             frmEngine.cbHighBatAction.SelectedIndex = 0
-            'End LEA-1768
             frmEngine.cbCAAction.Items.Clear()
             ' The CA action uses Warning1, unlike the battery actions, which use Warning5.
             frmEngine.cbCAAction.Items.AddRange(myDefinitions.Warning1)
             frmEngine.cbCAAction.SelectedIndex = 0
 
-            '' GB400 - Temp sensor & LOP sensor
-            '' GB176 - engine MPU and overspeed  
+            '' Temp sensor & LOP sensor
+            '' engine MPU and overspeed  
             frmEngine.pEgOvrSpeed.Location = New Point(3, 105)
             frmEngine.pSpeedMon.Height = 331
             frmEngine.cbEngineSpeed.Items.Clear()
@@ -504,7 +498,7 @@ Partial Module M_Initilization_Controls
             frmEngine.lbUSShut.Visible = True
             frmEngine.chUSShut.Visible = True
 
-            '' GB177 - under speed
+            '' under speed
             frmEngine.lblUnderSpdAction.Visible = False
             frmEngine.cbUnderSpdAction.Visible = False
 
@@ -517,7 +511,7 @@ Partial Module M_Initilization_Controls
             frmEngine.cbUnderSpdAction.Enabled = True
 
 
-            'Remove Unused params in Preheat form  'LEA-2212
+            'Remove Unused params in Preheat form
             frmEngine.pPreheat.Height = 162
 
 
@@ -536,23 +530,22 @@ Partial Module M_Initilization_Controls
             frmGovernor.cbGovActApp.SelectedIndex = 1
             frmGovernor.cbActDir1.SelectedItem = "Anti clockwise"
 
-            'Start LEA-1884 to add Only None in Governor
+            'Start to add Only None in Governor
             frmGovernor.cbGovMode.Items.Clear()
             frmGovernor.cbGovMode.Items.AddRange(myDefinitions.Gov_Modes_1_2)
             ' The first entry of Gov_Modes_1_2 is the default. An empty list throws.
             frmGovernor.cbGovMode.SelectedItem = frmGovernor.cbGovMode.Items(0)
-            'End LEA-1884 to add Only None in Governor
+            'End to add Only None in Governor
             'changes for GC1000V2 as speed setpoint1 is removed from Go to GC200v2 changes
             frmGovernor.cbSetSpeedSel1.Items.Clear()
             frmGovernor.cbSetSpeedSel1.Items.AddRange(myDefinitions.Set_Point_Selection12)
             frmGovernor.cbSetSpeedSel1.SelectedIndex = 0
-            'end LEA-678
 
             'Start GC1000V2 CHANGES
             ' Disabling Speed pick up in GC1200v2 and GC1000v2 changes
             If frmMain.Parameter_set = 183 Then 'GC1000
                 frmMain.tsGovernor.Visible = False
-                '' GB411 - Digital Input A
+                '' Digital Input A
                 DigitalInputs.cbDIASource.Items.Clear()
                 DigitalInputs.cbDIASource.Items.AddRange(myDefinitions.Source1_8)
                 DigitalInputs.cbDIASource.SelectedItem = "Not used"
@@ -562,7 +555,7 @@ Partial Module M_Initilization_Controls
                 DigitalInputs.cbDIAAction.SelectedItem = "None"
                 DigitalInputs.cbDIAActiv.SelectedItem = "From Monitoring On"
 
-                '' GB412 - Digital Input B
+                '' Digital Input B
                 DigitalInputs.cbDIBSource.Items.Clear()
                 DigitalInputs.cbDIBSource.Items.AddRange(myDefinitions.Source1_8)
                 DigitalInputs.cbDIBSource.SelectedItem = "Not used"
@@ -572,7 +565,7 @@ Partial Module M_Initilization_Controls
                 DigitalInputs.cbDIBAction.SelectedItem = "None"
                 DigitalInputs.cbDIBActiv.SelectedItem = "From Monitoring On"
 
-                '' GB413 - Digital Input C
+                '' Digital Input C
                 DigitalInputs.cbDICSource.Items.Clear()
                 DigitalInputs.cbDICSource.Items.AddRange(myDefinitions.Source1_8)
                 DigitalInputs.cbDICSource.SelectedItem = "Not used"
@@ -582,7 +575,7 @@ Partial Module M_Initilization_Controls
                 DigitalInputs.cbDICAction.SelectedItem = "None"
                 DigitalInputs.cbDICActiv.SelectedItem = "From Monitoring On"
 
-                '' GB414 - Digital Input D
+                '' Digital Input D
                 DigitalInputs.cbDIDSource.Items.Clear()
                 DigitalInputs.cbDIDSource.Items.AddRange(myDefinitions.Source1_8)
                 DigitalInputs.cbDIDSource.SelectedItem = "Not used"
@@ -592,7 +585,7 @@ Partial Module M_Initilization_Controls
                 DigitalInputs.cbDIDAction.SelectedItem = "None"
                 DigitalInputs.cbDIDActiv.SelectedItem = "From Monitoring On"
 
-                '' GB415 - Digital Input E
+                '' Digital Input E
                 DigitalInputs.cbDIESource.Items.Clear()
                 DigitalInputs.cbDIESource.Items.AddRange(myDefinitions.Source1_8)
                 DigitalInputs.cbDIESource.SelectedItem = "Not used"
@@ -602,7 +595,7 @@ Partial Module M_Initilization_Controls
                 DigitalInputs.cbDIEAction.SelectedItem = "None"
                 DigitalInputs.cbDIEActiv.SelectedItem = "From Monitoring On"
 
-                '' GB417 - LOP resistive
+                '' LOP resistive
                 InputSensorCalib.cbLOPResistiveDISource.Items.Clear()
                 InputSensorCalib.cbLOPResistiveDISource.Items.AddRange(myDefinitions.Source1_8)
                 InputSensorCalib.cbLOPResistiveDISource.SelectedItem = "Not used"
@@ -622,7 +615,7 @@ Partial Module M_Initilization_Controls
                 InputSensorCalib.cbEngineTempDIAction.SelectedItem = "None"
                 InputSensorCalib.cbEngineTempDIActivation.SelectedItem = "From Monitoring On"
 
-                '' GB418 - Digital Input F, Temperature
+                '' Digital Input F, Temperature
                 InputSensorCalib.cbDIHSource.Items.Clear()
                 InputSensorCalib.cbDIHSource.Items.AddRange(myDefinitions.Source1_8)
                 InputSensorCalib.cbDIHSource.SelectedItem = "Not used"
@@ -637,7 +630,7 @@ Partial Module M_Initilization_Controls
             'convinience assignment of analog input
             InputSensorCalib.cbAnalogLOPResSource.SelectedIndex = 0
 
-            '' GB400 - Temp Sensor & LOP sensor
+            '' Temp Sensor & LOP sensor
             InputSensorCalib.cbAnalogHwtSource.SelectedIndex = 0
 
             InputSensorCalib.cbAnalogFLSSource.SelectedIndex = 0

@@ -251,7 +251,6 @@ Partial Module M_Initilization_Controls
         Return True
     End Function
 
-    '*********************************BASED ON TICKETS IN CURRENLT VERSION 1.3.15.2********
     Public Function GC1031_R2_Application_Settings()
 
         ' visible attributes
