@@ -368,17 +368,13 @@ Partial Module M_GC1031__R4
             Maintenance1X_R1()
             Governer1X_R1()
 
-            'AIVA355770         15-07-2019
             'Set GC1031 Application Settings
             GC1031_Application_Settings()
-            'AIVA396887         08-11-2019
             'Set GC1031_R4 Application Settings
             GC1031_R4_Application_Settings()
 
-            'SoftwareChanges.GC1031.AIVA287344
             Gc1031_TestMode_to_AutoExit()
 
-            'AIVA_R2.1_408645
             SetDropDownProperties(frmModule.cbLanguage, myDefinitions.LandaDorLanguages)
 
             ' This only disables the menu item. A nonzero RTC leaves the item in whatever state it

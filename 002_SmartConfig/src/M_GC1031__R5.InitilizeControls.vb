@@ -228,7 +228,6 @@ Partial Module M_GC1031__R5
             frmMains.lbOVTripUnit.Text = "Volt Ph-N"
 
             'Engine Settings
-            'As per new CC adding these UI changes
             frmEngine.lblWpointFreq.Enabled = True
             frmEngine.cbEngineSpeed.Enabled = True
             frmEngine.udTeeth.Enabled = True

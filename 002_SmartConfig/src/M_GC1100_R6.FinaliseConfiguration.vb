@@ -67,9 +67,7 @@ Partial Module M_GC1100_R6
 
             Parameter_array_GC1100_R6(15, 0) = CUShort(Temp1)
             Parameter_array_GC1100_R6(16, 0) = CUShort(Temp2)
-            'SMS-535(Scheduler)Start
             Parameter_array_GC1100_R6(17, 0) = CUShort(frmModule.chSchdLoadEn1.CheckState)
-            'SMS-535(Scheduler)End
             Parameter_array_GC1100_R6(18, 0) = CUShort(frmModule.cbSchedEnable2.CheckState)
             Parameter_array_GC1100_R6(19, 0) = frmModule.cbShedOccur2.SelectedIndex
 
@@ -88,9 +86,7 @@ Partial Module M_GC1100_R6
 
             Parameter_array_GC1100_R6(21, 0) = CUShort(Temp3)
             Parameter_array_GC1100_R6(22, 0) = CUShort(Temp4)
-            'SMS-535(Scheduler)Start
             Parameter_array_GC1100_R6(23, 0) = CUShort(frmModule.chSchdLoadEn2.CheckState)
-            'SMS-535(Scheduler)end
             Parameter_array_GC1100_R6(24, 0) = CUShort(frmModule.cbCyclicDGMode.CheckState)
 
             ' A screen value times its row factor gives the stored integer. A factor of 10 turns

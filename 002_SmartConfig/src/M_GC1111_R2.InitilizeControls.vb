@@ -384,7 +384,6 @@ Partial Module M_GC1111_R2
 
             frmGenerator.Label17.Text = "%"
 
-            ''as per new URS
             frmGenerator.udFLRate.Maximum = 8000
             ''----End-----
 
@@ -411,7 +410,6 @@ Partial Module M_GC1111_R2
             frmGenerator.cbLoadUnbalAction.Visible = True
 
             '-------------Load Monitoring-----------
-            ''as per new URS
             frmGenerator.udOLDelay.Maximum = 7200
             frmGenerator.trOLDelay.Maximum = 7200
             ''----End-----
@@ -430,7 +428,7 @@ Partial Module M_GC1111_R2
             M_Initilization_Controls.SetGeneratorLoadMon(Warning1, Warning1)
             frmGenerator.pLoadMon.Height = 200
 
-            '''Load Monitoring - from URS
+            '''Load Monitoring
             M_Initilization_Controls.SetMinMaxValues(frmGenerator.udGenRate, 0, 800)
             M_Initilization_Controls.SetMinMaxValues(frmGenerator.trGenRate, 0, 800)
             M_Initilization_Controls.SetMinMaxValues(frmGenerator.udLoadMonTh, 50, 130)
@@ -525,7 +523,6 @@ Partial Module M_GC1111_R2
             M_Initilization_Controls.SetEngBattMon(Warning1, Warning1)
             M_Initilization_Controls.SetEngChrgAlt(Warning1)
 
-            'as per new URS
             frmEngine.udCAFailTh.Maximum = 360
             frmEngine.trCAFailTh.Maximum = 360
 

@@ -1,7 +1,6 @@
 Partial Module M_GC1200_R6
     'Begin change ******* 29.12.2018 ***********
     'this function is used to initialize all controls from the opened xml file
-    'begin change ******GC-769 + GC-790******date:16.01.2018***************
     Function InitControlsFromXML_GC1200_R6() As Boolean
         ' Fills every settings tab from row values of the first table of
         ' frmMain.FileSavingDataSet, reading column 3 of each row. Every row is addressed by a
@@ -460,6 +459,5 @@ Partial Module M_GC1200_R6
             Return False
         End Try
     End Function
-    'end change ******GC-769 + GC-790******date:16.01.2018***************
     'End change ***********************************************************************
 End Module

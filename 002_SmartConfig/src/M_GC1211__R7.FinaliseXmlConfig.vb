@@ -32,7 +32,6 @@ Partial Module M_GC1211__R7
             ' is saved as 12.
             frmMain.FileSavingDataSet.Tables(0).Rows(8).Item(3) = Val(frmModule.udMBSlave.Text)
             frmMain.FileSavingDataSet.Tables(0).Rows(9).Item(3) = frmModule.cbMBBaudrate.SelectedIndex
-            '  PB-1383 2016-08-23 Modifying PARAMETERARRAY
             '  INPUT-SENSOR-CALIBRATION
             frmMain.FileSavingDataSet.Tables(0).Rows(10).Item(3) = InputSensorCalib.cbLowAction.SelectedIndex
             ' Convert.ToUInt16 rounds to the nearest whole number, sending halves to the even
@@ -44,7 +43,7 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(12).Item(3) = System.Convert.ToUInt16(InputSensorCalib.chOilAlarm.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(13).Item(3) = InputSensorCalib.cbTempAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(14).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udTempThres.Value * ParameterArray_GC1211_R7(14, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = System.Convert.ToUInt16(InputSensorCalib.chHwtCircuitFaultWarningAlarm.CheckState)     'SW-343
+            frmMain.FileSavingDataSet.Tables(0).Rows(15).Item(3) = System.Convert.ToUInt16(InputSensorCalib.chHwtCircuitFaultWarningAlarm.CheckState)
             ' Rows 16 to 22 come from one of two sets of controls. When the LOP resistive source
             ' reads "Fuel Level" (compared without regard to case), the AN3 fuel controls are
             ' used; otherwise the fuel level sensor controls are. Both branches write the same
@@ -55,7 +54,7 @@ Partial Module M_GC1211__R7
                 frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = System.Convert.ToUInt16(InputSensorCalib.chLFLAn3ShDn.CheckState)
                 frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udLFLAn3ShThresh.Value * ParameterArray_GC1211_R7(17, 5))
                 frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = System.Convert.ToUInt16(InputSensorCalib.ChAn3LoFlLvlNotEn.CheckState)                         ' ALT(V)-FUEL-AN3-FUEL-LEVEL     
-                frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) = System.Convert.ToUInt16(InputSensorCalib.UdAn3NotiThresh.Value * ParameterArray_GC1211_R7(19, 5))    '  PB-1383 2016-08-24 ' ALT(V)-FUEL-NOTIFICATION-THRESH   
+                frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) = System.Convert.ToUInt16(InputSensorCalib.UdAn3NotiThresh.Value * ParameterArray_GC1211_R7(19, 5))    ' ALT(V)-FUEL-NOTIFICATION-THRESH   
                 frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = System.Convert.ToUInt16(InputSensorCalib.UdAn3FlTankCap.Value * ParameterArray_GC1211_R7(20, 5))    'FUEL-CAPACITY
                 frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = System.Convert.ToUInt16(InputSensorCalib.ChAn3FlTheftWarnEn.CheckState)                         ' FUEL-THEFT-ALARM-ENABLE
                 frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = System.Convert.ToUInt16(InputSensorCalib.UdAn3FlThrftThresh.Value * ParameterArray_GC1211_R7(22, 5))   'FUEL-THEFT-ALARM-THRESH
@@ -86,7 +85,7 @@ Partial Module M_GC1211__R7
             ' ==============================================================================================================================================================================================
             'DIGITAL INPUTS 
             'High Coolant Temp Input
-            frmMain.FileSavingDataSet.Tables(0).Rows(34).Item(3) = MyFunctions.GetIntegerFromString(DigitalInputs.cbDIASource.SelectedItem.ToString, 39) ' PB-981  SW-395
+            frmMain.FileSavingDataSet.Tables(0).Rows(34).Item(3) = MyFunctions.GetIntegerFromString(DigitalInputs.cbDIASource.SelectedItem.ToString, 39)
             ' The source row takes a number derived from the selected item's text through
             ' GetIntegerFromString. Polarity, action and activation are list positions instead.
             ' SelectedItem must not be Nothing here, or the save fails.
@@ -95,31 +94,31 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(37).Item(3) = DigitalInputs.cbDIAActiv.SelectedIndex
             ' Each delay is multiplied by the factor of its own row. Every input block fills five
             ' consecutive rows in the order source, polarity, action, activation, delay.
-            frmMain.FileSavingDataSet.Tables(0).Rows(38).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIADelay.Value * ParameterArray_GC1211_R7(38, 5))   'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(38).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIADelay.Value * ParameterArray_GC1211_R7(38, 5))
             'Emergency Stop Input
             frmMain.FileSavingDataSet.Tables(0).Rows(39).Item(3) = MyFunctions.GetIntegerFromString(DigitalInputs.cbDIBSource.SelectedItem.ToString, 39)
             frmMain.FileSavingDataSet.Tables(0).Rows(40).Item(3) = DigitalInputs.cbDIBPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(41).Item(3) = DigitalInputs.cbDIBAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(42).Item(3) = DigitalInputs.cbDIBActiv.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(43).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIBDelay.Value * ParameterArray_GC1211_R7(43, 5))      'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(43).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIBDelay.Value * ParameterArray_GC1211_R7(43, 5))
             'Low Coolant level Input
             frmMain.FileSavingDataSet.Tables(0).Rows(44).Item(3) = MyFunctions.GetIntegerFromString(DigitalInputs.cbDICSource.SelectedItem.ToString, 39)
             frmMain.FileSavingDataSet.Tables(0).Rows(45).Item(3) = DigitalInputs.cbDICPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(46).Item(3) = DigitalInputs.cbDICAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(47).Item(3) = DigitalInputs.cbDICActiv.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(48).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDICDelay.Value * ParameterArray_GC1211_R7(48, 5))   'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(48).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDICDelay.Value * ParameterArray_GC1211_R7(48, 5))
             'External Shutdown Input
             frmMain.FileSavingDataSet.Tables(0).Rows(49).Item(3) = MyFunctions.GetIntegerFromString(DigitalInputs.cbDIDSource.SelectedItem.ToString, 39)
             frmMain.FileSavingDataSet.Tables(0).Rows(50).Item(3) = DigitalInputs.cbDIDPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(51).Item(3) = DigitalInputs.cbDIDAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(52).Item(3) = DigitalInputs.cbDIDActiv.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(53).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIDDelay.Value * ParameterArray_GC1211_R7(53, 5))  'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(53).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIDDelay.Value * ParameterArray_GC1211_R7(53, 5))
             'Governor Enable / Disable Input
             frmMain.FileSavingDataSet.Tables(0).Rows(54).Item(3) = MyFunctions.GetIntegerFromString(DigitalInputs.cbDIESource.SelectedItem.ToString, 39)
             frmMain.FileSavingDataSet.Tables(0).Rows(55).Item(3) = DigitalInputs.cbDIEPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(56).Item(3) = DigitalInputs.cbDIEAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(57).Item(3) = DigitalInputs.cbDIEActiv.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(58).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIEDelay.Value * ParameterArray_GC1211_R7(58, 5))   'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(58).Item(3) = System.Convert.ToUInt16(DigitalInputs.udDIEDelay.Value * ParameterArray_GC1211_R7(58, 5))
             ' ==============================================================================================================================================================================================
             ' LOP SENSOR and GAUGE 
             If InputSensorCalib.cbAnalogLOPResSource.SelectedItem.ToString.ToLower.Equals("Fuel Level".ToLower) Then
@@ -134,7 +133,7 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(61).Item(3) = InputSensorCalib.cbLOPResistiveDIPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(62).Item(3) = InputSensorCalib.cbLOPResistiveDIAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(63).Item(3) = InputSensorCalib.cbLOPResistiveDIActivation.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(64).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udLOPResistiveDIDelay.Value * ParameterArray_GC1211_R7(64, 5))     'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(64).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udLOPResistiveDIDelay.Value * ParameterArray_GC1211_R7(64, 5))
             'Analog HighWaterTemperature Sensor and Gauge 
             'CHANGED TO data value (0-3)
             frmMain.FileSavingDataSet.Tables(0).Rows(65).Item(3) = InputSensorCalib.cbAnalogHwtSource.SelectedIndex
@@ -143,7 +142,7 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(67).Item(3) = InputSensorCalib.cbEngineTempDIPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(68).Item(3) = InputSensorCalib.cbEngineTempDIAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(69).Item(3) = InputSensorCalib.cbEngineTempDIActivation.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(70).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udEngineTempDIDelay.Value * ParameterArray_GC1211_R7(70, 5))   'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(70).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udEngineTempDIDelay.Value * ParameterArray_GC1211_R7(70, 5))
             'Analog Fuel Level Sensor and gauge
             'CHANGED TO data value (0-3)
             frmMain.FileSavingDataSet.Tables(0).Rows(71).Item(3) = InputSensorCalib.cbAnalogFLSSource.SelectedIndex
@@ -151,7 +150,7 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(73).Item(3) = InputSensorCalib.cbDIHPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(74).Item(3) = InputSensorCalib.cbDIHAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(75).Item(3) = InputSensorCalib.cbDIHActiv.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(76).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udDIHDelay.Value * ParameterArray_GC1211_R7(76, 5))   'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(76).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udDIHDelay.Value * ParameterArray_GC1211_R7(76, 5))
             'LOP CURRENT INPUT
             frmMain.FileSavingDataSet.Tables(0).Rows(77).Item(3) = InputSensorCalib.cbLOPCurrSelectn.SelectedIndex
             'S? - LOP - ENGINE SWITCH 2
@@ -159,9 +158,8 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(79).Item(3) = InputSensorCalib.cbDIOPolarity.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(80).Item(3) = InputSensorCalib.cbDIOAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(81).Item(3) = InputSensorCalib.cbDIOActivation.SelectedIndex
-            frmMain.FileSavingDataSet.Tables(0).Rows(82).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udDIODelay.Value * ParameterArray_GC1211_R7(82, 5))   'PB-941
+            frmMain.FileSavingDataSet.Tables(0).Rows(82).Item(3) = System.Convert.ToUInt16(InputSensorCalib.udDIODelay.Value * ParameterArray_GC1211_R7(82, 5))
             ' ==============================================================================================================================================================================================
-            ' PB-1383 2016-08-23 PARAMETERARRAY 
             For i As Integer = 0 To 9
                 ' The loop fills four ten-point tables as x,y pairs on alternating rows: LOP at 83
                 ' to 102, temperature at 103 to 122, fuel level sensor at 123 to 142 and current
@@ -174,7 +172,7 @@ Partial Module M_GC1211__R7
                     frmMain.FileSavingDataSet.Tables(0).Rows(123 + (i * 2)).Item(3) = System.Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx(i).Text))
                     frmMain.FileSavingDataSet.Tables(0).Rows(124 + (i * 2)).Item(3) = System.Convert.ToUInt16(Double.Parse(InputSensorCalib.tbLOPy(i).Text) / 1)  'This field remains in % for Fuel Level
                 Else
-                    '' 6-10-2016 PB-772 - when saving resistor x,y needs to be Resistances therefore value x 1000 and Value x 100 
+                    '' when saving resistor x,y needs to be Resistances therefore value x 1000 and Value x 100 
                     '  Updating the VALUES since it is using database
                     frmMain.FileSavingDataSet.Tables(0).Rows(83 + (i * 2)).Item(3) = System.Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbLOPx(i).Text))
                     ' Every y point in a table uses the factor of that table's first y row: 84 for
@@ -184,11 +182,10 @@ Partial Module M_GC1211__R7
                     frmMain.FileSavingDataSet.Tables(0).Rows(84 + (i * 2)).Item(3) = System.Convert.ToUInt16(Double.Parse(InputSensorCalib.tbLOPy(i).Text) * ParameterArray_GC1211_R7(84, 5)) 'This field remains in BAR for Not Fuel Level
                 End If
                 'NO MATTER WHAT OPTION IS CHOSEN ON LOP, ALWAYS TEMP RES TABLE NEEDS TO BE SAVED AS RESISTOR
-                'When saving NEW values from the TEMP Resistor Table PB-123 need to be saved mulitplied by its corresponding diviser/multiplier from PARAMETERARRAY 
+                'When saving NEW values from the TEMP Resistor Table need to be saved mulitplied by its corresponding diviser/multiplier from PARAMETERARRAY 
                 ' BUT keeping the USER DISPLAY VALUES THE SAME AFTER Screen UPDATES. 
                 '' USER DEFINES DISPLAYED RESISTOR VALUE of the resistor x (Ohms) - 12.500 ~ 25.300 on field LOPCalib() 
                 '  Updating the VALUES since it is using DATABASE: AFTER UPDATING the User Displayed RESISTANCE Value MULTIPLY it by PARAMETERARRAY and save it to the DATABASE
-                ' PB-123
                 frmMain.FileSavingDataSet.Tables(0).Rows(103 + (i * 2)).Item(3) = System.Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbETx(i).Text))  'TEMP RESISTOR TABLE (Temperature millidegrees Int16)
                 ' The temperature y value is the only table value stored signed. After scaling,
                 ' negative values down to -32768 are accepted, and anything above 32767 throws.
@@ -200,10 +197,10 @@ Partial Module M_GC1211__R7
                     frmMain.FileSavingDataSet.Tables(0).Rows(124 + (i * 2)).Item(3) = System.Convert.ToUInt16(Double.Parse(InputSensorCalib.tbLOPy(i).Text) / 1)     ' Always Saving the Resistor Table as Resistor no matter if  LOP option is such in percentage, it just changes the visualization screen
                 Else
                     ' RESISTOR TABLE
-                    ' ENCODING SIDE PART of PB-1383.                 VALUE*MULT-DIV      ___________Ohms___________ 
+                    ' ENCODING SIDE PART.                 VALUE*MULT-DIV      ___________Ohms___________ 
                     ' FLS1 - Aux. 1 - Resistance x (Ohms) Ohms On the Database table = a number to be saved by decoder into parameter DB to be able to translate back the value 
                     frmMain.FileSavingDataSet.Tables(0).Rows(123 + (i * 2)).Item(3) = System.Convert.ToUInt16(Integer.Parse(InputSensorCalib.tbFLSx(i).Text))
-                    ' ENCODING SIDE PART of PB-1383.                Level*MULT-DIV      ___________%______________  
+                    ' ENCODING SIDE PART.                Level*MULT-DIV      ___________%______________  
                     ' FLS1 - Aux. 1 - Resistor Level y (%) percentage on the DATABASE table = a number to be saved by decoder into parameter DB to be able to translate back the value
                     frmMain.FileSavingDataSet.Tables(0).Rows(124 + (i * 2)).Item(3) = System.Convert.ToUInt16(Double.Parse(InputSensorCalib.tbFLSy(i).Text) * ParameterArray_GC1211_R7(124, 5))
                 End If
@@ -212,7 +209,6 @@ Partial Module M_GC1211__R7
                 frmMain.FileSavingDataSet.Tables(0).Rows(143 + (i * 2)).Item(3) = System.Convert.ToUInt16(Double.Parse(InputSensorCalib.tbLOPCurrx(i).Text) * ParameterArray_GC1211_R7(143, 5))   'LOP-CURR-RESIS-MIN (mA)
                 frmMain.FileSavingDataSet.Tables(0).Rows(144 + (i * 2)).Item(3) = System.Convert.ToUInt16(Double.Parse(InputSensorCalib.tbLOPCurry(i).Text) * ParameterArray_GC1211_R7(144, 5))  'LOP-CURR-PRES-MIN (BAR)
             Next
-            ' PB-1383 2016-08-23 Modifying PARAMETERARRAY
             ' ==============================================================================================================================================================================================
             ' DIGITAL OUTPUTS
             'Digital Output A
@@ -283,8 +279,7 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(210).Item(3) = System.Convert.ToUInt16(frmGenerator.udOFShutTh.Value * ParameterArray_GC1211_R7(210, 5))  'Hz
             frmMain.FileSavingDataSet.Tables(0).Rows(211).Item(3) = System.Convert.ToUInt16(frmGenerator.chOFWar.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(212).Item(3) = System.Convert.ToUInt16(frmGenerator.udOFWarTh.Value * ParameterArray_GC1211_R7(212, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(213).Item(3) = System.Convert.ToUInt16((frmGenerator.udCTPri.Value) * ParameterArray_GC1211_R7(213, 5))  'PB-1528   PARAMETERARRAY_GC1211_R7
-            'PB-1893
+            frmMain.FileSavingDataSet.Tables(0).Rows(213).Item(3) = System.Convert.ToUInt16((frmGenerator.udCTPri.Value) * ParameterArray_GC1211_R7(213, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(214).Item(3) = System.Convert.ToUInt16(frmGenerator.udFLRate.Value * ParameterArray_GC1211_R7(214, 5))
             ' From here on, some rows are written out of numeric order. Each assignment names its
             ' row directly, so the order of these lines does not affect the result. In the table
@@ -331,16 +326,15 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(248).Item(3) = System.Convert.ToUInt16(frmEngine.udDisSpeed.Value * ParameterArray_GC1211_R7(248, 5))
             'PHASE 1 PHASE 
             'Changed from string to graphic sign reference: INSM-0041-2014
-            frmMain.FileSavingDataSet.Tables(0).Rows(249).Item(3) = frmEngine.cbEngineSpeed.SelectedIndex   'pb790_cbEngineSpeed_to_SelectedIndex_2015-12-08
-            ' 3 PHASE 3 Wire Task #381
+            frmMain.FileSavingDataSet.Tables(0).Rows(249).Item(3) = frmEngine.cbEngineSpeed.SelectedIndex
+            ' 3 PHASE 3 Wire
             frmMain.FileSavingDataSet.Tables(0).Rows(250).Item(3) = System.Convert.ToUInt16(frmEngine.udTeeth.Value * ParameterArray_GC1211_R7(250, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(251).Item(3) = System.Convert.ToUInt16(frmEngine.udWpointFreq.Value * ParameterArray_GC1211_R7(251, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(252).Item(3) = System.Convert.ToUInt16(frmEngine.chUSShut.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(253).Item(3) = System.Convert.ToUInt16(frmEngine.udUSShutTh.Value * ParameterArray_GC1211_R7(253, 5))
-            '' PB-800 
             frmMain.FileSavingDataSet.Tables(0).Rows(254).Item(3) = System.Convert.ToUInt16(frmEngine.udUSShutDelay.Value * ParameterArray_GC1211_R7(254, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(255).Item(3) = System.Convert.ToUInt16(frmEngine.udOSShutTh.Value * ParameterArray_GC1211_R7(255, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(256).Item(3) = System.Convert.ToUInt16(frmEngine.udOSShutDelay.Value * ParameterArray_GC1211_R7(256, 5))   'PB-800 
+            frmMain.FileSavingDataSet.Tables(0).Rows(256).Item(3) = System.Convert.ToUInt16(frmEngine.udOSShutDelay.Value * ParameterArray_GC1211_R7(256, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(257).Item(3) = frmEngine.cbLowBatAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(258).Item(3) = System.Convert.ToUInt16(frmEngine.udLowBatTh.Value * ParameterArray_GC1211_R7(258, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(259).Item(3) = System.Convert.ToUInt16(frmEngine.udLowBatDelay.Value * ParameterArray_GC1211_R7(259, 5))
@@ -351,7 +345,6 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(264).Item(3) = System.Convert.ToUInt16(frmEngine.udCAFailTh.Value * ParameterArray_GC1211_R7(264, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(265).Item(3) = System.Convert.ToUInt16(frmEngine.udCADelay.Value * ParameterArray_GC1211_R7(265, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(266).Item(3) = System.Convert.ToUInt16(frmEngine.udPHTime.Value * ParameterArray_GC1211_R7(266, 5))
-            'PB-1747
             frmMain.FileSavingDataSet.Tables(0).Rows(267).Item(3) = System.Convert.ToUInt16(frmEngine.chPHTempEn.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(268).Item(3) = System.Convert.ToUInt16(frmEngine.udPHTemp.Value * ParameterArray_GC1211_R7(268, 5))
             ' ==============================================================================================================================================================================================
@@ -368,7 +361,7 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(276).Item(3) = frmGovernor.cbActDir.SelectedIndex
             ' The governor mode is derived from the item text, while actuator direction on the row
             ' before is a list position.
-            frmMain.FileSavingDataSet.Tables(0).Rows(277).Item(3) = MyFunctions.GetIntegerFromString(frmGovernor.cbGovMode.SelectedItem.ToString, 185) 'pb778 cbGovMode_to_getIntFromString_2015_12_08
+            frmMain.FileSavingDataSet.Tables(0).Rows(277).Item(3) = MyFunctions.GetIntegerFromString(frmGovernor.cbGovMode.SelectedItem.ToString, 185)
             frmMain.FileSavingDataSet.Tables(0).Rows(278).Item(3) = System.Convert.ToUInt16(frmGovernor.udParaLow.Value * ParameterArray_GC1211_R7(278, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(279).Item(3) = System.Convert.ToUInt16(frmGovernor.udParaHigh.Value * ParameterArray_GC1211_R7(279, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(280).Item(3) = System.Convert.ToUInt16(frmGovernor.udCrankBoost.Value * ParameterArray_GC1211_R7(280, 5))
@@ -389,7 +382,6 @@ Partial Module M_GC1211__R7
             frmMain.FileSavingDataSet.Tables(0).Rows(295).Item(3) = System.Convert.ToUInt16(frmGovernor.udEngGSTrigger.Value * ParameterArray_GC1211_R7(295, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(296).Item(3) = System.Convert.ToUInt16(frmGovernor.udEngLoadFact.Value * ParameterArray_GC1211_R7(296, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(297).Item(3) = System.Convert.ToUInt16(frmGovernor.udEngUnloadFact.Value * ParameterArray_GC1211_R7(297, 5))
-            'pb800 adding new params
             ' =============================================================================================================================================================================================
             'ENGINE SERIAL NUMBER
             Dim SerNum As String
@@ -402,7 +394,7 @@ Partial Module M_GC1211__R7
                 SerNumChar = SerNum.ElementAt(cnti)
                 ' Asc stores the character code, one character per row, so the serial number fills
                 ' rows 304 to 315.
-                frmMain.FileSavingDataSet.Tables(0).Rows(304 + cnti).Item(3) = Asc(SerNumChar)  'pb800 add engine.serNum, pb-11 for GC1211_R7
+                frmMain.FileSavingDataSet.Tables(0).Rows(304 + cnti).Item(3) = Asc(SerNumChar)
             Next
             'for lack of continuity maintaining the formal cod could jump a number now available, will be keeping the count on the format code of the next line
             '=============================================================================================================================================================================================
