@@ -51,23 +51,23 @@ Partial Module M_GC1031__R5
 			End If
 			' The start time packs into one number as hour times 100 plus minute, so 14:35 becomes
 			' 1435. The largest value, 2359, fits in UInt16.
-			itemp = CInt(frmModule.dpStart.Value.Hour * 100)
-			itemp2 = CInt(frmModule.dpStart.Value.Minute)
+			itemp = frmModule.dpStart.Value.Hour * 100
+			itemp2 = frmModule.dpStart.Value.Minute
 			itemp3 = itemp + itemp2
 			frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(itemp3)
 			frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = frmModule.cb45minBO.SelectedIndex
 			frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = frmModule.cbEvMon1.SelectedIndex
 			frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) = Convert.ToUInt16(frmModule.ndEvDay1.Value)
 			' Same hour-times-100-plus-minute packing as the first start time.
-			itemp = CInt(frmModule.dpEvStart1.Value.Hour * 100)
-			itemp2 = CInt(frmModule.dpEvStart1.Value.Minute)
+			itemp = frmModule.dpEvStart1.Value.Hour * 100
+			itemp2 = frmModule.dpEvStart1.Value.Minute
 			itemp3 = itemp + itemp2
 			frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = Convert.ToUInt16(itemp3)
 			frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = frmModule.cbEvMon2.SelectedIndex
 			frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = Convert.ToUInt16(frmModule.ndEvDay2.Value)
 			' Same hour-times-100-plus-minute packing as the first start time.
-			itemp = CInt(frmModule.dpEvStart2.Value.Hour * 100)
-			itemp2 = CInt(frmModule.dpEvStart2.Value.Minute)
+			itemp = frmModule.dpEvStart2.Value.Hour * 100
+			itemp2 = frmModule.dpEvStart2.Value.Minute
 			itemp3 = itemp + itemp2
 			frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = Convert.ToUInt16(itemp3)
 			' Each digital input block fills five consecutive rows: source, polarity, action,

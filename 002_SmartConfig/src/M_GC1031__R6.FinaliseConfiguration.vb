@@ -21,20 +21,20 @@ Partial Module M_GC1031__R6
       Parameter_array_GC1031_R6(2, 0) = CUInt(frmModule.chDeepSleepEn.CheckState)   'deep sleep enable
       Parameter_array_GC1031_R6(3, 0) = CUInt(frmModule.chHistogramEn.CheckState)
       Parameter_array_GC1031_R6(4, 0) = CUInt(frmModule.chAutoClearWarningEnable.CheckState)
-      Parameter_array_GC1031_R6(5, 0) = CInt(frmModule.cbLanguage.SelectedIndex)
+      Parameter_array_GC1031_R6(5, 0) = frmModule.cbLanguage.SelectedIndex
       Parameter_array_GC1031_R6(6, 0) = CShort(frmModule.udContrast.Value)
       Parameter_array_GC1031_R6(7, 0) = CUInt(frmModule.chPowerSaveMode.CheckState)
-      Parameter_array_GC1031_R6(8, 0) = CInt(frmModule.cbCommMode.SelectedIndex)
+      Parameter_array_GC1031_R6(8, 0) = frmModule.cbCommMode.SelectedIndex
       ' Val reads leading digits and returns 0 for non-numeric text instead of throwing, so "12x"
       ' stores 12 and "" stores 0.
       Parameter_array_GC1031_R6(9, 0) = CInt(Val(frmModule.udMBSlave.Text))
-      Parameter_array_GC1031_R6(NumberOfAuxiliaryStings1X, 0) = CInt(frmModule.cbMBBaudrate.SelectedIndex)
-      Parameter_array_GC1031_R6(11, 0) = CInt(frmModule.cbParityBit.SelectedIndex)
-      Parameter_array_GC1031_R6(12, 0) = CInt(frmModule.cbexOption.SelectedIndex)
+      Parameter_array_GC1031_R6(NumberOfAuxiliaryStings1X, 0) = frmModule.cbMBBaudrate.SelectedIndex
+      Parameter_array_GC1031_R6(11, 0) = frmModule.cbParityBit.SelectedIndex
+      Parameter_array_GC1031_R6(12, 0) = frmModule.cbexOption.SelectedIndex
 
 
       'events
-      Parameter_array_GC1031_R6(13, 0) = CInt(frmModule.cbCycl.SelectedIndex)
+      Parameter_array_GC1031_R6(13, 0) = frmModule.cbCycl.SelectedIndex
       ' The occurrence value comes from the selected item's text, not its index. If no item is
       ' selected, SelectedItem is Nothing, ToString throws, and the function returns False.
       Parameter_array_GC1031_R6(14, 0) = GetIntegerFromString(frmModule.cbEvOcc.SelectedItem.ToString, &HC8)
@@ -49,27 +49,27 @@ Partial Module M_GC1031__R6
 
       ' The start time is packed as hour*100+minute, so 14:30 becomes 1430. Valid values run from
       ' 0 to 2359.
-      t1 = CInt(frmModule.dpStart.Value.Hour * 100)
+      t1 = frmModule.dpStart.Value.Hour * 100
       t1 += frmModule.dpStart.Value.Minute
-      Parameter_array_GC1031_R6(16, 0) = CInt(t1)
+      Parameter_array_GC1031_R6(16, 0) = t1
 
 
       Parameter_array_GC1031_R6(17, 0) = CUInt(frmModule.chbECOcise.CheckState)
-      Parameter_array_GC1031_R6(18, 0) = CInt(frmModule.cb45minBO.SelectedIndex)
+      Parameter_array_GC1031_R6(18, 0) = frmModule.cb45minBO.SelectedIndex
 
       ' second event
-      Parameter_array_GC1031_R6(19, 0) = CInt(frmModule.cbEvMon1.SelectedIndex)
+      Parameter_array_GC1031_R6(19, 0) = frmModule.cbEvMon1.SelectedIndex
       Parameter_array_GC1031_R6(20, 0) = CUShort(frmModule.ndEvDay1.Value)
       ' Same hour*100+minute packing as the first event.
-      t2 = CInt(frmModule.dpEvStart1.Value.Hour * 100)
+      t2 = frmModule.dpEvStart1.Value.Hour * 100
       t2 += frmModule.dpEvStart1.Value.Minute
       Parameter_array_GC1031_R6(21, 0) = CInt(t2)
 
       ' third event 
-      Parameter_array_GC1031_R6(22, 0) = CInt(frmModule.cbEvMon2.SelectedIndex)
+      Parameter_array_GC1031_R6(22, 0) = frmModule.cbEvMon2.SelectedIndex
       Parameter_array_GC1031_R6(23, 0) = CUShort(frmModule.ndEvDay2.Value)
       ' Same hour*100+minute packing as the first event.
-      t3 = CInt(frmModule.dpEvStart2.Value.Hour * 100)
+      t3 = frmModule.dpEvStart2.Value.Hour * 100
       t3 += frmModule.dpEvStart2.Value.Minute
       Parameter_array_GC1031_R6(24, 0) = CInt(t3)
 
@@ -317,9 +317,9 @@ Partial Module M_GC1031__R6
 
       'mains
       Parameter_array_GC1031_R6(244, 0) = CUInt(frmMains.chMainsMonEn.CheckState)
-      Parameter_array_GC1031_R6(245, 0) = CInt(frmMains.cbMainsSys11.SelectedIndex)
+      Parameter_array_GC1031_R6(245, 0) = frmMains.cbMainsSys11.SelectedIndex
       Parameter_array_GC1031_R6(246, 0) = CUInt(frmMains.cbMainsPhRevDetection.CheckState)
-      Parameter_array_GC1031_R6(247, 0) = CInt(frmMains.cbMainsPhaseRotAct.SelectedIndex)
+      Parameter_array_GC1031_R6(247, 0) = frmMains.cbMainsPhaseRotAct.SelectedIndex
 
       Parameter_array_GC1031_R6(248, 0) = CUInt(frmMains.chUVEnable.CheckState)
       ' Each mains trip value is scaled by its return row's factor, and each return value by its
@@ -347,7 +347,7 @@ Partial Module M_GC1031__R6
       Parameter_array_GC1031_R6(266, 0) = CUShort(frmEngine.udPresTranTime.Value * Parameter_array_GC1031_R6(266, 5))
       Parameter_array_GC1031_R6(267, 0) = CUShort(frmEngine.udDisFreq.Value * Parameter_array_GC1031_R6(267, 5))
       Parameter_array_GC1031_R6(268, 0) = CUShort(frmEngine.udDisSpeed.Value * Parameter_array_GC1031_R6(268, 5))
-      Parameter_array_GC1031_R6(269, 0) = CInt(frmEngine.cbEngineSpeed.SelectedIndex)
+      Parameter_array_GC1031_R6(269, 0) = frmEngine.cbEngineSpeed.SelectedIndex
       Parameter_array_GC1031_R6(270, 0) = CUShort(frmEngine.udTeeth.Value * Parameter_array_GC1031_R6(270, 5))
       Parameter_array_GC1031_R6(271, 0) = CUInt(frmEngine.chUSShut.CheckState)
       Parameter_array_GC1031_R6(272, 0) = CUShort(frmEngine.udUSShutTh.Value * Parameter_array_GC1031_R6(272, 5))
@@ -355,14 +355,14 @@ Partial Module M_GC1031__R6
       Parameter_array_GC1031_R6(274, 0) = CUShort(frmEngine.udOSShutTh.Value * Parameter_array_GC1031_R6(274, 5))
       Parameter_array_GC1031_R6(275, 0) = CUShort(frmEngine.udOSShutDelay.Value * Parameter_array_GC1031_R6(275, 5))
       Parameter_array_GC1031_R6(276, 0) = CUShort(frmEngine.udOvrSpdLmit2.Value * Parameter_array_GC1031_R6(276, 5))
-      Parameter_array_GC1031_R6(277, 0) = CInt(frmEngine.cbLowBatAction.SelectedIndex)
+      Parameter_array_GC1031_R6(277, 0) = frmEngine.cbLowBatAction.SelectedIndex
       Parameter_array_GC1031_R6(278, 0) = CUShort(frmEngine.udLowBatTh.Value * Parameter_array_GC1031_R6(278, 5))
       Parameter_array_GC1031_R6(279, 0) = CUShort(frmEngine.udLowBatDelay.Value * Parameter_array_GC1031_R6(279, 5))
-      Parameter_array_GC1031_R6(280, 0) = CInt(frmEngine.cbHighBatAction.SelectedIndex)
+      Parameter_array_GC1031_R6(280, 0) = frmEngine.cbHighBatAction.SelectedIndex
       Parameter_array_GC1031_R6(281, 0) = CUShort(frmEngine.udHighBatTh.Value * Parameter_array_GC1031_R6(281, 5))
       Parameter_array_GC1031_R6(282, 0) = CUShort(frmEngine.udHighBatDelay.Value * Parameter_array_GC1031_R6(282, 5))
 
-      Parameter_array_GC1031_R6(283, 0) = CInt(frmMaintenance.cbMnanceAction.SelectedIndex)
+      Parameter_array_GC1031_R6(283, 0) = frmMaintenance.cbMnanceAction.SelectedIndex
       Parameter_array_GC1031_R6(284, 0) = CUShort(frmMaintenance.udMnanceHrsValue.Value * Parameter_array_GC1031_R6(284, 5))
       ' Day, month and year of the due date are each multiplied by their own factor. The year
       ' times its factor must stay within 0..65535 or CUShort throws.
@@ -370,9 +370,9 @@ Partial Module M_GC1031__R6
       Parameter_array_GC1031_R6(286, 0) = CUShort(frmMaintenance.dpMnanceSerDueDate.Value.Month * Parameter_array_GC1031_R6(286, 5))
       Parameter_array_GC1031_R6(287, 0) = CUShort(frmMaintenance.dpMnanceSerDueDate.Value.Year * Parameter_array_GC1031_R6(287, 5))
 
-      Parameter_array_GC1031_R6(288, 0) = CInt(frmGovernor.cbGovActApp.SelectedIndex)
+      Parameter_array_GC1031_R6(288, 0) = frmGovernor.cbGovActApp.SelectedIndex
       Parameter_array_GC1031_R6(289, 0) = CUShort(frmGovernor.udActSpeed1.Value * Parameter_array_GC1031_R6(289, 5))
-      Parameter_array_GC1031_R6(290, 0) = CInt(frmGovernor.cbActDir1.SelectedIndex)
+      Parameter_array_GC1031_R6(290, 0) = frmGovernor.cbActDir1.SelectedIndex
       Parameter_array_GC1031_R6(291, 0) = CUShort(frmGovernor.udCrankBoost1.Value * Parameter_array_GC1031_R6(291, 5))
       Parameter_array_GC1031_R6(292, 0) = CUShort(frmGovernor.udInitLowSpdDelay.Value * Parameter_array_GC1031_R6(292, 5))
       Parameter_array_GC1031_R6(293, 0) = CUShort(frmGovernor.udInitLowSpd.Value * Parameter_array_GC1031_R6(293, 5))
@@ -386,7 +386,7 @@ Partial Module M_GC1031__R6
       Parameter_array_GC1031_R6(299, 0) = CUShort(frmGovernor.udkd.Value * Parameter_array_GC1031_R6(299, 5))
       Parameter_array_GC1031_R6(300, 0) = CUInt(frmGovernor.chColdSwEn.CheckState)
       Parameter_array_GC1031_R6(301, 0) = CUShort(frmGovernor.udColdSwAngle.Value * Parameter_array_GC1031_R6(301, 5))
-      Parameter_array_GC1031_R6(302, 0) = CInt(frmGovernor.cbSetSpeedSel1.SelectedIndex)
+      Parameter_array_GC1031_R6(302, 0) = frmGovernor.cbSetSpeedSel1.SelectedIndex
       Parameter_array_GC1031_R6(303, 0) = CUShort(frmGovernor.udDroop1.Value * Parameter_array_GC1031_R6(303, 5))
       Parameter_array_GC1031_R6(304, 0) = CUShort(frmGovernor.udGenSetSpeed.Value * Parameter_array_GC1031_R6(304, 5))
       Parameter_array_GC1031_R6(305, 0) = CUShort(frmGovernor.udGenPIDKp.Value * Parameter_array_GC1031_R6(305, 5))

@@ -337,7 +337,7 @@ Partial Module M_GC1100__R2
             ' starts at 6, because 3.5 rounds to 4. In every case the field stays 20 characters
             ' wide.
             Dim aux2 As Integer = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             ' Remove takes out as many spaces as the name has characters before Insert puts the
             ' name in, so the width stays 20. An empty name leaves 20 spaces. A name longer than
             ' 20 characters makes Remove throw, and that is reported as a corrupted file.
@@ -346,54 +346,54 @@ Partial Module M_GC1100__R2
 
             aux1 = frmMain.DataSet_string.Tables(0).Rows(31).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(aux2, aux1)
 
             aux1 = frmMain.DataSet_string.Tables(0).Rows(37).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(aux2, aux1)
 
             aux1 = frmMain.DataSet_string.Tables(0).Rows(43).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(aux2, aux1)
 
 
             aux1 = frmMain.DataSet_string.Tables(0).Rows(49).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(aux2, aux1)
 
             ' Row 120 is the row the parameter 110 to 115 group skips.
             aux1 = frmMain.DataSet_string.Tables(0).Rows(120).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(aux2, aux1)
 
             ' Row 56 is the row the parameter 48 to 53 group skips.
             aux1 = frmMain.DataSet_string.Tables(0).Rows(56).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(aux2, aux1)
 
             ' Row 86 is the row the parameter 77 to 82 group skips.
             aux1 = frmMain.DataSet_string.Tables(0).Rows(86).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(aux2, aux1)
 
             ' Row 0 supplies the last name; no parameter reads it.
             aux1 = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
             aux2 = CInt(aux1.Length / 2)
-            aux2 = 10 - CInt(aux2)
+            aux2 = 10 - aux2
             Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(aux2, aux1.Length)
             Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(aux2, aux1)
 

@@ -51,7 +51,7 @@ Partial Module M_GC1141__R1
             End If
             ' The start time is packed as hours times 100 plus minutes, so 14:30 is stored as
             ' 1430; the largest value, 23:59, is 2359.
-            iStartTimeHrs_Min1 = CInt((frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute)
+            iStartTimeHrs_Min1 = (frmModule.dtpSchedulerStartTime1.Value.Hour * 100) + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' The duration is packed the same way, so 5 hours 45 minutes becomes 545. A packed
             ' total above 65535 makes the conversion two lines down throw.
             iSchedulerDuration1 = frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value
@@ -72,7 +72,7 @@ Partial Module M_GC1141__R1
 
 
             ' Same hours-times-100-plus-minutes packing as the first schedule.
-            iStartTimeHrs_Min2 = CInt((frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute)
+            iStartTimeHrs_Min2 = (frmModule.dtpSchedulerStartTime2.Value.Hour * 100) + frmModule.dtpSchedulerStartTime2.Value.Minute
             iSchedulerDuration2 = frmModule.udSchedDurationHrs2.Value * 100 + frmModule.udSchedDurationMins2.Value
             Parameter_array_1_9(20, 1) = Convert.ToUInt16(iStartTimeHrs_Min2)
             Parameter_array_1_9(21, 1) = Convert.ToUInt16(iSchedulerDuration2)
