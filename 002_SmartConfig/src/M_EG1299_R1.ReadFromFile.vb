@@ -9,8 +9,8 @@ Partial Module M_EG1299_R1
     ''' returns True whenever it finishes, and a bad cell throws instead of returning False.
     ''' </summary>
     Function ReadFromFile_1_5() As Boolean
-        Dim S_vessel_name As String = "ABC123DE4567"
-        Dim vessel_variable As String
+        Dim engineId As String = "ABC123DE4567"
+        Dim inputName As String
         Dim Start_pos As Integer
 
         ' The renames are written back into the shared table, so they must run before the label
@@ -125,11 +125,11 @@ Partial Module M_EG1299_R1
 
         ' This overwrites the initial name. ElementAt throws if the name has fewer than 12
         ' characters, and characters after the twelfth are ignored.
-        S_vessel_name = frmMain.DataSet_string.Tables(0).Rows(8)(3).ToString
+        engineId = frmMain.DataSet_string.Tables(0).Rows(8)(3).ToString
 
         For i = 0 To 11
             ' Parameters 113 to 124 hold one UTF-16 code unit per name character.
-            Parameter_array_1_5(113 + i, 0) = AscW(S_vessel_name.ElementAt(i))
+            Parameter_array_1_5(113 + i, 0) = AscW(engineId.ElementAt(i))
         Next
 
         ' This must run after every column-0 write, the name included, so that column 1 matches
@@ -143,46 +143,46 @@ Partial Module M_EG1299_R1
             Aux_Inputs_Strings(i) = "                    "
         Next
 
-        vessel_variable = frmMain.DataSet_string.Tables(0).Rows(10)(3).ToString
+        inputName = frmMain.DataSet_string.Tables(0).Rows(10)(3).ToString
         ' Integer assignment rounds Length / 2 to even. A 7-character label gives 4 and starts at
         ' 6. A 5-character label gives 2 and starts at 8. Labels longer than 20 characters make
         ' Remove throw.
-        Start_pos = vessel_variable.Length / 2
+        Start_pos = inputName.Length / 2
         Start_pos = 10 - Start_pos
         ' Removing exactly the label's length before inserting keeps the field at 20 characters.
-        Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(Start_pos, vessel_variable.Length)
-        Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(Start_pos, vessel_variable)
+        Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(Start_pos, inputName.Length)
+        Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(Start_pos, inputName)
 
-        vessel_variable = frmMain.DataSet_string.Tables(0).Rows(16)(3).ToString
-        Start_pos = vessel_variable.Length / 2
+        inputName = frmMain.DataSet_string.Tables(0).Rows(16)(3).ToString
+        Start_pos = inputName.Length / 2
         Start_pos = 10 - Start_pos
-        Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(Start_pos, vessel_variable.Length)
-        Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(Start_pos, vessel_variable)
+        Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(Start_pos, inputName.Length)
+        Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(Start_pos, inputName)
 
-        vessel_variable = frmMain.DataSet_string.Tables(0).Rows(22)(3).ToString
-        Start_pos = vessel_variable.Length / 2
+        inputName = frmMain.DataSet_string.Tables(0).Rows(22)(3).ToString
+        Start_pos = inputName.Length / 2
         Start_pos = 10 - Start_pos
-        Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(Start_pos, vessel_variable.Length)
-        Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(Start_pos, vessel_variable)
+        Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(Start_pos, inputName.Length)
+        Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(Start_pos, inputName)
 
-        vessel_variable = frmMain.DataSet_string.Tables(0).Rows(28)(3).ToString
-        Start_pos = vessel_variable.Length / 2
+        inputName = frmMain.DataSet_string.Tables(0).Rows(28)(3).ToString
+        Start_pos = inputName.Length / 2
         Start_pos = 10 - Start_pos
-        Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(Start_pos, vessel_variable.Length)
-        Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(Start_pos, vessel_variable)
+        Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(Start_pos, inputName.Length)
+        Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(Start_pos, inputName)
 
-        vessel_variable = frmMain.DataSet_string.Tables(0).Rows(34)(3).ToString
-        Start_pos = vessel_variable.Length / 2
+        inputName = frmMain.DataSet_string.Tables(0).Rows(34)(3).ToString
+        Start_pos = inputName.Length / 2
         Start_pos = 10 - Start_pos
-        Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(Start_pos, vessel_variable.Length)
-        Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(Start_pos, vessel_variable)
+        Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(Start_pos, inputName.Length)
+        Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(Start_pos, inputName)
 
         ' Aux input 5 takes its label from row 0, not from the six-row pattern.
-        vessel_variable = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString
-        Start_pos = vessel_variable.Length / 2
+        inputName = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString
+        Start_pos = inputName.Length / 2
         Start_pos = 10 - Start_pos
-        Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(Start_pos, vessel_variable.Length)
-        Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(Start_pos, vessel_variable)
+        Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(Start_pos, inputName.Length)
+        Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(Start_pos, inputName)
 
 
         Return True

@@ -11,10 +11,10 @@ Partial Module M_GC1204__R1
             ' Template for the string rebuilt at the end. It has 11 characters, and the loop there
             ' replaces positions 0 through NumberOfAuxiliaryStings. Positions past that keep the
             ' characters shown here, and the loop throws if NumberOfAuxiliaryStings reaches 11.
-            Dim play As String = "ABC123DE456"
+            Dim engineId As String = "ABC123DE456"
             ' Ten placeholder characters, one per digit slot. The three digit loops at the end
             ' each overwrite all ten, so the starting content never reaches a row.
-            Dim lay As String = "0000000000"
+            Dim phoneNumber As String = "0000000000"
             ' Shared by all four character loops; it only ever holds the character written in the
             ' current iteration.
             Dim Key As Char
@@ -336,39 +336,39 @@ Partial Module M_GC1204__R1
                 Key = Convert.ToChar(ParameterArray_GC1204_R1(259 + i, 0))
                 ' Strings are immutable, so Remove followed by Insert builds a new string with
                 ' position i replaced. The total length stays 11.
-                play = play.Remove(i, 1)
-                play = play.Insert(i, Key)
+                engineId = engineId.Remove(i, 1)
+                engineId = engineId.Insert(i, Key)
             Next
             ' Assigned only after the loop, so the row receives the finished string.
-            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = play
+            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = engineId
             ' Builds the row 7 digits from parameters 270 to 279. The loop bound of 9 matches the
-            ' 10-character length of lay, so Remove stays in range.
+            ' 10-character length of phoneNumber, so Remove stays in range.
             For i As Integer = 0 To 9
                 ' CChar keeps only the first character of the number's text. A stored 7 gives '7',
                 ' a stored 12 gives '1', and a negative value gives '-'.
                 Key = CChar(Convert.ToString(ParameterArray_GC1204_R1(270 + i, 0)))
-                lay = lay.Remove(i, 1)
-                lay = lay.Insert(i, Key)
+                phoneNumber = phoneNumber.Remove(i, 1)
+                phoneNumber = phoneNumber.Insert(i, Key)
             Next
-            ' The row holds its own string. The next loop builds new strings into lay rather than
+            ' The row holds its own string. The next loop builds new strings into phoneNumber rather than
             ' changing this one, so row 7 is not affected by it.
-            frmMain.DataSet_string.Tables(0).Rows(7).Item(3) = lay
-            ' Reuses lay for row 8 with parameters 280 to 289. All ten positions are overwritten,
+            frmMain.DataSet_string.Tables(0).Rows(7).Item(3) = phoneNumber
+            ' Reuses phoneNumber for row 8 with parameters 280 to 289. All ten positions are overwritten,
             ' so nothing from row 7 carries over.
             For i As Integer = 0 To 9
                 Key = CChar(Convert.ToString(ParameterArray_GC1204_R1(280 + i, 0)))
-                lay = lay.Remove(i, 1)
-                lay = lay.Insert(i, Key)
+                phoneNumber = phoneNumber.Remove(i, 1)
+                phoneNumber = phoneNumber.Insert(i, Key)
             Next
-            ' Row 8 keeps this string; the row 9 loop assigns new strings to lay.
-            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = lay
+            ' Row 8 keeps this string; the row 9 loop assigns new strings to phoneNumber.
+            frmMain.DataSet_string.Tables(0).Rows(8).Item(3) = phoneNumber
             ' The same rebuild for row 9 from parameters 290 to 299.
             For i As Integer = 0 To 9
                 Key = CChar(Convert.ToString(ParameterArray_GC1204_R1(290 + i, 0)))
-                lay = lay.Remove(i, 1)
-                lay = lay.Insert(i, Key)
+                phoneNumber = phoneNumber.Remove(i, 1)
+                phoneNumber = phoneNumber.Insert(i, Key)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = lay
+            frmMain.DataSet_string.Tables(0).Rows(9).Item(3) = phoneNumber
 
 
             ' Binding happens last, so the grid shows the table only after every row above was
