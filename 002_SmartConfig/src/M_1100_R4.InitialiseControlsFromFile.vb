@@ -339,9 +339,9 @@ Partial Module M_1100_R4
             frmEngine.chPHTempEn.CheckState = Parameter_array_1_84(262, 0) 'RevMark
             frmEngine.udPHTemp.Value = Parameter_array_1_84(263, 0) 'RevMark
             'Maintenance
-            Dim PauseSymbol = New DateTimeFormatInfo()
-            PauseSymbol.ShortDatePattern = "dd/MM/yyyy"
-            PauseSymbol.DateSeparator = "/"
+            Dim dateFormat = New DateTimeFormatInfo()
+            dateFormat.ShortDatePattern = "dd/MM/yyyy"
+            dateFormat.DateSeparator = "/"
             ' The date is assembled as day/month/year from three separate entries. It is parsed
             ' with an explicit dd/MM/yyyy pattern so that the machine's regional date order has no
             ' effect. A day or month that does not exist makes the conversion throw, and the load
@@ -349,7 +349,7 @@ Partial Module M_1100_R4
             Dim hybridDate As String = CStr(Parameter_array_1_84(266, 0)) & "/" & CStr(Parameter_array_1_84(267, 0)) & "/" & CStr(Parameter_array_1_84(268, 0))
             frmMaintenance.cbMnanceAction.SelectedIndex = Parameter_array_1_84(264, 0)
             frmMaintenance.udMnanceHrsValue.Value = Parameter_array_1_84(265, 0) / Parameter_array_1_84(265, 5)
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(hybridDate, PauseSymbol)
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(hybridDate, dateFormat)
             'Governor
             frmGovernor.cbGovActApp.SelectedIndex = Parameter_array_1_84(269, 0)
             frmGovernor.udActSpeed1.Value = Parameter_array_1_84(270, 0) / Parameter_array_1_84(270, 5)

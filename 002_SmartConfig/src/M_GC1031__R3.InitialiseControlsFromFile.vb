@@ -53,14 +53,14 @@ Partial Module M_GC1031__R3
             Dim Timef As New Globalization.DateTimeFormatInfo
             Timef.TimeSeparator = ":"
 
-            Dim dummy As Integer
+            Dim packedTime As Integer
 
             ' Times are packed as hours * 100 + minutes, so 1430 gives hour 14 and minute 30. The
             ' control gets today's date plus that offset, so an hour of 24 or more rolls into the
             ' next day.
-            dummy = Parameter_array_GC1031_R3(17, 0)
-            hour = dummy \ 100
-            min = dummy Mod 100
+            packedTime = Parameter_array_GC1031_R3(17, 0)
+            hour = packedTime \ 100
+            min = packedTime Mod 100
             frmModule.dpStart.Value = Today.AddHours(hour).AddMinutes(min)
             frmModule.chbECOcise.CheckState = Parameter_array_GC1031_R3(18, 0)
             frmModule.cb45minBO.SelectedIndex = Parameter_array_GC1031_R3(19, 0)
@@ -68,9 +68,9 @@ Partial Module M_GC1031__R3
             frmModule.ndEvDay1.Value = Parameter_array_GC1031_R3(21, 0)
 
             Timef.TimeSeparator = ":"
-            dummy = Parameter_array_GC1031_R3(22, 0)
-            hour = dummy \ 100
-            min = dummy Mod 100
+            packedTime = Parameter_array_GC1031_R3(22, 0)
+            hour = packedTime \ 100
+            min = packedTime Mod 100
             frmModule.dpEvStart1.Value = Today.AddHours(hour).AddMinutes(min)
 
 
@@ -78,9 +78,9 @@ Partial Module M_GC1031__R3
             frmModule.ndEvDay2.Value = Parameter_array_GC1031_R3(24, 0)
 
             Timef.TimeSeparator = ":"
-            dummy = Parameter_array_GC1031_R3(25, 0)
-            hour = dummy \ 100
-            min = dummy Mod 100
+            packedTime = Parameter_array_GC1031_R3(25, 0)
+            hour = packedTime \ 100
+            min = packedTime Mod 100
             frmModule.dpEvStart2.Value = Today.AddHours(hour).AddMinutes(min)
 
             ' Digital inputs

@@ -394,13 +394,13 @@ Partial Module M_GC1031__R5
             ' The due date is built from entries 284, 285 and 286 joined by "/". The dd/MM/yyyy
             ' pattern in origin makes 284 the day, 285 the month and 286 the year. A combination
             ' that is not a real date throws, and loading returns False.
-            Dim test = CStr(Parameter_array_GC1031_R5(284, 0)) + "/" + CStr(Parameter_array_GC1031_R5(285, 0)) + "/" + CStr(Parameter_array_GC1031_R5(286, 0))
+            Dim dueDateText = CStr(Parameter_array_GC1031_R5(284, 0)) + "/" + CStr(Parameter_array_GC1031_R5(285, 0)) + "/" + CStr(Parameter_array_GC1031_R5(286, 0))
 
             frmMaintenance.cbMnanceAction.SelectedIndex = Parameter_array_GC1031_R5(282, 0)  ' maintenance action
             frmMaintenance.udMnanceHrsValue.Value = Parameter_array_GC1031_R5(283, 0) / Parameter_array_GC1031_R5(283, 5)  ' service hours
             ' The maintenance action and hours must be set first, since a bad date aborts
             ' everything after it.
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(test, origin)
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dueDateText, origin)
 
             'GOVERNOR
             'Activation frequencies

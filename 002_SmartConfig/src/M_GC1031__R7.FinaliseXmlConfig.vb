@@ -14,7 +14,7 @@ Partial Module M_GC1031__R7
     ''' </summary>
     Public Function FinaliseXmlConfig_GC1031_R7() As Boolean
 
-        Dim errValue As Boolean
+        Dim succeeded As Boolean
 
         Try
 
@@ -443,13 +443,13 @@ Partial Module M_GC1031__R7
 
         Catch ex As Exception
             ' The GoTo skips the assignment of True, so any failure above is reported as False.
-            errValue = False
+            succeeded = False
             GoTo end_FinalizeXmlConfig_GC1031_R7
         End Try
 
-        errValue = True
+        succeeded = True
 end_FinalizeXmlConfig_GC1031_R7:
-        Return errValue
+        Return succeeded
 
     End Function
 
