@@ -15,7 +15,7 @@ Partial Module M_GC1211__R7
             ' Every one of these 12 characters is overwritten by the loop near the end, so none of
             ' them ever reaches the table. Only the length matters, and it has to stay exactly 12
             ' so that each Remove/Insert pair at indexes 0 to 11 finds a character to replace.
-            Dim AC_tripondigoutfail As String = "ABC123DE4567"
+            Dim engineSerialNumber As String = "ABC123DE4567"
 
             ' The row number is the display position and the first array index is the parameter
             ' position, and the two do not run in step: parameter 10 lands in row 49 and parameter
@@ -411,27 +411,26 @@ Partial Module M_GC1211__R7
             frmMain.DataSet_string.Tables(0).Rows.Item(312).Item(3) = Convert.ToDouble(ParameterArray_GC1211_R7(301, 0) / ParameterArray_GC1211_R7(301, 5))
             frmMain.DataSet_string.Tables(0).Rows.Item(313).Item(3) = Convert.ToDouble(ParameterArray_GC1211_R7(302, 0) / ParameterArray_GC1211_R7(302, 5))
             frmMain.DataSet_string.Tables(0).Rows.Item(314).Item(3) = Convert.ToDouble(ParameterArray_GC1211_R7(303, 0) / ParameterArray_GC1211_R7(303, 5))
-            Dim loc_countdigout As Int32
+            Dim charIndex As Int32
             ' Twelve passes read parameters 304 to 315, one character each. Parameters 0 to 303
             ' are all read by the single assignments above, each exactly once. The upper bound 11
             ' must match the length of the starting text.
-            For loc_countdigout = 0 To 11
+            For charIndex = 0 To 11
                 ' Convert.ToChar takes the raw value as a UTF-16 character code, so 65 becomes "A"
                 ' and 49 becomes "1". A code outside the Char range throws. Rows 6, 13, 19 and the
                 ' other name rows are written after this loop, so they would then be left
                 ' unwritten and the grid would not be bound.
-                char_temp = Convert.ToChar(ParameterArray_GC1211_R7(304 + loc_countdigout, 0))
+                char_temp = Convert.ToChar(ParameterArray_GC1211_R7(304 + charIndex, 0))
                 ' Remove followed by Insert at the same index replaces exactly one character, so
                 ' the text stays 12 characters long on every pass. Position n always ends up
                 ' holding the character from parameter 304 + n. If the starting text were shorter
                 ' than 12, Remove would throw ArgumentOutOfRangeException partway through the loop
                 ' and the function would return False.
-                AC_tripondigoutfail = AC_tripondigoutfail.Remove(loc_countdigout, 1)
-                AC_tripondigoutfail = AC_tripondigoutfail.Insert(loc_countdigout, char_temp)
+                engineSerialNumber = engineSerialNumber.Remove(charIndex, 1)
+                engineSerialNumber = engineSerialNumber.Insert(charIndex, char_temp)
             Next
-            ' Row 6 is written only after all twelve characters are in place. Calling ToString on
-            ' a String gives the same text.
-            frmMain.DataSet_string.Tables(0).Rows.Item(6).Item(3) = AC_tripondigoutfail.ToString
+            ' Row 6 is written only after all twelve characters are in place.
+            frmMain.DataSet_string.Tables(0).Rows.Item(6).Item(3) = engineSerialNumber
             ' These names come from Aux_Inputs_Strings, not from ParameterArray_GC1211_R7, which
             ' needs at least 10 entries here. They fill the rows skipped in the numeric blocks
             ' above: 13, 19, 25, 31, 37, 44, 74, 104 and 146. The last entry, index 9, goes to row
