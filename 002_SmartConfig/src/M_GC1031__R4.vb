@@ -311,7 +311,7 @@ Partial Module M_GC1031__R4
 
                 Parameter_array_GC1031_R4(215, 0) = CUShort(.chUVWar.CheckState)
 
-                'Change 1.05 ve-08 c-06 add undervoltage warning threshold corresponding to C05105800
+                'add undervoltage warning threshold
                 Parameter_array_GC1031_R4(216, 0) = CUShort(.udUVWarTh.Value * Parameter_array_GC1031_R4(214, 5))
 
 
