@@ -12,7 +12,7 @@ Partial Module M_1200_R4
     ''' </summary>
     Public Function FinaliseConfiguration_1_24() As Boolean
 
-        Dim SubversionNumber As UShort
+        Dim slotIndex As UShort
         Dim temp As Integer
 
         ' A failed conversion, an empty list selection or badly formatted text all throw inside
@@ -362,8 +362,8 @@ Partial Module M_1200_R4
 
             ' All nine labels are reset to 20 spaces on every call, so names from an earlier call
             ' cannot remain.
-            For SubversionNumber = 0 To 8
-                Aux_Inputs_Strings(SubversionNumber) = "                    "
+            For slotIndex = 0 To 8
+                Aux_Inputs_Strings(slotIndex) = "                    "
             Next
 
             ' The buffer is always 20 characters, so temp = 10 − 20 / 2 = 0. Each name therefore

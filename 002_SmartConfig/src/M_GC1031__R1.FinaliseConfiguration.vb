@@ -19,8 +19,8 @@ Partial Module M_GC1031__R1
     Public Function FinaliseConfiguration_GC1031_R1() As Boolean
         'This takes values from forms and populates arrays for upload
         Try
-            ' Time serves only as the loop counter for clearing the label slots.
-            Dim Time As UInt16
+            ' slotIndex serves only as the loop counter for clearing the label slots.
+            Dim slotIndex As UInt16
             Dim ConvertedTime As Integer = 0
             Dim ConvertedTime2 As Integer = 0
             Dim ConvertedDuration As Integer = 0
@@ -450,8 +450,8 @@ Partial Module M_GC1031__R1
             Parameter_array_GC1031_R1(329, 0) = Convert.ToUInt16(frmGovernor.udRunSteps.Value * Parameter_array_GC1031_R1(329, 5))          '//  Run Steps
             ' Each slot is reset to blanks on every call, so a shorter name never leaves
             ' characters of a previous one behind.
-            For Time = 0 To 9
-                Aux_Inputs_Strings(Time) = "                    "
+            For slotIndex = 0 To 9
+                Aux_Inputs_Strings(slotIndex) = "                    "
             Next
             ' ConvertedTime is reused here as the label start column, no longer a time.
             ConvertedTime = Math.Round(Aux_Inputs_Strings(0).ToString.Length / 2, 0) 'Padding the strings

@@ -3,7 +3,7 @@ Partial Module M_GC1031__R3
     ' Finalise the setting of the xml config message
     '******************************************************************************************************
     Public Function FinaliseXmlConfig_GC1031_R3() As Boolean
-        Dim StartHoursInt16, EvDateCal1, EvDateCal2, StartThisWouldStartCal1 As Integer
+        Dim startColumn, EvDateCal1, EvDateCal2, startTime As Integer
         Dim i As UInt16
 
         ' Any exception below makes the function return False. Causes include a failed Parse, a
@@ -11,7 +11,7 @@ Partial Module M_GC1031__R3
         ' called. Rows written before the failing line keep their new values and nothing is rolled
         ' back, so after a False result the table can hold a mix of new and earlier settings.
         Try
-            StartThisWouldStartCal1 = 0 ' initialise
+            startTime = 0 ' initialise
             EvDateCal1 = 0
             EvDateCal2 = 0
 
@@ -62,12 +62,12 @@ Partial Module M_GC1031__R3
             End If
 
             '-------------------------
-            StartThisWouldStartCal1 = frmModule.dpStart.Value.Hour * 100
+            startTime = frmModule.dpStart.Value.Hour * 100
             ' Time of day is packed as hour * 100 + minute, so 14:35 is stored as 1435 and the
             ' largest value is 2359, which always fits UInt16; seconds are dropped. The two event
             ' start times further down use the same packing.
-            StartThisWouldStartCal1 = StartThisWouldStartCal1 + (frmModule.dpStart.Value.Minute)
-            frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(StartThisWouldStartCal1)
+            startTime = startTime + (frmModule.dpStart.Value.Minute)
+            frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(startTime)
             '--------------------------
 
             frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = Convert.ToUInt16(frmModule.chbECOcise.CheckState)
@@ -437,60 +437,60 @@ Partial Module M_GC1031__R3
 
             ' Every buffer was just reset to 20 spaces, so Length / 2 is always 10 and the start
             ' offset is always NumberOfAuxiliaryStings1X minus 10, for all ten names.
-            StartHoursInt16 = Aux_Inputs_Strings(0).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
+            startColumn = Aux_Inputs_Strings(0).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
             ' Remove takes out exactly as many spaces as the name has characters, and Insert puts
             ' the name in their place, so each buffer stays 20 characters long. A name that runs
             ' past the end of the buffer (offset plus name length over 20) makes Remove throw, and
             ' the whole save returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartHoursInt16, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartHoursInt16, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(startColumn, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(startColumn, DigitalInputs.tbDIAName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(1).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartHoursInt16, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartHoursInt16, DigitalInputs.tbDIBName.Text)
+            startColumn = Aux_Inputs_Strings(1).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(startColumn, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(startColumn, DigitalInputs.tbDIBName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(2).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartHoursInt16, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartHoursInt16, DigitalInputs.tbDICName.Text)
+            startColumn = Aux_Inputs_Strings(2).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(startColumn, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(startColumn, DigitalInputs.tbDICName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(3).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartHoursInt16, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartHoursInt16, DigitalInputs.tbDIDName.Text)
+            startColumn = Aux_Inputs_Strings(3).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(startColumn, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(startColumn, DigitalInputs.tbDIDName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(4).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartHoursInt16, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartHoursInt16, DigitalInputs.tbDIEName.Text)
+            startColumn = Aux_Inputs_Strings(4).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(startColumn, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(startColumn, DigitalInputs.tbDIEName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(5).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartHoursInt16, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartHoursInt16, InputSensorCalib.tbDIFName.Text)
+            startColumn = Aux_Inputs_Strings(5).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(startColumn, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(startColumn, InputSensorCalib.tbDIFName.Text)
 
 
-            StartHoursInt16 = Aux_Inputs_Strings(6).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartHoursInt16, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartHoursInt16, InputSensorCalib.tbEngTempDIName.Text)
+            startColumn = Aux_Inputs_Strings(6).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(startColumn, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(startColumn, InputSensorCalib.tbEngTempDIName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(7).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartHoursInt16, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartHoursInt16, InputSensorCalib.tbDIHName.Text)
+            startColumn = Aux_Inputs_Strings(7).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(startColumn, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(startColumn, InputSensorCalib.tbDIHName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(8).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartHoursInt16, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartHoursInt16, InputSensorCalib.tbS4DigitalInputName.Text)
+            startColumn = Aux_Inputs_Strings(8).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(startColumn, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(startColumn, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            StartHoursInt16 = Aux_Inputs_Strings(9).ToString.Length / 2
-            StartHoursInt16 = NumberOfAuxiliaryStings1X - StartHoursInt16
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartHoursInt16, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartHoursInt16, frmModule.tbProfileId.Text)
+            startColumn = Aux_Inputs_Strings(9).ToString.Length / 2
+            startColumn = NumberOfAuxiliaryStings1X - startColumn
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(startColumn, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(startColumn, frmModule.tbProfileId.Text)
 
             ' Rows 310 to 319 receive the padded 20-character strings in the order they were
             ' built: the five DigitalInputs names, then the InputSensorCalib names for F, engine

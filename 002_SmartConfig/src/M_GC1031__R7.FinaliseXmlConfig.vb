@@ -375,59 +375,59 @@ Partial Module M_GC1031__R7
             ' Each label slot is 32 characters long, so half its length is 16, and 16 - 16 gives
             ' 0. Every name is therefore written from column 0, left-aligned. If the slot length
             ' ever changes, this start column moves with it.
-            Dim NumberOfDigits = CInt(Aux_Inputs_Strings32(0).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
+            Dim startColumn = CInt(Aux_Inputs_Strings32(0).ToString.Length / 2)
+            startColumn = 16 - startColumn
             ' The number of blanks removed equals the name length, and the Insert puts back the
             ' same number of characters, so the slot stays exactly 32 characters. For example,
             ' "FUEL" becomes "FUEL" followed by 28 blanks. A name longer than 32 characters makes
             ' Remove throw ArgumentOutOfRangeException, and the whole function then returns False.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(NumberOfDigits, (DigitalInputs.tbDIAName.Text.Length))
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(NumberOfDigits, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(startColumn, (DigitalInputs.tbDIAName.Text.Length))
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(startColumn, DigitalInputs.tbDIAName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(1).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(NumberOfDigits, (DigitalInputs.tbDIBName.Text.Length))
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(NumberOfDigits, DigitalInputs.tbDIBName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(1).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(startColumn, (DigitalInputs.tbDIBName.Text.Length))
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(startColumn, DigitalInputs.tbDIBName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(2).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(NumberOfDigits, (DigitalInputs.tbDICName.Text.Length))
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(NumberOfDigits, DigitalInputs.tbDICName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(2).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(startColumn, (DigitalInputs.tbDICName.Text.Length))
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(startColumn, DigitalInputs.tbDICName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(3).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(NumberOfDigits, (DigitalInputs.tbDIDName.Text.Length))
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(NumberOfDigits, DigitalInputs.tbDIDName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(3).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(startColumn, (DigitalInputs.tbDIDName.Text.Length))
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(startColumn, DigitalInputs.tbDIDName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(4).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(NumberOfDigits, (DigitalInputs.tbDIEName.Text.Length))
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(NumberOfDigits, DigitalInputs.tbDIEName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(4).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(startColumn, (DigitalInputs.tbDIEName.Text.Length))
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(startColumn, DigitalInputs.tbDIEName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(5).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(NumberOfDigits, (InputSensorCalib.tbDIFName.Text.Length))
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(NumberOfDigits, InputSensorCalib.tbDIFName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(5).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(startColumn, (InputSensorCalib.tbDIFName.Text.Length))
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(startColumn, InputSensorCalib.tbDIFName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(6).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(NumberOfDigits, (InputSensorCalib.tbEngTempDIName.Text.Length))
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(NumberOfDigits, InputSensorCalib.tbEngTempDIName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(6).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(startColumn, (InputSensorCalib.tbEngTempDIName.Text.Length))
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(startColumn, InputSensorCalib.tbEngTempDIName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(7).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(NumberOfDigits, (InputSensorCalib.tbDIHName.Text.Length))
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(NumberOfDigits, InputSensorCalib.tbDIHName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(7).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(startColumn, (InputSensorCalib.tbDIHName.Text.Length))
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(startColumn, InputSensorCalib.tbDIHName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(8).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(NumberOfDigits, (InputSensorCalib.tbS4DigitalInputName.Text.Length))
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(NumberOfDigits, InputSensorCalib.tbS4DigitalInputName.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(8).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(startColumn, (InputSensorCalib.tbS4DigitalInputName.Text.Length))
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(startColumn, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            NumberOfDigits = CInt(Aux_Inputs_Strings32(9).ToString.Length / 2)
-            NumberOfDigits = 16 - NumberOfDigits
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(NumberOfDigits, (frmModule.tbProfileId.Text.Length))
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(NumberOfDigits, frmModule.tbProfileId.Text)
+            startColumn = CInt(Aux_Inputs_Strings32(9).ToString.Length / 2)
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(startColumn, (frmModule.tbProfileId.Text.Length))
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(startColumn, frmModule.tbProfileId.Text)
 
             ' The ten padded labels go into rows 315 to 324, in the same order as the slots.
             FileSavingDataSet.Tables(0).Rows(315).Item(3) = Aux_Inputs_Strings32(0)

@@ -10,9 +10,9 @@ Partial Module M_GC1200_R6
         Try
 
             Dim cnt16 As UInt16
-            ' tmphr is reused as the insert offset for each name string and is recomputed
+            ' startColumn is reused as the insert offset for each name string and is recomputed
             ' before every use.
-            Dim tmphr As Integer
+            Dim startColumn As Integer
             Dim schd1time As Integer = 0
             Dim schd2dur As Integer = 0
             Dim schd1dur As Integer = 0
@@ -455,61 +455,61 @@ Partial Module M_GC1200_R6
             ' Length / 2 is a floating division whose result is stored back into an Integer.
             ' For a 32-character blank, 32 / 2 = 16 and 16 - 16 = 0, so each name is written
             ' from column 0 and the spaces after it remain as padding.
-            tmphr = Aux_Inputs_Strings32(0).ToString.Length / 2
-            tmphr = 16 - tmphr
+            startColumn = Aux_Inputs_Strings32(0).ToString.Length / 2
+            startColumn = 16 - startColumn
             ' Exactly as many characters as the name holds are removed before the name is
             ' inserted, so the string keeps its original length. A name longer than the blank
             ' makes Remove throw, and the function ends through the Catch with False.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(tmphr, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(tmphr, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(startColumn, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(startColumn, DigitalInputs.tbDIAName.Text)
 
-            tmphr = Aux_Inputs_Strings32(1).ToString.Length / 2
-            tmphr = 16 - tmphr
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(tmphr, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(tmphr, DigitalInputs.tbDIBName.Text)
+            startColumn = Aux_Inputs_Strings32(1).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(startColumn, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(startColumn, DigitalInputs.tbDIBName.Text)
 
-            tmphr = Aux_Inputs_Strings32(2).ToString.Length / 2
-            tmphr = 16 - tmphr
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(tmphr, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(tmphr, DigitalInputs.tbDICName.Text)
+            startColumn = Aux_Inputs_Strings32(2).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(startColumn, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(startColumn, DigitalInputs.tbDICName.Text)
 
-            tmphr = Aux_Inputs_Strings32(3).ToString.Length / 2
-            tmphr = 16 - tmphr
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(tmphr, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(tmphr, DigitalInputs.tbDIDName.Text)
+            startColumn = Aux_Inputs_Strings32(3).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(startColumn, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(startColumn, DigitalInputs.tbDIDName.Text)
 
-            tmphr = Aux_Inputs_Strings32(4).ToString.Length / 2
-            tmphr = 16 - tmphr
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(tmphr, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(tmphr, DigitalInputs.tbDIEName.Text)
+            startColumn = Aux_Inputs_Strings32(4).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(startColumn, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(startColumn, DigitalInputs.tbDIEName.Text)
 
-            tmphr = Aux_Inputs_Strings32(5).ToString.Length / 2
-            tmphr = 16 - tmphr
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(tmphr, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(tmphr, InputSensorCalib.tbDIFName.Text)
+            startColumn = Aux_Inputs_Strings32(5).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(startColumn, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(startColumn, InputSensorCalib.tbDIFName.Text)
 
-            tmphr = Aux_Inputs_Strings32(6).ToString.Length / 2
-            tmphr = 16 - tmphr
+            startColumn = Aux_Inputs_Strings32(6).ToString.Length / 2
+            startColumn = 16 - startColumn
 
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(tmphr, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(tmphr, InputSensorCalib.tbEngTempDIName.Text)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(startColumn, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(startColumn, InputSensorCalib.tbEngTempDIName.Text)
 
-            tmphr = Aux_Inputs_Strings32(7).ToString.Length / 2
-            tmphr = 16 - tmphr
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(tmphr, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(tmphr, InputSensorCalib.tbDIHName.Text)
+            startColumn = Aux_Inputs_Strings32(7).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(startColumn, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(startColumn, InputSensorCalib.tbDIHName.Text)
 
-            tmphr = Aux_Inputs_Strings32(8).ToString.Length / 2
-            tmphr = 16 - tmphr
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(tmphr, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(tmphr, InputSensorCalib.tbS4DigitalInputName.Text)
+            startColumn = Aux_Inputs_Strings32(8).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(startColumn, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(startColumn, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            tmphr = Aux_Inputs_Strings32(9).ToString.Length / 2
-            tmphr = 16 - tmphr
+            startColumn = Aux_Inputs_Strings32(9).ToString.Length / 2
+            startColumn = 16 - startColumn
             ' Entry 9 carries the profile identifier from the module screen, not an input
             ' name, but it is padded in the same way.
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(tmphr, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(tmphr, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(startColumn, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(startColumn, frmModule.tbProfileId.Text)
 
         Catch Ex As Exception
             FinaliseConfiguration_GC1200_R6 = False

@@ -426,49 +426,49 @@ Partial Module M_GC1200_R6
             ' The pad is written at a position of 16 minus half the padded length. A 32-character
             ' pad gives 16 - 16 = 0, so the name starts at the first character. VB "/" divides as
             ' floating point, and storing the result in an Integer rounds it.
-            Dim commHTemp As Integer = Aux_Inputs_Strings32(0).ToString.Length / 2
-            commHTemp = 16 - commHTemp
+            Dim startColumn As Integer = Aux_Inputs_Strings32(0).ToString.Length / 2
+            startColumn = 16 - startColumn
             ' Remove then Insert overwrites as many pad characters as the name has, so the total
-            ' length stays the pad length. A name longer than the pad from commHTemp onward makes
+            ' length stays the pad length. A name longer than the pad from startColumn onward makes
             ' Remove throw, and the function then returns False. An empty name leaves the pad
             ' unchanged.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(commHTemp, My.Forms.DigitalInputs.tbDIAName.Text.Length).Insert(commHTemp, My.Forms.DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(startColumn, My.Forms.DigitalInputs.tbDIAName.Text.Length).Insert(startColumn, My.Forms.DigitalInputs.tbDIAName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(1).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(commHTemp, My.Forms.DigitalInputs.tbDIBName.Text.Length).Insert(commHTemp, My.Forms.DigitalInputs.tbDIBName.Text)
+            startColumn = Aux_Inputs_Strings32(1).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(startColumn, My.Forms.DigitalInputs.tbDIBName.Text.Length).Insert(startColumn, My.Forms.DigitalInputs.tbDIBName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(2).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(commHTemp, My.Forms.DigitalInputs.tbDICName.Text.Length).Insert(commHTemp, My.Forms.DigitalInputs.tbDICName.Text)
+            startColumn = Aux_Inputs_Strings32(2).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(startColumn, My.Forms.DigitalInputs.tbDICName.Text.Length).Insert(startColumn, My.Forms.DigitalInputs.tbDICName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(3).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(commHTemp, My.Forms.DigitalInputs.tbDIDName.Text.Length).Insert(commHTemp, My.Forms.DigitalInputs.tbDIDName.Text)
+            startColumn = Aux_Inputs_Strings32(3).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(startColumn, My.Forms.DigitalInputs.tbDIDName.Text.Length).Insert(startColumn, My.Forms.DigitalInputs.tbDIDName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(4).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(commHTemp, My.Forms.DigitalInputs.tbDIEName.Text.Length).Insert(commHTemp, My.Forms.DigitalInputs.tbDIEName.Text)
+            startColumn = Aux_Inputs_Strings32(4).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(startColumn, My.Forms.DigitalInputs.tbDIEName.Text.Length).Insert(startColumn, My.Forms.DigitalInputs.tbDIEName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(5).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(commHTemp, My.Forms.InputSensorCalib.tbDIFName.Text.Length).Insert(commHTemp, My.Forms.InputSensorCalib.tbDIFName.Text)
+            startColumn = Aux_Inputs_Strings32(5).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(startColumn, My.Forms.InputSensorCalib.tbDIFName.Text.Length).Insert(startColumn, My.Forms.InputSensorCalib.tbDIFName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(6).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(commHTemp, My.Forms.InputSensorCalib.tbEngTempDIName.Text.Length).Insert(commHTemp, My.Forms.InputSensorCalib.tbEngTempDIName.Text)
+            startColumn = Aux_Inputs_Strings32(6).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(startColumn, My.Forms.InputSensorCalib.tbEngTempDIName.Text.Length).Insert(startColumn, My.Forms.InputSensorCalib.tbEngTempDIName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(7).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(commHTemp, My.Forms.InputSensorCalib.tbDIHName.Text.Length).Insert(commHTemp, My.Forms.InputSensorCalib.tbDIHName.Text)
+            startColumn = Aux_Inputs_Strings32(7).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(startColumn, My.Forms.InputSensorCalib.tbDIHName.Text.Length).Insert(startColumn, My.Forms.InputSensorCalib.tbDIHName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(8).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(commHTemp, My.Forms.InputSensorCalib.tbS4DigitalInputName.Text.Length).Insert(commHTemp, My.Forms.InputSensorCalib.tbS4DigitalInputName.Text)
+            startColumn = Aux_Inputs_Strings32(8).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(startColumn, My.Forms.InputSensorCalib.tbS4DigitalInputName.Text.Length).Insert(startColumn, My.Forms.InputSensorCalib.tbS4DigitalInputName.Text)
 
-            commHTemp = Aux_Inputs_Strings32(9).ToString.Length / 2
-            commHTemp = 16 - commHTemp
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(commHTemp, My.Forms.frmModule.tbProfileId.Text.Length).Insert(commHTemp, My.Forms.frmModule.tbProfileId.Text)
+            startColumn = Aux_Inputs_Strings32(9).ToString.Length / 2
+            startColumn = 16 - startColumn
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(startColumn, My.Forms.frmModule.tbProfileId.Text.Length).Insert(startColumn, My.Forms.frmModule.tbProfileId.Text)
 
             ' Rows 332 to 341 take the ten padded name strings in the same order as indices 0 to
             ' 9. Index 9 holds the profile id, not an input name.

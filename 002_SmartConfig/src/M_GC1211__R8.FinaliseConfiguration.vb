@@ -7,7 +7,7 @@ Partial Module M_GC1211__R8
 
         Dim loopNum As UInt16
         Dim ConfigSerialNum As String
-        Dim ConfigSerialNumdecno As Integer
+        Dim startColumn As Integer
 
 
         ' Copies every screen value into column 0 of ParameterArray_GC1211_R8 and the ten input
@@ -406,59 +406,59 @@ Partial Module M_GC1211__R8
                 Aux_Inputs_Strings(loopNum) = "                    "
             Next
             'digital input A
-            ConfigSerialNumdecno = Aux_Inputs_Strings(0).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
+            startColumn = Aux_Inputs_Strings(0).ToString.Length / 2
+            startColumn = 10 - startColumn
             ' Remove needs the name to fit in the 20-character field. A name longer than 20
             ' characters throws ArgumentOutOfRangeException, and the Catch then makes the whole
             ' function return False. An empty name removes nothing and leaves the slot as 20
             ' spaces.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(ConfigSerialNumdecno, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(ConfigSerialNumdecno, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(startColumn, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(startColumn, DigitalInputs.tbDIAName.Text)
             'digital input B
-            ConfigSerialNumdecno = Aux_Inputs_Strings(1).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(ConfigSerialNumdecno, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(ConfigSerialNumdecno, DigitalInputs.tbDIBName.Text)
+            startColumn = Aux_Inputs_Strings(1).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(startColumn, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(startColumn, DigitalInputs.tbDIBName.Text)
             'digital input C
-            ConfigSerialNumdecno = Aux_Inputs_Strings(2).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(ConfigSerialNumdecno, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(ConfigSerialNumdecno, DigitalInputs.tbDICName.Text)
+            startColumn = Aux_Inputs_Strings(2).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(startColumn, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(startColumn, DigitalInputs.tbDICName.Text)
             'digital input D
-            ConfigSerialNumdecno = Aux_Inputs_Strings(3).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(ConfigSerialNumdecno, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(ConfigSerialNumdecno, DigitalInputs.tbDIDName.Text)
+            startColumn = Aux_Inputs_Strings(3).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(startColumn, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(startColumn, DigitalInputs.tbDIDName.Text)
             'digital input E
-            ConfigSerialNumdecno = Aux_Inputs_Strings(4).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(ConfigSerialNumdecno, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(ConfigSerialNumdecno, DigitalInputs.tbDIEName.Text)
+            startColumn = Aux_Inputs_Strings(4).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(startColumn, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(startColumn, DigitalInputs.tbDIEName.Text)
             'digital input F
-            ConfigSerialNumdecno = Aux_Inputs_Strings(5).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(ConfigSerialNumdecno, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(ConfigSerialNumdecno, InputSensorCalib.tbDIFName.Text)
+            startColumn = Aux_Inputs_Strings(5).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(startColumn, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(startColumn, InputSensorCalib.tbDIFName.Text)
             'Engine high temp module name
-            ConfigSerialNumdecno = Aux_Inputs_Strings(6).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(ConfigSerialNumdecno, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(ConfigSerialNumdecno, InputSensorCalib.tbEngTempDIName.Text)
+            startColumn = Aux_Inputs_Strings(6).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(startColumn, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(startColumn, InputSensorCalib.tbEngTempDIName.Text)
             'DIH name
-            ConfigSerialNumdecno = Aux_Inputs_Strings(7).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(ConfigSerialNumdecno, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(ConfigSerialNumdecno, InputSensorCalib.tbDIHName.Text)
+            startColumn = Aux_Inputs_Strings(7).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(startColumn, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(startColumn, InputSensorCalib.tbDIHName.Text)
             'digital input O
-            ConfigSerialNumdecno = Aux_Inputs_Strings(8).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(ConfigSerialNumdecno, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(ConfigSerialNumdecno, InputSensorCalib.tbDIOName.Text)
+            startColumn = Aux_Inputs_Strings(8).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(startColumn, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(startColumn, InputSensorCalib.tbDIOName.Text)
             'profile id
-            ConfigSerialNumdecno = Aux_Inputs_Strings(9).ToString.Length / 2
-            ConfigSerialNumdecno = 10 - ConfigSerialNumdecno
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(ConfigSerialNumdecno, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(ConfigSerialNumdecno, frmModule.tbProfileId.Text)
+            startColumn = Aux_Inputs_Strings(9).ToString.Length / 2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(startColumn, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(startColumn, frmModule.tbProfileId.Text)
 
         Catch ex As Exception
             ' Any exception from any step lands here. That includes a SelectedItem that is

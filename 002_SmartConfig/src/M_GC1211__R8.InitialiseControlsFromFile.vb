@@ -118,7 +118,7 @@ Partial Module M_GC1211__R8
             InputSensorCalib.cbAnalogFLSSource.SelectedIndex = ParameterArray_GC1211_R8(73, 0)
 
             ' The counter is reused as the loop variable below and is only meaningful from 0 to 9.
-            Dim ManSelection As Integer = 0
+            Dim pointIndex As Integer = 0
 
 
             ' The current sensor type is set by list position before its curve is loaded further
@@ -128,7 +128,7 @@ Partial Module M_GC1211__R8
             ' Each curve has ten points, and each point takes two consecutive rows, x then y. The
             ' four tables sit back to back, 20 rows each: LOP resistive 85-104, engine temperature
             ' 105-124, fuel level 125-144 and LOP current 145-164.
-            For ManSelection = 0 To 9
+            For pointIndex = 0 To 9
                 ' The item chosen for the oil pressure channel decides where its 10-point curve
                 ' comes from. When it reads "Fuel Level" (compared without regard to case), the
                 ' LOP boxes are filled from the fuel level rows; otherwise they come from the LOP
@@ -138,33 +138,33 @@ Partial Module M_GC1211__R8
                     "Fuel Level".ToLower) Then
                     ' Point n sits at base + 2n for x and base + 2n + 1 for y. For n = 3 in the
                     ' fuel level table that is rows 131 and 132. The x value is shown unscaled.
-                    InputSensorCalib.tbLOPx(ManSelection).Text = ParameterArray_GC1211_R8(125 + 2 * ManSelection, 0).ToString
+                    InputSensorCalib.tbLOPx(pointIndex).Text = ParameterArray_GC1211_R8(125 + 2 * pointIndex, 0).ToString
                     ' Only y is divided by its scale in column 5. A raw 250 with a scale of 10
                     ' shows as "25". ToString follows the current culture, so a fractional value
                     ' may show a comma as the decimal separator.
-                    InputSensorCalib.tbLOPy(ManSelection).Text = (ParameterArray_GC1211_R8(126 + 2 * ManSelection, 0) / ParameterArray_GC1211_R8(126 + 2 * ManSelection, 5)).ToString
+                    InputSensorCalib.tbLOPy(pointIndex).Text = (ParameterArray_GC1211_R8(126 + 2 * pointIndex, 0) / ParameterArray_GC1211_R8(126 + 2 * pointIndex, 5)).ToString
                 Else
                     ' Non-fuel case: the LOP curve comes from its own rows, 85 onward.
-                    InputSensorCalib.tbLOPx(ManSelection).Text = ParameterArray_GC1211_R8(85 + 2 * ManSelection, 0).ToString
-                    InputSensorCalib.tbLOPy(ManSelection).Text = (ParameterArray_GC1211_R8(86 + 2 * ManSelection, 0) / ParameterArray_GC1211_R8(86 + 2 * ManSelection, 5)).ToString
+                    InputSensorCalib.tbLOPx(pointIndex).Text = ParameterArray_GC1211_R8(85 + 2 * pointIndex, 0).ToString
+                    InputSensorCalib.tbLOPy(pointIndex).Text = (ParameterArray_GC1211_R8(86 + 2 * pointIndex, 0) / ParameterArray_GC1211_R8(86 + 2 * pointIndex, 5)).ToString
                 End If
 
                 'Engine Temp                
-                InputSensorCalib.tbETx(ManSelection).Text = ParameterArray_GC1211_R8(105 + 2 * ManSelection, 0).ToString
+                InputSensorCalib.tbETx(pointIndex).Text = ParameterArray_GC1211_R8(105 + 2 * pointIndex, 0).ToString
                 ' Engine temperature uses rows 105-124 in every case, whatever the oil pressure
                 ' source is.
-                InputSensorCalib.tbETy(ManSelection).Text = (ParameterArray_GC1211_R8(106 + 2 * ManSelection, 0) / ParameterArray_GC1211_R8(106 + 2 * ManSelection, 5)).ToString
+                InputSensorCalib.tbETy(pointIndex).Text = (ParameterArray_GC1211_R8(106 + 2 * pointIndex, 0) / ParameterArray_GC1211_R8(106 + 2 * pointIndex, 5)).ToString
 
                 'FLS
-                InputSensorCalib.tbFLSx(ManSelection).Text = ParameterArray_GC1211_R8(125 + 2 * ManSelection, 0).ToString
+                InputSensorCalib.tbFLSx(pointIndex).Text = ParameterArray_GC1211_R8(125 + 2 * pointIndex, 0).ToString
                 ' The fuel level table is always read from rows 125-144. When the LOP channel is
                 ' set to fuel level, the LOP and FLS boxes therefore show the same points.
-                InputSensorCalib.tbFLSy(ManSelection).Text = (ParameterArray_GC1211_R8(126 + 2 * ManSelection, 0) / ParameterArray_GC1211_R8(126 + 2 * ManSelection, 5)).ToString
+                InputSensorCalib.tbFLSy(pointIndex).Text = (ParameterArray_GC1211_R8(126 + 2 * pointIndex, 0) / ParameterArray_GC1211_R8(126 + 2 * pointIndex, 5)).ToString
 
                 ' Unlike the resistive curves, the current sensor's x values are scaled as well,
                 ' so both rows of every point here need a non-zero scale in column 5.
-                InputSensorCalib.tbLOPCurrx(ManSelection).Text = (ParameterArray_GC1211_R8(145 + 2 * ManSelection, 0) / ParameterArray_GC1211_R8(145 + 2 * ManSelection, 5)).ToString
-                InputSensorCalib.tbLOPCurry(ManSelection).Text = (ParameterArray_GC1211_R8(146 + 2 * ManSelection, 0) / ParameterArray_GC1211_R8(146 + 2 * ManSelection, 5)).ToString
+                InputSensorCalib.tbLOPCurrx(pointIndex).Text = (ParameterArray_GC1211_R8(145 + 2 * pointIndex, 0) / ParameterArray_GC1211_R8(145 + 2 * pointIndex, 5)).ToString
+                InputSensorCalib.tbLOPCurry(pointIndex).Text = (ParameterArray_GC1211_R8(146 + 2 * pointIndex, 0) / ParameterArray_GC1211_R8(146 + 2 * pointIndex, 5)).ToString
             Next
 
             'Oil Pressure - SENSOR SELECTION
