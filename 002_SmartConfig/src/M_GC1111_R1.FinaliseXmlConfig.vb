@@ -341,12 +341,12 @@ Partial Module M_GC1111_R1
             frmMain.FileSavingDataSet.Tables(0).Rows(270).Item(3) = frmMaintenance.cbFuelAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(271).Item(3) = CType(frmMaintenance.udFuelFilter.Value * ParameterArray_GC1111_R1(271, 5), UInt16)
             'engine serial number
-            Dim tempintx As String = StringPadding(frmModule.tbEngineSerNum.Text, 12)
+            Dim engineSerialNumber As String = StringPadding(frmModule.tbEngineSerNum.Text, 12)
             For K As Integer = 0 To 11
                 ' Each row stores the character's code from Asc rather than the character itself.
                 ' If the padded string has fewer than 12 characters, ElementAt throws and the save
                 ' fails.
-                frmMain.FileSavingDataSet.Tables(0).Rows(272 + K).Item(3) = Asc(tempintx.ElementAt(K))
+                frmMain.FileSavingDataSet.Tables(0).Rows(272 + K).Item(3) = Asc(engineSerialNumber.ElementAt(K))
             Next
 
             For i As UInt16 = 0 To 9

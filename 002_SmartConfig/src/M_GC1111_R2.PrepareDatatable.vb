@@ -7,12 +7,12 @@ Partial Module M_GC1111_R2
     Function PrepareDataTable_GC1111R2() As Boolean
 
         ' Receives the cylinder name, one character at a time, from parameters 275 to 286.
-        Dim UL_Number_Of_Cyl As String
+        Dim engineId As String
         Dim ThisChar As Char
         ' Only the length of this start value matters, and it must be at least 12. The loop below
         ' overwrites all 12 positions, so none of these characters survive. A shorter start string
         ' makes Remove throw at the first missing position.
-        UL_Number_Of_Cyl = "ABC123DE4567"
+        engineId = "ABC123DE4567"
 
         ' Any exception inside this block ends the function with False. Cells already written keep
         ' their new values, and the grid is not rebound.
@@ -374,12 +374,12 @@ Partial Module M_GC1111_R2
                 ThisChar = Convert.ToChar(ParameterArray_GC1111_R2(275 + CharNr, 0))
                 ' Remove followed by Insert at the same index replaces one character and keeps the
                 ' length at 12. The next pass can then use CharNr as a valid position again.
-                UL_Number_Of_Cyl = UL_Number_Of_Cyl.Remove(CharNr, 1)
-                UL_Number_Of_Cyl = UL_Number_Of_Cyl.Insert(CharNr, ThisChar)
+                engineId = engineId.Remove(CharNr, 1)
+                engineId = engineId.Insert(CharNr, ThisChar)
             Next
 
             ' The name goes into row 6, which the parameter rows above leave empty.
-            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = UL_Number_Of_Cyl                     ' Cylinder Name
+            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = engineId                     ' Engine ID
 
             ' The input names fill the rows skipped by the parameter blocks above.
             ' Aux_Inputs_Strings needs at least 10 entries, or indexing throws and the function

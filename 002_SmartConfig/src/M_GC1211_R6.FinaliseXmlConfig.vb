@@ -495,41 +495,41 @@ Partial Module M_GC1211_R6
             frmMain.FileSavingDataSet.Tables(0).Rows(294).Item(3) = CType(frmGovernor.udEngUnloadFact.Value * CDec(ParameterArray_GC1211_R6(294, 5)), UInt16)
 
             'This will take the Engine Serial number and will make it a string fixed size of 12 characters
-            Dim TrackWidth As String
+            Dim engineSerialNumber As String
             ' The engine serial number takes a fixed 12 rows, 301 to 312. ElementAt needs the
             ' padded string to hold at least 12 characters, otherwise it throws and the save
             ' returns False.
-            TrackWidth = StringPadding(frmModule.tbEngineSerNum.Text, 12)
+            engineSerialNumber = StringPadding(frmModule.tbEngineSerNum.Text, 12)
             For z As Byte = 0 To 12 - 1
                 ' Asc stores the numeric character code here, while the phone numbers below store
                 ' the Char itself. A reader of the file has to treat these two row ranges
                 ' differently.
-                frmMain.FileSavingDataSet.Tables(0).Rows(301 + z).Item(3) = Asc(TrackWidth.ElementAt(z))
+                frmMain.FileSavingDataSet.Tables(0).Rows(301 + z).Item(3) = Asc(engineSerialNumber.ElementAt(z))
             Next
 
             'This will take the Servers phone number and will make it a string fixed size of 10 characters
-            Dim TrackWidth_ServerPh As String
+            Dim serverPhone As String
             ' The three phone blocks start at 313, 323 and 333, which assumes
             ' NumberOfAuxiliaryStings is 10. Any other value makes the blocks overlap or leave
             ' gaps, and the owner block would no longer end at row 342.
-            TrackWidth_ServerPh = StringPadding(frmModule.mtServerPh.Text, NumberOfAuxiliaryStings)
+            serverPhone = StringPadding(frmModule.mtServerPh.Text, NumberOfAuxiliaryStings)
             For z As Byte = 0 To NumberOfAuxiliaryStings - 1
                 ' The Char itself is stored, not its code as with the serial number.
-                frmMain.FileSavingDataSet.Tables(0).Rows(313 + z).Item(3) = TrackWidth_ServerPh.ElementAt(z)
+                frmMain.FileSavingDataSet.Tables(0).Rows(313 + z).Item(3) = serverPhone.ElementAt(z)
             Next
 
             'This will take the Dealer Phone Number and will make it a string fixed size of 10 characters
-            Dim TrackWidth_DealerPh As String
-            TrackWidth_DealerPh = StringPadding(frmModule.mtDealerPh.Text, NumberOfAuxiliaryStings)
+            Dim dealerPhone As String
+            dealerPhone = StringPadding(frmModule.mtDealerPh.Text, NumberOfAuxiliaryStings)
             For z As Byte = 0 To NumberOfAuxiliaryStings - 1
-                frmMain.FileSavingDataSet.Tables(0).Rows(323 + z).Item(3) = TrackWidth_DealerPh.ElementAt(z)
+                frmMain.FileSavingDataSet.Tables(0).Rows(323 + z).Item(3) = dealerPhone.ElementAt(z)
             Next
 
             'This will take the Owner Phone Number and will make it a string fixed size of 10 characters
-            Dim TrackWidth_OwnerPh As String
-            TrackWidth_OwnerPh = StringPadding(frmModule.mtOwnerPh.Text, NumberOfAuxiliaryStings)
+            Dim ownerPhone As String
+            ownerPhone = StringPadding(frmModule.mtOwnerPh.Text, NumberOfAuxiliaryStings)
             For z As Byte = 0 To NumberOfAuxiliaryStings - 1
-                frmMain.FileSavingDataSet.Tables(0).Rows(333 + z).Item(3) = TrackWidth_OwnerPh.ElementAt(z)
+                frmMain.FileSavingDataSet.Tables(0).Rows(333 + z).Item(3) = ownerPhone.ElementAt(z)
             Next
 
             'Input terminal names

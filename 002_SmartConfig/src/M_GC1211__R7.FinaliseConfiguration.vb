@@ -408,12 +408,12 @@ Partial Module M_GC1211__R7
             Dim ifinal As UInt16 = 0
             ' The padded serial number must have at least 12 characters, because ElementAt throws
             ' on a shorter string and the function returns False.
-            Dim szOption4 As String = StringPadding(frmModule.tbEngineSerNum.Text, 12)
+            Dim engineSerialNumber As String = StringPadding(frmModule.tbEngineSerNum.Text, 12)
 
             For i As Integer = 0 To 11
                 ' Each character is stored as its UTF-16 code in rows 304 to 315. Convert.ToInt16
                 ' throws for characters above 32767.
-                ParameterArray_GC1211_R7((304 + i), 0) = Convert.ToInt16(szOption4.ElementAt(i))
+                ParameterArray_GC1211_R7((304 + i), 0) = Convert.ToInt16(engineSerialNumber.ElementAt(i))
             Next
 
             For ifinal = 0 To 9 Step 1 ' 10 de aux inputs names

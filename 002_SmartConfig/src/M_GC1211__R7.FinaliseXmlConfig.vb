@@ -398,11 +398,10 @@ Partial Module M_GC1211__R7
             Next
             'for lack of continuity maintaining the formal cod could jump a number now available, will be keeping the count on the format code of the next line
             '=============================================================================================================================================================================================
-            'SERVER PHRASE
-            ' saving server phrase
-            Dim ServerPhrase As String
-            ServerPhrase = MyFunctions.StringPadding(frmModule.mtServerPh.Text, 10)
-            '' GC501 CPR.Added ServerPhrase
+            'SERVER PHONE
+            ' saving server phone
+            Dim serverPhone As String
+            serverPhone = MyFunctions.StringPadding(frmModule.mtServerPh.Text, 10)
             ' =============================================================================================================================================================================================
             For cnt As UInt16 = 0 To 9
                 ' Aux_Inputs_Strings is declared outside this method, so all ten slots are reset

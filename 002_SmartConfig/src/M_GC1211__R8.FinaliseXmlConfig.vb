@@ -421,7 +421,7 @@ Partial Module M_GC1211__R8
                 ' ElementAt would throw and the function would return False.
                 frmMain.FileSavingDataSet.Tables(0).Rows(331 + i)(3) = Asc(EngineSerNum.ElementAt(i))
             Next
-            Dim ProfileString As String = StringPadding(frmModule.mtServerPh.Text, 10)
+            Dim serverPhone As String = StringPadding(frmModule.mtServerPh.Text, 10)
 
             For i As UInt16 = 0 To 9
 

@@ -7,7 +7,7 @@ Partial Module M_GC1213_R1
     ''' </summary>
     Public Function FinaliseConfiguration_GC1213R1() As Boolean
         Dim Index As Integer
-        Dim Message As String
+        Dim engineSerialNumber As String
         Dim TempString As String
         Dim StartPosition As Integer
 
@@ -270,11 +270,11 @@ Partial Module M_GC1213_R1
             ParameterArrayGC1213_R1(266, 0) = Convert.ToUInt16(frmGovernor.udEngUnloadFact.Value * ParameterArrayGC1213_R1(266, 5))
 
             'Engine Serial Number
-            Message = StringPadding(frmModule.tbEngineSerNum.Text, 12)
+            engineSerialNumber = StringPadding(frmModule.tbEngineSerNum.Text, 12)
             For Index = 0 To 11
                 ' Reads exactly 12 characters and stores each one's UTF-16 code. The padded text
                 ' must be at least 12 characters long, or ElementAt throws.
-                ParameterArrayGC1213_R1(273 + Index, 0) = Convert.ToInt16(Message.ElementAt(Index))
+                ParameterArrayGC1213_R1(273 + Index, 0) = Convert.ToInt16(engineSerialNumber.ElementAt(Index))
             Next
             ' Server Phone Number TEXTBOXES CHARACTERS
             For Index = 0 To 9

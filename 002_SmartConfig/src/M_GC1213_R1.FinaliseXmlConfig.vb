@@ -292,36 +292,36 @@ Partial Module M_GC1213_R1
 
             '############################# MODULE ###############################
 
-            Dim PageTextStringD As String '0000
+            Dim engineSerialNumber As String '0000
             ' Unlike the phone numbers below, the serial number is stored as character codes from
             ' Asc, one per row in rows 273 to 284. ElementAt needs at least 12 characters in the
             ' padded string, or the save fails.
-            PageTextStringD = StringPadding(frmModule.tbEngineSerNum.Text, 12)
+            engineSerialNumber = StringPadding(frmModule.tbEngineSerNum.Text, 12)
             For i = 0 To 11
-                frmMain.FileSavingDataSet.Tables(0).Rows(273 + i).Item(3) = Asc(PageTextStringD.ElementAt(i))
+                frmMain.FileSavingDataSet.Tables(0).Rows(273 + i).Item(3) = Asc(engineSerialNumber.ElementAt(i))
             Next i
 
-            Dim PageTextStringE As String '0010
-            PageTextStringE = StringPadding(frmModule.mtServerPh.Text, NumberOfAuxiliaryStings)
+            Dim serverPhone As String '0010
+            serverPhone = StringPadding(frmModule.mtServerPh.Text, NumberOfAuxiliaryStings)
             For i = 0 To 9
                 ' This stores the Char itself, not its Asc code as the serial number does. Only
                 ' the first 10 characters go into rows 285 to 294, whatever
                 ' NumberOfAuxiliaryStings is.
-                frmMain.FileSavingDataSet.Tables(0).Rows(285 + i).Item(3) = PageTextStringE.ElementAt(i)
+                frmMain.FileSavingDataSet.Tables(0).Rows(285 + i).Item(3) = serverPhone.ElementAt(i)
             Next
 
-            Dim PageTextStringF As String '0020
-            PageTextStringF = StringPadding(frmModule.mtDealerPh.Text, NumberOfAuxiliaryStings)
+            Dim dealerPhone As String '0020
+            dealerPhone = StringPadding(frmModule.mtDealerPh.Text, NumberOfAuxiliaryStings)
             For i = 0 To 9
                 ' Dealer phone characters go into rows 295 to 304.
-                frmMain.FileSavingDataSet.Tables(0).Rows(295 + i).Item(3) = PageTextStringF.ElementAt(i)
+                frmMain.FileSavingDataSet.Tables(0).Rows(295 + i).Item(3) = dealerPhone.ElementAt(i)
             Next
 
-            Dim PageTextStringG As String '0030
-            PageTextStringG = StringPadding(frmModule.mtOwnerPh.Text, NumberOfAuxiliaryStings)
+            Dim ownerPhone As String '0030
+            ownerPhone = StringPadding(frmModule.mtOwnerPh.Text, NumberOfAuxiliaryStings)
             For i = 0 To 9
                 ' Owner phone characters go into rows 305 to 314.
-                frmMain.FileSavingDataSet.Tables(0).Rows(305 + i).Item(3) = PageTextStringG.ElementAt(i)
+                frmMain.FileSavingDataSet.Tables(0).Rows(305 + i).Item(3) = ownerPhone.ElementAt(i)
             Next
 
             '###################### Digital Inputs ############
