@@ -16,7 +16,7 @@ Partial Module M_EG1299__R2
 
             ' Placeholder of exactly 12 characters, so the Remove and Insert at indexes 0 to 11
             ' below always stay in range.
-            Dim Inputs_String As String = "ABC123DE4567"
+            Dim engineId As String = "ABC123DE4567"
             frmMain.DataSet_string.Tables(0).TableName = frmMain.ProductProperties.FileName
             ' Table rows are shifted by one from parameter rows here (row 1 takes parameter 0).
             ' Rows 12, 18, 24, 30, 36 and 0 are skipped in this pass and filled with auxiliary
@@ -39,21 +39,21 @@ Partial Module M_EG1299__R2
                 Temp_Char = Convert.ToChar(Parameter_array_EG1299_R2((124 + i), 0))
                 ' Remove followed by Insert at the same index swaps one character and keeps the
                 ' length at 12.
-                Inputs_String = Inputs_String.Remove(i, 1)
-                Inputs_String = Inputs_String.Insert(i, Temp_Char)
+                engineId = engineId.Remove(i, 1)
+                engineId = engineId.Insert(i, Temp_Char)
             Next
-            'Inputs_String, I have decoded the string
+            'engineId, I have decoded the string
             'Store the string into matrix now
-            If (Inputs_String.Contains("#")) Then
+            If (engineId.Contains("#")) Then
 
-                Inputs_String = Inputs_String.Replace("#", " ")
+                engineId = engineId.Replace("#", " ")
 
             Else
 
-                frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = Inputs_String
+                frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = engineId
 
             End If
-            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = Inputs_String
+            frmMain.DataSet_string.Tables(0).Rows(10).Item(3) = engineId
             ' From here rows 11 to 35 repeat a block of six: an auxiliary text row (12, 18, 24,
             ' 30) followed by rows decoded with 166, 153, 55, a scaled ratio and 5. Parameters 9
             ' to 33 feed these blocks, five per block.

@@ -19,7 +19,7 @@ Partial Module M_GC1100_R1
             Dim aux_char As Char
             ' Must be exactly 13 characters long, because the loops below remove and insert at
             ' positions 0 to 12. A shorter string would make Remove throw.
-            Dim aux_string As String = "0000000000000"
+            Dim phoneNumber As String = "0000000000000"
 
             ' The table name is set before any row is filled.
             frmMain.DataSet_string.Tables(0).TableName = "GC 1100"
@@ -48,29 +48,29 @@ Partial Module M_GC1100_R1
                 aux_char = Convert.ToString(Parameter_array_1_8((285 + 1) + i_local, 0))
                 ' Remove followed by Insert replaces one character at i_local, so the string stays
                 ' 13 characters long.
-                aux_string = aux_string.Remove(i_local, 1)
-                aux_string = aux_string.Insert(i_local, aux_char)
+                phoneNumber = phoneNumber.Remove(i_local, 1)
+                phoneNumber = phoneNumber.Insert(i_local, aux_char)
             Next
-            ' The row keeps this string even though aux_string is rebuilt below. Remove and Insert
+            ' The row keeps this string even though phoneNumber is rebuilt below. Remove and Insert
             ' return new strings and never change the one already stored.
-            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = aux_string
+            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = phoneNumber
 
-            ' Reuses aux_string for row 13 from parameters 299 to 311. Every position is
+            ' Reuses phoneNumber for row 13 from parameters 299 to 311. Every position is
             ' overwritten, so nothing from row 12 carries over.
             For i_local As Integer = 0 To 12
                 aux_char = Convert.ToString(Parameter_array_1_8((298 + 1) + i_local, 0))
-                aux_string = aux_string.Remove(i_local, 1)
-                aux_string = aux_string.Insert(i_local, aux_char)
+                phoneNumber = phoneNumber.Remove(i_local, 1)
+                phoneNumber = phoneNumber.Insert(i_local, aux_char)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = aux_string
+            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = phoneNumber
 
             ' Same for row 14, from parameters 312 to 324.
             For i_local As Integer = 0 To 12
                 aux_char = Convert.ToString(Parameter_array_1_8((311 + 1) + i_local, 0))
-                aux_string = aux_string.Remove(i_local, 1)
-                aux_string = aux_string.Insert(i_local, aux_char)
+                phoneNumber = phoneNumber.Remove(i_local, 1)
+                phoneNumber = phoneNumber.Insert(i_local, aux_char)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = aux_string
+            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = phoneNumber
 
             ' From here on the row index runs ahead of the parameter index. Row 15 reads parameter
             ' 11, because rows 12 to 14 take their values from parameters 286 and up.

@@ -6,7 +6,7 @@ Partial Module M_GC1111_R2
     ''' </summary>
     Function PrepareDataTable_GC1111R2() As Boolean
 
-        ' Receives the cylinder name, one character at a time, from parameters 275 to 286.
+        ' Receives the engine ID, one character at a time, from parameters 275 to 286.
         Dim engineId As String
         Dim ThisChar As Char
         ' Only the length of this start value matters, and it must be at least 12. The loop below

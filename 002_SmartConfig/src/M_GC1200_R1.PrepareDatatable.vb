@@ -16,7 +16,7 @@ Partial Module M_GC1200_R1
             ' position from 0 to 12. The same variable is reused for all three flag strings. Each
             ' loop overwrites all 13 positions, so nothing from the previous string is left
             ' behind.
-            Dim empty_string As String = "0000000000000"
+            Dim phoneNumber As String = "0000000000000"
 
             ' a is a Char, so each bit parameter's text is cut to its first character before it
             ' goes into a flag string. A value of 0 or 1 gives "0" or "1".
@@ -55,36 +55,36 @@ Partial Module M_GC1200_R1
                 ' characters long and position count holds the bit for parameter count + 286. An
                 ' Insert without the Remove would push the remaining characters right and make the
                 ' string longer.
-                empty_string = empty_string.Remove(count, 1)
-                empty_string = empty_string.Insert(count, a)
+                phoneNumber = phoneNumber.Remove(count, 1)
+                phoneNumber = phoneNumber.Insert(count, a)
             Next
-            ' .NET strings are immutable, so this row keeps its text even though empty_string is
+            ' .NET strings are immutable, so this row keeps its text even though phoneNumber is
             ' rebuilt by the next loop.
-            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = empty_string
+            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = phoneNumber
             '  row 13 - MODBUS - table 1 bits
             For count As Integer = 0 To 12
                 ' Parameters 299 to 311 follow straight on from the first block, one character
                 ' each.
                 a = Convert.ToString(Parameter_array_1_2(count + 299, 0))
-                empty_string = empty_string.Remove(count, 1)
-                empty_string = empty_string.Insert(count, a)
+                phoneNumber = phoneNumber.Remove(count, 1)
+                phoneNumber = phoneNumber.Insert(count, a)
             Next
 
             ' The second flag string is stored before the third loop starts rewriting the same
             ' variable. Immutability keeps this row's value unchanged.
-            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = empty_string
+            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = phoneNumber
 
             ' row 14 - Proprietary Protocol Profiles
             For count As Integer = 0 To 12
                 ' Parameters 312 to 324, in the same left-to-right order as the two blocks above.
                 a = Convert.ToString(Parameter_array_1_2(count + 312, 0))
-                empty_string = empty_string.Remove(count, 1)
-                empty_string = empty_string.Insert(count, a)
+                phoneNumber = phoneNumber.Remove(count, 1)
+                phoneNumber = phoneNumber.Insert(count, a)
             Next
 
             ' Third and last flag string. The three loops together cover parameters 286 to 324
             ' with no gap.
-            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = empty_string
+            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = phoneNumber
             ' row 15 - DDE Group A write / read enable
             frmMain.DataSet_string.Tables(0).Rows(15).Item(3) = GetStringFromInteger(Parameter_array_1_2(11, 0), 151)
             ' row 16 - Reliability Reset period

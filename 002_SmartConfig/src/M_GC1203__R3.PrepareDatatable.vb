@@ -13,11 +13,11 @@ Partial Module M_GC1203__R3
             ' Every one of these 11 characters is overwritten below, so this text never
             ' reaches the table and only fixes the length. Remove at position 10 needs at
             ' least 11 characters, so a shorter starting value makes the serial loop throw.
-            Dim StoreString As String = "ABC123DE456"
-            ' These ten characters only set the length shared by the three version loops.
+            Dim engineId As String = "ABC123DE456"
+            ' These ten characters only set the length shared by the three phone number loops.
             ' Remove at position 9 needs at least ten characters, and all ten are replaced
             ' each time.
-            Dim VersionString As String = "0000000000"
+            Dim phoneNumber As String = "0000000000"
             'prepare table
             frmMain.DataSet_string.Tables(0).TableName = frmMain.ProductProperties.FileName
 
@@ -39,7 +39,7 @@ Partial Module M_GC1203__R3
             frmMain.DataSet_string.Tables(0).Rows(2)(3) = GetStringFromInteger(ParameterArray_GC1203_R3(2, 0), 182)
 
             ' From here on, row n shows parameter n − 4, so row 10 shows parameter 6. Rows 6
-            ' to 9 are taken by the serial and version codes, which are filled at the end.
+            ' to 9 are taken by the engine ID and phone numbers, which are filled at the end.
             frmMain.DataSet_string.Tables(0).Rows(10)(3) = (ParameterArray_GC1203_R3(6, 0) / ParameterArray_GC1203_R3(6, 5))
             frmMain.DataSet_string.Tables(0).Rows(11)(3) = GetStringFromInteger(ParameterArray_GC1203_R3(7, 0), 184)
             frmMain.DataSet_string.Tables(0).Rows(12)(3) = GetStringFromInteger(ParameterArray_GC1203_R3(8, 0), 198)
@@ -350,42 +350,42 @@ Partial Module M_GC1203__R3
                 ' digit: 65 gives 'A' and 49 gives '1'. A value outside the character range
                 ' makes it throw, and the function then returns False.
                 Change = Convert.ToChar(ParameterArray_GC1203_R3(259 + a, 0))
-                StoreString = StoreString.Remove(a, 1)
-                StoreString = StoreString.Insert(a, Change)
+                engineId = engineId.Remove(a, 1)
+                engineId = engineId.Insert(a, Change)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(6)(3) = StoreString
+            frmMain.DataSet_string.Tables(0).Rows(6)(3) = engineId
             For a = 0 To 9
                 ' Change is a Char, so the text of the value is cut to its first character. 7
-                ' gives '7', but 12 gives '1' and -3 gives '-'. A version value shows as
+                ' gives '7', but 12 gives '1' and -3 gives '-'. A phone number digit shows as
                 ' itself only when it lies in 0 to 9. This differs from the serial loop above,
                 ' which reads a character code.
                 Change = Convert.ToString(ParameterArray_GC1203_R3(270 + a, 0))
-                VersionString = VersionString.Remove(a, 1)
-                VersionString = VersionString.Insert(a, Change)
+                phoneNumber = phoneNumber.Remove(a, 1)
+                phoneNumber = phoneNumber.Insert(a, Change)
             Next
             ' Strings are immutable, so row 7 keeps this text even though the next loop
-            ' reassigns VersionString. Rows 7, 8 and 9 each hold their own copy of the code.
-            frmMain.DataSet_string.Tables(0).Rows(7)(3) = VersionString
+            ' reassigns phoneNumber. Rows 7, 8 and 9 each hold their own copy of the code.
+            frmMain.DataSet_string.Tables(0).Rows(7)(3) = phoneNumber
 
-            ' VersionString is reused without a reset. Nothing carries over from the previous
+            ' phoneNumber is reused without a reset. Nothing carries over from the previous
             ' code, because all ten positions are overwritten. Parameters 280 to 289 fill row
             ' 8.
             For a = 0 To 9
                 Change = Convert.ToString(ParameterArray_GC1203_R3(280 + a, 0))
-                VersionString = VersionString.Remove(a, 1)
-                VersionString = VersionString.Insert(a, Change)
+                phoneNumber = phoneNumber.Remove(a, 1)
+                phoneNumber = phoneNumber.Insert(a, Change)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(8)(3) = VersionString
+            frmMain.DataSet_string.Tables(0).Rows(8)(3) = phoneNumber
 
 
             ' Parameters 290 to 299 fill row 9. These are the highest indexes read, so the
             ' parameter array needs at least 300 rows.
             For a = 0 To 9
                 Change = Convert.ToString(ParameterArray_GC1203_R3(290 + a, 0))
-                VersionString = VersionString.Remove(a, 1)
-                VersionString = VersionString.Insert(a, Change)
+                phoneNumber = phoneNumber.Remove(a, 1)
+                phoneNumber = phoneNumber.Insert(a, Change)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(9)(3) = VersionString
+            frmMain.DataSet_string.Tables(0).Rows(9)(3) = phoneNumber
             ' Binding comes last, after every cell is set, and is reached only if nothing
             ' above threw. On failure the grid keeps its previous source.
             frmFinalise.DataGridView1.DataSource = frmMain.DataSet_string.Tables(0)

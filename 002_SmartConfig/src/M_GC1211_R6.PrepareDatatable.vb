@@ -11,12 +11,12 @@ Partial Module M_GC1211_R6
             'Floats need to be divided by the multiplicator factor
 
             'Create strings of variable character length
-            Dim StringNameString As String = "ABC123DE4567"
-            ' Only the length of this buffer matters. Each date loop below overwrites all ten
+            Dim engineId As String = "ABC123DE4567"
+            ' Only the length of this buffer matters. Each phone number loop below overwrites all ten
             ' positions, so the string must hold at least ten characters or Remove throws and the
             ' method returns False.
-            Dim DateString As String = "0000000000"
-            ' Shared by the name loop and the three date loops. Each loop assigns it before use,
+            Dim phoneNumber As String = "0000000000"
+            ' Shared by the name loop and the three phone number loops. Each loop assigns it before use,
             ' so no character carries over from one loop to the next.
             Dim myaux_char As Char
 
@@ -442,54 +442,54 @@ Partial Module M_GC1211_R6
             For i = 0 To 11
                 ' Convert.ToChar treats the value as a character code, so 65 becomes 'A'. A value
                 ' that cannot become a Char throws. The method then returns False, and the name,
-                ' date and label rows and the grid binding are all skipped.
+                ' phone number and label rows and the grid binding are all skipped.
                 myaux_char = Convert.ToChar(ParameterArray_GC1211_R6(301 + i, 0))
                 ' Remove followed by Insert at the same index replaces exactly one character.
                 ' Strings are immutable, so each step builds a new string that is assigned back to
                 ' the variable.
-                StringNameString = StringNameString.Remove(i, 1)
-                StringNameString = StringNameString.Insert(i, myaux_char)
+                engineId = engineId.Remove(i, 1)
+                engineId = engineId.Insert(i, myaux_char)
             Next
             ' Written only after all twelve characters are in place. If the loop throws, row 6
             ' keeps its previous value.
-            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = StringNameString
+            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = engineId
 
 
-            ' Three dates follow, each built from ten consecutive parameters: 313 to 322 go into
+            ' Three phone numbers follow, each built from ten consecutive parameters: 313 to 322 go into
             ' row 12, 323 to 332 into row 13, and 333 to 342 into row 14.
             Dim h As Integer
             For h = 0 To 9
-                ' Unlike the name, each date parameter is turned into its decimal text and only
+                ' Unlike the name, each phone number parameter is turned into its decimal text and only
                 ' the first character is kept, so single digits are expected. A 7 gives '7', but
                 ' 12 gives '1' and -3 gives '-'.
                 myaux_char = CChar(Convert.ToString(ParameterArray_GC1211_R6(313 + h, 0)))
-                DateString = DateString.Remove(h, 1)
-                DateString = DateString.Insert(h, myaux_char)
+                phoneNumber = phoneNumber.Remove(h, 1)
+                phoneNumber = phoneNumber.Insert(h, myaux_char)
             Next
             ' The row keeps the string it receives here. The next loop builds new strings through
-            ' Remove and Insert, so this row keeps the first date even though DateString is
+            ' Remove and Insert, so this row keeps the first number even though phoneNumber is
             ' reused.
-            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = DateString
+            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = phoneNumber
 
-            ' All ten positions are overwritten, so nothing of the first date survives into the
+            ' All ten positions are overwritten, so nothing of the first number survives into the
             ' second.
             Dim z As Integer
             For z = 0 To 9
                 myaux_char = CChar(Convert.ToString(ParameterArray_GC1211_R6(323 + z, 0)))
-                DateString = DateString.Remove(z, 1)
-                DateString = DateString.Insert(z, myaux_char)
+                phoneNumber = phoneNumber.Remove(z, 1)
+                phoneNumber = phoneNumber.Insert(z, myaux_char)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = DateString
+            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = phoneNumber
 
-            ' The third date is built the same way and is written only after the second is already
+            ' The third number is built the same way and is written only after the second is already
             ' stored in row 13.
             Dim z1 As Integer
             For z1 = 0 To 9
                 myaux_char = CChar(Convert.ToString(ParameterArray_GC1211_R6(333 + z1, 0)))
-                DateString = DateString.Remove(z1, 1)
-                DateString = DateString.Insert(z1, myaux_char)
+                phoneNumber = phoneNumber.Remove(z1, 1)
+                phoneNumber = phoneNumber.Insert(z1, myaux_char)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = DateString
+            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = phoneNumber
 
             ' Each label row sits just before its group of values: rows 16, 22, 28, 34 and 40 for
             ' the first five groups, 47 for the sixth, and 77, 107 and 141 for the CB1, CB2 and

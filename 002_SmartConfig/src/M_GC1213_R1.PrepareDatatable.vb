@@ -11,9 +11,9 @@ Partial Module M_GC1213_R1
     Function PrepareDataTable_GC1213R1() As Boolean
         Try
             ' Only the lengths of these literals matter, because the loops below overwrite every
-            ' position. The loops run 0 to 11 for s1 and 0 to 9 for s2. A shorter literal makes
+            ' position. The loops run 0 to 11 for engineId and 0 to 9 for phoneNumber. A shorter literal makes
             ' Remove throw, and a longer one leaves its trailing characters in the result.
-            Dim d As Char, s1 As String = "ABC123DE4567", s2 As String = "0000000000"
+            Dim d As Char, engineId As String = "ABC123DE4567", phoneNumber As String = "0000000000"
             ' The table is renamed before any row is filled, so the new name stays even when a
             ' later step fails.
             frmMain.DataSet_string.Tables(0).TableName = frmMain.ProductProperties.FileName
@@ -356,42 +356,42 @@ Partial Module M_GC1213_R1
             frmMain.DataSet_string.Tables(0).Rows(284).Item(3) = Convert.ToDouble(ParameterArrayGC1213_R1(270, 0) / ParameterArrayGC1213_R1(270, 5))  '  SMSP port
             frmMain.DataSet_string.Tables(0).Rows(285).Item(3) = Convert.ToDouble(ParameterArrayGC1213_R1(271, 0) / ParameterArrayGC1213_R1(271, 5))  '  DATA TCP PORT
             frmMain.DataSet_string.Tables(0).Rows(286).Item(3) = Convert.ToDouble(ParameterArrayGC1213_R1(272, 0) / ParameterArrayGC1213_R1(272, 5))  '  DATA TCP PORT
-            ' Remove followed by Insert replaces one character in place, so s1 stays 12 characters
+            ' Remove followed by Insert replaces one character in place, so engineId stays 12 characters
             ' long through the loop.
             For i As Integer = 0 To 11
                 ' Each of indices 273 to 284 is taken as a character code, not as a digit. For
                 ' example, 48 becomes '0'. A value that is not a valid character code makes
                 ' Convert.ToChar throw, which ends the function with False.
                 d = Convert.ToChar(ParameterArrayGC1213_R1(273 + i, 0))
-                s1 = s1.Remove(i, 1)
-                s1 = s1.Insert(i, d)
+                engineId = engineId.Remove(i, 1)
+                engineId = engineId.Insert(i, d)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = s1
+            frmMain.DataSet_string.Tables(0).Rows(6).Item(3) = engineId
             For i As Integer = 0 To 9
                 ' CChar of the decimal text keeps only its first character. A value of 7 gives
                 ' '7', 12 gives '1' and -3 gives '-'. So these rows must each hold a single digit,
                 ' which differs from the character codes used for row 6.
                 d = CChar(Convert.ToString(ParameterArrayGC1213_R1(285 + i, 0)))
-                s2 = s2.Remove(i, 1)
-                s2 = s2.Insert(i, d)
+                phoneNumber = phoneNumber.Remove(i, 1)
+                phoneNumber = phoneNumber.Insert(i, d)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = s2
-            ' s2 is reused, but all 10 positions are rewritten, so nothing carries over from row
-            ' 12. Strings are immutable, so rebuilding s2 does not alter the value already stored
+            frmMain.DataSet_string.Tables(0).Rows(12).Item(3) = phoneNumber
+            ' phoneNumber is reused, but all 10 positions are rewritten, so nothing carries over from row
+            ' 12. Strings are immutable, so rebuilding phoneNumber does not alter the value already stored
             ' in row 12.
             For i As Integer = 0 To 9
                 d = CChar(Convert.ToString(ParameterArrayGC1213_R1(295 + i, 0)))
-                s2 = s2.Remove(i, 1)
-                s2 = s2.Insert(i, d)
+                phoneNumber = phoneNumber.Remove(i, 1)
+                phoneNumber = phoneNumber.Insert(i, d)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = s2
+            frmMain.DataSet_string.Tables(0).Rows(13).Item(3) = phoneNumber
 
             For i As Integer = 0 To 9
                 d = CChar(Convert.ToString(ParameterArrayGC1213_R1(305 + i, 0)))
-                s2 = s2.Remove(i, 1)
-                s2 = s2.Insert(i, d)
+                phoneNumber = phoneNumber.Remove(i, 1)
+                phoneNumber = phoneNumber.Insert(i, d)
             Next
-            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = s2
+            frmMain.DataSet_string.Tables(0).Rows(14).Item(3) = phoneNumber
 
             ' These rows are exactly the ones the numeric assignments skip. They must stay
             ' distinct from those rows, or one write would overwrite the other depending on order.
