@@ -526,78 +526,78 @@ Partial Module M_1100_R4
                 Aux_Inputs_Strings(i) = "                    "
             Next
             ' The name-centring steps below depend on the field being exactly 20 characters wide.
-            Dim InputsNameLength As String
+            Dim labelText As String
             ' The same start position is reused for each name in turn.
             Dim Indexofinput As Int32
             'DIA Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(297).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(297).Item(3).ToString()
             ' This centres the name on column 10 of the 20-character field. Math.Round rounds half
             ' to even, so a 5-letter name gives 2 and starts at column 8, and a 7-letter name
             ' gives 4 and starts at column 6. Names of up to 20 characters fit. A 21-character
             ' name gives a start of 0 and a Remove past the end, which throws. An empty name
             ' leaves the field blank.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
             ' Removing exactly as many spaces as the name has characters, then inserting the name,
             ' keeps the field at 20 characters.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Insert(Indexofinput, labelText)
             'DIB Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(298).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(298).Item(3).ToString()
             ' Same centring as DIA: a 4-letter name starts at column 8.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Insert(Indexofinput, labelText)
             'DIC Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(299).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(299).Item(3).ToString()
             ' Same centring as DIA.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Insert(Indexofinput, labelText)
             'DID Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(300).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(300).Item(3).ToString()
             ' Same centring as DIA.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Insert(Indexofinput, labelText)
             'DIE Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(301).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(301).Item(3).ToString()
             ' Same centring as DIA.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Insert(Indexofinput, labelText)
             'DIF Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3).ToString()
             ' Same centring as DIA.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Insert(Indexofinput, labelText)
             'ETDI Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(303).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(303).Item(3).ToString()
             ' Same centring as DIA.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Insert(Indexofinput, labelText)
             'DIH Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(304).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(304).Item(3).ToString()
             ' Same centring as DIA.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Insert(Indexofinput, labelText)
             'ProfileID Name
-            InputsNameLength = frmMain.FileSavingDataSet.Tables(0).Rows(305).Item(3).ToString()
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(305).Item(3).ToString()
             ' The profile ID uses the same 20-character centred field as the input names.
-            Indexofinput = Math.Round(InputsNameLength.Length / 2)
+            Indexofinput = Math.Round(labelText.Length / 2)
             Indexofinput = 10 - Indexofinput
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Remove(Indexofinput, InputsNameLength.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Insert(Indexofinput, InputsNameLength)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Remove(Indexofinput, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Insert(Indexofinput, labelText)
             'Display in screen name
             DigitalInputs.tbDIAName.Text = Aux_Inputs_Strings(0).ToString().TrimEnd
             DigitalInputs.tbDIBName.Text = Aux_Inputs_Strings(1).ToString().TrimEnd

@@ -10,7 +10,7 @@ Partial Module M_1100_R4
     Public Function FinaliseConfiguration_1_84() As Boolean
         Try
             Dim i As UInt16
-            Dim tempDO As Integer
+            Dim startColumn As Integer
             Dim SchedStartTime1 As Integer = 0
             Dim SchedStartTime2 As Integer = 0
             Dim SchedDuration1 As Integer = 0
@@ -367,55 +367,55 @@ Partial Module M_1100_R4
             Next
 
             ' Remove followed by Insert of the same text length keeps each entry at exactly 20
-            ' characters. If a name is longer than the room left after tempDO, Remove throws
+            ' characters. If a name is longer than the room left after startColumn, Remove throws
             ' ArgumentOutOfRangeException and the function returns False, so the padding length
             ' caps every name.
-            tempDO = Math.Round(Aux_Inputs_Strings(0).ToString.Length / 2)
-            tempDO = 10 - tempDO
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(tempDO, DigitalInputs.tbDIAName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(tempDO, DigitalInputs.tbDIAName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(0).ToString.Length / 2)
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(startColumn, DigitalInputs.tbDIAName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(startColumn, DigitalInputs.tbDIAName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(1).ToString.Length / 2)
-            tempDO = 10 - tempDO
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(tempDO, DigitalInputs.tbDIBName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(tempDO, DigitalInputs.tbDIBName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(1).ToString.Length / 2)
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(startColumn, DigitalInputs.tbDIBName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(startColumn, DigitalInputs.tbDIBName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(2).ToString.Length / 2)
-            tempDO = 10 - tempDO
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(tempDO, DigitalInputs.tbDICName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(tempDO, DigitalInputs.tbDICName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(2).ToString.Length / 2)
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(startColumn, DigitalInputs.tbDICName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(startColumn, DigitalInputs.tbDICName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(3).ToString.Length / 2)
-            tempDO = 10 - tempDO
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(tempDO, DigitalInputs.tbDIDName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(tempDO, DigitalInputs.tbDIDName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(3).ToString.Length / 2)
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(startColumn, DigitalInputs.tbDIDName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(startColumn, DigitalInputs.tbDIDName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(4).ToString.Length / 2)
-            tempDO = 10 - tempDO
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(tempDO, DigitalInputs.tbDIEName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(tempDO, DigitalInputs.tbDIEName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(4).ToString.Length / 2)
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(startColumn, DigitalInputs.tbDIEName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(startColumn, DigitalInputs.tbDIEName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(5).ToString.Length / 2)
-            tempDO = 10 - tempDO
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(tempDO, InputSensorCalib.tbDIFName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(tempDO, InputSensorCalib.tbDIFName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(5).ToString.Length / 2)
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(startColumn, InputSensorCalib.tbDIFName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(startColumn, InputSensorCalib.tbDIFName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(6).ToString.Length / 2)
-            tempDO = 10 - tempDO
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(tempDO, InputSensorCalib.tbEngTempDIName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(tempDO, InputSensorCalib.tbEngTempDIName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(6).ToString.Length / 2)
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(startColumn, InputSensorCalib.tbEngTempDIName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(startColumn, InputSensorCalib.tbEngTempDIName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(7).ToString.Length / 2)
-            tempDO = 10 - tempDO 'For_Versions_1_84
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(tempDO, InputSensorCalib.tbDIHName.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(tempDO, InputSensorCalib.tbDIHName.Text) 'For_Versions_1_84
+            startColumn = Math.Round(Aux_Inputs_Strings(7).ToString.Length / 2)
+            startColumn = 10 - startColumn 'For_Versions_1_84
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(startColumn, InputSensorCalib.tbDIHName.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(startColumn, InputSensorCalib.tbDIHName.Text) 'For_Versions_1_84
 
-            tempDO = Math.Round(Aux_Inputs_Strings(8).ToString.Length / 2)
-            tempDO = 10 - tempDO
+            startColumn = Math.Round(Aux_Inputs_Strings(8).ToString.Length / 2)
+            startColumn = 10 - startColumn
             ' Entry 8 holds the profile id from the module screen, not an input name, under the
             ' same 20-character limit.
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(tempDO, frmModule.tbProfileId.Text.Length) 'For_Versions_1_84
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(tempDO, frmModule.tbProfileId.Text) 'For_Versions_1_84
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(startColumn, frmModule.tbProfileId.Text.Length) 'For_Versions_1_84
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(startColumn, frmModule.tbProfileId.Text) 'For_Versions_1_84
 
             Return True
         Catch ex As Exception

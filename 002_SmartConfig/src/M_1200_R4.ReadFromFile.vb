@@ -303,70 +303,70 @@ Partial Module M_1200_R4
             ' no backup. The copy runs only after every setting has converted.
             For A = 0 To 295 : Parameter_array_1_24(A, 1) = Parameter_array_1_24(A, 0) : Next
             Dim smlen, auxinp As Integer
-            Dim Array As String
+            Dim labelText As String
             ' Complete de Aux Inputs names 
             For auxinp = 0 To 8 : Aux_Inputs_Strings(auxinp) = "                    " : Next
             ' Every field starts as the same run of spaces before a name is placed in it. A name
             ' is taken as the text of column 3, whatever the cell holds.
-            Array = frmMain.DataSet_string.Tables(0).Rows(29).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(29).Item(3).ToString
             ' Length / 2 is a floating division. Storing it in the Integer smlen rounds halves to
             ' even. A 6-character name gives 3 and a start of 7. A 5-character name gives 2.5,
             ' which becomes 2, and a start of 8. A 7-character name gives 3.5, which becomes 4,
             ' and a start of 6. Odd lengths therefore do not all lean the same way.
-            smlen = Array.Length / 2 : smlen = 10 - smlen
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
             ' Removing exactly as many spaces as the name is long, then inserting the name at the
             ' same point, keeps the field length unchanged. If the name is longer than the field,
             ' or smlen goes negative, Remove throws. The Catch then returns False after the backup
             ' has already been taken.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(smlen, Array.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(smlen, labelText.Length)
             ' For a 6-character name, this places 7 spaces before it.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(smlen, Array)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(smlen, labelText)
 
             ' This name comes from the row skipped in the second pass of the indication loop.
-            Array = frmMain.DataSet_string.Tables(0).Rows(35).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(35).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(smlen, labelText)
 
-            Array = frmMain.DataSet_string.Tables(0).Rows(41).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(41).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(smlen, labelText)
 
-            Array = frmMain.DataSet_string.Tables(0).Rows(47).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(47).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(smlen, labelText)
 
-            Array = frmMain.DataSet_string.Tables(0).Rows(53).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(53).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(smlen, labelText)
 
             ' This name comes from the row skipped in the HOURS block, not from the indication
             ' loop.
-            Array = frmMain.DataSet_string.Tables(0).Rows(128).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(128).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(smlen, labelText)
 
             ' This name comes from row 60, the row skipped in block H.1.
-            Array = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(smlen, labelText)
 
             ' This name comes from row 92, the row skipped in block H.2.
-            Array = frmMain.DataSet_string.Tables(0).Rows(92).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(92).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(smlen, labelText)
 
             ' The last field takes its name from row 0, the only row above the generator settings.
-            Array = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            smlen = Array.Length / 2 : smlen = 10 - smlen
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(smlen, Array.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(smlen, Array)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
+            smlen = labelText.Length / 2 : smlen = 10 - smlen
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(smlen, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(smlen, labelText)
 
         Catch ex As Exception
 

@@ -470,7 +470,7 @@ Partial Module M_GC1031__R3
             ' The three slots are joined as day/month/year and read with a day-first pattern, so
             ' slot 286 must hold the day and 287 the month. A day or month out of range makes the
             ' conversion throw.
-            Dim dummydate As String = CStr(Parameter_array_GC1031_R3(286, 0)) & "/" & _
+            Dim dueDateText As String = CStr(Parameter_array_GC1031_R3(286, 0)) & "/" & _
                                       CStr(Parameter_array_GC1031_R3(287, 0)) & "/" & _
                                       CStr(Parameter_array_GC1031_R3(288, 0))
 
@@ -479,7 +479,7 @@ Partial Module M_GC1031__R3
                                                     Parameter_array_GC1031_R3(285, 5)
             ' The date is assigned after the action and hours, so a bad date leaves those two
             ' controls already set when the method returns False.
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dummydate, myCulture2)
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dueDateText, myCulture2)
 
             ' governor
             frmGovernor.cbGovActApp.SelectedIndex = Parameter_array_GC1031_R3(289, 0)

@@ -42,19 +42,19 @@ Partial Module M_GC1031__R6
             End If
             ' These two variables are reused for all three start times below, so each block must
             ' assign both before use.
-            Dim secondOfDayNum As Integer = 0
+            Dim hourOfDayNum As Integer = 0
             Dim minOfDayNum As Integer = 0
             Dim myDateTimeFormat As System.Globalization.DateTimeFormatInfo = New System.Globalization.DateTimeFormatInfo
             myDateTimeFormat.TimeSeparator = ":"
             ' The time is packed as hours times 100 plus minutes. A stored 1430 splits into 14 and
             ' 30.
             Dim timer3 As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3)
-            secondOfDayNum = timer3 \ 100
+            hourOfDayNum = timer3 \ 100
             minOfDayNum = timer3 Mod 100
             ' Today's date is the base, so the date part reflects the day of loading. Hours above
             ' 23 move into the next day, and minutes from 60 to 99 carry into the next hour. For
             ' example, 0575 gives 06:15.
-            frmModule.dpStart.Value = Today.AddHours(secondOfDayNum).AddMinutes(minOfDayNum)
+            frmModule.dpStart.Value = Today.AddHours(hourOfDayNum).AddMinutes(minOfDayNum)
             frmModule.chbECOcise.CheckState = frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3)
             frmModule.cb45minBO.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3)
             frmModule.cbEvMon1.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3)
@@ -62,17 +62,17 @@ Partial Module M_GC1031__R6
             myDateTimeFormat.TimeSeparator = ":"
             ' Same packing as row 16: the hundreds give hours and the remainder gives minutes.
             Dim timer4 As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3)
-            secondOfDayNum = timer4 \ 100
+            hourOfDayNum = timer4 \ 100
             minOfDayNum = timer4 Mod 100
-            frmModule.dpEvStart1.Value = Today.AddHours(secondOfDayNum).AddMinutes(minOfDayNum)
+            frmModule.dpEvStart1.Value = Today.AddHours(hourOfDayNum).AddMinutes(minOfDayNum)
             frmModule.cbEvMon2.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3)
             frmModule.ndEvDay2.Value = frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3)
             myDateTimeFormat.TimeSeparator = ":"
             ' Same packing as row 16: the hundreds give hours and the remainder gives minutes.
             Dim timer5 As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3)
-            secondOfDayNum = timer5 \ 100
+            hourOfDayNum = timer5 \ 100
             minOfDayNum = timer5 Mod 100
-            frmModule.dpEvStart2.Value = Today.AddHours(secondOfDayNum).AddMinutes(minOfDayNum)
+            frmModule.dpEvStart2.Value = Today.AddHours(hourOfDayNum).AddMinutes(minOfDayNum)
             '-------------------
             ' Digital Input form (Page 2)
             '-------------------

@@ -62,10 +62,10 @@ Partial Module M_GC1031__R7
 			' hours and 30 minutes on today's date. AddMinutes carries minutes over 59 into the
 			' next hour, and AddHours carries 24 or more into the next day. Out-of-range values
 			' therefore shift the time rather than throw.
-			Dim nTimeInmin As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3)
+			Dim nTimeHhmm As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3)
 
-			i = nTimeInmin \ 100        'Integer division operator : The \ operator divides two numbers and returns an integer result.
-			j = nTimeInmin Mod 100
+			i = nTimeHhmm \ 100        'Integer division operator : The \ operator divides two numbers and returns an integer result.
+			j = nTimeHhmm Mod 100
 
 			frmModule.dpStart.Value = Today.AddHours(i).AddMinutes(j)
 
@@ -79,18 +79,18 @@ Partial Module M_GC1031__R7
 
 			' This uses the same hours-and-minutes packing as the start time above. i and j are
 			' reused for each time.
-			Dim nEvStart1InMin As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3)
-			i = nEvStart1InMin \ 100
-			j = nEvStart1InMin Mod 100
+			Dim nEvStart1Hhmm As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3)
+			i = nEvStart1Hhmm \ 100
+			j = nEvStart1Hhmm Mod 100
 
 			frmModule.dpEvStart1.Value = Today.AddHours(i).AddMinutes(j)
 			frmModule.cbEvMon2.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3)
 			frmModule.ndEvDay2.Value = frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3)
 			myNetDateFormat.TimeSeparator = ":"
 
-			Dim nEvStart2InMin As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3)
-			i = nEvStart2InMin \ 100
-			j = nEvStart2InMin Mod 100
+			Dim nEvStart2Hhmm As Integer = frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3)
+			i = nEvStart2Hhmm \ 100
+			j = nEvStart2Hhmm Mod 100
 
 			frmModule.dpEvStart2.Value = Today.AddHours(i).AddMinutes(j)
 

@@ -365,53 +365,53 @@ Partial Module M_GC1100_R1
                 Aux_Inputs_Strings(loopV) = "                    "
             Next
 
-            Dim loopCount As Integer
-            ' loopCount is 20/2 = 10 and then 10 - 10 = 0, so each name starts at column 0. The
+            Dim startColumn As Integer
+            ' startColumn is 20/2 = 10 and then 10 - 10 = 0, so each name starts at column 0. The
             ' name replaces the same number of leading spaces, keeping the string 20 characters
             ' wide. For example, an 8-character name is followed by 12 spaces.
-            loopCount = (Aux_Inputs_Strings(0).ToString.Length)/2
-            loopCount = 10 - loopCount
+            startColumn = (Aux_Inputs_Strings(0).ToString.Length)/2
+            startColumn = 10 - startColumn
             ' A name longer than 20 characters makes Remove throw ArgumentOutOfRangeException,
             ' which is handled by the Catch. An empty name leaves the 20 spaces unchanged.
-            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0).ToString.Remove(loopCount, DigitalInputs.tbDIAName.Text.Length))
-            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0).ToString.Insert(loopCount, DigitalInputs.tbDIAName.Text))
-            loopCount = (Aux_Inputs_Strings(1).ToString.Length)/2
-            loopCount = 10 - loopCount
-            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1).ToString.Remove(loopCount, DigitalInputs.tbDIBName.Text.Length))
-            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1).ToString.Insert(loopCount, DigitalInputs.tbDIBName.Text))
-            loopCount = (Aux_Inputs_Strings(2).ToString.Length)/2
-            loopCount = 10 - loopCount
-            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2).ToString.Remove(loopCount, DigitalInputs.tbDICName.Text.Length))
-            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2).ToString.Insert(loopCount, DigitalInputs.tbDICName.Text))
-            loopCount = (Aux_Inputs_Strings(3).ToString.Length)/2
-            loopCount = 10 - loopCount
-            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3).ToString.Remove(loopCount, DigitalInputs.tbDIDName.Text.Length))
-            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3).ToString.Insert(loopCount, DigitalInputs.tbDIDName.Text))
-            loopCount = (Aux_Inputs_Strings(4).ToString.Length)/2
-            loopCount = 10 - loopCount
-            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4).ToString.Remove(loopCount, DigitalInputs.tbDIEName.Text.Length))
-            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4).ToString.Insert(loopCount, DigitalInputs.tbDIEName.Text))
+            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0).ToString.Remove(startColumn, DigitalInputs.tbDIAName.Text.Length))
+            Aux_Inputs_Strings(0) = (Aux_Inputs_Strings(0).ToString.Insert(startColumn, DigitalInputs.tbDIAName.Text))
+            startColumn = (Aux_Inputs_Strings(1).ToString.Length)/2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1).ToString.Remove(startColumn, DigitalInputs.tbDIBName.Text.Length))
+            Aux_Inputs_Strings(1) = (Aux_Inputs_Strings(1).ToString.Insert(startColumn, DigitalInputs.tbDIBName.Text))
+            startColumn = (Aux_Inputs_Strings(2).ToString.Length)/2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2).ToString.Remove(startColumn, DigitalInputs.tbDICName.Text.Length))
+            Aux_Inputs_Strings(2) = (Aux_Inputs_Strings(2).ToString.Insert(startColumn, DigitalInputs.tbDICName.Text))
+            startColumn = (Aux_Inputs_Strings(3).ToString.Length)/2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3).ToString.Remove(startColumn, DigitalInputs.tbDIDName.Text.Length))
+            Aux_Inputs_Strings(3) = (Aux_Inputs_Strings(3).ToString.Insert(startColumn, DigitalInputs.tbDIDName.Text))
+            startColumn = (Aux_Inputs_Strings(4).ToString.Length)/2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4).ToString.Remove(startColumn, DigitalInputs.tbDIEName.Text.Length))
+            Aux_Inputs_Strings(4) = (Aux_Inputs_Strings(4).ToString.Insert(startColumn, DigitalInputs.tbDIEName.Text))
 
             ' Entries 5-7 take their names from the sensor screen, using the same 20-character
             ' layout as entries 0-4.
-            loopCount = (Aux_Inputs_Strings(5).ToString.Length)/2
-            loopCount = 10 - loopCount
-            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5).ToString.Remove(loopCount, InputSensorCalib.tbDIFName.Text.Length))
-            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5).ToString.Insert(loopCount, InputSensorCalib.tbDIFName.Text))
-            loopCount = (Aux_Inputs_Strings(6).ToString.Length)/2
-            loopCount = 10 - loopCount
-            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6).ToString.Remove(loopCount, InputSensorCalib.tbEngTempDIName.Text.Length))
-            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6).ToString.Insert(loopCount, InputSensorCalib.tbEngTempDIName.Text))
-            loopCount = (Aux_Inputs_Strings(7).ToString.Length)/2
-            loopCount = 10 - loopCount
-            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7).ToString.Remove(loopCount, InputSensorCalib.tbDIHName.Text.Length))
-            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7).ToString.Insert(loopCount, InputSensorCalib.tbDIHName.Text))
-            loopCount = (Aux_Inputs_Strings(8).ToString.Length)/2
-            loopCount = 10 - loopCount
+            startColumn = (Aux_Inputs_Strings(5).ToString.Length)/2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5).ToString.Remove(startColumn, InputSensorCalib.tbDIFName.Text.Length))
+            Aux_Inputs_Strings(5) = (Aux_Inputs_Strings(5).ToString.Insert(startColumn, InputSensorCalib.tbDIFName.Text))
+            startColumn = (Aux_Inputs_Strings(6).ToString.Length)/2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6).ToString.Remove(startColumn, InputSensorCalib.tbEngTempDIName.Text.Length))
+            Aux_Inputs_Strings(6) = (Aux_Inputs_Strings(6).ToString.Insert(startColumn, InputSensorCalib.tbEngTempDIName.Text))
+            startColumn = (Aux_Inputs_Strings(7).ToString.Length)/2
+            startColumn = 10 - startColumn
+            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7).ToString.Remove(startColumn, InputSensorCalib.tbDIHName.Text.Length))
+            Aux_Inputs_Strings(7) = (Aux_Inputs_Strings(7).ToString.Insert(startColumn, InputSensorCalib.tbDIHName.Text))
+            startColumn = (Aux_Inputs_Strings(8).ToString.Length)/2
+            startColumn = 10 - startColumn
             ' Entry 8 holds the profile ID in the same 20-character left-aligned form as the input
             ' names.
-            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8).ToString.Remove(loopCount, frmModule.tbProfileId.Text.Length))
-            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8).ToString.Insert(loopCount, frmModule.tbProfileId.Text))
+            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8).ToString.Remove(startColumn, frmModule.tbProfileId.Text.Length))
+            Aux_Inputs_Strings(8) = (Aux_Inputs_Strings(8).ToString.Insert(startColumn, frmModule.tbProfileId.Text))
 
         Catch ex As Exception
             ' Any exception from any step above shows this one message.

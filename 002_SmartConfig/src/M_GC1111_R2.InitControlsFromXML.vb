@@ -305,10 +305,10 @@ Partial Module M_GC1111_R2
             ' long. If it is shorter, Remove throws and the load returns False. It is not reset
             ' here, so any characters past the first twelve keep what the string held before.
             For i = 0 To 11 Step 1
-                Dim tempAvailable As Char
-                tempAvailable = Chr(frmMain.FileSavingDataSet.Tables(0).Rows(275 + i).Item(3))
+                Dim serialChar As Char
+                serialChar = Chr(frmMain.FileSavingDataSet.Tables(0).Rows(275 + i).Item(3))
                 tempEngineString = tempEngineString.Remove(i, 1)
-                tempEngineString = tempEngineString.Insert(i, tempAvailable)
+                tempEngineString = tempEngineString.Insert(i, serialChar)
             Next
 
             ' "#" is treated as a filler character. It becomes a space, including any inside the

@@ -8,8 +8,8 @@ Partial Module M_GC1200_R1
     Friend Function ReadFromFile_1_2() As Boolean
         Try
             Dim tempString As String = "0000000000000"
-            Dim lenght As String
-            Dim lenght_int As Integer
+            Dim labelText As String
+            Dim startColumn As Integer
             Dim s As Object
 
             ' Renames these option texts in the table itself before any lookup runs, so the
@@ -389,68 +389,68 @@ Partial Module M_GC1200_R1
                 myDefinitions.Aux_Inputs_Strings(z) = "                    "
             Next
 
-            lenght = frmMain.DataSet_string.Tables(0).Rows(28)(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(28)(3).ToString
             ' Centres the label in the 20-character field. Length / 2 is a Double rounded to
             ' Integer with banker's rounding. A 4-character label starts at 8, and a 7-character
             ' one starts at 6 (3.5 rounds to 4).
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
             ' Removing exactly as many spaces as are inserted keeps the field 20 characters long.
             ' A label over 20 characters makes Remove run past the end, which throws and shows the
             ' warning. An empty label leaves the field blank.
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(lenght_int, lenght)
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(startColumn, labelText)
 
-            lenght = frmMain.DataSet_string.Tables(0).Rows(34)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(lenght_int, lenght)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(34)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(startColumn, labelText)
 
-            lenght = frmMain.DataSet_string.Tables(0).Rows(40)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(lenght_int, lenght)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(40)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(startColumn, labelText)
 
-            lenght = frmMain.DataSet_string.Tables(0).Rows(46)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(lenght_int, lenght)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(46)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(startColumn, labelText)
 
-            lenght = frmMain.DataSet_string.Tables(0).Rows(52)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(lenght_int, lenght)
-
-
-            lenght = frmMain.DataSet_string.Tables(0).Rows(123)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(lenght_int, lenght)
-
-            lenght = frmMain.DataSet_string.Tables(0).Rows(59)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Insert(lenght_int, lenght)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(52)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(startColumn, labelText)
 
 
-            lenght = frmMain.DataSet_string.Tables(0).Rows(89)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Insert(lenght_int, lenght)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(123)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(startColumn, labelText)
+
+            labelText = frmMain.DataSet_string.Tables(0).Rows(59)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Insert(startColumn, labelText)
+
+
+            labelText = frmMain.DataSet_string.Tables(0).Rows(89)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Insert(startColumn, labelText)
 
             ' Row 0 is the label source for slot 8, so it is read as text and not as a parameter.
-            lenght = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString
-            lenght_int = lenght.Length / 2
-            lenght_int = 10 - lenght_int
-            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Remove(lenght_int, lenght.Length)
-            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Insert(lenght_int, lenght)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString
+            startColumn = labelText.Length / 2
+            startColumn = 10 - startColumn
+            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Remove(startColumn, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Insert(startColumn, labelText)
 
 
         Catch ex As Exception

@@ -371,84 +371,84 @@ Partial Module M_GC1200_R6
                 Aux_Inputs_Strings32(ll) = "                                "
             Next
 
-            Dim str_length As String
+            Dim labelText As String
             Dim remove_at As Integer
 
             ' ToString is taken on the cell before measuring, so a numeric cell is centred as its
             ' text form.
-            str_length = frmMain.DataSet_string.Tables(0).Rows(29).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(29).Item(3).ToString
             ' "/" is floating division, and storing the result in an Integer rounds half to even.
             ' A 7-character label gives 3.5, which rounds to 4, so it starts at 12 with 12 spaces
             ' before it and 13 after. A 5-character label gives 2.5, which rounds to 2, so it
             ' starts at 14 with 14 spaces before and 13 after.
-            remove_at = str_length.Length / 2
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
             ' Removing exactly as many spaces as the label is long, then inserting the label,
             ' keeps every entry at 32 characters. A label longer than 32 characters makes Remove
             ' throw, and the function then returns False. A label of 31 or 32 characters starts at
             ' 0.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(remove_at, labelText)
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(35).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(35).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(remove_at, labelText)
 
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(41).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(41).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(remove_at, labelText)
 
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(47).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(47).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(remove_at, labelText)
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(53).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(53).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(remove_at, labelText)
 
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(128).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(128).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(remove_at, labelText)
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(remove_at, labelText)
 
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(92).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(92).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(remove_at, labelText)
 
-            str_length = frmMain.DataSet_string.Tables(0).Rows(160).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(160).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(remove_at, labelText)
 
             ' Row 0 supplies the last label even though it is the first row of the table. None of
             ' the numeric reads uses it.
-            str_length = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            remove_at = str_length.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
+            remove_at = labelText.Length / 2
             remove_at = 16 - remove_at
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(remove_at, str_length.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(remove_at, str_length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(remove_at, labelText.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(remove_at, labelText)
 
 
         Catch ex As Exception

@@ -342,11 +342,11 @@ Partial Module M_GC1211_R6
             ParameterArray_GC1211_R6(294, 0) = CType(My.Forms.frmGovernor.udEngUnloadFact.Value * ParameterArray_GC1211_R6(294, 5), UInt16)
 
             'Module Configuration ------------------------------------
-            Dim ServerNumber As String = StringPadding(My.Forms.frmModule.tbEngineSerNum.Text, 12)
+            Dim engineSerialNumber As String = StringPadding(My.Forms.frmModule.tbEngineSerNum.Text, 12)
             For i As Integer = 0 To 11
                 ' Each serial-number character is stored as its UTF-16 code, not as a digit value.
                 ' For example, 'A' is stored as 65 and '7' as 55, in rows 301..312.
-                ParameterArray_GC1211_R6(301 + i, 0) = Convert.ToInt16(ServerNumber.ElementAt(i))
+                ParameterArray_GC1211_R6(301 + i, 0) = Convert.ToInt16(engineSerialNumber.ElementAt(i))
             Next
 
             For i As Integer = 0 To 9

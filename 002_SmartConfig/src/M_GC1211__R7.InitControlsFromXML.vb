@@ -927,7 +927,7 @@ Partial Module M_GC1211__R7
             ' Working values for the name loop; each is overwritten on every pass before it is
             ' used.
             Dim tempString As String = String.Empty
-            Dim tempIntegerStr As Integer = 0
+            Dim startColumn As Integer = 0
             Dim I As Integer = 0
             Do
                 ' Aux input names and the profile ID come from rows 317 to 326, with I = 0 reading
@@ -936,19 +936,19 @@ Partial Module M_GC1211__R7
                 tempString = frmMain.FileSavingDataSet.Tables(0).Rows(315 + I + 2).Item(3).ToString
                 ' Assigning a Double to an Integer rounds halves to the even neighbour, so a
                 ' length of 5 gives 2 and a length of 7 gives 4.
-                tempIntegerStr = tempString.Length / 2
+                startColumn = tempString.Length / 2
 
                 ' The name is placed around the middle of the 20-character slot, starting at 10
                 ' minus half its length. "PUMP" has length 4, starts at 8 and fills positions 8 to
                 ' 11. A 20-character name starts at 0 and fills the whole slot.
-                tempIntegerStr = 10 - tempIntegerStr
+                startColumn = 10 - startColumn
                 ' Remove takes out as many spaces as the name is long, so the slot stays exactly
                 ' 20 characters. A name of 21 or more characters makes Remove or Insert go past
                 ' the slot and throw, and the load returns False.
-                Aux_Inputs_Strings(I) = Aux_Inputs_Strings(I).ToString.Remove(tempIntegerStr, tempString.Length)
+                Aux_Inputs_Strings(I) = Aux_Inputs_Strings(I).ToString.Remove(startColumn, tempString.Length)
                 ' The leading spaces from the centring stay in the slot. Only TrimEnd is applied
                 ' when the names are shown, so "PUMP" appears as eight spaces followed by PUMP.
-                Aux_Inputs_Strings(I) = Aux_Inputs_Strings(I).ToString.Insert(tempIntegerStr, tempString)
+                Aux_Inputs_Strings(I) = Aux_Inputs_Strings(I).ToString.Insert(startColumn, tempString)
                 I = I + 1
             Loop While I <= 9
 

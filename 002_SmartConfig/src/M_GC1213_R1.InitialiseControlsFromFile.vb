@@ -325,11 +325,11 @@ Partial Module M_GC1213_R1
             ' place over tempEngineString. That string must already hold at least 12 characters,
             ' or Remove throws and the load returns False. A stored value that Convert.ToChar
             ' rejects also ends the load.
-            Dim rowVal12 As Char
+            Dim serialChar As Char
             For i As Int32 = 0 To 11
-                rowVal12 = Convert.ToChar(ParameterArrayGC1213_R1(273 + i, 0))
+                serialChar = Convert.ToChar(ParameterArrayGC1213_R1(273 + i, 0))
                 tempEngineString = tempEngineString.Remove(i, 1)
-                tempEngineString = tempEngineString.Insert(i, rowVal12)
+                tempEngineString = tempEngineString.Insert(i, serialChar)
             Next
             ' '#' fills unused positions. It becomes a space and is then trimmed from the end, so
             ' "AB12########" shows as "AB12".

@@ -382,7 +382,7 @@ Partial Module M_GC_1141_R2
             frmEngine.chPHTempEn.CheckState = Parameter_array_1_92(261, 0)
             frmEngine.udPHTemp.Value = Parameter_array_1_92(262, 0)
             ''''''''''''''''''''''''''''''''''''''''''''''''''
-            Dim mnanceHrsStr As String
+            Dim dueDateText As String
             Dim mydatetimeformatinfo As New DateTimeFormatInfo()
             mydatetimeformatinfo.ShortDatePattern = "dd/MM/yyyy"
             mydatetimeformatinfo.DateSeparator = "/"
@@ -390,12 +390,12 @@ Partial Module M_GC_1141_R2
             ' dd/MM/yyyy pattern makes the parse read the first part as the day and the second as
             ' the month. A combination that forms no valid date throws a FormatException, so the
             ' load returns False.
-            mnanceHrsStr = Parameter_array_1_92(265, 0) & "/" & Parameter_array_1_92(266, 0) & "/" & Parameter_array_1_92(267, 0)
+            dueDateText = Parameter_array_1_92(265, 0) & "/" & Parameter_array_1_92(266, 0) & "/" & Parameter_array_1_92(267, 0)
 
             '''''''''''''''''''''''''''''''''''''''''''''''''''
             frmMaintenance.cbMnanceAction.SelectedItem = GetStringFromInteger(Parameter_array_1_92(263, 0), 155)
             frmMaintenance.udMnanceHrsValue.Value = Parameter_array_1_92(264, 0) / Parameter_array_1_92(264, 5)
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(mnanceHrsStr, mydatetimeformatinfo)
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dueDateText, mydatetimeformatinfo)
             '''''''''''''''''''''''''''''''''''''''''''''''''''''''
             DigitalInputs.tbDIAName.Text = Aux_Inputs_Strings(0).ToString.TrimEnd()
             DigitalInputs.tbDIBName.Text = Aux_Inputs_Strings(1).ToString.TrimEnd()

@@ -286,76 +286,76 @@ Partial Module M_GC_1141_R2
 
             Next
 
-            Dim String_Hex As String
+            Dim labelText As String
             Dim location As Integer
 
             ' ToString on a DBNull cell gives an empty string, which leaves the label as 20
             ' blanks.
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(29)(3).ToString()
+            labelText = frmMain.DataSet_string.Tables(0).Rows(29)(3).ToString()
             ' CInt rounds halves to even, so the start position is 10 minus about half the length.
             ' A length of 4 starts at 8 and fills 8-11. A length of 5 gives 2.5, which rounds to 2
             ' and starts at 8. A length of 7 gives 3.5, which rounds to 4 and starts at 6.
-            location = CInt(String_Hex.Length / 2)
+            location = CInt(labelText.Length / 2)
             location = 10 - location
             ' Removing exactly the text's length before inserting it keeps the label at 20
             ' characters. Texts up to 20 characters fit, since a length of 19 or 20 starts at 0. A
             ' length of 21 also starts at 0 but removes past the end and throws, which reports the
             ' file as corrupted.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString().Insert(location, labelText)
 
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(35)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(35)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString().Insert(location, labelText)
 
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(41)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(41)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString().Insert(location, labelText)
 
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(47)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(47)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString().Insert(location, labelText)
 
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(53)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(53)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString().Insert(location, labelText)
 
             ' Label 5 comes from the row skipped in the torque control block, not from the
             ' five-block loop.
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(127)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(127)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString().Insert(location, labelText)
 
             ' Label 6 comes from the row skipped in the PF control block.
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(60)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(60)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString().Insert(location, labelText)
 
             ' Label 7 comes from the row skipped in the voltage control block.
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(92)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(92)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString().Insert(location, labelText)
 
             ' Label 8 is taken from row 0, the only use of that row here.
-            String_Hex = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString()
-            location = CInt(String_Hex.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString()
+            location = CInt(labelText.Length / 2)
             location = 10 - location
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Remove(location, String_Hex.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Insert(location, String_Hex)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Remove(location, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString().Insert(location, labelText)
 
 
         Catch ex As Exception
