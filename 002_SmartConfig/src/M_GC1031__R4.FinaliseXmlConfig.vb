@@ -19,7 +19,7 @@ Partial Module M_GC1031__R4
             Dim i As UInt16 = 0
 
             Dim ExcStarttoInt As Integer = 0
-            Dim ProfileStarttoInt As Integer = 0
+            Dim EventStarttoInt As Integer = 0
 
             ' The table is renamed to the product file name on every call, before any row is
             ' filled.
@@ -99,10 +99,10 @@ Partial Module M_GC1031__R4
 
             '**********************Event start time Calculation and Initialisation*************************
 
-            ProfileStarttoInt = frmModule.dpEvStart1.Value.Hour * 100 + frmModule.dpEvStart1.Value.Minute
+            EventStarttoInt = frmModule.dpEvStart1.Value.Hour * 100 + frmModule.dpEvStart1.Value.Minute
 
             ' The same HHMM packing applies here: 06:05 becomes 605.
-            frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = CUShort(ProfileStarttoInt)
+            frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = CUShort(EventStarttoInt)
 
             '****************************************************************************************
 
@@ -111,8 +111,8 @@ Partial Module M_GC1031__R4
 
             '**********************Event start time Calculation and Initialisation*************************
 
-            ProfileStarttoInt = frmModule.dpEvStart2.Value.Hour * 100 + frmModule.dpEvStart2.Value.Minute
-            frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = CUShort(ProfileStarttoInt)
+            EventStarttoInt = frmModule.dpEvStart2.Value.Hour * 100 + frmModule.dpEvStart2.Value.Minute
+            frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = CUShort(EventStarttoInt)
 
             '****************************************************************************************
 

@@ -485,10 +485,10 @@ Partial Module M_GC1200_R6
                     .udPHTemp.Value = Parameter_array_GC1200_R6(297, 0)
                 End With
 
-                Dim MDSSerDueDate As System.Globalization.DateTimeFormatInfo
-                MDSSerDueDate = New System.Globalization.DateTimeFormatInfo()
-                MDSSerDueDate.ShortDatePattern = "dd/MM/yyyy"
-                MDSSerDueDate.DateSeparator = "/"
+                Dim dueDateFormat As System.Globalization.DateTimeFormatInfo
+                dueDateFormat = New System.Globalization.DateTimeFormatInfo()
+                dueDateFormat.ShortDatePattern = "dd/MM/yyyy"
+                dueDateFormat.DateSeparator = "/"
                 ' Rows 300, 301 and 302 hold day, month and year in that order. The day-first
                 ' pattern above makes the parse read them that way, so single-digit parts need no
                 ' padding.
@@ -506,7 +506,7 @@ Partial Module M_GC1200_R6
                                                         / Parameter_array_GC1200_R6(299, 5))
                 ' An invalid day, month or year throws here. By then the maintenance action and
                 ' hours are already set, but no governor setting has been.
-                frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dueDateString, MDSSerDueDate)
+                frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dueDateString, dueDateFormat)
 
                 'Governor and speed control tab assignment
                 With frmGovernor

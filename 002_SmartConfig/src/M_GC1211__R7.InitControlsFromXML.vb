@@ -889,22 +889,22 @@ Partial Module M_GC1211__R7
             ' Working values for the serial number loop; tempchar is assigned from Chr before each
             ' use.
             Dim tempchar As Char = Nothing
-            Dim etempChar As Integer = 0
+            Dim charIndex As Integer = 0
 
             Do
                 ' Rows 304 to 315 each hold one character code of the 12-character engine serial
-                ' number, with etempChar 0 reading row 304. Chr throws for a code outside its
+                ' number, with charIndex 0 reading row 304. Chr throws for a code outside its
                 ' accepted range, ending the load. Codes 128 to 255 map through the current ANSI
                 ' code page.
-                tempchar = Chr(frmMain.FileSavingDataSet.Tables(0).Rows(304 + etempChar).Item(3))
+                tempchar = Chr(frmMain.FileSavingDataSet.Tables(0).Rows(304 + charIndex).Item(3))
                 ' Each pass overwrites one position of tempEngineString with Remove and Insert, so
                 ' its length never changes. The string must already be at least 12 characters long
                 ' or Remove throws. Characters after position 11 are left as they were.
-                tempEngineString = tempEngineString.Remove(etempChar, 1)
-                tempEngineString = tempEngineString.Insert(etempChar, tempchar)
+                tempEngineString = tempEngineString.Remove(charIndex, 1)
+                tempEngineString = tempEngineString.Insert(charIndex, tempchar)
                 ' The loop stops after position 11, giving twelve characters in all.
-                etempChar = etempChar + 1
-            Loop While (etempChar <= 11)
+                charIndex = charIndex + 1
+            Loop While (charIndex <= 11)
             ' Each "#" becomes a space, so trailing "#" characters are removed by TrimEnd and
             ' inner ones show as blanks.
             If tempEngineString.Contains("#") Then

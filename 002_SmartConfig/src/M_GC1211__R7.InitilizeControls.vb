@@ -216,14 +216,14 @@ Partial Module M_GC1211__R7
             InputSensorCalib.tbLOPCurrx9.Text = 17
             InputSensorCalib.tbLOPCurrx10.Text = 20
 
-            Dim FuelVolt As Double = 0
+            Dim defaultPressure As Double = 0
             Dim i As Integer
 
             ' For i = 0..9 the loop writes 0, 1, ..., 9 into tbLOPCurry(0)..tbLOPCurry(9), e.g. i
             ' = 3 gives "3". tbLOPCurry10 is then set to 10 on its own.
             For i = 0 To 9
-                InputSensorCalib.tbLOPCurry(i).Text = FuelVolt
-                FuelVolt = FuelVolt + 1
+                InputSensorCalib.tbLOPCurry(i).Text = defaultPressure
+                defaultPressure = defaultPressure + 1
             Next
             InputSensorCalib.tbLOPCurry10.Text = 10
 

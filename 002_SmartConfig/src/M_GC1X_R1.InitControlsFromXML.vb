@@ -387,8 +387,8 @@ Partial Module M_GC1X_R1
             ' 3 and 2025 give "5/3/2025".
             Dim mdValue As Double = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(299)(3) / Parameter_array_GC1X_R1(299, 5))
             Dim mmValue As Double = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(300)(3) / Parameter_array_GC1X_R1(300, 5))
-            Dim MshortDate As Double = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(301)(3) / Parameter_array_GC1X_R1(301, 5))
-            Dim datestring As String = CStr(mdValue) & "/" & CStr(mmValue) & "/" & CStr(MshortDate)
+            Dim yyValue As Double = Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(301)(3) / Parameter_array_GC1X_R1(301, 5))
+            Dim datestring As String = CStr(mdValue) & "/" & CStr(mmValue) & "/" & CStr(yyValue)
             ' Parsing uses the day-first pattern set above, so "5/3/2025" is read as 5 March. An
             ' impossible date, such as day 31 of month 2, throws FormatException and ends the
             ' load.
