@@ -66,8 +66,7 @@ Partial Module M_GC1031__R6
             End If
             ' Times are stored as hour * 100 + minute, not as a count of minutes. 14:35 gives 1400
             ' + 35 = 1435, and the largest value, 23:59, gives 2359, which fits UInt16.
-            Dim Hours_Value_1 As Integer = frmModule.dpStart.Value.Hour * 100
-            TempVar1 = Hours_Value_1 + frmModule.dpStart.Value.Minute
+            TempVar1 = frmModule.dpStart.Value.Hour * 100 + frmModule.dpStart.Value.Minute
             frmMain.FileSavingDataSet.Tables(0).Rows(16).Item(3) = Convert.ToUInt16(TempVar1) 'Exercise time
             frmMain.FileSavingDataSet.Tables(0).Rows(17).Item(3) = Convert.ToUInt16(frmModule.chbECOcise.CheckState) 'Exercise Exercise with Load
             frmMain.FileSavingDataSet.Tables(0).Rows(18).Item(3) = frmModule.cb45minBO.SelectedIndex ' Exercise Duration
@@ -75,14 +74,12 @@ Partial Module M_GC1031__R6
             frmMain.FileSavingDataSet.Tables(0).Rows(19).Item(3) = frmModule.cbEvMon1.SelectedIndex 'Test Exercise on Month 1
             frmMain.FileSavingDataSet.Tables(0).Rows(20).Item(3) = Convert.ToUInt16(frmModule.ndEvDay1.Value) ' Day Exercise 1
             ' Same hour * 100 + minute packing as row 16, so 06:05 gives 605.
-            Dim Hours_Value_2 As Integer = frmModule.dpEvStart1.Value.Hour * 100
-            TempVar2 = Hours_Value_2 + frmModule.dpEvStart1.Value.Minute
+            TempVar2 = frmModule.dpEvStart1.Value.Hour * 100 + frmModule.dpEvStart1.Value.Minute
             frmMain.FileSavingDataSet.Tables(0).Rows(21).Item(3) = Convert.ToUInt16(TempVar2) 'Exercise time 1
 
             frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = frmModule.cbEvMon2.SelectedIndex 'Test Exercise on Month 2
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = Convert.ToUInt16(frmModule.ndEvDay2.Value) ' Day Exercise 2
-            Dim Hours_Value_3 As Integer = frmModule.dpEvStart2.Value.Hour * 100
-            TempVar3 = Hours_Value_3 + frmModule.dpEvStart2.Value.Minute
+            TempVar3 = frmModule.dpEvStart2.Value.Hour * 100 + frmModule.dpEvStart2.Value.Minute
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = Convert.ToUInt16(TempVar3) 'Exercise time 2
 
 

@@ -302,8 +302,7 @@ Partial Module M_GC1200__R2
 
             ' The pole count is stored as pole pairs minus one, so 0 gives 2, 1 gives 4 and 2
             ' gives 6. The resulting text must match an item in cbPoles.
-            Dim myInteger = (Parameter_array_1_22(170, 0) + 1) * 2
-            frmGenerator.cbPoles.SelectedItem = Convert.ToString(myInteger)
+            frmGenerator.cbPoles.SelectedItem = Convert.ToString((Parameter_array_1_22(170, 0) + 1) * 2)
 
             frmGenerator.cbACSys.SelectedItem = GetStringFromInteger(Parameter_array_1_22(171, 0), 194)
             frmGenerator.udLoadVolt.Value = Parameter_array_1_22(172, 0) / Parameter_array_1_22(172, 5)
