@@ -47,18 +47,18 @@ Partial Module M_GC1100__R2
 
             ' The start time is packed as HHMM: 1430 gives 14 h and 30 min. AddMinutes carries a
             ' minute part of 60 or more into the next hour rather than failing.
-            Dim tpStart As Integer = CInt(Parameter_array_1_82(14, 0))
-            tmpHrs = CInt(tpStart \ 100)
-            tmpMins = CInt(tpStart Mod 100)
+            Dim tpStart As Integer = Parameter_array_1_82(14, 0)
+            tmpHrs = tpStart \ 100
+            tmpMins = tpStart Mod 100
 
             frmModule.dtpSchedulerStartTime1.Value = Today.AddHours(tmpHrs).AddMinutes(tmpMins)
 
             Dim tpDuration As Integer = 0
-            tpDuration = CInt(Parameter_array_1_82(15, 0))
+            tpDuration = Parameter_array_1_82(15, 0)
             ' The duration uses the same HHMM packing: 230 gives 2 h 30 min. The minute part can
             ' reach 99, which throws if it exceeds the minutes control's Maximum.
-            frmModule.udSchedDurationHrs1.Value = CInt(tpDuration \ 100)
-            frmModule.udSchedDurationMins1.Value = CInt(tpDuration Mod 100)
+            frmModule.udSchedDurationHrs1.Value = tpDuration \ 100
+            frmModule.udSchedDurationMins1.Value = tpDuration Mod 100
 
             frmModule.chSchdLoadEn1.CheckState = Parameter_array_1_82(16, 0)
             frmModule.cbSchedEnable2.CheckState = Parameter_array_1_82(17, 0)
@@ -75,15 +75,15 @@ Partial Module M_GC1100__R2
             Dim dtfi2 As New System.Globalization.DateTimeFormatInfo()
             dtfi2.TimeSeparator = ":"
 
-            Dim tpStart2 As Integer = CInt(Parameter_array_1_82(20, 0))
-            tmpHrs2 = CInt(tpStart2 \ 100)
-            tmpMins2 = CInt(tpStart2 Mod 100)
+            Dim tpStart2 As Integer = Parameter_array_1_82(20, 0)
+            tmpHrs2 = tpStart2 \ 100
+            tmpMins2 = tpStart2 Mod 100
 
             frmModule.dtpSchedulerStartTime2.Value = Today.AddHours(tmpHrs2).AddMinutes(tmpMins2)
 
-            tpDuration = CInt(Parameter_array_1_82(21, 0))
-            frmModule.udSchedDurationHrs2.Value = CInt(tpDuration \ 100)
-            frmModule.udSchedDurationMins2.Value = CInt(tpDuration Mod 100)
+            tpDuration = Parameter_array_1_82(21, 0)
+            frmModule.udSchedDurationHrs2.Value = tpDuration \ 100
+            frmModule.udSchedDurationMins2.Value = tpDuration Mod 100
 
             frmModule.chSchdLoadEn2.CheckState = Parameter_array_1_82(22, 0)
 
