@@ -135,13 +135,13 @@ Partial Module M_1100_R4
 
             Parameter_array_1_84(58, 0) = Convert.ToUInt16(InputSensorCalib.chEngineTempShutdownEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(59, 0) = Convert.ToUInt16(InputSensorCalib.udEngineTempShutdownThreshold.Value * Parameter_array_1_84(59, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(60, 0) = Convert.ToUInt16(InputSensorCalib.chEngineTempWarningEnable.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(60, 0) = Convert.ToUInt16(InputSensorCalib.chEngineTempWarningEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(61, 0) = Convert.ToUInt16(InputSensorCalib.udEngineTempWarningThreshold.Value * Parameter_array_1_84(61, 5)) 'For_Versions_1_84
             Parameter_array_1_84(62, 0) = InputSensorCalib.cbEngineTempCktFaultAction.SelectedIndex 'For_Versions_1_84
 
             Parameter_array_1_84(89, 0) = Convert.ToUInt16(InputSensorCalib.chFlsShutdownEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(90, 0) = Convert.ToUInt16(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_1_84(90, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(91, 0) = Convert.ToUInt16(InputSensorCalib.chFlsWarningEnable.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(91, 0) = Convert.ToUInt16(InputSensorCalib.chFlsWarningEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(92, 0) = Convert.ToUInt16(InputSensorCalib.udFuelNotThresh.Value * Parameter_array_1_84(92, 5)) 'For_Versions_1_84
             Parameter_array_1_84(93, 0) = Convert.ToUInt16(InputSensorCalib.udFuelCap.Value * Parameter_array_1_84(93, 5)) 'For_Versions_1_84
             Parameter_array_1_84(94, 0) = Convert.ToUInt16(InputSensorCalib.chFuelTheftAlarm.CheckState) 'For_Versions_1_84
@@ -151,7 +151,7 @@ Partial Module M_1100_R4
 
             Parameter_array_1_84(124, 0) = Convert.ToUInt16(InputSensorCalib.chLOPShutDownEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(125, 0) = Convert.ToUInt16(InputSensorCalib.udLOPShutDownThreshold.Value * Parameter_array_1_84(125, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(126, 0) = Convert.ToUInt16(InputSensorCalib.chLOPLevelWarningEnable.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(126, 0) = Convert.ToUInt16(InputSensorCalib.chLOPLevelWarningEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(127, 0) = Convert.ToUInt16(InputSensorCalib.udLOPWarningThreshold.Value * Parameter_array_1_84(127, 5)) 'For_Versions_1_84
             Parameter_array_1_84(128, 0) = InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex 'For_Versions_1_84
 
@@ -220,36 +220,36 @@ Partial Module M_1100_R4
             ' Row 178 is written only when exactly one of the two radio buttons is checked.
             ' Otherwise it keeps whatever value it held before this call.
             If frmGenerator.rbAltFitYes.Checked = True And frmGenerator.rbAltFitNo.Checked = False Then
-                Parameter_array_1_84(178, 0) = 1 'For_Versions_1_84, solved first_version_DOUT_BUG
+                Parameter_array_1_84(178, 0) = 1 'For_Versions_1_84
             ElseIf frmGenerator.rbAltFitNo.Checked = True And frmGenerator.rbAltFitYes.Checked = False Then
-                Parameter_array_1_84(178, 0) = 0 'For_Versions_1_84, solved first_version_DOUT_BUG
+                Parameter_array_1_84(178, 0) = 0 'For_Versions_1_84
             End If
 
             Parameter_array_1_84(179, 0) = frmGenerator.cbPoles.SelectedIndex 'For_Versions_1_84
             Parameter_array_1_84(180, 0) = frmGenerator.cbACSys.SelectedIndex 'For_Versions_1_84
             Parameter_array_1_84(181, 0) = Convert.ToUInt16(frmGenerator.udLoadVolt.Value * Parameter_array_1_84(181, 5)) 'For_Versions_1_84
             Parameter_array_1_84(182, 0) = Convert.ToUInt16(frmGenerator.udLoadFreq.Value * Parameter_array_1_84(182, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(183, 0) = Convert.ToUInt16(frmGenerator.chAltPhRevDetection.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(183, 0) = Convert.ToUInt16(frmGenerator.chAltPhRevDetection.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(184, 0) = frmGenerator.cbDGPhaseRotAct.SelectedIndex 'For_Versions_1_84
             Parameter_array_1_84(185, 0) = Convert.ToUInt16(frmGenerator.cbLMAutoLoadTfr.CheckState) 'For_Versions_1_84
-            Parameter_array_1_84(186, 0) = Convert.ToUInt16(frmGenerator.chUVShut.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(186, 0) = Convert.ToUInt16(frmGenerator.chUVShut.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(187, 0) = Convert.ToUInt16(frmGenerator.udUVShutTh.Value * Parameter_array_1_84(187, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(188, 0) = Convert.ToUInt16(frmGenerator.chUVWar.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(188, 0) = Convert.ToUInt16(frmGenerator.chUVWar.CheckState) 'For_Versions_1_84
             ' The warning threshold is scaled with the shutdown row's factor (187), and the same
             ' holds for rows 193, 197 and 201 using 191, 195 and 199. Each shutdown/warning pair
             ' must therefore keep the same units.
             Parameter_array_1_84(189, 0) = Convert.ToUInt16(frmGenerator.udUVWarTh.Value * Parameter_array_1_84(187, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(190, 0) = Convert.ToUInt16(frmGenerator.chOVShut.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(190, 0) = Convert.ToUInt16(frmGenerator.chOVShut.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(191, 0) = Convert.ToUInt16(frmGenerator.udOVShutTh.Value * Parameter_array_1_84(191, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(192, 0) = Convert.ToUInt16(frmGenerator.chOVWar.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(192, 0) = Convert.ToUInt16(frmGenerator.chOVWar.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(193, 0) = Convert.ToUInt16(frmGenerator.udOVWarTh.Value * Parameter_array_1_84(191, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(194, 0) = Convert.ToUInt16(frmGenerator.chUFShut.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(194, 0) = Convert.ToUInt16(frmGenerator.chUFShut.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(195, 0) = Convert.ToUInt16(frmGenerator.udUFShutTh.Value * Parameter_array_1_84(195, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(196, 0) = Convert.ToUInt16(frmGenerator.chUFWar.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(196, 0) = Convert.ToUInt16(frmGenerator.chUFWar.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(197, 0) = Convert.ToUInt16(frmGenerator.udUFWarTh.Value * Parameter_array_1_84(195, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(198, 0) = Convert.ToUInt16(frmGenerator.chOFShut.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(198, 0) = Convert.ToUInt16(frmGenerator.chOFShut.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(199, 0) = Convert.ToUInt16(frmGenerator.udOFShutTh.Value * Parameter_array_1_84(199, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(200, 0) = Convert.ToUInt16(frmGenerator.chOFWar.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(200, 0) = Convert.ToUInt16(frmGenerator.chOFWar.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(201, 0) = Convert.ToUInt16(frmGenerator.udOFWarTh.Value * Parameter_array_1_84(199, 5)) 'For_Versions_1_84
             Parameter_array_1_84(202, 0) = Convert.ToUInt16(frmGenerator.udCTPri.Value * Parameter_array_1_84(202, 5)) 'For_Versions_1_84
             Parameter_array_1_84(203, 0) = frmGenerator.cbOCAction.SelectedIndex 'For_Versions_1_84
@@ -270,38 +270,38 @@ Partial Module M_1100_R4
 
             Parameter_array_1_84(217, 0) = Convert.ToUInt16(frmMains.chMainsMonEn.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(218, 0) = frmMains.cbMainsSys11.SelectedIndex 'For_Versions_1_84
-            Parameter_array_1_84(219, 0) = Convert.ToUInt16(frmMains.cbMainsPhRevDetection.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(219, 0) = Convert.ToUInt16(frmMains.cbMainsPhRevDetection.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(220, 0) = frmMains.cbMainsPhaseRotAct.SelectedIndex 'For_Versions_1_84
-            Parameter_array_1_84(221, 0) = Convert.ToUInt16(frmMains.chUVEnable.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(221, 0) = Convert.ToUInt16(frmMains.chUVEnable.CheckState) 'For_Versions_1_84
             ' Each mains trip value is scaled by its return row's factor and each return value by
             ' its trip row's factor (222/223, 225/226, 228/229, 231/232). Changing one row's
             ' factor changes how the other row is stored.
             Parameter_array_1_84(222, 0) = Convert.ToUInt16(frmMains.udUVTrip.Value * Parameter_array_1_84(223, 5)) 'For_Versions_1_84
             Parameter_array_1_84(223, 0) = Convert.ToUInt16(frmMains.udUVReturn.Value * Parameter_array_1_84(222, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(224, 0) = Convert.ToUInt16(frmMains.chOVEnable.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(224, 0) = Convert.ToUInt16(frmMains.chOVEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(225, 0) = Convert.ToUInt16(frmMains.udOVTrip.Value * Parameter_array_1_84(226, 5)) 'For_Versions_1_84
             Parameter_array_1_84(226, 0) = Convert.ToUInt16(frmMains.udOVReturn.Value * Parameter_array_1_84(225, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(227, 0) = Convert.ToUInt16(frmMains.chUFEnable.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(227, 0) = Convert.ToUInt16(frmMains.chUFEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(228, 0) = Convert.ToUInt16(frmMains.udUFTrip.Value * Parameter_array_1_84(229, 5)) 'For_Versions_1_84
             Parameter_array_1_84(229, 0) = Convert.ToUInt16(frmMains.udUFReturn.Value * Parameter_array_1_84(228, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(230, 0) = Convert.ToUInt16(frmMains.chOFEnable.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(230, 0) = Convert.ToUInt16(frmMains.chOFEnable.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(231, 0) = Convert.ToUInt16(frmMains.udOFTrip.Value * Parameter_array_1_84(232, 5)) 'For_Versions_1_84
             Parameter_array_1_84(232, 0) = Convert.ToUInt16(frmMains.udOFReturn.Value * Parameter_array_1_84(231, 5)) 'For_Versions_1_84
 
             Parameter_array_1_84(233, 0) = Convert.ToUInt16(frmEngine.udStartAttempts.Value * Parameter_array_1_84(233, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(234, 0) = Convert.ToUInt16(frmEngine.chDisOil.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(234, 0) = Convert.ToUInt16(frmEngine.chDisOil.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(235, 0) = Convert.ToUInt16(frmEngine.udDisOilTh.Value * Parameter_array_1_84(235, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(236, 0) = Convert.ToUInt16(frmEngine.chPresMonStartSwitch.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(236, 0) = Convert.ToUInt16(frmEngine.chPresMonStartSwitch.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(237, 0) = Convert.ToUInt16(frmEngine.chPresMonStartSensor.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(238, 0) = Convert.ToUInt16(frmEngine.chDisOilSwitch.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(239, 0) = Convert.ToUInt16(frmEngine.udPresTranTime.Value * Parameter_array_1_84(239, 5)) 'For_Versions_1_84
             Parameter_array_1_84(240, 0) = Convert.ToUInt16(frmEngine.udDisFreq.Value * Parameter_array_1_84(240, 5)) 'For_Versions_1_84
             Parameter_array_1_84(241, 0) = Convert.ToUInt16(frmEngine.udDisSpeed.Value * Parameter_array_1_84(241, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(242, 0) = Convert.ToUInt16(frmEngine.cbChrgAltVolten.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(242, 0) = Convert.ToUInt16(frmEngine.cbChrgAltVolten.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(243, 0) = Convert.ToUInt16(frmEngine.udChrgAltVoltThresh.Value * Parameter_array_1_84(243, 5)) 'For_Versions_1_84
             Parameter_array_1_84(244, 0) = frmEngine.cbEngineSpeed.SelectedIndex 'For_Versions_1_84
             Parameter_array_1_84(245, 0) = Convert.ToUInt16(frmEngine.udTeeth.Value * Parameter_array_1_84(245, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(246, 0) = Convert.ToUInt16(frmEngine.chUSShut.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(246, 0) = Convert.ToUInt16(frmEngine.chUSShut.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(247, 0) = Convert.ToUInt16(frmEngine.udUSShutTh.Value * Parameter_array_1_84(247, 5)) 'For_Versions_1_84
             Parameter_array_1_84(248, 0) = Convert.ToUInt16(frmEngine.udUSShutDelay.Value * Parameter_array_1_84(248, 5)) 'For_Versions_1_84
             Parameter_array_1_84(249, 0) = Convert.ToUInt16(frmEngine.udOSShutTh.Value * Parameter_array_1_84(249, 5)) 'For_Versions_1_84
@@ -318,7 +318,7 @@ Partial Module M_1100_R4
             Parameter_array_1_84(259, 0) = Convert.ToUInt16(frmEngine.udCAFailTh.Value * Parameter_array_1_84(259, 5)) 'For_Versions_1_84
             Parameter_array_1_84(260, 0) = Convert.ToUInt16(frmEngine.udCADelay.Value * Parameter_array_1_84(260, 5)) 'For_Versions_1_84
             Parameter_array_1_84(261, 0) = Convert.ToUInt16(frmEngine.udPHTime.Value * Parameter_array_1_84(261, 5)) 'For_Versions_1_84
-            Parameter_array_1_84(262, 0) = Convert.ToUInt16(frmEngine.chPHTempEn.CheckState) 'For_Versions_1_84, solved first_version_DOUT_BUG
+            Parameter_array_1_84(262, 0) = Convert.ToUInt16(frmEngine.chPHTempEn.CheckState) 'For_Versions_1_84
             Parameter_array_1_84(263, 0) = Convert.ToUInt16(frmEngine.udPHTemp.Value * Parameter_array_1_84(263, 5)) 'For_Versions_1_84
 
             Parameter_array_1_84(264, 0) = frmMaintenance.cbMnanceAction.SelectedIndex 'For_Versions_1_84
