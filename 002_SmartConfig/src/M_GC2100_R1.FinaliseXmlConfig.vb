@@ -8,8 +8,8 @@ Partial Module M_GC2100_R1
     ''' </summary>
     Public Function FinaliseXmlConfig_2_0() As Boolean
         Try
-            ' SchedVal is used only as the loop counter for writing the input names at the end.
-            Dim SchedVal As UInt16
+            ' slotIndex is used only as the loop counter for writing the input names at the end.
+            Dim slotIndex As UInt16
             Dim SchedDurVal As Integer = 0
             Dim SchedTimeVal As Integer = 0
             Dim SchedDurVal2 As Integer = 0
@@ -601,8 +601,8 @@ Partial Module M_GC2100_R1
 
             ' Slots 0 to 20 go to rows 433 to 453 (431 + 0 + 2 up to 431 + 20 + 2). Slot 20, the
             ' profile id, lands in row 453.
-            For SchedVal = 0 To 20
-                frmMain.FileSavingDataSet.Tables(0).Rows(431 + SchedVal + 2)(3) = Aux_Inputs_Strings(SchedVal)
+            For slotIndex = 0 To 20
+                frmMain.FileSavingDataSet.Tables(0).Rows(431 + slotIndex + 2)(3) = Aux_Inputs_Strings(slotIndex)
             Next
 
         Catch ex As Exception

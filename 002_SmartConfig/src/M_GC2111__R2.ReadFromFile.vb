@@ -139,36 +139,36 @@ Partial Module M_GC2111__R2
             ParameterArray_GC2111_R2(228, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(246)(3)), 55)
             ParameterArray_GC2111_R2(229, 0) = CInt(frmMain.DataSet_string.Tables(0).Rows(247)(3) * ParameterArray_GC2111_R2(229, 5))
 
-            Dim Analogue_Output As Integer
+            Dim pointIndex As Integer
             ' Ten iterations fill five interleaved ranges in steps of 2, covering the gaps left
             ' between the explicit assignments. For iteration 9, parameters 91 and 92 read rows
             ' 102 and 103, so the next explicit field is parameter 93 at row 104. Every statement
             ' writes a distinct index, so the order of these statements does not change the
             ' result.
-            For Analogue_Output = 0 To 9
-                ParameterArray_GC2111_R2(73 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(84 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(73 + 2 * Analogue_Output, 5))
-                ParameterArray_GC2111_R2(74 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(85 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(74 + 2 * Analogue_Output, 5))
-                ParameterArray_GC2111_R2(137 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(150 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(137 + 2 * Analogue_Output, 5))
+            For pointIndex = 0 To 9
+                ParameterArray_GC2111_R2(73 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(84 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(73 + 2 * pointIndex, 5))
+                ParameterArray_GC2111_R2(74 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(85 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(74 + 2 * pointIndex, 5))
+                ParameterArray_GC2111_R2(137 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(150 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(137 + 2 * pointIndex, 5))
                 ' Temperature fields are stored with a fixed +273 offset instead of a column-5
                 ' scale factor, so 25 becomes 298. An entry below about -273 gives a negative
                 ' result, and Convert.ToUInt16 throws on it.
-                ParameterArray_GC2111_R2(138 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(151 + 2 * Analogue_Output)(3)) + 273)
-                ParameterArray_GC2111_R2(108 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(120 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(108 + 2 * Analogue_Output, 5))
-                ParameterArray_GC2111_R2(109 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(121 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(109 + 2 * Analogue_Output, 5))
-                ParameterArray_GC2111_R2(168 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(182 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(168 + 2 * Analogue_Output, 5))
+                ParameterArray_GC2111_R2(138 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(151 + 2 * pointIndex)(3)) + 273)
+                ParameterArray_GC2111_R2(108 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(120 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(108 + 2 * pointIndex, 5))
+                ParameterArray_GC2111_R2(109 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(121 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(109 + 2 * pointIndex, 5))
+                ParameterArray_GC2111_R2(168 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(182 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(168 + 2 * pointIndex, 5))
                 ' Same +273 offset as the other temperature field; only these two fields in the
                 ' loop skip the column-5 scale.
-                ParameterArray_GC2111_R2(169 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(183 + 2 * Analogue_Output)(3)) + 273)
-                ParameterArray_GC2111_R2(198 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(214 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(198 + 2 * Analogue_Output, 5))
-                ParameterArray_GC2111_R2(199 + 2 * Analogue_Output, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(215 + 2 * Analogue_Output)(3)) * ParameterArray_GC2111_R2(199 + 2 * Analogue_Output, 5))
+                ParameterArray_GC2111_R2(169 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(183 + 2 * pointIndex)(3)) + 273)
+                ParameterArray_GC2111_R2(198 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(214 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(198 + 2 * pointIndex, 5))
+                ParameterArray_GC2111_R2(199 + 2 * pointIndex, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(215 + 2 * pointIndex)(3)) * ParameterArray_GC2111_R2(199 + 2 * pointIndex, 5))
             Next
 
-            Dim Binary_Input As Integer
+            Dim outputIndex As Integer
             ' Nine iterations fill parameters 230 to 247 from rows 248 to 265. That is why
             ' parameter 248 below reads row 266.
-            For Binary_Input = 0 To 8
-                ParameterArray_GC2111_R2(230 + 2 * Binary_Input, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(248 + 2 * Binary_Input)(3)), 122)
-                ParameterArray_GC2111_R2(231 + 2 * Binary_Input, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(249 + 2 * Binary_Input)(3)), 167)
+            For outputIndex = 0 To 8
+                ParameterArray_GC2111_R2(230 + 2 * outputIndex, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(248 + 2 * outputIndex)(3)), 122)
+                ParameterArray_GC2111_R2(231 + 2 * outputIndex, 0) = GetIntegerFromString(CStr(frmMain.DataSet_string.Tables(0).Rows(249 + 2 * outputIndex)(3)), 167)
             Next
 
             ParameterArray_GC2111_R2(248, 0) = CInt(frmMain.DataSet_string.Tables(0).Rows(266)(3) * ParameterArray_GC2111_R2(248, 5))

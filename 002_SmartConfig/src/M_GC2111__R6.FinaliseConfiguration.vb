@@ -7,7 +7,7 @@ Partial Module M_GC2111__R6
     ''' 20 characters) ends the run and returns False.
     ''' </summary>
     Public Function FinaliseConfiguration_GC2111_R6() As Boolean
-        Dim space As Short
+        Dim pointIndex As Short
         Try
             ' Rows 0, 123 and 278 are written as the constant 1 and have no control on any screen,
             ' so no user setting can change them.
@@ -239,31 +239,31 @@ Partial Module M_GC2111__R6
             ' LOP curve uses x at rows 89, 91, … 107 and y at rows 90, 92, … 108. The six curves
             ' fill rows 89–108, 124–143, 153–172, 184–203, 214–233 and 245–264, so changing the
             ' loop bound would overwrite the rows that follow each range.
-            For space = 0 To 9
+            For pointIndex = 0 To 9
                 ' The x values are parsed with Integer.Parse and stored unscaled. Empty or
                 ' non-numeric text throws FormatException, and the method returns False.
-                ParameterArray_GC2111_R6(89 + (2 * space), 0) = CType(Integer.Parse(InputSensorCalib.tbLOPx(space).Text), UInt16)
+                ParameterArray_GC2111_R6(89 + (2 * pointIndex), 0) = CType(Integer.Parse(InputSensorCalib.tbLOPx(pointIndex).Text), UInt16)
                 ' All 10 y points of a curve use the scale factor from the first y row (row 90
                 ' here; rows 125, 215, 245 and 246 for the others), not a factor from their own
                 ' rows. Double.Parse reads the text using the current culture's decimal separator.
-                ParameterArray_GC2111_R6(90 + (2 * space), 0) = CType(Double.Parse(InputSensorCalib.tbLOPy(space).Text) * ParameterArray_GC2111_R6(90, 5), UInt16)
-                ParameterArray_GC2111_R6(124 + (2 * space), 0) = CType(Integer.Parse(InputSensorCalib.tbFLSx(space).Text), UInt16)
-                ParameterArray_GC2111_R6(125 + (2 * space), 0) = CType(Double.Parse(InputSensorCalib.tbFLSy(space).Text) * ParameterArray_GC2111_R6(125, 5), UInt16)
-                ParameterArray_GC2111_R6(153 + (2 * space), 0) = CType(Integer.Parse(InputSensorCalib.tbETx(space).Text), UInt16)
+                ParameterArray_GC2111_R6(90 + (2 * pointIndex), 0) = CType(Double.Parse(InputSensorCalib.tbLOPy(pointIndex).Text) * ParameterArray_GC2111_R6(90, 5), UInt16)
+                ParameterArray_GC2111_R6(124 + (2 * pointIndex), 0) = CType(Integer.Parse(InputSensorCalib.tbFLSx(pointIndex).Text), UInt16)
+                ParameterArray_GC2111_R6(125 + (2 * pointIndex), 0) = CType(Double.Parse(InputSensorCalib.tbFLSy(pointIndex).Text) * ParameterArray_GC2111_R6(125, 5), UInt16)
+                ParameterArray_GC2111_R6(153 + (2 * pointIndex), 0) = CType(Integer.Parse(InputSensorCalib.tbETx(pointIndex).Text), UInt16)
                 ' The temperature-style curves add 273 instead of multiplying by a factor, so -40
                 ' is stored as 233. The result goes into a Short, so values up to 32494 before the
                 ' offset still fit.
-                ParameterArray_GC2111_R6(154 + (2 * space), 0) = CType(Double.Parse(InputSensorCalib.tbETy(space).Text) + 273, Short)
-                ParameterArray_GC2111_R6(184 + (2 * space), 0) = CType(Integer.Parse(InputSensorCalib.tbS1x(space).Text), UInt16)
-                ParameterArray_GC2111_R6(185 + (2 * space), 0) = CType(Double.Parse(InputSensorCalib.tbS1y(space).Text) + 273, Short)
-                ParameterArray_GC2111_R6(214 + (2 * space), 0) = CType(Integer.Parse(InputSensorCalib.tbS2x(space).Text), UInt16)
-                ParameterArray_GC2111_R6(215 + (2 * space), 0) = CType(Double.Parse(InputSensorCalib.tbS2y(space).Text) * ParameterArray_GC2111_R6(215, 5), Short)
+                ParameterArray_GC2111_R6(154 + (2 * pointIndex), 0) = CType(Double.Parse(InputSensorCalib.tbETy(pointIndex).Text) + 273, Short)
+                ParameterArray_GC2111_R6(184 + (2 * pointIndex), 0) = CType(Integer.Parse(InputSensorCalib.tbS1x(pointIndex).Text), UInt16)
+                ParameterArray_GC2111_R6(185 + (2 * pointIndex), 0) = CType(Double.Parse(InputSensorCalib.tbS1y(pointIndex).Text) + 273, Short)
+                ParameterArray_GC2111_R6(214 + (2 * pointIndex), 0) = CType(Integer.Parse(InputSensorCalib.tbS2x(pointIndex).Text), UInt16)
+                ParameterArray_GC2111_R6(215 + (2 * pointIndex), 0) = CType(Double.Parse(InputSensorCalib.tbS2y(pointIndex).Text) * ParameterArray_GC2111_R6(215, 5), Short)
                 ' Unlike the other curves, the x values of this curve are parsed as Double and
                 ' scaled with row 245's factor.
-                ParameterArray_GC2111_R6(245 + (2 * space), 0) = CType(Double.Parse(InputSensorCalib.tbLOPCurrx(space).Text) * ParameterArray_GC2111_R6(245, 5), UInt16)
-                ParameterArray_GC2111_R6(246 + (2 * space), 0) = CType(Double.Parse(InputSensorCalib.tbLOPCurry(space).Text) * ParameterArray_GC2111_R6(246, 5), Short)
+                ParameterArray_GC2111_R6(245 + (2 * pointIndex), 0) = CType(Double.Parse(InputSensorCalib.tbLOPCurrx(pointIndex).Text) * ParameterArray_GC2111_R6(245, 5), UInt16)
+                ParameterArray_GC2111_R6(246 + (2 * pointIndex), 0) = CType(Double.Parse(InputSensorCalib.tbLOPCurry(pointIndex).Text) * ParameterArray_GC2111_R6(246, 5), Short)
 
-            Next space
+            Next pointIndex
 
             ' Outputs use rows 287 to 300 as source and polarity pairs, one pair per output A to
             ' G. Both values come from item text through GetIntegerFromString, so a missing

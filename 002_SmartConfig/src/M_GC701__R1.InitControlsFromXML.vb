@@ -182,17 +182,17 @@ Partial Module M_GC701__R1
             SmartConfig.InputSensorCalib.udLOPWarningThreshold.Value = (frmMain.FileSavingDataSet.Tables(0).Rows(431 - 304)(3) / Parameter_array_GC701_R1(431 - 304, 5))
             SmartConfig.InputSensorCalib.cbLOPResCircuitFaultAction.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(432 - 304)(3)
             ' ----- LOP, ET and FLS Sensor Tables --------
-            Dim tbloppointx As Int32   'graduation point
-            For tbloppointx = 0 To 9
+            Dim pointIndex As Int32   'graduation point
+            For pointIndex = 0 To 9
                 ' x values get no scale divisor. They pass through ToUInt16, which rounds halves
                 ' to even and throws for negative values. y values are divided by their own scale
                 ' and shown as Double text using the current culture's decimal separator.
-                SmartConfig.InputSensorCalib.tbLOPx(tbloppointx).Text = System.Convert.ToUInt16(System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(433 - 304 + 2 * tbloppointx)(3)))  'LOP x  graduation point ()
-                SmartConfig.InputSensorCalib.tbLOPy(tbloppointx).Text = System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(434 - 304 + 2 * tbloppointx)(3)) / Parameter_array_GC701_R1(434 - 304 + 2 * tbloppointx, 5)  'LOP y  graduation point  (%)
-                SmartConfig.InputSensorCalib.tbETx(tbloppointx).Text = System.Convert.ToUInt16(System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(367 - 304 + 2 * tbloppointx)(3))) ' ET x  graduation point
-                SmartConfig.InputSensorCalib.tbETy(tbloppointx).Text = System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(368 - 304 + 2 * tbloppointx)(3)) / Parameter_array_GC701_R1(368 - 304 + 2 * tbloppointx, 5) 'ET y  graduation point
-                SmartConfig.InputSensorCalib.tbFLSx(tbloppointx).Text = System.Convert.ToUInt16(System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(402 - 304 + 2 * tbloppointx)(3)))    'FL x  graduation point
-                SmartConfig.InputSensorCalib.tbFLSy(tbloppointx).Text = System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(403 - 304 + 2 * tbloppointx)(3)) / Parameter_array_GC701_R1(403 - 304 + 2 * tbloppointx, 5)    'FL y  graduation point
+                SmartConfig.InputSensorCalib.tbLOPx(pointIndex).Text = System.Convert.ToUInt16(System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(433 - 304 + 2 * pointIndex)(3)))  'LOP x  graduation point ()
+                SmartConfig.InputSensorCalib.tbLOPy(pointIndex).Text = System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(434 - 304 + 2 * pointIndex)(3)) / Parameter_array_GC701_R1(434 - 304 + 2 * pointIndex, 5)  'LOP y  graduation point  (%)
+                SmartConfig.InputSensorCalib.tbETx(pointIndex).Text = System.Convert.ToUInt16(System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(367 - 304 + 2 * pointIndex)(3))) ' ET x  graduation point
+                SmartConfig.InputSensorCalib.tbETy(pointIndex).Text = System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(368 - 304 + 2 * pointIndex)(3)) / Parameter_array_GC701_R1(368 - 304 + 2 * pointIndex, 5) 'ET y  graduation point
+                SmartConfig.InputSensorCalib.tbFLSx(pointIndex).Text = System.Convert.ToUInt16(System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(402 - 304 + 2 * pointIndex)(3)))    'FL x  graduation point
+                SmartConfig.InputSensorCalib.tbFLSy(pointIndex).Text = System.Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(403 - 304 + 2 * pointIndex)(3)) / Parameter_array_GC701_R1(403 - 304 + 2 * pointIndex, 5)    'FL y  graduation point
             Next
             Dim x As Int32
             ' The S4 curve uses rows 464-483 with the same x,y interleaving. Which branch runs

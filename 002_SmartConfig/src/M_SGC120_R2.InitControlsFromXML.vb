@@ -19,7 +19,7 @@ Partial Module M_SGC120_R2
     Public Function InitControlsFromXML_SGC120_R2() As Boolean
 
         ' This counter is shared by every 10-point loop and the name reset loop below.
-        Dim NumeberOfValues As Integer
+        Dim pointIndex As Integer
 
         'frmModule
         Try
@@ -221,19 +221,19 @@ Partial Module M_SGC120_R2
             ' for x and base+2i+1 for y. The bases are 117 (LOP), 55 (engine temperature) and 90
             ' (FLS), so point 9 ends at rows 136, 74 and 109. Those are just before the next
             ' blocks at 137, 75 and 110, so more points would read into those blocks.
-            For NumeberOfValues = 0 To 9
+            For pointIndex = 0 To 9
 
                 ' The x points go through Convert.ToUInt16, which rounds a fraction half to even
                 ' and throws on a negative value or one above 65535. The y points are divided by
                 ' the row's scale divisor instead.
-                InputSensorCalib.tbLOPx(NumeberOfValues).Text = CType((Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(117 + (2 * NumeberOfValues))(3)))), UInt32)
-                InputSensorCalib.tbLOPy(NumeberOfValues).Text = (Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(118 + (2 * NumeberOfValues))(3)) / Parameter_array_SGC120_R2(118 + (2 * NumeberOfValues), 5))
-                InputSensorCalib.tbETx(NumeberOfValues).Text = CType((Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(55 + (2 * NumeberOfValues))(3)))), UInt32)
+                InputSensorCalib.tbLOPx(pointIndex).Text = CType((Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(117 + (2 * pointIndex))(3)))), UInt32)
+                InputSensorCalib.tbLOPy(pointIndex).Text = (Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(118 + (2 * pointIndex))(3)) / Parameter_array_SGC120_R2(118 + (2 * pointIndex), 5))
+                InputSensorCalib.tbETx(pointIndex).Text = CType((Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(55 + (2 * pointIndex))(3)))), UInt32)
                 ' Engine temperature y points get no divisor and are shown as the stored value
                 ' minus 273, so stored 373 shows 100.
-                InputSensorCalib.tbETy(NumeberOfValues).Text = (Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(56 + (2 * NumeberOfValues))(3)) - 273)
-                InputSensorCalib.tbFLSx(NumeberOfValues).Text = CType((Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(90 + (2 * NumeberOfValues))(3)))), UInt32)
-                InputSensorCalib.tbFLSy(NumeberOfValues).Text = (Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(91 + (2 * NumeberOfValues))(3)) / Parameter_array_SGC120_R2(91 + (2 * NumeberOfValues), 5))
+                InputSensorCalib.tbETy(pointIndex).Text = (Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(56 + (2 * pointIndex))(3)) - 273)
+                InputSensorCalib.tbFLSx(pointIndex).Text = CType((Convert.ToUInt16(Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(90 + (2 * pointIndex))(3)))), UInt32)
+                InputSensorCalib.tbFLSy(pointIndex).Text = (Convert.ToDouble(frmMain.FileSavingDataSet.Tables(0).Rows(91 + (2 * pointIndex))(3)) / Parameter_array_SGC120_R2(91 + (2 * pointIndex), 5))
 
 
             Next
@@ -244,33 +244,33 @@ Partial Module M_SGC120_R2
             ' the Else branch. Any other selection, including none, ignores rows 148..167.
             If (InputSensorCalib.cbS4SensorSelection.SelectedItem = "S4 Sensor (4-20 mA LOP)") Then
 
-                For NumeberOfValues = 0 To 9
+                For pointIndex = 0 To 9
 
                     ' S4 point i uses row 148+2i for x and 149+2i for y, ending at row 167 just
                     ' before the outputs at 168. In this branch x is shown as stored.
-                    InputSensorCalib.tbS4x(NumeberOfValues).Text = frmMain.FileSavingDataSet.Tables(0).Rows(148 + (2 * NumeberOfValues))(3).ToString
-                    InputSensorCalib.tbS4y(NumeberOfValues).Text = (frmMain.FileSavingDataSet.Tables(0).Rows(149 + (2 * NumeberOfValues))(3) / Parameter_array_SGC120_R2(149 + (2 * NumeberOfValues), 5)).ToString
+                    InputSensorCalib.tbS4x(pointIndex).Text = frmMain.FileSavingDataSet.Tables(0).Rows(148 + (2 * pointIndex))(3).ToString
+                    InputSensorCalib.tbS4y(pointIndex).Text = (frmMain.FileSavingDataSet.Tables(0).Rows(149 + (2 * pointIndex))(3) / Parameter_array_SGC120_R2(149 + (2 * pointIndex), 5)).ToString
 
                 Next
 
             ElseIf (InputSensorCalib.cbS4SensorSelection.SelectedItem = "LOP (0-5V) Sensor") Then
 
-                For NumeberOfValues = 0 To 9
+                For pointIndex = 0 To 9
 
                     ' These are the same rows as the 4-20 mA branch, but x is divided by
                     ' NumberOfAuxiliaryStings1X instead of being shown as stored.
-                    InputSensorCalib.tbS4x(NumeberOfValues).Text = frmMain.FileSavingDataSet.Tables(0).Rows(148 + (2 * NumeberOfValues))(3) / NumberOfAuxiliaryStings1X
-                    InputSensorCalib.tbS4y(NumeberOfValues).Text = (frmMain.FileSavingDataSet.Tables(0).Rows(149 + (2 * NumeberOfValues))(3) / Parameter_array_SGC120_R2(149 + (2 * NumeberOfValues), 5)).ToString
+                    InputSensorCalib.tbS4x(pointIndex).Text = frmMain.FileSavingDataSet.Tables(0).Rows(148 + (2 * pointIndex))(3) / NumberOfAuxiliaryStings1X
+                    InputSensorCalib.tbS4y(pointIndex).Text = (frmMain.FileSavingDataSet.Tables(0).Rows(149 + (2 * pointIndex))(3) / Parameter_array_SGC120_R2(149 + (2 * pointIndex), 5)).ToString
 
                 Next
 
             Else
 
-                For NumeberOfValues = 0 To 9
+                For pointIndex = 0 To 9
 
                     ' No file rows are read here; every point gets the same fixed x and y.
-                    InputSensorCalib.tbS4x(NumeberOfValues).Text = 4
-                    InputSensorCalib.tbS4y(NumeberOfValues).Text = NumberOfAuxiliaryStings1X
+                    InputSensorCalib.tbS4x(pointIndex).Text = 4
+                    InputSensorCalib.tbS4y(pointIndex).Text = NumberOfAuxiliaryStings1X
 
                 Next
 
@@ -547,12 +547,12 @@ Partial Module M_SGC120_R2
             Dim index As Integer
 
             'erase all previous strings
-            For NumeberOfValues = 0 To 9
+            For pointIndex = 0 To 9
 
                 ' Every entry is reset to exactly 32 spaces before any name is placed, and the
                 ' centring below relies on that length. Entries 0..9 of Aux_Inputs_Strings32 must
                 ' exist.
-                Aux_Inputs_Strings32(NumeberOfValues) = "                                "
+                Aux_Inputs_Strings32(pointIndex) = "                                "
 
             Next
 
