@@ -381,10 +381,10 @@ Partial Module M_GC2111_31__R1
         ' A newly constructed DateTimeFormatInfo does not take the machine's culture. Parsing of
         ' the due date therefore depends only on the pattern and separator set below, not on
         ' regional settings.
-        Dim frmIFP As DateTimeFormatInfo = New DateTimeFormatInfo
+        Dim dateFormat As DateTimeFormatInfo = New DateTimeFormatInfo
 
-        frmIFP.ShortDatePattern = "dd/MM/yyyy"
-        frmIFP.DateSeparator = "/"
+        dateFormat.ShortDatePattern = "dd/MM/yyyy"
+        dateFormat.DateSeparator = "/"
 
         ' Built as day/month/year from parameters 342, 343 and 344, matching the dd/MM/yyyy
         ' pattern. Unpadded parts are still accepted by the parse, e.g. stored 5 and 3 give day 5
@@ -396,7 +396,7 @@ Partial Module M_GC2111_31__R1
         frmMaintenance.udMnanceHrsValue.Value = CDec(Parameter_array_2_1(341, 0) / Parameter_array_2_1(341, 5)) 'Maintenance_Alarm_Threshold*
         ' DateTimePicker.Value also throws when the date lies outside the picker's
         ' MinDate..MaxDate range.
-        frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(strDueDate, frmIFP) 'Date display*
+        frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(strDueDate, dateFormat) 'Date display*
         '------------ Strings data -----------
         DigitalInputs.tbDIAName.Text = Aux_Inputs_Strings(0).ToString().TrimEnd()
         DigitalInputs.tbDIBName.Text = Aux_Inputs_Strings(1).ToString().TrimEnd()

@@ -749,13 +749,13 @@ Partial Module M_GC2111__R3
             With frmMaintenance
                 ' This is a separate format provider, so the service date is always read
                 ' day-first, whatever culture the PC is set to.
-                Dim Mnanceserdate As New System.Globalization.DateTimeFormatInfo
+                Dim dateFormat As New System.Globalization.DateTimeFormatInfo
                 ' The order dd, MM, yyyy here must stay in step with the order in which rows 388,
                 ' 389 and 390 are joined below.
-                Mnanceserdate.ShortDatePattern = "dd/MM/yyyy"
+                dateFormat.ShortDatePattern = "dd/MM/yyyy"
                 ' The separator must match the "/" placed between the parts when the date text is
                 ' built below.
-                Mnanceserdate.DateSeparator = "/"
+                dateFormat.DateSeparator = "/"
                 Dim myDate As String
 
                 'TAB	=	Maintenance
@@ -766,10 +766,10 @@ Partial Module M_GC2111__R3
                 '   FileSavingDataSet.Tables(0).Rows.Item(388)(3)		ServiceDate_1				SE Name
                 '   FileSavingDataSet.Tables(0).Rows.Item(389)(3)		ServiceDate_2				SE Name
                 '   FileSavingDataSet.Tables(0).Rows.Item(390)(3)		ServiceDate_3				SE Name
-                Dim A1, B1, C1 As UInt16
-                A1 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows.Item(388)(3))
-                B1 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows.Item(389)(3))
-                C1 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows.Item(390)(3))
+                Dim mnanceDay, mnanceMonth, mnanceYear As UInt16
+                mnanceDay = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows.Item(388)(3))
+                mnanceMonth = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows.Item(389)(3))
+                mnanceYear = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows.Item(390)(3))
                 ' The parts are joined in row order 388, 389, 390. This must match the dd/MM/yyyy
                 ' pattern set above, so row 388 is read as the day, 389 as the month and 390 as
                 ' the year. Each part is divided by its row's scale before joining. A division
@@ -783,7 +783,7 @@ Partial Module M_GC2111__R3
                 ' form a real date (for example day 31 with month 2) throw here. A date outside
                 ' the picker's MinDate to MaxDate range also throws. Either way the load returns
                 ' False.
-                .dpMnanceSerDueDate.Value() = Convert.ToDateTime(myDate, Mnanceserdate)
+                .dpMnanceSerDueDate.Value() = Convert.ToDateTime(myDate, dateFormat)
 
                 'Custom inputs names
                 'All the inputs named by customer

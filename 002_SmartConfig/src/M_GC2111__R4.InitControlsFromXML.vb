@@ -353,13 +353,13 @@ Partial Module M_GC2111__R4
                 frmEngine.udPHTemp.Value = Convert.ToDouble(.Rows(385)(3) / ParameterArray_GC2111_R4(385, 5))
                 frmEngine.chAmbienttemp.CheckState = CType(.Rows(386)(3), CheckState)
                 'maintenance
-                Dim tmpdate As New System.Globalization.DateTimeFormatInfo
-                'The tmpdate must be long, ie: dd/MM/yyyy to be grater than 2000, else, will be interpreted as 19/mm/yyyy
-                tmpdate.ShortDatePattern = "dd/MM/yyyy"
+                Dim dateFormat As New System.Globalization.DateTimeFormatInfo
+                'The dateFormat must be long, ie: dd/MM/yyyy to be grater than 2000, else, will be interpreted as 19/mm/yyyy
+                dateFormat.ShortDatePattern = "dd/MM/yyyy"
                 ' The separator is set explicitly so that the "/"-joined text below parses
                 ' regardless of the machine's regional settings. The pattern makes the first part
                 ' the day and the second the month.
-                tmpdate.DateSeparator = "/"
+                dateFormat.DateSeparator = "/"
                 frmMaintenance.cbMnanceAction.SelectedItem = GetStringFromInteger(CInt(.Rows(387)(3)), 155)
                 frmMaintenance.udMnanceHrsValue.Value = Convert.ToDouble(.Rows(388)(3) / ParameterArray_GC2111_R4(388, 5))
                 Dim serdueday As UInt16 = Convert.ToUInt16(.Rows(389)(3))
@@ -371,7 +371,7 @@ Partial Module M_GC2111__R4
                 Dim serduedate As String = CType(Convert.ToDouble(.Rows(389)(3) / ParameterArray_GC2111_R4(389, 5)), String) + "/" + CType(Convert.ToDouble(.Rows(390)(3) / ParameterArray_GC2111_R4(390, 5)), String) + "/" + CType(Convert.ToDouble(.Rows(391)(3) / ParameterArray_GC2111_R4(391, 5)), String)
                 ' A day that does not exist in the given month throws FormatException and returns
                 ' False.
-                frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(serduedate, tmpdate)
+                frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(serduedate, dateFormat)
                 Dim Str_Len_Aux As String
                 Str_Len_Aux = String.Empty
                 Dim tmpint As Integer = CInt(Str_Len_Aux.Length / 2)

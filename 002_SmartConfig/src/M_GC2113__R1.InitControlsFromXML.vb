@@ -453,9 +453,9 @@ Partial Module M_GC2113__R1
 
             frmMaintenance.cbMnanceAction.SelectedItem = GetStringFromInteger(CInt(frmMain.FileSavingDataSet.Tables(0).Rows(423).Item(3)), COMBO_BOXES_GC2113_R1.ACTION_STATUS)
             frmMaintenance.udMnanceHrsValue.Value = frmMain.FileSavingDataSet.Tables(0).Rows(424).Item(3) / ParameterArray_GC2113_R1(424, 5)
-            Dim ddxt As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(425).Item(3))
-            Dim ddxt1 As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(426).Item(3))
-            Dim ddxt2 As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(427).Item(3))
+            Dim mnanceDay As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(425).Item(3))
+            Dim mnanceMonth As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(426).Item(3))
+            Dim mnanceYear As UInt16 = Convert.ToUInt16(frmMain.FileSavingDataSet.Tables(0).Rows(427).Item(3))
 
             ' Rows 425, 426 and 427 hold the day, month and year, each divided by its own row's
             ' scale. An impossible combination, such as day 31 in month 2, makes parsing throw

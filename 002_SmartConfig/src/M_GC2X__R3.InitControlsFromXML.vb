@@ -555,9 +555,9 @@ Partial Module M_GC2X__R3
             frmEngine.chPHTempEn.CheckState = CType(frmMain.FileSavingDataSet.Tables(0).Rows(437).Item(3), CheckState)   '2)
             frmEngine.udPHTemp.Value = CType(frmMain.FileSavingDataSet.Tables(0).Rows(438).Item(3), Decimal)   '2)
             Dim StrTemp As String
-            Dim tempDate As New System.Globalization.DateTimeFormatInfo
-            tempDate.ShortDatePattern = "dd/MM/yyyy"
-            tempDate.DateSeparator = "/"
+            Dim dateFormat As New System.Globalization.DateTimeFormatInfo
+            dateFormat.ShortDatePattern = "dd/MM/yyyy"
+            dateFormat.DateSeparator = "/"
             ' Rows 441, 442 and 443 are joined as day/month/year text. The dd/MM/yyyy pattern
             ' makes the parse read the first number as the day.
             StrTemp = CType(frmMain.FileSavingDataSet.Tables(0).Rows(441).Item(3) & "/" & frmMain.FileSavingDataSet.Tables(0).Rows(442).Item(3) & "/" & frmMain.FileSavingDataSet.Tables(0).Rows(443).Item(3), String)
@@ -566,7 +566,7 @@ Partial Module M_GC2X__R3
             frmMaintenance.udMnanceHrsValue.Value = CType((frmMain.FileSavingDataSet.Tables(0).Rows(440).Item(3) / Parameter_array_GC2X_R3(440, 5)), Decimal) '2)  maintnance due number
             ' A combination that is not a real date, such as day 0 or month 13, throws here. The
             ' maintenance action and hours above stay set, and the load ends with False.
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(StrTemp, tempDate)
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(StrTemp, dateFormat)
 
 
             ' The stored value is used directly as a list position, not passed through

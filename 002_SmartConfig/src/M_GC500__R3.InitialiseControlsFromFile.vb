@@ -50,8 +50,8 @@ Partial Module M_GC500__R3
 
             Dim hrs As Integer = 0
             Dim mins As Integer = 0
-            Dim timeSeparator As New System.Globalization.DateTimeFormatInfo()
-            timeSeparator.TimeSeparator = ":"
+            Dim timeFormat As New System.Globalization.DateTimeFormatInfo()
+            timeFormat.TimeSeparator = ":"
 
             ' Start time is packed as HHMM, so 1430 gives 14 h 30 min. Minutes of 60 or more are
             ' not rejected but roll over, so 1075 shows 11:15.
@@ -82,8 +82,8 @@ Partial Module M_GC500__R3
 
             Dim hrs2 As Integer = 0
             Dim mins2 As Integer = 0
-            Dim timeSeparator2 As New System.Globalization.DateTimeFormatInfo()
-            timeSeparator2.TimeSeparator = ":"
+            Dim timeFormat2 As New System.Globalization.DateTimeFormatInfo()
+            timeFormat2.TimeSeparator = ":"
 
             Dim valuechoose2 As Integer = Parameter_array_GC500_R3(21, 0)
             hrs2 = valuechoose2 \ 100

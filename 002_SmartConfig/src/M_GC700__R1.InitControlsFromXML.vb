@@ -377,19 +377,19 @@ Partial Module M_GC700__R1
 
             'Maintenance
             Dim newdateformat As New System.Globalization.DateTimeFormatInfo
-            Dim defdateseparator As String
-            Dim datesepearatorvalue1, datesepearatorvalue2, datesepearatorvalue3 As Double
+            Dim dueDateText As String
+            Dim dayValue, monthValue, yearValue As Double
 
             newdateformat.ShortDatePattern = "dd/MM/yyyy"
             newdateformat.DateSeparator = "/"
             ' Rows 300, 301 and 302 are joined as day/month/year text. The pattern set above makes
             ' the parse read the first part as the day, so 5, 3 and a year become the 5th of
             ' March. An impossible day or month throws and fails the load.
-            datesepearatorvalue1 = frmMain.FileSavingDataSet.Tables(0).Rows(300).Item(3) / Parameter_array_GC700_R1(300, 5)
-            datesepearatorvalue2 = frmMain.FileSavingDataSet.Tables(0).Rows(301).Item(3) / Parameter_array_GC700_R1(301, 5)
-            datesepearatorvalue3 = frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3) / Parameter_array_GC700_R1(302, 5)
-            defdateseparator = CStr(datesepearatorvalue1) + "/" + CStr(datesepearatorvalue2) + "/" + CStr(datesepearatorvalue3)
-            frmMaintenance.dpMnanceSerDueDate.Value = System.Convert.ToDateTime(defdateseparator, newdateformat)
+            dayValue = frmMain.FileSavingDataSet.Tables(0).Rows(300).Item(3) / Parameter_array_GC700_R1(300, 5)
+            monthValue = frmMain.FileSavingDataSet.Tables(0).Rows(301).Item(3) / Parameter_array_GC700_R1(301, 5)
+            yearValue = frmMain.FileSavingDataSet.Tables(0).Rows(302).Item(3) / Parameter_array_GC700_R1(302, 5)
+            dueDateText = CStr(dayValue) + "/" + CStr(monthValue) + "/" + CStr(yearValue)
+            frmMaintenance.dpMnanceSerDueDate.Value = System.Convert.ToDateTime(dueDateText, newdateformat)
 
             frmMaintenance.cbMnanceAction.SelectedIndex = frmMain.FileSavingDataSet.Tables(0).Rows(298).Item(3)
             frmMaintenance.udMnanceHrsValue.Value = frmMain.FileSavingDataSet.Tables(0).Rows(299).Item(3) / Parameter_array_GC700_R1(299, 5)

@@ -844,21 +844,21 @@ Partial Module M_SGC110__R2
             frmEngine.udEngHighLvlWarThresh.Value = Parameter_array_SGC110_R2(317, 0) / Parameter_array_SGC110_R2(317, 5)
 
             'Maintenance
-            Dim GetInputAstring As Globalization.DateTimeFormatInfo = New Globalization.DateTimeFormatInfo
+            Dim dateFormat As Globalization.DateTimeFormatInfo = New Globalization.DateTimeFormatInfo
             ' A fresh DateTimeFormatInfo with a day-first pattern makes parsing follow
             ' day/month/year, whatever the machine's regional date order is.
-            GetInputAstring.ShortDatePattern = "dd/MM/yyyy"
-            GetInputAstring.DateSeparator = "/"
+            dateFormat.ShortDatePattern = "dd/MM/yyyy"
+            dateFormat.DateSeparator = "/"
             ' Slots 320, 321 and 322 are joined as day/month/year text. For example, day 5 and
             ' month 3 give "5/3/" followed by the year.
-            Dim GetInputAdate As String = Parameter_array_SGC110_R2(320, 0) & "/" & Parameter_array_SGC110_R2(321, 0) & "/" & Parameter_array_SGC110_R2(322, 0)
+            Dim dueDateText As String = Parameter_array_SGC110_R2(320, 0) & "/" & Parameter_array_SGC110_R2(321, 0) & "/" & Parameter_array_SGC110_R2(322, 0)
 
             frmMaintenance.cbMnanceAction.SelectedIndex = Parameter_array_SGC110_R2(318, 0)
             frmMaintenance.udMnanceHrsValue.Value = Parameter_array_SGC110_R2(319, 0) / Parameter_array_SGC110_R2(319, 5)
             ' A combination that is not a real date, such as month 13 or day 0, throws here. A
             ' date outside the picker's MinDate/MaxDate throws as well. Either way the load
             ' returns False.
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(GetInputAdate, GetInputAstring)
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dueDateText, dateFormat)
 
 
             'Governor details

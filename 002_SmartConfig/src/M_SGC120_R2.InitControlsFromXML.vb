@@ -506,9 +506,9 @@ Partial Module M_SGC120_R2
             Dim month As Double = (frmMain.FileSavingDataSet.Tables(0).Rows(321)(3) / Parameter_array_SGC120_R2(321, 5))
             Dim year As Double = (frmMain.FileSavingDataSet.Tables(0).Rows(322)(3) / Parameter_array_SGC120_R2(322, 5))
 
-            Dim Data As String = day & "/" & month & "/" & year
+            Dim dueDateText As String = day & "/" & month & "/" & year
 
-            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(Data, MyProvider)
+            frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(dueDateText, MyProvider)
 
             ' Rows 318 and 319 are read after the date rows 320..322; the order follows the
             ' screen, not the rows.

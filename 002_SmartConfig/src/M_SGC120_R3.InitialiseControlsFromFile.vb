@@ -52,8 +52,8 @@ Partial Module M_SGC120_R3
             'Start Time Schedule 1
             Dim hrsPart As Integer = 0
             Dim minsPart As Integer = 0
-            Dim cellPtr2 As New System.Globalization.DateTimeFormatInfo
-            cellPtr2.TimeSeparator = ":"
+            Dim timeFormat1 As New System.Globalization.DateTimeFormatInfo
+            timeFormat1.TimeSeparator = ":"
             Dim tempTimer3 As Integer = Parameter_array_SGC120_R3(14, 0)
             ' The start time is stored as one HHMM integer, so 1430 gives 14 hours and 30 minutes.
             ' Nothing limits the parts: 2500 lands on 01:00 of the next day, and a minute part of
@@ -91,8 +91,8 @@ Partial Module M_SGC120_R3
             'Start Time Schedule 2
             hrsPart = 0
             minsPart = 0
-            Dim cellPtr As New System.Globalization.DateTimeFormatInfo
-            cellPtr.TimeSeparator = ":"
+            Dim timeFormat2 As New System.Globalization.DateTimeFormatInfo
+            timeFormat2.TimeSeparator = ":"
             Dim tempTimer As Integer = Parameter_array_SGC120_R3(20, 0)
             ' Same HHMM unpacking as schedule 1, from row 20.
             hrsPart = tempTimer \ 100
