@@ -8,10 +8,10 @@ Partial Module M_GC2X__R1
         ' i is the shared loop counter for curve points and aux names, and it never exceeds 20
         ' here.
         Dim i As UInt16
-        ' str_hours and str_minutes hold packed schedule times, and str_hours is later reused as a
+        ' str_hours and SchedStartTime hold packed schedule times, and str_hours is later reused as a
         ' text offset.
         Dim str_hours As Integer = 0
-        Dim str_minutes As Integer = 0
+        Dim SchedStartTime As Integer = 0
         Dim SchedDuration As Integer = 0
 
         Try
@@ -63,11 +63,11 @@ Partial Module M_GC2X__R1
             ' Start time is packed as hours × 100 + minutes, so 14:30 becomes 1430. The largest
             ' value, 2359, fits in UInt16.
             str_hours = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
-            str_minutes = str_hours + frmModule.dtpSchedulerStartTime1.Value.Minute
+            SchedStartTime = str_hours + frmModule.dtpSchedulerStartTime1.Value.Minute
             ' Duration uses the same packing from the two spin boxes, so 2 h 15 min becomes 215. A
             ' total outside 0 to 65535 makes the UInt16 conversion below throw.
             SchedDuration = CType((frmModule.udSchedDurationHrs1.Value * 100) + frmModule.udSchedDurationMins1.Value, Integer)
-            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = CType(str_minutes, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = CType(SchedStartTime, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = CType(SchedDuration, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = CType(frmModule.chSchdLoadEn1.CheckState, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3) = CType(frmModule.cbSchedEnable2.CheckState, UInt16)
@@ -81,9 +81,9 @@ Partial Module M_GC2X__R1
             End If
             ' The second schedule packs its times the same way as the first, into rows 28 and 29.
             str_hours = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
-            str_minutes = str_hours + frmModule.dtpSchedulerStartTime2.Value.Minute
+            SchedStartTime = str_hours + frmModule.dtpSchedulerStartTime2.Value.Minute
             SchedDuration = CType((frmModule.udSchedDurationHrs2.Value * 100) + frmModule.udSchedDurationMins2.Value, Integer)
-            frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = CType(str_minutes, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = CType(SchedStartTime, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = CType(SchedDuration, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(30).Item(3) = CType(frmModule.chSchdLoadEn2.CheckState, UInt16)
             ' Digital Inputs configuration

@@ -58,11 +58,11 @@ Partial Module M_GC2X__R3
             ' Hours and minutes are added to today's midnight without range checks. A stored 90
             ' gives hour 0 and minute 90, which shows as 01:30.
             frmModule.dtpSchedulerStartTime1.Value = Today.AddHours(hour1).AddMinutes(min1)
-            Dim minits1 As Integer = 0
+            Dim durationHhmm As Integer = 0
             ' The duration uses the same packing, so a stored 130 means 1 hour 30 minutes.
-            minits1 = CType(frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3), Integer)
-            frmModule.udSchedDurationHrs1.Value = minits1 \ 100
-            frmModule.udSchedDurationMins1.Value = minits1 Mod 100
+            durationHhmm = CType(frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3), Integer)
+            frmModule.udSchedDurationHrs1.Value = durationHhmm \ 100
+            frmModule.udSchedDurationMins1.Value = durationHhmm Mod 100
             frmModule.chSchdLoadEn1.CheckState = CType(frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3), CheckState)
 
             frmModule.cbSchedEnable2.CheckState = CType(frmMain.FileSavingDataSet.Tables(0).Rows(25).Item(3), CheckState)
@@ -81,10 +81,10 @@ Partial Module M_GC2X__R3
             hour2 = time2 \ 100
             min2 = time2 Mod 100
             frmModule.dtpSchedulerStartTime2.Value = Today.AddHours(hour2).AddMinutes(min2)
-            ' minits1 is reused here for the second schedule's duration.
-            minits1 = CType(frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3), Integer)
-            frmModule.udSchedDurationHrs2.Value = minits1 \ 100
-            frmModule.udSchedDurationMins2.Value = minits1 Mod 100
+            ' durationHhmm is reused here for the second schedule's duration.
+            durationHhmm = CType(frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3), Integer)
+            frmModule.udSchedDurationHrs2.Value = durationHhmm \ 100
+            frmModule.udSchedDurationMins2.Value = durationHhmm Mod 100
             frmModule.chSchdLoadEn2.CheckState = CType(frmMain.FileSavingDataSet.Tables(0).Rows(30).Item(3), CheckState)
 
 

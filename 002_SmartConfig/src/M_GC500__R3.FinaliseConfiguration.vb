@@ -15,9 +15,9 @@ Partial Module M_GC500__R3
 
             ' convert schedule settings 1 & 2 back to hhmm format
             Dim Start1Time_hhmm As Integer = 0
-            Dim Duration1_ddmm As Integer = 0
+            Dim Duration1_hhmm As Integer = 0
             Dim Start2Time_hhmm As Integer = 0
-            Dim Duration2_ddmm As Integer = 0
+            Dim Duration2_hhmm As Integer = 0
 
             Parameter_array_GC500_R3(0, 0) = frmModule.cbPowerOnMode.SelectedIndex
             ' A check box stores its CheckState as a number: 0 unchecked, 1 checked, 2
@@ -51,9 +51,9 @@ Partial Module M_GC500__R3
             ' Duration uses the same packing, so 2 h 30 min becomes 230. The multiply stays in
             ' Decimal, and CInt rounds any fraction to the nearest whole number. A result above
             ' 65535 makes the UInt16 conversion throw.
-            Duration1_ddmm = CInt(frmModule.udSchedDurationHrs1.Value * 100D + frmModule.udSchedDurationMins1.Value)
+            Duration1_hhmm = CInt(frmModule.udSchedDurationHrs1.Value * 100D + frmModule.udSchedDurationMins1.Value)
             Parameter_array_GC500_R3(15, 0) = Convert.ToUInt16(Start1Time_hhmm)
-            Parameter_array_GC500_R3(16, 0) = Convert.ToUInt16(Duration1_ddmm)
+            Parameter_array_GC500_R3(16, 0) = Convert.ToUInt16(Duration1_hhmm)
             Parameter_array_GC500_R3(17, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn1.CheckState)
             Parameter_array_GC500_R3(18, 0) = Convert.ToUInt16(frmModule.cbSchedEnable2.CheckState)
             Parameter_array_GC500_R3(19, 0) = frmModule.cbShedOccur2.SelectedIndex
@@ -65,9 +65,9 @@ Partial Module M_GC500__R3
                 Parameter_array_GC500_R3(20, 0) = Convert.ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
             Start2Time_hhmm = frmModule.dtpSchedulerStartTime2.Value.Hour * 100 + frmModule.dtpSchedulerStartTime2.Value.Minute
-            Duration2_ddmm = CInt(frmModule.udSchedDurationHrs2.Value * 100D + frmModule.udSchedDurationMins2.Value)
+            Duration2_hhmm = CInt(frmModule.udSchedDurationHrs2.Value * 100D + frmModule.udSchedDurationMins2.Value)
             Parameter_array_GC500_R3(21, 0) = Convert.ToUInt16(Start2Time_hhmm)
-            Parameter_array_GC500_R3(22, 0) = Convert.ToUInt16(Duration2_ddmm)
+            Parameter_array_GC500_R3(22, 0) = Convert.ToUInt16(Duration2_hhmm)
             Parameter_array_GC500_R3(23, 0) = Convert.ToUInt16(frmModule.chSchdLoadEn2.CheckState)
             Parameter_array_GC500_R3(24, 0) = Convert.ToUInt16(frmModule.cbCyclicDGMode.CheckState)
             ' The cyclic on/off times are stored as signed 16-bit values after scaling, unlike the

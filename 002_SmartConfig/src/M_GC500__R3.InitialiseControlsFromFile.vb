@@ -55,9 +55,9 @@ Partial Module M_GC500__R3
 
             ' Start time is packed as HHMM, so 1430 gives 14 h 30 min. Minutes of 60 or more are
             ' not rejected but roll over, so 1075 shows 11:15.
-            Dim valuechoose As Integer = Parameter_array_GC500_R3(15, 0)
-            hrs = valuechoose \ 100
-            mins = valuechoose Mod 100
+            Dim packedTime As Integer = Parameter_array_GC500_R3(15, 0)
+            hrs = packedTime \ 100
+            mins = packedTime Mod 100
 
             frmModule.dtpSchedulerStartTime1.Value = Today.AddHours(hrs).AddMinutes(mins)
 
@@ -85,9 +85,9 @@ Partial Module M_GC500__R3
             Dim timeFormat2 As New System.Globalization.DateTimeFormatInfo()
             timeFormat2.TimeSeparator = ":"
 
-            Dim valuechoose2 As Integer = Parameter_array_GC500_R3(21, 0)
-            hrs2 = valuechoose2 \ 100
-            mins2 = valuechoose2 Mod 100
+            Dim packedTime2 As Integer = Parameter_array_GC500_R3(21, 0)
+            hrs2 = packedTime2 \ 100
+            mins2 = packedTime2 Mod 100
 
             frmModule.dtpSchedulerStartTime2.Value = Today.AddHours(hrs2).AddMinutes(mins2)
 

@@ -56,14 +56,14 @@ Partial Module M_GC600__R1
             ' Only the time of day carries meaning here, because the date part is always today.
             frmModule.dtpSchedulerStartTime1.Value = Today.AddHours(hours_val).AddMinutes(min_val)
 
-            Dim dursecval As Integer = 0
+            Dim duration As Integer = 0
 
             ' The duration uses the same packing, so 230 gives 2 hours and 30 minutes. Here each
             ' part goes to its own box, so a minute part above 59 is accepted only if the minutes
             ' box's Maximum allows it.
-            dursecval = Parameter_array_GC600_R1(16, 0)
-            frmModule.udSchedDurationHrs1.Value = dursecval \ 100
-            frmModule.udSchedDurationMins1.Value = dursecval Mod 100
+            duration = Parameter_array_GC600_R1(16, 0)
+            frmModule.udSchedDurationHrs1.Value = duration \ 100
+            frmModule.udSchedDurationMins1.Value = duration Mod 100
 
             frmModule.chSchdLoadEn1.CheckState = CType(Parameter_array_GC600_R1(17, 0), CheckState)
 
@@ -86,11 +86,11 @@ Partial Module M_GC600__R1
             min_val_2 = tmp_integer Mod 100
             frmModule.dtpSchedulerStartTime2.Value = Today.AddHours(hours_val_2).AddMinutes(min_val_2)
 
-            Dim dursecval_2 As Integer = 0
+            Dim duration_2 As Integer = 0
 
-            dursecval_2 = Parameter_array_GC600_R1(22, 0)
-            frmModule.udSchedDurationHrs2.Value = dursecval_2 \ 100
-            frmModule.udSchedDurationMins2.Value = dursecval_2 Mod 100
+            duration_2 = Parameter_array_GC600_R1(22, 0)
+            frmModule.udSchedDurationHrs2.Value = duration_2 \ 100
+            frmModule.udSchedDurationMins2.Value = duration_2 Mod 100
 
             frmModule.chSchdLoadEn2.CheckState = CType(Parameter_array_GC600_R1(23, 0), CheckState)
 

@@ -50,9 +50,9 @@ Partial Module M_SGC120_R2
 
             ' The start time is stored as hours times 100 plus minutes, e.g. 1430 gives 14 h and
             ' 30 min. Minutes above 59 carry into the next hour, e.g. 1075 shows 11:15.
-            Dim totalInMins As Integer = Parameter_array_SGC120_R2(14, 0)
-            hr = totalInMins \ 100
-            min = totalInMins Mod 100
+            Dim startHhmm1 As Integer = Parameter_array_SGC120_R2(14, 0)
+            hr = startHhmm1 \ 100
+            min = startHhmm1 Mod 100
 
             frmModule.dtpSchedulerStartTime1.Value = Today.AddHours(hr).AddMinutes(min)
 
@@ -82,9 +82,9 @@ Partial Module M_SGC120_R2
             dateFormat1.TimeSeparator = ":"
 
             ' Same hours times 100 plus minutes encoding as schedule 1, e.g. 615 gives 06:15.
-            Dim totalInMins1 As Integer = Parameter_array_SGC120_R2(20, 0)
-            hr = totalInMins1 \ 100
-            min = totalInMins1 Mod 100
+            Dim startHhmm2 As Integer = Parameter_array_SGC120_R2(20, 0)
+            hr = startHhmm2 \ 100
+            min = startHhmm2 Mod 100
 
             frmModule.dtpSchedulerStartTime2.Value = Today.AddHours(hr).AddMinutes(min)
 

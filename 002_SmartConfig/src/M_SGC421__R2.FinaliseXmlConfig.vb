@@ -29,12 +29,12 @@ Partial Module M_SGC421__R2
             ' kk counts the 21 name entries in the final loop. The largest index it reaches is 20.
             Dim kk As UShort
 
-            ' hour, min, Duration and Month are shared by both schedules and night mode. Each use
+            ' hour, min, Duration and packedTime are shared by both schedules and night mode. Each use
             ' sets them again before reading them.
             Dim hour As Integer = 0
             Dim min As Integer = 0
             Dim Duration As Integer = 0
-            Dim Month As Integer = 0
+            Dim packedTime As Integer = 0
 
             'to read xml file using this application we must 
             'change the dataset table with the correct xml file that will be loaded to the module 
@@ -148,11 +148,11 @@ Partial Module M_SGC421__R2
             End If
 
             ' The start time is packed as hours × 100 + minutes, so 14:35 becomes 1435. The
-            ' largest possible value, 23:59, packs to 2359 and fits the 16-bit row. Month receives
-            ' this packed time.
+            ' largest possible value, 23:59, packs to 2359 and fits the 16-bit row. packedTime receives
+            ' it.
             hour = frmModule.dtpSchedulerStartTime1.Value.Hour * 100
             min = frmModule.dtpSchedulerStartTime1.Value.Minute
-            Month = hour + min
+            packedTime = hour + min
 
             ' The duration is packed the same way, hours × 100 + minutes, so 2 h 30 min becomes
             ' 230. Minutes are not checked against 59 here, so 1 h 75 min packs as 175. A packed
@@ -160,7 +160,7 @@ Partial Module M_SGC421__R2
             Duration =
                 ToInt32(frmModule.udSchedDurationHrs1.Value * 100 + frmModule.udSchedDurationMins1.Value)
             frmMain.FileSavingDataSet.Tables(0).Rows(22).Item(3) = 
-                CType(System.Convert.ToUInt16(Month), UInt16)
+                CType(System.Convert.ToUInt16(packedTime), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(23).Item(3) = 
                 CType(System.Convert.ToUInt16(Duration), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(24).Item(3) = 
@@ -192,17 +192,17 @@ Partial Module M_SGC421__R2
                     ToUInt16(frmModule.udSchedulerMonthDay2.Value)
             End If
 
-            ' hour, min and Month are reused from schedule 1, so the schedule 1 values are
+            ' hour, min and packedTime are reused from schedule 1, so the schedule 1 values are
             ' overwritten here. They were already stored in rows 22 and 23.
             hour = frmModule.dtpSchedulerStartTime2.Value.Hour * 100
             min = frmModule.dtpSchedulerStartTime2.Value.Minute
-            Month = hour + min
+            packedTime = hour + min
 
             Duration =
                     ToInt32(frmModule.udSchedDurationHrs2.Value * 100 +
                     frmModule.udSchedDurationMins2.Value)
             frmMain.FileSavingDataSet.Tables(0).Rows(28).Item(3) = 
-                CType(System.Convert.ToUInt16(Month), UInt16)
+                CType(System.Convert.ToUInt16(packedTime), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(29).Item(3) = 
                 CType(System.Convert.ToUInt16(Duration), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(30).Item(3) = 
