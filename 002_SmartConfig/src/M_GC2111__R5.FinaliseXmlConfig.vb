@@ -440,104 +440,104 @@ Partial Module M_GC2111__R5
                 Aux_Inputs_Strings(modCnt) = "                    "
             Next
 
-            ' saveStringLength is only the insert position for each name.
-            Dim saveStringLength As Integer
+            ' StartPosition is only the insert position for each name.
+            Dim StartPosition As Integer
             'profile strings
-            saveStringLength = (Aux_Inputs_Strings(0).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
+            StartPosition = (Aux_Inputs_Strings(0).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
             ' Removes as many spaces as the name has characters, then inserts the name, so the
             ' total stays 20. For example, "FUEL" becomes "FUEL" followed by 16 spaces. A name
             ' longer than 20 characters makes Remove throw, and the save returns False. An empty
             ' name leaves 20 spaces.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(saveStringLength, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(saveStringLength, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(1).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(saveStringLength, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(saveStringLength, DigitalInputs.tbDIBName.Text)
+            StartPosition = (Aux_Inputs_Strings(1).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(2).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(saveStringLength, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(saveStringLength, DigitalInputs.tbDICName.Text)
+            StartPosition = (Aux_Inputs_Strings(2).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(3).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(saveStringLength, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(saveStringLength, DigitalInputs.tbDIDName.Text)
+            StartPosition = (Aux_Inputs_Strings(3).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(4).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(saveStringLength, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(saveStringLength, DigitalInputs.tbDIEName.Text)
+            StartPosition = (Aux_Inputs_Strings(4).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(5).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(saveStringLength, DigitalInputs.tbDI2FName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(saveStringLength, DigitalInputs.tbDI2FName.Text)
+            StartPosition = (Aux_Inputs_Strings(5).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, DigitalInputs.tbDI2FName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(6).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(saveStringLength, DigitalInputs.tbDI2GName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(saveStringLength, DigitalInputs.tbDI2GName.Text)
+            StartPosition = (Aux_Inputs_Strings(6).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, DigitalInputs.tbDI2GName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(7).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(saveStringLength, DigitalInputs.tbDI2HName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(saveStringLength, DigitalInputs.tbDI2HName.Text)
+            StartPosition = (Aux_Inputs_Strings(7).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, DigitalInputs.tbDI2HName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(8).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(saveStringLength, DigitalInputs.tbDI2IName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(saveStringLength, DigitalInputs.tbDI2IName.Text)
+            StartPosition = (Aux_Inputs_Strings(8).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, DigitalInputs.tbDI2IName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(9).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(saveStringLength, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(saveStringLength, InputSensorCalib.tbDIFName.Text)
+            StartPosition = (Aux_Inputs_Strings(9).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(10).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(saveStringLength, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(saveStringLength, InputSensorCalib.tbDIHName.Text)
+            StartPosition = (Aux_Inputs_Strings(10).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(11).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(saveStringLength, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(saveStringLength, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = (Aux_Inputs_Strings(11).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(12).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(saveStringLength, InputSensorCalib.tbDIMName.Text.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(saveStringLength, InputSensorCalib.tbDIMName.Text)
+            StartPosition = (Aux_Inputs_Strings(12).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, InputSensorCalib.tbDIMName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(13).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(saveStringLength, InputSensorCalib.tbDINName.Text.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(saveStringLength, InputSensorCalib.tbDINName.Text)
+            StartPosition = (Aux_Inputs_Strings(13).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, InputSensorCalib.tbDINName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(14).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(saveStringLength, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(saveStringLength, InputSensorCalib.tbDIOName.Text)
+            StartPosition = (Aux_Inputs_Strings(14).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, InputSensorCalib.tbDIOName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(15).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(saveStringLength, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(saveStringLength, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = (Aux_Inputs_Strings(15).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(16).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(saveStringLength, InputSensorCalib.tbS2AuxName.Text.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(saveStringLength, InputSensorCalib.tbS2AuxName.Text)
+            StartPosition = (Aux_Inputs_Strings(16).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text)
 
-            saveStringLength = (Aux_Inputs_Strings(17).ToString.Length / 2)
-            saveStringLength = 10 - saveStringLength
+            StartPosition = (Aux_Inputs_Strings(17).ToString.Length / 2)
+            StartPosition = 10 - StartPosition
             ' Slot 17 holds the profile id from the module screen, padded to 20 the same way as
             ' the input names.
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(saveStringLength, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(saveStringLength, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
             ' Writes the 18 padded names to rows 423 to 440 (slot 0 to 421 + 2 = 423, slot 17 to
             ' 440). Row 422 is not written by this function.

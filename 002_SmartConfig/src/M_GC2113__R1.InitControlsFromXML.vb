@@ -464,7 +464,7 @@ Partial Module M_GC2113__R1
             frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(serDate, dateFormatInfo)
 
             Dim tempString As String = String.Empty
-            Dim tempBy As Integer = CInt(tempString.Length / 2)
+            Dim StartPosition As Integer = CInt(tempString.Length / 2)
             For i As Integer = 0 To 17 'auxilialry input
 
                 ' This resets the slot to exactly 20 spaces on every pass, so the centring
@@ -474,20 +474,20 @@ Partial Module M_GC2113__R1
                 ' 2). A DBNull cell turns into an empty string through ToString and gives a blank
                 ' name.
                 tempString = frmMain.FileSavingDataSet.Tables(0).Rows(427 + (i + 2)).Item(3).ToString
-                ' Each name is centred in a 20-space field. tempBy is 10 - CInt(length / 2): that
+                ' Each name is centred in a 20-space field. StartPosition is 10 - CInt(length / 2): that
                 ' many spaces stay in front, and the name replaces as many spaces as it has
                 ' characters, so the total stays 20. For example, "PUMP" (4 characters) gives
-                ' tempBy 8, producing 8 spaces, PUMP, then 8 spaces. CInt rounds halves to even,
+                ' StartPosition 8, producing 8 spaces, PUMP, then 8 spaces. CInt rounds halves to even,
                 ' so a 5-character name gives 10 - 2 = 8 and leaves 7 spaces after it.
-                tempBy = CInt(tempString.Length / 2)
-                tempBy = 10 - tempBy
-                ' Remove only works while tempBy plus the name length fits inside 20 characters. A
-                ' 20-character name gives tempBy 0 and fills the field exactly. A 21-character
-                ' name rounds 10.5 down to 10, giving tempBy 0, and Remove(0, 21) on a
+                StartPosition = CInt(tempString.Length / 2)
+                StartPosition = 10 - StartPosition
+                ' Remove only works while StartPosition plus the name length fits inside 20 characters. A
+                ' 20-character name gives StartPosition 0 and fills the field exactly. A 21-character
+                ' name rounds 10.5 down to 10, giving StartPosition 0, and Remove(0, 21) on a
                 ' 20-character string throws ArgumentOutOfRangeException, so the whole load
                 ' returns False. An empty name removes nothing and leaves 20 spaces.
-                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Remove(tempBy, tempString.Length)
-                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Insert(tempBy, tempString)
+                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Remove(StartPosition, tempString.Length)
+                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Insert(StartPosition, tempString)
             Next
 
             'input names from 0 to 17

@@ -10,7 +10,7 @@ Partial Module M_GC500__R3
     ''' </summary>
     Function FinaliseConfiguration_GC500_R3() As Boolean
         Dim uLoop As UInt16
-        Dim IntLenNameString As Integer
+        Dim StartPosition As Integer
         Try
 
             ' convert schedule settings 1 & 2 back to hhmm format
@@ -397,61 +397,61 @@ Partial Module M_GC500__R3
 
             ' The buffer is 32 characters long, so this gives 32 / 2 = 16 and then 16 - 16 = 0.
             ' The name is therefore written from the first column.
-            IntLenNameString = CInt((Aux_Inputs_Strings32(0).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
+            StartPosition = CInt((Aux_Inputs_Strings32(0).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
             ' Remove takes out as many spaces as the name has characters, and Insert puts the name
             ' back at the same position. This keeps the string at 32 characters. A name longer
             ' than 32 characters makes Remove throw, and the function returns False.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(IntLenNameString, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(IntLenNameString, DigitalInputs.tbDIAName.Text)     ' place DIA / term No. 9 Name
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)     ' place DIA / term No. 9 Name
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(1).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(IntLenNameString, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(IntLenNameString, DigitalInputs.tbDIBName.Text)     ' place DIB / term No. 10 Name
+            StartPosition = CInt((Aux_Inputs_Strings32(1).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)     ' place DIB / term No. 10 Name
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(2).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(IntLenNameString, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(IntLenNameString, DigitalInputs.tbDICName.Text)     ' place DIC / term No. 11 Name
+            StartPosition = CInt((Aux_Inputs_Strings32(2).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)     ' place DIC / term No. 11 Name
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(3).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(IntLenNameString, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(IntLenNameString, DigitalInputs.tbDIDName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings32(3).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(4).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(IntLenNameString, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(IntLenNameString, DigitalInputs.tbDIEName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings32(4).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(5).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(IntLenNameString, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(IntLenNameString, InputSensorCalib.tbDIFName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings32(5).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(6).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(IntLenNameString, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(IntLenNameString, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings32(6).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(7).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(IntLenNameString, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(IntLenNameString, InputSensorCalib.tbDIHName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings32(7).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            IntLenNameString = CInt((Aux_Inputs_Strings32(8).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(IntLenNameString, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(IntLenNameString, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings32(8).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
 
             ' The profile ID goes into entry 9 using the same remove-then-insert steps as the
             ' input names.
-            IntLenNameString = CInt((Aux_Inputs_Strings32(9).ToString.Length) / 2)
-            IntLenNameString = 16 - IntLenNameString
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(IntLenNameString, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(IntLenNameString, frmModule.tbProfileId.Text)
+            StartPosition = CInt((Aux_Inputs_Strings32(9).ToString.Length) / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
             Return True
         Catch ex As Exception
             ' The exception is dropped, so the caller only learns that some field failed, not

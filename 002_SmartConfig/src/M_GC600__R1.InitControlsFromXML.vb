@@ -463,7 +463,7 @@ Partial Module M_GC600__R1
 
             Next
 
-            Dim textString As String : Dim Counter As Integer
+            Dim textString As String : Dim StartPosition As Integer
 
             ' Names come from rows 332 to 341 as plain text and do not go through the scale
             ' table.
@@ -472,78 +472,78 @@ Partial Module M_GC600__R1
             ' halves to even. A 5-character name gives CInt(2.5) = 2 and starts at 14. A
             ' 7-character name gives CInt(3.5) = 4 and starts at 12. A 6-character name starts
             ' at 13 and ends at 18.
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
+            StartPosition = 16 - StartPosition
             ' Removing exactly as many spaces as the name is long, then inserting the name,
             ' keeps the buffer at 32 characters. Names up to 32 characters fit. A 33-character
             ' name gives a start of 0, Remove runs past the end and throws, and the whole load
             ' returns False.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert((Counter), textString)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(333).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(334).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(335).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(336).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(337).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(338).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(339).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(340).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert((StartPosition), textString)
 
             textString = frmMain.FileSavingDataSet.Tables(0).Rows(341).Item(3).ToString
-            Counter = CInt((textString.Length / 2))
+            StartPosition = CInt((textString.Length / 2))
 
-            Counter = 16 - Counter
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove((Counter), textString.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert((Counter), textString)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove((StartPosition), textString.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert((StartPosition), textString)
 
 
             ' TrimEnd strips only the trailing padding, so the leading spaces from the

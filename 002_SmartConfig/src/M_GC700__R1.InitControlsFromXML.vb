@@ -437,69 +437,69 @@ Partial Module M_GC700__R1
             Next
 
             Dim kk1 As String
-            Dim size11 As Integer
+            Dim StartPosition As Integer
 
             ' A DBNull cell becomes an empty string here. Nothing is then removed or inserted, and
             ' the slot stays all spaces, so its text box ends up empty.
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(332).Item(3).ToString
             ' Length / 2 gives a Double that is rounded to Integer on assignment, with halves
             ' going to the even number: a 5-character name gives 2 and a 7-character name gives 4.
-            size11 = kk1.Length / 2
+            StartPosition = kk1.Length / 2
             ' The name is placed so its middle falls on column NumberOfAuxiliaryStings1X. A
             ' 6-character name starts 3 places before that column.
-            size11 = NumberOfAuxiliaryStings1X - size11
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
             ' Remove deletes exactly as many padding characters as Insert adds next, so the buffer
             ' keeps its length. If the start is negative or the name runs past the end of the
             ' buffer, Remove throws and the whole load returns False.
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(size11, kk1)
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(333).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(334).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(335).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(336).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(337).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(338).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(339).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Insert(StartPosition, kk1)
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(340).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Insert(StartPosition, kk1)
 
 
             kk1 = frmMain.FileSavingDataSet.Tables(0).Rows(341).Item(3).ToString
-            size11 = kk1.Length / 2
-            size11 = NumberOfAuxiliaryStings1X - size11
-            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Remove(size11, kk1.Length)
-            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Insert(size11, kk1)
+            StartPosition = kk1.Length / 2
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Remove(StartPosition, kk1.Length)
+            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Insert(StartPosition, kk1)
 
 
             ' TrimEnd strips only the trailing padding. The leading spaces added by centering stay

@@ -14,7 +14,7 @@ Partial Module M_SGC110__R3
 
         ' The final configuration is stored in a temporary buffer called parameter_array.  This areay is used
         'to drive the data download to the module
-        Dim MyCount As Integer
+        Dim StartPosition As Integer
         Dim i As UInt16 'general purpose counter
 
         Dim ScheduledTimeSetup As Integer = 0 'used to align the time, hours and minutes to correct bit positions
@@ -556,94 +556,94 @@ Partial Module M_SGC110__R3
 
             'DIGITAL INPUT A NAME
             ' compute the center position in the string
-            MyCount = Aux_Inputs_Strings32(0).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(0).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(MyCount, DigitalInputs.tbDIAName.Text.Length)
-            ' At this point every string is 32 spaces long, so MyCount works out to 16 - 16 = 0
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            ' At this point every string is 32 spaces long, so StartPosition works out to 16 - 16 = 0
             ' and the name starts at the first character. Remove then Insert swaps the same number
             ' of spaces for the name, so the result stays 32 characters long. A name longer than
             ' 32 characters makes Remove throw, and the function returns False. An empty name
             ' leaves the 32 spaces unchanged.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(MyCount, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
             'DIGITAL INPUT B NAME
-            MyCount = Aux_Inputs_Strings32(1).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(1).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(MyCount, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
             ' Entries 1 to 9 repeat the same steps as entry 0. Only the source text box changes.
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(MyCount, DigitalInputs.tbDIBName.Text)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
             'DIGITAL INPUT C NAME
-            MyCount = Aux_Inputs_Strings32(2).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(2).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(MyCount, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(MyCount, DigitalInputs.tbDICName.Text)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
             'DIGITAL INPUT D NAME
-            MyCount = Aux_Inputs_Strings32(3).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(3).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(MyCount, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(MyCount, DigitalInputs.tbDIDName.Text)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
             'DIGITAL INPUT E NAME
-            MyCount = Aux_Inputs_Strings32(4).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(4).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(MyCount, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(MyCount, DigitalInputs.tbDIEName.Text)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
             'DIGITAL INPUT F NAME
-            MyCount = Aux_Inputs_Strings32(5).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(5).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(MyCount, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
             ' Entry 5 takes its name from the F text box on the sensor calibration screen, and
             ' entry 6 from the engine temperature text box. The two are kept as separate strings.
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(MyCount, InputSensorCalib.tbDIFName.Text)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
             'ENGINE TEMPERATURE DIGITAL INPUT NAME
-            MyCount = Aux_Inputs_Strings32(6).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(6).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(MyCount, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(MyCount, InputSensorCalib.tbEngTempDIName.Text)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
             'NEW DIGITAL INPUT H NAME
-            MyCount = Aux_Inputs_Strings32(7).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(7).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(MyCount, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(MyCount, InputSensorCalib.tbDIHName.Text)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
             'S4 DIGITAL INPUT NAME
-            MyCount = Aux_Inputs_Strings32(8).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(8).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(MyCount, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(MyCount, InputSensorCalib.tbS4DigitalInputName.Text)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
             'Profile ID Name 
-            MyCount = Aux_Inputs_Strings32(9).ToString.Length / 2
+            StartPosition = Aux_Inputs_Strings32(9).ToString.Length / 2
             ' position the center_position
-            MyCount = 16 - MyCount
+            StartPosition = 16 - StartPosition
             'remove any previous strings , just in case
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(MyCount, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
             ' The profile identifier occupies the last entry, 9. Like the input names, it must be
             ' 32 characters or shorter.
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(MyCount, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
         Catch ex As Exception
             ' Any exception from parsing, conversion, a missing selection or an over-long name

@@ -13,7 +13,7 @@ Partial Module M_SGC120_R2
         ' keep their old ones, so on False the table is part old and part new.
         Try
             Dim ind As UInt16
-            Dim UInt16Temp As Integer
+            Dim StartPosition As Integer
 
             Dim SchedulerDuration1 As Integer = 0
             Dim SchedulerStartTime1 As Integer = 0
@@ -588,62 +588,62 @@ Partial Module M_SGC120_R2
                 Aux_Inputs_Strings32(ind) = "                                "
             Next
             ' Digital inputs
-            UInt16Temp = Aux_Inputs_Strings32(0).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
+            StartPosition = Aux_Inputs_Strings32(0).ToString.Length / 2
+            StartPosition = 16 - StartPosition
             ' Remove deletes as many spaces as the name has characters and Insert puts the name in
             ' their place, so the result stays 32 characters. "PUMP" becomes "PUMP" followed by 28
             ' spaces. A name longer than 32 characters makes Remove throw, and the save returns
             ' False. An empty name leaves 32 spaces.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(UInt16Temp, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(UInt16Temp, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            UInt16Temp = Aux_Inputs_Strings32(1).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(UInt16Temp, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(UInt16Temp, DigitalInputs.tbDIBName.Text)
+            StartPosition = Aux_Inputs_Strings32(1).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            UInt16Temp = Aux_Inputs_Strings32(2).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(UInt16Temp, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(UInt16Temp, DigitalInputs.tbDICName.Text)
+            StartPosition = Aux_Inputs_Strings32(2).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            UInt16Temp = Aux_Inputs_Strings32(3).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(UInt16Temp, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(UInt16Temp, DigitalInputs.tbDIDName.Text)
+            StartPosition = Aux_Inputs_Strings32(3).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            UInt16Temp = Aux_Inputs_Strings32(4).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(UInt16Temp, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(UInt16Temp, DigitalInputs.tbDIEName.Text)
+            StartPosition = Aux_Inputs_Strings32(4).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
             ' Digital inputs
-            UInt16Temp = Aux_Inputs_Strings32(5).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(UInt16Temp, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(UInt16Temp, InputSensorCalib.tbDIFName.Text)
+            StartPosition = Aux_Inputs_Strings32(5).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            UInt16Temp = Aux_Inputs_Strings32(6).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(UInt16Temp, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(UInt16Temp, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = Aux_Inputs_Strings32(6).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            UInt16Temp = Aux_Inputs_Strings32(7).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(UInt16Temp, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(UInt16Temp, InputSensorCalib.tbDIHName.Text)
+            StartPosition = Aux_Inputs_Strings32(7).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            UInt16Temp = Aux_Inputs_Strings32(8).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(UInt16Temp, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(UInt16Temp, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = Aux_Inputs_Strings32(8).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
             ' Slot 9 holds the profile id from the module screen, not an input name, and follows
             ' the same 32-character rule.
-            UInt16Temp = Aux_Inputs_Strings32(9).ToString.Length / 2
-            UInt16Temp = 16 - UInt16Temp
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(UInt16Temp, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(UInt16Temp, frmModule.tbProfileId.Text)
+            StartPosition = Aux_Inputs_Strings32(9).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
             ' The ten buffers go into rows 344 to 353 in slot order. Row 343 is not written here
             ' and keeps its previous value.

@@ -538,73 +538,73 @@ Partial Module M_SGC120_R3
             Next
 
             Dim t1 As String
-            Dim Remark1 As Integer
+            Dim StartPosition As Integer
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(345).Item(3).ToString   '  345
             ' Length / 2 gives a Double, and assigning it to an Integer rounds halves to even. For
             ' "PUMP" (4 characters) the start is 16 - 2 = 14. For 5 characters, 2.5 rounds to 2
             ' and the start is 14. For 7 characters, 3.5 rounds to 4 and the start is 12.
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
             ' Remove and then Insert of the same length keeps the slot at exactly 32 characters.
             ' Text longer than 32 characters makes Remove run past the end, which throws and ends
             ' the load with False. An empty value leaves the slot blank.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(Remark1, t1)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(346).Item(3).ToString  '  346
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(347).Item(3).ToString   ' 347
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(348).Item(3).ToString      ' 348
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(349).Item(3).ToString   '  349
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(350).Item(3).ToString  ' 350
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(351).Item(3).ToString  ' 351
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(352).Item(3).ToString  ' 352
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(353).Item(3).ToString  ' 353
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(StartPosition, t1)
 
             t1 = frmMain.FileSavingDataSet.Tables(0).Rows(354).Item(3).ToString  '  354
-            Remark1 = t1.Length / 2
-            Remark1 = 16 - Remark1
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(Remark1, t1.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(Remark1, t1)
+            StartPosition = t1.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(StartPosition, t1.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(StartPosition, t1)
 
 
             ' updating the controls with values from array Aux_Inputs_Strings32
