@@ -558,145 +558,145 @@ Partial Module M_GC2100_R1
 
             Next
 
-            Dim auxAddress As String
+            Dim labelText As String
             Dim StartPosition As Integer
             ' If the cell is DBNull, ToString gives an empty string, which leaves the label as 20
             ' spaces.
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(33).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(33).Item(3).ToString
             ' CInt rounds half to even. A length of 5 gives 2, so text starts at column 8. A
             ' length of 7 gives 4, so text starts at column 6. A length of 6 starts at column 7
             ' with 7 spaces on each side.
-            StartPosition = CInt(auxAddress.Length / 2)
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
             ' Removing exactly as many spaces as are inserted keeps the label at 20 characters.
             ' Text of 21 or more characters makes Remove run past the end and throw, so the whole
             ' load returns False, even though all parameters have already been written.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(39).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(39).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, labelText)
 
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(45).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(45).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(51).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(51).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(57).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(57).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(63).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(63).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(69).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(69).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(75).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(75).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(81).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(81).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(88).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(88).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(120).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(120).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(156).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(156).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(188).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(188).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(226).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(226).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(260).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(260).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(294).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(294).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, labelText)
 
             ' Labels 16 to 19 come from rows 203, 237, 271 and 305. These are not in the same row
             ' order as labels 12 to 15.
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(203).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(203).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(237).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(237).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(271).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(271).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Insert(StartPosition, labelText)
 
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(305).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(305).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Insert(StartPosition, labelText)
 
             ' Label 20 takes row 0, which no parameter entry reads.
-            auxAddress = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            StartPosition = CInt(auxAddress.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
+            StartPosition = CInt(labelText.Length / 2)
             StartPosition = 10 - StartPosition
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Remove(StartPosition, auxAddress.Length)
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Insert(StartPosition, auxAddress)
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Remove(StartPosition, labelText.Length)
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Insert(StartPosition, labelText)
 
         Catch ex As Exception
             ' The exception is discarded. The caller only sees False and cannot tell which row

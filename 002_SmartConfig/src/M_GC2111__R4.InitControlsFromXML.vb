@@ -372,9 +372,9 @@ Partial Module M_GC2111__R4
                 ' A day that does not exist in the given month throws FormatException and returns
                 ' False.
                 frmMaintenance.dpMnanceSerDueDate.Value = Convert.ToDateTime(serduedate, dateFormat)
-                Dim Str_Len_Aux As String
-                Str_Len_Aux = String.Empty
-                Dim tmpint As Integer = CInt(Str_Len_Aux.Length / 2)
+                Dim labelText As String
+                labelText = String.Empty
+                Dim tmpint As Integer = CInt(labelText.Length / 2)
                 Dim ii As Integer
                 For ii = 0 To 17
                     ' Each slot is reset to 20 spaces because the Remove/Insert centring below
@@ -383,8 +383,8 @@ Partial Module M_GC2111__R4
                     Aux_Inputs_Strings(ii) = "                    "
                     ' The row is 391 + ii + 2, so ii = 0 reads row 393 and ii = 17 reads row 410.
                     ' Row 392 is not read by this loop.
-                    Str_Len_Aux = .Rows(391 + (ii + 2))(3).ToString()
-                    tmpint = CInt(Str_Len_Aux.Length / 2)
+                    labelText = .Rows(391 + (ii + 2))(3).ToString()
+                    tmpint = CInt(labelText.Length / 2)
                     ' The name is centred in a 20-character field. Any name longer than 20
                     ' characters makes the start negative or the Remove count run past the field,
                     ' which throws and returns False. For example, 21 characters gives CInt(10.5)
@@ -393,8 +393,8 @@ Partial Module M_GC2111__R4
                     ' Remove and then Insert of the same length keep the slot at exactly 20
                     ' characters. A 5-character name starts at 10 - 2 = 8 and fills columns 8 to
                     ' 12.
-                    Aux_Inputs_Strings(ii) = Aux_Inputs_Strings(ii).ToString.Remove(tmpint, Str_Len_Aux.Length)
-                    Aux_Inputs_Strings(ii) = Aux_Inputs_Strings(ii).ToString.Insert(tmpint, Str_Len_Aux)
+                    Aux_Inputs_Strings(ii) = Aux_Inputs_Strings(ii).ToString.Remove(tmpint, labelText.Length)
+                    Aux_Inputs_Strings(ii) = Aux_Inputs_Strings(ii).ToString.Insert(tmpint, labelText)
                 Next ii
                 ' TrimEnd removes only the right padding, so a centred name keeps its leading
                 ' spaces. "ABCDE" shows as eight spaces followed by ABCDE. An empty row gives 20

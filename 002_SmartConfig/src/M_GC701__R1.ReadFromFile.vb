@@ -63,7 +63,7 @@ Partial Module M_GC701__R1
             Parameter_array_GC701_R1(26, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(27).Item(3)) * Parameter_array_GC701_R1(26, 5))
 
             ' Holds the label text itself; the centring uses its Length.
-            Dim my_string_length As String
+            Dim labelText As String
             Dim my_string_position As Integer
 
             'Profiles 1 to 5
@@ -363,12 +363,12 @@ Partial Module M_GC701__R1
             Next
 
             'Line 1 - AUX IN 1L1:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(29).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(29).Item(3).ToString
 
             ' Dividing the length with / gives a Double, which is rounded half to even when
             ' assigned. A length of 7 gives 3.5, stored as 4; a length of 5 gives 2.5, stored as
             ' 2.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             ' The start column is the centre minus half the length, so the text straddles
             ' NumberOfAuxiliaryStings1X. An empty label starts at the centre and leaves the line
             ' blank.
@@ -377,98 +377,98 @@ Partial Module M_GC701__R1
             ' Remove and then Insert of the same length keeps the line at 20 characters. The start
             ' must be 0 or more, and start plus length must not exceed 20; a label that is too
             ' long throws, and the load returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(my_string_position, labelText)
 
             'Line 2 - Anka1 L3:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(35).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(35).Item(3).ToString
 
             ' Row 35 is the row skipped for profile 2, and it is centred the same way as label 1.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(my_string_position, labelText)
 
             'Line 3 - Anka2 L1:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(41).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(41).Item(3).ToString
 
             ' Row 41 is the row skipped for profile 3.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(my_string_position, labelText)
 
             'Line 4 - Anka2 L3:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(47).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(47).Item(3).ToString
 
             ' Row 47 is the row skipped for profile 4.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(my_string_position, labelText)
 
             'Line 5 - AUX. IN:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(53).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(53).Item(3).ToString
 
             ' Row 53 is the row skipped for profile 5.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(my_string_position, labelText)
 
             'Line 6 Gen.Prot.Loss of mains:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(128).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(128).Item(3).ToString
 
             ' Row 128 is the row skipped in the group read from rows 126 to 132.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(my_string_position, labelText)
 
             'Line 7 Transf.bus Gr.4 MCB:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
 
             ' Row 60 is the row skipped in the group read from rows 58 to 64.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(my_string_position, labelText)
 
             'Line 8 Transf.bus Gr.5 MCB:
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(92).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(92).Item(3).ToString
 
             ' Row 92 is the row skipped in the group read from rows 90 to 96.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(my_string_position, labelText)
 
             'Line 9 BtB control system
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(160).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(160).Item(3).ToString
 
             ' Row 160 is the row skipped in the group read from rows 158 to 164.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(my_string_position, labelText)
 
             'Line 10 DCBB device name
-            my_string_length = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
 
             ' Row 0 is read only here and never as a parameter; parameter 0 comes from row 1.
-            my_string_position = (my_string_length.Length / 2)
+            my_string_position = (labelText.Length / 2)
             my_string_position = (NumberOfAuxiliaryStings1X - my_string_position)
 
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(my_string_position, my_string_length.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(my_string_position, my_string_length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(my_string_position, labelText.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(my_string_position, labelText)
         Catch ex As Exception
             ' The exception is discarded, so the caller only learns that something failed.
             ReadFromFile_GC701_R1 = False

@@ -315,18 +315,18 @@ Partial Module M_GC711_R2
             frmGovernor.udEngUnloadFact.Value = frmMain.FileSavingDataSet.Tables(0).Rows.Item(271).Item(3) / Parameter_array_GC711_R2(271, 5)         'Engine Unload Factor (%)
             frmGovernor.udRunSteps.Value = frmMain.FileSavingDataSet.Tables(0).Rows.Item(272).Item(3) / Parameter_array_GC711_R2(272, 5)         'Number of Running Steps
 
-            Dim temp_string_chr269 As Char = Nothing
+            Dim serialChar As Char = Nothing
             For i As Integer = 0 To 11
                 Dim temp As Object = frmMain.FileSavingDataSet.Tables(0).Rows.Item(273 + i).Item(3)
                 ' Each of rows 273 to 284 holds one character code of the engine serial number,
                 ' turned back into a character with Chr. A code outside the range Chr accepts
                 ' throws and aborts the load.
-                temp_string_chr269 = Chr(frmMain.FileSavingDataSet.Tables(0).Rows.Item(273 + i).Item(3))
+                serialChar = Chr(frmMain.FileSavingDataSet.Tables(0).Rows.Item(273 + i).Item(3))
                 ' Overwrites one character at position i of the module-level temp_string_engine,
                 ' so that string must already hold at least 12 characters. Characters past
                 ' position 11 are left as they were.
                 temp_string_engine = temp_string_engine.Remove(i, 1)
-                temp_string_engine = temp_string_engine.Insert(i, temp_string_chr269)
+                temp_string_engine = temp_string_engine.Insert(i, serialChar)
             Next
             ' Every '#' becomes a space and trailing spaces are then trimmed, so "AB12####" shows
             ' as "AB12" and "AB#12" shows as "AB 12".
