@@ -246,8 +246,8 @@ Partial Module M_GC2X__R1
                 .udS2WarningThreshold.Value = Parameter_array_GC2X_R1(219, 0) / Parameter_array_GC2X_R1(219, 5)
                 .cbS2CircuitFaultAction.SelectedIndex = Parameter_array_GC2X_R1(220, 0)
 
-                Dim CalibrateEcm As Integer = 0
-                CalibrateEcm = Parameter_array_GC2X_R1(217, 5)
+                Dim S2ShutdownScale As Integer = 0
+                S2ShutdownScale = Parameter_array_GC2X_R1(217, 5)
 
                 ' cbLOPCurrSelectn is set here and tested by text before the current-sensor curve
                 ' is filled, so this line must stay ahead of that branch.

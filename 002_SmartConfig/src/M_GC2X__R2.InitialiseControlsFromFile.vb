@@ -231,7 +231,7 @@ Partial Module M_GC2X__R2
             InputSensorCalib.udS2WarningThreshold.Value = Parameter_array_GC2X_R2(222, 0) / Parameter_array_GC2X_R2(222, 5)
             InputSensorCalib.cbS2CircuitFaultAction.SelectedIndex = Parameter_array_GC2X_R2(223, 0)
 
-            Dim s3a As Integer = Parameter_array_GC2X_R2(220, 5)
+            Dim S2ShutdownScale As Integer = Parameter_array_GC2X_R2(220, 5)
 
             ' This must be set before the current-input curve branch, which reads the item
             ' selected here.
