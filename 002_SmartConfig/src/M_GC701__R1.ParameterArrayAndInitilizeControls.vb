@@ -491,12 +491,12 @@ Partial Module M_GC701__R1
             frmTimers.udManStartDelay.Maximum = 30  '[10Jan12][Marine Definition]
             frmTimers.trManStartDelay.Maximum = 30  '[10Jan12][Marine Definition]  
             ' The auto-start delay can go up to 43200, far beyond the manual-start limit of 30.
-            frmTimers.udAutoStartDelay.Maximum = 43200 '[sprint-1_eco]
-            frmTimers.trAutoStartDelay.Maximum = 43200 '[sprint-1_eco]
+            frmTimers.udAutoStartDelay.Maximum = 43200
+            frmTimers.trAutoStartDelay.Maximum = 43200
 
             M_Initilization_Controls.SetTimerCranking()
             M_Initilization_Controls.SetTimerGeneral()
-            M_Initilization_Controls.SetTimerEGGeneral1() '[sprint-1_eco]
+            M_Initilization_Controls.SetTimerEGGeneral1()
 
             'Generator Module 
             frmGenerator.pCurrMon.Height = 315      '18 Apr 08
