@@ -127,12 +127,12 @@ namespace Cyberex.Controller
                 #region variable
                 DateTime currentTime;
                 byte[] packetAddress = new byte[5];
-                byte[] invalidAddressBytes = new byte[5];
+                byte[] invalidFlashAddressBytes = new byte[5];
                 StreamReader firmwareFileReader = new StreamReader(fileName);
                 string hexFileAllLines = string.Empty;
                 List<string> hexFileLinesArray = new List<string>();
                 int index = 0;
-                int addressLength = 0;
+                int lineLength = 0;
                 int i;
                 int addressBytesCount = 0, counter = 0;
                 char checkRecord;
@@ -146,7 +146,7 @@ namespace Cyberex.Controller
                 totalBytesCounter = 0; 
                 isNewBlock = true;
                 Array.Clear(completeFirmwareDataPacketsArray, 0, completeFirmwareDataPacketsArray.Length);
-                #region intitembleArray
+                #region InitializeArray
                 // Bytes not covered by any record stay 0xFF, so they match erased flash when the
                 // whole-image CRC is computed.
                 for (int index1 = 0; index1 <= completeFirmwareDataPacketsArray.GetUpperBound(0) - 1; index1++)
@@ -181,13 +181,13 @@ namespace Cyberex.Controller
                         // CR is dropped.
                         if (hexFileAllLines[index] == '\r')
                         {
-                            hexFileLinesArray.Add(hexFileAllLines.Substring(index - addressLength, addressLength));
-                            addressLength = 0;
+                            hexFileLinesArray.Add(hexFileAllLines.Substring(index - lineLength, lineLength));
+                            lineLength = 0;
                             index++;
                         }
                         else
                         {
-                            addressLength++;
+                            lineLength++;
                         }
                     }
                     #endregion
@@ -298,15 +298,15 @@ namespace Cyberex.Controller
                         #region Select firmware address to be executed
                         Thread.Sleep(100);
 
-                        invalidAddressBytes = BitConverter.GetBytes(invalidFlashAddress);
+                        invalidFlashAddressBytes = BitConverter.GetBytes(invalidFlashAddress);
                         // This final packet is sent to the invalid flash address and carries the
                         // CRC of the whole image plus the time of the update.
                         Array.Clear(sendBlock, 0, 62);
 
-                        sendBlock[0] = invalidAddressBytes[0];
-                        sendBlock[1] = invalidAddressBytes[1];
-                        sendBlock[2] = invalidAddressBytes[2];
-                        sendBlock[3] = invalidAddressBytes[3];
+                        sendBlock[0] = invalidFlashAddressBytes[0];
+                        sendBlock[1] = invalidFlashAddressBytes[1];
+                        sendBlock[2] = invalidFlashAddressBytes[2];
+                        sendBlock[3] = invalidFlashAddressBytes[3];
 
                         // The CRC covers totalAvailableSize bytes of the mirror, which are the
                         // bytes written plus the 0xFF fill.
