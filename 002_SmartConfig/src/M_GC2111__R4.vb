@@ -492,106 +492,106 @@ Partial Module M_GC2111__R4
                 Aux_Inputs_Strings(i) = "                    "
             Next
 
-            Dim stringlength As Integer
+            Dim StartPosition As Integer
             ' While each slot is 20 characters, this gives CInt(20 / 2) = 10, and the next line
             ' makes it 0. Names are therefore written from the first character.
-            stringlength = CInt((Aux_Inputs_Strings(0).ToString.Length) / 2)
-            stringlength = 10 - stringlength
+            StartPosition = CInt((Aux_Inputs_Strings(0).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
             ' The name's own length worth of spaces is removed, and the name is inserted in their
             ' place, so the slot stays 20 characters. For example, "FUEL" gives "FUEL" followed by
             ' 16 spaces. An empty name leaves 20 spaces. A name over 20 characters makes Remove
             ' throw, and the function returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(stringlength, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(stringlength, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(1).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(stringlength, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(stringlength, DigitalInputs.tbDIBName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(1).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(2).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(stringlength, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(stringlength, DigitalInputs.tbDICName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(2).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(3).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(stringlength, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(stringlength, DigitalInputs.tbDIDName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(3).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(4).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(stringlength, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(stringlength, DigitalInputs.tbDIEName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(4).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(5).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(stringlength, DigitalInputs.tbDI2FName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(stringlength, DigitalInputs.tbDI2FName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(5).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, DigitalInputs.tbDI2FName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(6).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(stringlength, DigitalInputs.tbDI2GName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(stringlength, DigitalInputs.tbDI2GName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(6).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, DigitalInputs.tbDI2GName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(7).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(stringlength, DigitalInputs.tbDI2HName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(stringlength, DigitalInputs.tbDI2HName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(7).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, DigitalInputs.tbDI2HName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(8).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(stringlength, DigitalInputs.tbDI2IName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(stringlength, DigitalInputs.tbDI2IName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(8).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, DigitalInputs.tbDI2IName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(9).ToString.Length) / 2)
-            stringlength = 10 - stringlength
+            StartPosition = CInt((Aux_Inputs_Strings(9).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
             ' Slots 9-16 take their names from the sensor calibration screen, in the same order as
             ' the sensor digital input blocks.
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(stringlength, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(stringlength, InputSensorCalib.tbDIFName.Text)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(10).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(stringlength, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(stringlength, InputSensorCalib.tbDIHName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(10).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(11).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(stringlength, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(stringlength, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(11).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(12).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(stringlength, InputSensorCalib.tbDIMName.Text.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(stringlength, InputSensorCalib.tbDIMName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(12).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, InputSensorCalib.tbDIMName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(13).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(stringlength, InputSensorCalib.tbDINName.Text.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(stringlength, InputSensorCalib.tbDINName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(13).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, InputSensorCalib.tbDINName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(14).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(stringlength, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(stringlength, InputSensorCalib.tbDIOName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(14).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, InputSensorCalib.tbDIOName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(15).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(stringlength, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(stringlength, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(15).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(16).ToString.Length) / 2)
-            stringlength = 10 - stringlength
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(stringlength, InputSensorCalib.tbS2AuxName.Text.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(stringlength, InputSensorCalib.tbS2AuxName.Text)
+            StartPosition = CInt((Aux_Inputs_Strings(16).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text)
 
-            stringlength = CInt((Aux_Inputs_Strings(17).ToString.Length) / 2)
-            stringlength = 10 - stringlength
+            StartPosition = CInt((Aux_Inputs_Strings(17).ToString.Length) / 2)
+            StartPosition = 10 - StartPosition
             ' Slot 17 holds the module profile ID, not an input name, but it is padded to 20
             ' characters the same way.
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(stringlength, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(stringlength, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
         Catch Excep As Exception
             ' The exception itself is discarded, so the caller only learns that something failed,

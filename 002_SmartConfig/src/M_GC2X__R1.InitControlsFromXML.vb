@@ -645,137 +645,137 @@ Partial Module M_GC2X__R1
             ' Length / 2 is a Double, and storing it in an Integer rounds a half to the even
             ' number: a 7-character name gives 3.5, which becomes 4, while a 5-character name
             ' gives 2.5, which becomes 2.
-            Dim StrTempLen As Integer = StrTemp.Length / 2
+            Dim StartPosition As Integer = StrTemp.Length / 2
             ' This is the start column that centres the name in the blank field, whose
             ' midpoint is column 10. A 6-character name starts at 10 - 3 = 7 and fills columns
             ' 7 to 12.
-            StrTempLen = 10 - StrTempLen
+            StartPosition = 10 - StartPosition
             ' Remove and then Insert of the same length keep the field at its fixed width. A
             ' name longer than the blank field makes Remove throw, which ends the whole load
             ' in the Catch and returns False. An empty name removes nothing and leaves the
             ' field blank.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StrTempLen, StrTemp)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(496).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(497).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(498).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(499).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(500).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(501).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(502).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(503).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(504).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(505).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(506).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(507).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(508).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(509).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(510).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(511).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(512).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(513).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(514).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Insert(StartPosition, StrTemp)
 
             StrTemp = frmMain.FileSavingDataSet.Tables(0).Rows(515).Item(3).ToString()
-            StrTempLen = StrTemp.Length / 2
-            StrTempLen = 10 - StrTempLen
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Remove(StrTempLen, StrTemp.Length)
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Insert(StrTempLen, StrTemp)
+            StartPosition = StrTemp.Length / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Remove(StartPosition, StrTemp.Length)
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Insert(StartPosition, StrTemp)
 
 
             ' TrimEnd strips only the padding on the right, so the text box keeps the leading

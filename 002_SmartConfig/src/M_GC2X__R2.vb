@@ -648,147 +648,147 @@ Partial Module M_GC2X__R2
                 Aux_Inputs_Strings(i) = "                    "
             Next
 
-            Dim Aux_numString As Integer
+            Dim StartPosition As Integer
 
             ' Every label starts as 20 spaces, so this gives 20 / 2 = 10, and the next line makes
             ' it 10 - 10 = 0. Each name is therefore written from the first column, not centred.
             ' The same holds for all twenty-one labels below, because none of them changes length
             ' before this point.
-            Aux_numString = Aux_Inputs_Strings(0).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(0).Length / 2
+            StartPosition = 10 - StartPosition
 
             ' Remove takes out as many spaces as the name has characters, and Insert puts the name
             ' in their place, so the label stays exactly 20 characters long. A 6-character name
             ' leaves 14 trailing spaces, and an empty name leaves 20 spaces. A name longer than 20
             ' characters makes Remove throw, and the function returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).Remove(Aux_numString, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).Insert(Aux_numString, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(1).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(1).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).Remove(Aux_numString, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).Insert(Aux_numString, DigitalInputs.tbDIBName.Text)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(2).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(2).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).Remove(Aux_numString, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).Insert(Aux_numString, DigitalInputs.tbDICName.Text)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
 
-            Aux_numString = Aux_Inputs_Strings(3).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(3).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).Remove(Aux_numString, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).Insert(Aux_numString, DigitalInputs.tbDIDName.Text)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(4).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(4).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).Remove(Aux_numString, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).Insert(Aux_numString, DigitalInputs.tbDIEName.Text)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(5).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(5).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).Remove(Aux_numString, DigitalInputs.tbDI2FName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).Insert(Aux_numString, DigitalInputs.tbDI2FName.Text)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).Insert(StartPosition, DigitalInputs.tbDI2FName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(6).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(6).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).Remove(Aux_numString, DigitalInputs.tbDI2GName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).Insert(Aux_numString, DigitalInputs.tbDI2GName.Text)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).Insert(StartPosition, DigitalInputs.tbDI2GName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(7).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(7).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).Remove(Aux_numString, DigitalInputs.tbDI2HName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).Insert(Aux_numString, DigitalInputs.tbDI2HName.Text)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).Insert(StartPosition, DigitalInputs.tbDI2HName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(8).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(8).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).Remove(Aux_numString, DigitalInputs.tbDI2IName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).Insert(Aux_numString, DigitalInputs.tbDI2IName.Text)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).Insert(StartPosition, DigitalInputs.tbDI2IName.Text)
 
             '........Input sensores
 
-            Aux_numString = Aux_Inputs_Strings(9).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(9).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).Remove(Aux_numString, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).Insert(Aux_numString, InputSensorCalib.tbDIFName.Text)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(10).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(10).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).Remove(Aux_numString, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).Insert(Aux_numString, InputSensorCalib.tbDIHName.Text)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(11).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(11).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).Remove(Aux_numString, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).Insert(Aux_numString, InputSensorCalib.tbEngTempDIName.Text)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(12).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(12).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).Remove(Aux_numString, InputSensorCalib.tbDIMName.Text.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).Insert(Aux_numString, InputSensorCalib.tbDIMName.Text)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).Insert(StartPosition, InputSensorCalib.tbDIMName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(13).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(13).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).Remove(Aux_numString, InputSensorCalib.tbDINName.Text.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).Insert(Aux_numString, InputSensorCalib.tbDINName.Text)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).Insert(StartPosition, InputSensorCalib.tbDINName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(14).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(14).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).Remove(Aux_numString, InputSensorCalib.tbDIOName.Text.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).Insert(Aux_numString, InputSensorCalib.tbDIOName.Text)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).Insert(StartPosition, InputSensorCalib.tbDIOName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(15).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(15).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).Remove(Aux_numString, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).Insert(Aux_numString, InputSensorCalib.tbS4DigitalInputName.Text)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(16).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(16).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).Remove(Aux_numString, InputSensorCalib.tbS1AuxiliaryName.Text.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).Insert(Aux_numString, InputSensorCalib.tbS1AuxiliaryName.Text)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).Remove(StartPosition, InputSensorCalib.tbS1AuxiliaryName.Text.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).Insert(StartPosition, InputSensorCalib.tbS1AuxiliaryName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(17).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(17).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).Remove(Aux_numString, InputSensorCalib.tbS2AuxName.Text.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).Insert(Aux_numString, InputSensorCalib.tbS2AuxName.Text)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(18).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(18).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).Remove(Aux_numString, InputSensorCalib.tbS3AuxSensorAlarmName.Text.Length)
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).Insert(Aux_numString, InputSensorCalib.tbS3AuxSensorAlarmName.Text)
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).Remove(StartPosition, InputSensorCalib.tbS3AuxSensorAlarmName.Text.Length)
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).Insert(StartPosition, InputSensorCalib.tbS3AuxSensorAlarmName.Text)
 
-            Aux_numString = Aux_Inputs_Strings(19).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(19).Length / 2
+            StartPosition = 10 - StartPosition
 
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).Remove(Aux_numString, InputSensorCalib.tbS4AuxSensorAlarmName.Text.Length)
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).Insert(Aux_numString, InputSensorCalib.tbS4AuxSensorAlarmName.Text)
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).Remove(StartPosition, InputSensorCalib.tbS4AuxSensorAlarmName.Text.Length)
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).Insert(StartPosition, InputSensorCalib.tbS4AuxSensorAlarmName.Text)
 
             '' Profile Name
-            Aux_numString = Aux_Inputs_Strings(20).Length / 2
-            Aux_numString = 10 - Aux_numString
+            StartPosition = Aux_Inputs_Strings(20).Length / 2
+            StartPosition = 10 - StartPosition
 
             ' The profile name is the last label, slot 20. It is built the same way and is also
             ' limited to 20 characters.
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).Remove(Aux_numString, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).Insert(Aux_numString, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).Insert(StartPosition, frmModule.tbProfileId.Text)
 
         Catch ex As Exception
             ' Every failure lands here. Causes include a combo box whose SelectedItem is Nothing,

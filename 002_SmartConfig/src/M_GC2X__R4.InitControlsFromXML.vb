@@ -12,7 +12,7 @@ Partial Module M_GC2X__R4
         ' every later index here. That includes the divisor lookups in Parameter_array_GC2X_R4,
         ' which use the same row number as the value they scale.
         Dim TempStr As String
-        Dim StringLength As Integer
+        Dim StartPosition As Integer
 
         ' Any exception in this block jumps to the Catch, and the function returns False. That
         ' includes a missing row, a DBNull or text that will not convert, a CheckState outside 0
@@ -697,138 +697,138 @@ Partial Module M_GC2X__R4
             ' Integer assignment, with ties going to the even number, and subtracted from 16 to
             ' give the start column. A 5-character name gives 2.5, rounded to 2, so it starts at
             ' column 14; a 7-character name gives 3.5, rounded to 4, start 12.
-            StringLength = TempStr.Length() / 2
+            StartPosition = TempStr.Length() / 2
             ' Names up to 32 characters fit, and a 32-character name starts at column 0. A
             ' 33-character name also gets start 0, but the Remove below then asks for 33
             ' characters out of 32 and throws, so the whole load returns False.
-            StringLength = 16 - StringLength
+            StartPosition = 16 - StartPosition
             ' Removing exactly as many spaces as the name is long, at the same column where it is
             ' inserted, keeps the entry at 32 characters. An empty name removes and inserts
             ' nothing and leaves 32 spaces.
-            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).ToString().Insert(StringLength, TempStr)
+            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(0) = myDefinitions.Aux_Inputs_Strings32(0).ToString().Insert(StartPosition, TempStr)
             'DIB
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(505).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(1) = myDefinitions.Aux_Inputs_Strings32(1).ToString().Insert(StartPosition, TempStr)
             'DIC
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(506).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(2) = myDefinitions.Aux_Inputs_Strings32(2).ToString().Insert(StartPosition, TempStr)
             'DID
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(507).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(3) = myDefinitions.Aux_Inputs_Strings32(3).ToString().Insert(StartPosition, TempStr)
             'DIE
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(508).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(4) = myDefinitions.Aux_Inputs_Strings32(4).ToString().Insert(StartPosition, TempStr)
             'DI2F
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(509).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(5) = myDefinitions.Aux_Inputs_Strings32(5).ToString().Insert(StartPosition, TempStr)
             'DI2G
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(510).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(6) = myDefinitions.Aux_Inputs_Strings32(6).ToString().Insert(StartPosition, TempStr)
             'DI2H
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(511).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(7) = myDefinitions.Aux_Inputs_Strings32(7).ToString().Insert(StartPosition, TempStr)
             'DI2I
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(512).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(8) = myDefinitions.Aux_Inputs_Strings32(8).ToString().Insert(StartPosition, TempStr)
             'DIF
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(513).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(9) = myDefinitions.Aux_Inputs_Strings32(9).ToString().Insert(StartPosition, TempStr)
             'DIH
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(514).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(10) = myDefinitions.Aux_Inputs_Strings32(10).ToString().Insert(StartPosition, TempStr)
             'EngineTempDI
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(515).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(11) = myDefinitions.Aux_Inputs_Strings32(11).ToString().Insert(StartPosition, TempStr)
             'DIM
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(516).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(12) = myDefinitions.Aux_Inputs_Strings32(12).ToString().Insert(StartPosition, TempStr)
             'DIN
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(517).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(13) = myDefinitions.Aux_Inputs_Strings32(13).ToString().Insert(StartPosition, TempStr)
             'DIO
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(518).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(14) = myDefinitions.Aux_Inputs_Strings32(14).ToString().Insert(StartPosition, TempStr)
             'S4DigitalInput
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(519).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(15) = myDefinitions.Aux_Inputs_Strings32(15).ToString().Insert(StartPosition, TempStr)
             'S1AuxiliarySensor
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(520).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(16) = myDefinitions.Aux_Inputs_Strings32(16).ToString().Insert(StartPosition, TempStr)
             'S2AuxSensor
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(521).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(17) = myDefinitions.Aux_Inputs_Strings32(17).ToString().Insert(StartPosition, TempStr)
             'S3AuxSensorAlarm
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(522).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(18) = myDefinitions.Aux_Inputs_Strings32(18).ToString().Insert(StartPosition, TempStr)
             'S4AuxSensorAlarm
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(523).Item(3).ToString()
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(19) = myDefinitions.Aux_Inputs_Strings32(19).ToString().Insert(StartPosition, TempStr)
             'ProfileId
             TempStr = frmMain.FileSavingDataSet.Tables(0).Rows(524).Item(3).ToString()
             ' The profile ID in row 524 is centred the same way as the input names, so it also
             ' keeps leading spaces after the TrimEnd below.
-            StringLength = TempStr.Length() / 2
-            StringLength = 16 - StringLength
-            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).ToString().Remove(StringLength, TempStr.Length())
-            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).ToString().Insert(StringLength, TempStr)
+            StartPosition = TempStr.Length() / 2
+            StartPosition = 16 - StartPosition
+            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).ToString().Remove(StartPosition, TempStr.Length())
+            myDefinitions.Aux_Inputs_Strings32(20) = myDefinitions.Aux_Inputs_Strings32(20).ToString().Insert(StartPosition, TempStr)
             '-----------------------------------------------------------------
 
             DigitalInputs.tbDIAName.Text = CStr(myDefinitions.Aux_Inputs_Strings32(0).ToString().TrimEnd())

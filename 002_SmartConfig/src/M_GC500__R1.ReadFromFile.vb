@@ -203,69 +203,69 @@ Partial Module M_GC500__R1
             'Set menu configuration
             '#######################
             Dim text_aux As String
-            Dim text_length As Integer
+            Dim StartPosition As Integer
 
             ' Rows 9, 15, 21, 27 and 33 are the rows the first loop skips, one label per group.
             text_aux = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
             ' Assigning the Double quotient to an Integer rounds half to even. Example: a
             ' 5-character label gives 2.5, rounded to 2, so the start is 8 and the label occupies
             ' positions 8 to 12. A 7-character label gives 3.5, rounded to 4, so the start is 6.
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
             ' Labels up to 20 characters fit; longer ones make Remove throw, and the file is
             ' reported as corrupted. An empty label gives start 10 with nothing removed, so the
             ' buffer stays blank.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(text_length, text_aux)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, text_aux)
 
             text_aux = frmMain.DataSet_string.Tables(0).Rows(15).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, text_aux)
 
             text_aux = frmMain.DataSet_string.Tables(0).Rows(21).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, text_aux)
 
             text_aux = frmMain.DataSet_string.Tables(0).Rows(27).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, text_aux)
 
             text_aux = frmMain.DataSet_string.Tables(0).Rows(33).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, text_aux)
 
             text_aux = frmMain.DataSet_string.Tables(0).Rows(107).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, text_aux)
 
             text_aux = frmMain.DataSet_string.Tables(0).Rows(40).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, text_aux)
 
             text_aux = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, text_aux)
 
             ' Row 1 is read only here, for the ninth label.
             text_aux = frmMain.DataSet_string.Tables(0).Rows(1).Item(3).ToString
-            text_length = text_aux.Length / 2
-            text_length = 10 - text_length 'String (20 characters) - length (max 10 character) / 2
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(text_length, text_aux.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(text_length, text_aux)
+            StartPosition = text_aux.Length / 2
+            StartPosition = 10 - StartPosition 'String (20 characters) - length (max 10 character) / 2
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, text_aux.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, text_aux)
 
         Catch ex As Exception
             ' Every failure in the Try block is reported with this one message, whatever its

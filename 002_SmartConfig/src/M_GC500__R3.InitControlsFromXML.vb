@@ -479,68 +479,68 @@ Partial Module M_GC500__R3
             ' 5-character name gives 2 and a 7-character name gives 4. The start is 16 minus that,
             ' which centres the name on position 16 of the 32-character slot; "PUMP" (4
             ' characters) starts at 14.
-            Dim tempDIAStrLength As Integer = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
+            Dim StartPosition As Integer = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
             ' Remove and Insert at the same start keep the slot at 32 characters, because the name
             ' replaces exactly as many spaces as it has characters. A name of up to 32 characters
             ' fits. At 33 characters the start is 0 but the count runs past the end, and from 34
             ' characters the start goes negative. Both cases throw, and the load returns False.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DIA name
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DIA name
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(333).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DIB name
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DIB name
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(334).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DIC name
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DIC name
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(335).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DID name
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DID name
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(336).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DIE name
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DIE name
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(337).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DIF name
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DIF name
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(338).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'Dig_temp name
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'Dig_temp name
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(339).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DIH name
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DIH name
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(340).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'DII name
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'DII name
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(StartPosition, tempDIAStrValue)
 
             tempDIAStrValue = frmMain.FileSavingDataSet.Tables(0).Rows(341).Item(3).ToString
-            tempDIAStrLength = tempDIAStrValue.Length / 2
-            tempDIAStrLength = 16 - tempDIAStrLength
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(tempDIAStrLength, tempDIAStrValue.Length)   'Profile ID
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(tempDIAStrLength, tempDIAStrValue)
+            StartPosition = tempDIAStrValue.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(StartPosition, tempDIAStrValue.Length)   'Profile ID
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(StartPosition, tempDIAStrValue)
 
             ' TrimEnd drops only the trailing padding. The leading spaces put there by centring
             ' stay in the text, so "PUMP" shows as 14 spaces followed by PUMP.

@@ -24,7 +24,7 @@ Partial Module M_SGC110__R2
             Dim Occ As Integer
 
             ' This holds the start index for placing a name inside its 32-character buffer.
-            Dim ADigInput_Temp As Integer
+            Dim StartPosition As Integer
 
             'Page 0 - Mainboard Adjustements
             Parameter_array_SGC110_R2(guide_SGC110_R2.g_MainAdjustPage.LampInitModeId, 0) = frmModule.cbPowerOnMode.SelectedIndex
@@ -475,59 +475,59 @@ Partial Module M_SGC110__R2
             ' Insert puts the name in their place, so the string stays 32 long. For example,
             ' "PUMP" becomes "PUMP" followed by 28 spaces. An empty name leaves 32 spaces. A name
             ' longer than 32 characters makes Remove throw, and the function returns False.
-            ADigInput_Temp = Aux_Inputs_Strings32(0).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(ADigInput_Temp, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(ADigInput_Temp, DigitalInputs.tbDIAName.Text)
+            StartPosition = Aux_Inputs_Strings32(0).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(1).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(ADigInput_Temp, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(ADigInput_Temp, DigitalInputs.tbDIBName.Text)
+            StartPosition = Aux_Inputs_Strings32(1).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(2).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(ADigInput_Temp, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(ADigInput_Temp, DigitalInputs.tbDICName.Text)
+            StartPosition = Aux_Inputs_Strings32(2).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(3).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(ADigInput_Temp, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(ADigInput_Temp, DigitalInputs.tbDIDName.Text)
+            StartPosition = Aux_Inputs_Strings32(3).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(4).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(ADigInput_Temp, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(ADigInput_Temp, DigitalInputs.tbDIEName.Text)
+            StartPosition = Aux_Inputs_Strings32(4).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(5).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
+            StartPosition = Aux_Inputs_Strings32(5).ToString.Length / 2
+            StartPosition = 16 - StartPosition
             ' Slots 5 to 8 take their names from the sensor calibration page. Their order here
             ' fixes which slot each name lands in.
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(ADigInput_Temp, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(ADigInput_Temp, InputSensorCalib.tbDIFName.Text)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(6).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(ADigInput_Temp, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(ADigInput_Temp, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = Aux_Inputs_Strings32(6).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(7).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(ADigInput_Temp, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(ADigInput_Temp, InputSensorCalib.tbDIHName.Text)
+            StartPosition = Aux_Inputs_Strings32(7).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(8).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(ADigInput_Temp, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(ADigInput_Temp, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = Aux_Inputs_Strings32(8).ToString.Length / 2
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            ADigInput_Temp = Aux_Inputs_Strings32(9).ToString.Length / 2
-            ADigInput_Temp = 16 - ADigInput_Temp
+            StartPosition = Aux_Inputs_Strings32(9).ToString.Length / 2
+            StartPosition = 16 - StartPosition
             ' Slot 9 holds the profile id from the module page, not an input name. It goes through
             ' the same 32-character placement and the same 32-character limit.
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(ADigInput_Temp, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(ADigInput_Temp, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
         Catch ex As Exception
 

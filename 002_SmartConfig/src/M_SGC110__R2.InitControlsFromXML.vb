@@ -443,73 +443,73 @@ Partial Module M_SGC110__R2
             Next
 
             Dim My_Str As String
-            Dim Len_Str As Integer
+            Dim StartPosition As Integer
             ' Names run from row 344 for buffer 0 to row 353 for buffer 9.
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(344).Item(3).ToString
             ' Centres the name in the 32-character buffer with start = 16 - Round(length / 2). A
             ' 6-character name starts at 13. A 5-character name rounds 2.5 down to 2 under
             ' banker's rounding and starts at 14. An empty name starts at 16 and leaves the buffer
             ' all spaces.
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
             ' Remove followed by Insert of the same length keeps the buffer at exactly 32
             ' characters. A name longer than 32 characters gives a negative start or runs past the
             ' end, so Remove throws and the whole load returns False.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(Len_Str, My_Str)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(StartPosition, My_Str)
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(345).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(346).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(347).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(348).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(349).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(350).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(351).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(352).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(StartPosition, My_Str)
 
             My_Str = frmMain.FileSavingDataSet.Tables(0).Rows(353).Item(3).ToString
-            Len_Str = Math.Round(My_Str.Length / 2)
-            Len_Str = 16 - Len_Str
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(Len_Str, My_Str.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(Len_Str, My_Str)
+            StartPosition = Math.Round(My_Str.Length / 2)
+            StartPosition = 16 - StartPosition
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(StartPosition, My_Str.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(StartPosition, My_Str)
 
             ' Only trailing padding is trimmed, so a centred name keeps its leading spaces in the
             ' text box.

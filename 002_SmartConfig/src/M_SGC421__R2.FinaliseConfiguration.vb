@@ -618,152 +618,152 @@ Partial Module M_SGC421__R2
 
             ' The / operator yields a Double. With Option Strict Off it is turned back into an
             ' Integer when assigned here.
-            Dim nCase As Integer
+            Dim StartPosition As Integer
 
             ' Every slot is 32 spaces, so 32 / 2 = 16 and 16 - 16 = 0, and each name is written
             ' from the first character. A 4-character name replaces the first 4 spaces and leaves
             ' 28 after it, so the result stays 32 characters long.
-            nCase = (Aux_Inputs_Strings32(0).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(0).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).Remove(nCase, DigitalInputs.tbDIAName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).Insert(nCase, DigitalInputs.tbDIAName.Text) 'insert the name
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).Insert(StartPosition, DigitalInputs.tbDIAName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(1).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(1).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).Remove(nCase, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).Insert(nCase, DigitalInputs.tbDIBName.Text)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
 
-            nCase = (Aux_Inputs_Strings32(2).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(2).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).Remove(nCase, DigitalInputs.tbDICName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).Insert(nCase, DigitalInputs.tbDICName.Text) 'insert the name
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).Remove(StartPosition, DigitalInputs.tbDICName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).Insert(StartPosition, DigitalInputs.tbDICName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(3).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(3).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).Remove(nCase, DigitalInputs.tbDIDName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).Insert(nCase, DigitalInputs.tbDIDName.Text) 'insert the name
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).Insert(StartPosition, DigitalInputs.tbDIDName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(4).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(4).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).Remove(nCase, DigitalInputs.tbDIEName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).Insert(nCase, DigitalInputs.tbDIEName.Text) 'insert the name
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).Insert(StartPosition, DigitalInputs.tbDIEName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(5).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(5).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).Remove(nCase, DigitalInputs.tbDI2FName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).Insert(nCase, DigitalInputs.tbDI2FName.Text) 'insert the name
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).Remove(StartPosition, DigitalInputs.tbDI2FName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).Insert(StartPosition, DigitalInputs.tbDI2FName.Text) 'insert the name
 
-            nCase = (Aux_Inputs_Strings32(6).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(6).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).Remove(nCase, DigitalInputs.tbDI2GName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).Insert(nCase, DigitalInputs.tbDI2GName.Text) 'insert the name
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).Remove(StartPosition, DigitalInputs.tbDI2GName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).Insert(StartPosition, DigitalInputs.tbDI2GName.Text) 'insert the name
 
-            nCase = (Aux_Inputs_Strings32(7).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(7).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).Remove(nCase, DigitalInputs.tbDI2HName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).Insert(nCase, DigitalInputs.tbDI2HName.Text) 'insert the name
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).Remove(StartPosition, DigitalInputs.tbDI2HName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).Insert(StartPosition, DigitalInputs.tbDI2HName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(8).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(8).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).Remove(nCase, DigitalInputs.tbDI2IName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).Insert(nCase, DigitalInputs.tbDI2IName.Text) 'insert the name
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).Remove(StartPosition, DigitalInputs.tbDI2IName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).Insert(StartPosition, DigitalInputs.tbDI2IName.Text) 'insert the name
 
 
             ' From this slot on, the names come from the sensor calibration screen. Slots 0 to 8
             ' hold the digital-input names.
-            nCase = (Aux_Inputs_Strings32(9).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(9).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).Remove(nCase, InputSensorCalib.tbDIFName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).Insert(nCase, InputSensorCalib.tbDIFName.Text) 'insert the name
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).Insert(StartPosition, InputSensorCalib.tbDIFName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(10).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(10).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).Remove(nCase, InputSensorCalib.tbDIHName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).Insert(nCase, InputSensorCalib.tbDIHName.Text) 'insert the name
+            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).Insert(StartPosition, InputSensorCalib.tbDIHName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(11).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(11).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).Remove(nCase, InputSensorCalib.tbEngTempDIName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).Insert(nCase, InputSensorCalib.tbEngTempDIName.Text) 'insert the name
+            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(12).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(12).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).Remove(nCase, InputSensorCalib.tbDIMName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).Insert(nCase, InputSensorCalib.tbDIMName.Text) 'insert the name
+            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).Remove(StartPosition, InputSensorCalib.tbDIMName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).Insert(StartPosition, InputSensorCalib.tbDIMName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(13).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(13).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).Remove(nCase, InputSensorCalib.tbDINName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).Insert(nCase, InputSensorCalib.tbDINName.Text) 'insert the name
+            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).Remove(StartPosition, InputSensorCalib.tbDINName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).Insert(StartPosition, InputSensorCalib.tbDINName.Text) 'insert the name
 
 
-            nCase = (Aux_Inputs_Strings32(14).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(14).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).Remove(nCase, InputSensorCalib.tbDIOName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).Insert(nCase, InputSensorCalib.tbDIOName.Text) 'insert the name
+            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).Remove(StartPosition, InputSensorCalib.tbDIOName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).Insert(StartPosition, InputSensorCalib.tbDIOName.Text) 'insert the name
 
-            nCase = (Aux_Inputs_Strings32(15).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(15).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).Remove(nCase, InputSensorCalib.tbS4DigitalInputName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).Insert(nCase, InputSensorCalib.tbS4DigitalInputName.Text) 'insert the name
+            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text) 'insert the name
 
-            nCase = (Aux_Inputs_Strings32(16).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(16).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).Remove(nCase, InputSensorCalib.tbS1AuxiliaryName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).Insert(nCase, InputSensorCalib.tbS1AuxiliaryName.Text) 'insert the name
+            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).Remove(StartPosition, InputSensorCalib.tbS1AuxiliaryName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).Insert(StartPosition, InputSensorCalib.tbS1AuxiliaryName.Text) 'insert the name
 
-            nCase = (Aux_Inputs_Strings32(17).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(17).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).Remove(nCase, InputSensorCalib.tbS2AuxName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).Insert(nCase, InputSensorCalib.tbS2AuxName.Text) 'insert the name
+            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).Remove(StartPosition, InputSensorCalib.tbS2AuxName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).Insert(StartPosition, InputSensorCalib.tbS2AuxName.Text) 'insert the name
 
-            nCase = (Aux_Inputs_Strings32(18).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(18).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).Remove(nCase, InputSensorCalib.tbS3AuxSensorAlarmName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).Insert(nCase, InputSensorCalib.tbS3AuxSensorAlarmName.Text) 'insert the name
+            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).Remove(StartPosition, InputSensorCalib.tbS3AuxSensorAlarmName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).Insert(StartPosition, InputSensorCalib.tbS3AuxSensorAlarmName.Text) 'insert the name
 
-            nCase = (Aux_Inputs_Strings32(19).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(19).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).Remove(nCase, InputSensorCalib.tbS4AuxSensorAlarmName.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).Insert(nCase, InputSensorCalib.tbS4AuxSensorAlarmName.Text) 'insert the name
+            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).Remove(StartPosition, InputSensorCalib.tbS4AuxSensorAlarmName.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).Insert(StartPosition, InputSensorCalib.tbS4AuxSensorAlarmName.Text) 'insert the name
 
             ' Slot 20 holds the profile id rather than an input name, with the same 32-character
             ' padding. An id longer than 32 characters throws and returns False.
-            nCase = (Aux_Inputs_Strings32(20).Length) / 2
-            nCase = 16 - nCase
+            StartPosition = (Aux_Inputs_Strings32(20).Length) / 2
+            StartPosition = 16 - StartPosition
             'Next, we start by replacing prestored text with spaces so that we have no rubbish left in the string
-            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).Remove(nCase, frmModule.tbProfileId.Text.Length) 'cut the name
-            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).Insert(nCase, frmModule.tbProfileId.Text) 'insert the name
+            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).Remove(StartPosition, frmModule.tbProfileId.Text.Length) 'cut the name
+            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).Insert(StartPosition, frmModule.tbProfileId.Text) 'insert the name
 
             ' True is reached only after every table row and every name slot has been written.
             Return True
