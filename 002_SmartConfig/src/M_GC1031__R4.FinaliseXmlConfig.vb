@@ -483,67 +483,67 @@ Partial Module M_GC1031__R4
                 Aux_Inputs_Strings(i) = "                    "
             Next
 
-            Dim NumberOfChar As Integer
+            Dim StartPosition As Integer
 
             ' The slot was just reset to 20 spaces, so this is CInt(20 / 2) = 10, and the offset
             ' becomes NumberOfAuxiliaryStings1X minus 10. An offset below 0 or above 20 makes
             ' Remove throw.
-            NumberOfChar = CInt(Aux_Inputs_Strings(0).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            ' The name overwrites spaces starting at NumberOfChar, so the slot stays 20 characters
-            ' long only while NumberOfChar plus the name length is at most 20. A longer name makes
+            StartPosition = CInt(Aux_Inputs_Strings(0).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            ' The name overwrites spaces starting at StartPosition, so the slot stays 20 characters
+            ' long only while StartPosition plus the name length is at most 20. A longer name makes
             ' Remove throw ArgumentOutOfRangeException, and the whole save returns False. With an
             ' offset of 0, "PUMP" becomes "PUMP" followed by 16 spaces.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(NumberOfChar, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(NumberOfChar, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(1).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(NumberOfChar, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(NumberOfChar, DigitalInputs.tbDIBName.Text)
+            StartPosition = CInt(Aux_Inputs_Strings(1).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(2).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(NumberOfChar, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(NumberOfChar, DigitalInputs.tbDICName.Text)
+            StartPosition = CInt(Aux_Inputs_Strings(2).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(3).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(NumberOfChar, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(NumberOfChar, DigitalInputs.tbDIDName.Text)
+            StartPosition = CInt(Aux_Inputs_Strings(3).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(4).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(NumberOfChar, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(NumberOfChar, DigitalInputs.tbDIEName.Text)
+            StartPosition = CInt(Aux_Inputs_Strings(4).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(5).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
+            StartPosition = CInt(Aux_Inputs_Strings(5).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
             ' Slot 5 takes tbDIFName and slot 6 takes tbEngTempDIName.
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(NumberOfChar, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(NumberOfChar, InputSensorCalib.tbDIFName.Text)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(6).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(NumberOfChar, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(NumberOfChar, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = CInt(Aux_Inputs_Strings(6).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(7).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(NumberOfChar, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(NumberOfChar, InputSensorCalib.tbDIHName.Text)
+            StartPosition = CInt(Aux_Inputs_Strings(7).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(8).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(NumberOfChar, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(NumberOfChar, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = CInt(Aux_Inputs_Strings(8).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
-            NumberOfChar = CInt(Aux_Inputs_Strings(9).ToString.Length / 2)
-            NumberOfChar = NumberOfAuxiliaryStings1X - NumberOfChar
+            StartPosition = CInt(Aux_Inputs_Strings(9).ToString.Length / 2)
+            StartPosition = NumberOfAuxiliaryStings1X - StartPosition
             ' Slot 9 is filled from the profile id rather than an input name, but it goes through
             ' the same 20-character padding.
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(NumberOfChar, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(NumberOfChar, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
             ' The ten padded strings go to rows 310 to 319 in slot order.
             frmMain.FileSavingDataSet.Tables(0).Rows(310).Item(3) = Aux_Inputs_Strings(0)

@@ -327,7 +327,7 @@ Partial Module M_GC1111_R2
             Next
 
             Dim tempAuxiliaryStrings As String = String.Empty
-            Dim tempAuxiliaryHalfLength As Integer = 0
+            Dim StartPosition As Integer = 0
 
             For i = 0 To 9 Step 1
 
@@ -341,16 +341,16 @@ Partial Module M_GC1111_R2
                 ' gives 3.5, which becomes 4. The start index is then NumberOfAuxiliaryStings
                 ' minus that half, so the middle of the name lands on that position. For example,
                 ' a 6-character name starts 3 positions before it.
-                tempAuxiliaryHalfLength = tempAuxiliaryStrings.Length / 2
-                tempAuxiliaryHalfLength = NumberOfAuxiliaryStings - tempAuxiliaryHalfLength
+                StartPosition = tempAuxiliaryStrings.Length / 2
+                StartPosition = NumberOfAuxiliaryStings - StartPosition
 
                 ' Remove clears exactly as many blanks as the name is long, and Insert puts the
                 ' name in their place, so each slot stays at its 20-character width. If the start
                 ' index is negative, or start plus length runs past the 20 blanks, Remove throws
                 ' and the whole load returns False.
-                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Remove(tempAuxiliaryHalfLength, tempAuxiliaryStrings.Length)
+                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Remove(StartPosition, tempAuxiliaryStrings.Length)
 
-                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Insert(tempAuxiliaryHalfLength, tempAuxiliaryStrings)
+                Aux_Inputs_Strings(i) = Aux_Inputs_Strings(i).ToString.Insert(StartPosition, tempAuxiliaryStrings)
 
             Next
 

@@ -697,69 +697,69 @@ Partial Module M_GC1200_R3
                 ' the total width of every display string.
                 Aux_Inputs_Strings(i) = "                    "
             Next 'i
-            Dim StringLength As Integer
+            Dim StartPosition As Integer
 
             ' The padding is 20 characters long, so this gives 20 / 2 = 10. The next line then
             ' gives 10 - 10 = 0, and each name is written from index 0, with the remaining spaces
             ' after it.
-            StringLength = (Aux_Inputs_Strings(0).ToString.Length) / 2
+            StartPosition = (Aux_Inputs_Strings(0).ToString.Length) / 2
             ' The result is the index at which the name is placed. With the current 20-space
             ' padding it is always 0.
-            StringLength = 10 - StringLength
+            StartPosition = 10 - StartPosition
             ' This removes exactly as many spaces as the name has characters, so the string stays
             ' 20 characters long after the insert. For example, a 4-character name replaces the
             ' first 4 spaces. An empty name removes nothing and leaves 20 spaces. A name longer
             ' than 20 characters makes Remove throw ArgumentOutOfRangeException, and the function
             ' then returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StringLength, DigitalInputs.tbDIAName.Text.Length) 'Input names initial at a LCD .length
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length) 'Input names initial at a LCD .length
             ' Slot 0 takes the name of digital input A.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StringLength, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
             ' Slot 1 follows the same steps as slot 0, using the name of digital input B.
-            StringLength = (Aux_Inputs_Strings(1).ToString.Length) / 2
-            StringLength = 10 - StringLength
+            StartPosition = (Aux_Inputs_Strings(1).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
             ' The name is read twice, once for the Remove count and once for the Insert, so both
             ' uses must name the same text box.
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StringLength, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StringLength, DigitalInputs.tbDIBName.Text)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
             ' Slot 2 takes the name of digital input C.
-            StringLength = (Aux_Inputs_Strings(2).ToString.Length) / 2
-            StringLength = 10 - StringLength
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StringLength, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StringLength, DigitalInputs.tbDICName.Text)
+            StartPosition = (Aux_Inputs_Strings(2).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
             ' Slot 3 takes the name of digital input D.
-            StringLength = (Aux_Inputs_Strings(3).ToString.Length) / 2
-            StringLength = 10 - StringLength
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StringLength, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StringLength, DigitalInputs.tbDIDName.Text)
+            StartPosition = (Aux_Inputs_Strings(3).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
             ' Slot 4 takes the name of digital input E.
-            StringLength = (Aux_Inputs_Strings(4).ToString.Length) / 2
-            StringLength = 10 - StringLength
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StringLength, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StringLength, DigitalInputs.tbDIEName.Text)
+            StartPosition = (Aux_Inputs_Strings(4).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
             ' Slot 5 takes its name from tbDIFName on the sensor calibration form, not from the
             ' digital inputs form.
-            StringLength = (Aux_Inputs_Strings(5).ToString.Length) / 2
-            StringLength = 10 - StringLength
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StringLength, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StringLength, InputSensorCalib.tbDIFName.Text)
+            StartPosition = (Aux_Inputs_Strings(5).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
             ' Slot 6 takes the name of the engine temperature switch input.
-            StringLength = (Aux_Inputs_Strings(6).ToString.Length) / 2
-            StringLength = 10 - StringLength
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StringLength, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StringLength, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = (Aux_Inputs_Strings(6).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
             ' Slot 7 takes the name from tbDIHName, the resistive switch H input.
-            StringLength = (Aux_Inputs_Strings(7).ToString.Length) / 2
-            StringLength = 10 - StringLength
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StringLength, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StringLength, InputSensorCalib.tbDIHName.Text)
+            StartPosition = (Aux_Inputs_Strings(7).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
             ' Slot 8 takes the profile id text from the module form and pads it the same way as
             ' the input names.
-            StringLength = (Aux_Inputs_Strings(8).ToString.Length) / 2
-            StringLength = 10 - StringLength
+            StartPosition = (Aux_Inputs_Strings(8).ToString.Length) / 2
+            StartPosition = 10 - StartPosition
             ' A profile id longer than 20 characters throws here. By then column 0 has already
             ' been copied, so the table is updated even though the function returns False.
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StringLength, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StringLength, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
             ' True is returned only when every row and all nine display strings have been written.
             Return True

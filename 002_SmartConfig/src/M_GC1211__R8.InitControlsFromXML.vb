@@ -433,7 +433,7 @@ Partial Module M_GC1211__R8
             Next
 
             Dim st_temp As String = String.Empty
-            Dim i_len As Integer = 0
+            Dim startColumn As Integer = 0
 
             For i_chars = 0 To 9
                 ' Names come from rows 344 to 353. Slot 0 reads row 344 and slot 9 reads row 353.
@@ -443,11 +443,11 @@ Partial Module M_GC1211__R8
                 ' it fills columns 8 to 11. For length 5, 2.5 rounds to 2, so the start is also 8.
                 ' A name longer than 20 characters makes Remove throw, and the load returns False.
                 ' An empty name leaves the field blank.
-                i_len = CInt(st_temp.Length / 2)
-                i_len = 10 - i_len
+                startColumn = CInt(st_temp.Length / 2)
+                startColumn = 10 - startColumn
 
-                Aux_Inputs_Strings(i_chars) = Aux_Inputs_Strings(i_chars).ToString.Remove(i_len, st_temp.Length)
-                Aux_Inputs_Strings(i_chars) = Aux_Inputs_Strings(i_chars).ToString.Insert(i_len, st_temp)
+                Aux_Inputs_Strings(i_chars) = Aux_Inputs_Strings(i_chars).ToString.Remove(startColumn, st_temp.Length)
+                Aux_Inputs_Strings(i_chars) = Aux_Inputs_Strings(i_chars).ToString.Insert(startColumn, st_temp)
             Next
 
             ' Only trailing spaces are trimmed, so the leading spaces added by the centring stay

@@ -325,7 +325,7 @@ Partial Module M_GC1213_R1
             Next
 
             '###################### Digital Inputs ############
-            Dim HowManyLetters_inputs As Int32
+            Dim StartPosition As Int32
             ' Each call resets all ten slots to 20 spaces, so a shorter name never keeps
             ' characters left from the last save.
             For X As UInt16 = 0 To 9
@@ -336,61 +336,61 @@ Partial Module M_GC1213_R1
             ' offset is NumberOfAuxiliaryStings - 10. For example, if NumberOfAuxiliaryStings is
             ' 10 the name starts at position 0. The same two lines repeat for each of the ten
             ' slots below.
-            HowManyLetters_inputs = Aux_Inputs_Strings(0).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
+            StartPosition = Aux_Inputs_Strings(0).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
             ' Remove takes out exactly as many spaces as the name has characters, and Insert puts
             ' the name back at the same offset, so the string stays 20 characters long. For
             ' example, "PUMP" at offset 0 gives "PUMP" followed by 16 spaces. If the offset plus
             ' the name length is over 20, Remove throws and the whole save returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(HowManyLetters_inputs, DigitalInputs.tbDIAName.Text.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(HowManyLetters_inputs, DigitalInputs.tbDIAName.Text)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(StartPosition, DigitalInputs.tbDIAName.Text.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(StartPosition, DigitalInputs.tbDIAName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(1).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(HowManyLetters_inputs, DigitalInputs.tbDIBName.Text.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(HowManyLetters_inputs, DigitalInputs.tbDIBName.Text)
+            StartPosition = Aux_Inputs_Strings(1).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(StartPosition, DigitalInputs.tbDIBName.Text.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(StartPosition, DigitalInputs.tbDIBName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(2).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(HowManyLetters_inputs, DigitalInputs.tbDICName.Text.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(HowManyLetters_inputs, DigitalInputs.tbDICName.Text)
+            StartPosition = Aux_Inputs_Strings(2).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(StartPosition, DigitalInputs.tbDICName.Text.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(StartPosition, DigitalInputs.tbDICName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(3).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(HowManyLetters_inputs, DigitalInputs.tbDIDName.Text.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(HowManyLetters_inputs, DigitalInputs.tbDIDName.Text)
+            StartPosition = Aux_Inputs_Strings(3).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(StartPosition, DigitalInputs.tbDIDName.Text.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(StartPosition, DigitalInputs.tbDIDName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(4).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(HowManyLetters_inputs, DigitalInputs.tbDIEName.Text.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(HowManyLetters_inputs, DigitalInputs.tbDIEName.Text)
+            StartPosition = Aux_Inputs_Strings(4).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(StartPosition, DigitalInputs.tbDIEName.Text.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(StartPosition, DigitalInputs.tbDIEName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(5).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(HowManyLetters_inputs, InputSensorCalib.tbDIFName.Text.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(HowManyLetters_inputs, InputSensorCalib.tbDIFName.Text)
+            StartPosition = Aux_Inputs_Strings(5).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(StartPosition, InputSensorCalib.tbDIFName.Text.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(StartPosition, InputSensorCalib.tbDIFName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(6).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(HowManyLetters_inputs, InputSensorCalib.tbEngTempDIName.Text.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(HowManyLetters_inputs, InputSensorCalib.tbEngTempDIName.Text)
+            StartPosition = Aux_Inputs_Strings(6).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(StartPosition, InputSensorCalib.tbEngTempDIName.Text.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(StartPosition, InputSensorCalib.tbEngTempDIName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(7).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(HowManyLetters_inputs, InputSensorCalib.tbDIHName.Text.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(HowManyLetters_inputs, InputSensorCalib.tbDIHName.Text)
+            StartPosition = Aux_Inputs_Strings(7).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(StartPosition, InputSensorCalib.tbDIHName.Text.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(StartPosition, InputSensorCalib.tbDIHName.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(8).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
+            StartPosition = Aux_Inputs_Strings(8).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
             ' Slot 8 holds the module profile id, not an input name. It still goes through the
             ' same padding and is written with the input names.
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(HowManyLetters_inputs, frmModule.tbProfileId.Text.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(HowManyLetters_inputs, frmModule.tbProfileId.Text)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(StartPosition, frmModule.tbProfileId.Text.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(StartPosition, frmModule.tbProfileId.Text)
 
-            HowManyLetters_inputs = Aux_Inputs_Strings(9).ToString.Length / 2 'Name for Digital Inputs Array
-            HowManyLetters_inputs = NumberOfAuxiliaryStings - HowManyLetters_inputs
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(HowManyLetters_inputs, InputSensorCalib.tbS4DigitalInputName.Text.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(HowManyLetters_inputs, InputSensorCalib.tbS4DigitalInputName.Text)
+            StartPosition = Aux_Inputs_Strings(9).ToString.Length / 2 'Name for Digital Inputs Array
+            StartPosition = NumberOfAuxiliaryStings - StartPosition
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(StartPosition, InputSensorCalib.tbS4DigitalInputName.Text)
 
 
             'Writes the names
