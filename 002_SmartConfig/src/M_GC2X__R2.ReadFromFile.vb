@@ -68,8 +68,8 @@ Partial Module M_GC2X__R2
             Parameter_array_GC2X_R2(32, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(33).Item(3)) * Parameter_array_GC2X_R2(32, 5))
             Parameter_array_GC2X_R2(33, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(34).Item(3)) * Parameter_array_GC2X_R2(33, 5))
 
-            ' Ris and Pos are used only by the label-centring steps at the end.
-            Dim Ris As String
+            ' labelText and Pos are used only by the label-centring steps at the end.
+            Dim labelText As String
             Dim Pos As Integer
             Dim j As Integer
             ' Nine groups, each spanning six table rows but only five parameters. For j = 1 that
@@ -430,158 +430,158 @@ Partial Module M_GC2X__R2
                 myDefinitions.Aux_Inputs_Strings(j) = "                    "
             Next
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(36).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(36).Item(3).ToString
             ' "/" is floating division, and assigning the result to an Integer rounds ties to
             ' even. Length 5 gives 2.5, which becomes 2, so Pos is 8. Length 7 gives 3.5, which
             ' becomes 4, so Pos is 6. Both place the text around the middle of the 20 columns.
-            Pos = (Ris.Length / 2)
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
             ' Remove needs Pos + length to be 20 or less. Lengths up to 20 fit, since length 19 or
             ' 20 gives Pos 0. Length 21 gives Pos 0 and removes 21 of 20 characters, which throws
             ' ArgumentOutOfRangeException. That returns False even though all parameters above
             ' were already loaded. Empty text gives Pos 10 and leaves 20 spaces.
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(Pos, Ris.Length)
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Remove(Pos, labelText.Length)
             ' Insert goes at the position just cleared, so the text replaces that many spaces
             ' instead of lengthening the string.
-            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(0) = myDefinitions.Aux_Inputs_Strings(0).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(42).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(42).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(1) = myDefinitions.Aux_Inputs_Strings(1).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(48).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(48).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(2) = myDefinitions.Aux_Inputs_Strings(2).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(54).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(54).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(3) = myDefinitions.Aux_Inputs_Strings(3).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(4) = myDefinitions.Aux_Inputs_Strings(4).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(66).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(66).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(5) = myDefinitions.Aux_Inputs_Strings(5).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(6) = myDefinitions.Aux_Inputs_Strings(6).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(78).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(78).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(7) = myDefinitions.Aux_Inputs_Strings(7).ToString.Insert(Pos, labelText)
 
-            Ris = frmMain.DataSet_string.Tables(0).Rows(84).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(84).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(8) = myDefinitions.Aux_Inputs_Strings(8).ToString.Insert(Pos, labelText)
 
             ' Row 91 is the label inside the block that starts at entry 79. The rows read around
             ' it (90 and 92) skip over it.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(91).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(91).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(9) = myDefinitions.Aux_Inputs_Strings(9).ToString.Insert(Pos, labelText)
 
             ' Row 123 is the label between rows 122 and 124 in the block that starts at entry 110.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(123).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(123).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(10) = myDefinitions.Aux_Inputs_Strings(10).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(10) = myDefinitions.Aux_Inputs_Strings(10).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(10) = myDefinitions.Aux_Inputs_Strings(10).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(10) = myDefinitions.Aux_Inputs_Strings(10).ToString.Insert(Pos, labelText)
 
             ' Row 159 is the label between rows 158 and 160 in the block that starts at entry 145.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(159).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(159).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(11) = myDefinitions.Aux_Inputs_Strings(11).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(11) = myDefinitions.Aux_Inputs_Strings(11).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(11) = myDefinitions.Aux_Inputs_Strings(11).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(11) = myDefinitions.Aux_Inputs_Strings(11).ToString.Insert(Pos, labelText)
 
             ' Row 191 is the label between rows 190 and 192 in the block that starts at entry 176.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(191).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(191).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(12) = myDefinitions.Aux_Inputs_Strings(12).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(12) = myDefinitions.Aux_Inputs_Strings(12).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(12) = myDefinitions.Aux_Inputs_Strings(12).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(12) = myDefinitions.Aux_Inputs_Strings(12).ToString.Insert(Pos, labelText)
 
             ' Row 229 is the label between rows 228 and 230 in the block that starts at entry 212.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(229).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(229).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(13) = myDefinitions.Aux_Inputs_Strings(13).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(13) = myDefinitions.Aux_Inputs_Strings(13).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(13) = myDefinitions.Aux_Inputs_Strings(13).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(13) = myDefinitions.Aux_Inputs_Strings(13).ToString.Insert(Pos, labelText)
 
             ' Row 263 is the label between rows 262 and 264 in the block that starts at entry 244.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(263).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(263).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(14) = myDefinitions.Aux_Inputs_Strings(14).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(14) = myDefinitions.Aux_Inputs_Strings(14).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(14) = myDefinitions.Aux_Inputs_Strings(14).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(14) = myDefinitions.Aux_Inputs_Strings(14).ToString.Insert(Pos, labelText)
 
             ' Row 297 falls inside the block that starts at row 295, which reads 295 and then
             ' resumes at 302.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(297).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(297).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(15) = myDefinitions.Aux_Inputs_Strings(15).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(15) = myDefinitions.Aux_Inputs_Strings(15).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(15) = myDefinitions.Aux_Inputs_Strings(15).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(15) = myDefinitions.Aux_Inputs_Strings(15).ToString.Insert(Pos, labelText)
 
             ' Row 206 sits between row 205 (entry 191) and the first pair row 207 used by the
             ' mode-176 table.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(206).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(206).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(16) = myDefinitions.Aux_Inputs_Strings(16).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(16) = myDefinitions.Aux_Inputs_Strings(16).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(16) = myDefinitions.Aux_Inputs_Strings(16).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(16) = myDefinitions.Aux_Inputs_Strings(16).ToString.Insert(Pos, labelText)
 
             ' Row 240 sits between row 239 (entry 223) and the first pair row 241 of the table at
             ' 224.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(240).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(240).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(17) = myDefinitions.Aux_Inputs_Strings(17).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(17) = myDefinitions.Aux_Inputs_Strings(17).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(17) = myDefinitions.Aux_Inputs_Strings(17).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(17) = myDefinitions.Aux_Inputs_Strings(17).ToString.Insert(Pos, labelText)
 
             ' Row 274 sits between row 273 (entry 255) and the first pair row 275 of the mode-244
             ' table.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(274).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(274).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(18) = myDefinitions.Aux_Inputs_Strings(18).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(18) = myDefinitions.Aux_Inputs_Strings(18).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(18) = myDefinitions.Aux_Inputs_Strings(18).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(18) = myDefinitions.Aux_Inputs_Strings(18).ToString.Insert(Pos, labelText)
 
             ' Row 308 sits between row 307 (entry 287) and the first pair row 309 of the mode-276
             ' table.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(308).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(308).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(19) = myDefinitions.Aux_Inputs_Strings(19).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(19) = myDefinitions.Aux_Inputs_Strings(19).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(19) = myDefinitions.Aux_Inputs_Strings(19).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(19) = myDefinitions.Aux_Inputs_Strings(19).ToString.Insert(Pos, labelText)
 
             ' Row 0 is read only here, as the last label. Parameters start at row 1.
-            Ris = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            Pos = (Ris.Length / 2)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
+            Pos = (labelText.Length / 2)
             Pos = (10 - Pos)
-            myDefinitions.Aux_Inputs_Strings(20) = myDefinitions.Aux_Inputs_Strings(20).ToString.Remove(Pos, Ris.Length)
-            myDefinitions.Aux_Inputs_Strings(20) = myDefinitions.Aux_Inputs_Strings(20).ToString.Insert(Pos, Ris)
+            myDefinitions.Aux_Inputs_Strings(20) = myDefinitions.Aux_Inputs_Strings(20).ToString.Remove(Pos, labelText.Length)
+            myDefinitions.Aux_Inputs_Strings(20) = myDefinitions.Aux_Inputs_Strings(20).ToString.Insert(Pos, labelText)
 
 
         Catch ex As Exception

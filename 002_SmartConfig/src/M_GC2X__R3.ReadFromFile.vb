@@ -516,18 +516,18 @@ Partial Module M_GC2X__R3
                 Aux_Inputs_Strings(inx) = "                    "
             Next inx
 
-            Dim Prepare_Aux_Input_Strings As String
+            Dim labelText As String
             Dim Find_half As Integer
             ' The text is not trimmed, so leading or trailing spaces in the cell count toward the
             ' length and shift the label off centre. Row 36 is the row the first AI loop steps
             ' over. Every label row used below is a row that the numeric reads skip inside its
             ' group.
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(36).Item(3).ToString 'Intial String should be 20 Char
+            labelText = frmMain.DataSet_string.Tables(0).Rows(36).Item(3).ToString 'Intial String should be 20 Char
             ' The division is floating-point and the Integer assignment rounds half to even, so
             ' odd lengths round either way. A 7-character label gives 3.5, rounded to 4; a
             ' 5-character label gives 2.5, rounded to 2; a 9-character label gives 4.5, rounded to
             ' 4.
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            Find_half = labelText.Length / 2
             ' This is the start column inside the 20-space field. With the numbers above, 7
             ' characters start at 6 (6 spaces left, 7 right), 5 characters start at 8 (8 left, 7
             ' right), 9 characters start at 6 (6 left, 5 right). A 20-character label starts at 0
@@ -538,131 +538,131 @@ Partial Module M_GC2X__R3
             ' the start is 0 but the removal runs past the end. At 22 or more the start is
             ' negative. Both throw, and the read returns False after every parameter value has
             ' already been stored. An empty cell, including DBNull, leaves the field as 20 spaces.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(Find_half, labelText)
 
             ' Each block below repeats the same centring for one label. Only the source row and
             ' the target index change, and every label must be 20 characters or shorter.
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(42).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(42).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(48).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(48).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(54).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(54).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(66).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(66).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(78).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(78).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(84).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(84).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(91).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(91).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(9) = Aux_Inputs_Strings(9).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(123).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(123).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(10) = Aux_Inputs_Strings(10).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(159).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(159).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(11) = Aux_Inputs_Strings(11).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(191).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(191).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(12) = Aux_Inputs_Strings(12).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(229).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(229).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(13) = Aux_Inputs_Strings(13).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(263).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(263).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(14) = Aux_Inputs_Strings(14).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(297).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(297).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(15) = Aux_Inputs_Strings(15).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(206).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(206).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(16) = Aux_Inputs_Strings(16).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(240).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(240).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(17) = Aux_Inputs_Strings(17).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(274).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(274).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(18) = Aux_Inputs_Strings(18).ToString.Insert(Find_half, labelText)
 
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(308).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(308).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(19) = Aux_Inputs_Strings(19).ToString.Insert(Find_half, labelText)
 
             ' Index 20 takes its label from row 0, and no numeric entry reads that row.
-            Prepare_Aux_Input_Strings = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString 'Intial String should be 20 Char
-            Find_half = Prepare_Aux_Input_Strings.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString 'Intial String should be 20 Char
+            Find_half = labelText.Length / 2
             Find_half = 10 - Find_half
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Remove(Find_half, Prepare_Aux_Input_Strings.Length)
-            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Insert(Find_half, Prepare_Aux_Input_Strings)
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Remove(Find_half, labelText.Length)
+            Aux_Inputs_Strings(20) = Aux_Inputs_Strings(20).ToString.Insert(Find_half, labelText)
 
         Catch ex As Exception
             ' Any exception ends up here: a missing row, text that does not parse, a ToUInt16

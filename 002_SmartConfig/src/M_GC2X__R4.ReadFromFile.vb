@@ -917,18 +917,18 @@ Partial Module M_GC2X__R4
                 ' left in the slot.
                 Aux_Inputs_Strings32(i) = "                                "
             Next
-            Dim splits As String
+            Dim labelText As String
             ' This variable ends up holding the start column of the label inside the 32-character
             ' slot, not a length.
             Dim len As Integer
             '***    HMI LABEL    - 1110~1130
-            splits = frmMain.DataSet_string.Tables(0).Rows(36).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(36).Item(3).ToString
             ' The / operator gives a Double, and assigning it to an Integer rounds halves to even.
             ' Length 10 gives 5, so the start is 11 with 11 spaces on either side. Length 5 gives
             ' 2.5, which rounds to 2: start 14 with 13 spaces after. Length 7 gives 3.5, which
             ' rounds to 4: start 12 with 13 spaces after. An empty or DBNull cell gives start 16
             ' and leaves the slot blank.
-            len = splits.Length / 2
+            len = labelText.Length / 2
             len = 16 - len
 
             ' Remove takes out as many spaces as the label has characters, and Insert puts the
@@ -937,136 +937,136 @@ Partial Module M_GC2X__R4
             ' start is 0; Remove(0, 33) on 32 characters then throws ArgumentOutOfRangeException,
             ' and the whole read returns False. A length of 31 gives 15.5, rounded to 16, start 0,
             ' and still fits.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(42).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(42).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(48).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(48).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(54).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(54).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(60).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(66).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(66).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(78).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(78).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(84).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(84).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(len, labelText)
 
 
             ' Label slots 9 to 15 come from rows 91, 123, 159, 191, 229, 263 and 297. Each is the
             ' row left out of the block above that fills the matching entries.
-            splits = frmMain.DataSet_string.Tables(0).Rows(91).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(91).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(123).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(123).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(10) = Aux_Inputs_Strings32(10).ToString.Insert(len, labelText)
 
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(159).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(159).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(11) = Aux_Inputs_Strings32(11).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(191).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(191).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(12) = Aux_Inputs_Strings32(12).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(229).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(229).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(13) = Aux_Inputs_Strings32(13).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(263).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(263).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(14) = Aux_Inputs_Strings32(14).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(297).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(297).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(15) = Aux_Inputs_Strings32(15).ToString.Insert(len, labelText)
 
 
             ' Slots 16 to 19 come from rows 206, 240, 274 and 308. Each of these is the row just
             ' before a ten-pair table, which starts at row 207, 241, 275 or 309.
-            splits = frmMain.DataSet_string.Tables(0).Rows(206).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(206).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(16) = Aux_Inputs_Strings32(16).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(240).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(240).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(17) = Aux_Inputs_Strings32(17).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(274).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(274).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(18) = Aux_Inputs_Strings32(18).ToString.Insert(len, labelText)
 
-            splits = frmMain.DataSet_string.Tables(0).Rows(308).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(308).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(19) = Aux_Inputs_Strings32(19).ToString.Insert(len, labelText)
 
             ' Slot 20 takes its label from row 0, the first row of the table.
-            splits = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            len = splits.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
+            len = labelText.Length / 2
             len = 16 - len
-            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).ToString.Remove(len, splits.Length)
-            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).ToString.Insert(len, splits)
+            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).ToString.Remove(len, labelText.Length)
+            Aux_Inputs_Strings32(20) = Aux_Inputs_Strings32(20).ToString.Insert(len, labelText)
 
         Catch
             ' Every failure ends here. Causes include a row index past the end of the table, an

@@ -222,62 +222,62 @@ Partial Module M_GC611_R2
                 ' receive a label below, so index 9 always stays blank.
                 Aux_Inputs_Strings(i) = "                    "
             Next
-            Dim struct_string As String
+            Dim labelText As String
             Dim pad As Integer
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(9).Item(3).ToString
             ' Length / 2 produces a Double that is rounded when assigned to the Integer, with
             ' halves going to even. A 3-character label therefore gives 2, and so does a
             ' 5-character label. The label then starts pad columns into the buffer, where pad is
             ' NumberOfAuxiliaryStings minus that half-length.
-            pad = struct_string.Length / 2
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
             ' Removing and then inserting the same number of characters keeps the buffer width
             ' unchanged, with the label replacing spaces. A label too long for the buffer, or a
             ' negative pad, makes Remove throw, and the whole read returns False.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(pad, struct_string)
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(15).Item(3).ToString
-            pad = struct_string.Length / 2
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(pad, labelText)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(15).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(pad, struct_string)
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(21).Item(3).ToString
-            pad = struct_string.Length / 2
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(pad, labelText)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(21).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(pad, struct_string)
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(27).Item(3).ToString
-            pad = struct_string.Length / 2
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(pad, labelText)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(27).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(pad, struct_string)
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(33).Item(3).ToString
-            pad = struct_string.Length / 2
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(pad, labelText)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(33).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(pad, struct_string)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(pad, labelText)
             ' The label rows do not follow index order: 9, 15, 21, 27 and 33 for the auxiliary
             ' inputs, then 108, 40, 72 and 0.
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(108).Item(3).ToString
-            pad = struct_string.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(108).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(pad, struct_string)
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(40).Item(3).ToString
-            pad = struct_string.Length / 2
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(pad, labelText)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(40).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(pad, struct_string)
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString
-            pad = struct_string.Length / 2
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(pad, labelText)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(72).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(pad, struct_string)
-            struct_string = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
-            pad = struct_string.Length / 2
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(pad, labelText)
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0).Item(3).ToString
+            pad = labelText.Length / 2
             pad = NumberOfAuxiliaryStings - pad
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(pad, struct_string.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(pad, struct_string)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(pad, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(pad, labelText)
         Catch ex As Exception
             Return False
         End Try

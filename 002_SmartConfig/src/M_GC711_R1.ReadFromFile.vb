@@ -295,85 +295,85 @@ Partial Module M_GC711_R1
             'DETERMINING THE POSITION OF THE INPUT STRINGS
             '##################################################################################
 
-            Dim Input_string_test As String
+            Dim labelText As String
             Dim middle_ As Integer
 
             ' Slots 0 to 4 take the names from rows 9, 15, 21, 27 and 33, the rows the engine loop
             ' skips. Slots 5 to 7 take rows 108, 40 and 72, which the R1, R2 and stopping blocks
             ' skip, and slot 8 takes row 0.
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(9)(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(9)(3).ToString
             ' Length / 2 is a Double, and assigning it to an Integer rounds half to even: a
             ' 5-character name gives 2, a 7-character name gives 4. If NumberOfAuxiliaryStings is
             ' 10, a 6-character name starts at 10 - 3 = 7 in the 20-space slot and leaves 7 spaces
             ' on each side.
-            middle_ = Input_string_test.Length / 2
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
             ' Remove then Insert keeps the slot at its base width, so the name replaces as many
             ' spaces as it has characters. Remove throws when middle_ is negative or when middle_
             ' plus the name length passes the end. That ends the whole read with False, even
             ' though every parameter and default is already stored.
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(0) = Aux_Inputs_Strings(0).ToString.Insert(middle_, labelText)
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(15)(3).ToString
+            labelText = frmMain.DataSet_string.Tables(0).Rows(15)(3).ToString
             ' An empty name gives middle_ equal to NumberOfAuxiliaryStings, removes nothing and
             ' leaves the slot blank.
-            middle_ = Input_string_test.Length / 2
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(1) = Aux_Inputs_Strings(1).ToString.Insert(middle_, labelText)
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(21)(3).ToString
-            middle_ = Input_string_test.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(21)(3).ToString
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(2) = Aux_Inputs_Strings(2).ToString.Insert(middle_, labelText)
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(27)(3).ToString
-            middle_ = Input_string_test.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(27)(3).ToString
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(3) = Aux_Inputs_Strings(3).ToString.Insert(middle_, labelText)
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(33)(3).ToString
-            middle_ = Input_string_test.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(33)(3).ToString
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(4) = Aux_Inputs_Strings(4).ToString.Insert(middle_, labelText)
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(108)(3).ToString
-            middle_ = Input_string_test.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(108)(3).ToString
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(5) = Aux_Inputs_Strings(5).ToString.Insert(middle_, labelText)
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(40)(3).ToString
-            middle_ = Input_string_test.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(40)(3).ToString
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(6) = Aux_Inputs_Strings(6).ToString.Insert(middle_, labelText)
 
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(72)(3).ToString
-            middle_ = Input_string_test.Length / 2
+            labelText = frmMain.DataSet_string.Tables(0).Rows(72)(3).ToString
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(7) = Aux_Inputs_Strings(7).ToString.Insert(middle_, labelText)
             '###################################
 
-            Input_string_test = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString 'Auxiliary Stop / Engine
+            labelText = frmMain.DataSet_string.Tables(0).Rows(0)(3).ToString 'Auxiliary Stop / Engine
 
-            middle_ = Input_string_test.Length / 2
+            middle_ = labelText.Length / 2
             middle_ = NumberOfAuxiliaryStings - middle_
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(middle_, Input_string_test.Length)
-            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(middle_, Input_string_test)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Remove(middle_, labelText.Length)
+            Aux_Inputs_Strings(8) = Aux_Inputs_Strings(8).ToString.Insert(middle_, labelText)
 
         Catch ex As Exception
             ' Any failure lands here and the exception is dropped: a missing row, a bad number, an

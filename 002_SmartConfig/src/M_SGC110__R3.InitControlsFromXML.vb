@@ -475,74 +475,74 @@ Partial Module M_SGC110__R3
                 Aux_Inputs_Strings32(i) = "                                "
             Next
 
-            Dim Test As String
+            Dim labelText As String
             Dim position As Integer
             ' Rows 345 to 354 hold the ten names in slot order. Slots 0 to 4 feed the
             ' digital-input screen, slots 5 to 8 the sensor screen, and slot 9 the profile id.
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(345).Item(3).ToString
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(345).Item(3).ToString
             ' Assigning the Double from len / 2 to an Integer rounds half to even. A 5-character
             ' name gives 2 and a 3-character name also gives 2, so position is 14 in both cases.
-            position = Test.Length / 2
+            position = labelText.Length / 2
             position = 16 - position
             ' Removing as many spaces as are then inserted keeps the slot at 32 characters. A name
             ' longer than 32 characters makes Remove run past the end and throw, and the whole
             ' load returns False. An empty name leaves the slot all spaces.
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(0) = Aux_Inputs_Strings32(0).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(346).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(346).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(1) = Aux_Inputs_Strings32(1).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(347).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(347).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(2) = Aux_Inputs_Strings32(2).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(348).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(348).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(3) = Aux_Inputs_Strings32(3).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(349).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(349).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(4) = Aux_Inputs_Strings32(4).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(350).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(350).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(5) = Aux_Inputs_Strings32(5).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(351).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(351).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(6) = Aux_Inputs_Strings32(6).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(352).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(352).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(7) = Aux_Inputs_Strings32(7).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(353).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(353).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(8) = Aux_Inputs_Strings32(8).ToString.Insert(position, labelText)  'Insert digits.
 
-            Test = frmMain.FileSavingDataSet.Tables(0).Rows(354).Item(3).ToString
-            position = Test.Length / 2
+            labelText = frmMain.FileSavingDataSet.Tables(0).Rows(354).Item(3).ToString
+            position = labelText.Length / 2
             position = 16 - position
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(position, Test.Length) 'Remove all non relating digits
-            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(position, Test)  'Insert digits.
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Remove(position, labelText.Length) 'Remove all non relating digits
+            Aux_Inputs_Strings32(9) = Aux_Inputs_Strings32(9).ToString.Insert(position, labelText)  'Insert digits.
 
             ' Only the trailing padding is removed here, so the leading spaces added by the
             ' centring above stay in the text boxes.
