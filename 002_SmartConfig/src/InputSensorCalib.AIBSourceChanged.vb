@@ -211,6 +211,7 @@ Partial Public Class InputSensorCalib
         ElseIf cbAnalogHwtSource.SelectedItem.ToString.ToLower.Equals("Ambient Temperature Sensor".ToLower()) Then
             pETAna.Visible = True
             pETDigIn.Visible = False
+            cbEngineTempDISource.SelectedIndex = 0
             gbEngTemp.Visible = True
             ' Only this branch moves gbEngTemp and hides its action and threshold controls. The
             ' ambient sensor reuses the group without an alarm action.

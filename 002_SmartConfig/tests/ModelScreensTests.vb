@@ -48,4 +48,20 @@ Public Class ModelScreensTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Moving the engine temperature input from Digital Input G to the ambient sensor frees the
+    ''' function it had, as the engine and shelter sensor sources do.
+    ''' </summary>
+    <Fact>
+    Public Sub AmbientSensorSourceFreesTheDigitalInputGFunction()
+        Ui.Run(Sub()
+                   Ui.PickModel("GC1031_R7", "GC1031 (R7.0)")
+                   F.InputSensorCalib.cbAnalogHwtSource.SelectedItem = "Digital Input G"
+                   F.InputSensorCalib.cbEngineTempDISource.SelectedIndex = 1
+                   F.InputSensorCalib.cbAnalogHwtSource.SelectedItem = "Ambient Temperature Sensor"
+                   Assert.Equal("Ambient Temperature Sensor", F.InputSensorCalib.cbAnalogHwtSource.SelectedItem)
+                   Assert.Equal(0, F.InputSensorCalib.cbEngineTempDISource.SelectedIndex)
+               End Sub)
+    End Sub
+
 End Class
