@@ -68,8 +68,10 @@ Partial Module M_GC1100_R1
                 Parameter_array_1_8(13, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(17).Item(3)) * Parameter_array_1_8(13, 5))
             End If
 
-            Parameter_array_1_8(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(18).Item(3)) * Parameter_array_1_8(14, 5))
-            Parameter_array_1_8(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(19).Item(3)) * Parameter_array_1_8(15, 5))
+            ' The start time and duration rows hold hhmm / 100 (12:30 shows as 12.3), so they are
+            ' multiplied back by 100, not by column 5.
+            Parameter_array_1_8(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(18).Item(3)) * 100)
+            Parameter_array_1_8(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(19).Item(3)) * 100)
 
             Parameter_array_1_8(16, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(20).Item(3), 151)
             Parameter_array_1_8(17, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(21).Item(3), 151)
@@ -82,8 +84,8 @@ Partial Module M_GC1100_R1
                 Parameter_array_1_8(19, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(23).Item(3)) * Parameter_array_1_8(19, 5))
 
             End If
-            Parameter_array_1_8(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(24).Item(3)) * Parameter_array_1_8(20, 5))
-            Parameter_array_1_8(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(25).Item(3)) * Parameter_array_1_8(21, 5))
+            Parameter_array_1_8(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(24).Item(3)) * 100)
+            Parameter_array_1_8(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(25).Item(3)) * 100)
 
             Parameter_array_1_8(22, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(26).Item(3), 151)
 

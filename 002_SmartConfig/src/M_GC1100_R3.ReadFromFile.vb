@@ -48,8 +48,10 @@ Partial Module M_GC1100_R3
                 Parameter_array_1_83(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(15).Item(3)) * Parameter_array_1_83(14, 5)) 'Number_of_ext__ATS
             End If
 
-            Parameter_array_1_83(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16).Item(3)) * Parameter_array_1_83(15, 5)) 'Max_consequent_failed_connections
-            Parameter_array_1_83(16, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(17).Item(3)) * Parameter_array_1_83(16, 5)) 'No_load_time
+            ' The start time and duration rows hold hhmm / 100 (12:30 shows as 12.3), so they are
+            ' multiplied back by 100, not by column 5.
+            Parameter_array_1_83(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16).Item(3)) * 100) 'Max_consequent_failed_connections
+            Parameter_array_1_83(16, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(17).Item(3)) * 100) 'No_load_time
             Parameter_array_1_83(17, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(18).Item(3), 151) 'No_load_direction
 
 
@@ -63,8 +65,8 @@ Partial Module M_GC1100_R3
                 Parameter_array_1_83(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(21).Item(3)) * Parameter_array_1_83(20, 5))
             End If
 
-            Parameter_array_1_83(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22).Item(3)) * Parameter_array_1_83(21, 5)) 'Pass_through_number
-            Parameter_array_1_83(22, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(23).Item(3)) * Parameter_array_1_83(22, 5)) 'Wait_for_confirmation_timeout
+            Parameter_array_1_83(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22).Item(3)) * 100) 'Pass_through_number
+            Parameter_array_1_83(22, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(23).Item(3)) * 100) 'Wait_for_confirmation_timeout
             Parameter_array_1_83(23, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(24).Item(3), 151) 'Test_call_period
             Parameter_array_1_83(24, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(25).Item(3), 151) 'Test_call_time 
             Parameter_array_1_83(25, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(26).Item(3)) * Parameter_array_1_83(25, 5)) 'Maximum_consecutive_unanswered_messages

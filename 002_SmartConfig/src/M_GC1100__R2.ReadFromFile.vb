@@ -43,8 +43,10 @@ Partial Module M_GC1100__R2
 
             ' ToUInt16 range applies. A product over 65535, such as 7000 with a factor of 10,
             ' throws, and the whole file is reported as corrupted.
-            Parameter_array_1_82(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(15).Item(3)) * Parameter_array_1_82(14, 5))   'Voltage 1 phase
-            Parameter_array_1_82(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16).Item(3)) * Parameter_array_1_82(15, 5))      'Power 1 phase
+            ' The start time and duration rows hold hhmm / 100 (12:30 shows as 12.3), so they are
+            ' multiplied back by 100, not by column 5.
+            Parameter_array_1_82(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(15).Item(3)) * 100)   'Voltage 1 phase
+            Parameter_array_1_82(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16).Item(3)) * 100)      'Power 1 phase
             Parameter_array_1_82(16, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(17).Item(3), 151)      'Nominal voltage 1 phase
             Parameter_array_1_82(17, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(18).Item(3), 151)      'PT ratio 1 phase
 
@@ -57,8 +59,8 @@ Partial Module M_GC1100__R2
                 Parameter_array_1_82(19, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(20).Item(3)) * Parameter_array_1_82(19, 5)) 'GCB Rec. Time
             End If
 
-            Parameter_array_1_82(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(21).Item(3)) * Parameter_array_1_82(20, 5))      'Nominal bus voltage
-            Parameter_array_1_82(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22).Item(3)) * Parameter_array_1_82(21, 5))      'GCB Rec. Try Time
+            Parameter_array_1_82(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(21).Item(3)) * 100)      'Nominal bus voltage
+            Parameter_array_1_82(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22).Item(3)) * 100)      'GCB Rec. Try Time
             Parameter_array_1_82(22, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(23).Item(3), 151)       'Nominal bus voltage
 
             For i As Integer = 0 To 4

@@ -69,8 +69,10 @@ Partial Module M_GC1200_R1
             Else
                 Parameter_array_1_2(13, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(17)(3)) * Parameter_array_1_2(13, 5))  '-- GEN-  GEN_U>>_2_hysteresis_par
             End If
-            Parameter_array_1_2(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(18)(3)) * Parameter_array_1_2(14, 5))  '-- GEN-  GEN_U>>_delay_par
-            Parameter_array_1_2(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(19)(3)) * Parameter_array_1_2(15, 5))   '-- GEN-  GEN_U>>_hysteresis_par
+            ' The start time and duration rows hold hhmm / 100 (12:30 shows as 12.3), so they are
+            ' multiplied back by 100, not by column 5.
+            Parameter_array_1_2(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(18)(3)) * 100)  '-- GEN-  GEN_U>>_delay_par
+            Parameter_array_1_2(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(19)(3)) * 100)   '-- GEN-  GEN_U>>_hysteresis_par
             Parameter_array_1_2(16, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(20)(3), 151)     '- GEN-  GEN_U>>>_set_point
             Parameter_array_1_2(17, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(21)(3), 151)     '- GEN-  GEN_U>>>_set_pointt
             Parameter_array_1_2(18, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(22)(3), 200)     '-- GEN-  GEN_U>>_2_set_point
@@ -81,8 +83,8 @@ Partial Module M_GC1200_R1
             Else
                 Parameter_array_1_2(19, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(23)(3)) * Parameter_array_1_2(19, 5))
             End If
-            Parameter_array_1_2(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(24)(3)) * Parameter_array_1_2(20, 5))    '-- GEN-  GEN_U>>_delay_par
-            Parameter_array_1_2(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(25)(3)) * Parameter_array_1_2(21, 5))   '-- GEN-  GEN_U>>_hysteresis_par 
+            Parameter_array_1_2(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(24)(3)) * 100)    '-- GEN-  GEN_U>>_delay_par
+            Parameter_array_1_2(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(25)(3)) * 100)   '-- GEN-  GEN_U>>_hysteresis_par 
             Parameter_array_1_2(22, 0) = MyFunctions.GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(26)(3), 151)  '- GEN-  GEN_U<_set_point
             '- alarm settings
             Dim RelayIndex As Integer

@@ -48,8 +48,10 @@ Partial Module M_GC1200_R3
                 Parameter_array_1_23(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(15 + 0).Item(3)) * Parameter_array_1_23(15 - 1, 5))
             End If
 
-            Parameter_array_1_23(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16 + 0).Item(3)) * Parameter_array_1_23(16 - 1, 5))
-            Parameter_array_1_23(16, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(17 + 0).Item(3)) * Parameter_array_1_23(17 - 1, 5))
+            ' The start time and duration rows hold hhmm / 100 (12:30 shows as 12.3), so they are
+            ' multiplied back by 100, not by column 5.
+            Parameter_array_1_23(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16 + 0).Item(3)) * 100)
+            Parameter_array_1_23(16, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(17 + 0).Item(3)) * 100)
             Parameter_array_1_23(17, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(18 + 0).Item(3), 151)
 
             Parameter_array_1_23(18, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(19 + 0).Item(3), 151)
@@ -63,8 +65,8 @@ Partial Module M_GC1200_R3
                 Parameter_array_1_23(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(21 + 0).Item(3)) * Parameter_array_1_23(21 - 1, 5))
             End If
 
-            Parameter_array_1_23(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22 + 0).Item(3)) * Parameter_array_1_23(22 - 1, 5))
-            Parameter_array_1_23(22, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(23 + 0).Item(3)) * Parameter_array_1_23(23 - 1, 5))
+            Parameter_array_1_23(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22 + 0).Item(3)) * 100)
+            Parameter_array_1_23(22, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(23 + 0).Item(3)) * 100)
             Parameter_array_1_23(23, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(24 + 0).Item(3), 151)
 
             Parameter_array_1_23(24, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(25 + 0).Item(3), 151)

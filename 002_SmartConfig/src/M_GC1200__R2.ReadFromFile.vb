@@ -41,9 +41,11 @@ Partial Module M_GC1200__R2
                 Parameter_array_1_22(13, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(14)(3)) * Parameter_array_1_22(13, 5)) '013_Rated Current
             End If
 
-            Parameter_array_1_22(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(15)(3)) * Parameter_array_1_22(14, 5)) '014_Nominal Power
+            ' The start time and duration rows hold hhmm / 100 (12:30 shows as 12.3), so they are
+            ' multiplied back by 100, not by column 5.
+            Parameter_array_1_22(14, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(15)(3)) * 100) '014_Nominal Power
 
-            Parameter_array_1_22(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16)(3)) * Parameter_array_1_22(15, 5)) '015_Nominal Speed
+            Parameter_array_1_22(15, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(16)(3)) * 100) '015_Nominal Speed
 
             Parameter_array_1_22(16, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(17)(3), 151) '016_Speed Feed Back --> 1 sensor = all; 3 wire no N = 11, 1PH 2W L-L = 12, 1PH 2W L-N = 13
             Parameter_array_1_22(17, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(18)(3), 151) '017_Magnetic pick-up --> 1 sensor = all; 3 wire no N = 11, 1PH 2W L-L = 12, 1PH 2W L-N = 13
@@ -59,8 +61,8 @@ Partial Module M_GC1200__R2
                 Parameter_array_1_22(19, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(20)(3)) * Parameter_array_1_22(19, 5)) '019_AMF Zero power threshold
             End If
 
-            Parameter_array_1_22(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(21)(3)) * Parameter_array_1_22(20, 5)) '020_AMF Power up threshold
-            Parameter_array_1_22(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22)(3)) * Parameter_array_1_22(21, 5)) '021_Minimum Speed
+            Parameter_array_1_22(20, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(21)(3)) * 100) '020_AMF Power up threshold
+            Parameter_array_1_22(21, 0) = Convert.ToUInt16(Convert.ToDouble(frmMain.DataSet_string.Tables(0).Rows(22)(3)) * 100) '021_Minimum Speed
 
             Parameter_array_1_22(22, 0) = GetIntegerFromString(frmMain.DataSet_string.Tables(0).Rows(23)(3), 151) '022_Freq Measurement = all; 3 wire no N = 11, 1PH 2W L-L = 12, 1PH 2W L-N = 13
 

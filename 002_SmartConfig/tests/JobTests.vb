@@ -85,6 +85,39 @@ Public Class JobTests
         IO.File.Delete(file)
     End Sub
 
+    ''' <summary>
+    ''' An older set shows the exercise start time and duration as hhmm / 100 in the saved file (12:30
+    ''' as 12.3); opening the file gives back the time and duration that were saved.
+    ''' </summary>
+    <Theory>
+    <InlineData("18", "GC1100 (R1.0)")>
+    <InlineData("182", "GC1100 (R2.0)")>
+    <InlineData("183", "GC1100 (R3.0)")>
+    <InlineData("12", "GC1200 (R1.0)")>
+    <InlineData("122", "GC1200 (R2.0)")>
+    <InlineData("123", "GC1200 (R3.0)")>
+    Public Sub OlderSetSavedFileKeepsTheExerciseTimes(ByVal parameterSet As String, ByVal caption As String)
+        Dim file = TempFile()
+        Ui.Run(Sub()
+                   Dim main = Ui.PickModel(parameterSet, caption)
+                   F.frmModule.dtpSchedulerStartTime1.Value = Today.AddHours(12).AddMinutes(30)
+                   F.frmModule.udSchedDurationHrs1.Value = 2
+                   F.frmModule.udSchedDurationMins1.Value = 15
+                   main.filename = file
+                   main.f_new_file = False
+                   Assert.True(SaveDataToFile())
+
+                   main.CreateNewFile()
+                   F.frmOpening.f_first_open = False
+                   Assert.True(MyFunctions.GenerateDataTable(True, file))
+                   Assert.True(main.InitialiseControlsFromFile())
+                   Assert.Equal("12:30", F.frmModule.dtpSchedulerStartTime1.Value.ToString("HH:mm"))
+                   Assert.Equal(2D, F.frmModule.udSchedDurationHrs1.Value)
+                   Assert.Equal(15D, F.frmModule.udSchedDurationMins1.Value)
+               End Sub)
+        IO.File.Delete(file)
+    End Sub
+
     <Fact>
     Public Sub MissingFileLeavesTheOpenConfigurationInPlace()
         Ui.Run(Sub()
