@@ -191,7 +191,7 @@ Partial Module M_GC2100_R1
             Parameter_array_2_0(112, 0) = Convert.ToUInt16(InputSensorCalib.udDIHDelay.Value * Parameter_array_2_0(112, 5))
             Parameter_array_2_0(113, 0) = Convert.ToUInt16(InputSensorCalib.chFlsShutdownEnable.CheckState)
             Parameter_array_2_0(114, 0) = Convert.ToUInt16(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_2_0(114, 5))
-            Parameter_array_2_0(115, 0) = Convert.ToUInt16(InputSensorCalib.chLOPLevelWarningEnable.CheckState)
+            Parameter_array_2_0(115, 0) = Convert.ToUInt16(InputSensorCalib.chFlsWarningEnable.CheckState)
             Parameter_array_2_0(116, 0) = Convert.ToUInt16(InputSensorCalib.udFuelNotThresh.Value * Parameter_array_2_0(116, 5))
             ' The fuel capacity is scaled like the thresholds, so large tank sizes with a large
             ' factor can exceed 65535 and stop the routine.

@@ -170,9 +170,9 @@ Partial Module M_GC2100_R1
             frmMain.FileSavingDataSet.Tables(0).Rows(110)(3) = InputSensorCalib.cbDIHAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(111)(3) = InputSensorCalib.cbDIHActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(112)(3) = Convert.ToUInt16(InputSensorCalib.udDIHDelay.Value * Parameter_array_2_0(112, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(113)(3) = Convert.ToUInt16(InputSensorCalib.chLOPShutDownEnable.CheckState)
+            frmMain.FileSavingDataSet.Tables(0).Rows(113)(3) = Convert.ToUInt16(InputSensorCalib.chFlsShutdownEnable.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(114)(3) = Convert.ToUInt16(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_2_0(114, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(115)(3) = Convert.ToUInt16(InputSensorCalib.chLOPLevelWarningEnable.CheckState)
+            frmMain.FileSavingDataSet.Tables(0).Rows(115)(3) = Convert.ToUInt16(InputSensorCalib.chFlsWarningEnable.CheckState)
             frmMain.FileSavingDataSet.Tables(0).Rows(116)(3) = Convert.ToUInt16(InputSensorCalib.udFuelNotThresh.Value * Parameter_array_2_0(116, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(117)(3) = Convert.ToUInt16(InputSensorCalib.udFuelCap.Value * Parameter_array_2_0(117, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(118)(3) = Convert.ToUInt16(InputSensorCalib.chFuelTheftAlarm.CheckState)

@@ -117,4 +117,51 @@ Public Class ModelRoundTripTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The fuel level shutdown and warning enables come back as the user set them, not as the oil
+    ''' pressure ones: from the saved file or, with array, from the parameter array (FinaliseConfiguration).
+    ''' </summary>
+    <Theory>
+    <InlineData("20", "GC2100 (R1.0)", False)>
+    <InlineData("20", "GC2100 (R1.0)", True)>
+    Public Sub FuelLevelEnablesComeBackApartFromOilPressure(ByVal parameterSet As String, ByVal caption As String, ByVal array As Boolean)
+        Dim file = Path.Combine(Path.GetTempPath(), "smartconfig-model-" & Guid.NewGuid().ToString("N") & ".smc")
+        Try
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel(parameterSet, caption)
+                       F.InputSensorCalib.chFlsShutdownEnable.Checked = True
+                       F.InputSensorCalib.chFlsWarningEnable.Checked = True
+                       F.InputSensorCalib.chLOPShutDownEnable.Checked = False
+                       F.InputSensorCalib.chLOPLevelWarningEnable.Checked = False
+                       If array Then
+                           Assert.True(MyFunctions.FinaliseConfiguration())
+                           F.InputSensorCalib.chFlsShutdownEnable.Checked = False
+                           F.InputSensorCalib.chFlsWarningEnable.Checked = False
+                           F.InputSensorCalib.chLOPShutDownEnable.Checked = True
+                           F.InputSensorCalib.chLOPLevelWarningEnable.Checked = True
+                           Assert.True(main.InitialiseControlsFromFile())
+                       Else
+                           main.filename = file
+                           main.f_new_file = False
+                           main.SaveFile()
+                           Assert.True(IO.File.Exists(file), "not saved: " & String.Join(vbLf, Ui.Closed))
+
+                           main.CreateNewFile()
+                           F.InputSensorCalib.chFlsShutdownEnable.Checked = False
+                           F.InputSensorCalib.chFlsWarningEnable.Checked = False
+                           F.InputSensorCalib.chLOPShutDownEnable.Checked = True
+                           F.InputSensorCalib.chLOPLevelWarningEnable.Checked = True
+                           Assert.True(ReadWriteConfiguration.ReadParameters(file))
+                           Assert.True(MyFunctions.InitialiseControlsFromXMLFile())
+                       End If
+                       Assert.True(F.InputSensorCalib.chFlsShutdownEnable.Checked)
+                       Assert.True(F.InputSensorCalib.chFlsWarningEnable.Checked)
+                       Assert.False(F.InputSensorCalib.chLOPShutDownEnable.Checked)
+                       Assert.False(F.InputSensorCalib.chLOPLevelWarningEnable.Checked)
+                   End Sub)
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
 End Class
