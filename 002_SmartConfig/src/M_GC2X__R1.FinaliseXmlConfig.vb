@@ -165,7 +165,7 @@ Partial Module M_GC2X__R1
             frmMain.FileSavingDataSet.Tables(0).Rows(110).Item(3) = InputSensorCalib.cbDIHAction.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(111).Item(3) = InputSensorCalib.cbDIHActiv.SelectedIndex
             frmMain.FileSavingDataSet.Tables(0).Rows(112).Item(3) = CType(InputSensorCalib.udDIHDelay.Value * Parameter_array_GC2X_R1(112, 5), UInt16)
-            frmMain.FileSavingDataSet.Tables(0).Rows(113).Item(3) = CType(InputSensorCalib.chLOPShutDownEnable.CheckState, UInt16)
+            frmMain.FileSavingDataSet.Tables(0).Rows(113).Item(3) = CType(InputSensorCalib.chFlsShutdownEnable.CheckState, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(114).Item(3) = CType(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_GC2X_R1(114, 5), UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(115).Item(3) = CType(InputSensorCalib.chFlsWarningEnable.CheckState, UInt16)
             frmMain.FileSavingDataSet.Tables(0).Rows(116).Item(3) = CType(InputSensorCalib.udFuelNotThresh.Value * Parameter_array_GC2X_R1(116, 5), UInt16)

@@ -160,7 +160,7 @@ Partial Module M_GC2X__R3
       frmMain.FileSavingDataSet.Tables(0).Rows(113).Item(3) = InputSensorCalib.cbDIHAction.SelectedIndex
       frmMain.FileSavingDataSet.Tables(0).Rows(114).Item(3) = InputSensorCalib.cbDIHActiv.SelectedIndex
       frmMain.FileSavingDataSet.Tables(0).Rows(115).Item(3) = Convert.ToUInt16(InputSensorCalib.udDIHDelay.Value * Parameter_array_GC2X_R3(115, 5))
-      frmMain.FileSavingDataSet.Tables(0).Rows(116).Item(3) = Convert.ToUInt16(InputSensorCalib.chLOPShutDownEnable.CheckState)
+      frmMain.FileSavingDataSet.Tables(0).Rows(116).Item(3) = Convert.ToUInt16(InputSensorCalib.chFlsShutdownEnable.CheckState)
       frmMain.FileSavingDataSet.Tables(0).Rows(117).Item(3) = Convert.ToUInt16(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_GC2X_R3(117, 5))
       frmMain.FileSavingDataSet.Tables(0).Rows(118).Item(3) = Convert.ToUInt16(InputSensorCalib.chFlsWarningEnable.CheckState)
       frmMain.FileSavingDataSet.Tables(0).Rows(119).Item(3) = Convert.ToUInt16(InputSensorCalib.udFuelNotThresh.Value * Parameter_array_GC2X_R3(119, 5))

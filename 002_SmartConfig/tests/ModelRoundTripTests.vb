@@ -124,6 +124,10 @@ Public Class ModelRoundTripTests
     <Theory>
     <InlineData("20", "GC2100 (R1.0)", False)>
     <InlineData("20", "GC2100 (R1.0)", True)>
+    <InlineData("GC2X_R1", "GC2100 (R2.0)", False)>
+    <InlineData("GC2X_R2", "GC2100 (R3.0)", False)>
+    <InlineData("GC2X_R3", "GC2100 (R4.0)", False)>
+    <InlineData("GC2X_R4", "GC2100 (R5.0)", False)>
     Public Sub FuelLevelEnablesComeBackApartFromOilPressure(ByVal parameterSet As String, ByVal caption As String, ByVal array As Boolean)
         Dim file = Path.Combine(Path.GetTempPath(), "smartconfig-model-" & Guid.NewGuid().ToString("N") & ".smc")
         Try
