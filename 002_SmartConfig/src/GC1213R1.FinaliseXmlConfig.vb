@@ -155,8 +155,8 @@ Partial Public Class GC1213R1
             frmMain.FileSavingDataSet.Tables(0).Rows(152)(3) = CUShort(frmTimers.udCoolTime.Value * ParameterArrayGC1213_R1(152, 5))
             ' Each row is assigned independently, so the order of these lines does not matter;
             ' only each row index does.
-            frmMain.FileSavingDataSet.Tables(0).Rows(154)(3) = CUShort(frmTimers.udFailStop.Value * ParameterArrayGC1213_R1(154, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(153)(3) = CUShort(frmTimers.udStopSol.Value * ParameterArrayGC1213_R1(153, 5))
+            frmMain.FileSavingDataSet.Tables(0).Rows(153)(3) = CUShort(frmTimers.udFailStop.Value * ParameterArrayGC1213_R1(153, 5))
+            frmMain.FileSavingDataSet.Tables(0).Rows(154)(3) = CUShort(frmTimers.udStopSol.Value * ParameterArrayGC1213_R1(154, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(155)(3) = CUShort(frmTimers.udTransTime.Value * ParameterArrayGC1213_R1(155, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(156)(3) = CUShort(frmTimers.udPowerSave.Value * ParameterArrayGC1213_R1(156, 5))
             frmMain.FileSavingDataSet.Tables(0).Rows(157)(3) = CUShort(frmTimers.udPageDisplay.Value * ParameterArrayGC1213_R1(157, 5))

@@ -150,8 +150,8 @@ Partial Module M_GC1213_R1
             frmMain.FileSavingDataSet.Tables(0).Rows(150).Item(3) = Convert.ToUInt16(frmTimers.udStartDelay.Value * ParameterArrayGC1213_R1(150, 5))  '0060
             frmMain.FileSavingDataSet.Tables(0).Rows(151).Item(3) = Convert.ToUInt16(frmTimers.udReturnDelay.Value * ParameterArrayGC1213_R1(151, 5))  '0070
             frmMain.FileSavingDataSet.Tables(0).Rows(152).Item(3) = Convert.ToUInt16(frmTimers.udCoolTime.Value * ParameterArrayGC1213_R1(152, 5))  '0080
-            frmMain.FileSavingDataSet.Tables(0).Rows(154).Item(3) = Convert.ToUInt16(frmTimers.udFailStop.Value * ParameterArrayGC1213_R1(154, 5))
-            frmMain.FileSavingDataSet.Tables(0).Rows(153).Item(3) = Convert.ToUInt16(frmTimers.udStopSol.Value * ParameterArrayGC1213_R1(153, 5))  '00A0
+            frmMain.FileSavingDataSet.Tables(0).Rows(153).Item(3) = Convert.ToUInt16(frmTimers.udFailStop.Value * ParameterArrayGC1213_R1(153, 5))
+            frmMain.FileSavingDataSet.Tables(0).Rows(154).Item(3) = Convert.ToUInt16(frmTimers.udStopSol.Value * ParameterArrayGC1213_R1(154, 5))  '00A0
             frmMain.FileSavingDataSet.Tables(0).Rows(155).Item(3) = Convert.ToUInt16(frmTimers.udTransTime.Value * ParameterArrayGC1213_R1(155, 5))  '00B0
             frmMain.FileSavingDataSet.Tables(0).Rows(156).Item(3) = Convert.ToUInt16(frmTimers.udPowerSave.Value * ParameterArrayGC1213_R1(156, 5))  '00C0
             frmMain.FileSavingDataSet.Tables(0).Rows(157).Item(3) = Convert.ToUInt16(frmTimers.udPageDisplay.Value * ParameterArrayGC1213_R1(157, 5))  '00D0

@@ -58,6 +58,12 @@ Public Class ModelRoundTripTests
         SaveAndOpen("GC1031_R2", "GC1031 (R2.0)", True, Function() F.frmModule.udContrast, Function() F.frmEngine.udOSShutDelay)
     End Sub
 
+    ''' <summary>GC1213 R1 brings the stop hold and stop fail alarm delays back each to its own box.</summary>
+    <Fact>
+    Public Sub GC1213_R1StopDelaysComeBackFromTheSavedFile()
+        SaveAndOpen("GC1213_R1", "GC1213 (R1.0)", True, Function() F.frmTimers.udFailStop, Function() F.frmTimers.udStopSol)
+    End Sub
+
     ''' <summary>GC700 R1 saves each input name in the string row labelled with that input.</summary>
     <Fact>
     Public Sub GC700_R1FileLabelsEachInputName()
