@@ -136,7 +136,7 @@ Partial Public Class GC1213R1
             InputSensorCalib.chFlsWarningEnable.CheckState = ParameterArrayGC1213_R1(18, 0)
             InputSensorCalib.udFuelNotThresh.Value = CType(ParameterArrayGC1213_R1(19, 0), Double) / CType(ParameterArrayGC1213_R1(19, 5), Double)
             InputSensorCalib.udFuelCap.Value = CType(ParameterArrayGC1213_R1(20, 0), Double) / CType(ParameterArrayGC1213_R1(20, 5), Double)
-            InputSensorCalib.chFuelCktOpenAlarm.CheckState = ParameterArrayGC1213_R1(21, 0)
+            InputSensorCalib.chFuelTheftAlarm.CheckState = ParameterArrayGC1213_R1(21, 0)
             InputSensorCalib.udFuelTheftTh.Value = CType(ParameterArrayGC1213_R1(22, 0), Double) / CType(ParameterArrayGC1213_R1(22, 5), Double)
 
             ' Outputs are stored in pairs: the source in even rows 132..142 and the polarity in

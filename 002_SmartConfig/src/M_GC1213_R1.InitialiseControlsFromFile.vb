@@ -131,7 +131,7 @@ Partial Module M_GC1213_R1
             InputSensorCalib.chFlsWarningEnable.CheckState = ParameterArrayGC1213_R1(18, 0)
             InputSensorCalib.udFuelNotThresh.Value = ParameterArrayGC1213_R1(19, 0) / ParameterArrayGC1213_R1(19, 5)
             InputSensorCalib.udFuelCap.Value = ParameterArrayGC1213_R1(20, 0) / ParameterArrayGC1213_R1(20, 5)
-            InputSensorCalib.chFuelCktOpenAlarm.CheckState = ParameterArrayGC1213_R1(21, 0)
+            InputSensorCalib.chFuelTheftAlarm.CheckState = ParameterArrayGC1213_R1(21, 0)
             InputSensorCalib.udFuelTheftTh.Value = ParameterArrayGC1213_R1(22, 0) / ParameterArrayGC1213_R1(22, 5)
             ' Outputs are stored in pairs: source at the even index (132 to 142) and polarity at
             ' the next odd one (133 to 143).

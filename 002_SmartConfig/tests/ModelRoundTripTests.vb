@@ -64,6 +64,20 @@ Public Class ModelRoundTripTests
         SaveAndOpen("GC1213_R1", "GC1213 (R1.0)", True, Function() F.frmTimers.udFailStop, Function() F.frmTimers.udStopSol)
     End Sub
 
+    ''' <summary>GC1213 R1 hands the fuel theft alarm enable back from the array to its own box.</summary>
+    <Fact>
+    Public Sub GC1213_R1FuelTheftAlarmComesBackFromTheArray()
+        Ui.Run(Sub()
+                   Dim main = Ui.PickModel("GC1213_R1", "GC1213 (R1.0)")
+                   F.InputSensorCalib.chFuelTheftAlarm.Checked = False
+                   Assert.True(MyFunctions.FinaliseConfiguration())
+
+                   F.InputSensorCalib.chFuelTheftAlarm.Checked = True
+                   Assert.True(main.InitialiseControlsFromFile())
+                   Assert.False(F.InputSensorCalib.chFuelTheftAlarm.Checked)
+               End Sub)
+    End Sub
+
     ''' <summary>GC700 R1 saves each input name in the string row labelled with that input.</summary>
     <Fact>
     Public Sub GC700_R1FileLabelsEachInputName()
