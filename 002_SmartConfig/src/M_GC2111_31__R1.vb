@@ -128,7 +128,7 @@ Partial Module M_GC2111_31__R1
             Parameter_array_2_1(70, 1) = Convert.ToUInt16(InputSensorCalib.udLOPWarningThreshold.Value * Parameter_array_2_1(70, 5))
             Parameter_array_2_1(71, 1) = Convert.ToUInt16(InputSensorCalib.chOilAlarm.CheckState)
             Parameter_array_2_1(92, 1) = GetIntegerFromString(InputSensorCalib.cbAnalogFLSSource.SelectedItem.ToString, 67)
-            Parameter_array_2_1(98, 1) = Convert.ToUInt16(InputSensorCalib.chLOPShutDownEnable.CheckState)
+            Parameter_array_2_1(98, 1) = Convert.ToUInt16(InputSensorCalib.chFlsShutdownEnable.CheckState)
             Parameter_array_2_1(99, 1) = Convert.ToUInt16(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_2_1(99, 5))
             Parameter_array_2_1(100, 1) = Convert.ToUInt16(InputSensorCalib.chFlsWarningEnable.CheckState)
             Parameter_array_2_1(101, 1) = Convert.ToUInt16(InputSensorCalib.udFuelNotThresh.Value * Parameter_array_2_1(101, 5))

@@ -157,9 +157,9 @@ Partial Module M_GC2111_R99999
 
             Parameter_array_2_299999(92, 1) = MyFunctions.GetIntegerFromString(InputSensorCalib.cbAnalogFLSSource.SelectedItem.ToString, 67)             'FLS analog source 
 
-            Parameter_array_2_299999(98, 1) = Convert.ToUInt16(InputSensorCalib.chLOPShutDownEnable.CheckState)                                                      'FLS analog shutdown enable
+            Parameter_array_2_299999(98, 1) = Convert.ToUInt16(InputSensorCalib.chFlsShutdownEnable.CheckState)                                                      'FLS analog shutdown enable
             Parameter_array_2_299999(99, 1) = Convert.ToUInt16(InputSensorCalib.udFuelShutThresh.Value * Parameter_array_2_299999(99, 5))      'FLS analog shutdown th
-            Parameter_array_2_299999(100, 1) = Convert.ToUInt16(InputSensorCalib.chLOPLevelWarningEnable.CheckState)                 'FLS analog notification enable
+            Parameter_array_2_299999(100, 1) = Convert.ToUInt16(InputSensorCalib.chFlsWarningEnable.CheckState)                 'FLS analog notification enable
             Parameter_array_2_299999(101, 1) = Convert.ToUInt16(InputSensorCalib.udFuelNotThresh.Value * Parameter_array_2_299999(101, 5)) 'FLS analog notification th
             Parameter_array_2_299999(102, 1) = Convert.ToUInt16(InputSensorCalib.udFuelCap.Value * Parameter_array_2_299999(102, 5)) 'Fuel tank capacity
             Parameter_array_2_299999(103, 1) = Convert.ToUInt16(InputSensorCalib.chFuelTheftAlarm.CheckState)                           'FLS analog theft circuit alarm

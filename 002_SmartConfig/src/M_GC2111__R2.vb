@@ -211,7 +211,7 @@ Partial Module M_GC2111__R2
             'Field 93 - Battery Analog Engine Source -------------------------------------------------------
             ParameterArray_GC2111_R2(93, 0) = CType((InputSensorCalib.cbAnalogFLSSource.SelectedIndex), UInt16)
             'Field 99 - FLS Analog Resistive Type Shutdown Enable -------------------------------------------------------
-            ParameterArray_GC2111_R2(99, 0) = CType((InputSensorCalib.chLOPShutDownEnable.CheckState), UInt16)
+            ParameterArray_GC2111_R2(99, 0) = CType((InputSensorCalib.chFlsShutdownEnable.CheckState), UInt16)
             'Field 100 - FLS Analog Resistive Type Shutdown Threshold -------------------------------------------------------
             ParameterArray_GC2111_R2(100, 0) = CType((InputSensorCalib.udFuelShutThresh.Value * ParameterArray_GC2111_R2(100, 5)), UInt16)
             'Field 101 - FLS Analog Resistive Type Level Warning Enable -------------------------------------------------------

@@ -144,6 +144,8 @@ Public Class ModelRoundTripTests
     <Theory>
     <InlineData("20", "GC2100 (R1.0)", False)>
     <InlineData("20", "GC2100 (R1.0)", True)>
+    <InlineData("21", "GC2111 (R1.0)", True)>
+    <InlineData("GC2111_R2", "GC2111 (R2.0)", True)>
     <InlineData("GC2X_R1", "GC2100 (R2.0)", False)>
     <InlineData("GC2X_R2", "GC2100 (R3.0)", False)>
     <InlineData("GC2X_R3", "GC2100 (R4.0)", False)>
