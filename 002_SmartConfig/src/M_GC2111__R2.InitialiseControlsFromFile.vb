@@ -153,7 +153,7 @@ Partial Module M_GC2111__R2
             InputSensorCalib.udS1ShelterLowThreshold.Value = ParameterArray_GC2111_R2(164, 0) / ParameterArray_GC2111_R2(164, 5) 'S1-Low temp Threshold: 
             InputSensorCalib.udS1ShelterMonitoringDelay.Value = ParameterArray_GC2111_R2(165, 0) / ParameterArray_GC2111_R2(165, 5) 'S1 over temp Monitoring delay >>nn<<TSL
             InputSensorCalib.udS1ShelterDGRunDuration.Value = ParameterArray_GC2111_R2(166, 0) / ParameterArray_GC2111_R2(166, 5) 'S1 DG run duration
-            InputSensorCalib.chS1CktAlarm.CheckState = ParameterArray_GC2111_R2(167, 0) ' S1 circuit alarm
+            InputSensorCalib.chS1ShelterNotification.CheckState = ParameterArray_GC2111_R2(167, 0) ' S1 shelter notification
 
             ' The S2 block starts at row 188, right after the S1 table ends at 187. The S2 action
             ' uses list 154, unlike the input actions, which use 159.

@@ -161,7 +161,7 @@ Partial Module M_GC2111__R3
             InputSensorCalib.udS1ShelterLowThreshold.Value = ParameterArray_GC2111_R3(167, 0) / ParameterArray_GC2111_R3(167, 5)   'Input Sensor Calibration - Shelter Alarm 1 - Low Threshold
             InputSensorCalib.udS1ShelterMonitoringDelay.Value = ParameterArray_GC2111_R3(168, 0) / ParameterArray_GC2111_R3(168, 5)  'Input Sensor Calibration - Shelter Alarm 1 - Monitoring Delay
             InputSensorCalib.udS1ShelterDGRunDuration.Value = ParameterArray_GC2111_R3(169, 0) / ParameterArray_GC2111_R3(169, 5)   'Input Sensor Calibration - Shelter Alarm 1 - DG Run Duration
-            InputSensorCalib.chS1CktAlarm.CheckState = CType(ParameterArray_GC2111_R3(170, 0), CheckState)                     'Input Sensor Calibration - Shelter Alarm 1 - Circuit Alarm
+            InputSensorCalib.chS1ShelterNotification.CheckState = CType(ParameterArray_GC2111_R3(170, 0), CheckState)          'Input Sensor Calibration - Shelter Alarm 1 - Notification
 
             ' INPUT SENSOR CALIBRATION / Shelter Temperature Alarm - 2
             InputSensorCalib.cbS2SensorSelection.SelectedItem = GetStringFromInteger(ParameterArray_GC2111_R3(191, 0), 63)    'Input Sensor Calibration - Shelter Alarm 2 - Temperature Sensor Selection

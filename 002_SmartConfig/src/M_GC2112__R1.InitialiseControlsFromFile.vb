@@ -151,7 +151,7 @@ Partial Module M_GC2112__R1
             InputSensorCalib.udS1ShelterLowThreshold.Value = Parameter_array_2_3(163, 0) / Parameter_array_2_3(163, 5)
             InputSensorCalib.udS1ShelterMonitoringDelay.Value = Parameter_array_2_3(164, 0) / Parameter_array_2_3(164, 5)
             InputSensorCalib.udS1ShelterDGRunDuration.Value = Parameter_array_2_3(165, 0) / Parameter_array_2_3(165, 5)
-            InputSensorCalib.chS1CktAlarm.CheckState = Parameter_array_2_3(166, 0)
+            InputSensorCalib.chS1ShelterNotification.CheckState = Parameter_array_2_3(166, 0)
 
             ' The S2 block uses rows 187–196. Its curve uses rows 197–216.
             InputSensorCalib.cbS2SensorSelection.SelectedItem = GetStringFromInteger(Parameter_array_2_3(187, 0), 63)

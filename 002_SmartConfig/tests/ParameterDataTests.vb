@@ -135,6 +135,23 @@ Public Class ParameterDataTests
                End Sub)
     End Sub
 
+    ''' <summary>The shelter notification enable comes back from the array to its own box, not to the S1 circuit alarm box.</summary>
+    <Theory>
+    <InlineData("23", "GC2112 (R1.0)")>
+    <InlineData("GC2111_R2", "GC2111 (R2.0)")>
+    <InlineData("GC2111_R3", "GC2111 (R3.0)")>
+    Public Sub ShelterNotificationComesBackFromTheArray(ByVal parameterSet As String, ByVal caption As String)
+        Ui.Run(Sub()
+                   Dim main = Ui.PickModel(parameterSet, caption)
+                   F.InputSensorCalib.chS1ShelterNotification.Checked = True
+                   Assert.True(MyFunctions.FinaliseConfiguration())
+
+                   F.InputSensorCalib.chS1ShelterNotification.Checked = False
+                   Assert.True(main.InitialiseControlsFromFile())
+                   Assert.True(F.InputSensorCalib.chS1ShelterNotification.Checked)
+               End Sub)
+    End Sub
+
     ''' <summary>
     ''' The S4 thresholds, set to whole values, appear in their review table rows divided by their
     ''' own column 5, not by the divisor of the block before.
