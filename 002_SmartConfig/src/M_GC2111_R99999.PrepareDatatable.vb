@@ -249,6 +249,7 @@ Partial Module M_GC2111_R99999
             '--------- control behavior
             '--------- start limit
             frmMain.DataSet_string.Tables(0).Rows(117).Item(3) = Convert.ToDouble(Parameter_array_2_299999(105, 0) / Parameter_array_2_299999(105, 5))
+            frmMain.DataSet_string.Tables(0).Rows(118).Item(3) = GetStringFromInteger(Parameter_array_2_299999(106, 0), 151)
 
             '-------GROUP 8625,6, 8  ------
             '--------- Time dependent VI type

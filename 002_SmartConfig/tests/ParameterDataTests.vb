@@ -152,6 +152,19 @@ Public Class ParameterDataTests
                End Sub)
     End Sub
 
+    ''' <summary>GC2111 R99999 shows the display-in-litre setting (parameter 106) in its review table row 118, which its file read takes it from.</summary>
+    <Fact>
+    Public Sub GC2111_R99999DisplayInLitreAppearsInTheReviewTable()
+        Ui.Run(Sub()
+                   Ui.PickModel("GC2111_R2", "GC2111 (R2.0)")
+                   frmMain.DataSet_string.Tables(0).Rows.Clear()
+                   Assert.True(M_GC2111_R99999.InitialiseDataTable_2_299999())
+                   ReDim M_GC2111_R99999.Parameter_array_2_299999(375, 5)
+                   Assert.True(M_GC2111_R99999.PrepareDatatable_2_299999())
+                   Assert.Equal(MyFunctions.GetStringFromInteger(0, 151), frmMain.DataSet_string.Tables(0).Rows(118)(3).ToString())
+               End Sub)
+    End Sub
+
     ''' <summary>
     ''' The S4 thresholds, set to whole values, appear in their review table rows divided by their
     ''' own column 5, not by the divisor of the block before.
