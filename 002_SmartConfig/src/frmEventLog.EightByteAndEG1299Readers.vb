@@ -612,7 +612,12 @@ Partial Public Class frmEventLog
             maxEvent = M_EG1299_R1.Event_descrition_1_5.Length - 1
 
             'Setting current event to last event.
-            currentEvent = latestEventId - 2
+            ' As in Read_Event_8bytes, id 1 means the newest entry is in the last slot.
+            If (latestEventId = 1) Then
+                currentEvent = totalEvents - 1
+            Else
+                currentEvent = latestEventId - 2
+            End If
 
             'Displaying all the events in order.
             For i = 0 To totalEvents - 1

@@ -163,4 +163,55 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub EG1299LogWithItsNewestEntryInTheLastSlotIsShown()
+        Dim dir = Path.Combine(Path.GetTempPath(), "standin-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim before = Environment.GetEnvironmentVariable("CONTROLLER_STANDIN_DIR")
+        Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", dir)
+        ' 256 16-byte records make the stand-in report latest event id 1 (257 in a byte): the newest
+        ' entry is in the last of the 100 slots read.
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" --port {1}/ttyGC0 --product 21:0 --revision 2 --events 256 --event-address 3EC00 --event-layout gc16",
+            Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ControllerStandIn.exe"), dir)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("CONTROLLER_STANDIN_DIR") = dir
+        Dim standIn = Process.Start(start)
+        standIn.BeginOutputReadLine()
+        Try
+            For i = 1 To 100
+                If IO.Directory.GetFiles(dir, "*.device").Length > 0 Then Exit For
+                Thread.Sleep(100)
+            Next
+            Ui.Run(Sub()
+                       Dim main = Ui.PickModel("GC2X_R1", "GC2100 (R2.0)")
+                       Dim tick = GetType(frmMain).GetMethod("PollingTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                       main.f_detect_device = True
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       tick.Invoke(main, {main, EventArgs.Empty})
+                       Assert.True(main.f_gcu_connected)
+
+                       ' Read_Event_Log_EG_1299 is read directly, with the map fields the form's Load sets.
+                       Using form As New frmEventLog()
+                           GetType(frmEventLog).GetMethod("SetEventLogMap", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+                           Assert.True(form.Read_Event_Log_EG_1299())
+                           Dim rows = CType(form.DataGridView1.DataSource, DataTable).Rows
+                           Assert.Equal(100, rows.Count)
+                           ' Newest first from slot 99, so slot 0, the oldest record (id 1), ends the list.
+                           Assert.Equal({"100", "High Speed", myDefinitions.Event_Type(0), New DateTime(2026, 1, 1, 8, 0, 0).ToString(), "0  hrs 0  min"}, rows(99).ItemArray)
+                       End Using
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       frmMain.com1.Close()
+                       F.frmMain.f_detect_device = False
+                       F.frmMain.f_gcu_present = False
+                       F.frmMain.f_gcu_connected = False
+                   End Sub)
+            standIn.Kill()
+            standIn.WaitForExit()
+            Environment.SetEnvironmentVariable("CONTROLLER_STANDIN_DIR", before)
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
 End Class
