@@ -121,28 +121,29 @@ namespace Cyberex.Tests
         [Fact]
         public void GsmPage_KeepsItsValuesForTheNextVisit()
         {
-            GSM gsm = new GSM { EnableGSMCommunication = true, MobileNumber = 98765, AccessLevel = 1, ServiceProvider = "net" };
+            GSM gsm = new GSM { EnableGSMCommunication = true, MobileNumber = "9876543210", AccessLevel = 1, ServiceProvider = "net", IMEINumber = "356938035643809" };
             Leave(gsm, "GSM_Leave");
 
             GSM reopened = new GSM();
 
             Assert.True(reopened.EnableGSMCommunication);
-            Assert.Equal(98765, reopened.MobileNumber);
+            Assert.Equal("9876543210", reopened.MobileNumber);
+            Assert.Equal("356938035643809", reopened.IMEINumber);
             Assert.Equal(1, reopened.AccessLevel);
             Assert.Equal("net", reopened.ServiceProvider);
             Assert.Equal("Read Write", MainFormController.gsm.AccessLevel.PropertyDisplayValue);
         }
 
         [Fact]
-        public void GsmPage_LeftWithAMobileNumberThatDoesNotFit_KeepsTheHeldNumber()
+        public void GsmPage_LeftWithASimPinThatDoesNotFit_KeepsTheHeldPin()
         {
-            MainFormController.gsm.MobileNumber = new PropertyModel("", "", 12345, "");
+            MainFormController.gsm.SimPin = new PropertyModel("", "", 12345, "");
             GSM gsm = new GSM { AccessLevel = 1 };
-            Control<TextBox>(gsm, "txtMobileNumber").Text = "9876543210";
+            Control<TextBox>(gsm, "txtSIMPIN").Text = "9876543210";
 
             Leave(gsm, "GSM_Leave");
 
-            Assert.Equal(12345, new GSM().MobileNumber);
+            Assert.Equal(12345, new GSM().SimPin);
             Assert.Equal(1, MainFormController.gsm.AccessLevel.PropertyValue);
         }
 

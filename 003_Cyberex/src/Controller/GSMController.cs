@@ -27,12 +27,12 @@ namespace Cyberex.Controller
 
             GSMModel gsm = MainFormController.gsm;
             view.EnableGSMCommunication = gsm.EnableGSMCommunication.PropertyValue != 0;
-            view.MobileNumber = gsm.MobileNumber.PropertyValue;
+            view.MobileNumber = gsm.MobileNumber.PropertyDisplayValue;
             view.AccessLevel = gsm.AccessLevel.PropertyValue;
             view.EnableSMSAlarm = gsm.EnableSMSAlarm.PropertyValue != 0;
-            view.MessageCentreNumber = gsm.MessageCentreNumber.PropertyValue;
+            view.MessageCentreNumber = gsm.MessageCentreNumber.PropertyDisplayValue;
             view.SimPin = gsm.SimPin.PropertyValue;
-            view.IMEINumber = gsm.IMEINumber.PropertyValue;
+            view.IMEINumber = gsm.IMEINumber.PropertyDisplayValue;
             view.ServiceProvider = gsm.ServiceProvider.PropertyDisplayValue;
             view.ModemLocationLatitude = gsm.ModemLocationLatitute.PropertyValue;
             view.ModemLocationLongitude = gsm.ModemLocationLongitude.PropertyValue;
@@ -44,19 +44,19 @@ namespace Cyberex.Controller
         }
 
         /// <summary>
-        /// Copies the page's values into the held GSMModel; a box whose text is not a number that
-        /// fits keeps the value held before.
+        /// Copies the page's values into the held GSMModel. The phone numbers and the IMEI are kept
+        /// as text; a number box whose text is not a number that fits keeps the value held before.
         /// </summary>
         public void SaveData(object sender, EventArgs e)
         {
             GSMModel gsm = MainFormController.gsm;
             gsm.EnableGSMCommunication = new PropertyModel("", "", Convert.ToInt32(view.EnableGSMCommunication), "");
-            gsm.MobileNumber = Read(() => view.MobileNumber, gsm.MobileNumber);
+            gsm.MobileNumber = new PropertyModel("", "", 0, view.MobileNumber);
             gsm.AccessLevel = new PropertyModel("", "", view.AccessLevel, "");
             gsm.EnableSMSAlarm = new PropertyModel("", "", Convert.ToInt32(view.EnableSMSAlarm), "");
-            gsm.MessageCentreNumber = Read(() => view.MessageCentreNumber, gsm.MessageCentreNumber);
+            gsm.MessageCentreNumber = new PropertyModel("", "", 0, view.MessageCentreNumber);
             gsm.SimPin = Read(() => view.SimPin, gsm.SimPin);
-            gsm.IMEINumber = Read(() => view.IMEINumber, gsm.IMEINumber);
+            gsm.IMEINumber = new PropertyModel("", "", 0, view.IMEINumber);
             gsm.ServiceProvider = new PropertyModel("", "", 0, view.ServiceProvider);
             gsm.ModemLocationLatitute = Read(() => view.ModemLocationLatitude, gsm.ModemLocationLatitute);
             gsm.ModemLocationLongitude = Read(() => view.ModemLocationLongitude, gsm.ModemLocationLongitude);

@@ -76,7 +76,7 @@ namespace Cyberex.Model
                 mobileNumber.PropertyCategory                   =   "mobileNumber";
                 mobileNumber.PropertyDisplayName                =   "Mobile Number";
                 mobileNumber.PropertyValue                      =   value.PropertyValue;
-                mobileNumber.PropertyDisplayValue               =   value.PropertyValue.ToString();
+                mobileNumber.PropertyDisplayValue               =   value.PropertyDisplayValue;
             }
         }
         public PropertyModel AccessLevel
@@ -111,7 +111,7 @@ namespace Cyberex.Model
                 messageCentreNumber.PropertyCategory            =   "messageCentreNumber";
                 messageCentreNumber.PropertyDisplayName         =   "Message Centre Number";
                 messageCentreNumber.PropertyValue               =   value.PropertyValue;
-                messageCentreNumber.PropertyDisplayValue        =   value.PropertyValue.ToString();
+                messageCentreNumber.PropertyDisplayValue        =   value.PropertyDisplayValue;
             }
         }
         public PropertyModel SimPin
@@ -133,7 +133,7 @@ namespace Cyberex.Model
                 imeiNumber.PropertyCategory                     =   "imeiNumber";
                 imeiNumber.PropertyDisplayName                  =   "IMEI Number";
                 imeiNumber.PropertyValue                        =   value.PropertyValue;
-                imeiNumber.PropertyDisplayValue                 =   value.PropertyValue.ToString();
+                imeiNumber.PropertyDisplayValue                 =   value.PropertyDisplayValue;
             }
         }
         public PropertyModel ServiceProvider

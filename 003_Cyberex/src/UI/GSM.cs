@@ -33,20 +33,16 @@ namespace Cyberex.UI
         #region IGSM Members
 
         public bool EnableGSMCommunication { get { return chkEnableGSMCommunication.Checked; } set { chkEnableGSMCommunication.Checked = value; } }
-        /// <summary>
-        /// Convert.ToInt32 throws on empty or non-digit text and on values above Int32.MaxValue,
-        /// such as any 11-digit number.
-        /// </summary>
-        public int MobileNumber { get { return Convert.ToInt32(txtMobileNumber.Text); } set { txtMobileNumber.Text = value.ToString(); } }
+        public string MobileNumber { get { return txtMobileNumber.Text; } set { txtMobileNumber.Text = value; } }
         /// <summary>
         /// Index into the list given to SetAccessLevel. It reads -1 when nothing is selected, and
         /// setting it throws if that list is not yet assigned or the index is out of range.
         /// </summary>
         public int AccessLevel { get { return cmbAccessLevel.SelectedIndex; } set { cmbAccessLevel.SelectedIndex = value; } }
         public bool EnableSMSAlarm { get { return chkEnableSMSAlarm.Checked; } set { chkEnableSMSAlarm.Checked = value; } }
-        public int MessageCentreNumber { get { return Convert.ToInt32(txtMessageCentreNumber.Text); } set { txtMessageCentreNumber.Text = value.ToString(); } }
+        public string MessageCentreNumber { get { return txtMessageCentreNumber.Text; } set { txtMessageCentreNumber.Text = value; } }
         public int SimPin { get { return Convert.ToInt32(txtSIMPIN.Text); } set { txtSIMPIN.Text = value.ToString(); } }
-        public int IMEINumber { get { return Convert.ToInt32(txtIMEINumber.Text); } set { txtIMEINumber.Text = value.ToString(); } }
+        public string IMEINumber { get { return txtIMEINumber.Text; } set { txtIMEINumber.Text = value; } }
         public String ServiceProvider { get { return txtServiceProvider.Text; } set { txtServiceProvider.Text= value; } }
         public int ModemLocationLatitude { get { return Convert.ToInt32(txtModemLocationLatitude.Text); } set { txtModemLocationLatitude.Text = value.ToString(); } }
         public int ModemLocationLongitude { get { return Convert.ToInt32(txtModemLocationLongitude.Text); } set { txtModemLocationLongitude.Text = value.ToString(); } }

@@ -14,14 +14,14 @@ namespace Cyberex.View
         List<string> SetAccessLevel { set; }
         bool EnableGSMCommunication { get; set; }
         /// <summary>
-        /// Numbers are held as int, so values beyond the int range cannot be stored here.
+        /// Phone numbers and the IMEI are text: a 10-digit number already passes the int range.
         /// </summary>
-        int MobileNumber { get; set; }
+        string MobileNumber { get; set; }
         int AccessLevel { get; set; }
         bool EnableSMSAlarm { get; set; }
-        int MessageCentreNumber { get; set; }
+        string MessageCentreNumber { get; set; }
         int SimPin { get; set; }
-        int IMEINumber { get; set; }
+        string IMEINumber { get; set; }
         string ServiceProvider { get; set; }
         int ModemLocationLatitude { get; set; }
         int ModemLocationLongitude { get; set; }
